@@ -1,0 +1,82 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsTmpTraPF
+    Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataSetBase
+    
+    Partial Public Class X813AccDataTable
+        Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataTableBase
+        Implements System.Collections.IEnumerable
+        
+        Friend Sub InitVars()
+            Me.dcX813_DB7402023TCO = MyBase.Columns("X813_DB7402023TCO")
+            Me.dcX813_FLAG = MyBase.Columns("X813_FLAG")
+            Me.dcX813_Chiave = MyBase.Columns("X813_Chiave")
+            Me.dcX813_CodFis = MyBase.Columns("X813_CodFis")
+            Me.dcX813_SubIns = MyBase.Columns("X813_SubIns")
+            Me.dcX813_ImpDal = MyBase.Columns("X813_ImpDal")
+            Me.dcX813_ImpAl = MyBase.Columns("X813_ImpAl")
+            Me.dcX813_Simulazione = MyBase.Columns("X813_Simulazione")
+            Me.dcX813_TipoDich = MyBase.Columns("X813_TipoDich")
+            Me.dcX813_TraAcc = MyBase.Columns("X813_TraAcc")
+            Me.dcX813_TraCre = MyBase.Columns("X813_TraCre")
+            Me.dcX813_RN_IAcc = MyBase.Columns("X813_RN_IAcc")
+            Me.dcX813_RN_IIAcc = MyBase.Columns("X813_RN_IIAcc")
+            Me.dcX813_N37 = MyBase.Columns("X813_N37")
+            Me.dcX813_V11DovutoDaPF = MyBase.Columns("X813_V11DovutoDaPF")
+            Me.dcX813_V11VersatodaF24 = MyBase.Columns("X813_V11VersatodaF24")
+            Me.dcX813_V13 = MyBase.Columns("X813_V13")
+            Me.dcX813_LC1_IAcc = MyBase.Columns("X813_LC1_IAcc")
+            Me.dcX813_LC1_IIAcc = MyBase.Columns("X813_LC1_IIAcc")
+            Me.dcX813_LC1_c5 = MyBase.Columns("X813_LC1_c5")
+            Me.dcX813_Filler03 = MyBase.Columns("X813_Filler03")
+            Me.dcX813_Filler04 = MyBase.Columns("X813_Filler04")
+            Me.dcX813_Filler05 = MyBase.Columns("X813_Filler05")
+            Me.dcX813_Filler06 = MyBase.Columns("X813_Filler06")
+            Me.dcX813_Filler07 = MyBase.Columns("X813_Filler07")
+            Me.dcX813_Filler08 = MyBase.Columns("X813_Filler08")
+            Me.dcX813_IVS_Old_IRata = MyBase.Columns("X813_IVS_Old_IRata")
+            Me.dcX813_IVS_Old_IIRata = MyBase.Columns("X813_IVS_Old_IIRata")
+            Me.dcX813_CredAnnoPrecF24 = MyBase.Columns("X813_CredAnnoPrecF24")
+            Me.dcX813_Old_CrePrecComp = MyBase.Columns("X813_Old_CrePrecComp")
+            Me.dcX813_CLP_R1_IAcc = MyBase.Columns("X813_CLP_R1_IAcc")
+            Me.dcX813_CLP_R1_IIAcc = MyBase.Columns("X813_CLP_R1_IIAcc")
+            Me.dcX813_EccVerF24 = MyBase.Columns("X813_EccVerF24")
+            Me.dcX813_IAcc_LM = MyBase.Columns("X813_IAcc_LM")
+            Me.dcX813_IIAcc_LM = MyBase.Columns("X813_IIAcc_LM")
+            Me.dcX813_LM44 = MyBase.Columns("X813_LM44")
+            Me.dcX813_Q49IAccdovuto = MyBase.Columns("X813_Q49IAccdovuto")
+            Me.dcX813_Q49IIAccdovuto = MyBase.Columns("X813_Q49IIAccdovuto")
+            Me.dcX813_Q49EccF24 = MyBase.Columns("X813_Q49EccF24")
+            Me.dcX813_M18IAccDov = MyBase.Columns("X813_M18IAccDov")
+            Me.dcX813_M18IIAccDov = MyBase.Columns("X813_M18IIAccDov")
+            Me.dcX813_M18c3 = MyBase.Columns("X813_M18c3")
+            Me.dcX813_W6IAccDov = MyBase.Columns("X813_W6IAccDov")
+            Me.dcX813_W6IIAccDov = MyBase.Columns("X813_W6IIAccDov")
+            Me.dcX813_W6EccComF24 = MyBase.Columns("X813_W6EccComF24")
+            Me.dcX813_W7IAccDov = MyBase.Columns("X813_W7IAccDov")
+            Me.dcX813_W7IIAccDov = MyBase.Columns("X813_W7IIAccDov")
+            Me.dcX813_W7EccComF24 = MyBase.Columns("X813_W7EccComF24")
+            Me.dcX813_V5 = MyBase.Columns("X813_V5")
+            Me.dcX813_CR7DiCui = MyBase.Columns("X813_CR7DiCui")
+            Me.dcX813_CR9DiCui = MyBase.Columns("X813_CR9DiCui")
+            Me.dcX813_CR12DiCuiF24 = MyBase.Columns("X813_CR12DiCuiF24")
+            Me.dcX813_Filler01 = MyBase.Columns("X813_Filler01")
+            Me.dcX813_CR16DiCui = MyBase.Columns("X813_CR16DiCui")
+            Me.dcX813_CR17DiCui = MyBase.Columns("X813_CR17DiCui")
+            Me.dcX813_CR30DiCui = MyBase.Columns("X813_CR30DiCui")
+            Me.dcX813_CompF24RT = MyBase.Columns("X813_CompF24RT")
+            Me.dcX813_CreIvsUti = MyBase.Columns("X813_CreIvsUti")
+            Me.dcX813_CreIvsF24 = MyBase.Columns("X813_CreIvsF24")
+            Me.dcX813_Filler02 = MyBase.Columns("X813_Filler02")
+            Me.dcX813_CR31DiCui = MyBase.Columns("X813_CR31DiCui")
+            Me.dcX813_M32IAccDov = MyBase.Columns("X813_M32IAccDov")
+            Me.dcX813_M32IIAccDov = MyBase.Columns("X813_M32IIAccDov")
+            Me.dcX813_M32c4 = MyBase.Columns("X813_M32c4")
+            Me.dcX813_X58CreImpF24 = MyBase.Columns("X813_X58CreImpF24")
+            Me.dcX813_CR13DiCuiF24 = MyBase.Columns("X813_CR13DiCuiF24")
+        End Sub
+        
+    End Class
+    
+End Class

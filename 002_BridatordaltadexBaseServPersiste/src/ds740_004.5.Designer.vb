@@ -1,0 +1,348 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ds740_004
+    Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataSetBase
+    
+    Partial Public Class _740_004Row
+        Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
+        
+        Public ReadOnly Property VarDimVal12(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal12Column), Me.dt740_004.VarDimVal12Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod13() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod13Column), Me.dt740_004.VarDimCod13Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod13Column), value, Me.dt740_004.VarDimCod13Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal13() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal13Column), Me.dt740_004.VarDimVal13Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal13Column), value, Me.dt740_004.VarDimVal13Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal13(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal13Column), Me.dt740_004.VarDimVal13Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod14() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod14Column), Me.dt740_004.VarDimCod14Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod14Column), value, Me.dt740_004.VarDimCod14Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property IrapVirtuale10() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.IrapVirtuale10Column), Me.dt740_004.IrapVirtuale10Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.IrapVirtuale10Column), value, Me.dt740_004.IrapVirtuale10Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property IrapVirtuale10(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.IrapVirtuale10Column), Me.dt740_004.IrapVirtuale10Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod15() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod15Column), Me.dt740_004.VarDimCod15Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod15Column), value, Me.dt740_004.VarDimCod15Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property IrapDipendente() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.IrapDipendenteColumn), Me.dt740_004.IrapDipendenteColumn.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.IrapDipendenteColumn), value, Me.dt740_004.IrapDipendenteColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property IrapDipendente(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.IrapDipendenteColumn), Me.dt740_004.IrapDipendenteColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod16() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod16Column), Me.dt740_004.VarDimCod16Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod16Column), value, Me.dt740_004.VarDimCod16Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal16() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal16Column), Me.dt740_004.VarDimVal16Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal16Column), value, Me.dt740_004.VarDimVal16Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal16(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal16Column), Me.dt740_004.VarDimVal16Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod17() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod17Column), Me.dt740_004.VarDimCod17Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod17Column), value, Me.dt740_004.VarDimCod17Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal17() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal17Column), Me.dt740_004.VarDimVal17Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal17Column), value, Me.dt740_004.VarDimVal17Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal17(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal17Column), Me.dt740_004.VarDimVal17Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod19() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod19Column), Me.dt740_004.VarDimCod19Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod19Column), value, Me.dt740_004.VarDimCod19Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal19() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal19Column), Me.dt740_004.VarDimVal19Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal19Column), value, Me.dt740_004.VarDimVal19Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal19(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal19Column), Me.dt740_004.VarDimVal19Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod20() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod20Column), Me.dt740_004.VarDimCod20Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod20Column), value, Me.dt740_004.VarDimCod20Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal20() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal20Column), Me.dt740_004.VarDimVal20Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal20Column), value, Me.dt740_004.VarDimVal20Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal20(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal20Column), Me.dt740_004.VarDimVal20Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod21() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod21Column), Me.dt740_004.VarDimCod21Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod21Column), value, Me.dt740_004.VarDimCod21Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal21() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal21Column), Me.dt740_004.VarDimVal21Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal21Column), value, Me.dt740_004.VarDimVal21Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal21(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal21Column), Me.dt740_004.VarDimVal21Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod22() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod22Column), Me.dt740_004.VarDimCod22Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod22Column), value, Me.dt740_004.VarDimCod22Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal22() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal22Column), Me.dt740_004.VarDimVal22Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal22Column), value, Me.dt740_004.VarDimVal22Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal22(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal22Column), Me.dt740_004.VarDimVal22Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod23() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod23Column), Me.dt740_004.VarDimCod23Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod23Column), value, Me.dt740_004.VarDimCod23Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property ImuDed() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.ImuDedColumn), Me.dt740_004.ImuDedColumn.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.ImuDedColumn), value, Me.dt740_004.ImuDedColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property ImuDed(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.ImuDedColumn), Me.dt740_004.ImuDedColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod26() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod26Column), Me.dt740_004.VarDimCod26Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod26Column), value, Me.dt740_004.VarDimCod26Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal26() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal26Column), Me.dt740_004.VarDimVal26Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal26Column), value, Me.dt740_004.VarDimVal26Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal26(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal26Column), Me.dt740_004.VarDimVal26Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod27() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod27Column), Me.dt740_004.VarDimCod27Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod27Column), value, Me.dt740_004.VarDimCod27Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal27() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal27Column), Me.dt740_004.VarDimVal27Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal27Column), value, Me.dt740_004.VarDimVal27Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal27(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal27Column), Me.dt740_004.VarDimVal27Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod28() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod28Column), Me.dt740_004.VarDimCod28Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod28Column), value, Me.dt740_004.VarDimCod28Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal28() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal28Column), Me.dt740_004.VarDimVal28Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal28Column), value, Me.dt740_004.VarDimVal28Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal28(ByVal bolNegative As Boolean) As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal28Column), Me.dt740_004.VarDimVal28Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
+        Public Property VarDimCod29() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_004.VarDimCod29Column), Me.dt740_004.VarDimCod29Column.ColumnName)
+            End Get
+            Set
+                Me.SetField(Of String)(Me(Me.dt740_004.VarDimCod29Column), value, Me.dt740_004.VarDimCod29Column.ColumnName)
+            End Set
+        End Property
+        
+        Public Property VarDimVal29() As Long
+            Get
+                Return Me.GetFieldlong(Me(Me.dt740_004.VarDimVal29Column), Me.dt740_004.VarDimVal29Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Of Long)(Me(Me.dt740_004.VarDimVal29Column), value, Me.dt740_004.VarDimVal29Column.ColumnName)
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class ds740_026
+End Class

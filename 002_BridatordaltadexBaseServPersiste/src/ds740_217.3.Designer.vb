@@ -1,0 +1,529 @@
+Partial Public Class ds740_217
+    Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataSetBase
+    
+    Partial Public Class _740_217Row
+        Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
+        
+        Public Property Inqui2_E_ImpoFin() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Inqui2_E_ImpoFin(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property Inqui2_E_Detraz() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Inqui2_E_Detraz(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property Filler01() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler01Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Filler01Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Filler01(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler01Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property Filler02() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler02Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Filler02Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Filler02(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler02Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property Filler03() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler03Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Filler03Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Filler03(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler03Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_LimSanPrec() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_LimSanPrecColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_LimSanPrecColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_LimSanPrec(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_LimSanPrecColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_MaxEroReligio() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxEroReligioColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_MaxEroReligioColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_MaxEroReligio(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxEroReligioColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImtPassImm() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImtPassImmColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImtPassImmColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImtPassImm(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImtPassImmColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property AliRegVin_2() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliRegVin_2Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.AliRegVin_2Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_AliRegVin_2(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliRegVin_2Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpMaxVinc_2() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpMaxVinc_2(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_MaxLavPrimaOcc_1() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_MaxLavPrimaOcc_1(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpMaxCalPubbl() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpMaxCalPubbl(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property Ali6162() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Ali6162Column.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.Ali6162Column.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_Ali6162(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Ali6162Column.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property AliqSisma() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliqSismaColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.AliqSismaColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_AliqSisma(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliqSismaColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpSisma() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpSismaColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpSismaColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpSisma(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpSismaColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpStartupInn() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpStartupInnColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpStartupInnColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpStartupInn(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpStartupInnColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpMantCani() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMantCaniColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpMantCaniColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpMantCani(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMantCaniColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_DonaOspe() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_DonaOspeColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_DonaOspeColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_DonaOspe(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_DonaOspeColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpAssVita() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssVitaColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpAssVitaColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpAssVita(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssVitaColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_ImpAssRischio() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssRischioColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_ImpAssRischioColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_E_ImpAssRischio(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssRischioColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property AliFondoPen() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliFondoPenColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.AliFondoPenColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+        Public Function get_AliFondoPen(bolNegative As Boolean) As Decimal
+            Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
+            Dim col_val As Object = Me(strColName)
+            Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliFondoPenColumn.ColumnName, bolNegative)
+            Me(strColName) = col_val
+            Return decVal
+        End Function
+        
+        Public Property E_MaxFondoPen() As Decimal
+            Get
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxFondoPenColumn
+                Dim col_val As Object = Me(strColName)
+                Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxFondoPenColumn.ColumnName, False)
+                Me(strColName) = col_val
+                Return decVal
+            End Get
+            Set
+                Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxFondoPenColumn
+                Dim col_val As Object = Me(strColName)
+                MyBase.SetField(col_val, Value, Me.dt740_217.E_MaxFondoPenColumn.ColumnName)
+                Me(strColName) = col_val
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

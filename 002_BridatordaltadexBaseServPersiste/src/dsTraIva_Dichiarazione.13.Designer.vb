@@ -1,0 +1,172 @@
+Partial Public Class dsTraIva_Dichiarazione
+    Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataSetBase
+    
+    Partial Public Class _IVA_088Row
+        Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
+        
+        Public Property DatVarArch26PR() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.DatVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.DatVarArch26PRColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.DatVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.DatVarArch26PRColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property OraVarArch26PR() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.OraVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.OraVarArch26PRColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.OraVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.OraVarArch26PRColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property SiglaOpArch26PR() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property PubblicaModIva() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.PubblicaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIvaColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.PubblicaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIvaColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property NotificaModIva() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.NotificaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIvaColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.NotificaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIvaColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property PubblicaModIva26PR() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property NotificaModIva26PR() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property AccettProp() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.AccettPropColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.AccettPropColumn.ColumnName)
+                Me(Me.dtIVA_088.AccettPropColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.AccettPropColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.AccettPropColumn.ColumnName)
+                Me(Me.dtIVA_088.AccettPropColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property Sys_NumArc() As String
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
+                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.Sys_NumArcColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumArcColumn) = anonymousObject
+                Return CType(result,String)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.Sys_NumArcColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumArcColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property Sys_Identity() As Integer
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
+                Dim result As Object = Me.GetFieldInt(anonymousObject, dtIVA_088.Sys_IdentityColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_IdentityColumn) = anonymousObject
+                Return CType(result,Integer)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.Sys_IdentityColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_IdentityColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property Sys_NumDic() As Integer
+            Get
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
+                Dim result As Object = Me.GetFieldInt(anonymousObject, dtIVA_088.Sys_NumDicColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumDicColumn) = anonymousObject
+                Return CType(result,Integer)
+            End Get
+            Set
+                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
+                Me.SetField(anonymousObject, value, dtIVA_088.Sys_NumDicColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumDicColumn) = anonymousObject
+            End Set
+        End Property
+        
+        Public Property _IVA_001RowParent() As _IVA_001Row
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("IVA_001IVA_088")),_IVA_001Row)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("IVA_001IVA_088"))
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
