@@ -401,7 +401,7 @@ Partial Public Class ds740_004
         ''' RedditoDaTrust has no overload taking bolNegative, so through this class bridator value
         ''' is always read with the flag False.
         ''' </summary>
-        Public Property RedditoDaTrust() As Long
+        Public Overloads Property RedditoDaTrust() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_004.RedditoDaTrustColumn), Me.dt740_004.RedditoDaTrustColumn.ColumnName, False)
             End Get

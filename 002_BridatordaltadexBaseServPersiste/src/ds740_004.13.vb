@@ -373,7 +373,7 @@ Partial Public Class ds740_004
         ''' always passes False to GetFieldlong, so there is no way here to ask for it with the
         ''' negative flag.
         ''' </summary>
-        Public Property ReddEstero_Ires() As Int64
+        Public Overloads Property ReddEstero_Ires() As Int64
             Get
                 Return Me.GetFieldlong(Me(Me.[dt740_004].ReddEstero_IresColumn), Me.[dt740_004].ReddEstero_IresColumn.ColumnName, false)
             End Get

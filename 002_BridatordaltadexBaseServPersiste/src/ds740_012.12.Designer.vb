@@ -330,7 +330,7 @@ Partial Public Class ds740_012
             End Get
         End Property
 
-        Public Property AccAddComD() As Decimal
+        Public Overloads Property AccAddComD() As Decimal
             Get
                 Return GetFieldDec(Me.Item(Me.dt740_012.AccAddComDColumn), Me.dt740_012.AccAddComDColumn.ColumnName, False)
             End Get

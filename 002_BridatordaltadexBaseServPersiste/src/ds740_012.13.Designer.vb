@@ -4,7 +4,7 @@ Partial Public Class ds740_012
     Partial Public Class _740_012Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public ReadOnly Property Ac2IvsColD(ByVal bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Ac2IvsColD(ByVal bolNegative As Boolean) As Decimal
             Get
                 Return MyBase.GetFieldDec(Me(Me.dt740_012.Ac2IvsColDColumn), Me.dt740_012.Ac2IvsColDColumn.ColumnName, bolNegative)
             End Get

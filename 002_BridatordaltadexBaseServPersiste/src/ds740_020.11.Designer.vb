@@ -354,7 +354,7 @@ Partial Public Class ds740_020
             End Set
         End Property
 
-        Public Property R17_Riten As Long
+        Public Overloads Property R17_Riten As Long
             Get
                 Return Me.GetFieldlong(Me.dt740_020.R17_RitenColumn())
             End Get

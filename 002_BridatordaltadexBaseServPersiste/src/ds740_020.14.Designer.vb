@@ -596,7 +596,7 @@ Partial Public Class ds740_020
         ''' ReadOnly =  False
         ''' AllowDBNull =  True
         '''</summary>
-        Public Property R27_Riten() As Long
+        Public Overloads Property R27_Riten() As Long
             Get
                 Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R27_RitenColumn), Me.dt740_020.R27_RitenColumn.ColumnName, False)
                 Return objRes

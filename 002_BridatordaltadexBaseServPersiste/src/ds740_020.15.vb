@@ -11,13 +11,15 @@ Partial Public Class ds740_020
     ''' Reads the column and passes bolNegative through to GetFieldlong unchanged, like the other
     ''' get_ functions here.
     ''' </summary>
-    Public Function get_R17_Riten(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_Riten(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_RitenColumn), dt740_020.R17_RitenColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_RITA"
 
-    Public Property R17_RITA As Long
+    Public Overloads Property R17_RITA As Long
         Get
                 ' Nothing converts to False for a Boolean parameter, so this getter returns the
                 ' same value as get_R17_RITA(False). The same holds for every Long property getter
@@ -33,13 +35,15 @@ Partial Public Class ds740_020
     ''' Lets the caller choose the bolNegative flag that reaches GetFieldlong, while the property
     ''' always passes False.
     ''' </summary>
-    Public Function get_R17_RITA(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_RITA(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_RITAColumn), dt740_020.R17_RITAColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_AddReg"
 
-    Public Property R17_AddReg As Long
+    Public Overloads Property R17_AddReg As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_AddRegColumn), dt740_020.R17_AddRegColumn.ColumnName, Nothing)
         End Get
@@ -48,13 +52,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_AddReg(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_AddReg(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_AddRegColumn), dt740_020.R17_AddRegColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_Acc"
 
-    Public Property R17_Acc As Long
+    Public Overloads Property R17_Acc As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_AccColumn), dt740_020.R17_AccColumn.ColumnName, Nothing)
         End Get
@@ -63,13 +69,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_Acc(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_Acc(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_AccColumn), dt740_020.R17_AccColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_SaldoAddCom"
 
-    Public Property R17_SaldoAddCom As Long
+    Public Overloads Property R17_SaldoAddCom As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_SaldoAddComColumn), dt740_020.R17_SaldoAddComColumn.ColumnName, Nothing)
         End Get
@@ -78,13 +86,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_SaldoAddComColumn), dt740_020.R17_SaldoAddComColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_AccCor"
 
-    Public Property R17_AccCor As Long
+    Public Overloads Property R17_AccCor As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_AccCorColumn), dt740_020.R17_AccCorColumn.ColumnName, Nothing)
         End Get
@@ -93,9 +103,11 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_AccCor(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_AccCor(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_AccCorColumn), dt740_020.R17_AccCorColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_CodTra390"
 
@@ -125,7 +137,7 @@ Partial Public Class ds740_020
 #End Region
 #Region "R17_Tra391"
 
-    Public Property R17_Tra391 As Long
+    Public Overloads Property R17_Tra391 As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_Tra391Column), dt740_020.R17_Tra391Column.ColumnName, Nothing)
         End Get
@@ -134,13 +146,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_Tra391(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_Tra391(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_Tra391Column), dt740_020.R17_Tra391Column.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_QuoReddEse"
 
-    Public Property R17_QuoReddEse As Long
+    Public Overloads Property R17_QuoReddEse As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_QuoReddEseColumn), dt740_020.R17_QuoReddEseColumn.ColumnName, Nothing)
         End Get
@@ -149,13 +163,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_QuoReddEse(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_QuoReddEse(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_QuoReddEseColumn), dt740_020.R17_QuoReddEseColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_Ese463"
 
-    Public Property R17_Ese463 As Long
+    Public Overloads Property R17_Ese463 As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_Ese463Column), dt740_020.R17_Ese463Column.ColumnName, Nothing)
         End Get
@@ -164,13 +180,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_Ese463(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_Ese463(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_Ese463Column), dt740_020.R17_Ese463Column.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_RedLav721"
 
-    Public Property R17_RedLav721 As Long
+    Public Overloads Property R17_RedLav721 As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_RedLav721Column), dt740_020.R17_RedLav721Column.ColumnName, Nothing)
         End Get
@@ -179,13 +197,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_RedLav721(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_RedLav721(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_RedLav721Column), dt740_020.R17_RedLav721Column.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_Bonus723"
 
-    Public Property R17_Bonus723 As Long
+    Public Overloads Property R17_Bonus723 As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R17_Bonus723Column), dt740_020.R17_Bonus723Column.ColumnName, Nothing)
         End Get
@@ -194,9 +214,11 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R17_Bonus723(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R17_Bonus723(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R17_Bonus723Column), dt740_020.R17_Bonus723Column.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R17_GGBonus726"
 
@@ -290,7 +312,7 @@ Partial Public Class ds740_020
 #End Region
 #Region "R18_Redd"
 
-    Public Property R18_Redd As Long
+    Public Overloads Property R18_Redd As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_ReddColumn), dt740_020.R18_ReddColumn.ColumnName, Nothing)
         End Get
@@ -299,9 +321,11 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_Redd(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_Redd(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_ReddColumn), dt740_020.R18_ReddColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R18_ReddEsteri"
 
@@ -324,7 +348,7 @@ Partial Public Class ds740_020
 #End Region
 #Region "R18_Riten"
 
-    Public Property R18_Riten As Long
+    Public Overloads Property R18_Riten As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_RitenColumn), dt740_020.R18_RitenColumn.ColumnName, Nothing)
         End Get
@@ -333,13 +357,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_Riten(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_Riten(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_RitenColumn), dt740_020.R18_RitenColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R18_RITA"
 
-    Public Property R18_RITA As Long
+    Public Overloads Property R18_RITA As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_RITAColumn), dt740_020.R18_RITAColumn.ColumnName, Nothing)
         End Get
@@ -348,13 +374,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_RITA(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_RITA(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_RITAColumn), dt740_020.R18_RITAColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R18_AddReg"
 
-    Public Property R18_AddReg As Long
+    Public Overloads Property R18_AddReg As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_AddRegColumn), dt740_020.R18_AddRegColumn.ColumnName, Nothing)
         End Get
@@ -363,13 +391,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_AddReg(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_AddReg(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_AddRegColumn), dt740_020.R18_AddRegColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R18_Acc"
 
-    Public Property R18_Acc As Long
+    Public Overloads Property R18_Acc As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_AccColumn), dt740_020.R18_AccColumn.ColumnName, Nothing)
         End Get
@@ -378,13 +408,15 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_Acc(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_Acc(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_AccColumn), dt740_020.R18_AccColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
 #Region "R18_SaldoAddCom"
 
-    Public Property R18_SaldoAddCom As Long
+    Public Overloads Property R18_SaldoAddCom As Long
         Get
                 Return GetFieldlong(Me.Item(dt740_020.R18_SaldoAddComColumn), dt740_020.R18_SaldoAddComColumn.ColumnName, Nothing)
         End Get
@@ -393,9 +425,11 @@ Partial Public Class ds740_020
         End Set
     End Property
 
-    Public Function get_R18_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+    Public Overloads ReadOnly Property R18_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+        Get
             Return GetFieldlong(Me.Item(dt740_020.R18_SaldoAddComColumn), dt740_020.R18_SaldoAddComColumn.ColumnName, bolNegative)
-    End Function
+        End Get
+    End Property
 #End Region
     End Class
 End Class

@@ -16,7 +16,7 @@ Partial Public Class ds740_020
         ''' _740_020DataTable before any property is read or written. Otherwise the first access
         ''' throws NullReferenceException.
         ''' </summary>
-        Public ReadOnly Property R22_Riten(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_Riten(ByVal bolNegative As Boolean) As Long
             Get
                 ' Passes the caller's bolNegative straight to GetFieldlong, while the
                 ' parameterless getters in this class always pass False.

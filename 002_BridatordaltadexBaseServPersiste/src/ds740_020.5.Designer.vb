@@ -9,7 +9,7 @@ Partial Public Class ds740_020
     Partial Public Class _740_020Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public Property R9_RITA() As Long
+        Public Overloads Property R9_RITA() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_RITAColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_RITAColumn.ColumnName, false)
@@ -20,12 +20,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_RITA(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_RITA(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_RITAColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_RITAColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_AddReg() As Long
+        Public Overloads Property R9_AddReg() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_AddRegColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AddRegColumn.ColumnName, false)
@@ -36,12 +38,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_AddReg(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_AddReg(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_AddRegColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AddRegColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_Acc() As Long
+        Public Overloads Property R9_Acc() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_AccColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AccColumn.ColumnName, false)
@@ -52,12 +56,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_Acc(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_Acc(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_AccColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AccColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_SaldoAddCom() As Long
+        Public Overloads Property R9_SaldoAddCom() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_SaldoAddComColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_SaldoAddComColumn.ColumnName, false)
@@ -68,12 +74,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_SaldoAddCom(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_SaldoAddComColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_SaldoAddComColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_AccCor() As Long
+        Public Overloads Property R9_AccCor() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_AccCorColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AccCorColumn.ColumnName, false)
@@ -84,10 +92,12 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_AccCor(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_AccCor(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_AccCorColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_AccCorColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property R9_CodTra390() As Short
             Get
@@ -103,7 +113,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         
-        Public Property R9_Tra391() As Long
+        Public Overloads Property R9_Tra391() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_Tra391Column)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Tra391Column.ColumnName, false)
@@ -114,12 +124,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_Tra391(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_Tra391(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_Tra391Column)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Tra391Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_QuoReddEse() As Long
+        Public Overloads Property R9_QuoReddEse() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_QuoReddEseColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_QuoReddEseColumn.ColumnName, false)
@@ -130,12 +142,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_QuoReddEse(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_QuoReddEse(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_QuoReddEseColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_QuoReddEseColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_Ese463() As Long
+        Public Overloads Property R9_Ese463() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_Ese463Column)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Ese463Column.ColumnName, false)
@@ -146,12 +160,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_Ese463(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_Ese463(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_Ese463Column)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Ese463Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_RedLav721() As Long
+        Public Overloads Property R9_RedLav721() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_RedLav721Column)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_RedLav721Column.ColumnName, false)
@@ -162,12 +178,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_RedLav721(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_RedLav721(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_RedLav721Column)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_RedLav721Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R9_Bonus723() As Long
+        Public Overloads Property R9_Bonus723() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R9_Bonus723Column)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Bonus723Column.ColumnName, false)
@@ -178,10 +196,12 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R9_Bonus723(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R9_Bonus723(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R9_Bonus723Column)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R9_Bonus723Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property R9_GGBonus726() As Short
             Get
@@ -251,7 +271,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         
-        Public Property R10_Redd() As Long
+        Public Overloads Property R10_Redd() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_ReddColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_ReddColumn.ColumnName, false)
@@ -262,10 +282,12 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_Redd(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_Redd(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_ReddColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_ReddColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property R10_ReddEsteri() As Short
             Get
@@ -281,7 +303,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         
-        Public Property R10_Riten() As Long
+        Public Overloads Property R10_Riten() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_RitenColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_RitenColumn.ColumnName, false)
@@ -292,12 +314,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_Riten(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_Riten(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_RitenColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_RitenColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R10_RITA() As Long
+        Public Overloads Property R10_RITA() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_RITAColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_RITAColumn.ColumnName, false)
@@ -308,12 +332,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_RITA(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_RITA(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_RITAColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_RITAColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R10_AddReg() As Long
+        Public Overloads Property R10_AddReg() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_AddRegColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_AddRegColumn.ColumnName, false)
@@ -324,12 +350,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_AddReg(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_AddReg(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_AddRegColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_AddRegColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R10_Acc() As Long
+        Public Overloads Property R10_Acc() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_AccColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_AccColumn.ColumnName, false)
@@ -340,12 +368,14 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_Acc(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_Acc(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_AccColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_AccColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property R10_SaldoAddCom() As Long
+        Public Overloads Property R10_SaldoAddCom() As Long
             Get
                 Dim item As Object = Me(Me.dt740_020.R10_SaldoAddComColumn)
                 Return MyBase.GetFieldlong(item, Me.dt740_020.R10_SaldoAddComColumn.ColumnName, false)
@@ -356,10 +386,12 @@ Partial Public Class ds740_020
         End Property
         
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance","CA1811:AvoidUncalledPrivateCode")>  _
-        Public Function get_R10_SaldoAddCom(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R10_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+            Get
             Dim item As Object = Me(Me.dt740_020.R10_SaldoAddComColumn)
             Return MyBase.GetFieldlong(item, Me.dt740_020.R10_SaldoAddComColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property R10_AccCor() As Long
             Get

@@ -88,11 +88,11 @@ Partial Public Class ds740_030
     ''' with GetFieldDec, or the reverse, would not compile under Option Strict and would narrow the
     ''' value otherwise.
     ''' </summary>
-    Public Property W7EccDicPre() As [Long]
+    Public Property W7EccDicPre() As Long
       Get
           Return GetFieldlong(Me(dt740_030.W7EccDicPreColumn), dt740_030.W7EccDicPreColumn.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.W7EccDicPreColumn), value, dt740_030.W7EccDicPreColumn.ColumnName)
       End Set
     End Property
@@ -100,21 +100,21 @@ Partial Public Class ds740_030
     ''' Same as W7EccDicPre with the caller's sign flag forwarded to GetFieldlong; like every
     ''' flagged overload, it has no setter.
     ''' </summary>
-    Public ReadOnly Property W7EccDicPre(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property W7EccDicPre(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.W7EccDicPreColumn), dt740_030.W7EccDicPreColumn.ColumnName, bolNegative)
         End Get
     End Property
 
-    Public Property W7EccComF24() As [Long]
+    Public Property W7EccComF24() As Long
       Get
           Return GetFieldlong(Me(dt740_030.W7EccComF24Column), dt740_030.W7EccComF24Column.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.W7EccComF24Column), value, dt740_030.W7EccComF24Column.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property W7EccComF24(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property W7EccComF24(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.W7EccComF24Column), dt740_030.W7EccComF24Column.ColumnName, bolNegative)
         End Get
@@ -180,29 +180,29 @@ Partial Public Class ds740_030
         End Get
     End Property
 
-    Public Property W8EccDicPre() As [Long]
+    Public Property W8EccDicPre() As Long
       Get
           Return GetFieldlong(Me(dt740_030.W8EccDicPreColumn), dt740_030.W8EccDicPreColumn.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.W8EccDicPreColumn), value, dt740_030.W8EccDicPreColumn.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property W8EccDicPre(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property W8EccDicPre(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.W8EccDicPreColumn), dt740_030.W8EccDicPreColumn.ColumnName, bolNegative)
         End Get
     End Property
 
-    Public Property W8EccComF24() As [Long]
+    Public Property W8EccComF24() As Long
       Get
           Return GetFieldlong(Me(dt740_030.W8EccComF24Column), dt740_030.W8EccComF24Column.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.W8EccComF24Column), value, dt740_030.W8EccComF24Column.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property W8EccComF24(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property W8EccComF24(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.W8EccComF24Column), dt740_030.W8EccComF24Column.ColumnName, bolNegative)
         End Get
@@ -267,29 +267,29 @@ Partial Public Class ds740_030
     ''' <summary>
     ''' X58 pairs EccDicPre with CreImpF24 instead of EccComF24, and it has no advance fields.
     ''' </summary>
-    Public Property X58EccDicPre() As [Long]
+    Public Property X58EccDicPre() As Long
       Get
           Return GetFieldlong(Me(dt740_030.X58EccDicPreColumn), dt740_030.X58EccDicPreColumn.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.X58EccDicPreColumn), value, dt740_030.X58EccDicPreColumn.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property X58EccDicPre(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property X58EccDicPre(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.X58EccDicPreColumn), dt740_030.X58EccDicPreColumn.ColumnName, bolNegative)
         End Get
     End Property
 
-    Public Property X58CreImpF24() As [Long]
+    Public Property X58CreImpF24() As Long
       Get
           Return GetFieldlong(Me(dt740_030.X58CreImpF24Column), dt740_030.X58CreImpF24Column.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.X58CreImpF24Column), value, dt740_030.X58CreImpF24Column.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property X58CreImpF24(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property X58CreImpF24(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.X58CreImpF24Column), dt740_030.X58CreImpF24Column.ColumnName, bolNegative)
         End Get
@@ -299,29 +299,29 @@ Partial Public Class ds740_030
     ''' The LibProf fields are two Long credits, CrePrecRR and CrePrecF24, followed by two Decimal
     ''' advances, IAcc and IIAcc.
     ''' </summary>
-    Public Property LibProf_CrePrecRR() As [Long]
+    Public Property LibProf_CrePrecRR() As Long
       Get
           Return GetFieldlong(Me(dt740_030.LibProf_CrePrecRRColumn), dt740_030.LibProf_CrePrecRRColumn.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.LibProf_CrePrecRRColumn), value, dt740_030.LibProf_CrePrecRRColumn.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property LibProf_CrePrecRR(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property LibProf_CrePrecRR(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.LibProf_CrePrecRRColumn), dt740_030.LibProf_CrePrecRRColumn.ColumnName, bolNegative)
         End Get
     End Property
 
-    Public Property LibProf_CrePrecF24() As [Long]
+    Public Property LibProf_CrePrecF24() As Long
       Get
           Return GetFieldlong(Me(dt740_030.LibProf_CrePrecF24Column), dt740_030.LibProf_CrePrecF24Column.ColumnName, False)
       End Get
-      Set(ByVal value As [Long])
+      Set(ByVal value As Long)
           SetField(Me(dt740_030.LibProf_CrePrecF24Column), value, dt740_030.LibProf_CrePrecF24Column.ColumnName)
       End Set
     End Property
-    Public ReadOnly Property LibProf_CrePrecF24(ByVal bolNegative As Boolean) As [Long]
+    Public ReadOnly Property LibProf_CrePrecF24(ByVal bolNegative As Boolean) As Long
         Get
             Return GetFieldlong(Me(dt740_030.LibProf_CrePrecF24Column), dt740_030.LibProf_CrePrecF24Column.ColumnName, bolNegative)
         End Get

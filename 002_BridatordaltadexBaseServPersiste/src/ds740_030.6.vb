@@ -509,7 +509,7 @@ Partial Public Class ds740_030
     '''<summary>
     '''Represents strongly named DataColumn CR9DiCui '.
     '''</summary>
-    Public Property CR9DiCui() As Long
+    Public Overloads Property CR9DiCui() As Long
       Get
         ' Unlike the other numeric columns, this one has only the plain property and no
         ' read-only overload with a sign flag. Callers that need the reversed sign must negate

@@ -361,7 +361,7 @@ Partial Public Class ds740_035
         ''' No bolNegative overload of S9_3_Ires is declared in this file, so in this class this
         ''' column is read only with the flag False.
         ''' </summary>
-        Public Property S9_3_Ires() As Long
+        Public Overloads Property S9_3_Ires() As Long
             Get
                 Return GetFieldlong(Me(dt740_035.S9_3_IresColumn), dt740_035.S9_3_IresColumn.ColumnName, False)
             End Get

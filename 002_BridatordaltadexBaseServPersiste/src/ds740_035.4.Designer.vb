@@ -9,7 +9,7 @@ Partial Public Class ds740_035
         
         Private dt740_035 As _740_035DataTable
         
-        Public ReadOnly Property Misura80_1(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property Misura80_1(ByVal bolNegative As Boolean) As Long
             Get
                 Dim inv = Me(Me.dt740_035.Misura80_1Column)
                 Misura80_1 = GetFieldlong(inv, Me.dt740_035.Misura80_1Column.ColumnName, bolNegative)

@@ -514,7 +514,7 @@ Partial Public Class ds740_035
         ''' LM50_Ecc6 has no bolNegative overload, unlike LM50_Ecc1 to LM50_Ecc5. It can only be
         ''' read with False, and a call such as LM50_Ecc6(True) does not compile.
         ''' </summary>
-        Public Property LM50_Ecc6() As Long
+        Public Overloads Property LM50_Ecc6() As Long
             Get
                 Return GetFieldlong(Me(Me.dt740_035.LM50_Ecc6Column), Me.dt740_035.LM50_Ecc6Column.ColumnName, False)
             End Get

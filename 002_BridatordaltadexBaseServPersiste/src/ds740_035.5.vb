@@ -8,16 +8,18 @@ Partial Public Class ds740_035
         ''' <summary>
         ''' Reads LM50_Ecc6 and passes the caller's sign option straight on to GetFieldlong.
         ''' </summary>
-        Public Function get_LM50_Ecc6(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LM50_Ecc6(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LM50_Ecc6Column), dt740_035.LM50_Ecc6Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' The Int64 amount properties below all follow one pattern. The getter is the same read as
         ''' the matching get_ method with bolNegative set to False. The setter hands the current
         ''' cell, the new value and the column name to SetField.
         ''' </summary>
-        Public Property LM51c1() As Int64
+        Public Overloads Property LM51c1() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LM51c1Column), dt740_035.LM51c1Column.ColumnName, False)
             End Get
@@ -30,11 +32,13 @@ Partial Public Class ds740_035
         ''' Use this form when the caller must choose the sign option; the LM51c1 property always
         ''' reads with False.
         ''' </summary>
-        Public Function get_LM51c1(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LM51c1(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LM51c1Column), dt740_035.LM51c1Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property LM51c2() As Int64
+        Public Overloads Property LM51c2() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LM51c2Column), dt740_035.LM51c2Column.ColumnName, False)
             End Get
@@ -43,15 +47,17 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LM51c2(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LM51c2(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LM51c2Column), dt740_035.LM51c2Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' PerdIll and PerdIllLM are separate columns, and each has bridator own property and get_
         ''' method.
         ''' </summary>
-        Public Property PerdIll() As Int64
+        Public Overloads Property PerdIll() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdIllColumn), dt740_035.PerdIllColumn.ColumnName, False)
             End Get
@@ -60,9 +66,11 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdIll(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdIll(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdIllColumn), dt740_035.PerdIllColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' A flag stored as Short rather than an amount, so it has no get_ method with a sign
@@ -96,7 +104,7 @@ Partial Public Class ds740_035
         ''' PerdAnnoLM_1 to PerdAnnoLM_5 are five separate columns with identical handling. A change
         ''' to one accessor has to be repeated in the other four to keep them consistent.
         ''' </summary>
-        Public Property PerdAnnoLM_1() As Int64
+        Public Overloads Property PerdAnnoLM_1() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_1Column), dt740_035.PerdAnnoLM_1Column.ColumnName, False)
             End Get
@@ -105,11 +113,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdAnnoLM_1(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdAnnoLM_1(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_1Column), dt740_035.PerdAnnoLM_1Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property PerdAnnoLM_2() As Int64
+        Public Overloads Property PerdAnnoLM_2() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_2Column), dt740_035.PerdAnnoLM_2Column.ColumnName, False)
             End Get
@@ -118,11 +128,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdAnnoLM_2(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdAnnoLM_2(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_2Column), dt740_035.PerdAnnoLM_2Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property PerdAnnoLM_3() As Int64
+        Public Overloads Property PerdAnnoLM_3() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_3Column), dt740_035.PerdAnnoLM_3Column.ColumnName, False)
             End Get
@@ -131,11 +143,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdAnnoLM_3(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdAnnoLM_3(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_3Column), dt740_035.PerdAnnoLM_3Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property PerdAnnoLM_4() As Int64
+        Public Overloads Property PerdAnnoLM_4() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_4Column), dt740_035.PerdAnnoLM_4Column.ColumnName, False)
             End Get
@@ -144,11 +158,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdAnnoLM_4(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdAnnoLM_4(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_4Column), dt740_035.PerdAnnoLM_4Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property PerdAnnoLM_5() As Int64
+        Public Overloads Property PerdAnnoLM_5() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_5Column), dt740_035.PerdAnnoLM_5Column.ColumnName, False)
             End Get
@@ -157,11 +173,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdAnnoLM_5(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdAnnoLM_5(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdAnnoLM_5Column), dt740_035.PerdAnnoLM_5Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property PerdIllLM() As Int64
+        Public Overloads Property PerdIllLM() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdIllLMColumn), dt740_035.PerdIllLMColumn.ColumnName, False)
             End Get
@@ -170,15 +188,17 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdIllLM(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdIllLM(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdIllLMColumn), dt740_035.PerdIllLMColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' LavAutS8_1 to LavAutS8_4 and LavAutS8_NoLimit are separate columns with identical
         ''' handling. Any change to how one is read or written has to be repeated in the rest.
         ''' </summary>
-        Public Property LavAutS8_1() As Int64
+        Public Overloads Property LavAutS8_1() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_1Column), dt740_035.LavAutS8_1Column.ColumnName, False)
             End Get
@@ -187,11 +207,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LavAutS8_1(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LavAutS8_1(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_1Column), dt740_035.LavAutS8_1Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property LavAutS8_2() As Int64
+        Public Overloads Property LavAutS8_2() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_2Column), dt740_035.LavAutS8_2Column.ColumnName, False)
             End Get
@@ -200,11 +222,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LavAutS8_2(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LavAutS8_2(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_2Column), dt740_035.LavAutS8_2Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property LavAutS8_3() As Int64
+        Public Overloads Property LavAutS8_3() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_3Column), dt740_035.LavAutS8_3Column.ColumnName, False)
             End Get
@@ -213,11 +237,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LavAutS8_3(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LavAutS8_3(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_3Column), dt740_035.LavAutS8_3Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property LavAutS8_4() As Int64
+        Public Overloads Property LavAutS8_4() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_4Column), dt740_035.LavAutS8_4Column.ColumnName, False)
             End Get
@@ -226,11 +252,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LavAutS8_4(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LavAutS8_4(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_4Column), dt740_035.LavAutS8_4Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property LavAutS8_NoLimit() As Int64
+        Public Overloads Property LavAutS8_NoLimit() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_NoLimitColumn), dt740_035.LavAutS8_NoLimitColumn.ColumnName, False)
             End Get
@@ -239,15 +267,17 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_LavAutS8_NoLimit(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property LavAutS8_NoLimit(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.LavAutS8_NoLimitColumn), dt740_035.LavAutS8_NoLimitColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' The ReddLM, ReddLM36, ReddRE and ReddRH LavAut columns share one pattern. Keep their
         ''' accessors in step when editing any of them.
         ''' </summary>
-        Public Property ReddLM_LavAut() As Int64
+        Public Overloads Property ReddLM_LavAut() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddLM_LavAutColumn), dt740_035.ReddLM_LavAutColumn.ColumnName, False)
             End Get
@@ -256,11 +286,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddLM_LavAut(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddLM_LavAut(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddLM_LavAutColumn), dt740_035.ReddLM_LavAutColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property ReddLM36_LavAut() As Int64
+        Public Overloads Property ReddLM36_LavAut() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddLM36_LavAutColumn), dt740_035.ReddLM36_LavAutColumn.ColumnName, False)
             End Get
@@ -269,11 +301,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddLM36_LavAut(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddLM36_LavAut(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddLM36_LavAutColumn), dt740_035.ReddLM36_LavAutColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property ReddRE_LavAut() As Int64
+        Public Overloads Property ReddRE_LavAut() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddRE_LavAutColumn), dt740_035.ReddRE_LavAutColumn.ColumnName, False)
             End Get
@@ -282,11 +316,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddRE_LavAut(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddRE_LavAut(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddRE_LavAutColumn), dt740_035.ReddRE_LavAutColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property ReddRH_LavAut() As Int64
+        Public Overloads Property ReddRH_LavAut() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddRH_LavAutColumn), dt740_035.ReddRH_LavAutColumn.ColumnName, False)
             End Get
@@ -295,15 +331,17 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddRH_LavAut(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddRH_LavAut(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddRH_LavAutColumn), dt740_035.ReddRH_LavAutColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' ReddEse_RE and ReddEseC5_RE are distinct columns. Each setter writes only bridator own
         ''' column, and nothing here keeps the two in sync.
         ''' </summary>
-        Public Property ReddEse_RE() As Int64
+        Public Overloads Property ReddEse_RE() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddEse_REColumn), dt740_035.ReddEse_REColumn.ColumnName, False)
             End Get
@@ -312,11 +350,13 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddEse_RE(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddEse_RE(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddEse_REColumn), dt740_035.ReddEse_REColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property ReddEseC5_RE() As Int64
+        Public Overloads Property ReddEseC5_RE() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.ReddEseC5_REColumn), dt740_035.ReddEseC5_REColumn.ColumnName, False)
             End Get
@@ -325,15 +365,17 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_ReddEseC5_RE(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property ReddEseC5_RE(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.ReddEseC5_REColumn), dt740_035.ReddEseC5_REColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' Read with False through the property, or with the caller's choice through
         ''' get_PerdLM_LavAut. Both go through the same GetFieldlong call on the same column.
         ''' </summary>
-        Public Property PerdLM_LavAut() As Int64
+        Public Overloads Property PerdLM_LavAut() As Int64
             Get
                 Return Me.GetFieldlong(Me.Item(dt740_035.PerdLM_LavAutColumn), dt740_035.PerdLM_LavAutColumn.ColumnName, False)
             End Get
@@ -342,9 +384,11 @@ Partial Public Class ds740_035
             End Set
         End Property
 
-        Public Function get_PerdLM_LavAut(ByVal bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property PerdLM_LavAut(ByVal bolNegative As Boolean) As Int64
+            Get
             Return Me.GetFieldlong(Me.Item(dt740_035.PerdLM_LavAutColumn), dt740_035.PerdLM_LavAutColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
     End Class
 

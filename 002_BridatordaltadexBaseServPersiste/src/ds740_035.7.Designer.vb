@@ -6,7 +6,7 @@ Partial Public Class ds740_035
     Partial Public Class _740_035Row
         Inherits DataRowBase
 
-        Public ReadOnly Property S97ImmImmat(bolNegative As Boolean) As Int64
+        Public Overloads ReadOnly Property S97ImmImmat(bolNegative As Boolean) As Int64
             Get
                 Return GetFieldlong(Me(Me.dt740_035.S97ImmImmatColumn), Me.dt740_035.S97ImmImmatColumn.ColumnName, bolNegative)
             End Get

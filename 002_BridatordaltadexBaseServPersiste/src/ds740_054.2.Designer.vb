@@ -884,7 +884,7 @@ Partial Public Class ds740_054
                 Return GetFieldlong(Me(dt740_054.TotPerParColumn), dt740_054.TotPerParColumn.ColumnName, bolNegative)
             End Get
         End Property
-        Public Property TotCod1Perdite() As Long
+        Public Overloads Property TotCod1Perdite() As Long
             Get
                 Return GetFieldlong(Me(dt740_054.TotCod1PerditeColumn), dt740_054.TotCod1PerditeColumn.ColumnName, False)
             End Get

@@ -310,7 +310,7 @@ Partial Public Class ds740_055
                 Return GetFieldlong(Me(Me.dt740_055.LM40_c13_AccColumn), Me.dt740_055.LM40_c13_AccColumn.ColumnName, bolNegative)
             End Get
         End Property
-        Public Property LM40_c14_Acc() As Long
+        Public Overloads Property LM40_c14_Acc() As Long
             Get
                 Return GetFieldlong(Me(Me.dt740_055.LM40_c14_AccColumn), Me.dt740_055.LM40_c14_AccColumn.ColumnName)
             End Get

@@ -9,7 +9,7 @@ Partial Public Class ds740_059
         ''' matching get_ function passes the caller's flag instead. Code that needs that flag must
         ''' call the function, because the property cannot take it.
         ''' </summary>
-        Public Property N5_UtiCreLim() As Long
+        Public Overloads Property N5_UtiCreLim() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_UtiCreLimColumn), Me.dt740_059.N5_UtiCreLimColumn.ColumnName, False)
             End Get
@@ -27,11 +27,13 @@ Partial Public Class ds740_059
         ''' field below follows the same pairing, so a change to one getter should be copied to bridator
         ''' get_ twin.
         ''' </summary>
-        Public Function get_N5_UtiCreLim(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_UtiCreLim(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_UtiCreLimColumn), Me.dt740_059.N5_UtiCreLimColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_EccImp() As Long
+        Public Overloads Property N5_EccImp() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_EccImpColumn), Me.dt740_059.N5_EccImpColumn.ColumnName, False)
             End Get
@@ -40,11 +42,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_EccImp(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_EccImp(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_EccImpColumn), Me.dt740_059.N5_EccImpColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_AccVers() As Long
+        Public Overloads Property N5_AccVers() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_AccVersColumn), Me.dt740_059.N5_AccVersColumn.ColumnName, False)
             End Get
@@ -53,11 +57,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_AccVers(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_AccVers(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_AccVersColumn), Me.dt740_059.N5_AccVersColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_QuoImp_Ires() As Long
+        Public Overloads Property N5_QuoImp_Ires() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoImp_IresColumn), Me.dt740_059.N5_QuoImp_IresColumn.ColumnName, False)
             End Get
@@ -66,11 +72,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_QuoImp_Ires(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_QuoImp_Ires(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoImp_IresColumn), Me.dt740_059.N5_QuoImp_IresColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_QuoMin() As Long
+        Public Overloads Property N5_QuoMin() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoMinColumn), Me.dt740_059.N5_QuoMinColumn.ColumnName, False)
             End Get
@@ -79,11 +87,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_QuoMin(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_QuoMin(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoMinColumn), Me.dt740_059.N5_QuoMinColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_QuoMin_Ires() As Long
+        Public Overloads Property N5_QuoMin_Ires() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoMin_IresColumn), Me.dt740_059.N5_QuoMin_IresColumn.ColumnName, False)
             End Get
@@ -92,11 +102,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_QuoMin_Ires(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_QuoMin_Ires(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_QuoMin_IresColumn), Me.dt740_059.N5_QuoMin_IresColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_DiCuiNoUti() As Long
+        Public Overloads Property N5_DiCuiNoUti() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_DiCuiNoUtiColumn), Me.dt740_059.N5_DiCuiNoUtiColumn.ColumnName, False)
             End Get
@@ -105,11 +117,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_DiCuiNoUti(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_DiCuiNoUti(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_DiCuiNoUtiColumn), Me.dt740_059.N5_DiCuiNoUtiColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_ACE() As Long
+        Public Overloads Property N5_ACE() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_ACEColumn), Me.dt740_059.N5_ACEColumn.ColumnName, False)
             End Get
@@ -118,11 +132,13 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_ACE(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_ACE(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_ACEColumn), Me.dt740_059.N5_ACEColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property N5_ImpContrEst() As Long
+        Public Overloads Property N5_ImpContrEst() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_059.N5_ImpContrEstColumn), Me.dt740_059.N5_ImpContrEstColumn.ColumnName, False)
             End Get
@@ -131,9 +147,11 @@ Partial Public Class ds740_059
             End Set
         End Property
 
-        Public Function get_N5_ImpContrEst(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N5_ImpContrEst(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_059.N5_ImpContrEstColumn), Me.dt740_059.N5_ImpContrEstColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' The N6_ fields are all typed as String, and this class stores them exactly as given. It

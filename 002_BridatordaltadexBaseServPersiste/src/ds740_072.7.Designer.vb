@@ -339,7 +339,7 @@ Partial Public Class ds740_072
             End Set
         End Property
         
-        Public Property VarDimVal56() As Long
+        Public Overloads Property VarDimVal56() As Long
             Get
                 Return Me.GetFieldlong(Me.Item(Me.dt740_072.VarDimVal56Column), Me.dt740_072.VarDimVal56Column.ColumnName, False)
             End Get

@@ -4,7 +4,7 @@ Partial Public Class ds740_072
     Partial Public Class _740_072Row
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public ReadOnly Property VarDimVal76(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property VarDimVal76(ByVal bolNegative As Boolean) As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_072.VarDimVal76Column), Me.dt740_072.VarDimVal76Column.ColumnName, bolNegative)
             End Get
@@ -331,7 +331,7 @@ Partial Public Class ds740_072
             End Set
         End Property
         
-        Public Property VarDimVal99() As Long
+        Public Overloads Property VarDimVal99() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_072.VarDimVal99Column), Me.dt740_072.VarDimVal99Column.ColumnName, False)
             End Get

@@ -9,7 +9,7 @@ Partial Public Class ds740_072
         ''' there. The plain getters always pass False, so calling any flagged overload with False
         ''' returns exactly what bridator plain getter returns.
         ''' </summary>
-        Public ReadOnly Property SpManutenzione(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property SpManutenzione(ByVal bolNegative As Boolean) As Long
             Get
                 ' Me(column) is the DataRow indexer and yields DBNull.Value for an empty cell.
                 ' Turning that into a Long is left to GetFieldlong, so null handling is the same

@@ -214,9 +214,9 @@ Partial Class ds740_073
                 SetField(Of Long)(Me(dt740_073.N1_CredACEInnColumn), Value, dt740_073.N1_CredACEInnColumn.ColumnName)
             End Set
         End Property
-        Public Property N2_CredACEInn(Optional ByVal bolNegative As Boolean = False) As Long
+        Public Property N2_CredACEInn() As Long
             Get
-                Return GetFieldlong(Me(dt740_073.N2_CredACEInnColumn), dt740_073.N2_CredACEInnColumn.ColumnName, bolNegative)
+                Return GetFieldlong(Me(dt740_073.N2_CredACEInnColumn), dt740_073.N2_CredACEInnColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 SetField(Of Long)(Me(dt740_073.N2_CredACEInnColumn), Value, dt740_073.N2_CredACEInnColumn.ColumnName)

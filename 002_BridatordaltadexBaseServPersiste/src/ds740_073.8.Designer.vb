@@ -4,7 +4,7 @@ Partial Public Class ds740_073
     Partial Public Class _740_073Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public Property N3_ImpContrEst() As Long
+        Public Overloads Property N3_ImpContrEst() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_ImpContrEstColumn), Me.dt740_073.N3_ImpContrEstColumn.ColumnName, False)
             End Get
@@ -13,11 +13,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_ImpContrEst(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_ImpContrEst(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_ImpContrEstColumn), Me.dt740_073.N3_ImpContrEstColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_QuoRedImpSostCPB() As Long
+        Public Overloads Property N3_QuoRedImpSostCPB() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoRedImpSostCPBColumn), Me.dt740_073.N3_QuoRedImpSostCPBColumn.ColumnName, False)
             End Get
@@ -26,11 +28,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_QuoRedImpSostCPB(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_QuoRedImpSostCPB(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoRedImpSostCPBColumn), Me.dt740_073.N3_QuoRedImpSostCPBColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_QuoImpSostCPB() As Long
+        Public Overloads Property N3_QuoImpSostCPB() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoImpSostCPBColumn), Me.dt740_073.N3_QuoImpSostCPBColumn.ColumnName, False)
             End Get
@@ -39,11 +43,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_QuoImpSostCPB(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_QuoImpSostCPB(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoImpSostCPBColumn), Me.dt740_073.N3_QuoImpSostCPBColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_QuoRedEffettCPB() As Long
+        Public Overloads Property N3_QuoRedEffettCPB() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoRedEffettCPBColumn), Me.dt740_073.N3_QuoRedEffettCPBColumn.ColumnName, False)
             End Get
@@ -52,11 +58,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_QuoRedEffettCPB(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_QuoRedEffettCPB(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoRedEffettCPBColumn), Me.dt740_073.N3_QuoRedEffettCPBColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_QuoSogliaCPB() As Long
+        Public Overloads Property N3_QuoSogliaCPB() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoSogliaCPBColumn), Me.dt740_073.N3_QuoSogliaCPBColumn.ColumnName, False)
             End Get
@@ -65,11 +73,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_QuoSogliaCPB(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_QuoSogliaCPB(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_QuoSogliaCPBColumn), Me.dt740_073.N3_QuoSogliaCPBColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_QuoMaggAccCPB() As Decimal
+        Public Overloads Property N3_QuoMaggAccCPB() As Decimal
             Get
                 Return Me.GetFieldDec(Me(Me.dt740_073.N3_QuoMaggAccCPBColumn), Me.dt740_073.N3_QuoMaggAccCPBColumn.ColumnName, False)
             End Get
@@ -78,11 +88,13 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_QuoMaggAccCPB(ByVal bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property N3_QuoMaggAccCPB(ByVal bolNegative As Boolean) As Decimal
+            Get
             Return Me.GetFieldDec(Me(Me.dt740_073.N3_QuoMaggAccCPBColumn), Me.dt740_073.N3_QuoMaggAccCPBColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
-        Public Property N3_RedEffettCPB_Ires() As Long
+        Public Overloads Property N3_RedEffettCPB_Ires() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_073.N3_RedEffettCPB_IresColumn), Me.dt740_073.N3_RedEffettCPB_IresColumn.ColumnName, False)
             End Get
@@ -91,9 +103,11 @@ Partial Public Class ds740_073
             End Set
         End Property
         
-        Public Overloads Function get_N3_RedEffettCPB_Ires(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property N3_RedEffettCPB_Ires(ByVal bolNegative As Boolean) As Long
+            Get
             Return Me.GetFieldlong(Me(Me.dt740_073.N3_RedEffettCPB_IresColumn), Me.dt740_073.N3_RedEffettCPB_IresColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property N4_CodAna() As String
             Get

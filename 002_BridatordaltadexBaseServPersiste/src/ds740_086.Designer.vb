@@ -321,7 +321,7 @@ Partial Public Class ds740_086
             End Get
         End Property
         
-        Public Property A_RMXVII_IAcc() As Decimal
+        Public Overloads Property A_RMXVII_IAcc() As Decimal
             Get
                 Return Me.GetFieldDec(Me(Me.dt740_086.A_RMXVII_IAccColumn), Me.dt740_086.A_RMXVII_IAccColumn.ColumnName, False)
             End Get

@@ -343,7 +343,7 @@ Partial Public Class ds740_093
             End Set
         End Property
         
-        Public ReadOnly Property IRESSaldo(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property IRESSaldo(ByVal bolNegative As Boolean) As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_093.IRESSaldoColumn), Me.dt740_093.IRESSaldoColumn.ColumnName, bolNegative)
             End Get

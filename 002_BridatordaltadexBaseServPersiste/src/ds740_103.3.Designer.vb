@@ -17,1447 +17,1447 @@ Partial Public Class ds740_103
 #Region "Column"
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
-                Return MyBase.dcFLAG
+                Return Me.dcFLAG
             End Get
         End Property
 
         Public ReadOnly Property DatVarColumn() As DataColumn
             Get
-                Return MyBase.dcDatVar
+                Return Me.dcDatVar
             End Get
         End Property
 
         Public ReadOnly Property OraVarColumn() As DataColumn
             Get
-                Return MyBase.dcOraVar
+                Return Me.dcOraVar
             End Get
         End Property
 
         Public ReadOnly Property FlagEditColumn() As DataColumn
             Get
-                Return MyBase.dcFlagEdit
+                Return Me.dcFlagEdit
             End Get
         End Property
 
         Public ReadOnly Property ChiavePadreColumn() As DataColumn
             Get
-                Return MyBase.dcChiavePadre
+                Return Me.dcChiavePadre
             End Get
         End Property
 
         Public ReadOnly Property ChiaveCustomColumn() As DataColumn
             Get
-                Return MyBase.dcChiaveCustom
+                Return Me.dcChiaveCustom
             End Get
         End Property
 
         Public ReadOnly Property ChiaveMovColumn() As DataColumn
             Get
-                Return MyBase.dcChiaveMov
+                Return Me.dcChiaveMov
             End Get
         End Property
 
         Public ReadOnly Property CalcoloColumn() As DataColumn
             Get
-                Return MyBase.dcCalcolo
+                Return Me.dcCalcolo
             End Get
         End Property
 
         Public ReadOnly Property ForzaQuadroColumn() As DataColumn
             Get
-                Return MyBase.dcForzaQuadro
+                Return Me.dcForzaQuadro
             End Get
         End Property
 
         Public ReadOnly Property Denom1Column() As DataColumn
             Get
-                Return MyBase.dcDenom1
+                Return Me.dcDenom1
             End Get
         End Property
 
         Public ReadOnly Property FisEstColumn() As DataColumn
             Get
-                Return MyBase.dcFisEst
+                Return Me.dcFisEst
             End Get
         End Property
 
         Public ReadOnly Property DatTermColumn() As DataColumn
             Get
-                Return MyBase.dcDatTerm
+                Return Me.dcDatTerm
             End Get
         End Property
 
         Public ReadOnly Property CodComLegColumn() As DataColumn
             Get
-                Return MyBase.dcCodComLeg
+                Return Me.dcCodComLeg
             End Get
         End Property
 
         Public ReadOnly Property ComLegColumn() As DataColumn
             Get
-                Return MyBase.dcComLeg
+                Return Me.dcComLeg
             End Get
         End Property
 
         Public ReadOnly Property ProLegColumn() As DataColumn
             Get
-                Return MyBase.dcProLeg
+                Return Me.dcProLeg
             End Get
         End Property
 
         Public ReadOnly Property CapLegColumn() As DataColumn
             Get
-                Return MyBase.dcCapLeg
+                Return Me.dcCapLeg
             End Get
         End Property
 
         Public ReadOnly Property IndLegColumn() As DataColumn
             Get
-                Return MyBase.dcIndLeg
+                Return Me.dcIndLeg
             End Get
         End Property
 
         Public ReadOnly Property CodEstLegColumn() As DataColumn
             Get
-                Return MyBase.dcCodEstLeg
+                Return Me.dcCodEstLeg
             End Get
         End Property
 
         Public ReadOnly Property CodComStaColumn() As DataColumn
             Get
-                Return MyBase.dcCodComSta
+                Return Me.dcCodComSta
             End Get
         End Property
 
         Public ReadOnly Property ComStaColumn() As DataColumn
             Get
-                Return MyBase.dcComSta
+                Return Me.dcComSta
             End Get
         End Property
 
         Public ReadOnly Property ProStaColumn() As DataColumn
             Get
-                Return MyBase.dcProSta
+                Return Me.dcProSta
             End Get
         End Property
 
         Public ReadOnly Property CapStaColumn() As DataColumn
             Get
-                Return MyBase.dcCapSta
+                Return Me.dcCapSta
             End Get
         End Property
 
         Public ReadOnly Property IndStaColumn() As DataColumn
             Get
-                Return MyBase.dcIndSta
+                Return Me.dcIndSta
             End Get
         End Property
 
         Public ReadOnly Property MonitoraggioColumn() As DataColumn
             Get
-                Return MyBase.dcMonitoraggio
+                Return Me.dcMonitoraggio
             End Get
         End Property
 
         Public ReadOnly Property Art167Column() As DataColumn
             Get
-                Return MyBase.dcArt167
+                Return Me.dcArt167
             End Get
         End Property
 
         Public ReadOnly Property Art168TerColumn() As DataColumn
             Get
-                Return MyBase.dcArt168Ter
+                Return Me.dcArt168Ter
             End Get
         End Property
 
         Public ReadOnly Property Art167_4terColumn() As DataColumn
             Get
-                Return MyBase.dcArt167_4ter
+                Return Me.dcArt167_4ter
             End Get
         End Property
 
         Public ReadOnly Property OICRColumn() As DataColumn
             Get
-                Return MyBase.dcOICR
+                Return Me.dcOICR
             End Get
         End Property
 
         Public ReadOnly Property CFCColumn() As DataColumn
             Get
-                Return MyBase.dcCFC
+                Return Me.dcCFC
             End Get
         End Property
 
         Public ReadOnly Property CodEstStaColumn() As DataColumn
             Get
-                Return MyBase.dcCodEstSta
+                Return Me.dcCodEstSta
             End Get
         End Property
 
         Public ReadOnly Property TipContColumn() As DataColumn
             Get
-                Return MyBase.dcTipCont
+                Return Me.dcTipCont
             End Get
         End Property
 
         Public ReadOnly Property ContIndColumn() As DataColumn
             Get
-                Return MyBase.dcContInd
+                Return Me.dcContInd
             End Get
         End Property
 
         Public ReadOnly Property NumProgrColumn() As DataColumn
             Get
-                Return MyBase.dcNumProgr
+                Return Me.dcNumProgr
             End Get
         End Property
 
         Public ReadOnly Property CodFisContColumn() As DataColumn
             Get
-                Return MyBase.dcCodFisCont
+                Return Me.dcCodFisCont
             End Get
         End Property
 
         Public ReadOnly Property FC2Column() As DataColumn
             Get
-                Return MyBase.dcFC2
+                Return Me.dcFC2
             End Get
         End Property
 
         Public ReadOnly Property FC3Column() As DataColumn
             Get
-                Return MyBase.dcFC3
+                Return Me.dcFC3
             End Get
         End Property
 
         Public ReadOnly Property FC4Column() As DataColumn
             Get
-                Return MyBase.dcFC4
+                Return Me.dcFC4
             End Get
         End Property
 
         Public ReadOnly Property FC5Column() As DataColumn
             Get
-                Return MyBase.dcFC5
+                Return Me.dcFC5
             End Get
         End Property
 
         Public ReadOnly Property FC6DiversiColumn() As DataColumn
             Get
-                Return MyBase.dcFC6Diversi
+                Return Me.dcFC6Diversi
             End Get
         End Property
 
         Public ReadOnly Property FC6c1Column() As DataColumn
             Get
-                Return MyBase.dcFC6c1
+                Return Me.dcFC6c1
             End Get
         End Property
 
         Public ReadOnly Property FC6c2Column() As DataColumn
             Get
-                Return MyBase.dcFC6c2
+                Return Me.dcFC6c2
             End Get
         End Property
 
         Public ReadOnly Property FC7Column() As DataColumn
             Get
-                Return MyBase.dcFC7
+                Return Me.dcFC7
             End Get
         End Property
 
         Public ReadOnly Property FC8Column() As DataColumn
             Get
-                Return MyBase.dcFC8
+                Return Me.dcFC8
             End Get
         End Property
 
         Public ReadOnly Property FC9Column() As DataColumn
             Get
-                Return MyBase.dcFC9
+                Return Me.dcFC9
             End Get
         End Property
 
         Public ReadOnly Property FC10NegColumn() As DataColumn
             Get
-                Return MyBase.dcFC10Neg
+                Return Me.dcFC10Neg
             End Get
         End Property
 
         Public ReadOnly Property FC10Column() As DataColumn
             Get
-                Return MyBase.dcFC10
+                Return Me.dcFC10
             End Get
         End Property
 
         Public ReadOnly Property FC11Column() As DataColumn
             Get
-                Return MyBase.dcFC11
+                Return Me.dcFC11
             End Get
         End Property
 
         Public ReadOnly Property FC12AltriAmmColumn() As DataColumn
             Get
-                Return MyBase.dcFC12AltriAmm
+                Return Me.dcFC12AltriAmm
             End Get
         End Property
 
         Public ReadOnly Property FC12c1Column() As DataColumn
             Get
-                Return MyBase.dcFC12c1
+                Return Me.dcFC12c1
             End Get
         End Property
 
         Public ReadOnly Property FC12c2Column() As DataColumn
             Get
-                Return MyBase.dcFC12c2
+                Return Me.dcFC12c2
             End Get
         End Property
 
         Public ReadOnly Property FC12c3Column() As DataColumn
             Get
-                Return MyBase.dcFC12c3
+                Return Me.dcFC12c3
             End Get
         End Property
 
         Public ReadOnly Property FC13Column() As DataColumn
             Get
-                Return MyBase.dcFC13
+                Return Me.dcFC13
             End Get
         End Property
 
         Public ReadOnly Property FC14AltreSvaColumn() As DataColumn
             Get
-                Return MyBase.dcFC14AltreSva
+                Return Me.dcFC14AltreSva
             End Get
         End Property
 
         Public ReadOnly Property FC14Art105Column() As DataColumn
             Get
-                Return MyBase.dcFC14Art105
+                Return Me.dcFC14Art105
             End Get
         End Property
 
         Public ReadOnly Property FC14Art106Column() As DataColumn
             Get
-                Return MyBase.dcFC14Art106
+                Return Me.dcFC14Art106
             End Get
         End Property
 
         Public ReadOnly Property FC14Column() As DataColumn
             Get
-                Return MyBase.dcFC14
+                Return Me.dcFC14
             End Get
         End Property
 
         Public ReadOnly Property FC15DiCuiColumn() As DataColumn
             Get
-                Return MyBase.dcFC15DiCui
+                Return Me.dcFC15DiCui
             End Get
         End Property
 
         Public ReadOnly Property FC15Column() As DataColumn
             Get
-                Return MyBase.dcFC15
+                Return Me.dcFC15
             End Get
         End Property
 
         Public ReadOnly Property FC16AltreSpColumn() As DataColumn
             Get
-                Return MyBase.dcFC16AltreSp
+                Return Me.dcFC16AltreSp
             End Get
         End Property
 
         Public ReadOnly Property FC16c1Column() As DataColumn
             Get
-                Return MyBase.dcFC16c1
+                Return Me.dcFC16c1
             End Get
         End Property
 
         Public ReadOnly Property FC16c2Column() As DataColumn
             Get
-                Return MyBase.dcFC16c2
+                Return Me.dcFC16c2
             End Get
         End Property
 
         Public ReadOnly Property FC16Column() As DataColumn
             Get
-                Return MyBase.dcFC16
+                Return Me.dcFC16
             End Get
         End Property
 
         Public ReadOnly Property FC17Column() As DataColumn
             Get
-                Return MyBase.dcFC17
+                Return Me.dcFC17
             End Get
         End Property
 
         Public ReadOnly Property FC18Column() As DataColumn
             Get
-                Return MyBase.dcFC18
+                Return Me.dcFC18
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod01Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod01
+                Return Me.dcVarAumCod01
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal01Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal01
+                Return Me.dcVarAumVal01
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod02Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod02
+                Return Me.dcVarAumCod02
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal02Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal02
+                Return Me.dcVarAumVal02
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod03Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod03
+                Return Me.dcVarAumCod03
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal03Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal03
+                Return Me.dcVarAumVal03
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod04Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod04
+                Return Me.dcVarAumCod04
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal04Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal04
+                Return Me.dcVarAumVal04
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod05Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod05
+                Return Me.dcVarAumCod05
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal05Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal05
+                Return Me.dcVarAumVal05
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod06Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod06
+                Return Me.dcVarAumCod06
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal06Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal06
+                Return Me.dcVarAumVal06
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod07Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod07
+                Return Me.dcVarAumCod07
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal07Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal07
+                Return Me.dcVarAumVal07
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod08Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod08
+                Return Me.dcVarAumCod08
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal08Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal08
+                Return Me.dcVarAumVal08
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod09Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod09
+                Return Me.dcVarAumCod09
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal09Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal09
+                Return Me.dcVarAumVal09
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod10Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod10
+                Return Me.dcVarAumCod10
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal10Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal10
+                Return Me.dcVarAumVal10
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod11Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod11
+                Return Me.dcVarAumCod11
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal11Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal11
+                Return Me.dcVarAumVal11
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod12Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod12
+                Return Me.dcVarAumCod12
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal12Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal12
+                Return Me.dcVarAumVal12
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod13Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod13
+                Return Me.dcVarAumCod13
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal13Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal13
+                Return Me.dcVarAumVal13
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod14Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod14
+                Return Me.dcVarAumCod14
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal14Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal14
+                Return Me.dcVarAumVal14
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod15Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod15
+                Return Me.dcVarAumCod15
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal15Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal15
+                Return Me.dcVarAumVal15
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod16Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod16
+                Return Me.dcVarAumCod16
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal16Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal16
+                Return Me.dcVarAumVal16
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod17Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod17
+                Return Me.dcVarAumCod17
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal17Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal17
+                Return Me.dcVarAumVal17
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod18Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod18
+                Return Me.dcVarAumCod18
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal18Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal18
+                Return Me.dcVarAumVal18
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod19Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod19
+                Return Me.dcVarAumCod19
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal19Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal19
+                Return Me.dcVarAumVal19
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod20Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod20
+                Return Me.dcVarAumCod20
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal20Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal20
+                Return Me.dcVarAumVal20
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod21Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod21
+                Return Me.dcVarAumCod21
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal21Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal21
+                Return Me.dcVarAumVal21
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod22Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod22
+                Return Me.dcVarAumCod22
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal22Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal22
+                Return Me.dcVarAumVal22
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod23Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod23
+                Return Me.dcVarAumCod23
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal23Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal23
+                Return Me.dcVarAumVal23
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod24Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod24
+                Return Me.dcVarAumCod24
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal24Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal24
+                Return Me.dcVarAumVal24
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod25Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod25
+                Return Me.dcVarAumCod25
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal25Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal25
+                Return Me.dcVarAumVal25
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod26Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod26
+                Return Me.dcVarAumCod26
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal26Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal26
+                Return Me.dcVarAumVal26
             End Get
         End Property
 
         Public ReadOnly Property VarAumCod27Column() As DataColumn
             Get
-                Return MyBase.dcVarAumCod27
+                Return Me.dcVarAumCod27
             End Get
         End Property
 
         Public ReadOnly Property VarAumVal27Column() As DataColumn
             Get
-                Return MyBase.dcVarAumVal27
+                Return Me.dcVarAumVal27
             End Get
         End Property
 
         Public ReadOnly Property FC20Column() As DataColumn
             Get
-                Return MyBase.dcFC20
+                Return Me.dcFC20
             End Get
         End Property
 
         Public ReadOnly Property FC21Column() As DataColumn
             Get
-                Return MyBase.dcFC21
+                Return Me.dcFC21
             End Get
         End Property
 
         Public ReadOnly Property FC22Column() As DataColumn
             Get
-                Return MyBase.dcFC22
+                Return Me.dcFC22
             End Get
         End Property
 
         Public ReadOnly Property FC23Column() As DataColumn
             Get
-                Return MyBase.dcFC23
+                Return Me.dcFC23
             End Get
         End Property
 
         Public ReadOnly Property FC24AltreSpColumn() As DataColumn
             Get
-                Return MyBase.dcFC24AltreSp
+                Return Me.dcFC24AltreSp
             End Get
         End Property
 
         Public ReadOnly Property FC24c1Column() As DataColumn
             Get
-                Return MyBase.dcFC24c1
+                Return Me.dcFC24c1
             End Get
         End Property
 
         Public ReadOnly Property FC24c2Column() As DataColumn
             Get
-                Return MyBase.dcFC24c2
+                Return Me.dcFC24c2
             End Get
         End Property
 
         Public ReadOnly Property FC24Column() As DataColumn
             Get
-                Return MyBase.dcFC24
+                Return Me.dcFC24
             End Get
         End Property
 
         Public ReadOnly Property FC25Column() As DataColumn
             Get
-                Return MyBase.dcFC25
+                Return Me.dcFC25
             End Get
         End Property
 
         Public ReadOnly Property FC26c1Column() As DataColumn
             Get
-                Return MyBase.dcFC26c1
+                Return Me.dcFC26c1
             End Get
         End Property
 
         Public ReadOnly Property FC26Column() As DataColumn
             Get
-                Return MyBase.dcFC26
+                Return Me.dcFC26
             End Get
         End Property
 
         Public ReadOnly Property FC27c1Column() As DataColumn
             Get
-                Return MyBase.dcFC27c1
+                Return Me.dcFC27c1
             End Get
         End Property
 
         Public ReadOnly Property FC27c2Column() As DataColumn
             Get
-                Return MyBase.dcFC27c2
+                Return Me.dcFC27c2
             End Get
         End Property
 
         Public ReadOnly Property FC27Column() As DataColumn
             Get
-                Return MyBase.dcFC27
+                Return Me.dcFC27
             End Get
         End Property
 
         Public ReadOnly Property FC28Column() As DataColumn
             Get
-                Return MyBase.dcFC28
+                Return Me.dcFC28
             End Get
         End Property
 
         Public ReadOnly Property FC29Column() As DataColumn
             Get
-                Return MyBase.dcFC29
+                Return Me.dcFC29
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod01Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod01
+                Return Me.dcVarDimCod01
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal01Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal01
+                Return Me.dcVarDimVal01
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod02Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod02
+                Return Me.dcVarDimCod02
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal02Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal02
+                Return Me.dcVarDimVal02
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod03Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod03
+                Return Me.dcVarDimCod03
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal03Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal03
+                Return Me.dcVarDimVal03
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod04Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod04
+                Return Me.dcVarDimCod04
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal04Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal04
+                Return Me.dcVarDimVal04
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod05Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod05
+                Return Me.dcVarDimCod05
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal05Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal05
+                Return Me.dcVarDimVal05
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod06Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod06
+                Return Me.dcVarDimCod06
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal06Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal06
+                Return Me.dcVarDimVal06
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod07Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod07
+                Return Me.dcVarDimCod07
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal07Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal07
+                Return Me.dcVarDimVal07
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod08Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod08
+                Return Me.dcVarDimCod08
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal08Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal08
+                Return Me.dcVarDimVal08
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod09Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod09
+                Return Me.dcVarDimCod09
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal09Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal09
+                Return Me.dcVarDimVal09
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod10Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod10
+                Return Me.dcVarDimCod10
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal10Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal10
+                Return Me.dcVarDimVal10
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod11Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod11
+                Return Me.dcVarDimCod11
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal11Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal11
+                Return Me.dcVarDimVal11
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod12Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod12
+                Return Me.dcVarDimCod12
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal12Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal12
+                Return Me.dcVarDimVal12
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod13Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod13
+                Return Me.dcVarDimCod13
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal13Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal13
+                Return Me.dcVarDimVal13
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod14Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod14
+                Return Me.dcVarDimCod14
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal14Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal14
+                Return Me.dcVarDimVal14
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod15Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod15
+                Return Me.dcVarDimCod15
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal15Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal15
+                Return Me.dcVarDimVal15
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod16Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod16
+                Return Me.dcVarDimCod16
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal16Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal16
+                Return Me.dcVarDimVal16
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod17Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod17
+                Return Me.dcVarDimCod17
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal17Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal17
+                Return Me.dcVarDimVal17
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod18Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod18
+                Return Me.dcVarDimCod18
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal18Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal18
+                Return Me.dcVarDimVal18
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod19Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod19
+                Return Me.dcVarDimCod19
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal19Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal19
+                Return Me.dcVarDimVal19
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod20Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod20
+                Return Me.dcVarDimCod20
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal20Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal20
+                Return Me.dcVarDimVal20
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod21Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod21
+                Return Me.dcVarDimCod21
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal21Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal21
+                Return Me.dcVarDimVal21
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod22Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod22
+                Return Me.dcVarDimCod22
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal22Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal22
+                Return Me.dcVarDimVal22
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod23Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod23
+                Return Me.dcVarDimCod23
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal23Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal23
+                Return Me.dcVarDimVal23
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod24Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod24
+                Return Me.dcVarDimCod24
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal24Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal24
+                Return Me.dcVarDimVal24
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod25Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod25
+                Return Me.dcVarDimCod25
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal25Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal25
+                Return Me.dcVarDimVal25
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod26Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod26
+                Return Me.dcVarDimCod26
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal26Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal26
+                Return Me.dcVarDimVal26
             End Get
         End Property
 
         Public ReadOnly Property VarDimCod27Column() As DataColumn
             Get
-                Return MyBase.dcVarDimCod27
+                Return Me.dcVarDimCod27
             End Get
         End Property
 
         Public ReadOnly Property VarDimVal27Column() As DataColumn
             Get
-                Return MyBase.dcVarDimVal27
+                Return Me.dcVarDimVal27
             End Get
         End Property
 
         Public ReadOnly Property FC31Column() As DataColumn
             Get
-                Return MyBase.dcFC31
+                Return Me.dcFC31
             End Get
         End Property
 
         Public ReadOnly Property FC32Column() As DataColumn
             Get
-                Return MyBase.dcFC32
+                Return Me.dcFC32
             End Get
         End Property
 
         Public ReadOnly Property FC33Column() As DataColumn
             Get
-                Return MyBase.dcFC33
+                Return Me.dcFC33
             End Get
         End Property
 
         Public ReadOnly Property FC34Column() As DataColumn
             Get
-                Return MyBase.dcFC34
+                Return Me.dcFC34
             End Get
         End Property
 
         Public ReadOnly Property FC35Column() As DataColumn
             Get
-                Return MyBase.dcFC35
+                Return Me.dcFC35
             End Get
         End Property
 
         Public ReadOnly Property FC36PerdLimColumn() As DataColumn
             Get
-                Return MyBase.dcFC36PerdLim
+                Return Me.dcFC36PerdLim
             End Get
         End Property
 
         Public ReadOnly Property FC36PerdPienaColumn() As DataColumn
             Get
-                Return MyBase.dcFC36PerdPiena
+                Return Me.dcFC36PerdPiena
             End Get
         End Property
 
         Public ReadOnly Property FC36Column() As DataColumn
             Get
-                Return MyBase.dcFC36
+                Return Me.dcFC36
             End Get
         End Property
 
         Public ReadOnly Property FC37Column() As DataColumn
             Get
-                Return MyBase.dcFC37
+                Return Me.dcFC37
             End Get
         End Property
 
         Public ReadOnly Property FC38PerdColumn() As DataColumn
             Get
-                Return MyBase.dcFC38Perd
+                Return Me.dcFC38Perd
             End Get
         End Property
 
         Public ReadOnly Property FC38Column() As DataColumn
             Get
-                Return MyBase.dcFC38
+                Return Me.dcFC38
             End Get
         End Property
 
         Public ReadOnly Property FC39Column() As DataColumn
             Get
-                Return MyBase.dcFC39
+                Return Me.dcFC39
             End Get
         End Property
 
         Public ReadOnly Property CalcPerdColumn() As DataColumn
             Get
-                Return MyBase.dcCalcPerd
+                Return Me.dcCalcPerd
             End Get
         End Property
 
         Public ReadOnly Property PerdMisLimColumn() As DataColumn
             Get
-                Return MyBase.dcPerdMisLim
+                Return Me.dcPerdMisLim
             End Get
         End Property
 
         Public ReadOnly Property PerdMisPienaColumn() As DataColumn
             Get
-                Return MyBase.dcPerdMisPiena
+                Return Me.dcPerdMisPiena
             End Get
         End Property
 
         Public ReadOnly Property FC40c1Column() As DataColumn
             Get
-                Return MyBase.dcFC40c1
+                Return Me.dcFC40c1
             End Get
         End Property
 
         Public ReadOnly Property FC40c2Column() As DataColumn
             Get
-                Return MyBase.dcFC40c2
+                Return Me.dcFC40c2
             End Get
         End Property
 
         Public ReadOnly Property FC41c1Column() As DataColumn
             Get
-                Return MyBase.dcFC41c1
+                Return Me.dcFC41c1
             End Get
         End Property
 
         Public ReadOnly Property FC41c2Column() As DataColumn
             Get
-                Return MyBase.dcFC41c2
+                Return Me.dcFC41c2
             End Get
         End Property
 
         Public ReadOnly Property FC71c1Column() As DataColumn
             Get
-                Return MyBase.dcFC71c1
+                Return Me.dcFC71c1
             End Get
         End Property
 
         Public ReadOnly Property FC71c2Column() As DataColumn
             Get
-                Return MyBase.dcFC71c2
+                Return Me.dcFC71c2
             End Get
         End Property
 
         Public ReadOnly Property FC71c3Column() As DataColumn
             Get
-                Return MyBase.dcFC71c3
+                Return Me.dcFC71c3
             End Get
         End Property
 
         Public ReadOnly Property FC71c4Column() As DataColumn
             Get
-                Return MyBase.dcFC71c4
+                Return Me.dcFC71c4
             End Get
         End Property
 
         Public ReadOnly Property FC71c5Column() As DataColumn
             Get
-                Return MyBase.dcFC71c5
+                Return Me.dcFC71c5
             End Get
         End Property
 
         Public ReadOnly Property FC71c6Column() As DataColumn
             Get
-                Return MyBase.dcFC71c6
+                Return Me.dcFC71c6
             End Get
         End Property
 
         Public ReadOnly Property FC72c1Column() As DataColumn
             Get
-                Return MyBase.dcFC72c1
+                Return Me.dcFC72c1
             End Get
         End Property
 
         Public ReadOnly Property FC72c2Column() As DataColumn
             Get
-                Return MyBase.dcFC72c2
+                Return Me.dcFC72c2
             End Get
         End Property
 
         Public ReadOnly Property FC72c3Column() As DataColumn
             Get
-                Return MyBase.dcFC72c3
+                Return Me.dcFC72c3
             End Get
         End Property
 
         Public ReadOnly Property FC72c4Column() As DataColumn
             Get
-                Return MyBase.dcFC72c4
+                Return Me.dcFC72c4
             End Get
         End Property
 
         Public ReadOnly Property FC72c5Column() As DataColumn
             Get
-                Return MyBase.dcFC72c5
+                Return Me.dcFC72c5
             End Get
         End Property
 
         Public ReadOnly Property FC72c6Column() As DataColumn
             Get
-                Return MyBase.dcFC72c6
+                Return Me.dcFC72c6
             End Get
         End Property
 
         Public ReadOnly Property FC72c7Column() As DataColumn
             Get
-                Return MyBase.dcFC72c7
+                Return Me.dcFC72c7
             End Get
         End Property
 
         Public ReadOnly Property FC73Column() As DataColumn
             Get
-                Return MyBase.dcFC73
+                Return Me.dcFC73
             End Get
         End Property
 
         Public ReadOnly Property FC74c1Column() As DataColumn
             Get
-                Return MyBase.dcFC74c1
+                Return Me.dcFC74c1
             End Get
         End Property
 
         Public ReadOnly Property FC74c2Column() As DataColumn
             Get
-                Return MyBase.dcFC74c2
+                Return Me.dcFC74c2
             End Get
         End Property
 
         Public ReadOnly Property FC75c1Column() As DataColumn
             Get
-                Return MyBase.dcFC75c1
+                Return Me.dcFC75c1
             End Get
         End Property
 
         Public ReadOnly Property FC75c2Column() As DataColumn
             Get
-                Return MyBase.dcFC75c2
+                Return Me.dcFC75c2
             End Get
         End Property
 
         Public ReadOnly Property FC75c3Column() As DataColumn
             Get
-                Return MyBase.dcFC75c3
+                Return Me.dcFC75c3
             End Get
         End Property
 
         Public ReadOnly Property FC75c4Column() As DataColumn
             Get
-                Return MyBase.dcFC75c4
+                Return Me.dcFC75c4
             End Get
         End Property
 
         Public ReadOnly Property BarrConfAColumn() As DataColumn
             Get
-                Return MyBase.dcBarrConfA
+                Return Me.dcBarrConfA
             End Get
         End Property
 
         Public ReadOnly Property BarrCongruiAColumn() As DataColumn
             Get
-                Return MyBase.dcBarrCongruiA
+                Return Me.dcBarrCongruiA
             End Get
         End Property
 
         Public ReadOnly Property DatPeriziaAColumn() As DataColumn
             Get
-                Return MyBase.dcDatPeriziaA
+                Return Me.dcDatPeriziaA
             End Get
         End Property
 
         Public ReadOnly Property CognomeAttAColumn() As DataColumn
             Get
-                Return MyBase.dcCognomeAttA
+                Return Me.dcCognomeAttA
             End Get
         End Property
 
         Public ReadOnly Property NomeAttAColumn() As DataColumn
             Get
-                Return MyBase.dcNomeAttA
+                Return Me.dcNomeAttA
             End Get
         End Property
 
         Public ReadOnly Property CodFisAttAColumn() As DataColumn
             Get
-                Return MyBase.dcCodFisAttA
+                Return Me.dcCodFisAttA
             End Get
         End Property
 
         Public ReadOnly Property NumFCFiglioColumn() As DataColumn
             Get
-                Return MyBase.dcNumFCFiglio
+                Return Me.dcNumFCFiglio
             End Get
         End Property
 
         Public ReadOnly Property FC73c1Column() As DataColumn
             Get
-                Return MyBase.dcFC73c1
+                Return Me.dcFC73c1
             End Get
         End Property
 
         Public ReadOnly Property FC73c2Column() As DataColumn
             Get
-                Return MyBase.dcFC73c2
+                Return Me.dcFC73c2
             End Get
         End Property
 
         Public ReadOnly Property FC73c3Column() As DataColumn
             Get
-                Return MyBase.dcFC73c3
+                Return Me.dcFC73c3
             End Get
         End Property
 
         Public ReadOnly Property FC73c4Column() As DataColumn
             Get
-                Return MyBase.dcFC73c4
+                Return Me.dcFC73c4
             End Get
         End Property
 
         Public ReadOnly Property Sys_NumArcColumn() As DataColumn
             Get
-                Return MyBase.dcSys_NumArc
+                Return Me.dcSys_NumArc
             End Get
         End Property
 
         Public ReadOnly Property Sys_IdentityColumn() As DataColumn
             Get
-                Return MyBase.dcSys_Identity
+                Return Me.dcSys_Identity
             End Get
         End Property
 
         Public ReadOnly Property Sys_NumDicColumn() As DataColumn
             Get
-                Return MyBase.dcSys_NumDic
+                Return Me.dcSys_NumDic
             End Get
         End Property
 

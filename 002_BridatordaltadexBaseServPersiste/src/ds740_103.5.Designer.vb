@@ -347,7 +347,7 @@ Partial Public Class ds740_103
             End Get
         End Property
         
-        Public Property FC73() As Long
+        Public Overloads Property FC73() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_103.FC73Column), Me.dt740_103.FC73Column.ColumnName, False)
             End Get

@@ -13,7 +13,7 @@ Partial Public Class ds740_109
         ''' flag. The Boolean goes to GetFieldlong as the sign flag and does not choose a column.
         ''' This accessor is read-only.
         ''' </summary>
-        Default Public ReadOnly Property T1(ByVal bolNegative As Boolean) As Long
+        Public ReadOnly Property T1(ByVal bolNegative As Boolean) As Long
             Get
                 Return GetFieldlong(Me(dt740_109.T1Column), dt740_109.T1Column.ColumnName, bolNegative)
             End Get

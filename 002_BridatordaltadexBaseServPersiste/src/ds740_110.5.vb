@@ -376,7 +376,7 @@ Partial Public Class ds740_110
             End Get
         End Property
 
-        Public Property NumCapiN17 As Long
+        Public Overloads Property NumCapiN17 As Long
             Get
                 Return Me.GetFieldlong(Me.Item(Me.dt740_110.NumCapiN17Column), Me.dt740_110.NumCapiN17Column.ColumnName, False)
             End Get

@@ -18,7 +18,7 @@ Partial Public Class ds740_110
         ''' parameterless getters in this class always pass False, so a True here is the only way to
         ''' ask for the other handling of negative values.
         ''' </summary>
-        Public ReadOnly Property NumCapi23(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property NumCapi23(bolNegative As Boolean) As Long
             Get
                 Return GetFieldlong(Me.Item(dt740_110.NumCapi23Column), dt740_110.NumCapi23Column.ColumnName, bolNegative)
             End Get

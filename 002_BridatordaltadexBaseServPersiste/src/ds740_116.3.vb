@@ -399,7 +399,7 @@ Partial Public Class ds740_116
             End Get
         End Property
 
-        Public Property R3ImpCol18() As Long
+        Public Overloads Property R3ImpCol18() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_116.R3ImpCol18Column), Me.dt740_116.R3ImpCol18Column.ColumnName, False)
             End Get

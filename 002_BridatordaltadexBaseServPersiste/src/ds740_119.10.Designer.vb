@@ -4,7 +4,7 @@ Partial Public Class ds740_119
     Partial Public Class _740_119Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public ReadOnly Property S553ContIncr(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property S553ContIncr(ByVal bolNegative As Boolean) As Long
             Get
                 Dim columnName As String = dt740_119.S553ContIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContIncrColumn)

@@ -14,7 +14,7 @@ Partial Public Class ds740_119
         ''' well as calling it by name. It is read-only: the flag form offers no setter, so
         ''' S2PlusvRat_c1 cannot be assigned through it.
         ''' </summary>
-        Default Public ReadOnly Property S2PlusvRat_c1(ByVal bolNegative As Boolean) As Long
+        Public ReadOnly Property S2PlusvRat_c1(ByVal bolNegative As Boolean) As Long
             Get
                 ' The flag goes to GetFieldlong exactly as received. This property applies no sign
                 ' of bridator own, so any change to the returned value comes from that helper.

@@ -337,7 +337,7 @@ Partial Public Class ds740_119
             End Get
         End Property
         
-        Public Property S551ContIncr() As Long
+        Public Overloads Property S551ContIncr() As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_119.S551ContIncrColumn),Me.dt740_119.S551ContIncrColumn.ColumnName)
             End Get

@@ -339,9 +339,9 @@ Partial Public Class ds740_151
 
         End Property
 
-        Public Property R5CRedEffettivo(Optional ByVal bolNegative As Boolean = False) As Long
+        Public Property R5CRedEffettivo() As Long
             Get
-                Return Me.GetFieldlong(Me.Item(Me.dt740_151.R5CRedEffettivoColumn), Me.dt740_151.R5CRedEffettivoColumn.ColumnName, bolNegative)
+                Return Me.GetFieldlong(Me.Item(Me.dt740_151.R5CRedEffettivoColumn), Me.dt740_151.R5CRedEffettivoColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_151.R5CRedEffettivoColumn), value, Me.dt740_151.R5CRedEffettivoColumn.ColumnName)

@@ -391,7 +391,7 @@ Partial Public Class ds740_152
         ''' bolNegative. Every read goes through GetFieldlong with False, so a read that needs the
         ''' other mode has no accessor here.
         ''' </summary>
-        Public Property DebCred() As Long
+        Public Overloads Property DebCred() As Long
             Get
                 Return MyBase.GetFieldlong(Me(dt740_152.DebCredColumn), dt740_152.DebCredColumn.ColumnName, False)
             End Get

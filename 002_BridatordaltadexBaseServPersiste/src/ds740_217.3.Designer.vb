@@ -4,7 +4,7 @@ Partial Public Class ds740_217
     Partial Public Class _740_217Row
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
-        Public Property Inqui2_E_ImpoFin() As Decimal
+        Public Overloads Property Inqui2_E_ImpoFin() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
                 Dim col_val As Object = Me(strColName)
@@ -20,15 +20,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Inqui2_E_ImpoFin(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Inqui2_E_ImpoFin(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property Inqui2_E_Detraz() As Decimal
+        Public Overloads Property Inqui2_E_Detraz() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
                 Dim col_val As Object = Me(strColName)
@@ -44,15 +46,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Inqui2_E_Detraz(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Inqui2_E_Detraz(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property Filler01() As Decimal
+        Public Overloads Property Filler01() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
                 Dim col_val As Object = Me(strColName)
@@ -68,15 +72,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Filler01(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Filler01(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler01Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property Filler02() As Decimal
+        Public Overloads Property Filler02() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
                 Dim col_val As Object = Me(strColName)
@@ -92,15 +98,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Filler02(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Filler02(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler02Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property Filler03() As Decimal
+        Public Overloads Property Filler03() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
                 Dim col_val As Object = Me(strColName)
@@ -116,15 +124,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Filler03(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Filler03(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler03Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_LimSanPrec() As Decimal
+        Public Overloads Property E_LimSanPrec() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
                 Dim col_val As Object = Me(strColName)
@@ -140,15 +150,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_LimSanPrec(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_LimSanPrec(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_LimSanPrecColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_MaxEroReligio() As Decimal
+        Public Overloads Property E_MaxEroReligio() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
                 Dim col_val As Object = Me(strColName)
@@ -164,15 +176,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_MaxEroReligio(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_MaxEroReligio(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxEroReligioColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImtPassImm() As Decimal
+        Public Overloads Property E_ImtPassImm() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
                 Dim col_val As Object = Me(strColName)
@@ -188,15 +202,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImtPassImm(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImtPassImm(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImtPassImmColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property AliRegVin_2() As Decimal
+        Public Overloads Property AliRegVin_2() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
                 Dim col_val As Object = Me(strColName)
@@ -212,15 +228,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_AliRegVin_2(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property AliRegVin_2(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliRegVin_2Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpMaxVinc_2() As Decimal
+        Public Overloads Property E_ImpMaxVinc_2() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
                 Dim col_val As Object = Me(strColName)
@@ -236,15 +254,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpMaxVinc_2(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpMaxVinc_2(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_MaxLavPrimaOcc_1() As Decimal
+        Public Overloads Property E_MaxLavPrimaOcc_1() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
                 Dim col_val As Object = Me(strColName)
@@ -260,15 +280,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_MaxLavPrimaOcc_1(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_MaxLavPrimaOcc_1(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpMaxCalPubbl() As Decimal
+        Public Overloads Property E_ImpMaxCalPubbl() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
                 Dim col_val As Object = Me(strColName)
@@ -284,15 +306,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpMaxCalPubbl(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpMaxCalPubbl(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property Ali6162() As Decimal
+        Public Overloads Property Ali6162() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
                 Dim col_val As Object = Me(strColName)
@@ -308,15 +332,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_Ali6162(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property Ali6162(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Ali6162Column.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property AliqSisma() As Decimal
+        Public Overloads Property AliqSisma() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
                 Dim col_val As Object = Me(strColName)
@@ -332,15 +358,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_AliqSisma(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property AliqSisma(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliqSismaColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpSisma() As Decimal
+        Public Overloads Property E_ImpSisma() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
                 Dim col_val As Object = Me(strColName)
@@ -356,15 +384,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpSisma(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpSisma(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpSismaColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpStartupInn() As Decimal
+        Public Overloads Property E_ImpStartupInn() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
                 Dim col_val As Object = Me(strColName)
@@ -380,15 +410,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpStartupInn(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpStartupInn(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpStartupInnColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpMantCani() As Decimal
+        Public Overloads Property E_ImpMantCani() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
                 Dim col_val As Object = Me(strColName)
@@ -404,15 +436,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpMantCani(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpMantCani(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMantCaniColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_DonaOspe() As Decimal
+        Public Overloads Property E_DonaOspe() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
                 Dim col_val As Object = Me(strColName)
@@ -428,15 +462,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_DonaOspe(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_DonaOspe(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_DonaOspeColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpAssVita() As Decimal
+        Public Overloads Property E_ImpAssVita() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
                 Dim col_val As Object = Me(strColName)
@@ -452,15 +488,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpAssVita(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpAssVita(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssVitaColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property E_ImpAssRischio() As Decimal
+        Public Overloads Property E_ImpAssRischio() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
                 Dim col_val As Object = Me(strColName)
@@ -476,15 +514,17 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_E_ImpAssRischio(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property E_ImpAssRischio(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssRischioColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
-        Public Property AliFondoPen() As Decimal
+        Public Overloads Property AliFondoPen() As Decimal
             Get
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
                 Dim col_val As Object = Me(strColName)
@@ -500,13 +540,15 @@ Partial Public Class ds740_217
             End Set
         End Property
         
-        Public Function get_AliFondoPen(bolNegative As Boolean) As Decimal
+        Public Overloads ReadOnly Property AliFondoPen(ByVal bolNegative As Boolean) As Decimal
+            Get
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliFondoPenColumn.ColumnName, bolNegative)
             Me(strColName) = col_val
             Return decVal
-        End Function
+            End Get
+        End Property
         
         Public Property E_MaxFondoPen() As Decimal
             Get

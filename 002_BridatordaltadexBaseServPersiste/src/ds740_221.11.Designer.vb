@@ -319,7 +319,7 @@ Partial Public Class ds740_221
             End Get
         End Property
         
-        Public Property LA20_SpeseRimb() As Decimal
+        Public Overloads Property LA20_SpeseRimb() As Decimal
             Get
                 Return Me.GetFieldDec(Me(Me.dt740_221.LA20_SpeseRimbColumn), Me.dt740_221.LA20_SpeseRimbColumn.ColumnName, False)
             End Get

@@ -526,7 +526,7 @@ Partial Public Class ds740_221
         ''' for it cannot get it through this row class, and a call with a Boolean argument will not
         ''' compile.
         ''' </summary>
-        Public Property TI6_ConLavTrat() As Decimal
+        Public Overloads Property TI6_ConLavTrat() As Decimal
             Get
                 With dt740_221.TI6_ConLavTratColumn
                     Return MyBase.GetFieldDec(Me(.ColumnName), .ColumnName)

@@ -6,7 +6,7 @@ Partial Public Class ds740_355
         
         Private dt740_355 As _740_355DataTable
         
-        Public Property F50_ReddEsenteTOT() As Long
+        Public Overloads Property F50_ReddEsenteTOT() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F50_ReddEsenteTOTColumn), Me.dt740_355.F50_ReddEsenteTOTColumn.ColumnName, False)
             End Get
@@ -15,9 +15,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F50_ReddEsenteTOT(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F50_ReddEsenteTOT(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F50_ReddEsenteTOTColumn), Me.dt740_355.F50_ReddEsenteTOTColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod01() As String
             Get
@@ -28,7 +30,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal01() As Long
+        Public Overloads Property F55_VarDimVal01() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal01Column), Me.dt740_355.F55_VarDimVal01Column.ColumnName, False)
             End Get
@@ -37,9 +39,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal01(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal01(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal01Column), Me.dt740_355.F55_VarDimVal01Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod03() As String
             Get
@@ -50,7 +54,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal03() As Long
+        Public Overloads Property F55_VarDimVal03() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal03Column), Me.dt740_355.F55_VarDimVal03Column.ColumnName, False)
             End Get
@@ -59,9 +63,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal03(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal03(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal03Column), Me.dt740_355.F55_VarDimVal03Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod04() As String
             Get
@@ -72,7 +78,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal04() As Long
+        Public Overloads Property F55_VarDimVal04() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal04Column), Me.dt740_355.F55_VarDimVal04Column.ColumnName, False)
             End Get
@@ -81,9 +87,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal04(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal04(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal04Column), Me.dt740_355.F55_VarDimVal04Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod05() As String
             Get
@@ -94,7 +102,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal05() As Long
+        Public Overloads Property F55_VarDimVal05() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal05Column), Me.dt740_355.F55_VarDimVal05Column.ColumnName, False)
             End Get
@@ -103,9 +111,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal05(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal05(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal05Column), Me.dt740_355.F55_VarDimVal05Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod06() As String
             Get
@@ -116,7 +126,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal06() As Long
+        Public Overloads Property F55_VarDimVal06() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal06Column), Me.dt740_355.F55_VarDimVal06Column.ColumnName, False)
             End Get
@@ -125,9 +135,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal06(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal06(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal06Column), Me.dt740_355.F55_VarDimVal06Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod10() As String
             Get
@@ -138,7 +150,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal10() As Long
+        Public Overloads Property F55_VarDimVal10() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal10Column), Me.dt740_355.F55_VarDimVal10Column.ColumnName, False)
             End Get
@@ -147,9 +159,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal10(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal10(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal10Column), Me.dt740_355.F55_VarDimVal10Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod12() As String
             Get
@@ -160,7 +174,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal12() As Long
+        Public Overloads Property F55_VarDimVal12() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal12Column), Me.dt740_355.F55_VarDimVal12Column.ColumnName, False)
             End Get
@@ -169,9 +183,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal12(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal12(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal12Column), Me.dt740_355.F55_VarDimVal12Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod14() As String
             Get
@@ -182,7 +198,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal14() As Long
+        Public Overloads Property F55_VarDimVal14() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal14Column), Me.dt740_355.F55_VarDimVal14Column.ColumnName, False)
             End Get
@@ -191,9 +207,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal14(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal14(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal14Column), Me.dt740_355.F55_VarDimVal14Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod15() As String
             Get
@@ -204,7 +222,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal15() As Long
+        Public Overloads Property F55_VarDimVal15() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal15Column), Me.dt740_355.F55_VarDimVal15Column.ColumnName, False)
             End Get
@@ -213,9 +231,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal15(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal15(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal15Column), Me.dt740_355.F55_VarDimVal15Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod21() As String
             Get
@@ -226,7 +246,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal21() As Long
+        Public Overloads Property F55_VarDimVal21() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal21Column), Me.dt740_355.F55_VarDimVal21Column.ColumnName, False)
             End Get
@@ -235,9 +255,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal21(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal21(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal21Column), Me.dt740_355.F55_VarDimVal21Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod24() As String
             Get
@@ -248,7 +270,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal24() As Long
+        Public Overloads Property F55_VarDimVal24() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal24Column), Me.dt740_355.F55_VarDimVal24Column.ColumnName, False)
             End Get
@@ -257,9 +279,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal24(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal24(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal24Column), Me.dt740_355.F55_VarDimVal24Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod25() As String
             Get
@@ -270,7 +294,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Property F55_VarDimVal25() As Long
+        Public Overloads Property F55_VarDimVal25() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal25Column), Me.dt740_355.F55_VarDimVal25Column.ColumnName, False)
             End Get
@@ -279,9 +303,11 @@ Partial Public Class ds740_355
             End Set
         End Property
         
-        Public Function get_F55_VarDimVal25(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property F55_VarDimVal25(ByVal bolNegative As Boolean) As Long
+            Get
             Return MyBase.GetFieldlong(Me(Me.dt740_355.F55_VarDimVal25Column), Me.dt740_355.F55_VarDimVal25Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
         
         Public Property F55_VarDimCod28() As String
             Get

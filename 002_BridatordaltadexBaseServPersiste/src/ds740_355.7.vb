@@ -6,12 +6,6 @@ Partial Public Class ds740_355
   Partial Public Class _740_355Row
     Inherits DataRowBase
 
-    ''' <summary>
-    ''' Every accessor below reaches bridator column through this field, and nothing in this class
-    ''' assigns it. It must therefore refer to this row's table before any property is used. While
-    ''' it is Nothing, every getter and setter fails with a NullReferenceException.
-    ''' </summary>
-    Private dt740_355 As _740_355DataTable
 
 
     ''' <summary>

@@ -221,27 +221,27 @@ Public Class _740_420DataTable
         Me.dcScartata = New DataColumn("Scartata", GetType([String]), Nothing, System.Data.MappingType.Element)
         Me.dcScartata.MaxLength = 1
         MyBase.Columns.Add(Me.dcScartata)
-        Me.dcTipoDich = New DataColumn("TipoDich", GetType([Short]), Nothing, System.Data.MappingType.Element)
+        Me.dcTipoDich = New DataColumn("TipoDich", GetType(Short), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcTipoDich)
         Me.dcNoPresDich = New DataColumn("NoPresDich", GetType([String]), Nothing, System.Data.MappingType.Element)
         Me.dcNoPresDich.MaxLength = 1
         MyBase.Columns.Add(Me.dcNoPresDich)
-        Me.dcStatoMessaggiRedd = New DataColumn("StatoMessaggiRedd", GetType([Short]), Nothing, System.Data.MappingType.Element)
+        Me.dcStatoMessaggiRedd = New DataColumn("StatoMessaggiRedd", GetType(Short), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcStatoMessaggiRedd)
         Me.dcSimulazione = New DataColumn("Simulazione", GetType([String]), Nothing, System.Data.MappingType.Element)
         Me.dcSimulazione.MaxLength = 1
         MyBase.Columns.Add(Me.dcSimulazione)
-        Me.dcStatoTelDich = New DataColumn("StatoTelDich", GetType([Short]), Nothing, System.Data.MappingType.Element)
+        Me.dcStatoTelDich = New DataColumn("StatoTelDich", GetType(Short), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcStatoTelDich)
-        Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType([Integer]), Nothing, System.Data.MappingType.Element)
+        Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, System.Data.MappingType.Element)
         Me.dcSys_Identity.AllowDBNull = false
         Me.dcSys_Identity.AutoIncrement = true
         Me.dcSys_Identity.AutoIncrementSeed = 1
         Me.dcSys_Identity.AutoIncrementStep = 1
         MyBase.Columns.Add(Me.dcSys_Identity)
-        Me.dcSys_ProcessId = New DataColumn("Sys_ProcessId", GetType([Integer]), Nothing, System.Data.MappingType.Element)
+        Me.dcSys_ProcessId = New DataColumn("Sys_ProcessId", GetType(Integer), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcSys_ProcessId)
-        Me.dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType([Integer]), Nothing, System.Data.MappingType.Element)
+        Me.dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType(Integer), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcSys_UserNumber)
         Me.Constraints.Add(New UniqueConstraint("Uqc740_420", New DataColumn() {Me.dcKeyDic, Me.dcCompilata, Me.dcSys_ProcessId, Me.dcSys_UserNumber}, true))
     End Sub

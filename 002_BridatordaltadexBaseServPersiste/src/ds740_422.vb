@@ -765,7 +765,7 @@ Public Class ds740_422
                     Return .GetFieldShort(Me.dt740_422.TipoDichColumn)
                 End With
             End Get
-            Set(ByVal value As [Short])
+            Set(ByVal value As Short)
                 With Me
                     .SetField(Me.dt740_422.TipoDichColumn, value)
                 End With
@@ -804,7 +804,7 @@ Public Class ds740_422
                     Return .GetFieldShort(Me.dt740_422.StatoMessaggiReddColumn)
                 End With
             End Get
-            Set(ByVal value As [Short])
+            Set(ByVal value As Short)
                 With Me
                     .SetField(Me.dt740_422.StatoMessaggiReddColumn, value)
                 End With
@@ -817,7 +817,7 @@ Public Class ds740_422
                     Return .GetFieldShort(Me.dt740_422.StatoTelDichColumn)
                 End With
             End Get
-            Set(ByVal value As [Short])
+            Set(ByVal value As Short)
                 With Me
                     .SetField(Me.dt740_422.StatoTelDichColumn, value)
                 End With
@@ -832,7 +832,7 @@ Public Class ds740_422
                     Return .GetFieldInt(Me.dt740_422.Sys_IdentityColumn)
                 End With
             End Get
-            Set(ByVal value As [Integer])
+            Set(ByVal value As Integer)
                 With Me
                     .SetField(Me.dt740_422.Sys_IdentityColumn, value)
                 End With
@@ -845,7 +845,7 @@ Public Class ds740_422
                     Return .GetFieldInt(Me.dt740_422.Sys_ProcessIdColumn)
                 End With
             End Get
-            Set(ByVal value As [Integer])
+            Set(ByVal value As Integer)
                 With Me
                     .SetField(Me.dt740_422.Sys_ProcessIdColumn, value)
                 End With
@@ -858,7 +858,7 @@ Public Class ds740_422
                     Return .GetFieldInt(Me.dt740_422.Sys_UserNumberColumn)
                 End With
             End Get
-            Set(ByVal value As [Integer])
+            Set(ByVal value As Integer)
                 With Me
                     .SetField(Me.dt740_422.Sys_UserNumberColumn, value)
                 End With

@@ -362,7 +362,7 @@ Partial Public Class ds740_609
             End Get
         End Property
         
-        Public Property P56_TotRSpet90_56 As Long
+        Public Overloads Property P56_TotRSpet90_56 As Long
             Get
                 Return Me.GetFieldlong(Me(Me.dt740_609.P56_TotRSpet90_56Column), Me.dt740_609.P56_TotRSpet90_56Column.ColumnName, False)
             End Get

@@ -319,7 +319,7 @@ Partial Public Class ds740_609
             End Get
         End Property
 
-        Public Property P80TotAmmInv_Ult As Long
+        Public Overloads Property P80TotAmmInv_Ult As Long
             Get
                 Return GetFieldlong(Me(dt740_609.P80TotAmmInv_UltColumn), dt740_609.P80TotAmmInv_UltColumn.ColumnName, False)
             End Get

@@ -333,7 +333,7 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Property R16_Riten() As Long
+        Public Overloads Property R16_Riten() As Long
             Get
                 Return MyBase.GetFieldlong(Of Object)(Me.Item(dt740_620.R16_RitenColumn), dt740_620.R16_RitenColumn.ColumnName, False)
             End Get

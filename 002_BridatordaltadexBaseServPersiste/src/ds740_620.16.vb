@@ -334,7 +334,7 @@ Partial Public Class ds740_620
     ''' Unlike R20_Riten, this column has no flag overload. Callers that need to pass the flag can
     ''' only do so for the R20 amounts and for R21_Redd.
     ''' </summary>
-    Public Property R21_Riten() As Long
+    Public Overloads Property R21_Riten() As Long
         Get
             Return GetFieldlong(Me.Item(Me.dt740_620.R21_RitenColumn), Me.dt740_620.R21_RitenColumn.ColumnName, False)
         End Get

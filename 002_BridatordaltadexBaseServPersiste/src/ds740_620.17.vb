@@ -11,15 +11,17 @@ Partial Public Class ds740_620
         ''' get_ functions pass the caller's flag instead, so code that needs the other setting
         ''' must call the function rather than the property.
         ''' </summary>
-        Public Function get_R21_Riten(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_Riten(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_RitenColumn), dt740_620.R21_RitenColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' The setter hands the value to SetField with no range or sign check in this code, so
         ''' any Long, negative included, is passed on for the column.
         ''' </summary>
-        Public Property R21_RITA() As Long
+        Public Overloads Property R21_RITA() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_RITAColumn), dt740_620.R21_RITAColumn.ColumnName, False)
             End Get
@@ -28,11 +30,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_RITA(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_RITA(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_RITAColumn), dt740_620.R21_RITAColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_AddReg() As Long
+        Public Overloads Property R21_AddReg() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_AddRegColumn), dt740_620.R21_AddRegColumn.ColumnName, False)
             End Get
@@ -41,11 +45,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_AddReg(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_AddReg(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_AddRegColumn), dt740_620.R21_AddRegColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_Acc() As Long
+        Public Overloads Property R21_Acc() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_AccColumn), dt740_620.R21_AccColumn.ColumnName, False)
             End Get
@@ -54,11 +60,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_Acc(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_Acc(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_AccColumn), dt740_620.R21_AccColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_SaldoAddCom() As Long
+        Public Overloads Property R21_SaldoAddCom() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_SaldoAddComColumn), dt740_620.R21_SaldoAddComColumn.ColumnName, False)
             End Get
@@ -67,11 +75,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_SaldoAddCom(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_SaldoAddComColumn), dt740_620.R21_SaldoAddComColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_AccCor() As Long
+        Public Overloads Property R21_AccCor() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_AccCorColumn), dt740_620.R21_AccCorColumn.ColumnName, False)
             End Get
@@ -80,9 +90,11 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_AccCor(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_AccCor(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_AccCorColumn), dt740_620.R21_AccCorColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' Unlike the coded R22 columns, this Short is stored without being compared against a
@@ -97,7 +109,7 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Property R21_Tra391() As Long
+        Public Overloads Property R21_Tra391() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_Tra391Column), dt740_620.R21_Tra391Column.ColumnName, False)
             End Get
@@ -106,11 +118,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_Tra391(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_Tra391(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_Tra391Column), dt740_620.R21_Tra391Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_QuoReddEse() As Long
+        Public Overloads Property R21_QuoReddEse() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_QuoReddEseColumn), dt740_620.R21_QuoReddEseColumn.ColumnName, False)
             End Get
@@ -119,11 +133,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_QuoReddEse(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_QuoReddEse(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_QuoReddEseColumn), dt740_620.R21_QuoReddEseColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_Ese463() As Long
+        Public Overloads Property R21_Ese463() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_Ese463Column), dt740_620.R21_Ese463Column.ColumnName, False)
             End Get
@@ -132,11 +148,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_Ese463(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_Ese463(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_Ese463Column), dt740_620.R21_Ese463Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_RedLav721() As Long
+        Public Overloads Property R21_RedLav721() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_RedLav721Column), dt740_620.R21_RedLav721Column.ColumnName, False)
             End Get
@@ -145,11 +163,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_RedLav721(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_RedLav721(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_RedLav721Column), dt740_620.R21_RedLav721Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R21_Bonus723() As Long
+        Public Overloads Property R21_Bonus723() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R21_Bonus723Column), dt740_620.R21_Bonus723Column.ColumnName, False)
             End Get
@@ -158,9 +178,11 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R21_Bonus723(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R21_Bonus723(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R21_Bonus723Column), dt740_620.R21_Bonus723Column.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         ''' <summary>
         ''' Short columns are read through GetFieldShort, which takes no sign flag, and they
@@ -249,7 +271,7 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Property R22_Redd() As Long
+        Public Overloads Property R22_Redd() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_ReddColumn), dt740_620.R22_ReddColumn.ColumnName, False)
             End Get
@@ -258,9 +280,11 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_Redd(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_Redd(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_ReddColumn), dt740_620.R22_ReddColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
         Public Property R22_ReddEsteri() As Short
             Get
@@ -277,7 +301,7 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Property R22_Riten() As Long
+        Public Overloads Property R22_Riten() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_RitenColumn), dt740_620.R22_RitenColumn.ColumnName, False)
             End Get
@@ -286,11 +310,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_Riten(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_Riten(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_RitenColumn), dt740_620.R22_RitenColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R22_RITA() As Long
+        Public Overloads Property R22_RITA() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_RITAColumn), dt740_620.R22_RITAColumn.ColumnName, False)
             End Get
@@ -299,11 +325,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_RITA(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_RITA(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_RITAColumn), dt740_620.R22_RITAColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R22_AddReg() As Long
+        Public Overloads Property R22_AddReg() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_AddRegColumn), dt740_620.R22_AddRegColumn.ColumnName, False)
             End Get
@@ -312,11 +340,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_AddReg(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_AddReg(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_AddRegColumn), dt740_620.R22_AddRegColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R22_Acc() As Long
+        Public Overloads Property R22_Acc() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_AccColumn), dt740_620.R22_AccColumn.ColumnName, False)
             End Get
@@ -325,11 +355,13 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_Acc(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_Acc(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_AccColumn), dt740_620.R22_AccColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
-        Public Property R22_SaldoAddCom() As Long
+        Public Overloads Property R22_SaldoAddCom() As Long
             Get
                 Return GetFieldlong(Me(dt740_620.R22_SaldoAddComColumn), dt740_620.R22_SaldoAddComColumn.ColumnName, False)
             End Get
@@ -338,9 +370,11 @@ Partial Public Class ds740_620
             End Set
         End Property
 
-        Public Function get_R22_SaldoAddCom(bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property R22_SaldoAddCom(ByVal bolNegative As Boolean) As Long
+            Get
             Return GetFieldlong(Me(dt740_620.R22_SaldoAddComColumn), dt740_620.R22_SaldoAddComColumn.ColumnName, bolNegative)
-        End Function
+            End Get
+        End Property
 
     End Class
 

@@ -374,7 +374,7 @@ Partial Class ds740_620
         ''' <summary>
         ''' Like the other Int64 amounts, this getter passes False to GetFieldlong.
         ''' </summary>
-        Public Property R26_Riten() As System.Int64
+        Public Overloads Property R26_Riten() As System.Int64
             Get
                 Return GetFieldlong(Me(Me.dt740_620.R26_RitenColumn), Me.dt740_620.R26_RitenColumn.ColumnName, False)
             End Get

@@ -334,7 +334,7 @@ Partial Public Class ds740_642
             End Get
         End Property
 
-        Public Property L27Punto4CU_D() As Long
+        Public Overloads Property L27Punto4CU_D() As Long
             Get
                 Return Me.GetFieldlong(Me(dt740_642.L27Punto4CU_DColumn), dt740_642.L27Punto4CU_DColumn.ColumnName, False)
             End Get

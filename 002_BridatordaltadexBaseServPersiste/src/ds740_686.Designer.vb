@@ -79,7 +79,6 @@ Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
         
     End Function
     
-    <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property _740_686() As _740_686DataTable
         Get
             Return Me.dt740_686
@@ -221,119 +220,102 @@ Private Sub InitClass()
             Me.Constraints.Add(New UniqueConstraint("Uqc740_686", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, true))
         End Sub
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property FLAGColumn() As DataColumn
             Get
                 Return Me.dcFLAG
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property DatVarColumn() As DataColumn
             Get
                 Return Me.dcDatVar
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property OraVarColumn() As DataColumn
             Get
                 Return Me.dcOraVar
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property FlagEditColumn() As DataColumn
             Get
                 Return Me.dcFlagEdit
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property ChiavePadreDicColumn() As DataColumn
             Get
                 Return Me.dcChiavePadreDic
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property ChiavePadreCustomColumn() As DataColumn
             Get
                 Return Me.dcChiavePadreCustom
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property ChiaveCustomColumn() As DataColumn
             Get
                 Return Me.dcChiaveCustom
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property KeyCodFisColumn() As DataColumn
             Get
                 Return Me.dcKeyCodFis
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property Calc_MColumn() As DataColumn
             Get
                 Return Me.dcCalc_M
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property M63c1Column() As DataColumn
             Get
                 Return Me.dcM63c1
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property M63c2Column() As DataColumn
             Get
                 Return Me.dcM63c2
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property M63c3Column() As DataColumn
             Get
                 Return Me.dcM63c3
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property Sys_NumArcColumn() As DataColumn
             Get
                 Return Me.dcSys_NumArc
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property Sys_IdentityColumn() As DataColumn
             Get
                 Return Me.dcSys_Identity
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property Sys_NumDicColumn() As DataColumn
             Get
                 Return Me.dcSys_NumDic
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Default ReadOnly Property Item(ByVal index As Integer) As _740_686Row
             Get
                 Return CType(Me.Rows(index),_740_686Row)
@@ -395,7 +377,6 @@ Friend Sub New(ByVal rb As DataRowBuilder)
             Me.dt740_686 = CType(Me.Table,_740_686DataTable)
         End Sub
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property FLAG() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.FLAGColumn
@@ -407,7 +388,6 @@ Public Property FLAG() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property DatVar() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.DatVarColumn
@@ -419,7 +399,6 @@ Public Property DatVar() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property OraVar() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.OraVarColumn
@@ -431,7 +410,6 @@ Public Property OraVar() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property FlagEdit() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.FlagEditColumn
@@ -443,7 +421,6 @@ Public Property FlagEdit() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property ChiavePadreDic() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.ChiavePadreDicColumn
@@ -455,7 +432,6 @@ Public Property ChiavePadreDic() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property ChiavePadreCustom() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.ChiavePadreCustomColumn
@@ -467,7 +443,6 @@ Public Property ChiavePadreCustom() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property ChiaveCustom() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.ChiaveCustomColumn
@@ -479,7 +454,6 @@ Public Property ChiaveCustom() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property KeyCodFis() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.KeyCodFisColumn
@@ -491,7 +465,6 @@ Public Property KeyCodFis() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property Calc_M() As Short
             Get
                 Dim column As DataColumn = Me.dt740_686.Calc_MColumn
@@ -503,7 +476,6 @@ Public Property Calc_M() As Short
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property M63c1() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.M63c1Column
@@ -515,7 +487,6 @@ Public Property M63c1() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property M63c2() As Long
             Get
                 Dim column As DataColumn = Me.dt740_686.M63c2Column
@@ -527,7 +498,6 @@ Public Property M63c2() As Long
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property M63c2(ByVal bolNegative As Boolean) As Long
             Get
                 Dim column As DataColumn = Me.dt740_686.M63c2Column
@@ -535,7 +505,6 @@ Public ReadOnly Property M63c2(ByVal bolNegative As Boolean) As Long
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property M63c3() As Long
             Get
                 Dim column As DataColumn = Me.dt740_686.M63c3Column
@@ -547,7 +516,6 @@ Public Property M63c3() As Long
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public ReadOnly Property M63c3(ByVal bolNegative As Boolean) As Long
             Get
                 Dim column As DataColumn = Me.dt740_686.M63c3Column
@@ -555,7 +523,6 @@ Public ReadOnly Property M63c3(ByVal bolNegative As Boolean) As Long
             End Get
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property Sys_NumArc() As String
             Get
                 Dim column As DataColumn = Me.dt740_686.Sys_NumArcColumn
@@ -567,7 +534,6 @@ Public Property Sys_NumArc() As String
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property Sys_Identity() As Integer
             Get
                 Dim column As DataColumn = Me.dt740_686.Sys_IdentityColumn
@@ -579,7 +545,6 @@ Public Property Sys_Identity() As Integer
             End Set
         End Property
         
-        <System.Diagnostics.DebuggerStepThrough()>  _
 Public Property Sys_NumDic() As Integer
             Get
                 Dim column As DataColumn = Me.dt740_686.Sys_NumDicColumn

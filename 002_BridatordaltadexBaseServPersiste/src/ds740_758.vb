@@ -91,7 +91,7 @@ Public Class ds740_758
         Return Nothing
     End Function
 
-    <System.Diagnostics.DebuggerStepThrough()> Public ReadOnly Property _740_758() As _740_758DataTable
+    Public ReadOnly Property _740_758() As _740_758DataTable
         Get
             Return dt740_758
         End Get
@@ -305,103 +305,103 @@ Public Class ds740_758
             Constraints.Add(New UniqueConstraint("Uqc740_758", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
         End Sub
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property FLAGColumn() As DataColumn
+        Public ReadOnly Property FLAGColumn() As DataColumn
             Get
                 Return dcFLAG
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property DatVarColumn() As DataColumn
+        Public ReadOnly Property DatVarColumn() As DataColumn
             Get
                 Return dcDatVar
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property OraVarColumn() As DataColumn
+        Public ReadOnly Property OraVarColumn() As DataColumn
             Get
                 Return dcOraVar
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property FlagEditColumn() As DataColumn
+        Public ReadOnly Property FlagEditColumn() As DataColumn
             Get
                 Return dcFlagEdit
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ChiavePadreDicColumn() As DataColumn
+        Public ReadOnly Property ChiavePadreDicColumn() As DataColumn
             Get
                 Return dcChiavePadreDic
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ChiavePadreCustomColumn() As DataColumn
+        Public ReadOnly Property ChiavePadreCustomColumn() As DataColumn
             Get
                 Return dcChiavePadreCustom
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ChiaveCustomColumn() As DataColumn
+        Public ReadOnly Property ChiaveCustomColumn() As DataColumn
             Get
                 Return dcChiaveCustom
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ChiaveMovColumn() As DataColumn
+        Public ReadOnly Property ChiaveMovColumn() As DataColumn
             Get
                 Return dcChiaveMov
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property CheckRigoColumn() As DataColumn
+        Public ReadOnly Property CheckRigoColumn() As DataColumn
             Get
                 Return dcCheckRigo
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property DescrizioneColumn() As DataColumn
+        Public ReadOnly Property DescrizioneColumn() As DataColumn
             Get
                 Return dcDescrizione
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ImportoColumn() As DataColumn
+        Public ReadOnly Property ImportoColumn() As DataColumn
             Get
                 Return dcImporto
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ProvenienzaColumn() As DataColumn
+        Public ReadOnly Property ProvenienzaColumn() As DataColumn
             Get
                 Return dcProvenienza
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property ContoColumn() As DataColumn
+        Public ReadOnly Property ContoColumn() As DataColumn
             Get
                 Return dcConto
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property Sys_NumArcColumn() As DataColumn
+        Public ReadOnly Property Sys_NumArcColumn() As DataColumn
             Get
                 Return dcSys_NumArc
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property Sys_IdentityColumn() As DataColumn
+        Public ReadOnly Property Sys_IdentityColumn() As DataColumn
             Get
                 Return dcSys_Identity
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property Sys_NumDicColumn() As DataColumn
+        Public ReadOnly Property Sys_NumDicColumn() As DataColumn
             Get
                 Return dcSys_NumDic
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property Count() As Integer
+        Public ReadOnly Property Count() As Integer
             Get
                 Return Rows.Count
             End Get
@@ -411,7 +411,7 @@ Public Class ds740_758
         ''' Index is zero-based over Rows; an index outside the range throws
         ''' IndexOutOfRangeException.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public Default ReadOnly Property Item(ByVal index As Integer) As _740_758Row
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _740_758Row
             Get
                 Return CType(Rows(index), _740_758Row)
             End Get
@@ -494,7 +494,7 @@ Public Class ds740_758
         ''' column name. The getter then writes tmp back to the cell, so whatever the helper leaves
         ''' in tmp becomes the stored value.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public Property FLAG() As String
+        Public Property FLAG() As String
             Get
                 Dim dc As DataColumn = dt740_758.FLAGColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -510,7 +510,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property DatVar() As String
+        Public Property DatVar() As String
             Get
                 Dim dc As DataColumn = dt740_758.DatVarColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -526,7 +526,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property OraVar() As String
+        Public Property OraVar() As String
             Get
                 Dim dc As DataColumn = dt740_758.OraVarColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -542,7 +542,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property FlagEdit() As String
+        Public Property FlagEdit() As String
             Get
                 Dim dc As DataColumn = dt740_758.FlagEditColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -558,7 +558,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property ChiavePadreDic() As String
+        Public Property ChiavePadreDic() As String
             Get
                 Dim dc As DataColumn = dt740_758.ChiavePadreDicColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -574,7 +574,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property ChiavePadreCustom() As String
+        Public Property ChiavePadreCustom() As String
             Get
                 Dim dc As DataColumn = dt740_758.ChiavePadreCustomColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -590,7 +590,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property ChiaveCustom() As String
+        Public Property ChiaveCustom() As String
             Get
                 Dim dc As DataColumn = dt740_758.ChiaveCustomColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -606,7 +606,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property ChiaveMov() As String
+        Public Property ChiaveMov() As String
             Get
                 Dim dc As DataColumn = dt740_758.ChiaveMovColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -622,7 +622,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property CheckRigo() As String
+        Public Property CheckRigo() As String
             Get
                 Dim dc As DataColumn = dt740_758.CheckRigoColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -638,7 +638,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property Descrizione() As String
+        Public Property Descrizione() As String
             Get
                 Dim dc As DataColumn = dt740_758.DescrizioneColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -658,7 +658,7 @@ Public Class ds740_758
         ''' The parameterless getter passes False as the third argument to GetFieldDec. The overload
         ''' below lets the caller choose that flag.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public Property Importo() As Decimal
+        Public Property Importo() As Decimal
             Get
                 Dim dc As DataColumn = dt740_758.ImportoColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -678,7 +678,7 @@ Public Class ds740_758
         ''' Read-only variant that passes bolNegative to GetFieldDec. It writes the cell back the
         ''' same way the other getters do.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public ReadOnly Property Importo(ByVal bolNegative As Boolean) As Decimal
+        Public ReadOnly Property Importo(ByVal bolNegative As Boolean) As Decimal
             Get
                 Dim dc As DataColumn = dt740_758.ImportoColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -688,7 +688,7 @@ Public Class ds740_758
             End Get
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property Provenienza() As String
+        Public Property Provenienza() As String
             Get
                 Dim dc As DataColumn = dt740_758.ProvenienzaColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -704,7 +704,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property Conto() As String
+        Public Property Conto() As String
             Get
                 Dim dc As DataColumn = dt740_758.ContoColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -724,7 +724,7 @@ Public Class ds740_758
         ''' Sys_NumArc is the fifth key column. Changing it on an attached row re-checks uniqueness,
         ''' and the change throws if another row already has the same five values.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public Property Sys_NumArc() As String
+        Public Property Sys_NumArc() As String
             Get
                 Dim dc As DataColumn = dt740_758.Sys_NumArcColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -744,7 +744,7 @@ Public Class ds740_758
         ''' A value set here takes the place of the auto-increment value. It is not checked for
         ''' uniqueness, because this column is not part of the key.
         ''' </summary>
-        <Diagnostics.DebuggerStepThrough()> Public Property Sys_Identity() As Integer
+        Public Property Sys_Identity() As Integer
             Get
                 Dim dc As DataColumn = dt740_758.Sys_IdentityColumn
                 Dim tmp As Object = Me.Item(dc)
@@ -760,7 +760,7 @@ Public Class ds740_758
             End Set
         End Property
 
-        <Diagnostics.DebuggerStepThrough()> Public Property Sys_NumDic() As Integer
+        Public Property Sys_NumDic() As Integer
             Get
                 Dim dc As DataColumn = dt740_758.Sys_NumDicColumn
                 Dim tmp As Object = Me.Item(dc)

@@ -370,7 +370,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' Unlike the other Long columns in this row, this total has only the parameterless form.
         ''' Any caller wanting a bolNegative read must call GetFieldlong on the column itself.
         ''' </summary>
-        Public Property VariazExArt_TOT() As Long
+        Public Overloads Property VariazExArt_TOT() As Long
             Get
                 ' False is passed here as in every plain getter, so this always returns the value
                 ' without the negative handling that the flag turns on elsewhere.

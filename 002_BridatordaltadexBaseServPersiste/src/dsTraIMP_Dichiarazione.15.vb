@@ -17,7 +17,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' GetFieldlong as bridator third argument, so GetFieldlong alone decides how the flag changes
         ''' the result.
         ''' </summary>
-        Public ReadOnly Property VarAumVal08(ByVal bolNegative As Boolean) As Long
+        Public Overloads ReadOnly Property VarAumVal08(ByVal bolNegative As Boolean) As Long
             Get
                 With Me
                     ' The value comes from the row's Item for the column object, and the column's

@@ -9,7 +9,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' at False, and Set writes the value back through SetField. The cell and bridator column name
         ''' both come from the same column object, so renaming a column keeps them matched.
         ''' </summary>
-        Public Property NoROLFiscDim() As Long
+        Public Overloads Property NoROLFiscDim() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.NoROLFiscDimColumn), dtIMP_072.NoROLFiscDimColumn.ColumnName, False)
             End Get
@@ -25,10 +25,12 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' get_NoROLFiscDim(False) returns exactly what the property returns. Assigning to the
         ''' function name is how this VB form returns bridator result.
         ''' </summary>
-        Function get_NoROLFiscDim(bolNegative As Boolean) As Long
-            get_NoROLFiscDim = GetFieldlong(Me.Item(dtIMP_072.NoROLFiscDimColumn), dtIMP_072.NoROLFiscDimColumn.ColumnName, bolNegative)
-        End Function
-        Public Property ImpIndirEsPrec() As Long
+        Public Overloads ReadOnly Property NoROLFiscDim(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.NoROLFiscDimColumn), dtIMP_072.NoROLFiscDimColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property ImpIndirEsPrec() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.ImpIndirEsPrecColumn), dtIMP_072.ImpIndirEsPrecColumn.ColumnName, False)
             End Get
@@ -41,10 +43,12 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' GetFieldlong. The sign handling sits in that call, not here, so changes to it belong
         ''' there.
         ''' </summary>
-        Function get_ImpIndirEsPrec(bolNegative As Boolean) As Long
-            get_ImpIndirEsPrec = GetFieldlong(Me.Item(dtIMP_072.ImpIndirEsPrecColumn), dtIMP_072.ImpIndirEsPrecColumn.ColumnName, bolNegative)
-        End Function
-        Public Property CostiEsPrec() As Long
+        Public Overloads ReadOnly Property ImpIndirEsPrec(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.ImpIndirEsPrecColumn), dtIMP_072.ImpIndirEsPrecColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property CostiEsPrec() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.CostiEsPrecColumn), dtIMP_072.CostiEsPrecColumn.ColumnName, False)
             End Get
@@ -52,10 +56,12 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.CostiEsPrecColumn), value, dtIMP_072.CostiEsPrecColumn.ColumnName)
             End Set
         End Property
-        Function get_CostiEsPrec(bolNegative As Boolean) As Long
-            get_CostiEsPrec = GetFieldlong(Me.Item(dtIMP_072.CostiEsPrecColumn), dtIMP_072.CostiEsPrecColumn.ColumnName, bolNegative)
-        End Function
-        Public Property QuoLeaseBk_04() As Long
+        Public Overloads ReadOnly Property CostiEsPrec(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.CostiEsPrecColumn), dtIMP_072.CostiEsPrecColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property QuoLeaseBk_04() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.QuoLeaseBk_04Column), dtIMP_072.QuoLeaseBk_04Column.ColumnName, False)
             End Get
@@ -63,10 +69,12 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.QuoLeaseBk_04Column), value, dtIMP_072.QuoLeaseBk_04Column.ColumnName)
             End Set
         End Property
-        Function get_QuoLeaseBk_04(bolNegative As Boolean) As Long
-            get_QuoLeaseBk_04 = GetFieldlong(Me.Item(dtIMP_072.QuoLeaseBk_04Column), dtIMP_072.QuoLeaseBk_04Column.ColumnName, bolNegative)
-        End Function
-        Public Property EntiFin99() As Long
+        Public Overloads ReadOnly Property QuoLeaseBk_04(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.QuoLeaseBk_04Column), dtIMP_072.QuoLeaseBk_04Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property EntiFin99() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.EntiFin99Column), dtIMP_072.EntiFin99Column.ColumnName, False)
             End Get
@@ -74,10 +82,12 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.EntiFin99Column), value, dtIMP_072.EntiFin99Column.ColumnName)
             End Set
         End Property
-        Function get_EntiFin99(bolNegative As Boolean) As Long
-            get_EntiFin99 = GetFieldlong(Me.Item(dtIMP_072.EntiFin99Column), dtIMP_072.EntiFin99Column.ColumnName, bolNegative)
-        End Function
-        Public Property SterilCoopDim() As Long
+        Public Overloads ReadOnly Property EntiFin99(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.EntiFin99Column), dtIMP_072.EntiFin99Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property SterilCoopDim() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.SterilCoopDimColumn), dtIMP_072.SterilCoopDimColumn.ColumnName, False)
             End Get
@@ -85,9 +95,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.SterilCoopDimColumn), value, dtIMP_072.SterilCoopDimColumn.ColumnName)
             End Set
         End Property
-        Function get_SterilCoopDim(bolNegative As Boolean) As Long
-            get_SterilCoopDim = GetFieldlong(Me.Item(dtIMP_072.SterilCoopDimColumn), dtIMP_072.SterilCoopDimColumn.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property SterilCoopDim(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.SterilCoopDimColumn), dtIMP_072.SterilCoopDimColumn.ColumnName, bolNegative)
+            End Get
+        End Property
         ''' <summary>
         ''' The code slots hold String values read with GetFieldString, which takes no negative
         ''' flag. Only the Long amounts have a get_ function with bolNegative.
@@ -105,7 +117,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' Writing one leaves the other unchanged, so callers that treat them as a pair must set
         ''' both.
         ''' </summary>
-        Public Property VarDimVal01() As Long
+        Public Overloads Property VarDimVal01() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal01Column), dtIMP_072.VarDimVal01Column.ColumnName, False)
             End Get
@@ -113,9 +125,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal01Column), value, dtIMP_072.VarDimVal01Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal01(bolNegative As Boolean) As Long
-            get_VarDimVal01 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal01Column), dtIMP_072.VarDimVal01Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal01(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal01Column), dtIMP_072.VarDimVal01Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod02() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod02Column), dtIMP_072.VarDimCod02Column.ColumnName)
@@ -124,7 +138,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod02Column), value, dtIMP_072.VarDimCod02Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal02() As Long
+        Public Overloads Property VarDimVal02() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal02Column), dtIMP_072.VarDimVal02Column.ColumnName, False)
             End Get
@@ -132,9 +146,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal02Column), value, dtIMP_072.VarDimVal02Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal02(bolNegative As Boolean) As Long
-            get_VarDimVal02 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal02Column), dtIMP_072.VarDimVal02Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal02(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal02Column), dtIMP_072.VarDimVal02Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod03() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod03Column), dtIMP_072.VarDimCod03Column.ColumnName)
@@ -160,7 +176,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' Declaring this after FlagCod03 has no effect on storage. Each property is bound to bridator
         ''' own column object, not to bridator position in the class.
         ''' </summary>
-        Public Property VarDimVal03() As Long
+        Public Overloads Property VarDimVal03() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal03Column), dtIMP_072.VarDimVal03Column.ColumnName, False)
             End Get
@@ -168,9 +184,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal03Column), value, dtIMP_072.VarDimVal03Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal03(bolNegative As Boolean) As Long
-            get_VarDimVal03 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal03Column), dtIMP_072.VarDimVal03Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal03(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal03Column), dtIMP_072.VarDimVal03Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod04() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod04Column), dtIMP_072.VarDimCod04Column.ColumnName)
@@ -179,7 +197,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod04Column), value, dtIMP_072.VarDimCod04Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal04() As Long
+        Public Overloads Property VarDimVal04() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal04Column), dtIMP_072.VarDimVal04Column.ColumnName, False)
             End Get
@@ -187,9 +205,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal04Column), value, dtIMP_072.VarDimVal04Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal04(bolNegative As Boolean) As Long
-            get_VarDimVal04 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal04Column), dtIMP_072.VarDimVal04Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal04(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal04Column), dtIMP_072.VarDimVal04Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod05() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod05Column), dtIMP_072.VarDimCod05Column.ColumnName)
@@ -198,7 +218,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod05Column), value, dtIMP_072.VarDimCod05Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal05() As Long
+        Public Overloads Property VarDimVal05() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal05Column), dtIMP_072.VarDimVal05Column.ColumnName, False)
             End Get
@@ -206,9 +226,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal05Column), value, dtIMP_072.VarDimVal05Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal05(bolNegative As Boolean) As Long
-            get_VarDimVal05 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal05Column), dtIMP_072.VarDimVal05Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal05(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal05Column), dtIMP_072.VarDimVal05Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod06() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod06Column), dtIMP_072.VarDimCod06Column.ColumnName)
@@ -217,7 +239,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod06Column), value, dtIMP_072.VarDimCod06Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal06() As Long
+        Public Overloads Property VarDimVal06() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal06Column), dtIMP_072.VarDimVal06Column.ColumnName, False)
             End Get
@@ -225,9 +247,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal06Column), value, dtIMP_072.VarDimVal06Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal06(bolNegative As Boolean) As Long
-            get_VarDimVal06 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal06Column), dtIMP_072.VarDimVal06Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal06(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal06Column), dtIMP_072.VarDimVal06Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod07() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod07Column), dtIMP_072.VarDimCod07Column.ColumnName)
@@ -236,7 +260,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod07Column), value, dtIMP_072.VarDimCod07Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal07() As Long
+        Public Overloads Property VarDimVal07() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal07Column), dtIMP_072.VarDimVal07Column.ColumnName, False)
             End Get
@@ -244,9 +268,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal07Column), value, dtIMP_072.VarDimVal07Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal07(bolNegative As Boolean) As Long
-            get_VarDimVal07 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal07Column), dtIMP_072.VarDimVal07Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal07(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal07Column), dtIMP_072.VarDimVal07Column.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property VarDimCod08() As String
             Get
                 Return GetFieldString(Me.Item(dtIMP_072.VarDimCod08Column), dtIMP_072.VarDimCod08Column.ColumnName)
@@ -255,7 +281,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod08Column), value, dtIMP_072.VarDimCod08Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal08() As Long
+        Public Overloads Property VarDimVal08() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal08Column), dtIMP_072.VarDimVal08Column.ColumnName, False)
             End Get
@@ -263,9 +289,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal08Column), value, dtIMP_072.VarDimVal08Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal08(bolNegative As Boolean) As Long
-            get_VarDimVal08 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal08Column), dtIMP_072.VarDimVal08Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal08(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal08Column), dtIMP_072.VarDimVal08Column.ColumnName, bolNegative)
+            End Get
+        End Property
         ''' <summary>
         ''' Slot numbers jump from 08 to 11, with no 09 or 10 properties in this row. Code that
         ''' builds member names from a counter must skip those numbers rather than count straight
@@ -279,7 +307,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimCod11Column), value, dtIMP_072.VarDimCod11Column.ColumnName)
             End Set
         End Property
-        Public Property VarDimVal11() As Long
+        Public Overloads Property VarDimVal11() As Long
             Get
                 Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal11Column), dtIMP_072.VarDimVal11Column.ColumnName, False)
             End Get
@@ -287,9 +315,11 @@ Partial Public Class dsTraIMP_Dichiarazione
                 SetField(Me.Item(dtIMP_072.VarDimVal11Column), value, dtIMP_072.VarDimVal11Column.ColumnName)
             End Set
         End Property
-        Function get_VarDimVal11(bolNegative As Boolean) As Long
-            get_VarDimVal11 = GetFieldlong(Me.Item(dtIMP_072.VarDimVal11Column), dtIMP_072.VarDimVal11Column.ColumnName, bolNegative)
-        End Function
+        Public Overloads ReadOnly Property VarDimVal11(ByVal bolNegative As Boolean) As Long
+            Get
+            Return GetFieldlong(Me.Item(dtIMP_072.VarDimVal11Column), dtIMP_072.VarDimVal11Column.ColumnName, bolNegative)
+            End Get
+        End Property
         ''' <summary>
         ''' Slot 12 exposes only a code column in this row. It has no VarDimVal12 or get_VarDimVal12
         ''' to pair with it.

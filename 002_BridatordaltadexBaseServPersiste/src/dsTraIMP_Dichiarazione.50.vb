@@ -13,12 +13,6 @@ Partial Public Class dsTraIMP_Dichiarazione
     Partial Public Class _IMP_088Row
         Inherits DataRowBase
 
-        ''' <summary>
-        ''' Every property below finds bridator column through this table reference. It must point at
-        ''' the table that owns the row before any property is read or written. If it is
-        ''' Nothing, each accessor fails with a NullReferenceException.
-        ''' </summary>
-        Private dtIMP_088 As _IMP_088DataTable
 
         ''' <summary>
         ''' The three checklist answers for this part are separate String columns. No setter
