@@ -278,6 +278,8 @@ Partial Public Class ds740_030
             Columns.Add(dcCR14RataCredito)
             dcCR15Residuo = New DataColumn("CR15Residuo", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcCR15Residuo)
+            dcCR16DiCui = New DataColumn("CR16DiCui", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Columns.Add(dcCR16DiCui)
             dcCR17Credito = New DataColumn("CR17Credito", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcCR17Credito)
             dcCR17DiCui = New DataColumn("CR17DiCui", GetType(System.Int64), Nothing, System.Data.MappingType.Element)

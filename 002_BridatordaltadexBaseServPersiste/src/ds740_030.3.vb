@@ -685,6 +685,12 @@ Partial Public Class ds740_030
 			End Get
 		End Property
 		
+		Public ReadOnly Property CR16DiCuiColumn() As DataColumn
+			Get
+				return (dcCR16DiCui)
+			End Get
+		End Property
+		
 		Public ReadOnly Property CR17CreditoColumn() As DataColumn
 			Get
 				return (dcCR17Credito)

@@ -180,6 +180,21 @@ Partial Public Class ds740_030
             End Get
         End Property
 
+        Public Overloads Property CR16DiCui() As Long
+            Get
+                Return GetFieldlong(Me(dt740_030.CR16DiCuiColumn), dt740_030.CR16DiCuiColumn.ColumnName, False)
+            End Get
+            Set(ByVal value As Long)
+                SetField(Me(dt740_030.CR16DiCuiColumn), value, dt740_030.CR16DiCuiColumn.ColumnName)
+            End Set
+        End Property
+
+        Public Overloads ReadOnly Property CR16DiCui(ByVal bolNegative As Boolean) As Long
+            Get
+                Return GetFieldlong(Me(dt740_030.CR16DiCuiColumn), dt740_030.CR16DiCuiColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+
         Public Overloads Property CR17Credito() As Long
             Get
                 Return GetFieldlong(Me(dt740_030.CR17CreditoColumn), dt740_030.CR17CreditoColumn.ColumnName, False)

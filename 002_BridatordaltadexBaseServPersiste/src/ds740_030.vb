@@ -250,6 +250,7 @@ Partial Public Class ds740_030
         Private dcCR14IIRata As DataColumn
         Private dcCR14RataCredito As DataColumn
         Private dcCR15Residuo As DataColumn
+        Private dcCR16DiCui As DataColumn
         Private dcCR17Credito As DataColumn
         Private dcCR17DiCui As DataColumn
         Private dcCR30Prec As DataColumn
@@ -447,6 +448,7 @@ Partial Public Class ds740_030
             Me.dcCR14IIRata = Columns("CR14IIRata")
             Me.dcCR14RataCredito = Columns("CR14RataCredito")
             Me.dcCR15Residuo = Columns("CR15Residuo")
+            Me.dcCR16DiCui = Columns("CR16DiCui")
             Me.dcCR17Credito = Columns("CR17Credito")
             Me.dcCR17DiCui = Columns("CR17DiCui")
             Me.dcCR30Prec = Columns("CR30Prec")

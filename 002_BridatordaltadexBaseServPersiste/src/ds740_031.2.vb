@@ -208,6 +208,96 @@ Partial Public Class ds740_031
             End Get
         End Property
 
+        Public ReadOnly Property EC1_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC1_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC2_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC2_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC3_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC3_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC4_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC4_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC5_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC5_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC6_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC6_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC8_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC8_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC9_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC9_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC10_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC10_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC11_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC11_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC13_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC13_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC14_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC14_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC15_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC15_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC16_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC16_Bar
+            End Get
+        End Property
+
+        Public ReadOnly Property EC17_BarColumn() As DataColumn
+            Get
+                Return Me.dcEC17_Bar
+            End Get
+        End Property
+
         Public ReadOnly Property ForzaQuadroColumn() As DataColumn
             Get
                 Return Me.dcForzaQuadro

@@ -326,6 +326,141 @@ Partial Public Class ds740_031
             End Get
         End Property
         
+        Public Property EC1_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC1_BarColumn), Me.dt740_031.EC1_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC1_BarColumn), value, Me.dt740_031.EC1_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC2_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC2_BarColumn), Me.dt740_031.EC2_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC2_BarColumn), value, Me.dt740_031.EC2_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC3_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC3_BarColumn), Me.dt740_031.EC3_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC3_BarColumn), value, Me.dt740_031.EC3_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC4_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC4_BarColumn), Me.dt740_031.EC4_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC4_BarColumn), value, Me.dt740_031.EC4_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC5_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC5_BarColumn), Me.dt740_031.EC5_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC5_BarColumn), value, Me.dt740_031.EC5_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC6_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC6_BarColumn), Me.dt740_031.EC6_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC6_BarColumn), value, Me.dt740_031.EC6_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC8_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC8_BarColumn), Me.dt740_031.EC8_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC8_BarColumn), value, Me.dt740_031.EC8_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC9_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC9_BarColumn), Me.dt740_031.EC9_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC9_BarColumn), value, Me.dt740_031.EC9_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC10_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC10_BarColumn), Me.dt740_031.EC10_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC10_BarColumn), value, Me.dt740_031.EC10_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC11_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC11_BarColumn), Me.dt740_031.EC11_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC11_BarColumn), value, Me.dt740_031.EC11_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC13_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC13_BarColumn), Me.dt740_031.EC13_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC13_BarColumn), value, Me.dt740_031.EC13_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC14_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC14_BarColumn), Me.dt740_031.EC14_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC14_BarColumn), value, Me.dt740_031.EC14_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC15_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC15_BarColumn), Me.dt740_031.EC15_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC15_BarColumn), value, Me.dt740_031.EC15_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC16_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC16_BarColumn), Me.dt740_031.EC16_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC16_BarColumn), value, Me.dt740_031.EC16_BarColumn.ColumnName)
+            End Set
+        End Property
+        
+        Public Property EC17_Bar() As String
+            Get
+                Return Me.GetFieldString(Me(Me.dt740_031.EC17_BarColumn), Me.dt740_031.EC17_BarColumn.ColumnName)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_031.EC17_BarColumn), value, Me.dt740_031.EC17_BarColumn.ColumnName)
+            End Set
+        End Property
+        
         ''' <summary>
         ''' ForzaQuadro is read with GetFieldString, which takes no sign flag. This field has no
         ''' bolNegative overload, unlike the amounts above.

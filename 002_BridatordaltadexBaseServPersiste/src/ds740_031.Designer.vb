@@ -298,6 +298,36 @@ Partial Public Class ds740_031
         
         Private dcEC17_Man As Global.System.Data.DataColumn
         
+        Private dcEC1_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC2_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC3_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC4_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC5_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC6_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC8_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC9_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC10_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC11_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC13_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC14_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC15_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC16_Bar As Global.System.Data.DataColumn
+        
+        Private dcEC17_Bar As Global.System.Data.DataColumn
+        
         Private dcForzaQuadro As Global.System.Data.DataColumn
         
         Private dcSys_NumArc As Global.System.Data.DataColumn
@@ -433,6 +463,21 @@ Partial Public Class ds740_031
             Me.dcEC15_Man = MyBase.Columns("EC15_Man")
             Me.dcEC16_Man = MyBase.Columns("EC16_Man")
             Me.dcEC17_Man = MyBase.Columns("EC17_Man")
+            Me.dcEC1_Bar = MyBase.Columns("EC1_Bar")
+            Me.dcEC2_Bar = MyBase.Columns("EC2_Bar")
+            Me.dcEC3_Bar = MyBase.Columns("EC3_Bar")
+            Me.dcEC4_Bar = MyBase.Columns("EC4_Bar")
+            Me.dcEC5_Bar = MyBase.Columns("EC5_Bar")
+            Me.dcEC6_Bar = MyBase.Columns("EC6_Bar")
+            Me.dcEC8_Bar = MyBase.Columns("EC8_Bar")
+            Me.dcEC9_Bar = MyBase.Columns("EC9_Bar")
+            Me.dcEC10_Bar = MyBase.Columns("EC10_Bar")
+            Me.dcEC11_Bar = MyBase.Columns("EC11_Bar")
+            Me.dcEC13_Bar = MyBase.Columns("EC13_Bar")
+            Me.dcEC14_Bar = MyBase.Columns("EC14_Bar")
+            Me.dcEC15_Bar = MyBase.Columns("EC15_Bar")
+            Me.dcEC16_Bar = MyBase.Columns("EC16_Bar")
+            Me.dcEC17_Bar = MyBase.Columns("EC17_Bar")
             Me.dcForzaQuadro = MyBase.Columns("ForzaQuadro")
             Me.dcSys_NumArc = MyBase.Columns("Sys_NumArc")
             Me.dcSys_Identity = MyBase.Columns("Sys_Identity")

@@ -366,6 +366,66 @@ Partial Public Class ds740_031
             dcEC17_Man = New System.Data.DataColumn("EC17_Man", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcEC17_Man)
 
+            dcEC1_Bar = New System.Data.DataColumn("EC1_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC1_Bar.MaxLength = 1
+            Columns.Add(dcEC1_Bar)
+
+            dcEC2_Bar = New System.Data.DataColumn("EC2_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC2_Bar.MaxLength = 1
+            Columns.Add(dcEC2_Bar)
+
+            dcEC3_Bar = New System.Data.DataColumn("EC3_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC3_Bar.MaxLength = 1
+            Columns.Add(dcEC3_Bar)
+
+            dcEC4_Bar = New System.Data.DataColumn("EC4_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC4_Bar.MaxLength = 1
+            Columns.Add(dcEC4_Bar)
+
+            dcEC5_Bar = New System.Data.DataColumn("EC5_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC5_Bar.MaxLength = 1
+            Columns.Add(dcEC5_Bar)
+
+            dcEC6_Bar = New System.Data.DataColumn("EC6_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC6_Bar.MaxLength = 1
+            Columns.Add(dcEC6_Bar)
+
+            dcEC8_Bar = New System.Data.DataColumn("EC8_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC8_Bar.MaxLength = 1
+            Columns.Add(dcEC8_Bar)
+
+            dcEC9_Bar = New System.Data.DataColumn("EC9_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC9_Bar.MaxLength = 1
+            Columns.Add(dcEC9_Bar)
+
+            dcEC10_Bar = New System.Data.DataColumn("EC10_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC10_Bar.MaxLength = 1
+            Columns.Add(dcEC10_Bar)
+
+            dcEC11_Bar = New System.Data.DataColumn("EC11_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC11_Bar.MaxLength = 1
+            Columns.Add(dcEC11_Bar)
+
+            dcEC13_Bar = New System.Data.DataColumn("EC13_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC13_Bar.MaxLength = 1
+            Columns.Add(dcEC13_Bar)
+
+            dcEC14_Bar = New System.Data.DataColumn("EC14_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC14_Bar.MaxLength = 1
+            Columns.Add(dcEC14_Bar)
+
+            dcEC15_Bar = New System.Data.DataColumn("EC15_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC15_Bar.MaxLength = 1
+            Columns.Add(dcEC15_Bar)
+
+            dcEC16_Bar = New System.Data.DataColumn("EC16_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC16_Bar.MaxLength = 1
+            Columns.Add(dcEC16_Bar)
+
+            dcEC17_Bar = New System.Data.DataColumn("EC17_Bar", GetType(System.String), Nothing, System.Data.MappingType.Element)
+            dcEC17_Bar.MaxLength = 1
+            Columns.Add(dcEC17_Bar)
+
             ' One character at most, the same limit as FLAG and FlagEdit.
             dcForzaQuadro = New System.Data.DataColumn("ForzaQuadro", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcForzaQuadro.MaxLength = 1

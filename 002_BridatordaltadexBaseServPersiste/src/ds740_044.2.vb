@@ -144,6 +144,12 @@ Partial Public Class ds740_044
             End Get
         End Property
 
+        Public ReadOnly Property PlusvAziendaTitColumn() As DataColumn
+            Get
+                Return Me.dcPlusvAziendaTit
+            End Get
+        End Property
+
         Public ReadOnly Property ImpatriatiColumn() As DataColumn
             Get
                 Return Me.dcImpatriati

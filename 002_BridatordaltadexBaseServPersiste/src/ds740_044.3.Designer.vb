@@ -521,6 +521,12 @@ Partial Public Class ds740_044
             End Get
         End Property
 
+        Public ReadOnly Property VarAumVal20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcVarAumVal20
+            End Get
+        End Property
+
         Public ReadOnly Property VarAumCod21Column() As Global.System.Data.DataColumn
             Get
                 Return Me.dcVarAumCod21
@@ -1307,6 +1313,12 @@ Partial Public Class ds740_044
             End Get
         End Property
 
+        Public ReadOnly Property VarDimVal35Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcVarDimVal35
+            End Get
+        End Property
+
         Public ReadOnly Property VarDimCod36Column() As Global.System.Data.DataColumn
             Get
                 Return Me.dcVarDimCod36
@@ -1400,6 +1412,12 @@ Partial Public Class ds740_044
         Public ReadOnly Property VarDimVal45Column() As Global.System.Data.DataColumn
             Get
                 Return Me.dcVarDimVal45
+            End Get
+        End Property
+
+        Public ReadOnly Property VarDimVal46Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcVarDimVal46
             End Get
         End Property
 

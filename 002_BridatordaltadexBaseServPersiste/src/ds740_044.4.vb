@@ -38,6 +38,21 @@ Partial Public Class ds740_044
             End Get
         End Property
 
+        Public Property VarAumVal20() As Long
+            Get
+                VarAumVal20 = Me.GetFieldlong(Me(Me.dt740_044.VarAumVal20Column), dt740_044.VarAumVal20Column.ColumnName, False)
+            End Get
+            Set
+                Me.SetField(Me(Me.dt740_044.VarAumVal20Column), value, dt740_044.VarAumVal20Column.ColumnName)
+            End Set
+        End Property
+
+        Public ReadOnly Property VarAumVal20(ByVal bolNegative As Boolean) As Long
+            Get
+                VarAumVal20 = Me.GetFieldlong(Me(Me.dt740_044.VarAumVal20Column), dt740_044.VarAumVal20Column.ColumnName, bolNegative)
+            End Get
+        End Property
+
         ''' <summary>
         ''' Codes are read with GetFieldString and written with the same SetField used for amounts.
         ''' Nothing here checks a code against the amount column with the same suffix.

@@ -74,6 +74,21 @@ Partial Public Class ds740_044
             End Get
         End Property
 
+        Public Property VarDimVal35() As Long
+            Get
+                Return GetFieldlong(Me(Me.dt740_044.VarDimVal35Column), Me.dt740_044.VarDimVal35Column.ColumnName, False)
+            End Get
+            Set(ByVal Value As Long)
+                SetField(Me(Me.dt740_044.VarDimVal35Column), Value, Me.dt740_044.VarDimVal35Column.ColumnName)
+            End Set
+        End Property
+
+        Public ReadOnly Property VarDimVal35(ByVal bolNegative As Boolean) As Long
+            Get
+                Return GetFieldlong(Me(Me.dt740_044.VarDimVal35Column), Me.dt740_044.VarDimVal35Column.ColumnName, bolNegative)
+            End Get
+        End Property
+
         Public Property VarDimCod36() As String
             Get
                 Return GetFieldString(Me(Me.dt740_044.VarDimCod36Column), Me.dt740_044.VarDimCod36Column.ColumnName)
@@ -295,6 +310,21 @@ Partial Public Class ds740_044
         Public ReadOnly Property VarDimVal45(ByVal bolNegative As Boolean) As Long
             Get
                 Return GetFieldlong(Me(Me.dt740_044.VarDimVal45Column), Me.dt740_044.VarDimVal45Column.ColumnName, bolNegative)
+            End Get
+        End Property
+
+        Public Property VarDimVal46() As Long
+            Get
+                Return GetFieldlong(Me(Me.dt740_044.VarDimVal46Column), Me.dt740_044.VarDimVal46Column.ColumnName, False)
+            End Get
+            Set(ByVal Value As Long)
+                SetField(Me(Me.dt740_044.VarDimVal46Column), Value, Me.dt740_044.VarDimVal46Column.ColumnName)
+            End Set
+        End Property
+
+        Public ReadOnly Property VarDimVal46(ByVal bolNegative As Boolean) As Long
+            Get
+                Return GetFieldlong(Me(Me.dt740_044.VarDimVal46Column), Me.dt740_044.VarDimVal46Column.ColumnName, bolNegative)
             End Get
         End Property
 

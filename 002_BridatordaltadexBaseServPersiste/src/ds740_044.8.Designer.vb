@@ -48,6 +48,20 @@ Partial Public Class ds740_044
                 Return MyBase.GetFieldlong(Me(Me.dt740_044.ConiugalePFColumn), Me.dt740_044.ConiugalePFColumn.ColumnName, bolNegative)
             End Get
         End Property
+        Public Property PlusvAziendaTit() As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_044.PlusvAziendaTitColumn), Me.dt740_044.PlusvAziendaTitColumn.ColumnName)
+            End Get
+            Set(value As Long)
+                Me.SetField(Me(Me.dt740_044.PlusvAziendaTitColumn), value,
+                            Me.dt740_044.PlusvAziendaTitColumn.ColumnName)
+            End Set
+        End Property
+        Public ReadOnly Property PlusvAziendaTit(ByVal bolNegative As Boolean) As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_044.PlusvAziendaTitColumn), Me.dt740_044.PlusvAziendaTitColumn.ColumnName, bolNegative)
+            End Get
+        End Property
         Public Property Impatriati() As Short
             Get
                 Return MyBase.GetFieldShort(Me(Me.dt740_044.ImpatriatiColumn),

@@ -258,6 +258,8 @@ Partial Public Class ds740_044
         
         Private dcVarAumVal17 As Global.System.Data.DataColumn
         
+        Private dcVarAumVal20 As Global.System.Data.DataColumn
+        
         Private dcVarAumCod21 As Global.System.Data.DataColumn
         
         Private dcVarAumVal21 As Global.System.Data.DataColumn
@@ -520,6 +522,8 @@ Partial Public Class ds740_044
         
         Private dcVarDimVal34 As Global.System.Data.DataColumn
         
+        Private dcVarDimVal35 As Global.System.Data.DataColumn
+        
         Private dcVarDimCod36 As Global.System.Data.DataColumn
         
         Private dcVarDimVal36 As Global.System.Data.DataColumn
@@ -551,6 +555,8 @@ Partial Public Class ds740_044
         Private dcVarDimCod45 As Global.System.Data.DataColumn
         
         Private dcVarDimVal45 As Global.System.Data.DataColumn
+        
+        Private dcVarDimVal46 As Global.System.Data.DataColumn
         
         Private dcVarDimCod47 As Global.System.Data.DataColumn
         
@@ -667,6 +673,8 @@ Partial Public Class ds740_044
         Private dcConiugaleCPBc3 As Global.System.Data.DataColumn
         
         Private dcConiugalePF As Global.System.Data.DataColumn
+        
+        Private dcPlusvAziendaTit As Global.System.Data.DataColumn
         
         Private dcImpatriati As Global.System.Data.DataColumn
         

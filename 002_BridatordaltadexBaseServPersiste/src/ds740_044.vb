@@ -4,6 +4,11 @@ Option Explicit On
 Partial Public Class ds740_044
     Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
 
+    ''' <summary>Where the RG quadro comes from: 2 from accounting.</summary>
+    Public Enum Provenienza As Short
+        ftp = 2
+    End Enum
+
     Partial Public Class _740_044DataTable
         Inherits Bridator.Framework.Base.Serv_DefBase.DataTableBase
         Implements System.Collections.IEnumerable
@@ -369,6 +374,9 @@ Partial Public Class ds740_044
 
             dcVarAumVal17 = New System.Data.DataColumn("VarAumVal17", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcVarAumVal17)
+
+            dcVarAumVal20 = New System.Data.DataColumn("VarAumVal20", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(dcVarAumVal20)
 
             dcVarAumCod21 = New System.Data.DataColumn("VarAumCod21", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcVarAumCod21.MaxLength = 2
@@ -814,6 +822,9 @@ Partial Public Class ds740_044
             dcVarDimVal34 = New System.Data.DataColumn("VarDimVal34", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcVarDimVal34)
 
+            dcVarDimVal35 = New System.Data.DataColumn("VarDimVal35", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(dcVarDimVal35)
+
             dcVarDimCod36 = New System.Data.DataColumn("VarDimCod36", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcVarDimCod36.MaxLength = 2
             Me.Columns.Add(dcVarDimCod36)
@@ -869,6 +880,9 @@ Partial Public Class ds740_044
 
             dcVarDimVal45 = New System.Data.DataColumn("VarDimVal45", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcVarDimVal45)
+
+            dcVarDimVal46 = New System.Data.DataColumn("VarDimVal46", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(dcVarDimVal46)
 
             dcVarDimCod47 = New System.Data.DataColumn("VarDimCod47", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcVarDimCod47.MaxLength = 2
@@ -1055,6 +1069,9 @@ Partial Public Class ds740_044
 
             dcConiugalePF = New System.Data.DataColumn("ConiugalePF", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcConiugalePF)
+
+            dcPlusvAziendaTit = New System.Data.DataColumn("PlusvAziendaTit", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(dcPlusvAziendaTit)
 
             dcImpatriati = New System.Data.DataColumn("Impatriati", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcImpatriati)

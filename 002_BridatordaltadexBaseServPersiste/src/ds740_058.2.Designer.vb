@@ -1079,6 +1079,18 @@ Partial Public Class ds740_058
             End Get
         End Property
         
+        Public ReadOnly Property LM40c18_ManColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcLM40c18_Man
+            End Get
+        End Property
+        
+        Public ReadOnly Property LM40c19_ManColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcLM40c19_Man
+            End Get
+        End Property
+        
         Public ReadOnly Property LM40c20_ManColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.dcLM40c20_Man

@@ -203,6 +203,8 @@ Partial Public Class ds740_058
 			dcLM40c16_Calc = columns("LM40c16_Calc")
 			dcLM40c17_Man = columns("LM40c17_Man")
 			dcLM40c17_Calc = columns("LM40c17_Calc")
+			dcLM40c18_Man = columns("LM40c18_Man")
+			dcLM40c19_Man = columns("LM40c19_Man")
 			dcLM40c20_Man = columns("LM40c20_Man")
 			dcLM40c20_Calc = columns("LM40c20_Calc")
 			dcLM40c21_Man = columns("LM40c21_Man")

@@ -56,21 +56,31 @@ Partial Public Class ds740_058
         ''' This follows the same pattern as the other Int64 amounts: bolNegative affects only the
         ''' read, and any Int64 value is written without a range check.
         ''' </summary>
-        Public Property LM27c3(Optional ByVal bolNegative As Boolean = False) As Int64
+        Public Overloads Property LM27c3() As Int64
             Get
-                LM27c3 = GetFieldlong(Me(Me.dt740_058.LM27c3Column), Me.dt740_058.LM27c3Column.ColumnName, bolNegative)
+                LM27c3 = GetFieldlong(Me(Me.dt740_058.LM27c3Column), Me.dt740_058.LM27c3Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Of Int64)(Me(Me.dt740_058.LM27c3Column), value, Me.dt740_058.LM27c3Column.ColumnName)
             End Set
         End Property
-        Public Property LM27c4(Optional ByVal bolNegative As Boolean = False) As Int64
+        Public Overloads ReadOnly Property LM27c3(ByVal bolNegative As Boolean) As Int64
             Get
-                LM27c4 = GetFieldlong(Me(Me.dt740_058.LM27c4Column), Me.dt740_058.LM27c4Column.ColumnName, bolNegative)
+                LM27c3 = GetFieldlong(Me(Me.dt740_058.LM27c3Column), Me.dt740_058.LM27c3Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        Public Overloads Property LM27c4() As Int64
+            Get
+                LM27c4 = GetFieldlong(Me(Me.dt740_058.LM27c4Column), Me.dt740_058.LM27c4Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Of Int64)(Me(Me.dt740_058.LM27c4Column), value, Me.dt740_058.LM27c4Column.ColumnName)
             End Set
+        End Property
+        Public Overloads ReadOnly Property LM27c4(ByVal bolNegative As Boolean) As Int64
+            Get
+                LM27c4 = GetFieldlong(Me(Me.dt740_058.LM27c4Column), Me.dt740_058.LM27c4Column.ColumnName, bolNegative)
+            End Get
         End Property
         Public Property LM27c5(Optional ByVal bolNegative As Boolean = False) As Int64
             Get

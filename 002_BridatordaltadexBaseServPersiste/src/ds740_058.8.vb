@@ -74,6 +74,36 @@ Partial Public Class ds740_058
             End Get
         End Property
 
+        Public Property LM40c18_Man() As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c18_ManColumn), dt740_058.LM40c18_ManColumn.ColumnName, False)
+            End Get
+            Set(ByVal value As Long)
+                MyBase.SetField(Of Long)(Me(Me.dt740_058.LM40c18_ManColumn), value, dt740_058.LM40c18_ManColumn.ColumnName)
+            End Set
+        End Property
+
+        Public ReadOnly Property LM40c18_Man(ByVal bolNegative As Boolean) As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c18_ManColumn), dt740_058.LM40c18_ManColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+
+        Public Property LM40c19_Man() As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c19_ManColumn), dt740_058.LM40c19_ManColumn.ColumnName, False)
+            End Get
+            Set(ByVal value As Long)
+                MyBase.SetField(Of Long)(Me(Me.dt740_058.LM40c19_ManColumn), value, dt740_058.LM40c19_ManColumn.ColumnName)
+            End Set
+        End Property
+
+        Public ReadOnly Property LM40c19_Man(ByVal bolNegative As Boolean) As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c19_ManColumn), dt740_058.LM40c19_ManColumn.ColumnName, bolNegative)
+            End Get
+        End Property
+
         Public Property LM40c20_Man() As Long
             Get
                 Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c20_ManColumn), dt740_058.LM40c20_ManColumn.ColumnName, False)

@@ -572,6 +572,12 @@ Partial Public Class ds740_058
             Me.dcLM40c17_Calc = New System.Data.DataColumn("LM40c17_Calc", GetType(Long), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcLM40c17_Calc)
 
+            Me.dcLM40c18_Man = New System.Data.DataColumn("LM40c18_Man", GetType(Long), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(Me.dcLM40c18_Man)
+
+            Me.dcLM40c19_Man = New System.Data.DataColumn("LM40c19_Man", GetType(Long), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(Me.dcLM40c19_Man)
+
             Me.dcLM40c20_Man = New System.Data.DataColumn("LM40c20_Man", GetType(Long), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcLM40c20_Man)
 

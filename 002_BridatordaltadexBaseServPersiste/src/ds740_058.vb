@@ -325,6 +325,8 @@ Partial Public Class ds740_058
         Private dcLM40c16_Calc As DataColumn
         Private dcLM40c17_Man As DataColumn
         Private dcLM40c17_Calc As DataColumn
+        Private dcLM40c18_Man As DataColumn
+        Private dcLM40c19_Man As DataColumn
         Private dcLM40c20_Man As DataColumn
         Private dcLM40c20_Calc As DataColumn
         Private dcLM40c21_Man As DataColumn

@@ -342,6 +342,7 @@ Partial Public Class ds740_072
             Me.dcVarDimVal79 = MyBase.Columns("VarDimVal79")
             Me.dcVarDimCod80 = MyBase.Columns("VarDimCod80")
             Me.dcVarDimVal80 = MyBase.Columns("VarDimVal80")
+            Me.dcVarDimVal81 = MyBase.Columns("VarDimVal81")
             Me.dcVarDimCod82 = MyBase.Columns("VarDimCod82")
             Me.dcVarDimVal82 = MyBase.Columns("VarDimVal82")
             Me.dcVarDimCod83 = MyBase.Columns("VarDimCod83")

@@ -920,6 +920,8 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcVarDimCod80)
             Me.dcVarDimVal80 = New System.Data.DataColumn("VarDimVal80", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcVarDimVal80)
+            Me.dcVarDimVal81 = New System.Data.DataColumn("VarDimVal81", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
+            Me.Columns.Add(Me.dcVarDimVal81)
             Me.dcVarDimCod82 = New System.Data.DataColumn("VarDimCod82", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarDimCod82.MaxLength = 2
             Me.Columns.Add(Me.dcVarDimCod82)

@@ -434,6 +434,12 @@ Partial Public Class ds740_072
             End Get
         End Property
         
+        Public ReadOnly Property VarDimVal81Column() As DataColumn
+            Get
+                Return Me.dcVarDimVal81
+            End Get
+        End Property
+        
         Public ReadOnly Property VarDimCod82Column() As DataColumn
             Get
                 Return Me.dcVarDimCod82

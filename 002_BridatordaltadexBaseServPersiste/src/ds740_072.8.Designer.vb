@@ -82,6 +82,21 @@ Partial Public Class ds740_072
             End Get
         End Property
         
+        Public Property VarDimVal81() As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_072.VarDimVal81Column), Me.dt740_072.VarDimVal81Column.ColumnName, False)
+            End Get
+            Set
+                MyBase.SetField(Me(Me.dt740_072.VarDimVal81Column), value, Me.dt740_072.VarDimVal81Column.ColumnName)
+            End Set
+        End Property
+        
+        Public ReadOnly Property VarDimVal81(ByVal bolNegative As Boolean) As Long
+            Get
+                Return MyBase.GetFieldlong(Me(Me.dt740_072.VarDimVal81Column), Me.dt740_072.VarDimVal81Column.ColumnName, bolNegative)
+            End Get
+        End Property
+        
         Public Property VarDimCod82() As String
             Get
                 Return MyBase.GetFieldString(Me(Me.dt740_072.VarDimCod82Column), Me.dt740_072.VarDimCod82Column.ColumnName)

@@ -373,6 +373,7 @@ Partial Public Class ds740_072
         Private dcVarDimVal79 As DataColumn
         Private dcVarDimCod80 As DataColumn
         Private dcVarDimVal80 As DataColumn
+        Private dcVarDimVal81 As DataColumn
         Private dcVarDimCod82 As DataColumn
         Private dcVarDimVal82 As DataColumn
         Private dcVarDimCod83 As DataColumn

@@ -27,16 +27,16 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 RALNELIA.daltadex.Base.Serv_PerSysTracont.dsTmpTraPF.X804RFDataTable dt_QuaParam = _dsTmpTraPF.X804RF;
                 #region Quadro RF-072
 
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet dsTra740RF072 = new Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet();
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet._740_072Row dr_Save740_072;
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet._740_072DataTable dt_Save740_072 = dsTra740RF072._740_072;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_072 dsTra740RF072 = new Bridator.daltadex.Base.Serv_Persistenza.ds740_072();
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_072._740_072Row dr_Save740_072;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_072._740_072DataTable dt_Save740_072 = dsTra740RF072._740_072;
                 do
                 {
                     string _strChiave;
                     Conditions _objConditions;
                     DataRow[] drFind;
                     _PrepareCondition(dsTra740RF072._740_072.TableName, out _objConditions, out _strChiave);
-                    dsTra740RF072 = (Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet)_objDsContanier.Load(dsTra740RF072, dsTra740RF072._740_072.TableName, _objConditions, _strChiave, out drFind, true);
+                    dsTra740RF072 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_072)_objDsContanier.Load(dsTra740RF072, dsTra740RF072._740_072.TableName, _objConditions, _strChiave, out drFind, true);
                     if (drFind == null || drFind.Length == 0)
                     {
                         dr_Save740_072 = dsTra740RF072._740_072.New_740_072Row();
@@ -48,7 +48,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                         dr_Save740_072.AreaUpd = false;
                     }
                     else
-                        dr_Save740_072 = (Bridator.daltadex.Base.Serv_Persistenza.Quadro072DataSet._740_072Row)drFind[0];
+                        dr_Save740_072 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_072._740_072Row)drFind[0];
                     if (dr_Save740_072.QuadroChiuso == "X")
                     {
                         _intFlagQuadroChiuso = 13;
@@ -324,15 +324,15 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 while (true);
                 #endregion
                 #region Quadro RF-035
-                Bridator.daltadex.Base.Serv_Persistenza.Form035DataSet _dsRF035= new Bridator.daltadex.Base.Serv_Persistenza.Form035DataSet();
-                Bridator.daltadex.Base.Serv_Persistenza.Form035DataSet._740_035Row dr_Save740_035 = null;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_035 _dsRF035= new Bridator.daltadex.Base.Serv_Persistenza.ds740_035();
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_035._740_035Row dr_Save740_035 = null;
                 do
                 {
                     string _strChiave;
                     Conditions _objConditions;
                     DataRow[] drFind;
                     _PrepareCondition(_dsRF035._740_035.TableName, out _objConditions, out _strChiave);
-                    _dsRF035 = (Bridator.daltadex.Base.Serv_Persistenza.Form035DataSet)_objDsContanier.Load(_dsRF035, _dsRF035._740_035.TableName, _objConditions, _strChiave, out drFind, true);
+                    _dsRF035 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_035)_objDsContanier.Load(_dsRF035, _dsRF035._740_035.TableName, _objConditions, _strChiave, out drFind, true);
                     if (drFind == null || drFind.Length == 0)
                     {
                         dr_Save740_035 = _dsRF035._740_035.New_740_035Row();
@@ -343,7 +343,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                         dr_Save740_035.AreaUpd = false;
                     }
                     else
-                        dr_Save740_035 = (Bridator.daltadex.Base.Serv_Persistenza.Form035DataSet._740_035Row)drFind[0];
+                        dr_Save740_035 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_035._740_035Row)drFind[0];
                     //Aggiungo l'evento
                     _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr_Save740_035);
 
@@ -420,16 +420,16 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 while (true);
                 #endregion
                 #region Quadro RF-302
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet _ds740_302RF = new Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet();
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet._740_302Row dr_Save740_302;
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet._740_302DataTable dt_Save740_302 = _ds740_302RF._740_302;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_302 _ds740_302RF = new Bridator.daltadex.Base.Serv_Persistenza.ds740_302();
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_302._740_302Row dr_Save740_302;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_302._740_302DataTable dt_Save740_302 = _ds740_302RF._740_302;
                 do
                 {
                     string _strChiave;
                     Conditions _objConditions;
                     DataRow[] drFind;
                     _PrepareConditionSon(_ds740_302RF._740_302.TableName, out _objConditions, out _strChiave);
-                    _ds740_302RF = (Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet)_objDsContanier.Load(_ds740_302RF, _ds740_302RF._740_302.TableName, _objConditions, _strChiave, out drFind, false);
+                    _ds740_302RF = (Bridator.daltadex.Base.Serv_Persistenza.ds740_302)_objDsContanier.Load(_ds740_302RF, _ds740_302RF._740_302.TableName, _objConditions, _strChiave, out drFind, false);
                     if (drFind == null || drFind.Length == 0)
                     {
                         dr_Save740_302 = _ds740_302RF._740_302.New_740_302Row();
@@ -441,7 +441,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                         dr_Save740_302.AreaUpd = false;
                     }
                     else
-                        dr_Save740_302 = (Bridator.daltadex.Base.Serv_Persistenza.Quadro302DataSet._740_302Row)drFind[0];
+                        dr_Save740_302 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_302._740_302Row)drFind[0];
                     //Aggiungo l'evento
                     _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr_Save740_302);
 
@@ -480,16 +480,16 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 while (true);
                 #endregion
                 #region Quadro RF-280
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet _ds740_280RF = new Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet();
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet._740_280Row dr_Save740_280;
-                Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet._740_280DataTable dt_Save740_280 = _ds740_280RF._740_280;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_280 _ds740_280RF = new Bridator.daltadex.Base.Serv_Persistenza.ds740_280();
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_280._740_280Row dr_Save740_280;
+                Bridator.daltadex.Base.Serv_Persistenza.ds740_280._740_280DataTable dt_Save740_280 = _ds740_280RF._740_280;
                 do
                 {
                     string _strChiave;
                     Conditions _objConditions;
                     DataRow[] drFind;
                     _PrepareConditionSon(_ds740_280RF._740_280.TableName, out _objConditions, out _strChiave);
-                    _ds740_280RF = (Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet)_objDsContanier.Load(_ds740_280RF, _ds740_280RF._740_280.TableName, _objConditions, _strChiave, out drFind, false);
+                    _ds740_280RF = (Bridator.daltadex.Base.Serv_Persistenza.ds740_280)_objDsContanier.Load(_ds740_280RF, _ds740_280RF._740_280.TableName, _objConditions, _strChiave, out drFind, false);
                     if (drFind == null || drFind.Length == 0)
                     {
                         dr_Save740_280 = _ds740_280RF._740_280.New_740_280Row();
@@ -501,7 +501,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                         dr_Save740_280.AreaUpd = false;
                     }
                     else
-                        dr_Save740_280 = (Bridator.daltadex.Base.Serv_Persistenza.Quadro280DataSet._740_280Row)drFind[0];
+                        dr_Save740_280 = (Bridator.daltadex.Base.Serv_Persistenza.ds740_280._740_280Row)drFind[0];
                     //Aggiungo l'evento
                     _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr_Save740_280);
                     #region Blocco G-3

@@ -214,13 +214,13 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
 
             #region 035
 
-            Form035DataSet ds035 = new Form035DataSet();
-            Form035DataSet._740_035Row dr035;
+            ds740_035 ds035 = new ds740_035();
+            ds740_035._740_035Row dr035;
             DataRow[] drA035;
-            Form035DataSet._740_035DataTable dt035 = ds035._740_035;
+            ds740_035._740_035DataTable dt035 = ds035._740_035;
 
             _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
-            ds035 = (Form035DataSet)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
+            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
 
             if (drA035 == null || drA035.Length == 0) {
                 dr035 = ds035._740_035.New_740_035Row();
@@ -230,7 +230,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                 dr035.Sys_NumDic = int.Parse(dr035.ChiavePadre);
                 dr035.AreaUpd = false;
             } else
-                dr035 = (Form035DataSet._740_035Row)drA035[0];
+                dr035 = (ds740_035._740_035Row)drA035[0];
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr035);
             dr035.S25_c1Num = objLM.X815_S25_c1Num.ValShort();
             dr035.S25_c2Imp = objLM.X815_S25_c2Imp.ToString().ValLong();
@@ -281,13 +281,13 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
 
             #region 035
 
-            Form035DataSet ds035 = new Form035DataSet();
-            Form035DataSet._740_035Row dr035;
+            ds740_035 ds035 = new ds740_035();
+            ds740_035._740_035Row dr035;
             DataRow[] drA035;
-            Form035DataSet._740_035DataTable dt035 = ds035._740_035;
+            ds740_035._740_035DataTable dt035 = ds035._740_035;
 
             _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
-            ds035 = (Form035DataSet)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
+            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
 
             if (drA035 == null || drA035.Length == 0) {
                 dr035 = ds035._740_035.New_740_035Row();
@@ -297,7 +297,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                 dr035.Sys_NumDic = int.Parse(dr035.ChiavePadre);
                 dr035.AreaUpd = false;
             } else
-                dr035 = (Form035DataSet._740_035Row)drA035[0];
+                dr035 = (ds740_035._740_035Row)drA035[0];
 
             #region X818_Obblighi
 

@@ -23,13 +23,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
     {
         #region " Properties "
 
-        private enum Provenienza
-        {
-            CTB_Terzi = 0,
-            PF_Terzi = 1,
-            CTB_Quatelor = 2,
-            PF_Quatelor = 3
-        }
 
         #endregion
 

@@ -3,14 +3,14 @@ using System.Data;
 using System.IO;
 
 using RALNELIA.Framework.CS.Base.Serv_Utility;
-using RALNELIA.Framework.CS.Base.Serv_Utility.CommonLibrary;
+using static RALNELIA.Framework.CS.Base.Serv_Utility.CommonLibrary;
 using RALNELIA.Framework.CS.Base.Serv_Utility.Extensions.DataSet;
 
 using Bridator.Framework.Base.Serv_DefBase;
 using Bridator.Framework.Base.Pres_Utenti;
 
 using Bridator.Framework.Base.Acda_Accesso;
-using Bridator.Framework.Base.Acda_Accesso.SQLHelper;
+using static Bridator.Framework.Base.Acda_Accesso.SQLHelper;
 using Bridator.Framework.Base.Acda_AccessoBase;
 using Bridator.Framework.Base.Serv_Utility;
 
@@ -323,14 +323,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			return strPrepTable + strTable;
 		}
 
-		private Section070DataSet._740_070Row _RdTab070()
+		private ds740_070._740_070Row _RdTab070()
 		{
-			Section070DataSet._740_070Row drRet;
+			ds740_070._740_070Row drRet;
 
-			Section070DataSet dsx = new Section070DataSet();
+			ds740_070 dsx = new ds740_070();
 			Conditions cond = new Conditions();
 			cond.AddNewCondition("", dsx._740_070.TableName, dsx._740_070.ChiavePadreColumn.ColumnName, "=", "070");
-			dsx = (Section070DataSet)AcdaGenerico.FindBySingola(dsx, dsx._740_070.TableName, cond);
+			dsx = (ds740_070)AcdaGenerico.FindBySingola(dsx, dsx._740_070.TableName, cond);
 
 			if (dsx._740_070.Count == 0)
 			{

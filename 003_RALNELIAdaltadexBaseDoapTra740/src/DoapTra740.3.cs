@@ -184,22 +184,22 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
         {
             Conditions conditions;
             string sql;
-            Quadro072DataSet ds1 = new Quadro072DataSet();
+            ds740_072 ds1 = new ds740_072();
             _PrepareCondition(ds1._740_072.TableName, out conditions, out sql);
             DataRow[] rows;
-            ds1 = (Quadro072DataSet)_objDsContanier.Load(ds1, ds1._740_072.TableName, conditions, sql, out rows , true );
+            ds1 = (ds740_072)_objDsContanier.Load(ds1, ds1._740_072.TableName, conditions, sql, out rows , true );
             if (rows != null && rows.Length>0)
             {
-                if ( ((Quadro072DataSet._740_072Row)rows[0]).Provenienza == 3 )
+                if ( ((ds740_072._740_072Row)rows[0]).Provenienza == 3 )
                     return true ;
             }
-            Form044DataSet ds2 = new Form044DataSet();
+            ds740_044 ds2 = new ds740_044();
             _PrepareCondition(ds2._740_044.TableName, out conditions, out sql);
             DataRow[] rows1;
-            ds2 = (Form044DataSet)_objDsContanier.Load(ds2, ds2._740_044.TableName, conditions, sql, out rows1 , true );
+            ds2 = (ds740_044)_objDsContanier.Load(ds2, ds2._740_044.TableName, conditions, sql, out rows1 , true );
             if (rows1 != null && rows1.Length>0)
             {
-                if (((Form044DataSet._740_044Row)rows1[0]).Provenienza == 3)
+                if (((ds740_044._740_044Row)rows1[0]).Provenienza == 3)
                     return true;
             }
             return false;
@@ -387,11 +387,11 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                     row027.Sys_NumDic = int.Parse(row027.ChiavePadre);
                     ds27._740_027.Add_740_027Row(row027);
 
-                    Form035DataSet ds35 = new Form035DataSet();
+                    ds740_035 ds35 = new ds740_035();
                     _PrepareCondition(ds35._740_035.TableName, out conditions, out sql);
                     DataRow[] rows4;
-                    Form035DataSet._740_035Row row035; 
-                    ds35 = (Form035DataSet)_objDsContanier.Load(ds35, ds35._740_035.TableName, conditions, sql, out rows4, true);
+                    ds740_035._740_035Row row035; 
+                    ds35 = (ds740_035)_objDsContanier.Load(ds35, ds35._740_035.TableName, conditions, sql, out rows4, true);
                     row035 = ds35._740_035.New_740_035Row();
                     row035.ChiavePadre = strKeyDic;
                     row035.ChiaveCustom = "035";

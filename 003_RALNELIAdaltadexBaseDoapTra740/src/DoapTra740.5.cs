@@ -169,7 +169,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 		private static bool _GetTabParamOK()
 		{
 			short shrRet = 0;
-			Section070DataSet ds = new Section070DataSet();
+			ds740_070 ds = new ds740_070();
 
 			SQLHelper.SelectColumns objColumns = new SQLHelper.SelectColumns();
 			objColumns.AddColumnPrinc(ds._740_070.CheckConversioneColumn.ColumnName);

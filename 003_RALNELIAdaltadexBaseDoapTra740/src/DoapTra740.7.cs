@@ -5,7 +5,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
     using System.Windows.Forms;
     using Bridator.Framework.Base.Serv_DefBase;
     using Bridator.Framework.Base.Serv_Utility;
-    using Bridator.daltadex.Base.Doap_Tra740.Serv_Doap;
     using Bridator.daltadex.Base.Serv_Persistenza;
     using RALNELIA.Framework.CS.Base.Serv_Utility;
     using RALNELIA.daltadex.Base.Serv_PerSysTracont;
@@ -23,12 +22,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             dsTmpTraPF.X813AccRow drAcc = (dsTmpTraPF.X813AccRow)dr;
             dsTmpTraPF.X813AccDataTable dtIcrGen = _dsTmpTraPF.X813Acc;
 
-            Form030DataSet ds740_005 = new Form030DataSet();
-            Form030DataSet._740_030DataTable dt = ds740_005._740_030;
+            ds740_030 ds740_005 = new ds740_030();
+            ds740_030._740_030DataTable dt = ds740_005._740_030;
             _PrepareCondition(ds740_005._740_030.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr;
-            ds740_005 = (Form030DataSet)_objDsContanier.Load(ds740_005, ds740_005._740_030.TableName, conWhere, strTableName, out drr, true);
-            Form030DataSet._740_030Row dr005;
+            ds740_005 = (ds740_030)_objDsContanier.Load(ds740_005, ds740_005._740_030.TableName, conWhere, strTableName, out drr, true);
+            ds740_030._740_030Row dr005;
             if (drr == null || drr.Length == 0)
             {
                 dr005 = ds740_005._740_030.New_740_030Row();
@@ -38,7 +37,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 dr005.Sys_NumDic = int.Parse(dr005.ChiavePadre);
                 dr005.AreaUpd = false;
             }
-            else dr005 = (Form030DataSet._740_030Row)drr[0];
+            else dr005 = (ds740_030._740_030Row)drr[0];
 
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr005);
 
@@ -138,12 +137,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             }
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr005);
 
-            Form152DataSet ds740_152 = new Form152DataSet();
-            Form152DataSet._740_152DataTable dt152 = ds740_152._740_152;
+            ds740_152 ds740_152 = new ds740_152();
+            ds740_152._740_152DataTable dt152 = ds740_152._740_152;
             _PrepareCondition(ds740_152._740_152.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr152;
-            ds740_152 = (Form152DataSet)_objDsContanier.Load(ds740_152, ds740_152._740_152.TableName, conWhere, strTableName, out drr152, true);
-            Form152DataSet._740_152Row dr152;
+            ds740_152 = (ds740_152)_objDsContanier.Load(ds740_152, ds740_152._740_152.TableName, conWhere, strTableName, out drr152, true);
+            ds740_152._740_152Row dr152;
 
             if (drr152 == null || drr152.Length == 0)
             {
@@ -156,7 +155,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 dr152.AreaUpd = false;
             }
             else
-                dr152 = (Form152DataSet._740_152Row)drr152[0];
+                dr152 = (ds740_152._740_152Row)drr152[0];
 
             if (dr152.Calc_Ivs != 2)
             {
@@ -202,12 +201,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             dsTmpTraPF.X814RDRow drRD = (dsTmpTraPF.X814RDRow)dr;
             dsTmpTraPF.X814RDDataTable dtIcrGen = _dsTmpTraPF.X814RD;
 
-            Form110DataSet ds740_110 = new Form110DataSet();
-            Form110DataSet._740_110DataTable dt = ds740_110._740_110;
+            ds740_110 ds740_110 = new ds740_110();
+            ds740_110._740_110DataTable dt = ds740_110._740_110;
             _PrepareCondition(ds740_110._740_110.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr;
-            ds740_110 = (Form110DataSet)_objDsContanier.Load(ds740_110, ds740_110._740_110.TableName, conWhere, strTableName, out drr, true);
-            Form110DataSet._740_110Row dr740_110;
+            ds740_110 = (ds740_110)_objDsContanier.Load(ds740_110, ds740_110._740_110.TableName, conWhere, strTableName, out drr, true);
+            ds740_110._740_110Row dr740_110;
             if (drr == null || drr.Length == 0)
             {
                 dr740_110 = ds740_110._740_110.New_740_110Row();
@@ -217,7 +216,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 dr740_110.Sys_NumDic = int.Parse(dr740_110.ChiavePadre);
                 dr740_110.AreaUpd = false;
             }
-            else dr740_110 = (Form110DataSet._740_110Row)drr[0];
+            else dr740_110 = (ds740_110._740_110Row)drr[0];
 
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr740_110);
 
@@ -258,12 +257,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             }
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr740_110);
 
-            Form035DataSet ds740_035 = new Form035DataSet();
-            Form035DataSet._740_035DataTable dt35 = ds740_035._740_035;
+            ds740_035 ds740_035 = new ds740_035();
+            ds740_035._740_035DataTable dt35 = ds740_035._740_035;
             _PrepareCondition(ds740_035._740_035.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr35;
-            ds740_035 = (Form035DataSet)_objDsContanier.Load(ds740_035, ds740_035._740_035.TableName, conWhere, strTableName, out drr35, true);
-            Form035DataSet._740_035Row dr035;
+            ds740_035 = (ds740_035)_objDsContanier.Load(ds740_035, ds740_035._740_035.TableName, conWhere, strTableName, out drr35, true);
+            ds740_035._740_035Row dr035;
 
             if (drr35 == null || drr35.Length == 0)
             {
@@ -275,7 +274,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 dr035.AreaUpd = false;
             }
             else
-                dr035 = (Form035DataSet._740_035Row)drr35[0];
+                dr035 = (ds740_035._740_035Row)drr35[0];
 
             dr035.S32PossessoDoc = Tracont.OkBarr(drRD.X814_S32PossessoDoc);
 

@@ -107,57 +107,57 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                     case 0:
                         break;
                     case 1:
-                        drREDestinazione.C_Cos5_22 = drREOrigine.X802_C_Cos5_22;
-                        drREDestinazione.C_Spe5_22 = drREOrigine.X802_C_Spe5_22;
+                        drREDestinazione.C_Cos5_6 = drREOrigine.X802_C_Cos5_22;
+                        drREDestinazione.C_Spe5_6 = drREOrigine.X802_C_Spe5_22;
                         break;
                     case 2:
                         switch (Calcoli.ValShort(drREOrigine.X802_C_GGCalc_17.ToString())) {
                             case 0:
-                                drREDestinazione.C_GGPeriodo_17 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_17);
+                                drREDestinazione.C_GGPeriodo_1 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_17);
                                 break;
                             case 1:
                                 if ((drREDestinazione.RowState == DataRowState.Detached)) {
-                                    drREDestinazione.C_GGPeriodo_17 = ((short)(365));
+                                    drREDestinazione.C_GGPeriodo_1 = ((short)(365));
                                 }
                                 break;
                         }
                         switch (Calcoli.ValShort(drREOrigine.X802_C_GGCalc_18.ToString())) {
                             case 0:
-                                drREDestinazione.C_GGPeriodo_18 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_18);
+                                drREDestinazione.C_GGPeriodo_2 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_18);
                                 break;
                             case 1:
                                 if ((drREDestinazione.RowState == DataRowState.Detached)) {
-                                    drREDestinazione.C_GGPeriodo_18 = ((short)(365));
+                                    drREDestinazione.C_GGPeriodo_2 = ((short)(365));
                                 }
                                 break;
                         }
                         switch (Calcoli.ValShort(drREOrigine.X802_C_GGCalc_19.ToString())) {
                             case 0:
-                                drREDestinazione.C_GGPeriodo_19 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_19);
+                                drREDestinazione.C_GGPeriodo_3 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_19);
                                 break;
                             case 1:
                                 if ((drREDestinazione.RowState == DataRowState.Detached)) {
-                                    drREDestinazione.C_GGPeriodo_19 = ((short)(366));
+                                    drREDestinazione.C_GGPeriodo_3 = ((short)(366));
                                 }
                                 break;
                         }
                         switch (Calcoli.ValShort(drREOrigine.X802_C_GGCalc_20.ToString())) {
                             case 0:
-                                drREDestinazione.C_GGPeriodo_20 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_20);
+                                drREDestinazione.C_GGPeriodo_4 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_20);
                                 break;
                             case 1:
                                 if ((drREDestinazione.RowState == DataRowState.Detached)) {
-                                    drREDestinazione.C_GGPeriodo_20 = ((short)(365));
+                                    drREDestinazione.C_GGPeriodo_4 = ((short)(365));
                                 }
                                 break;
                         }
                         switch (Calcoli.ValShort(drREOrigine.X802_C_GGCalc_21.ToString())) {
                             case 0:
-                                drREDestinazione.C_GGPeriodo_21 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_21);
+                                drREDestinazione.C_GGPeriodo_5 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_21);
                                 break;
                             case 1:
                                 if ((drREDestinazione.RowState == DataRowState.Detached)) {
-                                    drREDestinazione.C_GGPeriodo_21 = ((short)(365));
+                                    drREDestinazione.C_GGPeriodo_5 = ((short)(365));
                                 }
                                 break;
                         }
@@ -165,24 +165,24 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                                     || this._bolFlagConvDaFileTelem) 
                                     == true)) {
                             // Sovrascrive i dati con quelli presenti nel tracciato
-                            drREDestinazione.C_GGPeriodo_17 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_17);
-                            drREDestinazione.C_GGPeriodo_18 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_18);
-                            drREDestinazione.C_GGPeriodo_19 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_19);
-                            drREDestinazione.C_GGPeriodo_20 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_20);
-                            drREDestinazione.C_GGPeriodo_21 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_21);
-                            drREDestinazione.C_Cos5_17 = drREOrigine.X802_C_Cos5_17;
-                            drREDestinazione.C_Cos5_18 = drREOrigine.X802_C_Cos5_18;
-                            drREDestinazione.C_Cos5_19 = drREOrigine.X802_C_Cos5_19;
-                            drREDestinazione.C_Cos5_20 = drREOrigine.X802_C_Cos5_20;
-                            drREDestinazione.C_Cos5_21 = drREOrigine.X802_C_Cos5_21;
-                            drREDestinazione.C_Spe5_17 = drREOrigine.X802_C_Spe5_17;
-                            drREDestinazione.C_Spe5_18 = drREOrigine.X802_C_Spe5_18;
-                            drREDestinazione.C_Spe5_19 = drREOrigine.X802_C_Spe5_19;
-                            drREDestinazione.C_Spe5_20 = drREOrigine.X802_C_Spe5_20;
-                            drREDestinazione.C_Spe5_21 = drREOrigine.X802_C_Spe5_21;
+                            drREDestinazione.C_GGPeriodo_1 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_17);
+                            drREDestinazione.C_GGPeriodo_2 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_18);
+                            drREDestinazione.C_GGPeriodo_3 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_19);
+                            drREDestinazione.C_GGPeriodo_4 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_20);
+                            drREDestinazione.C_GGPeriodo_5 = Calcoli.ValShort(drREOrigine.X802_C_GGPeriodo_21);
+                            drREDestinazione.C_Cos5_1 = drREOrigine.X802_C_Cos5_17;
+                            drREDestinazione.C_Cos5_2 = drREOrigine.X802_C_Cos5_18;
+                            drREDestinazione.C_Cos5_3 = drREOrigine.X802_C_Cos5_19;
+                            drREDestinazione.C_Cos5_4 = drREOrigine.X802_C_Cos5_20;
+                            drREDestinazione.C_Cos5_5 = drREOrigine.X802_C_Cos5_21;
+                            drREDestinazione.C_Spe5_1 = drREOrigine.X802_C_Spe5_17;
+                            drREDestinazione.C_Spe5_2 = drREOrigine.X802_C_Spe5_18;
+                            drREDestinazione.C_Spe5_3 = drREOrigine.X802_C_Spe5_19;
+                            drREDestinazione.C_Spe5_4 = drREOrigine.X802_C_Spe5_20;
+                            drREDestinazione.C_Spe5_5 = drREOrigine.X802_C_Spe5_21;
                         }
-                        drREDestinazione.C_Cos5_22 = drREOrigine.X802_C_Cos5_22;
-                        drREDestinazione.C_Spe5_22 = drREOrigine.X802_C_Spe5_22;
+                        drREDestinazione.C_Cos5_6 = drREOrigine.X802_C_Cos5_22;
+                        drREDestinazione.C_Spe5_6 = drREOrigine.X802_C_Spe5_22;
                         break;
                 }
                 // Quadro E - Variazioni IVA
@@ -221,12 +221,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                 this._objTrasferimentiEventHandler.ColorId.RemoveEventHandler(new DataRowBase[] {
                             drREDestinazione});
                 // Per Quadro: VO
-                Form035DataSet dsVODestinazione = new Form035DataSet();
-                Form035DataSet._740_035Row drVODestinazione = null;
+                ds740_035 dsVODestinazione = new ds740_035();
+                ds740_035._740_035Row drVODestinazione = null;
                 DataRow[] drsVO;
-                Form035DataSet._740_035DataTable dtVODestinazione = dsVODestinazione._740_035;
+                ds740_035._740_035DataTable dtVODestinazione = dsVODestinazione._740_035;
                 this._PrepareCondition(dsVODestinazione._740_035.TableName, out objConditions, out strFilter);
-                dsVODestinazione = ((Form035DataSet)(this._objDsContanier.Load(dsVODestinazione, dsVODestinazione._740_035.TableName, objConditions, strFilter, out drsVO, true)));
+                dsVODestinazione = ((ds740_035)(this._objDsContanier.Load(dsVODestinazione, dsVODestinazione._740_035.TableName, objConditions, strFilter, out drsVO, true)));
                 if (((drsVO == null) 
                             || (drsVO.Length == 0))) {
                     drVODestinazione = dsVODestinazione._740_035.New_740_035Row();
@@ -237,7 +237,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                     drVODestinazione.AreaUpd = false;
                 }
                 else {
-                    drVODestinazione = ((Form035DataSet._740_035Row)(drsVO[0]));
+                    drVODestinazione = ((ds740_035._740_035Row)(drsVO[0]));
                 }
                 // Associazione della Chiave al Composite ed alla propria DataRow
                 this._objTrasferimentiEventHandler.ColorId.AddEventHandler(new DataRowBase[] {

@@ -17,13 +17,13 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             dsTmpTraPF.X810ECDataTable dt0 = _dsTmpTraPF.X810EC;
             Conditions objCond = null; String strCond = "";
 
-            Frame031DataSet ds0 = new Frame031DataSet();
-            Frame031DataSet._740_031Row dr1 = null;
+            ds740_031 ds0 = new ds740_031();
+            ds740_031._740_031Row dr1 = null;
 
             DataRow[] drc;
-            Frame031DataSet._740_031DataTable dt1 = ds0._740_031;
+            ds740_031._740_031DataTable dt1 = ds0._740_031;
             _PrepareCondition(ds0._740_031.TableName, out objCond, out strCond);
-            ds0 = (Frame031DataSet)_objDsContanier.Load(ds0, ds0._740_031.TableName, objCond, strCond, out drc, true);
+            ds0 = (ds740_031)_objDsContanier.Load(ds0, ds0._740_031.TableName, objCond, strCond, out drc, true);
             if (drc == null || drc.Length == 0)
             {
                 dr1 = ds0._740_031.New_740_031Row();
@@ -34,7 +34,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 dr1.AreaUpd = false;
             }
             else
-                dr1 = (Frame031DataSet._740_031Row)drc[0];
+                dr1 = (ds740_031._740_031Row)drc[0];
 
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr1);
 

@@ -28,13 +28,13 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
               
             //inserimento nuovo record 
-            Form044DataSet dsds740_044 = new Form044DataSet();
+            ds740_044 dsds740_044 = new ds740_044();
 
-            Form044DataSet._740_044DataTable dtds740_044 = dsds740_044._740_044;
+            ds740_044._740_044DataTable dtds740_044 = dsds740_044._740_044;
             this._PrepareCondition(dsds740_044._740_044.TableName, out conditions, out condition);
-            dsds740_044 = ( Form044DataSet) _objDsContanier.Load(dsds740_044, dsds740_044._740_044.TableName, conditions, condition,
+            dsds740_044 = ( ds740_044) _objDsContanier.Load(dsds740_044, dsds740_044._740_044.TableName, conditions, condition,
                 out foundRows, true);           
-            Form044DataSet._740_044Row dr044;
+            ds740_044._740_044Row dr044;
             if (foundRows == null || foundRows.Length == 0){
                 dr044 = dsds740_044._740_044.New_740_044Row();
                 dr044.ChiavePadre = _drAnagragrafica740.KeyDic;
@@ -45,10 +45,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
             }
             else
-                dr044 = ( Form044DataSet._740_044Row) foundRows[0];
+                dr044 = ( ds740_044._740_044Row) foundRows[0];
             //blocca la scrittura se il quadro e' gia' stato chiuso
             if (dr044.QuadroChiuso == "X"){
-                this._intFlagQuadroChiuso = (int)Eser740.DsEsecuzioneElab740_Progress.TPassoTrasferimento.Quad4pagg;
+                this._intFlagQuadroChiuso = 14;
 
                 }
             else{    //imposta il colore
@@ -376,7 +376,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 
                 if (dr044.AreaUpd == true){
-                    dr044.Provenienza = (short)Form044DataSet.Provenienza.ftp;
+                    dr044.Provenienza = (short)ds740_044.Provenienza.ftp;
                     if (dr044.RowState == DataRowState.Detached)
                         dsds740_044._740_044.Add_740_044Row(dr044);
 
@@ -396,14 +396,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
             #region NResidenti
             //inserimento nuovo record 
-            Form035DataSet dsds740_035 = new Form035DataSet();
+            ds740_035 dsds740_035 = new ds740_035();
 
-            Form035DataSet._740_035DataTable dtds740_035 = dsds740_035._740_035;
+            ds740_035._740_035DataTable dtds740_035 = dsds740_035._740_035;
 
             this._PrepareCondition(dsds740_035._740_035.TableName, out conditions, out condition);
-            dsds740_035 = ( Form035DataSet) _objDsContanier.Load(dsds740_035, dsds740_035._740_035.TableName, conditions, condition,
+            dsds740_035 = ( ds740_035) _objDsContanier.Load(dsds740_035, dsds740_035._740_035.TableName, conditions, condition,
                 out foundRows, true);           
-            Form035DataSet._740_035Row dr035;
+            ds740_035._740_035Row dr035;
             if (foundRows == null || foundRows.Length == 0){
                 dr035 = dsds740_035._740_035.New_740_035Row();
                 dr035.ChiavePadre = _drAnagragrafica740.KeyDic;
@@ -414,7 +414,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
             }
             else
-                dr035 = ( Form035DataSet._740_035Row) foundRows[0];
+                dr035 = ( ds740_035._740_035Row) foundRows[0];
 
             //imposta il colore
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr035);
@@ -477,14 +477,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             #region G45
 
             //inserimento nuovo record 
-            Form315DataSet dsds740_315 = new Form315DataSet();
+            ds740_315 dsds740_315 = new ds740_315();
 
-            Form315DataSet._740_315DataTable dtds740_315 = dsds740_315._740_315;
+            ds740_315._740_315DataTable dtds740_315 = dsds740_315._740_315;
 
             this._PrepareConditionSon(dsds740_315._740_315.TableName, out conditions, out condition);
-            dsds740_315 = ( Form315DataSet) _objDsContanier.Load(dsds740_315, dsds740_315._740_315.TableName, conditions, condition,
+            dsds740_315 = ( ds740_315) _objDsContanier.Load(dsds740_315, dsds740_315._740_315.TableName, conditions, condition,
                 out foundRows, false);           
-            Form315DataSet._740_315Row dr315;
+            ds740_315._740_315Row dr315;
             if (foundRows == null || foundRows.Length == 0){
                 dr315 = dsds740_315._740_315.New_740_315Row();
                 dr315.ChiavePadreDic = _drAnagragrafica740.KeyDic;
@@ -496,7 +496,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
             }
             else
-                dr315 = ( Form315DataSet._740_315Row) foundRows[0];
+                dr315 = ( ds740_315._740_315Row) foundRows[0];
 
             //imposta il colore
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr315);
@@ -537,14 +537,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             #region G34
 
             //inserimento nuovo record 
-            Form244DataSet dsds740_244 = new Form244DataSet();
+            ds740_244 dsds740_244 = new ds740_244();
 
-            Form244DataSet._740_244DataTable dtds740_244 = dsds740_244._740_244;
+            ds740_244._740_244DataTable dtds740_244 = dsds740_244._740_244;
 
             this._PrepareConditionSon(dsds740_244._740_244.TableName, out conditions, out condition);
-            dsds740_244 = ( Form244DataSet) _objDsContanier.Load(dsds740_244, dsds740_244._740_244.TableName, conditions, condition,
+            dsds740_244 = ( ds740_244) _objDsContanier.Load(dsds740_244, dsds740_244._740_244.TableName, conditions, condition,
                 out foundRows, false);           
-            Form244DataSet._740_244Row dr244;
+            ds740_244._740_244Row dr244;
             if (foundRows == null || foundRows.Length == 0){
                 dr244 = dsds740_244._740_244.New_740_244Row();
                 dr244.ChiavePadreDic = _drAnagragrafica740.KeyDic;
@@ -556,7 +556,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
             }
             else
-                dr244 = ( Form244DataSet._740_244Row) foundRows[0];
+                dr244 = ( ds740_244._740_244Row) foundRows[0];
 
 
             //imposta il colore

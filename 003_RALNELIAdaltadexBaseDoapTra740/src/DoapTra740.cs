@@ -3,7 +3,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
 	public partial class DoapTra740 {
 		RALNELIA.Framework.CS.Base.Serv_Utility.TrasferimentiEventHandler _objTrasferimentiEventHandler;
 		
-		private object _objProgram;
+		private dynamic _objProgram;
 		private string _strNumArc740 = "";
 		private string _strCurrDich740 = "";
 		private bool _bolUtenteAutorizzato = false;
@@ -34,7 +34,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
 		private Bridator.Framework.Base.Serv_DefBase.DataSetBase _dsElencoDich;
 		
 		private System.IO.StreamWriter _swFileLogJaltevia = null;
-        private Bridator.daltadex.Base.Serv_Persistenza.Section070DataSet._740_070Row _tabRow070;
+        private Bridator.daltadex.Base.Serv_Persistenza.ds740_070._740_070Row _tabRow070;
 		
 		Bridator.daltadex.Base.Serv_Persistenza.dsAnagrafica740._740_001Row _drAnagragrafica740 = null;
 		Bridator.daltadex.Base.Serv_Persistenza.dsAnagrafica740._740_088Row _drQuadriCompilati740 = null;
@@ -55,15 +55,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
 		static RALNELIA.Framework.CS.Base.Serv_Utility.Profile _objProfile;
 		
 		RALNELIA.Framework.CS.Base.Serv_Utility.Configuration _objConf = null;
-		object _clsNet=null;
+		dynamic _clsNet=null;
 		int _FormHwnd=0;
 	
 		string _strCurrCodFis = "";
-		
-		public enum Provenienza {
-			FileTelematico,
-			FileTrasferimento,
-		}
 		
 		private Provenienza _eProvenienza;
 		

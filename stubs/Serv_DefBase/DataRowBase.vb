@@ -121,8 +121,12 @@ Public Class DataRowBase
         Return GetFieldShort(Me(strNomeCampo), strNomeCampo, bolNegative)
     End Function
 
-    ''' <summary>Stores varValoreNew in objValore (a cell); text is upper-cased while the set's UcaseString is on.</summary>
+    ''' <summary>
+    ''' Stores varValoreNew in objValore (a cell); text is upper-cased while the set's UcaseString is on.
+    ''' A value that differs from the cell's marks the row (AreaUpd).
+    ''' </summary>
     Public Sub SetField(ByRef objValore As Object, ByVal varValoreNew As Object, ByVal strNomeCampo As String)
+        Dim objPrima As Object = objValore
         If varValoreNew Is Nothing Then
             objValore = DBNull.Value
         ElseIf TypeOf varValoreNew Is String AndAlso Not (TypeOf Me.Table?.DataSet Is DataSetBase AndAlso Not CType(Me.Table.DataSet, DataSetBase).UcaseString) Then
@@ -130,6 +134,7 @@ Public Class DataRowBase
         Else
             objValore = varValoreNew
         End If
+        If Not Object.Equals(objPrima, objValore) Then AreaUpd = True
     End Sub
     Public Sub SetField(Of T)(ByRef objValore As Object, ByVal varValoreNew As T, ByVal strNomeCampo As String)
         SetField(objValore, CObj(varValoreNew), strNomeCampo)
