@@ -319,6 +319,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                     foreach (DataSetBase ds in _objDsContanier.colContainer.Values)
                         if (ds != null)
                             AcdaBase.ScriviDati(ds);
+                    blnRet = true;
                 }
                 catch (Exception e)
                 {
@@ -363,6 +364,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             if (!_objDbConfig.DbUnico && _objDbConfig.TipoSql == DbConfig.enSupportedSql.SqlServer)
             {
                 strInit = "[" + strDatabase + "]..";
+            }
+            else if (!_objDbConfig.DbUnico && _objDbConfig.TipoSql == DbConfig.enSupportedSql.MySql)
+            {
+                strInit = "`" + strDatabase + "`.";
             }
             else if ((_objDbConfig.DbUnico && _objDbConfig.TipoSql == DbConfig.enSupportedSql.MySql) ||
                             ((_objDbConfig.DbUnico && _objDbConfig.TipoSql == DbConfig.enSupportedSql.MySql)))

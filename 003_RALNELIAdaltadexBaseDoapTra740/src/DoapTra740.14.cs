@@ -125,10 +125,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             string strTabella = "";
             string strChiaveCustom = "";
             string strChiavePadreCustom = "";
+            string strNomeDb = "";
             switch (intTab)
             {
                 case 818:
                     strTabella = (new ds740_079())._740_079.TableName;
+                    strNomeDb = (new ds740_079())._740_079.NomeDatabase;
                     strChiavePadreCustom = "035";
                     strChiaveCustom = "079";
                     break;
@@ -146,7 +148,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                     break;
             }
             var objClDB = new ComandiDB();
-            objClDB.EseguiCommand(dsAnagrafica740._740_001.NomeDatabase, objSqlSelector.CreateSQL());
+            objClDB.EseguiCommand(strNomeDb, objSqlSelector.CreateSQL());
         }
 
         private object _IstanceOf(string strPathAndNameDll, string strClassName, object[] args)

@@ -29,7 +29,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 {
                  strCodFis = dr801.X801_CodFis.TrimStart().PadRight(16) + dr801.X801_SubIns.PadRight(1);
                  _strIniEs = Tracont.DateTimeToString(dr801.X801_ImpDal).PadRight(8);
-                 _strFinEs = Tracont.DateTimeToString(dr801.X801_ImpDal).PadRight(8);
+                 _strFinEs = Tracont.DateTimeToString(dr801.X801_ImpAl).PadRight(8);
                  _strSimulazione = dr801.X801_Simulazione ? "X" : " " ;
                  Int16 sTipoDich  = 0;
                  Int16.TryParse(dr801.X801_TipoDich, out sTipoDich);
@@ -543,7 +543,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                     dr001.ComRes = dr801.X801_ComRes;
                     dr001.ProRes = dr801.X801_ProRes;
                     dr001.CapRes = dr801.X801_CapRes;
-                    _RetIndirizzo(dr001.IndRes, 5, ref strTipo, ref strIndirizzo, ref strNumCiv);
+                    _RetIndirizzo(dr801.X801_IndRes, 5, ref strTipo, ref strIndirizzo, ref strNumCiv);
                     dr001.TipoRes = strTipo;
                     dr001.IndRes =  strIndirizzo;
                     dr001.NumCivRes = strNumCiv;

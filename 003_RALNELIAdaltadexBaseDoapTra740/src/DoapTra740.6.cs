@@ -386,6 +386,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			dr048 = _RetACPadreNewRow(ds048, X807AC1Row.X807_CodFisC);
 			dr048.Denominazione = X807AC1Row.X807_Denominazione;
 			dr048.AC2_CodCom = X807AC1Row.X807_AC2_CodCom;
+			dr048.AC2_FlagLoc = X807AC1Row.X807_AC2_FlagLoc;
 			dr048.AC2_Comune = X807AC1Row.X807_AC2_Comune;
 			dr048.AC2_TerUrb = (Calcoli.ValShort(X807AC1Row.X807_AC2_TerUrb.ToString()));
 			dr048.AC2_UrbCom = X807AC1Row.X807_AC2_UrbCom;

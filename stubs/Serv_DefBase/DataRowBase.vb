@@ -11,7 +11,8 @@ Public Class DataRowBase
     End Sub
 
     Private Shared Function Vuoto(ByVal objValore As Object) As Boolean
-        Return objValore Is Nothing OrElse IsDBNull(objValore) OrElse (TypeOf objValore Is String AndAlso CStr(objValore).Trim() = "")
+        Return objValore Is Nothing OrElse IsDBNull(objValore) OrElse (TypeOf objValore Is String AndAlso CStr(objValore).Trim() = "") _
+            OrElse (Not TypeOf objValore Is String AndAlso IsNumeric(objValore) AndAlso CDec(objValore) = 0)
     End Function
 
     ' Each read gives the type's empty value for a null cell; bolNegative TRUE negates the value.
@@ -123,7 +124,7 @@ Public Class DataRowBase
 
     ''' <summary>
     ''' Stores varValoreNew in objValore (a cell); text is upper-cased while the set's UcaseString is on.
-    ''' A value that differs from the cell's marks the row (AreaUpd).
+    ''' A value that differs from the cell's marks the row (AreaUpd); null, blank, 0 and False count as one same empty value.
     ''' </summary>
     Public Sub SetField(ByRef objValore As Object, ByVal varValoreNew As Object, ByVal strNomeCampo As String)
         Dim objPrima As Object = objValore
@@ -134,12 +135,16 @@ Public Class DataRowBase
         Else
             objValore = varValoreNew
         End If
-        If Not Object.Equals(objPrima, objValore) Then AreaUpd = True
+        If Not Object.Equals(objPrima, objValore) AndAlso Not (Vuoto(objPrima) AndAlso Vuoto(objValore)) Then AreaUpd = True
     End Sub
     Public Sub SetField(Of T)(ByRef objValore As Object, ByVal varValoreNew As T, ByVal strNomeCampo As String)
         SetField(objValore, CObj(varValoreNew), strNomeCampo)
     End Sub
     Public Sub SetField(Of T)(ByVal column As DataColumn, ByVal varValoreNew As T)
+        SetField(Me(column), CObj(varValoreNew), column.ColumnName)
+    End Sub
+    ''' <summary>The same with the value first, as some accessors call it.</summary>
+    Public Sub SetField(Of T)(ByVal varValoreNew As T, ByVal column As DataColumn)
         SetField(Me(column), CObj(varValoreNew), column.ColumnName)
     End Sub
     Public Sub SetField(ByVal column As DataColumn, ByVal varValoreNew As Object)
