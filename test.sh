@@ -4,4 +4,6 @@ set -euo pipefail
 cd "$(dirname "$0")"
 bash db/start.sh
 dotnet build BackEnd.slnx
-MONO_IOMAP=all xvfb-run -a dotnet test BackEnd.slnx --no-build
+log=$(mktemp)
+MONO_IOMAP=all xvfb-run -a dotnet test BackEnd.slnx --no-build | tee "$log"
+awk -F'[:,] *' '/^(Passed|Failed)!/ { p += $4; f += $2 } END { print p " passed, " f " failed" }' "$log"
