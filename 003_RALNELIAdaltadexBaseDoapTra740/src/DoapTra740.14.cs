@@ -66,6 +66,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                         return 0;
                     break;
                 case TypeCode.Boolean:
+                    if (ObjVal == System.DBNull.Value)
+                        return "";
                     ObjVal = Tracont.OkBarr((bool)ObjVal);
                     if (ObjVal.ToString() == "")
                         return "";
