@@ -130,7 +130,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 				blnIsOk = (_dsResult_ControlloAziendaCTB.Tables[0].Rows.Count == 1);
 
 			if (blnIsOk)
-				blnIsOk = (bool)_dsResult_ControlloAziendaCTB.Tables[0].Rows[0]["A050_ExpAutoSC"];
+				blnIsOk = _dsResult_ControlloAziendaCTB.Tables[0].Rows[0]["A050_ExpAutoSC"] as bool? == true;
 
 			if (blnIsOk)
 			{
