@@ -8,7 +8,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 Imports Bridator.daltadex.Base.Serv_Persistenza
 Imports Xunit
 
-' Issue 4: every data set of the archive builds, takes a row, and keeps it through
+' Every data set of the archive builds, takes a row, and keeps it through
 ' serialization and Clone (with the rows copied in), with its typed tables bound.
 Public Class DataSetTest
 

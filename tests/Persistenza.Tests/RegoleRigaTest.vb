@@ -1,7 +1,7 @@
 Imports Bridator.daltadex.Base.Serv_Persistenza
 Imports Xunit
 
-' The rules the transfer and export jobs rest on, through typed rows of the archive.
+' The rules the transfer and the export check rest on, through typed rows of the archive.
 Public Class RegoleRigaTest
 
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Data
 Imports RALNELIA.daltadex.Base.Serv_PerSysTracont
 Imports Xunit
 
-' Issue 2: the fixed-width reader slices each record of a file by RetLenTab.
+' The fixed-width reader slices each record of a file by RetLenTab.
 Public Class TracciatiTest
 
     <Fact>

@@ -1,4 +1,4 @@
-// Shared helper of the tests of the two jobs: a fresh working folder laid out as the programs find it under Mono
+// Shared helper of the tests of the transfer and the export check: a fresh working folder laid out as the programs find it under Mono
 // (drive C: is the folder C: of the working folder, MONO_IOMAP=all), the archive database emptied and loaded with
 // start/archivio.sql, fixed-width records written from the dsTmpTraPF layouts, Run called as the start calls it,
 // and every MessageBox closed (by a timer) and its text recorded.

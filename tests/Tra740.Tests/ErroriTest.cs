@@ -1,4 +1,4 @@
-// Issue 8: the error paths of the transfer (Run): launch, file length, and the records the log refuses.
+// The error paths of the transfer (Run): launch, file length, and the records the log refuses.
 using System;
 using System.Linq;
 using Xunit;

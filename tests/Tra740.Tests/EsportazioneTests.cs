@@ -1,4 +1,4 @@
-// Issue 9: the export check and launch (job 2) as the 740 program calls it: DoapTra740 built with the declaration,
+// The export check and launch as the 740 program calls it: DoapTra740 built with the declaration,
 // ControlliPreventivi against the accounting program's tables (made here with the tests' own rows) and ElabStart
 // asking the menu host stand-in to open AziOpaExpUnico2. The working folder and settings come from Ambiente.
 using System;

@@ -1,4 +1,4 @@
-// Issue 8: the transfer from accounting (job 1) through Run, as the start calls it, on files the tests write.
+// The transfer from accounting through Run, as the start calls it, on files the tests write.
 using System;
 using System.Data;
 using System.Linq;
