@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# One transfer from accounting (job 1) on the sample files of start/samples, into archive 001, log printed.
+# One transfer from accounting on the sample files of start/samples, into archive 001, log printed.
 # Working folder: TRA740_RUN_DIR (/tmp/tra740-run). Under Mono, C:\PRG\... is C:/PRG/... in it (MONO_IOMAP=all);
 # the folder of the files is also reachable as "C:\DATI\" (one name), as Directory.GetFiles in _CheckFile looks it up.
 set -euo pipefail
