@@ -38,7 +38,7 @@ static class Program
         CreaContabilita(objDbConfig);
 
         dsAnagrafica740 ds = LeggiDichiarazione();
-        if (((DataTable)ds._740_001).Rows.Count == 0)
+        if (ds._740_001.Rows.Count == 0)
         {
             ScriviDichiarazione();
             ds = LeggiDichiarazione();
@@ -115,7 +115,7 @@ static class Program
         objConditions.AddNewCondition("", "740_001", "Sys_NumArc", "=", strNumArc);
         dsAnagrafica740 ds = (dsAnagrafica740)AcdaGenerico.FindBy(new dsAnagrafica740(), "740_001", objConditions);
         int intKeyDic = 0;
-        foreach (dsAnagrafica740._740_001Row dr in ((DataTable)ds._740_001).Rows)
+        foreach (dsAnagrafica740._740_001Row dr in ds._740_001.Rows)
             intKeyDic = Math.Max(intKeyDic, int.Parse(dr.KeyDic));
 
         dsAnagrafica740._740_001Row dr001 = ds._740_001.New_740_001Row();
