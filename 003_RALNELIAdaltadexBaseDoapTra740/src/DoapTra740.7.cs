@@ -22,112 +22,112 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             dsTmpTraPF.X813AccRow drAcc = (dsTmpTraPF.X813AccRow)dr;
             dsTmpTraPF.X813AccDataTable dtIcrGen = _dsTmpTraPF.X813Acc;
 
-            ds740_030 ds740_005 = new ds740_030();
-            ds740_030._740_030DataTable dt = ds740_005._740_030;
-            _PrepareCondition(ds740_005._740_030.TableName, out conWhere, out strTableName);
+            ds740_030 ds740_030 = new ds740_030();
+            ds740_030._740_030DataTable dt = ds740_030._740_030;
+            _PrepareCondition(ds740_030._740_030.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr;
-            ds740_005 = (ds740_030)_objDsContanier.Load(ds740_005, ds740_005._740_030.TableName, conWhere, strTableName, out drr, true);
-            ds740_030._740_030Row dr005;
+            ds740_030 = (ds740_030)_objDsContanier.Load(ds740_030, ds740_030._740_030.TableName, conWhere, strTableName, out drr, true);
+            ds740_030._740_030Row dr030;
             if (drr == null || drr.Length == 0)
             {
-                dr005 = ds740_005._740_030.New_740_030Row();
-                dr005.ChiavePadre = _drAnagragrafica740.KeyDic;
-                dr005.ChiaveCustom = "030";
-                dr005.Sys_NumArc = _drAnagragrafica740.Sys_NumArc;
-                dr005.Sys_NumDic = int.Parse(dr005.ChiavePadre);
-                dr005.AreaUpd = false;
+                dr030 = ds740_030._740_030.New_740_030Row();
+                dr030.ChiavePadre = _drAnagragrafica740.KeyDic;
+                dr030.ChiaveCustom = "030";
+                dr030.Sys_NumArc = _drAnagragrafica740.Sys_NumArc;
+                dr030.Sys_NumDic = int.Parse(dr030.ChiavePadre);
+                dr030.AreaUpd = false;
             }
-            else dr005 = (ds740_030._740_030Row)drr[0];
+            else dr030 = (ds740_030._740_030Row)drr[0];
 
-            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr005);
+            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr030);
 
             if (!drAcc.X813_TraCre)
             {
-                dr005.N37 = Calcoli.ValLong(drAcc.X813_N37.ToString());
-                dr005.LC1_c5 = Calcoli.ValLong(drAcc.X813_LC1_c5.ToString());
-                dr005.LM44 = Calcoli.ValLong(drAcc.X813_LM44.ToString());
-                dr005.V5 = Calcoli.ValLong(drAcc.X813_V5.ToString());
-                dr005.V13 = Calcoli.ValLong(drAcc.X813_V13.ToString());
+                dr030.N37 = Calcoli.ValLong(drAcc.X813_N37.ToString());
+                dr030.LC1_c5 = Calcoli.ValLong(drAcc.X813_LC1_c5.ToString());
+                dr030.LM44 = Calcoli.ValLong(drAcc.X813_LM44.ToString());
+                dr030.V5 = Calcoli.ValLong(drAcc.X813_V5.ToString());
+                dr030.V13 = Calcoli.ValLong(drAcc.X813_V13.ToString());
 
-                dr005.LibProf_CrePrecF24 = Calcoli.ValLong(drAcc.X813_EccVerF24.ToString());
+                dr030.LibProf_CrePrecF24 = Calcoli.ValLong(drAcc.X813_EccVerF24.ToString());
 
-                dr005.Q49EccF24 = Calcoli.ValLong(drAcc.X813_Q49EccF24.ToString());
-                dr005.M18c3 = Calcoli.ValLong(drAcc.X813_M18c3.ToString());
-                dr005.M32c4 = Calcoli.ValLong(drAcc.X813_M32c4.ToString());
-                dr005.W6EccComF24 = Calcoli.ValLong(drAcc.X813_W6EccComF24.ToString());
-                dr005.W7EccComF24 = Calcoli.ValLong(drAcc.X813_W7EccComF24.ToString());
-                dr005.X58CreImpF24 = Calcoli.ValLong(drAcc.X813_X58CreImpF24.ToString());
+                dr030.Q49EccF24 = Calcoli.ValLong(drAcc.X813_Q49EccF24.ToString());
+                dr030.M18c3 = Calcoli.ValLong(drAcc.X813_M18c3.ToString());
+                dr030.M32c4 = Calcoli.ValLong(drAcc.X813_M32c4.ToString());
+                dr030.W6EccComF24 = Calcoli.ValLong(drAcc.X813_W6EccComF24.ToString());
+                dr030.W7EccComF24 = Calcoli.ValLong(drAcc.X813_W7EccComF24.ToString());
+                dr030.X58CreImpF24 = Calcoli.ValLong(drAcc.X813_X58CreImpF24.ToString());
 
-                dr005.CR7DiCui = Calcoli.ValLong(drAcc.X813_CR7DiCui.ToString());
-                dr005.CR9DiCui = Calcoli.ValLong(drAcc.X813_CR9DiCui.ToString());
-                dr005.CR12DiCuiF24 = Calcoli.ValLong(drAcc.X813_CR12DiCuiF24.ToString());
-                dr005.CR13DiCuiF24 = Calcoli.ValLong(drAcc.X813_CR13DiCuiF24.ToString());
-                dr005.CR16DiCui = Calcoli.ValLong(drAcc.X813_CR16DiCui.ToString());
-                dr005.CR17DiCui = Calcoli.ValLong(drAcc.X813_CR17DiCui.ToString());
-                dr005.CR30DiCui = Calcoli.ValLong(drAcc.X813_CR30DiCui.ToString());
-                dr005.CR31DiCui = Calcoli.ValLong(drAcc.X813_CR31DiCui.ToString());
-                dr005.CompF24RT = Calcoli.ValLong(drAcc.X813_CompF24RT.ToString());
-                dr005.CreIvsUti = Calcoli.ValLong(drAcc.X813_CreIvsUti.ToString());
-                dr005.CreIvsF24 = drAcc.X813_CreIvsF24;
+                dr030.CR7DiCui = Calcoli.ValLong(drAcc.X813_CR7DiCui.ToString());
+                dr030.CR9DiCui = Calcoli.ValLong(drAcc.X813_CR9DiCui.ToString());
+                dr030.CR12DiCuiF24 = Calcoli.ValLong(drAcc.X813_CR12DiCuiF24.ToString());
+                dr030.CR13DiCuiF24 = Calcoli.ValLong(drAcc.X813_CR13DiCuiF24.ToString());
+                dr030.CR16DiCui = Calcoli.ValLong(drAcc.X813_CR16DiCui.ToString());
+                dr030.CR17DiCui = Calcoli.ValLong(drAcc.X813_CR17DiCui.ToString());
+                dr030.CR30DiCui = Calcoli.ValLong(drAcc.X813_CR30DiCui.ToString());
+                dr030.CR31DiCui = Calcoli.ValLong(drAcc.X813_CR31DiCui.ToString());
+                dr030.CompF24RT = Calcoli.ValLong(drAcc.X813_CompF24RT.ToString());
+                dr030.CreIvsUti = Calcoli.ValLong(drAcc.X813_CreIvsUti.ToString());
+                dr030.CreIvsF24 = drAcc.X813_CreIvsF24;
             }
 
             if (!drAcc.X813_TraAcc)
             {
-                dr005.IAcc = drAcc.X813_RN_IAcc;
-                dr005.IIAcc = drAcc.X813_RN_IIAcc;
-                dr005.LC1_IAcc = drAcc.X813_LC1_IAcc;
-                dr005.LC1_IIAcc = drAcc.X813_LC1_IIAcc;
-                dr005.IAcc_LM45 = drAcc.X813_IAcc_LM;
-                dr005.IIAcc_LM45 = drAcc.X813_IIAcc_LM;
-                dr005.V11DovutoDaPF = drAcc.X813_V11DovutoDaPF;
+                dr030.IAcc = drAcc.X813_RN_IAcc;
+                dr030.IIAcc = drAcc.X813_RN_IIAcc;
+                dr030.LC1_IAcc = drAcc.X813_LC1_IAcc;
+                dr030.LC1_IIAcc = drAcc.X813_LC1_IIAcc;
+                dr030.IAcc_LM45 = drAcc.X813_IAcc_LM;
+                dr030.IIAcc_LM45 = drAcc.X813_IIAcc_LM;
+                dr030.V11DovutoDaPF = drAcc.X813_V11DovutoDaPF;
 
-                dr005.LibProf_IAcc = drAcc.X813_CLP_R1_IAcc;
-                dr005.LibProf_IIAcc = drAcc.X813_CLP_R1_IIAcc;
+                dr030.LibProf_IAcc = drAcc.X813_CLP_R1_IAcc;
+                dr030.LibProf_IIAcc = drAcc.X813_CLP_R1_IIAcc;
 
-                dr005.Q49IAccdovuto = drAcc.X813_Q49IAccdovuto;
-                dr005.Q49IIAccdovuto = drAcc.X813_Q49IIAccdovuto;
-                dr005.M18IAccDov = drAcc.X813_M18IAccDov;
-                dr005.M18IIAccDov = drAcc.X813_M18IIAccDov;
-                dr005.M32IAccDov = drAcc.X813_M32IAccDov;
-                dr005.M32IIAccDov = drAcc.X813_M32IIAccDov;
-                dr005.W6IAccDov = drAcc.X813_W6IAccDov;
-                dr005.W6IIAccDov = drAcc.X813_W6IIAccDov;
-                dr005.W7IAccDov = drAcc.X813_W7IAccDov;
-                dr005.W7IIAccDov = drAcc.X813_W7IIAccDov;
+                dr030.Q49IAccdovuto = drAcc.X813_Q49IAccdovuto;
+                dr030.Q49IIAccdovuto = drAcc.X813_Q49IIAccdovuto;
+                dr030.M18IAccDov = drAcc.X813_M18IAccDov;
+                dr030.M18IIAccDov = drAcc.X813_M18IIAccDov;
+                dr030.M32IAccDov = drAcc.X813_M32IAccDov;
+                dr030.M32IIAccDov = drAcc.X813_M32IIAccDov;
+                dr030.W6IAccDov = drAcc.X813_W6IAccDov;
+                dr030.W6IIAccDov = drAcc.X813_W6IIAccDov;
+                dr030.W7IAccDov = drAcc.X813_W7IAccDov;
+                dr030.W7IIAccDov = drAcc.X813_W7IIAccDov;
 
                 if (_bolFlagDaFileTelem)
                 {
-                    dr005.IAccF24 = drAcc.X813_RN_IAcc;
-                    dr005.IIAccF24 = drAcc.X813_RN_IIAcc;
-                    dr005.LC1_IAccF24 = drAcc.X813_LC1_IAcc;
-                    dr005.LC1_IIAccF24 = drAcc.X813_LC1_IIAcc;
-                    dr005.IAccF24_LM45 = drAcc.X813_IAcc_LM;
-                    dr005.IIAccF24_LM45 = drAcc.X813_IIAcc_LM;
+                    dr030.IAccF24 = drAcc.X813_RN_IAcc;
+                    dr030.IIAccF24 = drAcc.X813_RN_IIAcc;
+                    dr030.LC1_IAccF24 = drAcc.X813_LC1_IAcc;
+                    dr030.LC1_IIAccF24 = drAcc.X813_LC1_IIAcc;
+                    dr030.IAccF24_LM45 = drAcc.X813_IAcc_LM;
+                    dr030.IIAccF24_LM45 = drAcc.X813_IIAcc_LM;
 
-                    dr005.LibProf_IAccF24 = drAcc.X813_CLP_R1_IAcc;
-                    dr005.LibProf_IIAccF24 = drAcc.X813_CLP_R1_IIAcc;
+                    dr030.LibProf_IAccF24 = drAcc.X813_CLP_R1_IAcc;
+                    dr030.LibProf_IIAccF24 = drAcc.X813_CLP_R1_IIAcc;
 
-                    dr005.Q49IAccver = drAcc.X813_Q49IAccdovuto;
-                    dr005.Q49IIAccver = drAcc.X813_Q49IIAccdovuto;
-                    dr005.M18IAccVerF24 = drAcc.X813_M18IAccDov;
-                    dr005.M18IIAccVerF24 = drAcc.X813_M18IIAccDov;
-                    dr005.M32IAccVerF24 = drAcc.X813_M32IAccDov;
-                    dr005.M32IIAccVerF24 = drAcc.X813_M32IIAccDov;
-                    dr005.W6IAccVerF24 = drAcc.X813_W6IAccDov;
-                    dr005.W6IIAccVerF24 = drAcc.X813_W6IIAccDov;
-                    dr005.W7IAccVerF24 = drAcc.X813_W7IAccDov;
-                    dr005.W7IIAccVerF24 = drAcc.X813_W7IIAccDov;
+                    dr030.Q49IAccver = drAcc.X813_Q49IAccdovuto;
+                    dr030.Q49IIAccver = drAcc.X813_Q49IIAccdovuto;
+                    dr030.M18IAccVerF24 = drAcc.X813_M18IAccDov;
+                    dr030.M18IIAccVerF24 = drAcc.X813_M18IIAccDov;
+                    dr030.M32IAccVerF24 = drAcc.X813_M32IAccDov;
+                    dr030.M32IIAccVerF24 = drAcc.X813_M32IIAccDov;
+                    dr030.W6IAccVerF24 = drAcc.X813_W6IAccDov;
+                    dr030.W6IIAccVerF24 = drAcc.X813_W6IIAccDov;
+                    dr030.W7IAccVerF24 = drAcc.X813_W7IAccDov;
+                    dr030.W7IIAccVerF24 = drAcc.X813_W7IIAccDov;
                 }
 
-                dr005.V11VersatodaF24 = drAcc.X813_V11VersatodaF24;
+                dr030.V11VersatodaF24 = drAcc.X813_V11VersatodaF24;
             }
-            if (dr005.AreaUpd)
+            if (dr030.AreaUpd)
             {
 
-                if (dr005.RowState == System.Data.DataRowState.Detached)
-                    ds740_005._740_030.Add_740_030Row(dr005);
+                if (dr030.RowState == System.Data.DataRowState.Detached)
+                    ds740_030._740_030.Add_740_030Row(dr030);
 
-                _objTrasferimentiEventHandler.ColorId.ControllaForzaturaQuadro(dr005.ForzaQuadro, ds740_005);
+                _objTrasferimentiEventHandler.ColorId.ControllaForzaturaQuadro(dr030.ForzaQuadro, ds740_030);
 
                 _drQuadriCompilati740.RichVers = "X";
                 _drQuadriCompilati740.CompRedditi = "X";
@@ -135,7 +135,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 _shrmTipoDich = _shrTipoDichiarazione;
                 _WriteChkListContab();
             }
-            _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr005);
+            _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr030);
 
             ds740_152 ds740_152 = new ds740_152();
             ds740_152._740_152DataTable dt152 = ds740_152._740_152;
