@@ -24,12 +24,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 RALNELIA.daltadex.Base.Serv_PerSysTracont.dsTmpTraPF.X804RFRow dr_QuaParam = (RALNELIA.daltadex.Base.Serv_PerSysTracont.dsTmpTraPF.X804RFRow)dr;
                
                
-                RALNELIA.daltadex.Base.Serv_PerSysTracont.dsTmpTraPF.X804RFDataTable dt_QuaParam = _dsTmpTraPF.X804RF;
                 #region Quadro RF-072
 
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_072 dsTra740RF072 = new Bridator.daltadex.Base.Serv_Persistenza.ds740_072();
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_072._740_072Row dr_Save740_072;
-                Bridator.daltadex.Base.Serv_Persistenza.ds740_072._740_072DataTable dt_Save740_072 = dsTra740RF072._740_072;
                 do
                 {
                     string _strChiave;
@@ -422,7 +420,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 #region Quadro RF-302
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_302 _ds740_302RF = new Bridator.daltadex.Base.Serv_Persistenza.ds740_302();
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_302._740_302Row dr_Save740_302;
-                Bridator.daltadex.Base.Serv_Persistenza.ds740_302._740_302DataTable dt_Save740_302 = _ds740_302RF._740_302;
                 do
                 {
                     string _strChiave;
@@ -482,7 +479,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                 #region Quadro RF-280
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_280 _ds740_280RF = new Bridator.daltadex.Base.Serv_Persistenza.ds740_280();
                 Bridator.daltadex.Base.Serv_Persistenza.ds740_280._740_280Row dr_Save740_280;
-                Bridator.daltadex.Base.Serv_Persistenza.ds740_280._740_280DataTable dt_Save740_280 = _ds740_280RF._740_280;
                 do
                 {
                     string _strChiave;

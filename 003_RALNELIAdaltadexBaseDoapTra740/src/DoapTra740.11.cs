@@ -19,7 +19,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             string strOrderBy;
 
             dsTmpTraPF.X815LMRow objLM = (dsTmpTraPF.X815LMRow)dr;
-            dsTmpTraPF.X815LMDataTable dtX815LM = _dsTmpTraPF.X815LM;
 
             #region LM
 
@@ -28,7 +27,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_058 ds058 = new ds740_058();
             ds740_058._740_058Row dr058;
             DataRow[] drA058;
-            ds740_058._740_058DataTable dt058 = ds058._740_058;
 
             _PrepareCondition(ds058._740_058.TableName, out objBAcond, out strOrderBy);
             ds058 = (ds740_058)_objDsContanier.Load(ds058, ds058._740_058.TableName, objBAcond, strOrderBy, out drA058, true);
@@ -147,7 +145,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_160 ds160 = new ds740_160();
             ds740_160._740_160Row dr160;
             DataRow[] drA160;
-            ds740_160._740_160DataTable dt160 = ds160._740_160;
 
             _PrepareConditionSon(ds160._740_160.TableName, out objBAcond, out strOrderBy);
             ds160 = (ds740_160)_objDsContanier.Load(ds160, ds160._740_160.TableName, objBAcond, strOrderBy, out drA160, false);
@@ -217,7 +214,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_035 ds035 = new ds740_035();
             ds740_035._740_035Row dr035;
             DataRow[] drA035;
-            ds740_035._740_035DataTable dt035 = ds035._740_035;
 
             _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
             ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
@@ -275,7 +271,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             string strOrderBy;
 
             dsTmpTraPF.X818RSRow objRS = (dsTmpTraPF.X818RSRow)dr;
-            dsTmpTraPF.X818RSDataTable dtX818RS = _dsTmpTraPF.X818RS;
 
             #region Redditi percepiti in via esclusiva (decurtato dei contributi)- Obblighi ancora in vita 
 
@@ -284,7 +279,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_035 ds035 = new ds740_035();
             ds740_035._740_035Row dr035;
             DataRow[] drA035;
-            ds740_035._740_035DataTable dt035 = ds035._740_035;
 
             _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
             ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
@@ -304,7 +298,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_079 ds079 = new ds740_079();
             ds740_079._740_079Row dr079;
             DataRow[] drA079;
-            ds740_079._740_079DataTable dt079 = ds079._740_079;
 
             _PrepareConditionSon(ds079._740_079.TableName, out objBAcond, out strOrderBy);
             ds079 = (ds740_079)_objDsContanier.Load(ds079, ds079._740_079.TableName, objBAcond, strOrderBy, out drA079, false);

@@ -357,12 +357,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [SOURCE RECORD 807]
 			dsTmpTraPF.X807AC1Row X807AC1Row =(dsTmpTraPF.X807AC1Row)(dr);
-			dsTmpTraPF.X807AC1DataTable dtX807AC1 = _dsTmpTraPF.X807AC1;
 			#endregion
 
 			#region [TARGET DATASET]
 			ds740_048 ds048 = new ds740_048();
-			ds740_048._740_048DataTable dt048 = ds048._740_048;
 			#endregion
 
 			#region [LOAD DATABASE]
@@ -428,12 +426,10 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [SOURCE RECORD 808]
 			dsTmpTraPF.X808AC2Row X808AC2Row =(dsTmpTraPF.X808AC2Row)(dr);
-			dsTmpTraPF.X808AC2DataTable dtX808AC2 = _dsTmpTraPF.X808AC2;
 			#endregion
 
 			#region [TARGET DATASET]
 			ds740_048 ds048 = new ds740_048();
-			ds740_048._740_048DataTable dt048 = ds048._740_048;
 			#endregion
 
 			#region [LOAD DATABASE]
@@ -458,7 +454,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [LOAD DATABASE DETTAGLIO]
 			ds740_049 ds049 = new ds740_049();
-			ds740_049._740_049DataTable dt049 = ds049._740_049;
 			_PrepareConditionSon(ds049._740_049.TableName, out objConditions, out strJoinTableName);
 			ds049 = (ds740_049)_objDsContanier.Load(ds049, ds049._740_049.TableName, objConditions, strJoinTableName, out sel048, false);
 			

@@ -20,10 +20,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             string strTableName;
 
             dsTmpTraPF.X813AccRow drAcc = (dsTmpTraPF.X813AccRow)dr;
-            dsTmpTraPF.X813AccDataTable dtIcrGen = _dsTmpTraPF.X813Acc;
 
             ds740_030 ds740_030 = new ds740_030();
-            ds740_030._740_030DataTable dt = ds740_030._740_030;
             _PrepareCondition(ds740_030._740_030.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr;
             ds740_030 = (ds740_030)_objDsContanier.Load(ds740_030, ds740_030._740_030.TableName, conWhere, strTableName, out drr, true);
@@ -138,7 +136,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr030);
 
             ds740_152 ds740_152 = new ds740_152();
-            ds740_152._740_152DataTable dt152 = ds740_152._740_152;
             _PrepareCondition(ds740_152._740_152.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr152;
             ds740_152 = (ds740_152)_objDsContanier.Load(ds740_152, ds740_152._740_152.TableName, conWhere, strTableName, out drr152, true);
@@ -199,10 +196,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             string strTableName;
 
             dsTmpTraPF.X814RDRow drRD = (dsTmpTraPF.X814RDRow)dr;
-            dsTmpTraPF.X814RDDataTable dtIcrGen = _dsTmpTraPF.X814RD;
 
             ds740_110 ds740_110 = new ds740_110();
-            ds740_110._740_110DataTable dt = ds740_110._740_110;
             _PrepareCondition(ds740_110._740_110.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr;
             ds740_110 = (ds740_110)_objDsContanier.Load(ds740_110, ds740_110._740_110.TableName, conWhere, strTableName, out drr, true);
@@ -258,7 +253,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr740_110);
 
             ds740_035 ds740_035 = new ds740_035();
-            ds740_035._740_035DataTable dt35 = ds740_035._740_035;
             _PrepareCondition(ds740_035._740_035.TableName, out conWhere, out strTableName);
             System.Data.DataRow[] drr35;
             ds740_035 = (ds740_035)_objDsContanier.Load(ds740_035, ds740_035._740_035.TableName, conWhere, strTableName, out drr35, true);

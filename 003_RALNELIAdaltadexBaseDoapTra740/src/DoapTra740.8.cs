@@ -18,11 +18,9 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             Conditions objConditions;
             string strFilter;
             dsTmpTraPF.X802RERow drREOrigine = ((dsTmpTraPF.X802RERow)(dr));
-            dsTmpTraPF.X802REDataTable dtREOrigine = this._dsTmpTraPF.X802RE;
             ds740_015 dsREDestinazione = new ds740_015();
             ds740_015._740_015Row drREDestinazione = null;
             DataRow[] drsRE;
-            ds740_015._740_015DataTable dtREDestinazione = dsREDestinazione._740_015;
             this._PrepareCondition(dsREDestinazione._740_015.TableName, out objConditions, out strFilter);
             dsREDestinazione = ((ds740_015)(this._objDsContanier.Load(dsREDestinazione, dsREDestinazione._740_015.TableName, objConditions, strFilter, out drsRE, true)));
             if (((drsRE == null) 
@@ -224,7 +222,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
                 ds740_035 dsVODestinazione = new ds740_035();
                 ds740_035._740_035Row drVODestinazione = null;
                 DataRow[] drsVO;
-                ds740_035._740_035DataTable dtVODestinazione = dsVODestinazione._740_035;
                 this._PrepareCondition(dsVODestinazione._740_035.TableName, out objConditions, out strFilter);
                 dsVODestinazione = ((ds740_035)(this._objDsContanier.Load(dsVODestinazione, dsVODestinazione._740_035.TableName, objConditions, strFilter, out drsVO, true)));
                 if (((drsVO == null) 

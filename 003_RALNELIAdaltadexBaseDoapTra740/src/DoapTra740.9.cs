@@ -14,14 +14,12 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
        private void ConvertEcRow(DataRow dr)
         {
             dsTmpTraPF.X810ECRow dr0 = (dsTmpTraPF.X810ECRow)dr;
-            dsTmpTraPF.X810ECDataTable dt0 = _dsTmpTraPF.X810EC;
             Conditions objCond = null; String strCond = "";
 
             ds740_031 ds0 = new ds740_031();
             ds740_031._740_031Row dr1 = null;
 
             DataRow[] drc;
-            ds740_031._740_031DataTable dt1 = ds0._740_031;
             _PrepareCondition(ds0._740_031.TableName, out objCond, out strCond);
             ds0 = (ds740_031)_objDsContanier.Load(ds0, ds0._740_031.TableName, objCond, strCond, out drc, true);
             if (drc == null || drc.Length == 0)

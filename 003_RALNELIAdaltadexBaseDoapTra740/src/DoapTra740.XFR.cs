@@ -20,7 +20,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
         private void MapRgRow(DataRow dr)
         {
             dsTmpTraPF.X803RGRow drX803RG = (dsTmpTraPF.X803RGRow )dr;
-            dsTmpTraPF.X803RGDataTable dtX803RGDataTable = _dsTmpTraPF.X803RG;
             DataRow[] foundRows;
 
             Conditions conditions;
@@ -30,7 +29,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             //inserimento nuovo record 
             ds740_044 dsds740_044 = new ds740_044();
 
-            ds740_044._740_044DataTable dtds740_044 = dsds740_044._740_044;
             this._PrepareCondition(dsds740_044._740_044.TableName, out conditions, out condition);
             dsds740_044 = ( ds740_044) _objDsContanier.Load(dsds740_044, dsds740_044._740_044.TableName, conditions, condition,
                 out foundRows, true);           
@@ -398,7 +396,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             //inserimento nuovo record 
             ds740_035 dsds740_035 = new ds740_035();
 
-            ds740_035._740_035DataTable dtds740_035 = dsds740_035._740_035;
 
             this._PrepareCondition(dsds740_035._740_035.TableName, out conditions, out condition);
             dsds740_035 = ( ds740_035) _objDsContanier.Load(dsds740_035, dsds740_035._740_035.TableName, conditions, condition,
@@ -479,7 +476,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             //inserimento nuovo record 
             ds740_315 dsds740_315 = new ds740_315();
 
-            ds740_315._740_315DataTable dtds740_315 = dsds740_315._740_315;
 
             this._PrepareConditionSon(dsds740_315._740_315.TableName, out conditions, out condition);
             dsds740_315 = ( ds740_315) _objDsContanier.Load(dsds740_315, dsds740_315._740_315.TableName, conditions, condition,
@@ -539,7 +535,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             //inserimento nuovo record 
             ds740_244 dsds740_244 = new ds740_244();
 
-            ds740_244._740_244DataTable dtds740_244 = dsds740_244._740_244;
 
             this._PrepareConditionSon(dsds740_244._740_244.TableName, out conditions, out condition);
             dsds740_244 = ( ds740_244) _objDsContanier.Load(dsds740_244, dsds740_244._740_244.TableName, conditions, condition,
