@@ -16,7 +16,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
         #region _QuaLM
         private void _QuaLM(DataRow dr) {
             Conditions objBAcond;
-            string strOrderBy;
+            string strQuery4Ds;
 
             dsTmpTraPF.X815LMRow objLM = (dsTmpTraPF.X815LMRow)dr;
 
@@ -28,8 +28,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_058._740_058Row dr058;
             DataRow[] drA058;
 
-            _PrepareCondition(ds058._740_058.TableName, out objBAcond, out strOrderBy);
-            ds058 = (ds740_058)_objDsContanier.Load(ds058, ds058._740_058.TableName, objBAcond, strOrderBy, out drA058, true);
+            _PrepareCondition(ds058._740_058.TableName, out objBAcond, out strQuery4Ds);
+            ds058 = (ds740_058)_objDsContanier.Load(ds058, ds058._740_058.TableName, objBAcond, strQuery4Ds, out drA058, true);
 
             if (drA058 == null || drA058.Length == 0) {
                 dr058 = ds058._740_058.New_740_058Row();
@@ -146,8 +146,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_160._740_160Row dr160;
             DataRow[] drA160;
 
-            _PrepareConditionSon(ds160._740_160.TableName, out objBAcond, out strOrderBy);
-            ds160 = (ds740_160)_objDsContanier.Load(ds160, ds160._740_160.TableName, objBAcond, strOrderBy, out drA160, false);
+            _PrepareConditionSon(ds160._740_160.TableName, out objBAcond, out strQuery4Ds);
+            ds160 = (ds740_160)_objDsContanier.Load(ds160, ds160._740_160.TableName, objBAcond, strQuery4Ds, out drA160, false);
 
             if (drA160 == null || drA160.Length == 0) {
                 dr160 = ds160._740_160.New_740_160Row();
@@ -215,8 +215,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_035._740_035Row dr035;
             DataRow[] drA035;
 
-            _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
-            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
+            _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strQuery4Ds);
+            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strQuery4Ds, out drA035, true);
 
             if (drA035 == null || drA035.Length == 0) {
                 dr035 = ds035._740_035.New_740_035Row();
@@ -268,7 +268,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
         #region _QuaRS_Obblighi
         private void _QuaRS_Obblighi(DataRow dr) {
             Conditions objBAcond;
-            string strOrderBy;
+            string strQuery4Ds;
 
             dsTmpTraPF.X818RSRow objRS = (dsTmpTraPF.X818RSRow)dr;
 
@@ -280,8 +280,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_035._740_035Row dr035;
             DataRow[] drA035;
 
-            _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strOrderBy);
-            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strOrderBy, out drA035, true);
+            _PrepareCondition(ds035._740_035.TableName, out objBAcond, out strQuery4Ds);
+            ds035 = (ds740_035)_objDsContanier.Load(ds035, ds035._740_035.TableName, objBAcond, strQuery4Ds, out drA035, true);
 
             if (drA035 == null || drA035.Length == 0) {
                 dr035 = ds035._740_035.New_740_035Row();
@@ -299,8 +299,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             ds740_079._740_079Row dr079;
             DataRow[] drA079;
 
-            _PrepareConditionSon(ds079._740_079.TableName, out objBAcond, out strOrderBy);
-            ds079 = (ds740_079)_objDsContanier.Load(ds079, ds079._740_079.TableName, objBAcond, strOrderBy, out drA079, false);
+            _PrepareConditionSon(ds079._740_079.TableName, out objBAcond, out strQuery4Ds);
+            ds079 = (ds740_079)_objDsContanier.Load(ds079, ds079._740_079.TableName, objBAcond, strQuery4Ds, out drA079, false);
 
             dr079 = ds079._740_079.New_740_079Row();
             dr079.ChiavePadreDic = _drAnagragrafica740.KeyDic;

@@ -352,7 +352,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [001 variabili utili]
 			Conditions objConditions;
-			string strJoinTableName;
+			string strQuery4Ds;
 			#endregion
 
 			#region [SOURCE RECORD 807]
@@ -366,8 +366,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			#region [LOAD DATABASE]
 			ds740_048._740_048Row dr048;
 			DataRow[] sel048;
-			_PrepareCondition(ds048._740_048.TableName, out objConditions, out strJoinTableName);
-			ds048 = (ds740_048)_objDsContanier.Load(ds048, ds048._740_048.TableName, objConditions, strJoinTableName, out sel048, true);
+			_PrepareCondition(ds048._740_048.TableName, out objConditions, out strQuery4Ds);
+			ds048 = (ds740_048)_objDsContanier.Load(ds048, ds048._740_048.TableName, objConditions, strQuery4Ds, out sel048, true);
 
 			if (sel048!=null && sel048.Length!=0 )
 			{
@@ -421,7 +421,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [001 variabili utili]
 			Conditions objConditions;
-			string strJoinTableName;
+			string strQuery4Ds;
 			#endregion
 
 			#region [SOURCE RECORD 808]
@@ -435,8 +435,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			#region [LOAD DATABASE]
 			ds740_048._740_048Row dr048;
 			DataRow[] sel048;
-			_PrepareCondition(ds048._740_048.TableName, out objConditions, out strJoinTableName);
-			ds048 = (ds740_048)_objDsContanier.Load(ds048, ds048._740_048.TableName, objConditions, strJoinTableName, out sel048, true);
+			_PrepareCondition(ds048._740_048.TableName, out objConditions, out strQuery4Ds);
+			ds048 = (ds740_048)_objDsContanier.Load(ds048, ds048._740_048.TableName, objConditions, strQuery4Ds, out sel048, true);
 
 			if (sel048 != null && sel048.Length != 0)
 			{
@@ -454,8 +454,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			#region [LOAD DATABASE DETTAGLIO]
 			ds740_049 ds049 = new ds740_049();
-			_PrepareConditionSon(ds049._740_049.TableName, out objConditions, out strJoinTableName);
-			ds049 = (ds740_049)_objDsContanier.Load(ds049, ds049._740_049.TableName, objConditions, strJoinTableName, out sel048, false);
+			_PrepareConditionSon(ds049._740_049.TableName, out objConditions, out strQuery4Ds);
+			ds049 = (ds740_049)_objDsContanier.Load(ds049, ds049._740_049.TableName, objConditions, strQuery4Ds, out sel048, false);
 			
 			ds740_049._740_049Row dr049;
 			if (sel048 != null && sel048.Length != 0)

@@ -17,14 +17,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
         void _QuadroAcc(DataRow dr)
         {
             Conditions conWhere;
-            string strTableName;
+            string strQuery4Ds;
 
             dsTmpTraPF.X813AccRow drAcc = (dsTmpTraPF.X813AccRow)dr;
 
             ds740_030 ds740_030 = new ds740_030();
-            _PrepareCondition(ds740_030._740_030.TableName, out conWhere, out strTableName);
+            _PrepareCondition(ds740_030._740_030.TableName, out conWhere, out strQuery4Ds);
             System.Data.DataRow[] drr;
-            ds740_030 = (ds740_030)_objDsContanier.Load(ds740_030, ds740_030._740_030.TableName, conWhere, strTableName, out drr, true);
+            ds740_030 = (ds740_030)_objDsContanier.Load(ds740_030, ds740_030._740_030.TableName, conWhere, strQuery4Ds, out drr, true);
             ds740_030._740_030Row dr030;
             if (drr == null || drr.Length == 0)
             {
@@ -136,9 +136,9 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr030);
 
             ds740_152 ds740_152 = new ds740_152();
-            _PrepareCondition(ds740_152._740_152.TableName, out conWhere, out strTableName);
+            _PrepareCondition(ds740_152._740_152.TableName, out conWhere, out strQuery4Ds);
             System.Data.DataRow[] drr152;
-            ds740_152 = (ds740_152)_objDsContanier.Load(ds740_152, ds740_152._740_152.TableName, conWhere, strTableName, out drr152, true);
+            ds740_152 = (ds740_152)_objDsContanier.Load(ds740_152, ds740_152._740_152.TableName, conWhere, strQuery4Ds, out drr152, true);
             ds740_152._740_152Row dr152;
 
             if (drr152 == null || drr152.Length == 0)
@@ -193,14 +193,14 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
         void CompileLandIncomeSection(DataRow dr)
         {
             Conditions conWhere;
-            string strTableName;
+            string strQuery4Ds;
 
             dsTmpTraPF.X814RDRow drRD = (dsTmpTraPF.X814RDRow)dr;
 
             ds740_110 ds740_110 = new ds740_110();
-            _PrepareCondition(ds740_110._740_110.TableName, out conWhere, out strTableName);
+            _PrepareCondition(ds740_110._740_110.TableName, out conWhere, out strQuery4Ds);
             System.Data.DataRow[] drr;
-            ds740_110 = (ds740_110)_objDsContanier.Load(ds740_110, ds740_110._740_110.TableName, conWhere, strTableName, out drr, true);
+            ds740_110 = (ds740_110)_objDsContanier.Load(ds740_110, ds740_110._740_110.TableName, conWhere, strQuery4Ds, out drr, true);
             ds740_110._740_110Row dr740_110;
             if (drr == null || drr.Length == 0)
             {
@@ -253,9 +253,9 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr740_110);
 
             ds740_035 ds740_035 = new ds740_035();
-            _PrepareCondition(ds740_035._740_035.TableName, out conWhere, out strTableName);
+            _PrepareCondition(ds740_035._740_035.TableName, out conWhere, out strQuery4Ds);
             System.Data.DataRow[] drr35;
-            ds740_035 = (ds740_035)_objDsContanier.Load(ds740_035, ds740_035._740_035.TableName, conWhere, strTableName, out drr35, true);
+            ds740_035 = (ds740_035)_objDsContanier.Load(ds740_035, ds740_035._740_035.TableName, conWhere, strQuery4Ds, out drr35, true);
             ds740_035._740_035Row dr035;
 
             if (drr35 == null || drr35.Length == 0)
