@@ -210,7 +210,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 							_strCurrDich740 = _drAnagragrafica740.KeyDic;
 							_shrTipoDichiarazione = _drAnagragrafica740.TipoDich != 0 ? _drAnagragrafica740.TipoDich : _drAnagragrafica740.TipoDich_IRAP;
 							_objDsContanier.DichCorr = _strCurrDich740;
-							if (_shrTipoDichiarazione == 0) _shrTipoDichiarazione = (short)(shrTipoDichiarazione);
+							if (_shrTipoDichiarazione == 0) _shrTipoDichiarazione = shrTipoDichiarazione;
 							if (_shrTipoDichiarazione == 0) _shrTipoDichiarazione = 1;
 
 							if (bolCanDelPrecedenti)
@@ -371,8 +371,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			if (sel048!=null && sel048.Length!=0 )
 			{
-				DataRow[] selpkpadre = ((ds740_048._740_048DataTable)ds048._740_048
-					).Select("KeyCodFis='" + 
+				DataRow[] selpkpadre = ds048._740_048.Select("KeyCodFis='" + 
 					X807AC1Row.X807_CodFisC + "'");
 				if (selpkpadre != null && selpkpadre.Length != 0)
 				{
@@ -440,8 +439,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
 			if (sel048 != null && sel048.Length != 0)
 			{
-				DataRow[] selpkpadre = ((ds740_048._740_048DataTable)ds048._740_048
-					).Select("KeyCodFis='" +
+				DataRow[] selpkpadre = ds048._740_048.Select("KeyCodFis='" +
 					X808AC2Row.X808_CodFisC + "'");
 				if (selpkpadre != null && selpkpadre.Length != 0) dr048 = (ds740_048._740_048Row)(selpkpadre[0]);
 				else 
@@ -460,8 +458,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			ds740_049._740_049Row dr049;
 			if (sel048 != null && sel048.Length != 0)
 			{
-				DataRow[] selpkpadre = ((ds740_049._740_049DataTable)ds049._740_049
-					).Select("KeyCodFis='" +
+				DataRow[] selpkpadre = ds049._740_049.Select("KeyCodFis='" +
 					X808AC2Row.X808_CodFisF + "'");
 				if (selpkpadre != null && selpkpadre.Length != 0) dr049 = (ds740_049._740_049Row)(selpkpadre[0]);
 				else 
