@@ -43,7 +43,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			if (blnRet == true)
 				blnRet = _GetTabParamOK();
 
-			dynamic objUser = SHRGestioneUtenti.GetProg(SHRGestioneUtenti.Procedure.Dichiarazioni,
+			dynamic objProg = SHRGestioneUtenti.GetProg(SHRGestioneUtenti.Procedure.Dichiarazioni,
 												SHRGestioneUtenti.ProcedureAnno.Corrente,
 												"");
 
@@ -53,8 +53,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			{
 
 
-				if (!objUser.External && 		// non è un utente SAV
-						!System.IO.File.Exists(objUser.Drive + objUser.CompletePath + @"\" + objUser.FileName))
+				if (!objProg.External && 		// non è un utente SAV
+						!System.IO.File.Exists(objProg.Drive + objProg.CompletePath + @"\" + objProg.FileName))
 						blnRet = false;
 			}
 
