@@ -628,7 +628,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             strWriString = strWriString.TrimStart();
             intLen = strWriString.Length;
 
-            string intEnd2 = strWriString;
+            string strIndirizzoIntero = strWriString;
 
             strNumCiv = "";
             for (i = intLen- 1; i >= 0; i--)
@@ -643,7 +643,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             }
             lInd1 = strNumCiv.Any( c => Char.IsNumber(c));
             if (!(lInd1) || strNumCiv.Length > intLunNumCiv)
-            { strIndirizzo = intEnd2; strNumCiv = ""; }
+            { strIndirizzo = strIndirizzoIntero; strNumCiv = ""; }
 
             if (StringExtensions.Right(strIndirizzo,1) == ",") strIndirizzo = strIndirizzo.Substring(0, strIndirizzo.Length - 1); 
         }
