@@ -316,7 +316,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740 {
             #endregion
 
             if (dr079.AreaUpd) {
-                dr079.Provenienza = 1;
+                dr079.Provenienza = (short)Provenienza.CTB_Terzi;
                 if (dr079.RowState == DataRowState.Detached)
                     ds079._740_079.Add_740_079Row(dr079);
                 if (dr035.RowState == DataRowState.Detached) {
