@@ -184,19 +184,19 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
         {
             Conditions conditions;
             string sql;
-            ds740_072 ds1 = new ds740_072();
-            _PrepareCondition(ds1._740_072.TableName, out conditions, out sql);
+            ds740_072 ds72 = new ds740_072();
+            _PrepareCondition(ds72._740_072.TableName, out conditions, out sql);
             DataRow[] rows;
-            ds1 = (ds740_072)_objDsContanier.Load(ds1, ds1._740_072.TableName, conditions, sql, out rows , true );
+            ds72 = (ds740_072)_objDsContanier.Load(ds72, ds72._740_072.TableName, conditions, sql, out rows , true );
             if (rows != null && rows.Length>0)
             {
                 if ( ((ds740_072._740_072Row)rows[0]).Provenienza == 3 )
                     return true ;
             }
-            ds740_044 ds2 = new ds740_044();
-            _PrepareCondition(ds2._740_044.TableName, out conditions, out sql);
+            ds740_044 ds44 = new ds740_044();
+            _PrepareCondition(ds44._740_044.TableName, out conditions, out sql);
             DataRow[] rows1;
-            ds2 = (ds740_044)_objDsContanier.Load(ds2, ds2._740_044.TableName, conditions, sql, out rows1 , true );
+            ds44 = (ds740_044)_objDsContanier.Load(ds44, ds44._740_044.TableName, conditions, sql, out rows1 , true );
             if (rows1 != null && rows1.Length>0)
             {
                 if (((ds740_044._740_044Row)rows1[0]).Provenienza == 3)
