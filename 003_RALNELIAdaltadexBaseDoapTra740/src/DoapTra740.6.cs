@@ -29,7 +29,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 			Tracont.FileAsciiToDs(_dsTmpTraPF, FNAME, strTableName);
 			foreach (DataRow dr in _dsTmpTraPF.Tables[strTableName].Rows)
 			{
-				string strFilename = "";
+				string strQua = "";
 				string strCodFis = "";
 
 				short shrTipoDichiarazione = 0;
@@ -41,7 +41,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 				switch (strNameFile)
 				{
 					case "740-E":
-						strFilename = "E ";
+						strQua = "E ";
 
 						dsTmpTraPF.X802RERow X802RERow = (dsTmpTraPF.X802RERow)(dr);
 						strCodFis = 
@@ -55,7 +55,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-G":
-						strFilename = "G ";
+						strQua = "G ";
 
 						dsTmpTraPF.X803RGRow X803RGRow =(dsTmpTraPF.X803RGRow)(dr);
 						strCodFis = 
@@ -69,7 +69,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-F":
-						strFilename = "F ";
+						strQua = "F ";
 
 						dsTmpTraPF.X804RFRow X804RFRow =(dsTmpTraPF.X804RFRow)(dr);
 						strCodFis = 
@@ -83,7 +83,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-AC1":
-						strFilename = "C1";
+						strQua = "C1";
 
 						dsTmpTraPF.X807AC1Row X807AC1Row =(dsTmpTraPF.X807AC1Row)(dr);
 						strCodFis =
@@ -97,7 +97,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-AC2":
-						strFilename = "C2";
+						strQua = "C2";
 
 						dsTmpTraPF.X808AC2Row X808AC2Row = (dsTmpTraPF.X808AC2Row)(dr);
 						strCodFis =
@@ -111,7 +111,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-EC":
-						strFilename = "EC";
+						strQua = "EC";
 
 						dsTmpTraPF.X810ECRow X810ECRow = (dsTmpTraPF.X810ECRow)(dr);
 						strCodFis =
@@ -125,7 +125,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-ACC":
-						strFilename = "RN";
+						strQua = "RN";
 
 						dsTmpTraPF.X813AccRow X813AccRow = (dsTmpTraPF.X813AccRow)(dr);
 						strCodFis =
@@ -139,7 +139,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-D":
-						strFilename = "D ";
+						strQua = "D ";
 						dsTmpTraPF.X814RDRow X814RDRow = (dsTmpTraPF.X814RDRow)(dr);
 						strCodFis =
 							X814RDRow.X814_CodFis.TrimStart(new char[] { }).PadRight(16) +
@@ -152,7 +152,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-LM":
-						strFilename = "LM";
+						strQua = "LM";
 
 						dsTmpTraPF.X815LMRow X815LMRow = (dsTmpTraPF.X815LMRow)(dr);
 						strCodFis =
@@ -166,7 +166,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-RX":
-						strFilename = "RX";
+						strQua = "RX";
 
 						dsTmpTraPF.X817RXRow X817RXRow = (dsTmpTraPF.X817RXRow)(dr);
 						strCodFis =
@@ -180,7 +180,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 						break;
 
 					case "740-RS":
-						strFilename = "RS";
+						strQua = "RS";
 
 						dsTmpTraPF.X818RSRow X818RSRow = (dsTmpTraPF.X818RSRow)(dr);
 						strCodFis =
@@ -198,13 +198,13 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 				if (string.IsNullOrEmpty(_strFinEs)) _strFinEs = new string(' ', 8);
 
 				_strCurrCodFis = strCodFis;
-				if (_RecuperoDichiarazione(swFileLog, strCodFis, strFilename, shrTipoDichiarazione, out eMod, ref bolCanDelPrecedenti, ref bolCanUpdAll))
+				if (_RecuperoDichiarazione(swFileLog, strCodFis, strQua, shrTipoDichiarazione, out eMod, ref bolCanDelPrecedenti, ref bolCanUpdAll))
 				{
 					switch (eMod)
 					{
 						case Modalita.Inserimento:
 							// scrivo in log
-							_Message(swFileLog, "", 5, strFilename, strCodFis, "", "");
+							_Message(swFileLog, "", 5, strQua, strCodFis, "", "");
 							break;
 						case Modalita.Variazione:
 							_strCurrDich740 = _drAnagragrafica740.KeyDic;
@@ -316,27 +316,27 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 											if (_intFlagQuadroChiuso == 0)
 											{
 												if (strPrecodDich.Trim() != "") { }
-												else _Message(swFileLog, _strCurrDich740, 1, strFilename, strCodFis, "", "");
+												else _Message(swFileLog, _strCurrDich740, 1, strQua, strCodFis, "", "");
 											}
 											else
 											{
-												_Message(swFileLog, _strCurrDich740, _intFlagQuadroChiuso, strFilename, strCodFis, "", "");
+												_Message(swFileLog, _strCurrDich740, _intFlagQuadroChiuso, strQua, strCodFis, "", "");
 											}
 										}
 									}
 									else
 									{
-										_Message(swFileLog, _strCurrDich740, 2, strFilename, strCodFis, "", "");
+										_Message(swFileLog, _strCurrDich740, 2, strQua, strCodFis, "", "");
 									}
 								}
 								else
 								{
-									_Message(swFileLog, _strCurrDich740, 4, strFilename, strCodFis, "", "");
+									_Message(swFileLog, _strCurrDich740, 4, strQua, strCodFis, "", "");
 								}
 							}
 							else 
 							{
-								_Message(swFileLog, _strCurrDich740, 11, strFilename, strCodFis, "", "");
+								_Message(swFileLog, _strCurrDich740, 11, strQua, strCodFis, "", "");
 							}
 							break;
 					}
