@@ -43,8 +43,8 @@ namespace Tra740.Tests
             for (int i = 0; i < intAziende; i++)
                 Esegui("INSERT INTO ITCONTABTAB.T001Aziende VALUES (@p0, @p1)", intAzienda + i, intNumIdAna);
             Esegui("DELETE FROM " + strArc + ".A050Esercizi");
-            Esegui("INSERT INTO " + strArc + ".A050Esercizi VALUES (@p0, @p1, 1, @p2, NULL, @p3)",
-                intAzienda, new DateTime(int.Parse(CommonLibrary.Ambient.Anno_Prec), 12, 31), intModello, DateTime.Now);
+            Esegui("INSERT INTO " + strArc + ".A050Esercizi VALUES (@p0, @p1, @p4, @p2, NULL, @p3)",
+                intAzienda, new DateTime(int.Parse(CommonLibrary.Ambient.Anno_Prec), 12, 31), intModello, DateTime.Now, strCaso == "ExpAutoNullo" ? (object)DBNull.Value : true);
 
             dsAnagrafica740 ds = new dsAnagrafica740();
             dsAnagrafica740._740_001Row dr001 = ds._740_001.New_740_001Row();
@@ -113,6 +113,7 @@ namespace Tra740.Tests
         [InlineData("Modello3", 1, 3)]
         [InlineData("ContabAssente", 1, 4)]
         [InlineData("DataContabSuccessiva", 1, 4)]
+        [InlineData("ExpAutoNullo", 1, 4)]
         public void Esportazione_ControlliPreventiviFalso(string strCaso, int intAziende, int intModello)
         {
             DoapTra740 objTra740 = Prepara(new Ambiente(), strCaso, intAziende, intModello);
