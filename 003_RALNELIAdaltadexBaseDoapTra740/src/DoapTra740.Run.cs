@@ -34,7 +34,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             bool blnOnline = false;
             bool blnCreaAssociazione;
             string strTipoOperatore;
-            string strDatadiComodo;
+            string strStampaLog;
             Int16 shtPF = 0, // 0: CTB 1: PF
                   shtCTB = 0; // 0: terzi 1: Quatelor (anche parziale)
             Task myTask = null;
@@ -65,7 +65,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             _strDCon = _strDCon.Replace('~', ' ');
             _strNumArc740 = aCommandLine[4];
             strTipoOperatore = aCommandLine[5];
-            strDatadiComodo = aCommandLine[6];
+            strStampaLog = aCommandLine[6];
             blnCreaAssociazione = (aCommandLine[7] == "1");
 
             if (aCommandLine.Length >= 9)
@@ -184,7 +184,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             if (SHRGestioneUtenti.User.Number == 0)
             {
                 // Non ci sono i presupposti per continuare
-                if (strDatadiComodo == "1")
+                if (strStampaLog == "1")
                     Utils.PrintFile(strNomeFileTraA, true, _strDrvPrg740);
                 _objProfile.EndTime_Net("Tempo Totale TRACONT");
                 return false;
@@ -229,7 +229,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             if (_CheckConversione(dsAnagrafica740._740_001.TableName))
             {
                 intErrore = 3;
-                if (strDatadiComodo != "1")
+                if (strStampaLog != "1")
                     MessageBox.Show(_objConf.GetStringa("95213"));
             }
             if (blnCreaAssociazione)
@@ -337,7 +337,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             pwFileLog.Close();
 
 
-            if (strDatadiComodo == "1")
+            if (strStampaLog == "1")
                 Utils.PrintFile(strNomeFileTraA, true, _strDrvPrg740);
 
             _objProfile.EndTime_Net("Tempo Totale TRACONT");
