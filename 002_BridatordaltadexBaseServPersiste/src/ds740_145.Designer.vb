@@ -467,515 +467,515 @@ Public Class ds740_145
     
     Public Property FLAG() As String
       Get
-        Dim cck As DataColumn = dt740_145.FLAGColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.FLAGColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.FLAGColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.FLAGColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.FLAGColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.FLAGColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property DatVar() As String
       Get
-        Dim cck As DataColumn = dt740_145.DatVarColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.DatVarColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.DatVarColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.DatVarColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.DatVarColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.DatVarColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property OraVar() As String
       Get
-        Dim cck As DataColumn = dt740_145.OraVarColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.OraVarColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.OraVarColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.OraVarColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.OraVarColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.OraVarColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property FlagEdit() As String
       Get
-        Dim cck As DataColumn = dt740_145.FlagEditColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.FlagEditColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.FlagEditColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.FlagEditColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.FlagEditColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.FlagEditColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property ChiavePadreDic() As String
       Get
-        Dim cck As DataColumn = dt740_145.ChiavePadreDicColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiavePadreDicColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiavePadreDicColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ChiavePadreDicColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiavePadreDicColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ChiavePadreDicColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property ChiavePadreCustom() As String
       Get
-        Dim cck As DataColumn = dt740_145.ChiavePadreCustomColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiavePadreCustomColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiavePadreCustomColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ChiavePadreCustomColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiavePadreCustomColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ChiavePadreCustomColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property ChiaveCustom() As String
       Get
-        Dim cck As DataColumn = dt740_145.ChiaveCustomColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiaveCustomColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiaveCustomColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ChiaveCustomColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ChiaveCustomColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ChiaveCustomColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property Valore() As Long
       Get
-        Dim cck As DataColumn = dt740_145.ValoreColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ValoreColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ValoreColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ValoreColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ValoreColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ValoreColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property Valore(bolNegative As Boolean) As Long
       Get
-        Dim cck As DataColumn = dt740_145.ValoreColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ValoreColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ValoreColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property Imposta() As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ImpostaColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ImpostaColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property Imposta(bolNegative As Boolean) As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property ImpostaVers() As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaVersColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaVersColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ImpostaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaVersColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ImpostaVersColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property ImpostaVers(bolNegative As Boolean) As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaVersColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaVersColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property ImpostaDaVers() As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaDaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaDaVersColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaDaVersColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.ImpostaDaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaDaVersColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.ImpostaDaVersColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property ImpostaDaVers(bolNegative As Boolean) As Long
       Get
-        Dim cck As DataColumn = dt740_145.ImpostaDaVersColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.ImpostaDaVersColumn
+        Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaDaVersColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property Rate() As String
       Get
-        Dim cck As DataColumn = dt740_145.RateColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RateColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.RateColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RateColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RateColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RateColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property Versamento() As String
       Get
-        Dim cck As DataColumn = dt740_145.VersamentoColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.VersamentoColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.VersamentoColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.VersamentoColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.VersamentoColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.VersamentoColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property Calc_T() As Short
       Get
-        Dim cck As DataColumn = dt740_145.Calc_TColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Calc_TColumn
+        Dim objValue As Object = Me(col)
         Dim f As Short = Me.GetFieldShort(objValue, dt740_145.Calc_TColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
         If Not ("0|1".Contains(value.ToString())) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_T della tabella 740_145", value.ToString()))
         Else
-          Dim cck As DataColumn = dt740_145.Calc_TColumn
-          Dim objValue As Object = Me(cck)
+          Dim col As DataColumn = dt740_145.Calc_TColumn
+          Dim objValue As Object = Me(col)
           Me.SetField(objValue, value, dt740_145.Calc_TColumn.ColumnName)
-          Me(cck) = objValue
+          Me(col) = objValue
         End If
       End Set
     End Property
     
     Public Property VersRataI() As String
       Get
-        Dim cck As DataColumn = dt740_145.VersRataIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.VersRataIColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.VersRataIColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.VersRataIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.VersRataIColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.VersRataIColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property RataI() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataI(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataII() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIIColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataII(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataIIInt() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIntColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIntColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIntColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIIIntColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataIIInt(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIntColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIntColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataIITot() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIITotColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIITotColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIITotColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIITotColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataIITot(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIITotColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIITotColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataIII() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIIIColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataIII(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataIIIInt() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIIntColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIIntColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIIntColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIIIIntColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataIIIInt(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIIIntColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIIIntColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIIntColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property RataIIITot() As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIITotColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIITotColumn.ColumnName, False)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.RataIIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIITotColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.RataIIITotColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public ReadOnly Property RataIIITot(bolNegative As Boolean) As Decimal
       Get
-        Dim cck As DataColumn = dt740_145.RataIIITotColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.RataIIITotColumn
+        Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIITotColumn.ColumnName, bolNegative)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
     End Property
     
     Public Property Sys_NumArc() As String
       Get
-        Dim cck As DataColumn = dt740_145.Sys_NumArcColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_NumArcColumn
+        Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.Sys_NumArcColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.Sys_NumArcColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_NumArcColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.Sys_NumArcColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property Sys_Identity() As Integer
       Get
-        Dim cck As DataColumn = dt740_145.Sys_IdentityColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_IdentityColumn
+        Dim objValue As Object = Me(col)
         Dim f As Integer = Me.GetFieldInt(objValue, dt740_145.Sys_IdentityColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.Sys_IdentityColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_IdentityColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.Sys_IdentityColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
     Public Property Sys_NumDic() As Integer
       Get
-        Dim cck As DataColumn = dt740_145.Sys_NumDicColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_NumDicColumn
+        Dim objValue As Object = Me(col)
         Dim f As Integer = Me.GetFieldInt(objValue, dt740_145.Sys_NumDicColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
         Return f
       End Get
       Set
-        Dim cck As DataColumn = dt740_145.Sys_NumDicColumn
-        Dim objValue As Object = Me(cck)
+        Dim col As DataColumn = dt740_145.Sys_NumDicColumn
+        Dim objValue As Object = Me(col)
         Me.SetField(objValue, value, dt740_145.Sys_NumDicColumn.ColumnName)
-        Me(cck) = objValue
+        Me(col) = objValue
       End Set
     End Property
     
