@@ -733,120 +733,120 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property FLAG As String
             Get
-                Dim edc As DataColumn = dt740_092.FLAGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FLAGColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.FLAGColumn.ColumnName)
                 ' The value is written back to the column after GetFieldString, so any change the
                 ' helper makes to currObj ends up in the row. Because this is an indexer write,
-                ' ColumnChanging and ColumnChanged fire even on a plain read. Reading Me(edc)
+                ' ColumnChanging and ColumnChanged fire even on a plain read. Reading Me(col)
                 ' fails on a row in Deleted state, so none of these getters work on deleted rows.
                 ' Every accessor below follows the same read, convert and write-back steps.
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.FLAGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FLAGColumn
+                Dim currObj As Object = Me(col)
                 ' The new value reaches the row only through currObj. SetField has to place it
                 ' there, because the next line stores currObj, not value.
                 SetField(currObj, value, dt740_092.FLAGColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property DatVar As String
             Get
-                Dim edc As DataColumn = dt740_092.DatVarColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DatVarColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.DatVarColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.DatVarColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DatVarColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.DatVarColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property OraVar As String
             Get
-                Dim edc As DataColumn = dt740_092.OraVarColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.OraVarColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.OraVarColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.OraVarColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.OraVarColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.OraVarColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property FlagEdit As String
             Get
-                Dim edc As DataColumn = dt740_092.FlagEditColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FlagEditColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.FlagEditColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.FlagEditColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FlagEditColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.FlagEditColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property ChiavePadreDic As String
             Get
-                Dim edc As DataColumn = dt740_092.ChiavePadreDicColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiavePadreDicColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiavePadreDicColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.ChiavePadreDicColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiavePadreDicColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ChiavePadreDicColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property ChiavePadreCustom As String
             Get
-                Dim edc As DataColumn = dt740_092.ChiavePadreCustomColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiavePadreCustomColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiavePadreCustomColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.ChiavePadreCustomColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiavePadreCustomColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ChiavePadreCustomColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property ChiaveCustom As String
             Get
-                Dim edc As DataColumn = dt740_092.ChiaveCustomColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiaveCustomColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiaveCustomColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.ChiaveCustomColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ChiaveCustomColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ChiaveCustomColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
@@ -856,10 +856,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
         ''' </summary>
         Public Property Calcolo As Int16
             Get
-                Dim edc As DataColumn = dt740_092.CalcoloColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CalcoloColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.CalcoloColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -874,75 +874,75 @@ Imports Bridator.Framework.Base.Serv_DefBase
                     ' the caller cannot tell from the call that nothing was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_092", value.ToString()), vbOKOnly)
                 Else
-                    Dim edc As DataColumn = dt740_092.CalcoloColumn
-                    Dim currObj As Object = Me(edc)
+                    Dim col As DataColumn = dt740_092.CalcoloColumn
+                    Dim currObj As Object = Me(col)
                     SetField(currObj, value, dt740_092.CalcoloColumn.ColumnName)
-                    Me(edc) = currObj
+                    Me(col) = currObj
                 End If
             End Set
         End Property
 
         Public Property CodZFU As String
             Get
-                Dim edc As DataColumn = dt740_092.CodZFUColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CodZFUColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.CodZFUColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.CodZFUColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CodZFUColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.CodZFUColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property PerImp As Int16
             Get
-                Dim edc As DataColumn = dt740_092.PerImpColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PerImpColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.PerImpColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
-                Dim edc As DataColumn = dt740_092.PerImpColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PerImpColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.PerImpColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property Dip As Int16
             Get
-                Dim edc As DataColumn = dt740_092.DipColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DipColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.DipColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
-                Dim edc As DataColumn = dt740_092.DipColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DipColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.DipColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property ReddZFU As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFUColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFUColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFUColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddZFUColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFUColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddZFUColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
@@ -952,10 +952,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
         ''' </summary>
         Public ReadOnly Property ReddZFU(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFUColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFUColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFUColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -963,26 +963,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddZFU_RG As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RGColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RGColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddZFU_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RGColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddZFU_RGColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddZFU_RG(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RGColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RGColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -990,26 +990,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddZFU_RF As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RFColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RFColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddZFU_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RFColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddZFU_RFColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddZFU_RF(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_RFColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RFColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1017,26 +1017,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property LimMaxAgev As Int64
             Get
-                Dim edc As DataColumn = dt740_092.LimMaxAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.LimMaxAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.LimMaxAgevColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.LimMaxAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.LimMaxAgevColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.LimMaxAgevColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property LimMaxAgev(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.LimMaxAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.LimMaxAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.LimMaxAgevColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1044,26 +1044,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property PercAgev As Decimal
             Get
-                Dim edc As DataColumn = dt740_092.PercAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercAgevColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Decimal)
-                Dim edc As DataColumn = dt740_092.PercAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercAgevColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.PercAgevColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property PercAgev(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim edc As DataColumn = dt740_092.PercAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercAgevColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1071,26 +1071,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddFruito As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruitoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruitoColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruitoColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruitoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruitoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruitoColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1098,52 +1098,52 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddFruito_RH As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruito_RHColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito_RH(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
 
         Public Property ReddFruito_RHProf As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHProfColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHProfColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHProfColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHProfColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHProfColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruito_RHProfColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito_RHProf(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RHProfColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RHProfColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHProfColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1151,26 +1151,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddFruito_RG As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RGColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RGColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruito_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RGColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruito_RGColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito_RG(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RGColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RGColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RGColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1178,26 +1178,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddFruito_RF As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RFColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RFColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruito_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RFColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruito_RFColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito_RF(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_RFColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_RFColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RFColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1205,26 +1205,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property AmmAgev As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.AmmAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.AmmAgevColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property AmmAgev(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmAgevColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1232,26 +1232,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property AmmUtAcc As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmUtAccColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmUtAccColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmUtAccColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.AmmUtAccColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmUtAccColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.AmmUtAccColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property AmmUtAcc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmUtAccColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmUtAccColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmUtAccColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1259,26 +1259,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property Differenza As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DifferenzaColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DifferenzaColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DifferenzaColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.DifferenzaColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DifferenzaColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.DifferenzaColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property Differenza(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DifferenzaColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DifferenzaColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DifferenzaColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1286,26 +1286,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property FlagReddFruito As Int16
             Get
-                Dim edc As DataColumn = dt740_092.FlagReddFruitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FlagReddFruitoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.FlagReddFruitoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
-                Dim edc As DataColumn = dt740_092.FlagReddFruitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.FlagReddFruitoColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.FlagReddFruitoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property Provenienza As Int16
             Get
-                Dim edc As DataColumn = dt740_092.ProvenienzaColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ProvenienzaColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.ProvenienzaColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -1316,52 +1316,52 @@ Imports Bridator.Framework.Base.Serv_DefBase
                     ' keeps bridator old value and no error reaches the caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_092", value.ToString()), vbOKOnly)
                 Else
-                    Dim edc As DataColumn = dt740_092.ProvenienzaColumn
-                    Dim currObj As Object = Me(edc)
+                    Dim col As DataColumn = dt740_092.ProvenienzaColumn
+                    Dim currObj As Object = Me(col)
                     SetField(currObj, value, dt740_092.ProvenienzaColumn.ColumnName)
-                    Me(edc) = currObj
+                    Me(col) = currObj
                 End If
             End Set
         End Property
 
         Public Property CodFis As String
             Get
-                Dim edc As DataColumn = dt740_092.CodFisColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CodFisColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.CodFisColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.CodFisColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CodFisColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.CodFisColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property PercImpr As Decimal
             Get
-                Dim edc As DataColumn = dt740_092.PercImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercImprColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercImprColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Decimal)
-                Dim edc As DataColumn = dt740_092.PercImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercImprColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.PercImprColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property PercImpr(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim edc As DataColumn = dt740_092.PercImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.PercImprColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercImprColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1369,26 +1369,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddEseImpr As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddEseImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddEseImprColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddEseImprColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddEseImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddEseImprColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddEseImprColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddEseImpr(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddEseImprColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddEseImprColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddEseImprColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1396,26 +1396,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddZFU_RE As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_REColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_REColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddZFU_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_REColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddZFU_REColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddZFU_RE(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddZFU_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddZFU_REColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_REColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1423,26 +1423,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ReddFruito_RE As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_REColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_REColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.ReddFruito_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_REColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ReddFruito_REColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property ReddFruito_RE(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.ReddFruito_REColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ReddFruito_REColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_REColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1450,42 +1450,42 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property CalcEccSaldoF24 As Int16
             Get
-                Dim edc As DataColumn = dt740_092.CalcEccSaldoF24Column
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CalcEccSaldoF24Column
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.CalcEccSaldoF24Column.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
-                Dim edc As DataColumn = dt740_092.CalcEccSaldoF24Column
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.CalcEccSaldoF24Column
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.CalcEccSaldoF24Column.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property EccSaldoF24 As Int64
             Get
-                Dim edc As DataColumn = dt740_092.EccSaldoF24Column
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccSaldoF24Column
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccSaldoF24Column.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.EccSaldoF24Column
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccSaldoF24Column
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.EccSaldoF24Column.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property EccSaldoF24(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.EccSaldoF24Column
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccSaldoF24Column
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccSaldoF24Column.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1493,26 +1493,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property AmmAgevolazione As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmAgevolazioneColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevolazioneColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevolazioneColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.AmmAgevolazioneColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevolazioneColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.AmmAgevolazioneColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property AmmAgevolazione(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.AmmAgevolazioneColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.AmmAgevolazioneColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevolazioneColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1520,26 +1520,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property EccVersSaldo As Int64
             Get
-                Dim edc As DataColumn = dt740_092.EccVersSaldoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccVersSaldoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccVersSaldoColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.EccVersSaldoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccVersSaldoColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.EccVersSaldoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property EccVersSaldo(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.EccVersSaldoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.EccVersSaldoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccVersSaldoColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1547,26 +1547,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property DiffSeguito As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DiffSeguitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffSeguitoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffSeguitoColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.DiffSeguitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffSeguitoColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.DiffSeguitoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property DiffSeguito(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DiffSeguitoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffSeguitoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffSeguitoColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1574,26 +1574,26 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property DiffDaVersare As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DiffDaVersareColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffDaVersareColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffDaVersareColumn.ColumnName, False)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
-                Dim edc As DataColumn = dt740_092.DiffDaVersareColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffDaVersareColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.DiffDaVersareColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public ReadOnly Property DiffDaVersare(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim edc As DataColumn = dt740_092.DiffDaVersareColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.DiffDaVersareColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffDaVersareColumn.ColumnName, bolNegative)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1601,33 +1601,33 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property ProStato As Int16
             Get
-                Dim edc As DataColumn = dt740_092.ProStatoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ProStatoColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.ProStatoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
-                Dim edc As DataColumn = dt740_092.ProStatoColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.ProStatoColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.ProStatoColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property Sys_NumArc As String
             Get
-                Dim edc As DataColumn = dt740_092.Sys_NumArcColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_NumArcColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.Sys_NumArcColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
-                Dim edc As DataColumn = dt740_092.Sys_NumArcColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_NumArcColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.Sys_NumArcColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
@@ -1637,33 +1637,33 @@ Imports Bridator.Framework.Base.Serv_DefBase
         ''' </summary>
         Public Property Sys_Identity As Int32
             Get
-                Dim edc As DataColumn = dt740_092.Sys_IdentityColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_IdentityColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int32 = GetFieldInt(currObj, dt740_092.Sys_IdentityColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int32)
-                Dim edc As DataColumn = dt740_092.Sys_IdentityColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_IdentityColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.Sys_IdentityColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
         Public Property Sys_NumDic As Int32
             Get
-                Dim edc As DataColumn = dt740_092.Sys_NumDicColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_NumDicColumn
+                Dim currObj As Object = Me(col)
                 Dim retVar As Int32 = GetFieldInt(currObj, dt740_092.Sys_NumDicColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int32)
-                Dim edc As DataColumn = dt740_092.Sys_NumDicColumn
-                Dim currObj As Object = Me(edc)
+                Dim col As DataColumn = dt740_092.Sys_NumDicColumn
+                Dim currObj As Object = Me(col)
                 SetField(currObj, value, dt740_092.Sys_NumDicColumn.ColumnName)
-                Me(edc) = currObj
+                Me(col) = currObj
             End Set
         End Property
 
