@@ -12,48 +12,48 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_ComDom() As String
             Get
-                Dim pc As DataColumn = dt740_111.N6_ComDomColumn
-                Return GetFieldString(Me.Item(pc), dt740_111.N6_ComDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ComDomColumn
+                Return GetFieldString(Me.Item(col), dt740_111.N6_ComDomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim pc As DataColumn = dt740_111.N6_ComDomColumn
+                Dim col As DataColumn = dt740_111.N6_ComDomColumn
                 ' The write reaches the row only through SetField. If bridator first parameter is
-                ' ByRef, VB copies the result back into Me.Item(pc) after the call. Replacing
-                ' Me.Item(pc) with a local variable would then silently lose the write.
-                SetField(Me.Item(pc), Value, dt740_111.N6_ComDomColumn.ColumnName)
+                ' ByRef, VB copies the result back into Me.Item(col) after the call. Replacing
+                ' Me.Item(col) with a local variable would then silently lose the write.
+                SetField(Me.Item(col), Value, dt740_111.N6_ComDomColumn.ColumnName)
             End Set
         End Property
 
         Public Property N6_ProDom() As String
             Get
-                Dim pc As DataColumn = dt740_111.N6_ProDomColumn
-                Return GetFieldString(Me.Item(pc), dt740_111.N6_ProDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ProDomColumn
+                Return GetFieldString(Me.Item(col), dt740_111.N6_ProDomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim pc As DataColumn = dt740_111.N6_ProDomColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_ProDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ProDomColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_ProDomColumn.ColumnName)
             End Set
         End Property
 
         Public Property N6_IndDom() As String
             Get
-                Dim pc As DataColumn = dt740_111.N6_IndDomColumn
-                Return GetFieldString(Me.Item(pc), dt740_111.N6_IndDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_IndDomColumn
+                Return GetFieldString(Me.Item(col), dt740_111.N6_IndDomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim pc As DataColumn = dt740_111.N6_IndDomColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_IndDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_IndDomColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_IndDomColumn.ColumnName)
             End Set
         End Property
 
         Public Property N6_CapDom() As String
             Get
-                Dim pc As DataColumn = dt740_111.N6_CapDomColumn
-                Return GetFieldString(Me.Item(pc), dt740_111.N6_CapDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_CapDomColumn
+                Return GetFieldString(Me.Item(col), dt740_111.N6_CapDomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim pc As DataColumn = dt740_111.N6_CapDomColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_CapDomColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_CapDomColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_CapDomColumn.ColumnName)
             End Set
         End Property
 
@@ -63,12 +63,12 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_Quota() As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuotaColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.N6_QuotaColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuotaColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.N6_QuotaColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
-                Dim pc As DataColumn = dt740_111.N6_QuotaColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuotaColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuotaColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuotaColumn.ColumnName)
             End Set
         End Property
 
@@ -80,8 +80,8 @@ Partial Public Class ds740_111
         ''' </summary>
         Public ReadOnly Property N6_Quota(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuotaColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.N6_QuotaColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuotaColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.N6_QuotaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -90,19 +90,19 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_QuotaPer() As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuotaPerColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.N6_QuotaPerColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuotaPerColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.N6_QuotaPerColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
-                Dim pc As DataColumn = dt740_111.N6_QuotaPerColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuotaPerColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuotaPerColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuotaPerColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuotaPer(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuotaPerColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.N6_QuotaPerColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuotaPerColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.N6_QuotaPerColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -112,12 +112,12 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_GGPer() As Int16
             Get
-                Dim pc As DataColumn = dt740_111.N6_GGPerColumn
-                Return GetFieldShort(Me.Item(pc), dt740_111.N6_GGPerColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_GGPerColumn
+                Return GetFieldShort(Me.Item(col), dt740_111.N6_GGPerColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
-                Dim pc As DataColumn = dt740_111.N6_GGPerColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_GGPerColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_GGPerColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_GGPerColumn.ColumnName)
             End Set
         End Property
 
@@ -128,12 +128,12 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_QuoImp() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoImpColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoImpColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoImpColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoImpColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoImpColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoImpColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoImpColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoImpColumn.ColumnName)
             End Set
         End Property
 
@@ -142,8 +142,8 @@ Partial Public Class ds740_111
         ''' </summary>
         Public ReadOnly Property N6_QuoImp(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoImpColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoImpColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoImpColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -153,109 +153,109 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_ReddEseZFU() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ReddEseZFUColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ReddEseZFUColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_ReddEseZFUColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ReddEseZFUColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_ReddEseZFUColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_ReddEseZFUColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ReddEseZFUColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_ReddEseZFUColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_ReddEseZFU(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ReddEseZFUColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ReddEseZFUColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_ReddEseZFUColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ReddEseZFUColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_QuoRit() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoRitColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoRitColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoRitColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoRitColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoRitColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoRitColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoRitColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoRitColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuoRit(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoRitColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoRitColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoRitColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoRitColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_QuoCre() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoCreColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoCreColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoCreColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoCreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoCreColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoCreColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoCreColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoCreColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuoCre(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoCreColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoCreColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoCreColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoCreColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_UtiCreLim() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_UtiCreLimColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_UtiCreLimColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_UtiCreLimColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_UtiCreLimColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_UtiCreLimColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_UtiCreLimColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_UtiCreLimColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_UtiCreLimColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_UtiCreLim(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_UtiCreLimColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_UtiCreLimColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_UtiCreLimColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_UtiCreLimColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_EccImp() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_EccImpColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_EccImpColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_EccImpColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_EccImpColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_EccImpColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_EccImpColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_EccImpColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_EccImpColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_EccImp(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_EccImpColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_EccImpColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_EccImpColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_EccImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_AccVers() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_AccVersColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_AccVersColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_AccVersColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_AccVersColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_AccVersColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_AccVersColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_AccVersColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_AccVersColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_AccVers(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_AccVersColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_AccVersColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_AccVersColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_AccVersColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -265,37 +265,37 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_QuoImp_Ires() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoImp_IresColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoImp_IresColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoImp_IresColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoImp_IresColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoImp_IresColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoImp_IresColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoImp_IresColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoImp_IresColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuoImp_Ires(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoImp_IresColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoImp_IresColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoImp_IresColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoImp_IresColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_QuoMin() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoMinColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoMinColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoMinColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoMinColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoMinColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoMinColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoMinColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoMinColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuoMin(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoMinColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoMinColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoMinColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoMinColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -304,37 +304,37 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_QuoMin_Ires() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoMin_IresColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoMin_IresColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_QuoMin_IresColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoMin_IresColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_QuoMin_IresColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_QuoMin_IresColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_QuoMin_IresColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_QuoMin_IresColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_QuoMin_Ires(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_QuoMin_IresColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_QuoMin_IresColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_QuoMin_IresColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_QuoMin_IresColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_DiCuiNoUti() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_DiCuiNoUtiColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_DiCuiNoUtiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_DiCuiNoUtiColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_DiCuiNoUtiColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_DiCuiNoUti(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_DiCuiNoUtiColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_DiCuiNoUtiColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_DiCuiNoUtiColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -344,37 +344,37 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property N6_ACE() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ACEColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ACEColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_ACEColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ACEColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_ACEColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_ACEColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ACEColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_ACEColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_ACE(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ACEColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ACEColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_ACEColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ACEColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property N6_ImpContrEst() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ImpContrEstColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ImpContrEstColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.N6_ImpContrEstColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ImpContrEstColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.N6_ImpContrEstColumn
-                SetField(Me.Item(pc), Value, dt740_111.N6_ImpContrEstColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.N6_ImpContrEstColumn
+                SetField(Me.Item(col), Value, dt740_111.N6_ImpContrEstColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property N6_ImpContrEst(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.N6_ImpContrEstColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.N6_ImpContrEstColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.N6_ImpContrEstColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.N6_ImpContrEstColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -383,19 +383,19 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property PerPart() As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.PerPartColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.PerPartColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.PerPartColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.PerPartColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
-                Dim pc As DataColumn = dt740_111.PerPartColumn
-                SetField(Me.Item(pc), Value, dt740_111.PerPartColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.PerPartColumn
+                SetField(Me.Item(col), Value, dt740_111.PerPartColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property PerPart(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim pc As DataColumn = dt740_111.PerPartColumn
-                Return GetFieldDec(Me.Item(pc), dt740_111.PerPartColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.PerPartColumn
+                Return GetFieldDec(Me.Item(col), dt740_111.PerPartColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -404,19 +404,19 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property ACE() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ACEColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ACEColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.ACEColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ACEColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.ACEColumn
-                SetField(Me.Item(pc), Value, dt740_111.ACEColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.ACEColumn
+                SetField(Me.Item(col), Value, dt740_111.ACEColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property ACE(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ACEColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ACEColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.ACEColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ACEColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -425,19 +425,19 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property ReddEseZFU() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ReddEseZFUColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ReddEseZFUColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.ReddEseZFUColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ReddEseZFUColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.ReddEseZFUColumn
-                SetField(Me.Item(pc), Value, dt740_111.ReddEseZFUColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.ReddEseZFUColumn
+                SetField(Me.Item(col), Value, dt740_111.ReddEseZFUColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property ReddEseZFU(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ReddEseZFUColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ReddEseZFUColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.ReddEseZFUColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ReddEseZFUColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -447,19 +447,19 @@ Partial Public Class ds740_111
         ''' </summary>
         Public Property ReddAgeZES() As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ReddAgeZESColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ReddAgeZESColumn.ColumnName, False)
+                Dim col As DataColumn = dt740_111.ReddAgeZESColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ReddAgeZESColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
-                Dim pc As DataColumn = dt740_111.ReddAgeZESColumn
-                SetField(Me.Item(pc), Value, dt740_111.ReddAgeZESColumn.ColumnName)
+                Dim col As DataColumn = dt740_111.ReddAgeZESColumn
+                SetField(Me.Item(col), Value, dt740_111.ReddAgeZESColumn.ColumnName)
             End Set
         End Property
 
         Public ReadOnly Property ReddAgeZES(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim pc As DataColumn = dt740_111.ReddAgeZESColumn
-                Return GetFieldlong(Me.Item(pc), dt740_111.ReddAgeZESColumn.ColumnName, bolNegative)
+                Dim col As DataColumn = dt740_111.ReddAgeZESColumn
+                Return GetFieldlong(Me.Item(col), dt740_111.ReddAgeZESColumn.ColumnName, bolNegative)
             End Get
         End Property
     End Class
