@@ -27,18 +27,18 @@ Imports Bridator.Framework.Base.Serv_DefBase
     ''' GetSerializationData, so the tables must already exist when that runs.
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
-        Dim dsx = CStr(info.GetValue("XmlSchema", GetType(String)))
-        If dsx IsNot Nothing Then
-            Dim dxx As New System.Data.DataSet
-            dxx.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(dsx)))
+        Dim strSchema = CStr(info.GetValue("XmlSchema", GetType(String)))
+        If strSchema IsNot Nothing Then
+            Dim ds As New System.Data.DataSet
+            ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' The typed table is added before Merge so the schema's columns go into this class.
             ' Otherwise Merge would add a plain DataTable under the same name.
-            If dxx.Tables("740_140") IsNot Nothing Then Me.Tables.Add(New _740_140DataTable(dxx.Tables("740_140")))
-            Me.DataSetName = dxx.DataSetName
-            Me.EnforceConstraints = dxx.EnforceConstraints
+            If ds.Tables("740_140") IsNot Nothing Then Me.Tables.Add(New _740_140DataTable(ds.Tables("740_140")))
+            Me.DataSetName = ds.DataSetName
+            Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add creates the columns from the schema. The typed table built
             ' from another table starts with none of bridator own.
-            Me.Merge(dxx, False, System.Data.MissingSchemaAction.Add)
+            Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Column fields can only be bound once Merge has added the columns.
             Me.InitVars()
         Else
