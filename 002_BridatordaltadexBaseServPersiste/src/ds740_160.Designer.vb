@@ -1068,9 +1068,9 @@ Public Class ds740_160
         Public Property FLAG() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.FLAGColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.FLAGColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName))
@@ -1082,9 +1082,9 @@ Public Class ds740_160
         Public Property DatVar() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.DatVarColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.DatVarColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName))
@@ -1096,9 +1096,9 @@ Public Class ds740_160
         Public Property OraVar() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.OraVarColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.OraVarColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName))
@@ -1110,9 +1110,9 @@ Public Class ds740_160
         Public Property FlagEdit() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.FlagEditColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.FlagEditColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName))
@@ -1124,9 +1124,9 @@ Public Class ds740_160
         Public Property ChiavePadreDic() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreDicColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreDicColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName))
@@ -1138,9 +1138,9 @@ Public Class ds740_160
         Public Property ChiavePadreCustom() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreCustomColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreCustomColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName))
@@ -1152,9 +1152,9 @@ Public Class ds740_160
         Public Property ChiaveCustom() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.ChiaveCustomColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiaveCustomColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName))
@@ -1166,9 +1166,9 @@ Public Class ds740_160
         Public Property CessazioneCPB() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.CessazioneCPBColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.CessazioneCPBColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3|4".Contains(Value.ToString) Then
@@ -1184,9 +1184,9 @@ Public Class ds740_160
         Public Property DecadenzaCPB() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.DecadenzaCPBColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.DecadenzaCPBColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3|4|5".Contains(Value.ToString) Then
@@ -1202,9 +1202,9 @@ Public Class ds740_160
         Public Property LM21c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName))
@@ -1216,9 +1216,9 @@ Public Class ds740_160
         Public Property LM21c2() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c2Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c2Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName))
@@ -1230,9 +1230,9 @@ Public Class ds740_160
         Public Property LM21c3() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c3Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c3Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName))
@@ -1244,9 +1244,9 @@ Public Class ds740_160
         Public Property LM21c4() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c4Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c4Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName))
@@ -1258,9 +1258,9 @@ Public Class ds740_160
         Public Property LM22c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM22c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM22c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName))
@@ -1272,9 +1272,9 @@ Public Class ds740_160
         Public Property LM22c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName))
@@ -1286,18 +1286,18 @@ Public Class ds740_160
         Public ReadOnly Property LM22c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM22c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName))
@@ -1309,18 +1309,18 @@ Public Class ds740_160
         Public ReadOnly Property LM22c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM22c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName))
@@ -1332,18 +1332,18 @@ Public Class ds740_160
         Public ReadOnly Property LM22c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM22c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName))
@@ -1355,18 +1355,18 @@ Public Class ds740_160
         Public ReadOnly Property LM22c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM22LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -1382,9 +1382,9 @@ Public Class ds740_160
         Public Property LM22Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1400,9 +1400,9 @@ Public Class ds740_160
         Public Property LM23c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM23c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM23c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName))
@@ -1414,9 +1414,9 @@ Public Class ds740_160
         Public Property LM23c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName))
@@ -1428,18 +1428,18 @@ Public Class ds740_160
         Public ReadOnly Property LM23c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM23c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName))
@@ -1451,18 +1451,18 @@ Public Class ds740_160
         Public ReadOnly Property LM23c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM23c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName))
@@ -1474,18 +1474,18 @@ Public Class ds740_160
         Public ReadOnly Property LM23c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM23c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName))
@@ -1497,18 +1497,18 @@ Public Class ds740_160
         Public ReadOnly Property LM23c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM23LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -1524,9 +1524,9 @@ Public Class ds740_160
         Public Property LM23Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1542,9 +1542,9 @@ Public Class ds740_160
         Public Property LM24c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM24c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM24c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName))
@@ -1556,9 +1556,9 @@ Public Class ds740_160
         Public Property LM24c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName))
@@ -1570,18 +1570,18 @@ Public Class ds740_160
         Public ReadOnly Property LM24c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM24c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName))
@@ -1593,18 +1593,18 @@ Public Class ds740_160
         Public ReadOnly Property LM24c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM24c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName))
@@ -1616,18 +1616,18 @@ Public Class ds740_160
         Public ReadOnly Property LM24c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM24c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName))
@@ -1639,18 +1639,18 @@ Public Class ds740_160
         Public ReadOnly Property LM24c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM24LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -1666,9 +1666,9 @@ Public Class ds740_160
         Public Property LM24Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1684,9 +1684,9 @@ Public Class ds740_160
         Public Property LM25c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM25c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM25c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName))
@@ -1698,9 +1698,9 @@ Public Class ds740_160
         Public Property LM25c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName))
@@ -1712,18 +1712,18 @@ Public Class ds740_160
         Public ReadOnly Property LM25c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM25c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName))
@@ -1735,18 +1735,18 @@ Public Class ds740_160
         Public ReadOnly Property LM25c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM25c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName))
@@ -1758,18 +1758,18 @@ Public Class ds740_160
         Public ReadOnly Property LM25c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM25c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName))
@@ -1781,18 +1781,18 @@ Public Class ds740_160
         Public ReadOnly Property LM25c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM25LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -1808,9 +1808,9 @@ Public Class ds740_160
         Public Property LM25Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1826,9 +1826,9 @@ Public Class ds740_160
         Public Property LM26c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM26c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM26c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName))
@@ -1840,9 +1840,9 @@ Public Class ds740_160
         Public Property LM26c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName))
@@ -1854,18 +1854,18 @@ Public Class ds740_160
         Public ReadOnly Property LM26c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM26c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName))
@@ -1877,18 +1877,18 @@ Public Class ds740_160
         Public ReadOnly Property LM26c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM26c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName))
@@ -1900,18 +1900,18 @@ Public Class ds740_160
         Public ReadOnly Property LM26c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM26c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName))
@@ -1923,18 +1923,18 @@ Public Class ds740_160
         Public ReadOnly Property LM26c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM26LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -1950,9 +1950,9 @@ Public Class ds740_160
         Public Property LM26Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1968,9 +1968,9 @@ Public Class ds740_160
         Public Property LM27c1() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.LM27c1Column.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM27c1Column.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName))
@@ -1982,9 +1982,9 @@ Public Class ds740_160
         Public Property LM27c2() As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, False)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName))
@@ -1996,18 +1996,18 @@ Public Class ds740_160
         Public ReadOnly Property LM27c2(ByVal bolNegative As Boolean) As System.Decimal
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName))
-                Dim retindex As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM27c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName))
@@ -2019,18 +2019,18 @@ Public Class ds740_160
         Public ReadOnly Property LM27c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM27c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName))
@@ -2042,18 +2042,18 @@ Public Class ds740_160
         Public ReadOnly Property LM27c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM27c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName))
@@ -2065,18 +2065,18 @@ Public Class ds740_160
         Public ReadOnly Property LM27c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM27LavAutImp() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27LavAutImpColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27LavAutImpColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2".Contains(Value.ToString) Then
@@ -2092,9 +2092,9 @@ Public Class ds740_160
         Public Property LM27Casi() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CasiColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CasiColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -2110,9 +2110,9 @@ Public Class ds740_160
         Public Property LM34c1() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName))
@@ -2124,18 +2124,18 @@ Public Class ds740_160
         Public ReadOnly Property LM34c1(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM34c2() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName))
@@ -2147,18 +2147,18 @@ Public Class ds740_160
         Public ReadOnly Property LM34c2(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM34c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName))
@@ -2170,18 +2170,18 @@ Public Class ds740_160
         Public ReadOnly Property LM34c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM35c1() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName))
@@ -2193,18 +2193,18 @@ Public Class ds740_160
         Public ReadOnly Property LM35c1(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM35c2() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName))
@@ -2216,18 +2216,18 @@ Public Class ds740_160
         Public ReadOnly Property LM35c2(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM36() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName))
@@ -2239,18 +2239,18 @@ Public Class ds740_160
         Public ReadOnly Property LM36(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c1() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName))
@@ -2262,18 +2262,18 @@ Public Class ds740_160
         Public ReadOnly Property LM37c1(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c2() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName))
@@ -2285,18 +2285,18 @@ Public Class ds740_160
         Public ReadOnly Property LM37c2(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c3() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName))
@@ -2308,18 +2308,18 @@ Public Class ds740_160
         Public ReadOnly Property LM37c3(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c4() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName))
@@ -2331,18 +2331,18 @@ Public Class ds740_160
         Public ReadOnly Property LM37c4(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c5() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName))
@@ -2354,18 +2354,18 @@ Public Class ds740_160
         Public ReadOnly Property LM37c5(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM38() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName))
@@ -2377,18 +2377,18 @@ Public Class ds740_160
         Public ReadOnly Property LM38(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM39c1() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName))
@@ -2400,18 +2400,18 @@ Public Class ds740_160
         Public ReadOnly Property LM39c1(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM39() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName))
@@ -2423,18 +2423,18 @@ Public Class ds740_160
         Public ReadOnly Property LM39(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property Impresa_II() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.Impresa_IIColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Impresa_IIColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName))
@@ -2446,9 +2446,9 @@ Public Class ds740_160
         Public Property Autonomo_II() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.Autonomo_IIColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Autonomo_IIColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName))
@@ -2460,9 +2460,9 @@ Public Class ds740_160
         Public Property ImpFamBar_II() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.ImpFamBar_IIColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ImpFamBar_IIColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName))
@@ -2474,9 +2474,9 @@ Public Class ds740_160
         Public Property LM22Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2492,9 +2492,9 @@ Public Class ds740_160
         Public Property LM23Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2510,9 +2510,9 @@ Public Class ds740_160
         Public Property LM24Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2528,9 +2528,9 @@ Public Class ds740_160
         Public Property LM25Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2546,9 +2546,9 @@ Public Class ds740_160
         Public Property LM26Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2564,9 +2564,9 @@ Public Class ds740_160
         Public Property LM27Categ() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CategColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CategColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 If Not "0|1|2|3".Contains(Value.ToString) Then
@@ -2582,9 +2582,9 @@ Public Class ds740_160
         Public Property LM35_AltContr() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName))
@@ -2596,18 +2596,18 @@ Public Class ds740_160
         Public ReadOnly Property LM35_AltContr(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM35_CalcContrIVS() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName))
@@ -2619,9 +2619,9 @@ Public Class ds740_160
         Public Property LM35_ContrIVS() As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, False)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, False)
                 Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int64)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName))
@@ -2633,18 +2633,18 @@ Public Class ds740_160
         Public ReadOnly Property LM35_ContrIVS(ByVal bolNegative As Boolean) As System.Int64
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName))
-                Dim retindex As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, bolNegative)
+                Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, bolNegative)
                 Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
         End Property
 
         Public Property LM37c3Flag() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c3FlagColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c3FlagColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName))
@@ -2656,9 +2656,9 @@ Public Class ds740_160
         Public Property LM37c4Flag() As System.Int16
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName))
-                Dim retindex As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c4FlagColumn.ColumnName)
+                Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c4FlagColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int16)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName))
@@ -2670,9 +2670,9 @@ Public Class ds740_160
         Public Property Sys_NumArc() As System.String
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName))
-                Dim retindex As System.String = GetFieldString(currentValue, Me.dt740_160.Sys_NumArcColumn.ColumnName)
+                Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Sys_NumArcColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.String)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName))
@@ -2684,9 +2684,9 @@ Public Class ds740_160
         Public Property Sys_Identity() As System.Int32
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName))
-                Dim retindex As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_IdentityColumn.ColumnName)
+                Dim retVal As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_IdentityColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int32)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName))
@@ -2698,9 +2698,9 @@ Public Class ds740_160
         Public Property Sys_NumDic() As System.Int32
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName))
-                Dim retindex As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_NumDicColumn.ColumnName)
+                Dim retVal As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_NumDicColumn.ColumnName)
                 Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName)) = currentValue
-                Return retindex
+                Return retVal
             End Get
             Set(ByVal Value As System.Int32)
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName))
