@@ -663,824 +663,824 @@ Public Class ds740_034
 
         Public Property FLAG() As String
             Get
-                Dim uRow = Me(Me.dt740_034.FLAGColumn)
-                FLAG = Me.GetFieldString(uRow, Me.dt740_034.FLAGColumn.ColumnName)
-                Me(Me.dt740_034.FLAGColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.FLAGColumn)
+                FLAG = Me.GetFieldString(objValue, Me.dt740_034.FLAGColumn.ColumnName)
+                Me(Me.dt740_034.FLAGColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.FLAGColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.FLAGColumn.ColumnName)
-                Me(Me.dt740_034.FLAGColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.FLAGColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.FLAGColumn.ColumnName)
+                Me(Me.dt740_034.FLAGColumn) = objValue
             End Set
         End Property
 
         Public Property DatVar() As String
             Get
-                Dim uRow = Me(Me.dt740_034.DatVarColumn)
-                DatVar = Me.GetFieldString(uRow, Me.dt740_034.DatVarColumn.ColumnName)
-                Me(Me.dt740_034.DatVarColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.DatVarColumn)
+                DatVar = Me.GetFieldString(objValue, Me.dt740_034.DatVarColumn.ColumnName)
+                Me(Me.dt740_034.DatVarColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.DatVarColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.DatVarColumn.ColumnName)
-                Me(Me.dt740_034.DatVarColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.DatVarColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.DatVarColumn.ColumnName)
+                Me(Me.dt740_034.DatVarColumn) = objValue
             End Set
         End Property
 
         Public Property OraVar() As String
             Get
-                Dim uRow = Me(Me.dt740_034.OraVarColumn)
-                OraVar = Me.GetFieldString(uRow, Me.dt740_034.OraVarColumn.ColumnName)
-                Me(Me.dt740_034.OraVarColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.OraVarColumn)
+                OraVar = Me.GetFieldString(objValue, Me.dt740_034.OraVarColumn.ColumnName)
+                Me(Me.dt740_034.OraVarColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.OraVarColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.OraVarColumn.ColumnName)
-                Me(Me.dt740_034.OraVarColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.OraVarColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.OraVarColumn.ColumnName)
+                Me(Me.dt740_034.OraVarColumn) = objValue
             End Set
         End Property
 
         Public Property FlagEdit() As String
             Get
-                Dim uRow = Me(Me.dt740_034.FlagEditColumn)
-                FlagEdit = Me.GetFieldString(uRow, Me.dt740_034.FlagEditColumn.ColumnName)
-                Me(Me.dt740_034.FlagEditColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.FlagEditColumn)
+                FlagEdit = Me.GetFieldString(objValue, Me.dt740_034.FlagEditColumn.ColumnName)
+                Me(Me.dt740_034.FlagEditColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.FlagEditColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.FlagEditColumn.ColumnName)
-                Me(Me.dt740_034.FlagEditColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.FlagEditColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.FlagEditColumn.ColumnName)
+                Me(Me.dt740_034.FlagEditColumn) = objValue
             End Set
         End Property
 
         Public Property ChiavePadreDic() As String
             Get
-                Dim uRow = Me(Me.dt740_034.ChiavePadreDicColumn)
-                ChiavePadreDic = Me.GetFieldString(uRow, Me.dt740_034.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreDicColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiavePadreDicColumn)
+                ChiavePadreDic = Me.GetFieldString(objValue, Me.dt740_034.ChiavePadreDicColumn.ColumnName)
+                Me(Me.dt740_034.ChiavePadreDicColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.ChiavePadreDicColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreDicColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiavePadreDicColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.ChiavePadreDicColumn.ColumnName)
+                Me(Me.dt740_034.ChiavePadreDicColumn) = objValue
             End Set
         End Property
 
         Public Property ChiavePadreCustom() As String
             Get
-                Dim uRow = Me(Me.dt740_034.ChiavePadreCustomColumn)
-                ChiavePadreCustom = Me.GetFieldString(uRow, Me.dt740_034.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreCustomColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiavePadreCustomColumn)
+                ChiavePadreCustom = Me.GetFieldString(objValue, Me.dt740_034.ChiavePadreCustomColumn.ColumnName)
+                Me(Me.dt740_034.ChiavePadreCustomColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.ChiavePadreCustomColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreCustomColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiavePadreCustomColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.ChiavePadreCustomColumn.ColumnName)
+                Me(Me.dt740_034.ChiavePadreCustomColumn) = objValue
             End Set
         End Property
 
         Public Property ChiaveCustom() As String
             Get
-                Dim uRow = Me(Me.dt740_034.ChiaveCustomColumn)
-                ChiaveCustom = Me.GetFieldString(uRow, Me.dt740_034.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiaveCustomColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiaveCustomColumn)
+                ChiaveCustom = Me.GetFieldString(objValue, Me.dt740_034.ChiaveCustomColumn.ColumnName)
+                Me(Me.dt740_034.ChiaveCustomColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.ChiaveCustomColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiaveCustomColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.ChiaveCustomColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.ChiaveCustomColumn.ColumnName)
+                Me(Me.dt740_034.ChiaveCustomColumn) = objValue
             End Set
         End Property
 
         Public Property LII_ReddCompl_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ReddCompl_PColumn)
-                LII_ReddCompl_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ReddCompl_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
+                LII_ReddCompl_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ReddCompl_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ReddCompl_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ReddCompl_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ReddCompl_PColumn)
-                LII_ReddCompl_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ReddCompl_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
+                LII_ReddCompl_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_DedAbPrinc_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
-                LII_DedAbPrinc_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
+                LII_DedAbPrinc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_DedAbPrinc_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
-                LII_DedAbPrinc_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
+                LII_DedAbPrinc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_OneriDed_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_OneriDed_PColumn)
-                LII_OneriDed_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_OneriDed_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
+                LII_OneriDed_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_OneriDed_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_OneriDed_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_OneriDed_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_OneriDed_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_OneriDed_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_OneriDed_PColumn)
-                LII_OneriDed_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_OneriDed_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
+                LII_OneriDed_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ReddImpon_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ReddImpon_PColumn)
-                LII_ReddImpon_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
+                LII_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ReddImpon_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ReddImpon_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ReddImpon_PColumn)
-                LII_ReddImpon_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
+                LII_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ImpLorda_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpLorda_PColumn)
-                LII_ImpLorda_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpLorda_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
+                LII_ImpLorda_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ImpLorda_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ImpLorda_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ImpLorda_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpLorda_PColumn)
-                LII_ImpLorda_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpLorda_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
+                LII_ImpLorda_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_TotDetrCrImp_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
-                LII_TotDetrCrImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
+                LII_TotDetrCrImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_TotDetrCrImp_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
-                LII_TotDetrCrImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
+                LII_TotDetrCrImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ImpNetta_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpNetta_PColumn)
-                LII_ImpNetta_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpNetta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
+                LII_ImpNetta_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ImpNetta_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ImpNetta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ImpNetta_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpNetta_PColumn)
-                LII_ImpNetta_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpNetta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
+                LII_ImpNetta_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_CredImp_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_CredImp_PColumn)
-                LII_CredImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_CredImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_CredImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
+                LII_CredImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CredImp_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_CredImp_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_CredImp_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_CredImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_CredImp_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_CredImp_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_CredImp_PColumn)
-                LII_CredImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_CredImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_CredImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
+                LII_CredImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CredImp_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_RitTot_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_RitTot_PColumn)
-                LII_RitTot_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_RitTot_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_RitTot_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
+                LII_RitTot_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_RitTot_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_RitTot_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_RitTot_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_RitTot_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_RitTot_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_RitTot_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_RitTot_PColumn)
-                LII_RitTot_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_RitTot_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_RitTot_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
+                LII_RitTot_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_RitTot_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_Diff_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_Diff_PColumn)
-                LII_Diff_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_Diff_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_Diff_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
+                LII_Diff_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Diff_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_Diff_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_Diff_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_Diff_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_Diff_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_Diff_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_Diff_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_Diff_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_Diff_PColumn)
-                LII_Diff_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_Diff_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_Diff_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
+                LII_Diff_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Diff_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_Diff_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_CrImprLavAut_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
-                LII_CrImprLavAut_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
+                LII_CrImprLavAut_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_CrImprLavAut_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
-                LII_CrImprLavAut_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
+                LII_CrImprLavAut_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_EccImp_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_EccImp_PColumn)
-                LII_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
+                LII_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImp_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_EccImp_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_EccImp_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_EccImp_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_EccImp_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_EccImp_PColumn)
-                LII_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
+                LII_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImp_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_EccImpF24_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_EccImpF24_PColumn)
-                LII_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
+                LII_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_EccImpF24_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_EccImpF24_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_EccImpF24_PColumn)
-                LII_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
+                LII_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_Acc_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_Acc_PColumn)
-                LII_Acc_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_Acc_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_Acc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
+                LII_Acc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Acc_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_Acc_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_Acc_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_Acc_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_Acc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_Acc_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_Acc_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_Acc_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_Acc_PColumn)
-                LII_Acc_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_Acc_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_Acc_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
+                LII_Acc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Acc_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_Acc_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ImpRimbBonus_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
-                LII_ImpRimbBonus_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
+                LII_ImpRimbBonus_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ImpRimbBonus_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
-                LII_ImpRimbBonus_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
+                LII_ImpRimbBonus_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ImpDeb_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpDeb_PColumn)
-                LII_ImpDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
+                LII_ImpDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ImpDeb_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ImpDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ImpDeb_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpDeb_PColumn)
-                LII_ImpDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
+                LII_ImpDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
             End Get
         End Property
 
         Public Property LII_ImpCre_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpCre_PColumn)
-                LII_ImpCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
+                LII_ImpCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LII_ImpCre_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LII_ImpCre_PColumn.ColumnName)
-                Me(Me.dt740_034.LII_ImpCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LII_ImpCre_PColumn.ColumnName)
+                Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LII_ImpCre_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LII_ImpCre_PColumn)
-                LII_ImpCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
+                LII_ImpCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_ReddImpon_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
-                LAR_ReddImpon_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
+                LAR_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_ReddImpon_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
-                LAR_ReddImpon_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
+                LAR_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_AddDovuta_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
-                LAR_AddDovuta_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
+                LAR_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_AddDovuta_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
-                LAR_AddDovuta_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
+                LAR_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_AddTrattVers_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
-                LAR_AddTrattVers_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
+                LAR_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_AddTrattVers_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
-                LAR_AddTrattVers_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
+                LAR_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_EccImp_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_EccImp_PColumn)
-                LAR_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
+                LAR_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_EccImp_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_EccImp_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_EccImp_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_EccImp_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_EccImp_PColumn)
-                LAR_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
+                LAR_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_EccImpF24_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
-                LAR_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
+                LAR_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_EccImpF24_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
-                LAR_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
+                LAR_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_AddTrattRimb_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
-                LAR_AddTrattRimb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
+                LAR_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_AddTrattRimb_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
-                LAR_AddTrattRimb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
+                LAR_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_AddDeb_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddDeb_PColumn)
-                LAR_AddDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
+                LAR_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_AddDeb_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_AddDeb_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddDeb_PColumn)
-                LAR_AddDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
+                LAR_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAR_AddCre_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddCre_PColumn)
-                LAR_AddCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
+                LAR_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAR_AddCre_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAR_AddCre_PColumn.ColumnName)
-                Me(Me.dt740_034.LAR_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAR_AddCre_PColumn.ColumnName)
+                Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAR_AddCre_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAR_AddCre_PColumn)
-                LAR_AddCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
+                LAR_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AliqComune_P() As Decimal
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AliqComune_PColumn)
-                LAC_AliqComune_P = Me.GetFieldDec(uRow, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AliqComune_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
+                LAC_AliqComune_P = Me.GetFieldDec(objValue, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AliqComune_PColumn)
-                Me.SetField(Of Decimal)(uRow, Value, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AliqComune_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
+                Me.SetField(Of Decimal)(objValue, Value, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AliqComune_P(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AliqComune_PColumn)
-                LAC_AliqComune_P = Me.GetFieldDec(uRow, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AliqComune_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
+                LAC_AliqComune_P = Me.GetFieldDec(objValue, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AddDovuta_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
-                LAC_AddDovuta_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
+                LAC_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AddDovuta_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
-                LAC_AddDovuta_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
+                LAC_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AddTrattVers_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
-                LAC_AddTrattVers_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
+                LAC_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AddTrattVers_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
-                LAC_AddTrattVers_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
+                LAC_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_EccImp_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_EccImp_PColumn)
-                LAC_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
+                LAC_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_EccImp_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_EccImp_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_EccImp_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_EccImp_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_EccImp_PColumn)
-                LAC_EccImp_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_EccImp_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
+                LAC_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_EccImpF24_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
-                LAC_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
+                LAC_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_EccImpF24_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
-                LAC_EccImpF24_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
+                LAC_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AddTrattRimb_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
-                LAC_AddTrattRimb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
+                LAC_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AddTrattRimb_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
-                LAC_AddTrattRimb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
+                LAC_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AddDeb_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddDeb_PColumn)
-                LAC_AddDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
+                LAC_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AddDeb_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AddDeb_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddDeb_PColumn)
-                LAC_AddDeb_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddDeb_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
+                LAC_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
             End Get
         End Property
 
         Public Property LAC_AddCre_P() As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddCre_PColumn)
-                LAC_AddCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
+                LAC_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, False)
+                Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.LAC_AddCre_PColumn)
-                Me.SetField(Of Long)(uRow, Value, Me.dt740_034.LAC_AddCre_PColumn.ColumnName)
-                Me(Me.dt740_034.LAC_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
+                Me.SetField(Of Long)(objValue, Value, Me.dt740_034.LAC_AddCre_PColumn.ColumnName)
+                Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
             End Set
         End Property
 
         Public ReadOnly Property LAC_AddCre_P(ByVal bolNegative As Boolean) As Long
             Get
-                Dim uRow = Me(Me.dt740_034.LAC_AddCre_PColumn)
-                LAC_AddCre_P = Me.GetFieldlong(uRow, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddCre_PColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
+                LAC_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, bolNegative)
+                Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
             End Get
         End Property
 
         Public Property Sys_NumArc() As String
             Get
-                Dim uRow = Me(Me.dt740_034.Sys_NumArcColumn)
-                Sys_NumArc = Me.GetFieldString(uRow, Me.dt740_034.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumArcColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_NumArcColumn)
+                Sys_NumArc = Me.GetFieldString(objValue, Me.dt740_034.Sys_NumArcColumn.ColumnName)
+                Me(Me.dt740_034.Sys_NumArcColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.Sys_NumArcColumn)
-                Me.SetField(Of String)(uRow, Value, Me.dt740_034.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumArcColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_NumArcColumn)
+                Me.SetField(Of String)(objValue, Value, Me.dt740_034.Sys_NumArcColumn.ColumnName)
+                Me(Me.dt740_034.Sys_NumArcColumn) = objValue
             End Set
         End Property
 
         Public Property Sys_Identity() As Integer
             Get
-                Dim uRow = Me(Me.dt740_034.Sys_IdentityColumn)
-                Sys_Identity = Me.GetFieldInt(uRow, Me.dt740_034.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_034.Sys_IdentityColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_IdentityColumn)
+                Sys_Identity = Me.GetFieldInt(objValue, Me.dt740_034.Sys_IdentityColumn.ColumnName)
+                Me(Me.dt740_034.Sys_IdentityColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.Sys_IdentityColumn)
-                Me.SetField(Of Integer)(uRow, Value, Me.dt740_034.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_034.Sys_IdentityColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_IdentityColumn)
+                Me.SetField(Of Integer)(objValue, Value, Me.dt740_034.Sys_IdentityColumn.ColumnName)
+                Me(Me.dt740_034.Sys_IdentityColumn) = objValue
             End Set
         End Property
 
         Public Property Sys_NumDic() As Integer
             Get
-                Dim uRow = Me(Me.dt740_034.Sys_NumDicColumn)
-                Sys_NumDic = Me.GetFieldInt(uRow, Me.dt740_034.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumDicColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_NumDicColumn)
+                Sys_NumDic = Me.GetFieldInt(objValue, Me.dt740_034.Sys_NumDicColumn.ColumnName)
+                Me(Me.dt740_034.Sys_NumDicColumn) = objValue
             End Get
             Set
-                Dim uRow = Me(Me.dt740_034.Sys_NumDicColumn)
-                Me.SetField(Of Integer)(uRow, Value, Me.dt740_034.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumDicColumn) = uRow
+                Dim objValue = Me(Me.dt740_034.Sys_NumDicColumn)
+                Me.SetField(Of Integer)(objValue, Value, Me.dt740_034.Sys_NumDicColumn.ColumnName)
+                Me(Me.dt740_034.Sys_NumDicColumn) = objValue
             End Set
         End Property
     End Class
