@@ -63,7 +63,7 @@ Inherits DataSetBase
       ' search on the pipe-separated list. It acts as an exact match only while every code is a
       ' single digit. A value such as 12 or -1 fails because the list never holds two adjacent
       ' digits, but a list like "0|10" would also accept 1.
-      If Not CStr("0|1|2|3|5|6").Contains(Value.ToString) Then
+      If Not "0|1|2|3|5|6".Contains(Value.ToString) Then
         ' The warning is a modal message box. After it the setter leaves the column untouched and
         ' raises no error, so a caller can detect the rejection only by reading the property back.
         MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R8_ReddEsteri della tabella 740_020",
@@ -165,7 +165,7 @@ Inherits DataSetBase
   End Get
   Set(ByVal Value As Short)
     ' This uses the same substring test as R8_ReddEsteri, limited to codes 0, 1 and 2.
-    If Not CStr("0|1|2").Contains(Value.ToString) Then
+    If Not "0|1|2".Contains(Value.ToString) Then
       MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R8_CodTra390 della tabella 740_020",
                             Value.ToString))
       Exit Property
@@ -270,7 +270,7 @@ Inherits DataSetBase
   End Get
 	Set(ByVal Value As Short)
     ' Codes 5 and 6 are accepted here, while 4 is rejected.
-    If Not CStr("0|1|2|3|4|7|8|9").Contains(Value.ToString) Then
+    If Not "0|1|2|3|4|7|8|9".Contains(Value.ToString) Then
       ' On rejection this behaves like the other coded setters: a modal warning, then no write and
       ' no exception.
       MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R9_CodPen della tabella 740_020",
@@ -287,7 +287,7 @@ Inherits DataSetBase
   End Get
 	Set(ByVal Value As Short)
     ' Only 0, 1 and 2 pass, using the same single-digit substring test.
-    If Not CStr("0|1|2").Contains(Value.ToString) Then
+    If Not "0|1|2".Contains(Value.ToString) Then
       MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R9_TfrAssente della tabella 740_020",
                             Value.ToString))
       Exit Property
@@ -340,7 +340,7 @@ Inherits DataSetBase
     Set(ByVal Value As Short)
       ' This uses the same code list as R8_ReddEsteri. The two lists must change together if the
       ' two sections are to accept the same codes.
-      If Not CStr("0|1|2|3|5|6").Contains(Value.ToString) Then
+      If Not "0|1|2|3|5|6".Contains(Value.ToString) Then
         MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R9_ReddEsteri della tabella 740_020",
                               Value.ToString))
         Exit Property

@@ -445,7 +445,7 @@ Public Partial Class ds740_089
                 Return ret
             End Get
             Set(value As Int16)
-                If Not CStr("0|1").Contains(value.ToString) Then
+                If Not "0|1".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_M della tabella 740_089", value.ToString))
                 Else
                     Dim val As Object = Me(dt740_089.Calc_MColumn)
@@ -463,7 +463,7 @@ Public Partial Class ds740_089
                 Return ret
             End Get
             Set(value As Int16)
-                If Not CStr("0|1|2").Contains(value.ToString) Then
+                If Not "0|1|2".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M3c1Cod della tabella 740_089", value.ToString))
                 Else
                     Dim val As Object = Me(dt740_089.M3c1CodColumn)
