@@ -604,7 +604,7 @@ Public Class ds740_043
 
         Public ReadOnly Property Count() As Integer
             Get
-                Return CInt(Rows.Count)
+                Return Rows.Count
             End Get
         End Property
 
