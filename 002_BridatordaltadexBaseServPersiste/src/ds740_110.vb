@@ -104,7 +104,7 @@ Partial Public Class ds740_110
             If dt.GetType() Is objtype Then
                 ' A table whose type matches objtype but does not derive from DataTableBase makes
                 ' this cast throw.
-                Return CType(CObj(dt), Framework.Base.Serv_DefBase.DataTableBase)
+                Return CType(dt, Framework.Base.Serv_DefBase.DataTableBase)
             End If
         Next
         Return Nothing
