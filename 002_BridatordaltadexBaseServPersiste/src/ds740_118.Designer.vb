@@ -323,7 +323,7 @@ Public Class ds740_118
 
 #Region "Funzione GetEnumerator"
     Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-      Return (CType(MyBase.Rows.GetEnumerator, System.Collections.IEnumerator))
+      Return MyBase.Rows.GetEnumerator
     End Function
 
 #End Region
