@@ -7,8 +7,7 @@ Partial Public Class ds740_020
         
         Public Property R21_TfrAssente() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R21_TfrAssenteColumn), Me.dt740_020.R21_TfrAssenteColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R21_TfrAssenteColumn), Me.dt740_020.R21_TfrAssenteColumn.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -23,8 +22,7 @@ Partial Public Class ds740_020
         
         Public Property R21_AzzGG() As String
             Get
-                Dim objResult As String = MyBase.GetFieldString(Me(Me.dt740_020.R21_AzzGGColumn), Me.dt740_020.R21_AzzGGColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldString(Me(Me.dt740_020.R21_AzzGGColumn), Me.dt740_020.R21_AzzGGColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_AzzGGColumn), Value, Me.dt740_020.R21_AzzGGColumn.ColumnName)
@@ -33,8 +31,7 @@ Partial Public Class ds740_020
         
         Public Property R21_GGTot() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R21_GGTotColumn), Me.dt740_020.R21_GGTotColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R21_GGTotColumn), Me.dt740_020.R21_GGTotColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_GGTotColumn), Value, Me.dt740_020.R21_GGTotColumn.ColumnName)
@@ -43,8 +40,7 @@ Partial Public Class ds740_020
         
         Public Overloads Property R21_Redd() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_ReddColumn), Me.dt740_020.R21_ReddColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_ReddColumn), Me.dt740_020.R21_ReddColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_ReddColumn), Value, Me.dt740_020.R21_ReddColumn.ColumnName)
@@ -53,15 +49,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Redd(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_ReddColumn), Me.dt740_020.R21_ReddColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_ReddColumn), Me.dt740_020.R21_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R21_ReddEsteri() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R21_ReddEsteriColumn), Me.dt740_020.R21_ReddEsteriColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R21_ReddEsteriColumn), Me.dt740_020.R21_ReddEsteriColumn.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -76,8 +70,7 @@ Partial Public Class ds740_020
         
         Public Overloads Property R21_Riten() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RitenColumn), Me.dt740_020.R21_RitenColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RitenColumn), Me.dt740_020.R21_RitenColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_RitenColumn), Value, Me.dt740_020.R21_RitenColumn.ColumnName)
@@ -86,15 +79,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Riten(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RitenColumn), Me.dt740_020.R21_RitenColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RitenColumn), Me.dt740_020.R21_RitenColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_RITA() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RITAColumn), Me.dt740_020.R21_RITAColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RITAColumn), Me.dt740_020.R21_RITAColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_RITAColumn), Value, Me.dt740_020.R21_RITAColumn.ColumnName)
@@ -103,15 +94,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_RITA(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RITAColumn), Me.dt740_020.R21_RITAColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RITAColumn), Me.dt740_020.R21_RITAColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_AddReg() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AddRegColumn), Me.dt740_020.R21_AddRegColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AddRegColumn), Me.dt740_020.R21_AddRegColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_AddRegColumn), Value, Me.dt740_020.R21_AddRegColumn.ColumnName)
@@ -120,15 +109,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_AddReg(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AddRegColumn), Me.dt740_020.R21_AddRegColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AddRegColumn), Me.dt740_020.R21_AddRegColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_Acc() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccColumn), Me.dt740_020.R21_AccColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccColumn), Me.dt740_020.R21_AccColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_AccColumn), Value, Me.dt740_020.R21_AccColumn.ColumnName)
@@ -137,15 +124,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Acc(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccColumn), Me.dt740_020.R21_AccColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccColumn), Me.dt740_020.R21_AccColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_SaldoAddCom() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_SaldoAddComColumn), Me.dt740_020.R21_SaldoAddComColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_SaldoAddComColumn), Me.dt740_020.R21_SaldoAddComColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_SaldoAddComColumn), Value, Me.dt740_020.R21_SaldoAddComColumn.ColumnName)
@@ -154,15 +139,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_SaldoAddCom(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_SaldoAddComColumn), Me.dt740_020.R21_SaldoAddComColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_SaldoAddComColumn), Me.dt740_020.R21_SaldoAddComColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_AccCor() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccCorColumn), Me.dt740_020.R21_AccCorColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccCorColumn), Me.dt740_020.R21_AccCorColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_AccCorColumn), Value, Me.dt740_020.R21_AccCorColumn.ColumnName)
@@ -171,15 +154,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_AccCor(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccCorColumn), Me.dt740_020.R21_AccCorColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_AccCorColumn), Me.dt740_020.R21_AccCorColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R21_CodTra390() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R21_CodTra390Column), Me.dt740_020.R21_CodTra390Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R21_CodTra390Column), Me.dt740_020.R21_CodTra390Column.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -194,8 +175,7 @@ Partial Public Class ds740_020
         
         Public Overloads Property R21_Tra391() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Tra391Column), Me.dt740_020.R21_Tra391Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Tra391Column), Me.dt740_020.R21_Tra391Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_Tra391Column), Value, Me.dt740_020.R21_Tra391Column.ColumnName)
@@ -204,15 +184,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Tra391(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Tra391Column), Me.dt740_020.R21_Tra391Column.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Tra391Column), Me.dt740_020.R21_Tra391Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_QuoReddEse() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_QuoReddEseColumn), Me.dt740_020.R21_QuoReddEseColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_QuoReddEseColumn), Me.dt740_020.R21_QuoReddEseColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_QuoReddEseColumn), Value, Me.dt740_020.R21_QuoReddEseColumn.ColumnName)
@@ -221,15 +199,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_QuoReddEse(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_QuoReddEseColumn), Me.dt740_020.R21_QuoReddEseColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_QuoReddEseColumn), Me.dt740_020.R21_QuoReddEseColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_Ese463() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Ese463Column), Me.dt740_020.R21_Ese463Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Ese463Column), Me.dt740_020.R21_Ese463Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_Ese463Column), Value, Me.dt740_020.R21_Ese463Column.ColumnName)
@@ -238,15 +214,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Ese463(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Ese463Column), Me.dt740_020.R21_Ese463Column.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Ese463Column), Me.dt740_020.R21_Ese463Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_RedLav721() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RedLav721Column), Me.dt740_020.R21_RedLav721Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RedLav721Column), Me.dt740_020.R21_RedLav721Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_RedLav721Column), Value, Me.dt740_020.R21_RedLav721Column.ColumnName)
@@ -255,15 +229,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_RedLav721(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_RedLav721Column), Me.dt740_020.R21_RedLav721Column.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_RedLav721Column), Me.dt740_020.R21_RedLav721Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Overloads Property R21_Bonus723() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Bonus723Column), Me.dt740_020.R21_Bonus723Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Bonus723Column), Me.dt740_020.R21_Bonus723Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_Bonus723Column), Value, Me.dt740_020.R21_Bonus723Column.ColumnName)
@@ -272,15 +244,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R21_Bonus723(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R21_Bonus723Column), Me.dt740_020.R21_Bonus723Column.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R21_Bonus723Column), Me.dt740_020.R21_Bonus723Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R21_GGBonus726() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R21_GGBonus726Column), Me.dt740_020.R21_GGBonus726Column.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R21_GGBonus726Column), Me.dt740_020.R21_GGBonus726Column.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_GGBonus726Column), Value, Me.dt740_020.R21_GGBonus726Column.ColumnName)
@@ -289,8 +259,7 @@ Partial Public Class ds740_020
         
         Public Property R21_DaCU() As String
             Get
-                Dim objResult As String = MyBase.GetFieldString(Me(Me.dt740_020.R21_DaCUColumn), Me.dt740_020.R21_DaCUColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldString(Me(Me.dt740_020.R21_DaCUColumn), Me.dt740_020.R21_DaCUColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R21_DaCUColumn), Value, Me.dt740_020.R21_DaCUColumn.ColumnName)
@@ -299,8 +268,7 @@ Partial Public Class ds740_020
         
         Public Property R22_CodPen() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R22_CodPenColumn), Me.dt740_020.R22_CodPenColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R22_CodPenColumn), Me.dt740_020.R22_CodPenColumn.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -315,8 +283,7 @@ Partial Public Class ds740_020
         
         Public Property R22_TfrAssente() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R22_TfrAssenteColumn), Me.dt740_020.R22_TfrAssenteColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R22_TfrAssenteColumn), Me.dt740_020.R22_TfrAssenteColumn.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -331,8 +298,7 @@ Partial Public Class ds740_020
         
         Public Property R22_AzzGG() As String
             Get
-                Dim objResult As String = MyBase.GetFieldString(Me(Me.dt740_020.R22_AzzGGColumn), Me.dt740_020.R22_AzzGGColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldString(Me(Me.dt740_020.R22_AzzGGColumn), Me.dt740_020.R22_AzzGGColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R22_AzzGGColumn), Value, Me.dt740_020.R22_AzzGGColumn.ColumnName)
@@ -341,8 +307,7 @@ Partial Public Class ds740_020
         
         Public Property R22_GGTot() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R22_GGTotColumn), Me.dt740_020.R22_GGTotColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R22_GGTotColumn), Me.dt740_020.R22_GGTotColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R22_GGTotColumn), Value, Me.dt740_020.R22_GGTotColumn.ColumnName)
@@ -351,8 +316,7 @@ Partial Public Class ds740_020
         
         Public Overloads Property R22_Redd() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R22_ReddColumn), Me.dt740_020.R22_ReddColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R22_ReddColumn), Me.dt740_020.R22_ReddColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R22_ReddColumn), Value, Me.dt740_020.R22_ReddColumn.ColumnName)
@@ -361,15 +325,13 @@ Partial Public Class ds740_020
         
         Public Overloads ReadOnly Property R22_Redd(ByVal bolNegative As Boolean) As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R22_ReddColumn), Me.dt740_020.R22_ReddColumn.ColumnName, bolNegative)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R22_ReddColumn), Me.dt740_020.R22_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R22_ReddEsteri() As Int16
             Get
-                Dim objResult As Int16 = MyBase.GetFieldShort(Me(Me.dt740_020.R22_ReddEsteriColumn), Me.dt740_020.R22_ReddEsteriColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldShort(Me(Me.dt740_020.R22_ReddEsteriColumn), Me.dt740_020.R22_ReddEsteriColumn.ColumnName)
             End Get
             Set
                 'Valris su enum
@@ -384,8 +346,7 @@ Partial Public Class ds740_020
         
         Public Overloads Property R22_Riten() As Int64
             Get
-                Dim objResult As Int64 = MyBase.GetFieldlong(Me(Me.dt740_020.R22_RitenColumn), Me.dt740_020.R22_RitenColumn.ColumnName)
-                Return objResult
+                Return MyBase.GetFieldlong(Me(Me.dt740_020.R22_RitenColumn), Me.dt740_020.R22_RitenColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_020.R22_RitenColumn), Value, Me.dt740_020.R22_RitenColumn.ColumnName)
