@@ -12,8 +12,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_TfrAssente() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R26_TfrAssenteColumn), Me.dt740_020.R26_TfrAssenteColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R26_TfrAssenteColumn), Me.dt740_020.R26_TfrAssenteColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -33,8 +32,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_AzzGG() As String
             Get
-                Dim objRes As String = Me.GetFieldString(Me.Item(Me.dt740_020.R26_AzzGGColumn), Me.dt740_020.R26_AzzGGColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldString(Me.Item(Me.dt740_020.R26_AzzGGColumn), Me.dt740_020.R26_AzzGGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me.Item(Me.dt740_020.R26_AzzGGColumn), value, Me.dt740_020.R26_AzzGGColumn.ColumnName)
@@ -49,8 +47,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_GGTot() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R26_GGTotColumn), Me.dt740_020.R26_GGTotColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R26_GGTotColumn), Me.dt740_020.R26_GGTotColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Me.Item(Me.dt740_020.R26_GGTotColumn), value, Me.dt740_020.R26_GGTotColumn.ColumnName)
@@ -65,8 +62,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Redd() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_ReddColumn), Me.dt740_020.R26_ReddColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_ReddColumn), Me.dt740_020.R26_ReddColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_ReddColumn), value, Me.dt740_020.R26_ReddColumn.ColumnName)
@@ -80,8 +76,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Redd(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_ReddColumn), Me.dt740_020.R26_ReddColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_ReddColumn), Me.dt740_020.R26_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -93,8 +88,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_ReddEsteri() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R26_ReddEsteriColumn), Me.dt740_020.R26_ReddEsteriColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R26_ReddEsteriColumn), Me.dt740_020.R26_ReddEsteriColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -114,8 +108,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Riten() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RitenColumn), Me.dt740_020.R26_RitenColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RitenColumn), Me.dt740_020.R26_RitenColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_RitenColumn), value, Me.dt740_020.R26_RitenColumn.ColumnName)
@@ -129,8 +122,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Riten(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RitenColumn), Me.dt740_020.R26_RitenColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RitenColumn), Me.dt740_020.R26_RitenColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -142,8 +134,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_RITA() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RITAColumn), Me.dt740_020.R26_RITAColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RITAColumn), Me.dt740_020.R26_RITAColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_RITAColumn), value, Me.dt740_020.R26_RITAColumn.ColumnName)
@@ -157,8 +148,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_RITA(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RITAColumn), Me.dt740_020.R26_RITAColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RITAColumn), Me.dt740_020.R26_RITAColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -170,8 +160,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_AddReg() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AddRegColumn), Me.dt740_020.R26_AddRegColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AddRegColumn), Me.dt740_020.R26_AddRegColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_AddRegColumn), value, Me.dt740_020.R26_AddRegColumn.ColumnName)
@@ -185,8 +174,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_AddReg(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AddRegColumn), Me.dt740_020.R26_AddRegColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AddRegColumn), Me.dt740_020.R26_AddRegColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -198,8 +186,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Acc() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccColumn), Me.dt740_020.R26_AccColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccColumn), Me.dt740_020.R26_AccColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_AccColumn), value, Me.dt740_020.R26_AccColumn.ColumnName)
@@ -213,8 +200,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccColumn), Me.dt740_020.R26_AccColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccColumn), Me.dt740_020.R26_AccColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -226,8 +212,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_SaldoAddCom() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_SaldoAddComColumn), Me.dt740_020.R26_SaldoAddComColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_SaldoAddComColumn), Me.dt740_020.R26_SaldoAddComColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_SaldoAddComColumn), value, Me.dt740_020.R26_SaldoAddComColumn.ColumnName)
@@ -241,8 +226,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_SaldoAddCom(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_SaldoAddComColumn), Me.dt740_020.R26_SaldoAddComColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_SaldoAddComColumn), Me.dt740_020.R26_SaldoAddComColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -254,8 +238,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_AccCor() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccCorColumn), Me.dt740_020.R26_AccCorColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccCorColumn), Me.dt740_020.R26_AccCorColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_AccCorColumn), value, Me.dt740_020.R26_AccCorColumn.ColumnName)
@@ -269,8 +252,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_AccCor(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccCorColumn), Me.dt740_020.R26_AccCorColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_AccCorColumn), Me.dt740_020.R26_AccCorColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -282,8 +264,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_CodTra390() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R26_CodTra390Column), Me.dt740_020.R26_CodTra390Column.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R26_CodTra390Column), Me.dt740_020.R26_CodTra390Column.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -303,8 +284,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Tra391() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Tra391Column), Me.dt740_020.R26_Tra391Column.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Tra391Column), Me.dt740_020.R26_Tra391Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_Tra391Column), value, Me.dt740_020.R26_Tra391Column.ColumnName)
@@ -318,8 +298,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Tra391(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Tra391Column), Me.dt740_020.R26_Tra391Column.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Tra391Column), Me.dt740_020.R26_Tra391Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -331,8 +310,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_QuoReddEse() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_QuoReddEseColumn), Me.dt740_020.R26_QuoReddEseColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_QuoReddEseColumn), Me.dt740_020.R26_QuoReddEseColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_QuoReddEseColumn), value, Me.dt740_020.R26_QuoReddEseColumn.ColumnName)
@@ -346,8 +324,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_QuoReddEse(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_QuoReddEseColumn), Me.dt740_020.R26_QuoReddEseColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_QuoReddEseColumn), Me.dt740_020.R26_QuoReddEseColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -359,8 +336,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Ese463() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Ese463Column), Me.dt740_020.R26_Ese463Column.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Ese463Column), Me.dt740_020.R26_Ese463Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_Ese463Column), value, Me.dt740_020.R26_Ese463Column.ColumnName)
@@ -374,8 +350,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Ese463(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Ese463Column), Me.dt740_020.R26_Ese463Column.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Ese463Column), Me.dt740_020.R26_Ese463Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -387,8 +362,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_RedLav721() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RedLav721Column), Me.dt740_020.R26_RedLav721Column.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RedLav721Column), Me.dt740_020.R26_RedLav721Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_RedLav721Column), value, Me.dt740_020.R26_RedLav721Column.ColumnName)
@@ -402,8 +376,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_RedLav721(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RedLav721Column), Me.dt740_020.R26_RedLav721Column.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_RedLav721Column), Me.dt740_020.R26_RedLav721Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -415,8 +388,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_Bonus723() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Bonus723Column), Me.dt740_020.R26_Bonus723Column.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Bonus723Column), Me.dt740_020.R26_Bonus723Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R26_Bonus723Column), value, Me.dt740_020.R26_Bonus723Column.ColumnName)
@@ -430,8 +402,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R26_Bonus723(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Bonus723Column), Me.dt740_020.R26_Bonus723Column.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R26_Bonus723Column), Me.dt740_020.R26_Bonus723Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -443,8 +414,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_GGBonus726() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R26_GGBonus726Column), Me.dt740_020.R26_GGBonus726Column.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R26_GGBonus726Column), Me.dt740_020.R26_GGBonus726Column.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Me.Item(Me.dt740_020.R26_GGBonus726Column), value, Me.dt740_020.R26_GGBonus726Column.ColumnName)
@@ -459,8 +429,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R26_DaCU() As String
             Get
-                Dim objRes As String = Me.GetFieldString(Me.Item(Me.dt740_020.R26_DaCUColumn), Me.dt740_020.R26_DaCUColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldString(Me.Item(Me.dt740_020.R26_DaCUColumn), Me.dt740_020.R26_DaCUColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me.Item(Me.dt740_020.R26_DaCUColumn), value, Me.dt740_020.R26_DaCUColumn.ColumnName)
@@ -475,8 +444,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_CodPen() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R27_CodPenColumn), Me.dt740_020.R27_CodPenColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R27_CodPenColumn), Me.dt740_020.R27_CodPenColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -496,8 +464,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_TfrAssente() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R27_TfrAssenteColumn), Me.dt740_020.R27_TfrAssenteColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R27_TfrAssenteColumn), Me.dt740_020.R27_TfrAssenteColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -517,8 +484,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_AzzGG() As String
             Get
-                Dim objRes As String = Me.GetFieldString(Me.Item(Me.dt740_020.R27_AzzGGColumn), Me.dt740_020.R27_AzzGGColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldString(Me.Item(Me.dt740_020.R27_AzzGGColumn), Me.dt740_020.R27_AzzGGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me.Item(Me.dt740_020.R27_AzzGGColumn), value, Me.dt740_020.R27_AzzGGColumn.ColumnName)
@@ -533,8 +499,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_GGTot() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R27_GGTotColumn), Me.dt740_020.R27_GGTotColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R27_GGTotColumn), Me.dt740_020.R27_GGTotColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Me.SetField(Me.Item(Me.dt740_020.R27_GGTotColumn), value, Me.dt740_020.R27_GGTotColumn.ColumnName)
@@ -549,8 +514,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_Redd() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R27_ReddColumn), Me.dt740_020.R27_ReddColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R27_ReddColumn), Me.dt740_020.R27_ReddColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R27_ReddColumn), value, Me.dt740_020.R27_ReddColumn.ColumnName)
@@ -564,8 +528,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public ReadOnly Property R27_Redd(ByVal bolNegative As Boolean) As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R27_ReddColumn), Me.dt740_020.R27_ReddColumn.ColumnName, bolNegative)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R27_ReddColumn), Me.dt740_020.R27_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -577,8 +540,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Property R27_ReddEsteri() As Short
             Get
-                Dim objRes As Short = Me.GetFieldShort(Me.Item(Me.dt740_020.R27_ReddEsteriColumn), Me.dt740_020.R27_ReddEsteriColumn.ColumnName)
-                Return objRes
+                Return Me.GetFieldShort(Me.Item(Me.dt740_020.R27_ReddEsteriColumn), Me.dt740_020.R27_ReddEsteriColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
 
@@ -598,8 +560,7 @@ Partial Public Class ds740_020
         '''</summary>
         Public Overloads Property R27_Riten() As Long
             Get
-                Dim objRes As Long = Me.GetFieldlong(Me.Item(Me.dt740_020.R27_RitenColumn), Me.dt740_020.R27_RitenColumn.ColumnName, False)
-                Return objRes
+                Return Me.GetFieldlong(Me.Item(Me.dt740_020.R27_RitenColumn), Me.dt740_020.R27_RitenColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Me.SetField(Me.Item(Me.dt740_020.R27_RitenColumn), value, Me.dt740_020.R27_RitenColumn.ColumnName)
