@@ -1324,8 +1324,7 @@ Public Class ds740_051
 
         Public Property FLAG() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.FLAGColumn), dt740_051.FLAGColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.FLAGColumn), dt740_051.FLAGColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1337,8 +1336,7 @@ Public Class ds740_051
 
         Public Property DatVar() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.DatVarColumn), dt740_051.DatVarColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.DatVarColumn), dt740_051.DatVarColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1350,8 +1348,7 @@ Public Class ds740_051
 
         Public Property OraVar() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.OraVarColumn), dt740_051.OraVarColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.OraVarColumn), dt740_051.OraVarColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1363,8 +1360,7 @@ Public Class ds740_051
 
         Public Property FlagEdit() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.FlagEditColumn), dt740_051.FlagEditColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.FlagEditColumn), dt740_051.FlagEditColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1376,8 +1372,7 @@ Public Class ds740_051
 
         Public Property ChiavePadreDic() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.ChiavePadreDicColumn), dt740_051.ChiavePadreDicColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.ChiavePadreDicColumn), dt740_051.ChiavePadreDicColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1389,8 +1384,7 @@ Public Class ds740_051
 
         Public Property ChiavePadreCustom() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.ChiavePadreCustomColumn), dt740_051.ChiavePadreCustomColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.ChiavePadreCustomColumn), dt740_051.ChiavePadreCustomColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1402,8 +1396,7 @@ Public Class ds740_051
 
         Public Property ChiaveCustom() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.ChiaveCustomColumn), dt740_051.ChiaveCustomColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.ChiaveCustomColumn), dt740_051.ChiaveCustomColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1415,8 +1408,7 @@ Public Class ds740_051
 
         Public Property CodEst() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.CodEstColumn), dt740_051.CodEstColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.CodEstColumn), dt740_051.CodEstColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1428,8 +1420,7 @@ Public Class ds740_051
 
         Public Property Denom() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.DenomColumn), dt740_051.DenomColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.DenomColumn), dt740_051.DenomColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1441,8 +1432,7 @@ Public Class ds740_051
 
         Public Property CodIdEst() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.CodIdEstColumn), dt740_051.CodIdEstColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.CodIdEstColumn), dt740_051.CodIdEstColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1454,8 +1444,7 @@ Public Class ds740_051
 
         Public Property RipAutomatico() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.RipAutomaticoColumn), dt740_051.RipAutomaticoColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.RipAutomaticoColumn), dt740_051.RipAutomaticoColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1472,8 +1461,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property Calcolo() As Short
             Get
-                Dim f As Short = GetFieldShort(Me(dt740_051.CalcoloColumn), dt740_051.CalcoloColumn.ColumnName)
-                Return f
+                Return GetFieldShort(Me(dt740_051.CalcoloColumn), dt740_051.CalcoloColumn.ColumnName)
             End Get
 
             Set(ByVal Value As Short)
@@ -1501,8 +1489,7 @@ Public Class ds740_051
 
         Public Property CasiPar() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.CasiParColumn), dt740_051.CasiParColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.CasiParColumn), dt740_051.CasiParColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1514,8 +1501,7 @@ Public Class ds740_051
 
         Public Property Art168() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.Art168Column), dt740_051.Art168Column.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.Art168Column), dt740_051.Art168Column.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -1532,8 +1518,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property CE12_EccImpNazc1() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc1Column), dt740_051.CE12_EccImpNazc1Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc1Column), dt740_051.CE12_EccImpNazc1Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1548,8 +1533,7 @@ Public Class ds740_051
         ''' </summary>
         Public ReadOnly Property CE12_EccImpNazc1(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc1Column), dt740_051.CE12_EccImpNazc1Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc1Column), dt740_051.CE12_EccImpNazc1Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1557,8 +1541,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc2() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc2Column), dt740_051.CE12_EccImpNazc2Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc2Column), dt740_051.CE12_EccImpNazc2Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1569,8 +1552,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc2(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc2Column), dt740_051.CE12_EccImpNazc2Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc2Column), dt740_051.CE12_EccImpNazc2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1578,8 +1560,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc3() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc3Column), dt740_051.CE12_EccImpNazc3Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc3Column), dt740_051.CE12_EccImpNazc3Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1590,8 +1571,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc3(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc3Column), dt740_051.CE12_EccImpNazc3Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc3Column), dt740_051.CE12_EccImpNazc3Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1599,8 +1579,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc4() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc4Column), dt740_051.CE12_EccImpNazc4Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc4Column), dt740_051.CE12_EccImpNazc4Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1611,8 +1590,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc4(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc4Column), dt740_051.CE12_EccImpNazc4Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc4Column), dt740_051.CE12_EccImpNazc4Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1620,8 +1598,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc5() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc5Column), dt740_051.CE12_EccImpNazc5Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc5Column), dt740_051.CE12_EccImpNazc5Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1632,8 +1609,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc5(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc5Column), dt740_051.CE12_EccImpNazc5Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc5Column), dt740_051.CE12_EccImpNazc5Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1641,8 +1617,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc6() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc6Column), dt740_051.CE12_EccImpNazc6Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc6Column), dt740_051.CE12_EccImpNazc6Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1653,8 +1628,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc6(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc6Column), dt740_051.CE12_EccImpNazc6Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc6Column), dt740_051.CE12_EccImpNazc6Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1662,8 +1636,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc7() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc7Column), dt740_051.CE12_EccImpNazc7Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc7Column), dt740_051.CE12_EccImpNazc7Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1674,8 +1647,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc7(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc7Column), dt740_051.CE12_EccImpNazc7Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc7Column), dt740_051.CE12_EccImpNazc7Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1683,8 +1655,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc8() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc8Column), dt740_051.CE12_EccImpNazc8Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc8Column), dt740_051.CE12_EccImpNazc8Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1695,8 +1666,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc8(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc8Column), dt740_051.CE12_EccImpNazc8Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc8Column), dt740_051.CE12_EccImpNazc8Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1704,8 +1674,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc9() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc9Column), dt740_051.CE12_EccImpNazc9Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc9Column), dt740_051.CE12_EccImpNazc9Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1716,8 +1685,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc9(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc9Column), dt740_051.CE12_EccImpNazc9Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc9Column), dt740_051.CE12_EccImpNazc9Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1725,8 +1693,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc1() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc1Column), dt740_051.CE13_EccImpEstc1Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc1Column), dt740_051.CE13_EccImpEstc1Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1737,8 +1704,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc1(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc1Column), dt740_051.CE13_EccImpEstc1Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc1Column), dt740_051.CE13_EccImpEstc1Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1746,8 +1712,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc2() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc2Column), dt740_051.CE13_EccImpEstc2Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc2Column), dt740_051.CE13_EccImpEstc2Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1758,8 +1723,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc2(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc2Column), dt740_051.CE13_EccImpEstc2Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc2Column), dt740_051.CE13_EccImpEstc2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1767,8 +1731,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc3() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc3Column), dt740_051.CE13_EccImpEstc3Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc3Column), dt740_051.CE13_EccImpEstc3Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1779,8 +1742,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc3(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc3Column), dt740_051.CE13_EccImpEstc3Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc3Column), dt740_051.CE13_EccImpEstc3Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1788,8 +1750,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc4() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc4Column), dt740_051.CE13_EccImpEstc4Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc4Column), dt740_051.CE13_EccImpEstc4Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1800,8 +1761,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc4(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc4Column), dt740_051.CE13_EccImpEstc4Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc4Column), dt740_051.CE13_EccImpEstc4Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1809,8 +1769,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc5() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc5Column), dt740_051.CE13_EccImpEstc5Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc5Column), dt740_051.CE13_EccImpEstc5Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1821,8 +1780,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc5(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc5Column), dt740_051.CE13_EccImpEstc5Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc5Column), dt740_051.CE13_EccImpEstc5Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1830,8 +1788,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc6() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc6Column), dt740_051.CE13_EccImpEstc6Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc6Column), dt740_051.CE13_EccImpEstc6Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1842,8 +1799,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc6(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc6Column), dt740_051.CE13_EccImpEstc6Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc6Column), dt740_051.CE13_EccImpEstc6Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1851,8 +1807,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc7() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc7Column), dt740_051.CE13_EccImpEstc7Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc7Column), dt740_051.CE13_EccImpEstc7Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1863,8 +1818,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc7(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc7Column), dt740_051.CE13_EccImpEstc7Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc7Column), dt740_051.CE13_EccImpEstc7Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1872,8 +1826,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc8() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc8Column), dt740_051.CE13_EccImpEstc8Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc8Column), dt740_051.CE13_EccImpEstc8Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1884,8 +1837,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc8(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc8Column), dt740_051.CE13_EccImpEstc8Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc8Column), dt740_051.CE13_EccImpEstc8Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1893,8 +1845,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc9() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc9Column), dt740_051.CE13_EccImpEstc9Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc9Column), dt740_051.CE13_EccImpEstc9Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1905,8 +1856,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc9(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc9Column), dt740_051.CE13_EccImpEstc9Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc9Column), dt740_051.CE13_EccImpEstc9Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1917,8 +1867,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property CE14_ImpNazResc2() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc2Column), dt740_051.CE14_ImpNazResc2Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc2Column), dt740_051.CE14_ImpNazResc2Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1929,8 +1878,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc2(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc2Column), dt740_051.CE14_ImpNazResc2Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc2Column), dt740_051.CE14_ImpNazResc2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1938,8 +1886,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc3() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc3Column), dt740_051.CE14_ImpNazResc3Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc3Column), dt740_051.CE14_ImpNazResc3Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1950,8 +1897,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc3(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc3Column), dt740_051.CE14_ImpNazResc3Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc3Column), dt740_051.CE14_ImpNazResc3Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1959,8 +1905,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc4() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc4Column), dt740_051.CE14_ImpNazResc4Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc4Column), dt740_051.CE14_ImpNazResc4Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1971,8 +1916,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc4(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc4Column), dt740_051.CE14_ImpNazResc4Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc4Column), dt740_051.CE14_ImpNazResc4Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -1980,8 +1924,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc5() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc5Column), dt740_051.CE14_ImpNazResc5Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc5Column), dt740_051.CE14_ImpNazResc5Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -1992,8 +1935,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc5(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc5Column), dt740_051.CE14_ImpNazResc5Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc5Column), dt740_051.CE14_ImpNazResc5Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2001,8 +1943,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc6() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc6Column), dt740_051.CE14_ImpNazResc6Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc6Column), dt740_051.CE14_ImpNazResc6Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2013,8 +1954,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc6(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc6Column), dt740_051.CE14_ImpNazResc6Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc6Column), dt740_051.CE14_ImpNazResc6Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2022,8 +1962,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc7() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc7Column), dt740_051.CE14_ImpNazResc7Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc7Column), dt740_051.CE14_ImpNazResc7Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2034,8 +1973,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc7(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc7Column), dt740_051.CE14_ImpNazResc7Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc7Column), dt740_051.CE14_ImpNazResc7Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2043,8 +1981,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc8() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc8Column), dt740_051.CE14_ImpNazResc8Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc8Column), dt740_051.CE14_ImpNazResc8Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2055,8 +1992,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc8(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc8Column), dt740_051.CE14_ImpNazResc8Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc8Column), dt740_051.CE14_ImpNazResc8Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2064,8 +2000,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc9() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc9Column), dt740_051.CE14_ImpNazResc9Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc9Column), dt740_051.CE14_ImpNazResc9Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2076,8 +2011,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc9(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc9Column), dt740_051.CE14_ImpNazResc9Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc9Column), dt740_051.CE14_ImpNazResc9Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2085,8 +2019,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc2() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc2Column), dt740_051.CE15_ImpEstResc2Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc2Column), dt740_051.CE15_ImpEstResc2Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2097,8 +2030,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc2(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc2Column), dt740_051.CE15_ImpEstResc2Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc2Column), dt740_051.CE15_ImpEstResc2Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2106,8 +2038,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc3() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc3Column), dt740_051.CE15_ImpEstResc3Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc3Column), dt740_051.CE15_ImpEstResc3Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2118,8 +2049,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc3(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc3Column), dt740_051.CE15_ImpEstResc3Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc3Column), dt740_051.CE15_ImpEstResc3Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2127,8 +2057,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc4() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc4Column), dt740_051.CE15_ImpEstResc4Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc4Column), dt740_051.CE15_ImpEstResc4Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2139,8 +2068,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc4(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc4Column), dt740_051.CE15_ImpEstResc4Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc4Column), dt740_051.CE15_ImpEstResc4Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2148,8 +2076,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc5() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc5Column), dt740_051.CE15_ImpEstResc5Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc5Column), dt740_051.CE15_ImpEstResc5Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2160,8 +2087,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc5(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc5Column), dt740_051.CE15_ImpEstResc5Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc5Column), dt740_051.CE15_ImpEstResc5Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2169,8 +2095,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc6() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc6Column), dt740_051.CE15_ImpEstResc6Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc6Column), dt740_051.CE15_ImpEstResc6Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2181,8 +2106,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc6(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc6Column), dt740_051.CE15_ImpEstResc6Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc6Column), dt740_051.CE15_ImpEstResc6Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2190,8 +2114,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc7() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc7Column), dt740_051.CE15_ImpEstResc7Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc7Column), dt740_051.CE15_ImpEstResc7Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2202,8 +2125,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc7(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc7Column), dt740_051.CE15_ImpEstResc7Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc7Column), dt740_051.CE15_ImpEstResc7Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2211,8 +2133,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc8() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc8Column), dt740_051.CE15_ImpEstResc8Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc8Column), dt740_051.CE15_ImpEstResc8Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2223,8 +2144,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc8(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc8Column), dt740_051.CE15_ImpEstResc8Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc8Column), dt740_051.CE15_ImpEstResc8Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2232,8 +2152,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc9() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc9Column), dt740_051.CE15_ImpEstResc9Column.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc9Column), dt740_051.CE15_ImpEstResc9Column.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2244,8 +2163,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc9(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc9Column), dt740_051.CE15_ImpEstResc9Column.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc9Column), dt740_051.CE15_ImpEstResc9Column.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2253,8 +2171,7 @@ Public Class ds740_051
 
         Public Property CE16_TotNaz() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotNazColumn), dt740_051.CE16_TotNazColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotNazColumn), dt740_051.CE16_TotNazColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2265,8 +2182,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_TotNaz(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotNazColumn), dt740_051.CE16_TotNazColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotNazColumn), dt740_051.CE16_TotNazColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2274,8 +2190,7 @@ Public Class ds740_051
 
         Public Property CE16_TotEst() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotEstColumn), dt740_051.CE16_TotEstColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotEstColumn), dt740_051.CE16_TotEstColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2286,8 +2201,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_TotEst(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotEstColumn), dt740_051.CE16_TotEstColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotEstColumn), dt740_051.CE16_TotEstColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2295,8 +2209,7 @@ Public Class ds740_051
 
         Public Property CE16_Cred() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_CredColumn), dt740_051.CE16_CredColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_CredColumn), dt740_051.CE16_CredColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2307,8 +2220,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_Cred(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_CredColumn), dt740_051.CE16_CredColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_CredColumn), dt740_051.CE16_CredColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2320,8 +2232,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property CE16_Flag() As Short
             Get
-                Dim f As Short = GetFieldShort(Me(dt740_051.CE16_FlagColumn), dt740_051.CE16_FlagColumn.ColumnName)
-                Return f
+                Return GetFieldShort(Me(dt740_051.CE16_FlagColumn), dt740_051.CE16_FlagColumn.ColumnName)
             End Get
 
             Set(ByVal Value As Short)
@@ -2333,8 +2244,7 @@ Public Class ds740_051
 
         Public Property CE16_ValRif() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_ValRifColumn), dt740_051.CE16_ValRifColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_ValRifColumn), dt740_051.CE16_ValRifColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2345,8 +2255,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_ValRif(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_ValRifColumn), dt740_051.CE16_ValRifColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_ValRifColumn), dt740_051.CE16_ValRifColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2354,8 +2263,7 @@ Public Class ds740_051
 
         Public Property CE16_Branch() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_BranchColumn), dt740_051.CE16_BranchColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_BranchColumn), dt740_051.CE16_BranchColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2366,8 +2274,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_Branch(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_BranchColumn), dt740_051.CE16_BranchColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_BranchColumn), dt740_051.CE16_BranchColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2375,8 +2282,7 @@ Public Class ds740_051
 
         Public Property EccImpNaz_IIB() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpNaz_IIBColumn), dt740_051.EccImpNaz_IIBColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpNaz_IIBColumn), dt740_051.EccImpNaz_IIBColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2387,8 +2293,7 @@ Public Class ds740_051
 
         Public ReadOnly Property EccImpNaz_IIB(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpNaz_IIBColumn), dt740_051.EccImpNaz_IIBColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpNaz_IIBColumn), dt740_051.EccImpNaz_IIBColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2396,8 +2301,7 @@ Public Class ds740_051
 
         Public Property EccImpEst_IIB() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpEst_IIBColumn), dt740_051.EccImpEst_IIBColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpEst_IIBColumn), dt740_051.EccImpEst_IIBColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2408,8 +2312,7 @@ Public Class ds740_051
 
         Public ReadOnly Property EccImpEst_IIB(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpEst_IIBColumn), dt740_051.EccImpEst_IIBColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpEst_IIBColumn), dt740_051.EccImpEst_IIBColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2417,8 +2320,7 @@ Public Class ds740_051
 
         Public Property CE12_EccImpNazc_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc_AccColumn), dt740_051.CE12_EccImpNazc_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc_AccColumn), dt740_051.CE12_EccImpNazc_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2429,8 +2331,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE12_EccImpNazc_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE12_EccImpNazc_AccColumn), dt740_051.CE12_EccImpNazc_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE12_EccImpNazc_AccColumn), dt740_051.CE12_EccImpNazc_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2438,8 +2339,7 @@ Public Class ds740_051
 
         Public Property CE13_EccImpEstc_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc_AccColumn), dt740_051.CE13_EccImpEstc_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc_AccColumn), dt740_051.CE13_EccImpEstc_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2450,8 +2350,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE13_EccImpEstc_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE13_EccImpEstc_AccColumn), dt740_051.CE13_EccImpEstc_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE13_EccImpEstc_AccColumn), dt740_051.CE13_EccImpEstc_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2459,8 +2358,7 @@ Public Class ds740_051
 
         Public Property CE14_ImpNazResc_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc_AccColumn), dt740_051.CE14_ImpNazResc_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc_AccColumn), dt740_051.CE14_ImpNazResc_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2471,8 +2369,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE14_ImpNazResc_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE14_ImpNazResc_AccColumn), dt740_051.CE14_ImpNazResc_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE14_ImpNazResc_AccColumn), dt740_051.CE14_ImpNazResc_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2480,8 +2377,7 @@ Public Class ds740_051
 
         Public Property CE15_ImpEstResc_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc_AccColumn), dt740_051.CE15_ImpEstResc_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc_AccColumn), dt740_051.CE15_ImpEstResc_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2492,8 +2388,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE15_ImpEstResc_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE15_ImpEstResc_AccColumn), dt740_051.CE15_ImpEstResc_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE15_ImpEstResc_AccColumn), dt740_051.CE15_ImpEstResc_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2501,8 +2396,7 @@ Public Class ds740_051
 
         Public Property CE16_TotNaz_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotNaz_AccColumn), dt740_051.CE16_TotNaz_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotNaz_AccColumn), dt740_051.CE16_TotNaz_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2513,8 +2407,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_TotNaz_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotNaz_AccColumn), dt740_051.CE16_TotNaz_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotNaz_AccColumn), dt740_051.CE16_TotNaz_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2522,8 +2415,7 @@ Public Class ds740_051
 
         Public Property CE16_TotEst_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotEst_AccColumn), dt740_051.CE16_TotEst_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotEst_AccColumn), dt740_051.CE16_TotEst_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2534,8 +2426,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_TotEst_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_TotEst_AccColumn), dt740_051.CE16_TotEst_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_TotEst_AccColumn), dt740_051.CE16_TotEst_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2543,8 +2434,7 @@ Public Class ds740_051
 
         Public Property CE16_Cred_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_Cred_AccColumn), dt740_051.CE16_Cred_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_Cred_AccColumn), dt740_051.CE16_Cred_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2555,8 +2445,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_Cred_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_Cred_AccColumn), dt740_051.CE16_Cred_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_Cred_AccColumn), dt740_051.CE16_Cred_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2564,8 +2453,7 @@ Public Class ds740_051
 
         Public Property CE16_Flag_Acc() As Short
             Get
-                Dim f As Short = GetFieldShort(Me(dt740_051.CE16_Flag_AccColumn), dt740_051.CE16_Flag_AccColumn.ColumnName)
-                Return f
+                Return GetFieldShort(Me(dt740_051.CE16_Flag_AccColumn), dt740_051.CE16_Flag_AccColumn.ColumnName)
             End Get
 
             Set(ByVal Value As Short)
@@ -2577,8 +2465,7 @@ Public Class ds740_051
 
         Public Property CE16_ValRif_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_ValRif_AccColumn), dt740_051.CE16_ValRif_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_ValRif_AccColumn), dt740_051.CE16_ValRif_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2589,8 +2476,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_ValRif_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_ValRif_AccColumn), dt740_051.CE16_ValRif_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_ValRif_AccColumn), dt740_051.CE16_ValRif_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2598,8 +2484,7 @@ Public Class ds740_051
 
         Public Property CE16_Branch_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_Branch_AccColumn), dt740_051.CE16_Branch_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_Branch_AccColumn), dt740_051.CE16_Branch_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2610,8 +2495,7 @@ Public Class ds740_051
 
         Public ReadOnly Property CE16_Branch_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.CE16_Branch_AccColumn), dt740_051.CE16_Branch_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.CE16_Branch_AccColumn), dt740_051.CE16_Branch_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2619,8 +2503,7 @@ Public Class ds740_051
 
         Public Property EccImpNaz_IIB_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpNaz_IIB_AccColumn), dt740_051.EccImpNaz_IIB_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpNaz_IIB_AccColumn), dt740_051.EccImpNaz_IIB_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2631,8 +2514,7 @@ Public Class ds740_051
 
         Public ReadOnly Property EccImpNaz_IIB_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpNaz_IIB_AccColumn), dt740_051.EccImpNaz_IIB_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpNaz_IIB_AccColumn), dt740_051.EccImpNaz_IIB_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2640,8 +2522,7 @@ Public Class ds740_051
 
         Public Property EccImpEst_IIB_Acc() As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpEst_IIB_AccColumn), dt740_051.EccImpEst_IIB_AccColumn.ColumnName, False)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpEst_IIB_AccColumn), dt740_051.EccImpEst_IIB_AccColumn.ColumnName, False)
             End Get
 
             Set(ByVal Value As Long)
@@ -2652,8 +2533,7 @@ Public Class ds740_051
 
         Public ReadOnly Property EccImpEst_IIB_Acc(ByVal bolNegative As Boolean) As Long
             Get
-                Dim f As Long = GetFieldlong(Me(dt740_051.EccImpEst_IIB_AccColumn), dt740_051.EccImpEst_IIB_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return GetFieldlong(Me(dt740_051.EccImpEst_IIB_AccColumn), dt740_051.EccImpEst_IIB_AccColumn.ColumnName, bolNegative)
             End Get
 
         End Property
@@ -2664,8 +2544,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property Sys_NumArc() As String
             Get
-                Dim f As String = GetFieldString(Me(dt740_051.Sys_NumArcColumn), dt740_051.Sys_NumArcColumn.ColumnName)
-                Return f
+                Return GetFieldString(Me(dt740_051.Sys_NumArcColumn), dt740_051.Sys_NumArcColumn.ColumnName)
             End Get
 
             Set(ByVal Value As String)
@@ -2681,8 +2560,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property Sys_Identity() As Integer
             Get
-                Dim f As Integer = GetFieldInt(Me(dt740_051.Sys_IdentityColumn), dt740_051.Sys_IdentityColumn.ColumnName)
-                Return f
+                Return GetFieldInt(Me(dt740_051.Sys_IdentityColumn), dt740_051.Sys_IdentityColumn.ColumnName)
             End Get
 
             Set(ByVal Value As Integer)
@@ -2697,8 +2575,7 @@ Public Class ds740_051
         ''' </summary>
         Public Property Sys_NumDic() As Integer
             Get
-                Dim f As Integer = GetFieldInt(Me(dt740_051.Sys_NumDicColumn), dt740_051.Sys_NumDicColumn.ColumnName)
-                Return f
+                Return GetFieldInt(Me(dt740_051.Sys_NumDicColumn), dt740_051.Sys_NumDicColumn.ColumnName)
             End Get
 
             Set(ByVal Value As Integer)
