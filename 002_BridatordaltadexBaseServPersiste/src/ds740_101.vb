@@ -585,9 +585,7 @@ Public Class ds740_101
 
         Public Property FLAG() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.FLAGColumn), dt740_101.FLAGColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.FLAGColumn), dt740_101.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.FLAGColumn), Value, dt740_101.FLAGColumn.ColumnName)
@@ -596,9 +594,7 @@ Public Class ds740_101
 
         Public Property DatVar() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.DatVarColumn), dt740_101.DatVarColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.DatVarColumn), dt740_101.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.DatVarColumn), Value, dt740_101.DatVarColumn.ColumnName)
@@ -607,9 +603,7 @@ Public Class ds740_101
 
         Public Property OraVar() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.OraVarColumn), dt740_101.OraVarColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.OraVarColumn), dt740_101.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.OraVarColumn), Value, dt740_101.OraVarColumn.ColumnName)
@@ -618,9 +612,7 @@ Public Class ds740_101
 
         Public Property FlagEdit() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.FlagEditColumn), dt740_101.FlagEditColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.FlagEditColumn), dt740_101.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.FlagEditColumn), Value, dt740_101.FlagEditColumn.ColumnName)
@@ -629,9 +621,7 @@ Public Class ds740_101
 
         Public Property KeyDic() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.KeyDicColumn), dt740_101.KeyDicColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.KeyDicColumn), dt740_101.KeyDicColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.KeyDicColumn), Value, dt740_101.KeyDicColumn.ColumnName)
@@ -640,9 +630,7 @@ Public Class ds740_101
 
         Public Property KeyRagSoc() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.KeyRagSocColumn), dt740_101.KeyRagSocColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.KeyRagSocColumn), dt740_101.KeyRagSocColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.KeyRagSocColumn), Value, dt740_101.KeyRagSocColumn.ColumnName)
@@ -651,9 +639,7 @@ Public Class ds740_101
 
         Public Property KeyCodFis() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.KeyCodFisColumn), dt740_101.KeyCodFisColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.KeyCodFisColumn), dt740_101.KeyCodFisColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.KeyCodFisColumn), Value, dt740_101.KeyCodFisColumn.ColumnName)
@@ -662,9 +648,7 @@ Public Class ds740_101
 
         Public Property NumArc() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.NumArcColumn), dt740_101.NumArcColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.NumArcColumn), dt740_101.NumArcColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.NumArcColumn), Value, dt740_101.NumArcColumn.ColumnName)
@@ -673,9 +657,7 @@ Public Class ds740_101
 
         Public Property Rettifica() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.RettificaColumn), dt740_101.RettificaColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.RettificaColumn), dt740_101.RettificaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.RettificaColumn), Value, dt740_101.RettificaColumn.ColumnName)
@@ -684,9 +666,7 @@ Public Class ds740_101
 
         Public Property Integrat() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.IntegratColumn), dt740_101.IntegratColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.IntegratColumn), dt740_101.IntegratColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.IntegratColumn), Value, dt740_101.IntegratColumn.ColumnName)
@@ -695,9 +675,7 @@ Public Class ds740_101
 
         Public Property CodAnag() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.CodAnagColumn), dt740_101.CodAnagColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.CodAnagColumn), dt740_101.CodAnagColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.CodAnagColumn), Value, dt740_101.CodAnagColumn.ColumnName)
@@ -706,9 +684,7 @@ Public Class ds740_101
 
         Public Property PronSta() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.PronStaColumn), dt740_101.PronStaColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.PronStaColumn), dt740_101.PronStaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.PronStaColumn), Value, dt740_101.PronStaColumn.ColumnName)
@@ -717,9 +693,7 @@ Public Class ds740_101
 
         Public Property TipoDich() As Int16
             Get
-                Dim ret As Int16
-                ret = MyBase.GetFieldShort(MyBase.Item(dt740_101.TipoDichColumn), dt740_101.TipoDichColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldShort(MyBase.Item(dt740_101.TipoDichColumn), dt740_101.TipoDichColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 MyBase.SetField(MyBase.Item(dt740_101.TipoDichColumn), Value, dt740_101.TipoDichColumn.ColumnName)
@@ -728,9 +702,7 @@ Public Class ds740_101
 
         Public Property CompRedditi() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.CompRedditiColumn), dt740_101.CompRedditiColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.CompRedditiColumn), dt740_101.CompRedditiColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.CompRedditiColumn), Value, dt740_101.CompRedditiColumn.ColumnName)
@@ -739,9 +711,7 @@ Public Class ds740_101
 
         Public Property DatCtrl() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.DatCtrlColumn), dt740_101.DatCtrlColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.DatCtrlColumn), dt740_101.DatCtrlColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.DatCtrlColumn), Value, dt740_101.DatCtrlColumn.ColumnName)
@@ -750,9 +720,7 @@ Public Class ds740_101
 
         Public Property OraCtrl() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.OraCtrlColumn), dt740_101.OraCtrlColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.OraCtrlColumn), dt740_101.OraCtrlColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.OraCtrlColumn), Value, dt740_101.OraCtrlColumn.ColumnName)
@@ -761,9 +729,7 @@ Public Class ds740_101
 
         Public Property Data_Sta() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.Data_StaColumn), dt740_101.Data_StaColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.Data_StaColumn), dt740_101.Data_StaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.Data_StaColumn), Value, dt740_101.Data_StaColumn.ColumnName)
@@ -772,9 +738,7 @@ Public Class ds740_101
 
         Public Property Ora_Sta() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.Ora_StaColumn), dt740_101.Ora_StaColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.Ora_StaColumn), dt740_101.Ora_StaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.Ora_StaColumn), Value, dt740_101.Ora_StaColumn.ColumnName)
@@ -783,9 +747,7 @@ Public Class ds740_101
 
         Public Property DatVarForn() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.DatVarFornColumn), dt740_101.DatVarFornColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.DatVarFornColumn), dt740_101.DatVarFornColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.DatVarFornColumn), Value, dt740_101.DatVarFornColumn.ColumnName)
@@ -794,9 +756,7 @@ Public Class ds740_101
 
         Public Property OraVarForn() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.OraVarFornColumn), dt740_101.OraVarFornColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.OraVarFornColumn), dt740_101.OraVarFornColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.OraVarFornColumn), Value, dt740_101.OraVarFornColumn.ColumnName)
@@ -805,9 +765,7 @@ Public Class ds740_101
 
         Public Property GiaScar() As String
             Get
-                Dim ret As String
-                ret = MyBase.GetFieldString(MyBase.Item(dt740_101.GiaScarColumn), dt740_101.GiaScarColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldString(MyBase.Item(dt740_101.GiaScarColumn), dt740_101.GiaScarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 MyBase.SetField(MyBase.Item(dt740_101.GiaScarColumn), Value, dt740_101.GiaScarColumn.ColumnName)
@@ -820,9 +778,7 @@ Public Class ds740_101
         ''' </summary>
         Public Property Sys_Identity() As Integer
             Get
-                Dim ret As Integer
-                ret = MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_IdentityColumn), dt740_101.Sys_IdentityColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_IdentityColumn), dt740_101.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 MyBase.SetField(MyBase.Item(dt740_101.Sys_IdentityColumn), Value, dt740_101.Sys_IdentityColumn.ColumnName)
@@ -831,9 +787,7 @@ Public Class ds740_101
 
         Public Property Sys_ProcessId() As Integer
             Get
-                Dim ret As Integer
-                ret = MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_ProcessIdColumn), dt740_101.Sys_ProcessIdColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_ProcessIdColumn), dt740_101.Sys_ProcessIdColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 MyBase.SetField(MyBase.Item(dt740_101.Sys_ProcessIdColumn), Value, dt740_101.Sys_ProcessIdColumn.ColumnName)
@@ -842,9 +796,7 @@ Public Class ds740_101
 
         Public Property Sys_UserNumber() As Integer
             Get
-                Dim ret As Integer
-                ret = MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_UserNumberColumn), dt740_101.Sys_UserNumberColumn.ColumnName)
-                Return ret
+                Return MyBase.GetFieldInt(MyBase.Item(dt740_101.Sys_UserNumberColumn), dt740_101.Sys_UserNumberColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 MyBase.SetField(MyBase.Item(dt740_101.Sys_UserNumberColumn), Value, dt740_101.Sys_UserNumberColumn.ColumnName)
