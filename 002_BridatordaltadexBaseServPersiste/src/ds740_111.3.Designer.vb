@@ -9,9 +9,7 @@ Partial Public Class ds740_111
         
         Public Property N2_DatVarCar() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_DatVarCarColumn), Me.dt740_111.N2_DatVarCarColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_DatVarCarColumn), Me.dt740_111.N2_DatVarCarColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_DatVarCarColumn), value, Me.dt740_111.N2_DatVarCarColumn.ColumnName)
@@ -20,9 +18,7 @@ Partial Public Class ds740_111
         
         Public Property N2_OraVarCar() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_OraVarCarColumn), Me.dt740_111.N2_OraVarCarColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_OraVarCarColumn), Me.dt740_111.N2_OraVarCarColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_OraVarCarColumn), value, Me.dt740_111.N2_OraVarCarColumn.ColumnName)
@@ -31,9 +27,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CodFis() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CodFisColumn), Me.dt740_111.N2_CodFisColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CodFisColumn), Me.dt740_111.N2_CodFisColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CodFisColumn), value, Me.dt740_111.N2_CodFisColumn.ColumnName)
@@ -45,9 +39,7 @@ Partial Public Class ds740_111
         '''</summary>
         Public Property N2_Cognome() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CognomeColumn), Me.dt740_111.N2_CognomeColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CognomeColumn), Me.dt740_111.N2_CognomeColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CognomeColumn), value, Me.dt740_111.N2_CognomeColumn.ColumnName)
@@ -59,9 +51,7 @@ Partial Public Class ds740_111
         '''</summary>
         Public Property N2_Nome() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_NomeColumn), Me.dt740_111.N2_NomeColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_NomeColumn), Me.dt740_111.N2_NomeColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_NomeColumn), value, Me.dt740_111.N2_NomeColumn.ColumnName)
@@ -73,9 +63,7 @@ Partial Public Class ds740_111
         '''</summary>
         Public Property N2_Telefono() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_TelefonoColumn), Me.dt740_111.N2_TelefonoColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_TelefonoColumn), Me.dt740_111.N2_TelefonoColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_TelefonoColumn), value, Me.dt740_111.N2_TelefonoColumn.ColumnName)
@@ -84,9 +72,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CodComN() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CodComNColumn), Me.dt740_111.N2_CodComNColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CodComNColumn), Me.dt740_111.N2_CodComNColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CodComNColumn), value, Me.dt740_111.N2_CodComNColumn.ColumnName)
@@ -95,9 +81,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ComNas() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ComNasColumn), Me.dt740_111.N2_ComNasColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ComNasColumn), Me.dt740_111.N2_ComNasColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ComNasColumn), value, Me.dt740_111.N2_ComNasColumn.ColumnName)
@@ -106,9 +90,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ProNas() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ProNasColumn), Me.dt740_111.N2_ProNasColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ProNasColumn), Me.dt740_111.N2_ProNasColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ProNasColumn), value, Me.dt740_111.N2_ProNasColumn.ColumnName)
@@ -117,9 +99,7 @@ Partial Public Class ds740_111
         
         Public Property N2_DatNas() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_DatNasColumn), Me.dt740_111.N2_DatNasColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_DatNasColumn), Me.dt740_111.N2_DatNasColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_DatNasColumn), value, Me.dt740_111.N2_DatNasColumn.ColumnName)
@@ -131,9 +111,7 @@ Partial Public Class ds740_111
         '''</summary>
         Public Property N2_Sesso() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_SessoColumn), Me.dt740_111.N2_SessoColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_SessoColumn), Me.dt740_111.N2_SessoColumn.ColumnName)
             End Get
             Set(value As String)
                 If (Not (" |M|F".Contains(value.ToString))) Then
@@ -146,9 +124,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CodComR() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CodComRColumn), Me.dt740_111.N2_CodComRColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CodComRColumn), Me.dt740_111.N2_CodComRColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CodComRColumn), value, Me.dt740_111.N2_CodComRColumn.ColumnName)
@@ -157,9 +133,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ComRes() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ComResColumn), Me.dt740_111.N2_ComResColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ComResColumn), Me.dt740_111.N2_ComResColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ComResColumn), value, Me.dt740_111.N2_ComResColumn.ColumnName)
@@ -168,9 +142,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ProRes() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ProResColumn), Me.dt740_111.N2_ProResColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ProResColumn), Me.dt740_111.N2_ProResColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ProResColumn), value, Me.dt740_111.N2_ProResColumn.ColumnName)
@@ -179,9 +151,7 @@ Partial Public Class ds740_111
         
         Public Property N2_IndRes() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_IndResColumn), Me.dt740_111.N2_IndResColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_IndResColumn), Me.dt740_111.N2_IndResColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_IndResColumn), value, Me.dt740_111.N2_IndResColumn.ColumnName)
@@ -190,9 +160,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CapRes() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CapResColumn), Me.dt740_111.N2_CapResColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CapResColumn), Me.dt740_111.N2_CapResColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CapResColumn), value, Me.dt740_111.N2_CapResColumn.ColumnName)
@@ -201,9 +169,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CodComD() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CodComDColumn), Me.dt740_111.N2_CodComDColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CodComDColumn), Me.dt740_111.N2_CodComDColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CodComDColumn), value, Me.dt740_111.N2_CodComDColumn.ColumnName)
@@ -212,9 +178,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ComDom() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ComDomColumn), Me.dt740_111.N2_ComDomColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ComDomColumn), Me.dt740_111.N2_ComDomColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ComDomColumn), value, Me.dt740_111.N2_ComDomColumn.ColumnName)
@@ -223,9 +187,7 @@ Partial Public Class ds740_111
         
         Public Property N2_ProDom() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_ProDomColumn), Me.dt740_111.N2_ProDomColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_ProDomColumn), Me.dt740_111.N2_ProDomColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_ProDomColumn), value, Me.dt740_111.N2_ProDomColumn.ColumnName)
@@ -234,9 +196,7 @@ Partial Public Class ds740_111
         
         Public Property N2_IndDom() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_IndDomColumn), Me.dt740_111.N2_IndDomColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_IndDomColumn), Me.dt740_111.N2_IndDomColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_IndDomColumn), value, Me.dt740_111.N2_IndDomColumn.ColumnName)
@@ -245,9 +205,7 @@ Partial Public Class ds740_111
         
         Public Property N2_CapDom() As String
             Get
-                Dim strF As String
-                strF = Me.GetFieldString(Me(Me.dt740_111.N2_CapDomColumn), Me.dt740_111.N2_CapDomColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldString(Me(Me.dt740_111.N2_CapDomColumn), Me.dt740_111.N2_CapDomColumn.ColumnName)
             End Get
             Set(value As String)
                 Me.SetField(Me(Me.dt740_111.N2_CapDomColumn), value, Me.dt740_111.N2_CapDomColumn.ColumnName)
@@ -259,9 +217,7 @@ Partial Public Class ds740_111
         '''</summary>
         Public Property N2_Quota() As Decimal
             Get
-                Dim strF As Decimal
-                strF = Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaColumn), Me.dt740_111.N2_QuotaColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaColumn), Me.dt740_111.N2_QuotaColumn.ColumnName, False)
             End Get
             Set(value As Decimal)
                 Me.SetField(Me(Me.dt740_111.N2_QuotaColumn), value, Me.dt740_111.N2_QuotaColumn.ColumnName)
@@ -270,17 +226,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_Quota(bolNegative As Boolean) As Decimal
             Get
-                Dim strF As Decimal
-                strF = Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaColumn), Me.dt740_111.N2_QuotaColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaColumn), Me.dt740_111.N2_QuotaColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_QuotaPer() As Decimal
             Get
-                Dim strF As Decimal
-                strF = Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaPerColumn), Me.dt740_111.N2_QuotaPerColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaPerColumn), Me.dt740_111.N2_QuotaPerColumn.ColumnName, False)
             End Get
             Set(value As Decimal)
                 Me.SetField(Me(Me.dt740_111.N2_QuotaPerColumn), value, Me.dt740_111.N2_QuotaPerColumn.ColumnName)
@@ -289,17 +241,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_QuotaPer(bolNegative As Boolean) As Decimal
             Get
-                Dim strF As Decimal
-                strF = Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaPerColumn), Me.dt740_111.N2_QuotaPerColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldDec(Me(Me.dt740_111.N2_QuotaPerColumn), Me.dt740_111.N2_QuotaPerColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_GGPer() As Short
             Get
-                Dim strF As Short
-                strF = Me.GetFieldShort(Me(Me.dt740_111.N2_GGPerColumn), Me.dt740_111.N2_GGPerColumn.ColumnName)
-                Return strF
+                Return Me.GetFieldShort(Me(Me.dt740_111.N2_GGPerColumn), Me.dt740_111.N2_GGPerColumn.ColumnName)
             End Get
             Set(value As Short)
                 Me.SetField(Me(Me.dt740_111.N2_GGPerColumn), value, Me.dt740_111.N2_GGPerColumn.ColumnName)
@@ -308,9 +256,7 @@ Partial Public Class ds740_111
         
         Public Property N2_QuoImp() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoImpColumn), Me.dt740_111.N2_QuoImpColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoImpColumn), Me.dt740_111.N2_QuoImpColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_QuoImpColumn), value, Me.dt740_111.N2_QuoImpColumn.ColumnName)
@@ -319,17 +265,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_QuoImp(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoImpColumn), Me.dt740_111.N2_QuoImpColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoImpColumn), Me.dt740_111.N2_QuoImpColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_ReddEseZFU() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_ReddEseZFUColumn), Me.dt740_111.N2_ReddEseZFUColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_ReddEseZFUColumn), Me.dt740_111.N2_ReddEseZFUColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_ReddEseZFUColumn), value, Me.dt740_111.N2_ReddEseZFUColumn.ColumnName)
@@ -338,17 +280,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_ReddEseZFU(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_ReddEseZFUColumn), Me.dt740_111.N2_ReddEseZFUColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_ReddEseZFUColumn), Me.dt740_111.N2_ReddEseZFUColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_QuoRit() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoRitColumn), Me.dt740_111.N2_QuoRitColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoRitColumn), Me.dt740_111.N2_QuoRitColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_QuoRitColumn), value, Me.dt740_111.N2_QuoRitColumn.ColumnName)
@@ -357,17 +295,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_QuoRit(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoRitColumn), Me.dt740_111.N2_QuoRitColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoRitColumn), Me.dt740_111.N2_QuoRitColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_QuoCre() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoCreColumn), Me.dt740_111.N2_QuoCreColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoCreColumn), Me.dt740_111.N2_QuoCreColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_QuoCreColumn), value, Me.dt740_111.N2_QuoCreColumn.ColumnName)
@@ -376,17 +310,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_QuoCre(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_QuoCreColumn), Me.dt740_111.N2_QuoCreColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_QuoCreColumn), Me.dt740_111.N2_QuoCreColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_UtiCreLim() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_UtiCreLimColumn), Me.dt740_111.N2_UtiCreLimColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_UtiCreLimColumn), Me.dt740_111.N2_UtiCreLimColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_UtiCreLimColumn), value, Me.dt740_111.N2_UtiCreLimColumn.ColumnName)
@@ -395,17 +325,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_UtiCreLim(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_UtiCreLimColumn), Me.dt740_111.N2_UtiCreLimColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_UtiCreLimColumn), Me.dt740_111.N2_UtiCreLimColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_EccImp() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_EccImpColumn), Me.dt740_111.N2_EccImpColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_EccImpColumn), Me.dt740_111.N2_EccImpColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_EccImpColumn), value, Me.dt740_111.N2_EccImpColumn.ColumnName)
@@ -414,17 +340,13 @@ Partial Public Class ds740_111
         
         Public ReadOnly Property N2_EccImp(bolNegative As Boolean) As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_EccImpColumn), Me.dt740_111.N2_EccImpColumn.ColumnName, bolNegative)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_EccImpColumn), Me.dt740_111.N2_EccImpColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property N2_AccVers() As Long
             Get
-                Dim strF As Long
-                strF = Me.GetFieldlong(Me(Me.dt740_111.N2_AccVersColumn), Me.dt740_111.N2_AccVersColumn.ColumnName, False)
-                Return strF
+                Return Me.GetFieldlong(Me(Me.dt740_111.N2_AccVersColumn), Me.dt740_111.N2_AccVersColumn.ColumnName, False)
             End Get
             Set(value As Long)
                 Me.SetField(Me(Me.dt740_111.N2_AccVersColumn), value, Me.dt740_111.N2_AccVersColumn.ColumnName)
