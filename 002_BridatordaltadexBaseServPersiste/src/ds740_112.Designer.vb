@@ -947,8 +947,7 @@ Public Class ds740_112
         
         Public Property FLAG() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.FLAGColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.FLAGColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.FLAGColumn.ColumnName, Value)
@@ -957,8 +956,7 @@ Public Class ds740_112
         
         Public Property DatVar() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.DatVarColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.DatVarColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.DatVarColumn.ColumnName, Value)
@@ -967,8 +965,7 @@ Public Class ds740_112
         
         Public Property OraVar() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.OraVarColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.OraVarColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.OraVarColumn.ColumnName, Value)
@@ -977,8 +974,7 @@ Public Class ds740_112
         
         Public Property FlagEdit() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.FlagEditColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.FlagEditColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.FlagEditColumn.ColumnName, Value)
@@ -987,8 +983,7 @@ Public Class ds740_112
         
         Public Property ChiavePadreDic() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ChiavePadreDicColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ChiavePadreDicColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ChiavePadreDicColumn.ColumnName, Value)
@@ -997,8 +992,7 @@ Public Class ds740_112
         
         Public Property ChiavePadreCustom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ChiavePadreCustomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ChiavePadreCustomColumn.ColumnName, Value)
@@ -1007,8 +1001,7 @@ Public Class ds740_112
         
         Public Property ChiaveCustom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ChiaveCustomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ChiaveCustomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ChiaveCustomColumn.ColumnName, Value)
@@ -1017,8 +1010,7 @@ Public Class ds740_112
         
         Public Property Calc_AZ() As Short
             Get
-                Dim uscita As Short = Me.GetFieldShort(Me.dt740_112.Calc_AZColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldShort(Me.dt740_112.Calc_AZColumn.ColumnName)
             End Get
             Set (ByVal Value As Short)
                 If Not "0|1".Contains(Value.ToString) Then
@@ -1033,8 +1025,7 @@ Public Class ds740_112
         
         Public Property CodAna() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodAnaColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodAnaColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodAnaColumn.ColumnName, Value)
@@ -1043,8 +1034,7 @@ Public Class ds740_112
         
         Public Property DatVarAna() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.DatVarAnaColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.DatVarAnaColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.DatVarAnaColumn.ColumnName, Value)
@@ -1053,8 +1043,7 @@ Public Class ds740_112
         
         Public Property OraVarAna() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.OraVarAnaColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.OraVarAnaColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.OraVarAnaColumn.ColumnName, Value)
@@ -1063,8 +1052,7 @@ Public Class ds740_112
         
         Public Property DatVarCar() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.DatVarCarColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.DatVarCarColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.DatVarCarColumn.ColumnName, Value)
@@ -1073,8 +1061,7 @@ Public Class ds740_112
         
         Public Property OraVarCar() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.OraVarCarColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.OraVarCarColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.OraVarCarColumn.ColumnName, Value)
@@ -1083,8 +1070,7 @@ Public Class ds740_112
         
         Public Property CodFis() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodFisColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodFisColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodFisColumn.ColumnName, Value)
@@ -1093,8 +1079,7 @@ Public Class ds740_112
         
         Public Property Cognome() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CognomeColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CognomeColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CognomeColumn.ColumnName, Value)
@@ -1103,8 +1088,7 @@ Public Class ds740_112
         
         Public Property Nome() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.NomeColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.NomeColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.NomeColumn.ColumnName, Value)
@@ -1113,8 +1097,7 @@ Public Class ds740_112
         
         Public Property CodifNew() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodifNewColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodifNewColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodifNewColumn.ColumnName, Value)
@@ -1123,8 +1106,7 @@ Public Class ds740_112
         
         Public Property CodComRes() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodComResColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodComResColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodComResColumn.ColumnName, Value)
@@ -1133,8 +1115,7 @@ Public Class ds740_112
         
         Public Property ComRes() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ComResColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ComResColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ComResColumn.ColumnName, Value)
@@ -1143,8 +1124,7 @@ Public Class ds740_112
         
         Public Property ProRes() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ProResColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ProResColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ProResColumn.ColumnName, Value)
@@ -1153,8 +1133,7 @@ Public Class ds740_112
         
         Public Property IndRes() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.IndResColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.IndResColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.IndResColumn.ColumnName, Value)
@@ -1163,8 +1142,7 @@ Public Class ds740_112
         
         Public Property CapRes() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CapResColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CapResColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CapResColumn.ColumnName, Value)
@@ -1173,8 +1151,7 @@ Public Class ds740_112
         
         Public Property BarCont() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.BarContColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.BarContColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.BarContColumn.ColumnName, Value)
@@ -1183,8 +1160,7 @@ Public Class ds740_112
         
         Public Property PerdIll() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.PerdIllColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.PerdIllColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.PerdIllColumn.ColumnName, Value)
@@ -1193,8 +1169,7 @@ Public Class ds740_112
         
         Public Property RedImpIrp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.RedImpIrpColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.RedImpIrpColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.RedImpIrpColumn.ColumnName, Value)
@@ -1209,8 +1184,7 @@ Public Class ds740_112
         
         Public Property QuoRedIrp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoRedIrpColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoRedIrpColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoRedIrpColumn.ColumnName, Value)
@@ -1225,8 +1199,7 @@ Public Class ds740_112
         
         Public Property QuoRitIrp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoRitIrpColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoRitIrpColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoRitIrpColumn.ColumnName, Value)
@@ -1241,8 +1214,7 @@ Public Class ds740_112
         
         Public Property QuoDiCuiNoUti() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoDiCuiNoUtiColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoDiCuiNoUtiColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoDiCuiNoUtiColumn.ColumnName, Value)
@@ -1257,8 +1229,7 @@ Public Class ds740_112
         
         Public Property CreImpIrp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.CreImpIrpColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.CreImpIrpColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.CreImpIrpColumn.ColumnName, Value)
@@ -1273,8 +1244,7 @@ Public Class ds740_112
         
         Public Property UtiCreLim() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.UtiCreLimColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.UtiCreLimColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.UtiCreLimColumn.ColumnName, Value)
@@ -1289,8 +1259,7 @@ Public Class ds740_112
         
         Public Property EccImp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.EccImpColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.EccImpColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.EccImpColumn.ColumnName, Value)
@@ -1305,8 +1274,7 @@ Public Class ds740_112
         
         Public Property AccVers() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.AccVersColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.AccVersColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.AccVersColumn.ColumnName, Value)
@@ -1321,8 +1289,7 @@ Public Class ds740_112
         
         Public Property RedImpIrp_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.RedImpIrp_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.RedImpIrp_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.RedImpIrp_IresColumn.ColumnName, Value)
@@ -1337,8 +1304,7 @@ Public Class ds740_112
         
         Public Property QuoRedIrp_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoRedIrp_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoRedIrp_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoRedIrp_IresColumn.ColumnName, Value)
@@ -1353,8 +1319,7 @@ Public Class ds740_112
         
         Public Property RedMin() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.RedMinColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.RedMinColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.RedMinColumn.ColumnName, Value)
@@ -1369,8 +1334,7 @@ Public Class ds740_112
         
         Public Property RedMin_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.RedMin_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.RedMin_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.RedMin_IresColumn.ColumnName, Value)
@@ -1385,8 +1349,7 @@ Public Class ds740_112
         
         Public Property QuoMin() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoMinColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoMinColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoMinColumn.ColumnName, Value)
@@ -1401,8 +1364,7 @@ Public Class ds740_112
         
         Public Property QuoMin_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoMin_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoMin_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoMin_IresColumn.ColumnName, Value)
@@ -1417,8 +1379,7 @@ Public Class ds740_112
         
         Public Property PerdNoComp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.PerdNoCompColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.PerdNoCompColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.PerdNoCompColumn.ColumnName, Value)
@@ -1433,8 +1394,7 @@ Public Class ds740_112
         
         Public Property PerdNoComp_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.PerdNoComp_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.PerdNoComp_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.PerdNoComp_IresColumn.ColumnName, Value)
@@ -1449,8 +1409,7 @@ Public Class ds740_112
         
         Public Property QuoPerdNoComp() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoPerdNoCompColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoPerdNoCompColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoPerdNoCompColumn.ColumnName, Value)
@@ -1465,8 +1424,7 @@ Public Class ds740_112
         
         Public Property QuoPerdNoComp_Ires() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoPerdNoComp_IresColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoPerdNoComp_IresColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoPerdNoComp_IresColumn.ColumnName, Value)
@@ -1481,8 +1439,7 @@ Public Class ds740_112
         
         Public Property Sesso() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.SessoColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.SessoColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 If Not " |M|F".Contains(Value.ToString) Then
@@ -1497,8 +1454,7 @@ Public Class ds740_112
         
         Public Property PerPartCon() As Decimal
             Get
-                Dim uscita As Decimal = Me.GetFieldDec(Me.dt740_112.PerPartConColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldDec(Me.dt740_112.PerPartConColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Decimal)
                 Me.SetField(Me.dt740_112.PerPartConColumn.ColumnName, Value)
@@ -1513,8 +1469,7 @@ Public Class ds740_112
         
         Public Property QuoACE() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoACEColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoACEColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoACEColumn.ColumnName, Value)
@@ -1529,8 +1484,7 @@ Public Class ds740_112
         
         Public Property Telefono() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.TelefonoColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.TelefonoColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.TelefonoColumn.ColumnName, Value)
@@ -1539,8 +1493,7 @@ Public Class ds740_112
         
         Public Property CodComN() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodComNColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodComNColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodComNColumn.ColumnName, Value)
@@ -1549,8 +1502,7 @@ Public Class ds740_112
         
         Public Property ComNas() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ComNasColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ComNasColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ComNasColumn.ColumnName, Value)
@@ -1559,8 +1511,7 @@ Public Class ds740_112
         
         Public Property ProNas() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ProNasColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ProNasColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ProNasColumn.ColumnName, Value)
@@ -1569,8 +1520,7 @@ Public Class ds740_112
         
         Public Property DatNas() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.DatNasColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.DatNasColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.DatNasColumn.ColumnName, Value)
@@ -1579,8 +1529,7 @@ Public Class ds740_112
         
         Public Property CodComD() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CodComDColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CodComDColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CodComDColumn.ColumnName, Value)
@@ -1589,8 +1538,7 @@ Public Class ds740_112
         
         Public Property ComDom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ComDomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ComDomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ComDomColumn.ColumnName, Value)
@@ -1599,8 +1547,7 @@ Public Class ds740_112
         
         Public Property ProDom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.ProDomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.ProDomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.ProDomColumn.ColumnName, Value)
@@ -1609,8 +1556,7 @@ Public Class ds740_112
         
         Public Property IndDom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.IndDomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.IndDomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.IndDomColumn.ColumnName, Value)
@@ -1619,8 +1565,7 @@ Public Class ds740_112
         
         Public Property CapDom() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.CapDomColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.CapDomColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.CapDomColumn.ColumnName, Value)
@@ -1629,8 +1574,7 @@ Public Class ds740_112
         
         Public Property ReddEseZFU() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.ReddEseZFUColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.ReddEseZFUColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.ReddEseZFUColumn.ColumnName, Value)
@@ -1645,8 +1589,7 @@ Public Class ds740_112
         
         Public Property QuoEseZFU() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoEseZFUColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoEseZFUColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoEseZFUColumn.ColumnName, Value)
@@ -1661,8 +1604,7 @@ Public Class ds740_112
         
         Public Property ImpContrEst() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.ImpContrEstColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.ImpContrEstColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.ImpContrEstColumn.ColumnName, Value)
@@ -1677,8 +1619,7 @@ Public Class ds740_112
         
         Public Property ReddAgeZES() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.ReddAgeZESColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.ReddAgeZESColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.ReddAgeZESColumn.ColumnName, Value)
@@ -1693,8 +1634,7 @@ Public Class ds740_112
         
         Public Property QuoAgeZES() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoAgeZESColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoAgeZESColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoAgeZESColumn.ColumnName, Value)
@@ -1709,8 +1649,7 @@ Public Class ds740_112
         
         Public Property CredACEInn() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.CredACEInnColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.CredACEInnColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.CredACEInnColumn.ColumnName, Value)
@@ -1725,8 +1664,7 @@ Public Class ds740_112
         
         Public Property QuoCredACEInn() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoCredACEInnColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoCredACEInnColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoCredACEInnColumn.ColumnName, Value)
@@ -1741,8 +1679,7 @@ Public Class ds740_112
         
         Public Property RecAgeZES() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.RecAgeZESColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.RecAgeZESColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.RecAgeZESColumn.ColumnName, Value)
@@ -1757,8 +1694,7 @@ Public Class ds740_112
         
         Public Property QuoRecAgeZES() As Long
             Get
-                Dim uscita As Long = Me.GetFieldlong(Me.dt740_112.QuoRecAgeZESColumn.ColumnName, False)
-                Return uscita
+                Return Me.GetFieldlong(Me.dt740_112.QuoRecAgeZESColumn.ColumnName, False)
             End Get
             Set (ByVal Value As Long)
                 Me.SetField(Me.dt740_112.QuoRecAgeZESColumn.ColumnName, Value)
@@ -1773,8 +1709,7 @@ Public Class ds740_112
         
         Public Property Sys_NumArc() As String
             Get
-                Dim uscita As String = Me.GetFieldString(Me.dt740_112.Sys_NumArcColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldString(Me.dt740_112.Sys_NumArcColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
                 Me.SetField(Me.dt740_112.Sys_NumArcColumn.ColumnName, Value)
@@ -1783,8 +1718,7 @@ Public Class ds740_112
         
         Public Property Sys_Identity() As Integer
             Get
-                Dim uscita As Integer = Me.GetFieldInt(Me.dt740_112.Sys_IdentityColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldInt(Me.dt740_112.Sys_IdentityColumn.ColumnName)
             End Get
             Set (ByVal Value As Integer)
                 Me.SetField(Me.dt740_112.Sys_IdentityColumn.ColumnName, Value)
@@ -1793,8 +1727,7 @@ Public Class ds740_112
         
         Public Property Sys_NumDic() As Integer
             Get
-                Dim uscita As Integer = Me.GetFieldInt(Me.dt740_112.Sys_NumDicColumn.ColumnName)
-                Return uscita
+                Return Me.GetFieldInt(Me.dt740_112.Sys_NumDicColumn.ColumnName)
             End Get
             Set (ByVal Value As Integer)
                 Me.SetField(Me.dt740_112.Sys_NumDicColumn.ColumnName, Value)
