@@ -5,7 +5,7 @@ Imports Bridator.Framework.Base.Serv_Persistenza
 ''' <summary>
 '''Classe che rappresenta il DataSet {ds740_012}.
 '''</summary>
-'''<remarks>Dataset che gestisce seq C job 7401</remarks>
+'''<remarks>Dataset che gestisce seq C</remarks>
 Partial Public Class ds740_012
 Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
     Partial Public Class _740_012Row
