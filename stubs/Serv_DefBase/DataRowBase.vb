@@ -123,7 +123,7 @@ Public Class DataRowBase
     End Function
 
     ''' <summary>
-    ''' Stores varValoreNew in objValore (a cell); text is upper-cased while the set's UcaseString is on.
+    ''' Stores varValoreNew in objValore (a cell) and in the row's column strNomeCampo; text is upper-cased while the set's UcaseString is on.
     ''' A value that differs from the cell's marks the row (AreaUpd); null, blank, 0 and False count as one same empty value.
     ''' </summary>
     Public Sub SetField(ByRef objValore As Object, ByVal varValoreNew As Object, ByVal strNomeCampo As String)
@@ -136,6 +136,7 @@ Public Class DataRowBase
             objValore = varValoreNew
         End If
         If Not Object.Equals(objPrima, objValore) AndAlso Not (Vuoto(objPrima) AndAlso Vuoto(objValore)) Then AreaUpd = True
+        If Me.Table IsNot Nothing AndAlso Me.Table.Columns.Contains(strNomeCampo) Then Me(strNomeCampo) = objValore
     End Sub
     Public Sub SetField(Of T)(ByRef objValore As Object, ByVal varValoreNew As T, ByVal strNomeCampo As String)
         SetField(objValore, CObj(varValoreNew), strNomeCampo)

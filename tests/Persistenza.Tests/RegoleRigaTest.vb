@@ -30,4 +30,17 @@ Public Class RegoleRigaTest
         Assert.Equal("Mario.Rossi@Esempio.it", dr.EMail)
     End Sub
 
+    <Fact>
+    Public Sub ImpostazioneScriveLaColonnaDelNome()
+        Dim dt043 As ds740_043._740_043DataTable = New ds740_043()._740_043
+        Dim dr043 As ds740_043._740_043Row = dt043.New_740_043Row()
+        dr043.DatVar = "01012025"
+        Assert.Equal("01012025", dr043(dt043.DatVarColumn))
+
+        Dim dt059 As ds740_059._740_059DataTable = New ds740_059()._740_059
+        Dim dr059 As ds740_059._740_059Row = dt059.New_740_059Row()
+        dr059.N3_GGPer = 120
+        Assert.Equal(120S, dr059.N3_GGPer)
+    End Sub
+
 End Class
