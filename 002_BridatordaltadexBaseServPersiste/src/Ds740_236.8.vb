@@ -23,7 +23,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_DataEstrColumn
                 ' For an empty cell the DataRow indexer yields DBNull.Value, not Nothing, and the
                 ' helper receives that object unchanged.
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_DataEstrColumn.ColumnName)
                 ' This write-back goes through the DataRow indexer setter, so even a plain read
                 ' raises the table's ColumnChanging and ColumnChanged events for this column. Keep
@@ -39,7 +39,7 @@ Partial Public Class ds740_236
                 ' with Value to SetField(Of String), then stores tmpObj. The row itself is
                 ' assigned only by the last line.
                 Dim colTemp As DataColumn = dt740_236.N7_DataEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 ' The name passed is the column's own ColumnName, so renaming the column in the
                 ' table schema needs no change here.
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_DataEstrColumn.ColumnName)
@@ -55,14 +55,14 @@ Partial Public Class ds740_236
                 ' and the presentation year. Callers exchange text, not Date or Integer values,
                 ' and any ordering of these fields is string ordering.
                 Dim colTemp As DataColumn = dt740_236.N7_SerieColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SerieColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_SerieColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_SerieColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -73,14 +73,14 @@ Partial Public Class ds740_236
             'N7_NumEstr == Num Estratto 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_NumEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_NumEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_NumEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_NumEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -91,14 +91,14 @@ Partial Public Class ds740_236
             'N7_SottNum == Sott Num 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_SottNumColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SottNumColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_SottNumColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_SottNumColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -109,14 +109,14 @@ Partial Public Class ds740_236
             'N7_CodComUffReg == Cod Com Uff Reg 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_CodComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_CodComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_CodComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_CodComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -127,14 +127,14 @@ Partial Public Class ds740_236
             'N7_SubCod == Sub Cod 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_SubCodColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SubCodColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_SubCodColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_SubCodColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -145,14 +145,14 @@ Partial Public Class ds740_236
             'N7_ComUffReg == Com Uff Reg 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_ComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_ComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_ComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_ComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -163,14 +163,14 @@ Partial Public Class ds740_236
             'N7_CodIdContr == Cod Id Contr 
             Get
                 Dim colTemp As DataColumn = dt740_236.N7_CodIdContrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_CodIdContrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_CodIdContrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_CodIdContrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -183,14 +183,14 @@ Partial Public Class ds740_236
                 ' N7_No30GG is kept as text, not Boolean, and no conversion happens in this
                 ' accessor.
                 Dim colTemp As DataColumn = dt740_236.N7_No30GGColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_No30GGColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_No30GGColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_No30GGColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -203,14 +203,14 @@ Partial Public Class ds740_236
                 ' The year travels as a String like the other extraction fields, so comparing two
                 ' years here compares text.
                 Dim colTemp As DataColumn = dt740_236.N7_AnnoPresEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_AnnoPresEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N7_AnnoPresEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N7_AnnoPresEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -224,7 +224,7 @@ Partial Public Class ds740_236
                 ' N7 property name for name and type. A column added to one group is not reflected
                 ' in the other unless it is added there too.
                 Dim colTemp As DataColumn = dt740_236.N8_RigoColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 ' Short uses GetFieldShort, which takes no sign flag, unlike the Long amounts
                 ' further down.
                 Dim rvalTemp As Short = Me.GetFieldShort(tmpObj, dt740_236.N8_RigoColumn.ColumnName)
@@ -235,7 +235,7 @@ Partial Public Class ds740_236
                 ' Through this property a caller can only set values from -32768 to 32767, because
                 ' the parameter is Short.
                 Dim colTemp As DataColumn = dt740_236.N8_RigoColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Short)(tmpObj, Value, dt740_236.N8_RigoColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -248,14 +248,14 @@ Partial Public Class ds740_236
                 ' Same layout as the N7 extraction fields above. The two groups read and write
                 ' separate columns, so setting N7_DataEstr leaves N8_DataEstr untouched.
                 Dim colTemp As DataColumn = dt740_236.N8_DataEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_DataEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_DataEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_DataEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -266,14 +266,14 @@ Partial Public Class ds740_236
             'N8_Serie == Serie 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_SerieColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SerieColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_SerieColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_SerieColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -284,14 +284,14 @@ Partial Public Class ds740_236
             'N8_NumEstr == Num Estr 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_NumEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_NumEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_NumEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_NumEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -302,14 +302,14 @@ Partial Public Class ds740_236
             'N8_SottNum == Sott Num 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_SottNumColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SottNumColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_SottNumColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_SottNumColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -320,14 +320,14 @@ Partial Public Class ds740_236
             'N8_CodComUffReg == Cod Com Uff Reg 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_CodComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_CodComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_CodComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_CodComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -338,14 +338,14 @@ Partial Public Class ds740_236
             'N8_SubCod == Sub Cod 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_SubCodColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SubCodColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_SubCodColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_SubCodColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -356,14 +356,14 @@ Partial Public Class ds740_236
             'N8_ComUffReg == Com Uff Reg 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_ComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_ComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_ComUffRegColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_ComUffRegColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -374,14 +374,14 @@ Partial Public Class ds740_236
             'N8_CodIdContr == Cod Id Contr 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_CodIdContrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_CodIdContrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_CodIdContrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_CodIdContrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -393,14 +393,14 @@ Partial Public Class ds740_236
             Get
                 ' Text flag, like N7_No30GG. The two are independent columns.
                 Dim colTemp As DataColumn = dt740_236.N8_No30GGColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_No30GGColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_No30GGColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_No30GGColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -411,14 +411,14 @@ Partial Public Class ds740_236
             'N8_AnnoPresEstr == Anno presentazione Estr 
             Get
                 Dim colTemp As DataColumn = dt740_236.N8_AnnoPresEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_AnnoPresEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
                 Dim colTemp As DataColumn = dt740_236.N8_AnnoPresEstrColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of String)(tmpObj, Value, dt740_236.N8_AnnoPresEstrColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -434,7 +434,7 @@ Partial Public Class ds740_236
                 ' overload with bolNegative. The parameterless getter passes False, so RendRiv and
                 ' RendRiv(False) go through the same helper call with the same argument.
                 Dim colTemp As DataColumn = dt740_236.RendRivColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 ' The third argument is the only difference from the overload below. If it is
                 ' changed here or there, RendRiv and RendRiv(False) stop agreeing.
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RendRivColumn.ColumnName, False)
@@ -445,7 +445,7 @@ Partial Public Class ds740_236
                 ' Writes go only through this setter, which has no sign flag. The overload below
                 ' is ReadOnly, so no value can be stored through it.
                 Dim colTemp As DataColumn = dt740_236.RendRivColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.RendRivColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -461,7 +461,7 @@ Partial Public Class ds740_236
                 ' Reads the same cell as the property above and forwards bolNegative to
                 ' GetFieldlong unchanged. Nothing else in this getter touches the sign.
                 Dim colTemp As DataColumn = dt740_236.RendRivColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RendRivColumn.ColumnName, bolNegative)
                 ' As in every getter, the cell is assigned back from tmpObj, not from rvalTemp.
                 ' Whatever bolNegative produces only reaches the caller.
@@ -479,7 +479,7 @@ Partial Public Class ds740_236
                 ' Same pairing as RendRiv: this getter passes False, and SpeMan(bolNegative) below
                 ' is the only way to ask for the inverted sign.
                 Dim colTemp As DataColumn = dt740_236.SpeManColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.SpeManColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -488,7 +488,7 @@ Partial Public Class ds740_236
                 ' No accessor here links SpeMan to RendRiv or RedEff. Each amount column is stored
                 ' as set, and keeping them consistent is up to the code that sets them.
                 Dim colTemp As DataColumn = dt740_236.SpeManColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.SpeManColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -502,7 +502,7 @@ Partial Public Class ds740_236
             'SpeMan == Spese di manutenzione
             Get
                 Dim colTemp As DataColumn = dt740_236.SpeManColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.SpeManColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -518,14 +518,14 @@ Partial Public Class ds740_236
                 ' RedEff is a stored column read like the others. It is not computed here from
                 ' RendRiv or SpeMan.
                 Dim colTemp As DataColumn = dt740_236.RedEffColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RedEffColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.RedEffColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.RedEffColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -539,7 +539,7 @@ Partial Public Class ds740_236
             'RedEff == Reddito effettivo
             Get
                 Dim colTemp As DataColumn = dt740_236.RedEffColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RedEffColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -555,14 +555,14 @@ Partial Public Class ds740_236
                 ' Impon is stored independently of the amounts above. Setting it does not update
                 ' any other column of this row.
                 Dim colTemp As DataColumn = dt740_236.ImponColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImponColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.ImponColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.ImponColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -576,7 +576,7 @@ Partial Public Class ds740_236
             'Impon == Imponibile
             Get
                 Dim colTemp As DataColumn = dt740_236.ImponColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImponColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -592,14 +592,14 @@ Partial Public Class ds740_236
                 ' The rate appears only in the property name. No accessor computes CedoSecca21 or
                 ' CedoSecca19 from Impon or from each other.
                 Dim colTemp As DataColumn = dt740_236.CedoSecca21Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca21Column.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.CedoSecca21Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.CedoSecca21Column.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -613,7 +613,7 @@ Partial Public Class ds740_236
             'CedoSecca21 == Cedolare secca 21%
             Get
                 Dim colTemp As DataColumn = dt740_236.CedoSecca21Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca21Column.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -629,14 +629,14 @@ Partial Public Class ds740_236
                 ' A separate column from CedoSecca21, so a row can hold values in both. Neither
                 ' setter clears the other.
                 Dim colTemp As DataColumn = dt740_236.CedoSecca19Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca19Column.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.CedoSecca19Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.CedoSecca19Column.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -650,7 +650,7 @@ Partial Public Class ds740_236
             'CedoSecca19 == Cedolare secca 19%
             Get
                 Dim colTemp As DataColumn = dt740_236.CedoSecca19Column
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca19Column.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -666,14 +666,14 @@ Partial Public Class ds740_236
                 ' AbPrinc and AbPrincNoIMU are two distinct columns with the same pattern. Writing
                 ' one leaves the other as it was.
                 Dim colTemp As DataColumn = dt740_236.AbPrincColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.AbPrincColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.AbPrincColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -687,7 +687,7 @@ Partial Public Class ds740_236
             'AbPrinc == Ab principale
             Get
                 Dim colTemp As DataColumn = dt740_236.AbPrincColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -703,14 +703,14 @@ Partial Public Class ds740_236
                 ' ImmNoLoc follows the same Long pairing. The sign flag is honoured only by the
                 ' ImmNoLoc(bolNegative) overload.
                 Dim colTemp As DataColumn = dt740_236.ImmNoLocColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImmNoLocColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.ImmNoLocColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.ImmNoLocColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -724,7 +724,7 @@ Partial Public Class ds740_236
             'ImmNoLoc == Immobili non locati
             Get
                 Dim colTemp As DataColumn = dt740_236.ImmNoLocColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImmNoLocColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -740,14 +740,14 @@ Partial Public Class ds740_236
                 ' Separate column from AbPrinc. Code that reads one main-residence value has to
                 ' read the other on bridator own.
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincNoIMUColumn.ColumnName, False)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Long)(tmpObj, Value, dt740_236.AbPrincNoIMUColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
@@ -762,7 +762,7 @@ Partial Public Class ds740_236
             Get
                 ' Like the other overloads, this one forwards bolNegative and has no setter.
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincNoIMUColumn.ColumnName, bolNegative)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -778,7 +778,7 @@ Partial Public Class ds740_236
                 ' TerUrb is Short and, unlike the Long amounts above, has no bolNegative overload.
                 ' Bridator getter uses GetFieldShort, as N8_Rigo does.
                 Dim colTemp As DataColumn = dt740_236.TerUrbColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Short = Me.GetFieldShort(tmpObj, dt740_236.TerUrbColumn.ColumnName)
                 Me(colTemp) = tmpObj
                 Return rvalTemp
@@ -786,7 +786,7 @@ Partial Public Class ds740_236
             Set(ByVal Value As Short)
                 ' The Short parameter limits values set here to -32768 through 32767.
                 Dim colTemp As DataColumn = dt740_236.TerUrbColumn
-                Dim tmpObj As Object = CType(Me(colTemp), Object)
+                Dim tmpObj As Object = Me(colTemp)
                 Me.SetField(Of Short)(tmpObj, Value, dt740_236.TerUrbColumn.ColumnName)
                 Me(colTemp) = tmpObj
             End Set
