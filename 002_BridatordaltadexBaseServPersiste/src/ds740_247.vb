@@ -513,8 +513,8 @@ Public Property FLAG() As String
             ' The value is a Short, so bridator text never contains a bar and only 0, 1 and 2 pass this
             ' check. Any other number shows a message box and returns, leaving the stored value as
             ' it was. No exception reaches the caller.
-            If Not "0|1|2".Contains(CStr(Value.ToString)) Then
-                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 740_247", CStr(Value.ToString)))
+            If Not "0|1|2".Contains(Value.ToString) Then
+                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 740_247", Value.ToString))
                 Return
             End If
             Me.SetField(Me(Me.dt740_247.OrdinamColumn), Value, Me.dt740_247.OrdinamColumn.ColumnName)
@@ -528,8 +528,8 @@ Public Property FLAG() As String
         Set
             ' Only the combo codes T, N and S are accepted. A rejected code shows a message box
             ' and returns without writing, so the previous value stays in the row.
-            If Not "T|N|S".Contains(CStr(Value.ToString)) Then
-                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoContrib della tabella 740_247", CStr(Value.ToString)))
+            If Not "T|N|S".Contains(Value.ToString) Then
+                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoContrib della tabella 740_247", Value.ToString))
                 Return
             End If
             Me.SetField(Me(Me.dt740_247.TipoContribColumn), Value, Me.dt740_247.TipoContribColumn.ColumnName)
