@@ -217,23 +217,23 @@ Public Class ds740_265
             dcChiavePadreDic.MaxLength = 4
             ' The five Chiave columns carry the "PK" extended property. Sys_NumArc joins the
             ' unique key below without it.
-            dcChiavePadreDic.ExtendedProperties.Add("PK", CType(true, System.Boolean))
+            dcChiavePadreDic.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(dcChiavePadreDic)
             dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, MappingType.Element)
             dcChiavePadreCustom.MaxLength = 3
-            dcChiavePadreCustom.ExtendedProperties.Add("PK", CType(true, System.Boolean))
+            dcChiavePadreCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(dcChiavePadreCustom)
             dcChiavePadreMov = New DataColumn("ChiavePadreMov", GetType(System.String), Nothing, MappingType.Element)
             dcChiavePadreMov.MaxLength = 6
-            dcChiavePadreMov.ExtendedProperties.Add("PK", CType(true, System.Boolean))
+            dcChiavePadreMov.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(dcChiavePadreMov)
             dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, MappingType.Element)
             dcChiaveCustom.MaxLength = 3
-            dcChiaveCustom.ExtendedProperties.Add("PK", CType(true, System.Boolean))
+            dcChiaveCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(dcChiaveCustom)
             dcChiaveMov = New DataColumn("ChiaveMov", GetType(System.String), Nothing, MappingType.Element)
             dcChiaveMov.MaxLength = 4
-            dcChiaveMov.ExtendedProperties.Add("PK", CType(true, System.Boolean))
+            dcChiaveMov.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(dcChiaveMov)
             ' The code and amount columns allow nulls and have no default.
             dcLD462_Codice = New DataColumn("LD462_Codice", GetType(System.Int16), Nothing, MappingType.Element)
@@ -252,8 +252,8 @@ Public Class ds740_265
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, MappingType.Element)
             dcSys_Identity.AllowDBNull = false
             dcSys_Identity.AutoIncrement = true
-            dcSys_Identity.AutoIncrementSeed = CType(1, Long)
-            dcSys_Identity.AutoIncrementStep = CType(1, Long)
+            dcSys_Identity.AutoIncrementSeed = 1
+            dcSys_Identity.AutoIncrementStep = 1
             MyBase.Columns.Add(dcSys_Identity)
             dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, MappingType.Element)
             ' No default and no nulls: Sys_NumDic must be set before the row is added, or Rows.Add
