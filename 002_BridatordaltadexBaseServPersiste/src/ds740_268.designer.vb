@@ -158,58 +158,58 @@ Public Class ds740_268
         End Sub
         
         Private Sub InitClass()
-            Me.dcFLAG = New DataColumn("FLAG", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcFLAG.MaxLength = 1
             Me.Columns.Add(Me.dcFLAG)
-            Me.dcDatVar = New DataColumn("DatVar", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcDatVar = New DataColumn("DatVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatVar.MaxLength = 6
             Me.Columns.Add(Me.dcDatVar)
-            Me.dcOraVar = New DataColumn("OraVar", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcOraVar = New DataColumn("OraVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOraVar.MaxLength = 4
             Me.Columns.Add(Me.dcOraVar)
-            Me.dcFlagEdit = New DataColumn("FlagEdit", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcFlagEdit = New DataColumn("FlagEdit", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcFlagEdit.MaxLength = 1
             Me.Columns.Add(Me.dcFlagEdit)
-            Me.dcChiavePadreDic = New DataColumn("ChiavePadreDic", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcChiavePadreDic = New DataColumn("ChiavePadreDic", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiavePadreDic.MaxLength = 4
             Me.dcChiavePadreDic.ExtendedProperties.Add("PK", true)
             Me.Columns.Add(Me.dcChiavePadreDic)
-            Me.dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiavePadreCustom.MaxLength = 3
             Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", true)
             Me.Columns.Add(Me.dcChiavePadreCustom)
-            Me.dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", true)
             Me.Columns.Add(Me.dcChiaveCustom)
-            Me.dcCodIde_c1 = New DataColumn("CodIde_c1", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c1 = New DataColumn("CodIde_c1", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c1.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c1)
-            Me.dcCodIde_c2 = New DataColumn("CodIde_c2", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c2 = New DataColumn("CodIde_c2", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c2.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c2)
-            Me.dcCodIde_c3 = New DataColumn("CodIde_c3", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c3 = New DataColumn("CodIde_c3", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c3.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c3)
-            Me.dcCodIde_c4 = New DataColumn("CodIde_c4", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c4 = New DataColumn("CodIde_c4", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c4.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c4)
-            Me.dcCodIde_c5 = New DataColumn("CodIde_c5", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c5 = New DataColumn("CodIde_c5", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c5.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c5)
-            Me.dcCodIde_c6 = New DataColumn("CodIde_c6", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcCodIde_c6 = New DataColumn("CodIde_c6", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodIde_c6.MaxLength = 18
             Me.Columns.Add(Me.dcCodIde_c6)
-            Me.dcSys_NumArc = New DataColumn("Sys_NumArc", GetType(System.String), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcSys_NumArc = New DataColumn("Sys_NumArc", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumArc.MaxLength = 3
             Me.Columns.Add(Me.dcSys_NumArc)
-            Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             Me.dcSys_Identity.AllowDBNull = false
             Me.dcSys_Identity.AutoIncrement = true
             Me.dcSys_Identity.AutoIncrementSeed = 1
             Me.dcSys_Identity.AutoIncrementStep = 1
             Me.Columns.Add(Me.dcSys_Identity)
-            Me.dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(System.Int32), CType(Nothing,String), System.Data.MappingType.Element)
+            Me.dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumDic.AllowDBNull = false
             Me.Columns.Add(Me.dcSys_NumDic)
             Me.Constraints.Add(New UniqueConstraint("Uqc740_268", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, true))
