@@ -255,15 +255,15 @@ Public Class ds740_302
             Me.dcChiavePadreDic.MaxLength = 4
             ' "PK" is only an extended property. ADO.NET itself ignores it, and the real key is
             ' the constraint built at the end of InitClass.
-            Me.dcChiavePadreDic.ExtendedProperties.Add("PK", CType(true,Object))
+            Me.dcChiavePadreDic.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiavePadreDic)
             Me.dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiavePadreCustom.MaxLength = 3
-            Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", CType(true,Object))
+            Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiavePadreCustom)
             Me.dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
-            Me.dcChiaveCustom.ExtendedProperties.Add("PK", CType(true,Object))
+            Me.dcChiaveCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiaveCustom)
             Me.dcRipContab = New DataColumn("RipContab", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcRipContab.MaxLength = 1
