@@ -130,7 +130,7 @@ Public Class ds740_306
             Me.NomeDatabase = "BNSTUDIO-2025"
             Me.YearForDbUnico = "2025"
             Me.Schema = ""
-            Me.OrdineAggiornamento = CType(0,Integer)
+            Me.OrdineAggiornamento = 0
             Me.ProgramNs = "daltadex"
         End Sub
         
@@ -139,7 +139,7 @@ Public Class ds740_306
             Me.NomeDatabase = "BNSTUDIO-2025"
             Me.YearForDbUnico = "2025"
             Me.Schema = ""
-            Me.OrdineAggiornamento = CType(0,Integer)
+            Me.OrdineAggiornamento = 0
             Me.ProgramNs = "daltadex"
         End Sub
         
