@@ -545,7 +545,7 @@ Public Class ds740_317
         
         Public Property Calcolo() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt740_317.CalcoloColumn), Me.dt740_317.CalcoloColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt740_317.CalcoloColumn), Me.dt740_317.CalcoloColumn.ColumnName)
             End Get
             Set
                 If ("0|1".Contains(value.ToString)=false) Then
@@ -585,7 +585,7 @@ Public Class ds740_317
         
         Public Property NumGG() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt740_317.NumGGColumn), Me.dt740_317.NumGGColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt740_317.NumGGColumn), Me.dt740_317.NumGGColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_317.NumGGColumn), value, Me.dt740_317.NumGGColumn.ColumnName)
@@ -657,7 +657,7 @@ Public Class ds740_317
         
         Public Property Tipo() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt740_317.TipoColumn), Me.dt740_317.TipoColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt740_317.TipoColumn), Me.dt740_317.TipoColumn.ColumnName)
             End Get
             Set
                 If ("0|1|2".Contains(value.ToString)=false) Then
@@ -670,7 +670,7 @@ Public Class ds740_317
         
         Public Property Provenienza() As Short
             Get
-                Return CType(Me.GetFieldShort(Me(Me.dt740_317.ProvenienzaColumn), Me.dt740_317.ProvenienzaColumn.ColumnName),Short)
+                Return Me.GetFieldShort(Me(Me.dt740_317.ProvenienzaColumn), Me.dt740_317.ProvenienzaColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_317.ProvenienzaColumn), value, Me.dt740_317.ProvenienzaColumn.ColumnName)
@@ -688,7 +688,7 @@ Public Class ds740_317
         
         Public Property Sys_Identity() As Integer
             Get
-                Return CType(Me.GetFieldInt(Me(Me.dt740_317.Sys_IdentityColumn), Me.dt740_317.Sys_IdentityColumn.ColumnName),Integer)
+                Return Me.GetFieldInt(Me(Me.dt740_317.Sys_IdentityColumn), Me.dt740_317.Sys_IdentityColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_317.Sys_IdentityColumn), value, Me.dt740_317.Sys_IdentityColumn.ColumnName)
@@ -697,7 +697,7 @@ Public Class ds740_317
         
         Public Property Sys_NumDic() As Integer
             Get
-                Return CType(Me.GetFieldInt(Me(Me.dt740_317.Sys_NumDicColumn), Me.dt740_317.Sys_NumDicColumn.ColumnName),Integer)
+                Return Me.GetFieldInt(Me(Me.dt740_317.Sys_NumDicColumn), Me.dt740_317.Sys_NumDicColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Me(Me.dt740_317.Sys_NumDicColumn), value, Me.dt740_317.Sys_NumDicColumn.ColumnName)
