@@ -1218,13 +1218,13 @@ Partial Public Class ds740_450
                 ' and handed to the base helper together with the column name. The helper
                 ' produces the String returned to the caller.
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.FLAGColumn.ColumnName), String)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.FLAGColumn.ColumnName)
                 ' Writing tValue back means every read is also an assignment to the column. It
                 ' raises the same column events and goes through the same checks as a set, so
                 ' reading a property cannot be treated as free of side effects on the row.
                 ' Every field property below follows this same pattern of read, convert
                 ' through a base helper, then write back.
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1236,7 +1236,7 @@ Partial Public Class ds740_450
                 ' column itself is written only on the next line, by assigning tValue, so the
                 ' row changes through that assignment alone.
                 SetField(tValue, value, dt740_450.FLAGColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1246,8 +1246,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.DatVarColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.DatVarColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.DatVarColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1256,7 +1256,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.DatVarColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, value, dt740_450.DatVarColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1266,8 +1266,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.OraVarColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.OraVarColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.OraVarColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1276,7 +1276,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.OraVarColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, value, dt740_450.OraVarColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1286,8 +1286,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.FlagEditColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.FlagEditColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.FlagEditColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1296,7 +1296,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.FlagEditColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, value, dt740_450.FlagEditColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1306,8 +1306,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.ChiavePadreColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.ChiavePadreColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.ChiavePadreColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1320,7 +1320,7 @@ Partial Public Class ds740_450
                 ' makes all three equal to another row's, the assignment throws
                 ' ConstraintException.
                 SetField(tValue, value, dt740_450.ChiavePadreColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1330,8 +1330,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.ChiaveCustomColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.ChiaveCustomColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.ChiaveCustomColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1340,7 +1340,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.ChiaveCustomColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, value, dt740_450.ChiaveCustomColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1354,8 +1354,8 @@ Partial Public Class ds740_450
                 ' Values that reach the column without going through the Calcolo setter, for
                 ' example by loading or by indexing the row directly, are not checked against
                 ' 0 or 1. Whatever is stored is returned here as read.
-                Dim nReturn As Short = CType(GetFieldShort(tValue, dt740_450.CalcoloColumn.ColumnName), Short)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As Short = GetFieldShort(tValue, dt740_450.CalcoloColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1378,7 +1378,7 @@ Partial Public Class ds740_450
                 Dim tValue As System.Object = Me(colIndex)
                 ' Reached only for 0 or 1, after the check above.
                 SetField(tValue, value, dt740_450.CalcoloColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
 
         End Property
@@ -1390,8 +1390,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.SoggettoISAColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As String = CType(GetFieldString(tValue, dt740_450.SoggettoISAColumn.ColumnName), String)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As String = GetFieldString(tValue, dt740_450.SoggettoISAColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1399,7 +1399,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.SoggettoISAColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, value, dt740_450.SoggettoISAColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
 
         End Property
@@ -1409,8 +1409,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.X_HRitColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As Long = CType(GetFieldLong(tValue, dt740_450.X_HRitColumn.ColumnName), Long)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As Long = GetFieldLong(tValue, dt740_450.X_HRitColumn.ColumnName)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1419,7 +1419,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.X_HRitColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, Value, dt740_450.X_HRitColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1432,8 +1432,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.X_HRitColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As Long = CType(GetFieldlong(tValue, dt740_450.X_HRitColumn.ColumnName, bolNegative), Long)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_HRitColumn.ColumnName, bolNegative)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1447,8 +1447,8 @@ Partial Public Class ds740_450
                 Dim tValue As system.Object = Me(colIndex)
                 ' The plain getter passes False explicitly, so it returns the same value as
                 ' X_CreIRESDaRX(False).
-                Dim nReturn As Long = CType(GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, False), Long)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, False)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1457,7 +1457,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.X_CreIRESDaRXColumn
                 Dim tValue As System.Object = Me(colIndex)
                 SetField(tValue, Value, dt740_450.X_CreIRESDaRXColumn.ColumnName)
-                Me(colIndex) = CType(tValue, Object)
+                Me(colIndex) = tValue
             End Set
         End Property
 
@@ -1470,8 +1470,8 @@ Partial Public Class ds740_450
             Get
                 Dim colIndex As DataColumn = dt740_450.X_CreIRESDaRXColumn
                 Dim tValue As system.Object = Me(colIndex)
-                Dim nReturn As Long = CType(GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, bolNegative), Long)
-                Me(colIndex) = CType(tValue, Object)
+                Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, bolNegative)
+                Me(colIndex) = tValue
                 Return nReturn
             End Get
 
