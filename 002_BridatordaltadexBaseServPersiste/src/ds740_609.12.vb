@@ -17,7 +17,7 @@ Partial Public Class ds740_609
             Get
                 Dim oColumn As DataColumn = dt740_609.P65Rata60Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P65Rata60Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P65Rata60Column.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -30,7 +30,7 @@ Partial Public Class ds740_609
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione50Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione50Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione50Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione50Column 'Lettura colonna
@@ -45,14 +45,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione50(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione50Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione50Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione50Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione55() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione55Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione55Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione55Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione55Column 'Lettura colonna
@@ -63,14 +63,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione55(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione55Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione55Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione55Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione65() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione65Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione65Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione65Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione65Column 'Lettura colonna
@@ -81,14 +81,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione65(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione65Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione65Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione65Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione70() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione70Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione70Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione70Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione70Column 'Lettura colonna
@@ -99,14 +99,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione70(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione70Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione70Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione70Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione75() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione75Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione75Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione75Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione75Column 'Lettura colonna
@@ -117,14 +117,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione75(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione75Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione75Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione75Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione80() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione80Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione80Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione80Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione80Column 'Lettura colonna
@@ -135,14 +135,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione80(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione80Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione80Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione80Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione85() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione85Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione85Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione85Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione85Column 'Lettura colonna
@@ -153,14 +153,14 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione85(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione85Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione85Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione85Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione90() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione90Column 'Lettura colonna
 
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione90Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione90Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione90Column
@@ -170,13 +170,13 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione90(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione90Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione90Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione90Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione110() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione110Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione110Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione110Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione110Column
@@ -186,13 +186,13 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione110(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione110Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione110Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione110Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P66Detrazione60() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione60Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione60Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione60Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione60Column
@@ -202,7 +202,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66Detrazione60(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66Detrazione60Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione60Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66Detrazione60Column.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -212,7 +212,7 @@ Partial Public Class ds740_609
         Public Property P66TotDetrazione() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66TotDetrazioneColumn 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66TotDetrazioneColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66TotDetrazioneColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P66TotDetrazioneColumn
@@ -222,7 +222,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P66TotDetrazione(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P66TotDetrazioneColumn 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P66TotDetrazioneColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P66TotDetrazioneColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -232,7 +232,7 @@ Partial Public Class ds740_609
         Public Property P71Tipologia() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71TipologiaColumn 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71TipologiaColumn.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71TipologiaColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 ' This is a substring search, not a list lookup. A Short prints as digits with an
@@ -260,7 +260,7 @@ Partial Public Class ds740_609
         Public Property P71Giorni() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71GiorniColumn 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniColumn.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Dim oColumn As DataColumn = dt740_609.P71GiorniColumn
@@ -274,7 +274,7 @@ Partial Public Class ds740_609
         Public Property P71GiorniCalc() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71GiorniCalcColumn 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniCalcColumn.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniCalcColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Dim oColumn As DataColumn = dt740_609.P71GiorniCalcColumn
@@ -289,7 +289,7 @@ Partial Public Class ds740_609
         Public Property P71Perc() As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercColumn 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercColumn.ColumnName, False), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 Dim oColumn As DataColumn = dt740_609.P71PercColumn
@@ -299,7 +299,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71Perc(ByVal bolNegative As Boolean) As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercColumn 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercColumn.ColumnName, bolNegative), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -309,7 +309,7 @@ Partial Public Class ds740_609
         Public Property P71PercCalc() As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercCalcColumn 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalcColumn.ColumnName, False), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalcColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 Dim oColumn As DataColumn = dt740_609.P71PercCalcColumn
@@ -319,7 +319,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71PercCalc(ByVal bolNegative As Boolean) As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercCalcColumn 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalcColumn.ColumnName, bolNegative), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalcColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -329,7 +329,7 @@ Partial Public Class ds740_609
         Public Property P71Canone() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P71CanoneColumn 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P71CanoneColumn.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P71CanoneColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P71CanoneColumn
@@ -339,7 +339,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71Canone(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P71CanoneColumn 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P71CanoneColumn.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P71CanoneColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -349,7 +349,7 @@ Partial Public Class ds740_609
         Public Property P71Tipologia2() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Tipologia2Column 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71Tipologia2Column.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71Tipologia2Column.ColumnName)
             End Get
             Set(ByVal value As Short)
                 ' Same substring check and same four accepted codes as P71Tipologia. If one list
@@ -367,7 +367,7 @@ Partial Public Class ds740_609
         Public Property P71Giorni2() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Giorni2Column 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71Giorni2Column.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71Giorni2Column.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Dim oColumn As DataColumn = dt740_609.P71Giorni2Column
@@ -377,7 +377,7 @@ Partial Public Class ds740_609
         Public Property P71GiorniCalc2() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71GiorniCalc2Column 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniCalc2Column.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71GiorniCalc2Column.ColumnName)
             End Get
             Set(ByVal value As Short)
                 Dim oColumn As DataColumn = dt740_609.P71GiorniCalc2Column
@@ -387,7 +387,7 @@ Partial Public Class ds740_609
         Public Property P71Perc2() As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Perc2Column 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71Perc2Column.ColumnName, False), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71Perc2Column.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 Dim oColumn As DataColumn = dt740_609.P71Perc2Column
@@ -397,13 +397,13 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71Perc2(ByVal bolNegative As Boolean) As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Perc2Column 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71Perc2Column.ColumnName, bolNegative), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71Perc2Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P71PercCalc2() As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercCalc2Column 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalc2Column.ColumnName, False), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalc2Column.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 Dim oColumn As DataColumn = dt740_609.P71PercCalc2Column
@@ -413,13 +413,13 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71PercCalc2(ByVal bolNegative As Boolean) As Decimal
             Get
                 Dim oColumn As DataColumn = dt740_609.P71PercCalc2Column 'Lettura colonna
-                Return CType(GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalc2Column.ColumnName, bolNegative), Decimal)
+                Return GetFieldDec(Me.Item(oColumn), dt740_609.P71PercCalc2Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property P71Canone2() As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Canone2Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P71Canone2Column.ColumnName, False), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P71Canone2Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 Dim oColumn As DataColumn = dt740_609.P71Canone2Column
@@ -429,7 +429,7 @@ Partial Public Class ds740_609
         Public ReadOnly Property P71Canone2(ByVal bolNegative As Boolean) As Long
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Canone2Column 'Lettura colonna
-                Return CType(GetFieldlong(Me.Item(oColumn), dt740_609.P71Canone2Column.ColumnName, bolNegative), Long)
+                Return GetFieldlong(Me.Item(oColumn), dt740_609.P71Canone2Column.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -438,7 +438,7 @@ Partial Public Class ds740_609
         Public Property P71Tipologia3() As Short
             Get
                 Dim oColumn As DataColumn = dt740_609.P71Tipologia3Column 'Lettura colonna
-                Return CType(GetFieldShort(Me.Item(oColumn), dt740_609.P71Tipologia3Column.ColumnName), Short)
+                Return GetFieldShort(Me.Item(oColumn), dt740_609.P71Tipologia3Column.ColumnName)
             End Get
             Set(ByVal value As Short)
                 ' Same check as P71Tipologia: only 0, 1, 2 and 4 are stored. Anything else shows a
