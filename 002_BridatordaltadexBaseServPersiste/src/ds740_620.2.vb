@@ -18,10 +18,7 @@ Partial Public Class ds740_620
         Public Property C2_CodPen() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_CodPenColumn), Me.dt740_620.C2_CodPenColumn.ColumnName)
-                ' Short and Int16 are the same type, so this CType does not convert anything.
-                ' Long and Int64 are also the same type, so the amount getters work the same
-                ' way.
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 ' The allowed list is tested with String.Contains, so a value passes when bridator
@@ -42,7 +39,7 @@ Partial Public Class ds740_620
         Public Property C2_TfrAssente() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_TfrAssenteColumn), Me.dt740_620.C2_TfrAssenteColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 ' Only 0, 1 and 2 pass. The substring rule and the reject-with-message
@@ -70,7 +67,7 @@ Partial Public Class ds740_620
         Public Property C2_GGTot() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_GGTotColumn), Me.dt740_620.C2_GGTotColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_GGTotColumn), value, Me.dt740_620.C2_GGTotColumn.ColumnName)
@@ -79,7 +76,7 @@ Partial Public Class ds740_620
         Public Property C2_Redd() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_ReddColumn), value, Me.dt740_620.C2_ReddColumn.ColumnName)
@@ -93,13 +90,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Redd(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_ReddEsteri() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_ReddEsteriColumn), Me.dt740_620.C2_ReddEsteriColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 ' This list rejects 4 and every code from 7 up, unlike C2_CodPen, which
@@ -114,7 +111,7 @@ Partial Public Class ds740_620
         Public Property C2_Riten() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RitenColumn), value, Me.dt740_620.C2_RitenColumn.ColumnName)
@@ -123,13 +120,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Riten(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_RITA() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RITAColumn), value, Me.dt740_620.C2_RITAColumn.ColumnName)
@@ -138,13 +135,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_RITA(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_AddReg() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AddRegColumn), value, Me.dt740_620.C2_AddRegColumn.ColumnName)
@@ -153,13 +150,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_AddReg(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_Acc() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AccColumn), value, Me.dt740_620.C2_AccColumn.ColumnName)
@@ -168,13 +165,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Acc(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_SaldoAddCom() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_SaldoAddComColumn), value, Me.dt740_620.C2_SaldoAddComColumn.ColumnName)
@@ -183,13 +180,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_SaldoAddCom(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_AccCor() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AccCorColumn), value, Me.dt740_620.C2_AccCorColumn.ColumnName)
@@ -198,7 +195,7 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_AccCor(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         ''' <summary>
@@ -208,7 +205,7 @@ Partial Public Class ds740_620
         Public Property C2_CodTra390() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_CodTra390Column), Me.dt740_620.C2_CodTra390Column.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_CodTra390Column), value, Me.dt740_620.C2_CodTra390Column.ColumnName)
@@ -217,7 +214,7 @@ Partial Public Class ds740_620
         Public Property C2_Tra391() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Tra391Column), value, Me.dt740_620.C2_Tra391Column.ColumnName)
@@ -226,13 +223,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Tra391(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_QuoReddEse() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_QuoReddEseColumn), value, Me.dt740_620.C2_QuoReddEseColumn.ColumnName)
@@ -241,13 +238,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_QuoReddEse(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_Ese463() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Ese463Column), value, Me.dt740_620.C2_Ese463Column.ColumnName)
@@ -256,13 +253,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Ese463(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_RedLav721() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RedLav721Column), value, Me.dt740_620.C2_RedLav721Column.ColumnName)
@@ -271,13 +268,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_RedLav721(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_Bonus723() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Bonus723Column), value, Me.dt740_620.C2_Bonus723Column.ColumnName)
@@ -286,13 +283,13 @@ Partial Public Class ds740_620
         Public ReadOnly Property C2_Bonus723(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
         Public Property C2_GGBonus726() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_GGBonus726Column), Me.dt740_620.C2_GGBonus726Column.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_GGBonus726Column), value, Me.dt740_620.C2_GGBonus726Column.ColumnName)
@@ -310,7 +307,7 @@ Partial Public Class ds740_620
         Public Property C3_CodPen() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_CodPenColumn), Me.dt740_620.C3_CodPenColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 ' This uses the same allowed list as C2_CodPen, so a change to the codes has
@@ -325,7 +322,7 @@ Partial Public Class ds740_620
         Public Property C3_TfrAssente() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_TfrAssenteColumn), Me.dt740_620.C3_TfrAssenteColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 ' This uses the same allowed list as C2_TfrAssente, so a change to the codes
@@ -349,7 +346,7 @@ Partial Public Class ds740_620
         Public Property C3_GGTot() As Int16
             Get
                 Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_GGTotColumn), Me.dt740_620.C3_GGTotColumn.ColumnName)
-                Return CType(res, Int16)
+                Return res
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C3_GGTotColumn), value, Me.dt740_620.C3_GGTotColumn.ColumnName)
@@ -358,7 +355,7 @@ Partial Public Class ds740_620
         Public Property C3_Redd() As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, False)
-                Return CType(res, Int64)
+                Return res
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C3_ReddColumn), value, Me.dt740_620.C3_ReddColumn.ColumnName)
@@ -367,7 +364,7 @@ Partial Public Class ds740_620
         Public ReadOnly Property C3_Redd(bolNegative As Boolean) As Int64
             Get
                 Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, bolNegative)
-                Return CType(res, Int64)
+                Return res
             End Get
         End Property
     End Class
