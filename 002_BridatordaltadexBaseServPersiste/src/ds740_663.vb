@@ -82,7 +82,7 @@ Public Class ds740_663
     Private Sub InitClass()
         MyBase.DataSetName = "ds740_663"
         MyBase.EnforceConstraints = True
-        Me.dt740_663 = CType(New _740_663DataTable(), _740_663DataTable)
+        Me.dt740_663 = New _740_663DataTable()
         MyBase.Tables.Add(Me.dt740_663)
     End Sub
 
