@@ -175,7 +175,7 @@ Public Class ds740_684
         ''' a later merge and a call to InitVars before the typed accessors can be used.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
-            MyBase.New(CStr(CType(table, DataTable).TableName))
+            MyBase.New(table.TableName)
             Me.NomeDatabase = "TELROTRO-2025"
             Me.YearForDbUnico = "2025"
             Me.Schema = ""
