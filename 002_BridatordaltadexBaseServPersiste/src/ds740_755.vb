@@ -85,7 +85,7 @@ Public Class ds740_755
         Dim tabella As DataTable
         For Each tabella In MyBase.Tables
             If Object.Equals(tabella.GetType(), objtype) Then
-                Return CType(CObj(tabella), Bridator.Framework.Base.Serv_DefBase.DataTableBase)
+                Return CType(tabella, Bridator.Framework.Base.Serv_DefBase.DataTableBase)
             End If
         Next
 
