@@ -1878,7 +1878,7 @@ Public Class dsAnagrafica740Prec
                 ' on the text of the value. For example, 3 becomes "3", which occurs in the list,
                 ' so it is stored.
                 Dim ssT As String = "0|1|2|3|4|5"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     ' Shows a modal message box naming the value, the column and the table. Code
                     ' that calls this setter waits until the box is closed.
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna TipoDich della tabella 740_001")
@@ -2026,7 +2026,7 @@ Public Class dsAnagrafica740Prec
                 ' Allowed: a single space, or a digit from 1 to 6. Each is one character and fits
                 ' the column's MaxLength of 1.
                 Dim ssT As String = " |1|2|3|4|5|6"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna SatoLiq della tabella 740_001")
                     Exit Property
                 End If
@@ -2042,7 +2042,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As Short)
                 ' Only 0 and 1 are listed.
                 Dim ssT As String = "0|1"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna VariazioneCodFis della tabella 740_001")
                     Exit Property
                 End If
@@ -2095,7 +2095,7 @@ Public Class dsAnagrafica740Prec
                 ' Allowed: a single space, "M" or "F". String.Contains compares case-sensitively,
                 ' so "m" is refused.
                 Dim ssT As String = " |M|F"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_001")
                     Exit Property
                 End If
@@ -2228,7 +2228,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, or a digit from 1 to 8.
                 Dim ssT As String = " |1|2|3|4|5|6|7|8"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna StaCiv della tabella 740_001")
                     Exit Property
                 End If
@@ -2244,7 +2244,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, "1" or "2".
                 Dim ssT As String = " |1|2"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna AccEred della tabella 740_001")
                     Exit Property
                 End If
@@ -2324,7 +2324,7 @@ Public Class dsAnagrafica740Prec
                 ' The listed codes are 0, 1 and 99. The test is the same substring check on the
                 ' value's text as in the other coded setters.
                 Dim ssT As String = "0|1|99"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna EveNat della tabella 740_001")
                     Exit Property
                 End If
@@ -2511,7 +2511,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, "1", "2" or "3".
                 Dim ssT As String = " |1|2|3"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001")
                     Exit Property
                 End If
@@ -2689,7 +2689,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As Short)
                 ' Allowed: 0, 1 or 2.
                 Dim ssT As String = "0|1|2"
-                If Not CType(ssT, String).Contains(value.ToString) Then
+                If Not ssT.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_001")
                     Exit Property
                 End If
