@@ -289,7 +289,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         Public Property Sys_Identity() As Integer
             Get
-                Return CInt(GetFieldInt(Me(dtIMP_088.Sys_IdentityColumn), dtIMP_088.Sys_IdentityColumn.ColumnName))
+                Return GetFieldInt(Me(dtIMP_088.Sys_IdentityColumn), dtIMP_088.Sys_IdentityColumn.ColumnName)
             End Get
             Set(value As Integer)
                 SetField(Me(dtIMP_088.Sys_IdentityColumn), value, dtIMP_088.Sys_IdentityColumn.ColumnName)
@@ -297,7 +297,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         Public Property Sys_NumDic() As Integer
             Get
-                Return CInt(GetFieldInt(Me(dtIMP_088.Sys_NumDicColumn), dtIMP_088.Sys_NumDicColumn.ColumnName))
+                Return GetFieldInt(Me(dtIMP_088.Sys_NumDicColumn), dtIMP_088.Sys_NumDicColumn.ColumnName)
             End Get
             Set(value As Integer)
                 SetField(Me(dtIMP_088.Sys_NumDicColumn), value, dtIMP_088.Sys_NumDicColumn.ColumnName)
