@@ -92,11 +92,11 @@ Partial Public Class dsTraIMP_Dichiarazione
             ' ADO.NET ignores extended properties, so the "PK" marker only has an effect where
             ' some code reads it. The key that is actually enforced is the constraint added at the
             ' end of this method.
-            Me.dcChiavePadre.ExtendedProperties.Add("PK", CType(true,Boolean))
+            Me.dcChiavePadre.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiavePadre)
             Me.dcChiaveCustom = New System.Data.DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
-            Me.dcChiaveCustom.ExtendedProperties.Add("PK", CType(true,Boolean))
+            Me.dcChiaveCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiaveCustom)
             ' Int64 holds whole numbers only. AllowDBNull keeps bridator default of true here, so a row
             ' can leave any of these amounts unset.
