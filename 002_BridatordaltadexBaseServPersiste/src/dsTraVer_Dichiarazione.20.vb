@@ -35,9 +35,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' The current cell value is loaded first so SetField works on the stored object
                 ' rather than a fresh one.
                 Dim obj As Object = Me(col)
-                ' The CType is a no-op here because value is already Decimal. It only marks which
-                ' SetField overload is intended.
-                Me.SetField(obj, CType(value, Decimal), Me.dtF24_005.IntDiv2019Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.IntDiv2019Column.ColumnName)
                 ' The new value reaches the row only through this assignment, since SetField gets
                 ' obj and not the row. Dropping this line would make the setter silently store
                 ' nothing.
@@ -78,7 +76,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.GiorniDiv2019Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.GiorniDiv2019Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.GiorniDiv2019Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -98,7 +96,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.E_ImpDaVerColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Decimal), Me.dtF24_005.E_ImpDaVerColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.E_ImpDaVerColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -132,7 +130,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.NoRataProrogaColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.NoRataProrogaColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.NoRataProrogaColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -152,7 +150,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.PrRataColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.PrRataColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.PrRataColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -168,7 +166,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.PrTotRateColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.PrTotRateColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.PrTotRateColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -188,7 +186,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.Filler023Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.Filler023Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.Filler023Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -204,7 +202,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.RavvSanIntColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.RavvSanIntColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.RavvSanIntColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -220,7 +218,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.PerSanIntColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.PerSanIntColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.PerSanIntColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -240,7 +238,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2020Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Decimal), Me.dtF24_005.IntDiv2020Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.IntDiv2020Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -274,7 +272,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.GiorniDiv2020Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.GiorniDiv2020Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.GiorniDiv2020Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -290,7 +288,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.DebNo770Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.DebNo770Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.DebNo770Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -306,7 +304,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.NoteColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.NoteColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.NoteColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -322,7 +320,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.IVACovid6099Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.IVACovid6099Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.IVACovid6099Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -338,7 +336,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMUProrColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.TrasAccoIMUProrColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.TrasAccoIMUProrColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -354,7 +352,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.RateCovid2020Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.RateCovid2020Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.RateCovid2020Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -370,7 +368,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.CodTribPrecCOVIDColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.CodTribPrecCOVIDColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.CodTribPrecCOVIDColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -386,7 +384,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.RegoCOVIDColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.RegoCOVIDColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.RegoCOVIDColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -402,7 +400,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.RegoCOVIDIIAccColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.RegoCOVIDIIAccColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.RegoCOVIDIIAccColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -418,7 +416,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.COVIDRistoriBisColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.COVIDRistoriBisColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.COVIDRistoriBisColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -437,7 +435,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.Filler030Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.Filler030Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.Filler030Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -453,7 +451,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.ConguaglioIMUColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.ConguaglioIMUColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.ConguaglioIMUColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -473,7 +471,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.Nota770COVIDColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.Nota770COVIDColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.Nota770COVIDColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -489,7 +487,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMUPror21Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.TrasAccoIMUPror21Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.TrasAccoIMUPror21Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -505,7 +503,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMIIMIS21Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.TrasAccoIMIIMIS21Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.TrasAccoIMIIMIS21Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -521,7 +519,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.Tras760EPDebColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.Tras760EPDebColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.Tras760EPDebColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -537,7 +535,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.COVID1RataIVSColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.COVID1RataIVSColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.COVID1RataIVSColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -553,7 +551,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.SospCovidColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, String), Me.dtF24_005.SospCovidColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.SospCovidColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -573,7 +571,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.ImportoSospesoColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Decimal), Me.dtF24_005.ImportoSospesoColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.ImportoSospesoColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -607,7 +605,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2022Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Decimal), Me.dtF24_005.IntDiv2022Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.IntDiv2022Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -637,7 +635,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.GiorniDiv2022Column
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.GiorniDiv2022Column.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.GiorniDiv2022Column.ColumnName)
                 Me(col) = obj
             End Set
         End Property
@@ -657,7 +655,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Set
                 Dim col As DataColumn = Me.dtF24_005.FlagVersNoReddColumn
                 Dim obj As Object = Me(col)
-                Me.SetField(obj, CType(value, Short), Me.dtF24_005.FlagVersNoReddColumn.ColumnName)
+                Me.SetField(obj, value, Me.dtF24_005.FlagVersNoReddColumn.ColumnName)
                 Me(col) = obj
             End Set
         End Property
