@@ -395,8 +395,7 @@ Public Class ds740_509
 
         Public Property FLAG() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.FLAGColumn), dt740_509.FLAGColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.FLAGColumn), dt740_509.FLAGColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.FLAGColumn),  value, dt740_509.FLAGColumn.ColumnName)
@@ -405,8 +404,7 @@ Public Class ds740_509
 		
         Public Property DatVar() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.DatVarColumn), dt740_509.DatVarColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.DatVarColumn), dt740_509.DatVarColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.DatVarColumn),  value, dt740_509.DatVarColumn.ColumnName)
@@ -415,8 +413,7 @@ Public Class ds740_509
 		
         Public Property OraVar() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.OraVarColumn), dt740_509.OraVarColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.OraVarColumn), dt740_509.OraVarColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.OraVarColumn),  value, dt740_509.OraVarColumn.ColumnName)
@@ -425,8 +422,7 @@ Public Class ds740_509
 		
         Public Property FlagEdit() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.FlagEditColumn), dt740_509.FlagEditColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.FlagEditColumn), dt740_509.FlagEditColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.FlagEditColumn),  value, dt740_509.FlagEditColumn.ColumnName)
@@ -435,8 +431,7 @@ Public Class ds740_509
 		
         Public Property ChiavePadreDic() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.ChiavePadreDicColumn), dt740_509.ChiavePadreDicColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.ChiavePadreDicColumn), dt740_509.ChiavePadreDicColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.ChiavePadreDicColumn),  value, dt740_509.ChiavePadreDicColumn.ColumnName)
@@ -445,8 +440,7 @@ Public Class ds740_509
 		
         Public Property ChiavePadreCustom() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.ChiavePadreCustomColumn), dt740_509.ChiavePadreCustomColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.ChiavePadreCustomColumn), dt740_509.ChiavePadreCustomColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.ChiavePadreCustomColumn),  value, dt740_509.ChiavePadreCustomColumn.ColumnName)
@@ -455,8 +449,7 @@ Public Class ds740_509
 		
         Public Property ChiaveCustom() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.ChiaveCustomColumn), dt740_509.ChiaveCustomColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.ChiaveCustomColumn), dt740_509.ChiaveCustomColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.ChiaveCustomColumn),  value, dt740_509.ChiaveCustomColumn.ColumnName)
@@ -465,8 +458,7 @@ Public Class ds740_509
 		
         Public Property ChiaveMov() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.ChiaveMovColumn), dt740_509.ChiaveMovColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.ChiaveMovColumn), dt740_509.ChiaveMovColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.ChiaveMovColumn),  value, dt740_509.ChiaveMovColumn.ColumnName)
@@ -475,8 +467,7 @@ Public Class ds740_509
 		
         Public Property CodFis() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.CodFisColumn), dt740_509.CodFisColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.CodFisColumn), dt740_509.CodFisColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.CodFisColumn),  value, dt740_509.CodFisColumn.ColumnName)
@@ -487,8 +478,7 @@ Public Class ds740_509
             Get
             	' Passes False for the flag; use the overload below to pass bolNegative
             	' explicitly.
-            	Dim ret As Int64 = Me.GetFieldlong(Me(dt740_509.ImpostaColumn), dt740_509.ImpostaColumn.ColumnName, False)
-				Return ret
+            	Return Me.GetFieldlong(Me(dt740_509.ImpostaColumn), dt740_509.ImpostaColumn.ColumnName, False)
 			End Get
             Set(value As Int64)
 				Me.SetField(Me(dt740_509.ImpostaColumn),  value, dt740_509.ImpostaColumn.ColumnName)
@@ -497,15 +487,13 @@ Public Class ds740_509
 		
 		Public ReadOnly Property Imposta(ByVal bolNegative As Boolean) As Int64
 			Get
-            	Dim ret As Int64 = Me.GetFieldlong(Me(dt740_509.ImpostaColumn), dt740_509.ImpostaColumn.ColumnName, bolNegative)
-				Return ret
+            	Return Me.GetFieldlong(Me(dt740_509.ImpostaColumn), dt740_509.ImpostaColumn.ColumnName, bolNegative)
 			End Get
 		End Property
 		
         Public Property Sys_NumArc() As String
             Get
-            	Dim ret As String = Me.GetFieldString(Me(dt740_509.Sys_NumArcColumn), dt740_509.Sys_NumArcColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldString(Me(dt740_509.Sys_NumArcColumn), dt740_509.Sys_NumArcColumn.ColumnName)
 			End Get
             Set(value As String)
 				Me.SetField(Me(dt740_509.Sys_NumArcColumn),  value, dt740_509.Sys_NumArcColumn.ColumnName)
@@ -514,8 +502,7 @@ Public Class ds740_509
 		
         Public Property Sys_Identity() As Int32
             Get
-            	Dim ret As Int32 = Me.GetFieldInt(Me(dt740_509.Sys_IdentityColumn), dt740_509.Sys_IdentityColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldInt(Me(dt740_509.Sys_IdentityColumn), dt740_509.Sys_IdentityColumn.ColumnName)
 			End Get
             Set(value As Int32)
 				Me.SetField(Me(dt740_509.Sys_IdentityColumn),  value, dt740_509.Sys_IdentityColumn.ColumnName)
@@ -524,8 +511,7 @@ Public Class ds740_509
 		
         Public Property Sys_NumDic() As Int32
             Get
-            	Dim ret As Int32 = Me.GetFieldInt(Me(dt740_509.Sys_NumDicColumn), dt740_509.Sys_NumDicColumn.ColumnName)
-				Return ret
+            	Return Me.GetFieldInt(Me(dt740_509.Sys_NumDicColumn), dt740_509.Sys_NumDicColumn.ColumnName)
 			End Get
             Set(value As Int32)
 				Me.SetField(Me(dt740_509.Sys_NumDicColumn),  value, dt740_509.Sys_NumDicColumn.ColumnName)
