@@ -6,8 +6,7 @@ Partial Public Class ds740_620
         
         Public Property R5_QuoReddEse() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_QuoReddEseColumn), Me.dt740_620.R5_QuoReddEseColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_QuoReddEseColumn), Me.dt740_620.R5_QuoReddEseColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R5_QuoReddEseColumn), value, Me.dt740_620.R5_QuoReddEseColumn.ColumnName)
@@ -16,15 +15,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R5_QuoReddEse(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_QuoReddEseColumn), Me.dt740_620.R5_QuoReddEseColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_QuoReddEseColumn), Me.dt740_620.R5_QuoReddEseColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R5_Ese463() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_Ese463Column), Me.dt740_620.R5_Ese463Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_Ese463Column), Me.dt740_620.R5_Ese463Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R5_Ese463Column), value, Me.dt740_620.R5_Ese463Column.ColumnName)
@@ -33,15 +30,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R5_Ese463(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_Ese463Column), Me.dt740_620.R5_Ese463Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_Ese463Column), Me.dt740_620.R5_Ese463Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R5_RedLav721() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_RedLav721Column), Me.dt740_620.R5_RedLav721Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_RedLav721Column), Me.dt740_620.R5_RedLav721Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R5_RedLav721Column), value, Me.dt740_620.R5_RedLav721Column.ColumnName)
@@ -50,15 +45,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R5_RedLav721(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_RedLav721Column), Me.dt740_620.R5_RedLav721Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_RedLav721Column), Me.dt740_620.R5_RedLav721Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R5_Bonus723() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_Bonus723Column), Me.dt740_620.R5_Bonus723Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_Bonus723Column), Me.dt740_620.R5_Bonus723Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R5_Bonus723Column), value, Me.dt740_620.R5_Bonus723Column.ColumnName)
@@ -67,15 +60,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R5_Bonus723(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R5_Bonus723Column), Me.dt740_620.R5_Bonus723Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R5_Bonus723Column), Me.dt740_620.R5_Bonus723Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R5_GGBonus726() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R5_GGBonus726Column), Me.dt740_620.R5_GGBonus726Column.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R5_GGBonus726Column), Me.dt740_620.R5_GGBonus726Column.ColumnName)
             End Get
             Set
                 Me.SetField(Of Short)(Me(Me.dt740_620.R5_GGBonus726Column), value, Me.dt740_620.R5_GGBonus726Column.ColumnName)
@@ -84,8 +75,7 @@ Partial Public Class ds740_620
         
         Public Property R5_DaCU() As String
             Get
-                Dim f As String = Me.GetFieldString(Me(Me.dt740_620.R5_DaCUColumn), Me.dt740_620.R5_DaCUColumn.ColumnName)
-                Return f
+                Return Me.GetFieldString(Me(Me.dt740_620.R5_DaCUColumn), Me.dt740_620.R5_DaCUColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Of String)(Me(Me.dt740_620.R5_DaCUColumn), value, Me.dt740_620.R5_DaCUColumn.ColumnName)
@@ -94,8 +84,7 @@ Partial Public Class ds740_620
         
         Public Property R6_CodPen() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_CodPenColumn), Me.dt740_620.R6_CodPenColumn.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_CodPenColumn), Me.dt740_620.R6_CodPenColumn.ColumnName)
             End Get
             Set
                 If Not ("0|1|2|3|4|7|8|9".Contains(value.ToString()) = True) Then
@@ -108,8 +97,7 @@ Partial Public Class ds740_620
         
         Public Property R6_TfrAssente() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_TfrAssenteColumn), Me.dt740_620.R6_TfrAssenteColumn.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_TfrAssenteColumn), Me.dt740_620.R6_TfrAssenteColumn.ColumnName)
             End Get
             Set
                 If Not ("0|1|2".Contains(value.ToString()) = True) Then
@@ -122,8 +110,7 @@ Partial Public Class ds740_620
         
         Public Property R6_AzzGG() As String
             Get
-                Dim f As String = Me.GetFieldString(Me(Me.dt740_620.R6_AzzGGColumn), Me.dt740_620.R6_AzzGGColumn.ColumnName)
-                Return f
+                Return Me.GetFieldString(Me(Me.dt740_620.R6_AzzGGColumn), Me.dt740_620.R6_AzzGGColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Of String)(Me(Me.dt740_620.R6_AzzGGColumn), value, Me.dt740_620.R6_AzzGGColumn.ColumnName)
@@ -132,8 +119,7 @@ Partial Public Class ds740_620
         
         Public Property R6_GGTot() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_GGTotColumn), Me.dt740_620.R6_GGTotColumn.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_GGTotColumn), Me.dt740_620.R6_GGTotColumn.ColumnName)
             End Get
             Set
                 Me.SetField(Of Short)(Me(Me.dt740_620.R6_GGTotColumn), value, Me.dt740_620.R6_GGTotColumn.ColumnName)
@@ -142,8 +128,7 @@ Partial Public Class ds740_620
         
         Public Property R6_Redd() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_ReddColumn), Me.dt740_620.R6_ReddColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_ReddColumn), Me.dt740_620.R6_ReddColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_ReddColumn), value, Me.dt740_620.R6_ReddColumn.ColumnName)
@@ -152,15 +137,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Redd(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_ReddColumn), Me.dt740_620.R6_ReddColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_ReddColumn), Me.dt740_620.R6_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_ReddEsteri() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_ReddEsteriColumn), Me.dt740_620.R6_ReddEsteriColumn.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_ReddEsteriColumn), Me.dt740_620.R6_ReddEsteriColumn.ColumnName)
             End Get
             Set
                 If Not ("0|1|2|3|5|6".Contains(value.ToString()) = True) Then
@@ -173,8 +156,7 @@ Partial Public Class ds740_620
         
         Public Property R6_Riten() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RitenColumn), Me.dt740_620.R6_RitenColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RitenColumn), Me.dt740_620.R6_RitenColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_RitenColumn), value, Me.dt740_620.R6_RitenColumn.ColumnName)
@@ -183,15 +165,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Riten(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RitenColumn), Me.dt740_620.R6_RitenColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RitenColumn), Me.dt740_620.R6_RitenColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_RITA() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RITAColumn), Me.dt740_620.R6_RITAColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RITAColumn), Me.dt740_620.R6_RITAColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_RITAColumn), value, Me.dt740_620.R6_RITAColumn.ColumnName)
@@ -200,15 +180,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_RITA(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RITAColumn), Me.dt740_620.R6_RITAColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RITAColumn), Me.dt740_620.R6_RITAColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_AddReg() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AddRegColumn), Me.dt740_620.R6_AddRegColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AddRegColumn), Me.dt740_620.R6_AddRegColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_AddRegColumn), value, Me.dt740_620.R6_AddRegColumn.ColumnName)
@@ -217,15 +195,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_AddReg(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AddRegColumn), Me.dt740_620.R6_AddRegColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AddRegColumn), Me.dt740_620.R6_AddRegColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_Acc() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AccColumn), Me.dt740_620.R6_AccColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AccColumn), Me.dt740_620.R6_AccColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_AccColumn), value, Me.dt740_620.R6_AccColumn.ColumnName)
@@ -234,15 +210,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Acc(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AccColumn), Me.dt740_620.R6_AccColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AccColumn), Me.dt740_620.R6_AccColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_SaldoAddCom() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_SaldoAddComColumn), Me.dt740_620.R6_SaldoAddComColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_SaldoAddComColumn), Me.dt740_620.R6_SaldoAddComColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_SaldoAddComColumn), value, Me.dt740_620.R6_SaldoAddComColumn.ColumnName)
@@ -251,15 +225,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_SaldoAddCom(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_SaldoAddComColumn), Me.dt740_620.R6_SaldoAddComColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_SaldoAddComColumn), Me.dt740_620.R6_SaldoAddComColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_AccCor() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AccCorColumn), Me.dt740_620.R6_AccCorColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AccCorColumn), Me.dt740_620.R6_AccCorColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_AccCorColumn), value, Me.dt740_620.R6_AccCorColumn.ColumnName)
@@ -268,15 +240,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_AccCor(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_AccCorColumn), Me.dt740_620.R6_AccCorColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_AccCorColumn), Me.dt740_620.R6_AccCorColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_CodTra390() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_CodTra390Column), Me.dt740_620.R6_CodTra390Column.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_CodTra390Column), Me.dt740_620.R6_CodTra390Column.ColumnName)
             End Get
             Set
                 Me.SetField(Of Short)(Me(Me.dt740_620.R6_CodTra390Column), value, Me.dt740_620.R6_CodTra390Column.ColumnName)
@@ -285,8 +255,7 @@ Partial Public Class ds740_620
         
         Public Property R6_Tra391() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Tra391Column), Me.dt740_620.R6_Tra391Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Tra391Column), Me.dt740_620.R6_Tra391Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_Tra391Column), value, Me.dt740_620.R6_Tra391Column.ColumnName)
@@ -295,15 +264,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Tra391(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Tra391Column), Me.dt740_620.R6_Tra391Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Tra391Column), Me.dt740_620.R6_Tra391Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_QuoReddEse() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_QuoReddEseColumn), Me.dt740_620.R6_QuoReddEseColumn.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_QuoReddEseColumn), Me.dt740_620.R6_QuoReddEseColumn.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_QuoReddEseColumn), value, Me.dt740_620.R6_QuoReddEseColumn.ColumnName)
@@ -312,15 +279,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_QuoReddEse(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_QuoReddEseColumn), Me.dt740_620.R6_QuoReddEseColumn.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_QuoReddEseColumn), Me.dt740_620.R6_QuoReddEseColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_Ese463() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Ese463Column), Me.dt740_620.R6_Ese463Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Ese463Column), Me.dt740_620.R6_Ese463Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_Ese463Column), value, Me.dt740_620.R6_Ese463Column.ColumnName)
@@ -329,15 +294,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Ese463(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Ese463Column), Me.dt740_620.R6_Ese463Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Ese463Column), Me.dt740_620.R6_Ese463Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_RedLav721() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RedLav721Column), Me.dt740_620.R6_RedLav721Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RedLav721Column), Me.dt740_620.R6_RedLav721Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_RedLav721Column), value, Me.dt740_620.R6_RedLav721Column.ColumnName)
@@ -346,15 +309,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_RedLav721(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_RedLav721Column), Me.dt740_620.R6_RedLav721Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_RedLav721Column), Me.dt740_620.R6_RedLav721Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_Bonus723() As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Bonus723Column), Me.dt740_620.R6_Bonus723Column.ColumnName, False)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Bonus723Column), Me.dt740_620.R6_Bonus723Column.ColumnName, False)
             End Get
             Set
                 Me.SetField(Of Long)(Me(Me.dt740_620.R6_Bonus723Column), value, Me.dt740_620.R6_Bonus723Column.ColumnName)
@@ -363,15 +324,13 @@ Partial Public Class ds740_620
         
         Public ReadOnly Property R6_Bonus723(bolNegative As Boolean) As Long
             Get
-                Dim f As Long = Me.GetFieldlong(Me(Me.dt740_620.R6_Bonus723Column), Me.dt740_620.R6_Bonus723Column.ColumnName, bolNegative)
-                Return f
+                Return Me.GetFieldlong(Me(Me.dt740_620.R6_Bonus723Column), Me.dt740_620.R6_Bonus723Column.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property R6_GGBonus726() As Short
             Get
-                Dim f As Short = Me.GetFieldShort(Me(Me.dt740_620.R6_GGBonus726Column), Me.dt740_620.R6_GGBonus726Column.ColumnName)
-                Return f
+                Return Me.GetFieldShort(Me(Me.dt740_620.R6_GGBonus726Column), Me.dt740_620.R6_GGBonus726Column.ColumnName)
             End Get
             Set
                 Me.SetField(Of Short)(Me(Me.dt740_620.R6_GGBonus726Column), value, Me.dt740_620.R6_GGBonus726Column.ColumnName)
