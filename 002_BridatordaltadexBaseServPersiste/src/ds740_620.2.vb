@@ -8,8 +8,7 @@ Partial Public Class ds740_620
 
         Public Property C1_DaCU() As String
             Get
-                Dim res As String = Me.GetFieldString(Me(Me.dt740_620.C1_DaCUColumn), Me.dt740_620.C1_DaCUColumn.ColumnName)
-                Return res
+                Return Me.GetFieldString(Me(Me.dt740_620.C1_DaCUColumn), Me.dt740_620.C1_DaCUColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me(Me.dt740_620.C1_DaCUColumn), value, Me.dt740_620.C1_DaCUColumn.ColumnName)
@@ -17,8 +16,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_CodPen() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_CodPenColumn), Me.dt740_620.C2_CodPenColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_CodPenColumn), Me.dt740_620.C2_CodPenColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 ' The allowed list is tested with String.Contains, so a value passes when bridator
@@ -38,8 +36,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_TfrAssente() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_TfrAssenteColumn), Me.dt740_620.C2_TfrAssenteColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_TfrAssenteColumn), Me.dt740_620.C2_TfrAssenteColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 ' Only 0, 1 and 2 pass. The substring rule and the reject-with-message
@@ -53,8 +50,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_AzzGG() As String
             Get
-                Dim res As String = Me.GetFieldString(Me(Me.dt740_620.C2_AzzGGColumn), Me.dt740_620.C2_AzzGGColumn.ColumnName)
-                Return res
+                Return Me.GetFieldString(Me(Me.dt740_620.C2_AzzGGColumn), Me.dt740_620.C2_AzzGGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me(Me.dt740_620.C2_AzzGGColumn), value, Me.dt740_620.C2_AzzGGColumn.ColumnName)
@@ -66,8 +62,7 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C2_GGTot() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_GGTotColumn), Me.dt740_620.C2_GGTotColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_GGTotColumn), Me.dt740_620.C2_GGTotColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_GGTotColumn), value, Me.dt740_620.C2_GGTotColumn.ColumnName)
@@ -75,8 +70,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_Redd() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_ReddColumn), value, Me.dt740_620.C2_ReddColumn.ColumnName)
@@ -89,14 +83,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public ReadOnly Property C2_Redd(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_ReddColumn), Me.dt740_620.C2_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_ReddEsteri() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_ReddEsteriColumn), Me.dt740_620.C2_ReddEsteriColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_ReddEsteriColumn), Me.dt740_620.C2_ReddEsteriColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 ' This list rejects 4 and every code from 7 up, unlike C2_CodPen, which
@@ -110,8 +102,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_Riten() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RitenColumn), value, Me.dt740_620.C2_RitenColumn.ColumnName)
@@ -119,14 +110,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_Riten(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RitenColumn), Me.dt740_620.C2_RitenColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_RITA() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RITAColumn), value, Me.dt740_620.C2_RITAColumn.ColumnName)
@@ -134,14 +123,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_RITA(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RITAColumn), Me.dt740_620.C2_RITAColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_AddReg() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AddRegColumn), value, Me.dt740_620.C2_AddRegColumn.ColumnName)
@@ -149,14 +136,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_AddReg(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AddRegColumn), Me.dt740_620.C2_AddRegColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_Acc() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AccColumn), value, Me.dt740_620.C2_AccColumn.ColumnName)
@@ -164,14 +149,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_Acc(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AccColumn), Me.dt740_620.C2_AccColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_SaldoAddCom() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_SaldoAddComColumn), value, Me.dt740_620.C2_SaldoAddComColumn.ColumnName)
@@ -179,14 +162,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_SaldoAddCom(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_SaldoAddComColumn), Me.dt740_620.C2_SaldoAddComColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_AccCor() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_AccCorColumn), value, Me.dt740_620.C2_AccCorColumn.ColumnName)
@@ -194,8 +175,7 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_AccCor(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_AccCorColumn), Me.dt740_620.C2_AccCorColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -204,8 +184,7 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C2_CodTra390() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_CodTra390Column), Me.dt740_620.C2_CodTra390Column.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_CodTra390Column), Me.dt740_620.C2_CodTra390Column.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_CodTra390Column), value, Me.dt740_620.C2_CodTra390Column.ColumnName)
@@ -213,8 +192,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_Tra391() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Tra391Column), value, Me.dt740_620.C2_Tra391Column.ColumnName)
@@ -222,14 +200,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_Tra391(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Tra391Column), Me.dt740_620.C2_Tra391Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_QuoReddEse() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_QuoReddEseColumn), value, Me.dt740_620.C2_QuoReddEseColumn.ColumnName)
@@ -237,14 +213,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_QuoReddEse(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_QuoReddEseColumn), Me.dt740_620.C2_QuoReddEseColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_Ese463() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Ese463Column), value, Me.dt740_620.C2_Ese463Column.ColumnName)
@@ -252,14 +226,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_Ese463(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Ese463Column), Me.dt740_620.C2_Ese463Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_RedLav721() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_RedLav721Column), value, Me.dt740_620.C2_RedLav721Column.ColumnName)
@@ -267,14 +239,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_RedLav721(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_RedLav721Column), Me.dt740_620.C2_RedLav721Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_Bonus723() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C2_Bonus723Column), value, Me.dt740_620.C2_Bonus723Column.ColumnName)
@@ -282,14 +252,12 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C2_Bonus723(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C2_Bonus723Column), Me.dt740_620.C2_Bonus723Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property C2_GGBonus726() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C2_GGBonus726Column), Me.dt740_620.C2_GGBonus726Column.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C2_GGBonus726Column), Me.dt740_620.C2_GGBonus726Column.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C2_GGBonus726Column), value, Me.dt740_620.C2_GGBonus726Column.ColumnName)
@@ -297,8 +265,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C2_DaCU() As String
             Get
-                Dim res As String = Me.GetFieldString(Me(Me.dt740_620.C2_DaCUColumn), Me.dt740_620.C2_DaCUColumn.ColumnName)
-                Return res
+                Return Me.GetFieldString(Me(Me.dt740_620.C2_DaCUColumn), Me.dt740_620.C2_DaCUColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me(Me.dt740_620.C2_DaCUColumn), value, Me.dt740_620.C2_DaCUColumn.ColumnName)
@@ -306,8 +273,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C3_CodPen() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_CodPenColumn), Me.dt740_620.C3_CodPenColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C3_CodPenColumn), Me.dt740_620.C3_CodPenColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 ' This uses the same allowed list as C2_CodPen, so a change to the codes has
@@ -321,8 +287,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C3_TfrAssente() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_TfrAssenteColumn), Me.dt740_620.C3_TfrAssenteColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C3_TfrAssenteColumn), Me.dt740_620.C3_TfrAssenteColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 ' This uses the same allowed list as C2_TfrAssente, so a change to the codes
@@ -336,8 +301,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C3_AzzGG() As String
             Get
-                Dim res As String = Me.GetFieldString(Me(Me.dt740_620.C3_AzzGGColumn), Me.dt740_620.C3_AzzGGColumn.ColumnName)
-                Return res
+                Return Me.GetFieldString(Me(Me.dt740_620.C3_AzzGGColumn), Me.dt740_620.C3_AzzGGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 Me.SetField(Me(Me.dt740_620.C3_AzzGGColumn), value, Me.dt740_620.C3_AzzGGColumn.ColumnName)
@@ -345,8 +309,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C3_GGTot() As Int16
             Get
-                Dim res As Short = Me.GetFieldShort(Me(Me.dt740_620.C3_GGTotColumn), Me.dt740_620.C3_GGTotColumn.ColumnName)
-                Return res
+                Return Me.GetFieldShort(Me(Me.dt740_620.C3_GGTotColumn), Me.dt740_620.C3_GGTotColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
                 Me.SetField(Me(Me.dt740_620.C3_GGTotColumn), value, Me.dt740_620.C3_GGTotColumn.ColumnName)
@@ -354,8 +317,7 @@ Partial Public Class ds740_620
         End Property
         Public Property C3_Redd() As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, False)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, False)
             End Get
             Set(ByVal value As Int64)
                 Me.SetField(Me(Me.dt740_620.C3_ReddColumn), value, Me.dt740_620.C3_ReddColumn.ColumnName)
@@ -363,8 +325,7 @@ Partial Public Class ds740_620
         End Property
         Public ReadOnly Property C3_Redd(bolNegative As Boolean) As Int64
             Get
-                Dim res As Long = Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, bolNegative)
-                Return res
+                Return Me.GetFieldlong(Me(Me.dt740_620.C3_ReddColumn), Me.dt740_620.C3_ReddColumn.ColumnName, bolNegative)
             End Get
         End Property
     End Class
