@@ -600,8 +600,7 @@ Public Class ds740_698
 
         Public Property FLAG() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.FLAGColumn), dt740_698.FLAGColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.FLAGColumn), dt740_698.FLAGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.FLAGColumn), value, dt740_698.FLAGColumn.ColumnName)
@@ -610,8 +609,7 @@ Public Class ds740_698
 
         Public Property DatVar() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.DatVarColumn), dt740_698.DatVarColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.DatVarColumn), dt740_698.DatVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.DatVarColumn), value, dt740_698.DatVarColumn.ColumnName)
@@ -620,8 +618,7 @@ Public Class ds740_698
 
         Public Property OraVar() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.OraVarColumn), dt740_698.OraVarColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.OraVarColumn), dt740_698.OraVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.OraVarColumn), value, dt740_698.OraVarColumn.ColumnName)
@@ -630,8 +627,7 @@ Public Class ds740_698
 
         Public Property FlagEdit() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.FlagEditColumn), dt740_698.FlagEditColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.FlagEditColumn), dt740_698.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.FlagEditColumn), value, dt740_698.FlagEditColumn.ColumnName)
@@ -640,8 +636,7 @@ Public Class ds740_698
 
         Public Property ChiavePadreDic() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.ChiavePadreDicColumn), dt740_698.ChiavePadreDicColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.ChiavePadreDicColumn), dt740_698.ChiavePadreDicColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.ChiavePadreDicColumn), value, dt740_698.ChiavePadreDicColumn.ColumnName)
@@ -650,8 +645,7 @@ Public Class ds740_698
 
         Public Property ChiavePadreCustom() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.ChiavePadreCustomColumn), dt740_698.ChiavePadreCustomColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.ChiavePadreCustomColumn), dt740_698.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.ChiavePadreCustomColumn), value, dt740_698.ChiavePadreCustomColumn.ColumnName)
@@ -660,8 +654,7 @@ Public Class ds740_698
 
         Public Property ChiavePadreMov() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.ChiavePadreMovColumn), dt740_698.ChiavePadreMovColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.ChiavePadreMovColumn), dt740_698.ChiavePadreMovColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.ChiavePadreMovColumn), value, dt740_698.ChiavePadreMovColumn.ColumnName)
@@ -670,8 +663,7 @@ Public Class ds740_698
 
         Public Property ChiaveCustom() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.ChiaveCustomColumn), dt740_698.ChiaveCustomColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.ChiaveCustomColumn), dt740_698.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.ChiaveCustomColumn), value, dt740_698.ChiaveCustomColumn.ColumnName)
@@ -680,8 +672,7 @@ Public Class ds740_698
 
         Public Property ChiaveMov() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.ChiaveMovColumn), dt740_698.ChiaveMovColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.ChiaveMovColumn), dt740_698.ChiaveMovColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.ChiaveMovColumn), value, dt740_698.ChiaveMovColumn.ColumnName)
@@ -690,8 +681,7 @@ Public Class ds740_698
 
         Public Property FabbPrec() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.FabbPrecColumn), dt740_698.FabbPrecColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.FabbPrecColumn), dt740_698.FabbPrecColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.FabbPrecColumn), value, dt740_698.FabbPrecColumn.ColumnName)
@@ -700,8 +690,7 @@ Public Class ds740_698
 
         Public Property RendCat() As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.RendCatColumn), dt740_698.RendCatColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.RendCatColumn), dt740_698.RendCatColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 MyBase.SetField(Me(dt740_698.RendCatColumn), value, dt740_698.RendCatColumn.ColumnName)
@@ -710,16 +699,14 @@ Public Class ds740_698
 
         Public ReadOnly Property RendCat(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.RendCatColumn), dt740_698.RendCatColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.RendCatColumn), dt740_698.RendCatColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property Utilizzo() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.UtilizzoColumn), dt740_698.UtilizzoColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.UtilizzoColumn), dt740_698.UtilizzoColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.UtilizzoColumn), value, dt740_698.UtilizzoColumn.ColumnName)
@@ -728,8 +715,7 @@ Public Class ds740_698
 
         Public Property Giorni() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.GiorniColumn), dt740_698.GiorniColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.GiorniColumn), dt740_698.GiorniColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.GiorniColumn), value, dt740_698.GiorniColumn.ColumnName)
@@ -738,8 +724,7 @@ Public Class ds740_698
 
         Public Property QuotaPos() As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.QuotaPosColumn), dt740_698.QuotaPosColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.QuotaPosColumn), dt740_698.QuotaPosColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 MyBase.SetField(Me(dt740_698.QuotaPosColumn), value, dt740_698.QuotaPosColumn.ColumnName)
@@ -748,16 +733,14 @@ Public Class ds740_698
 
         Public ReadOnly Property QuotaPos(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.QuotaPosColumn), dt740_698.QuotaPosColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.QuotaPosColumn), dt740_698.QuotaPosColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property CalcRid() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.CalcRidColumn), dt740_698.CalcRidColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.CalcRidColumn), dt740_698.CalcRidColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.CalcRidColumn), value, dt740_698.CalcRidColumn.ColumnName)
@@ -766,8 +749,7 @@ Public Class ds740_698
 
         Public Property Canone() As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.CanoneColumn), dt740_698.CanoneColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.CanoneColumn), dt740_698.CanoneColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 MyBase.SetField(Me(dt740_698.CanoneColumn), value, dt740_698.CanoneColumn.ColumnName)
@@ -776,16 +758,14 @@ Public Class ds740_698
 
         Public ReadOnly Property Canone(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.CanoneColumn), dt740_698.CanoneColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.CanoneColumn), dt740_698.CanoneColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property SpeseMan() As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.SpeseManColumn), dt740_698.SpeseManColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.SpeseManColumn), dt740_698.SpeseManColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 MyBase.SetField(Me(dt740_698.SpeseManColumn), value, dt740_698.SpeseManColumn.ColumnName)
@@ -794,16 +774,14 @@ Public Class ds740_698
 
         Public ReadOnly Property SpeseMan(ByVal bolNegative As Boolean) As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.SpeseManColumn), dt740_698.SpeseManColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.SpeseManColumn), dt740_698.SpeseManColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property CasiPar() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.CasiParColumn), dt740_698.CasiParColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.CasiParColumn), dt740_698.CasiParColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.CasiParColumn), value, dt740_698.CasiParColumn.ColumnName)
@@ -812,8 +790,7 @@ Public Class ds740_698
 
         Public Property CedoSecca() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.CedoSeccaColumn), dt740_698.CedoSeccaColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.CedoSeccaColumn), dt740_698.CedoSeccaColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.CedoSeccaColumn), value, dt740_698.CedoSeccaColumn.ColumnName)
@@ -822,8 +799,7 @@ Public Class ds740_698
 
         Public Property OpzioneCedoSecca() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.OpzioneCedoSeccaColumn), dt740_698.OpzioneCedoSeccaColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.OpzioneCedoSeccaColumn), dt740_698.OpzioneCedoSeccaColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.OpzioneCedoSeccaColumn), value, dt740_698.OpzioneCedoSeccaColumn.ColumnName)
@@ -832,8 +808,7 @@ Public Class ds740_698
 
         Public Property CalcEseImu() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.CalcEseImuColumn), dt740_698.CalcEseImuColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.CalcEseImuColumn), dt740_698.CalcEseImuColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.CalcEseImuColumn), value, dt740_698.CalcEseImuColumn.ColumnName)
@@ -842,8 +817,7 @@ Public Class ds740_698
 
         Public Property EseImu() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.EseImuColumn), dt740_698.EseImuColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.EseImuColumn), dt740_698.EseImuColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.EseImuColumn), value, dt740_698.EseImuColumn.ColumnName)
@@ -852,8 +826,7 @@ Public Class ds740_698
 
         Public Property RendRiv() As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.RendRivColumn), dt740_698.RendRivColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.RendRivColumn), dt740_698.RendRivColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 MyBase.SetField(Me(dt740_698.RendRivColumn), value, dt740_698.RendRivColumn.ColumnName)
@@ -862,16 +835,14 @@ Public Class ds740_698
 
         Public ReadOnly Property RendRiv(ByVal bolNegative As Boolean) As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.RendRivColumn), dt740_698.RendRivColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.RendRivColumn), dt740_698.RendRivColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property RedEff() As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.RedEffColumn), dt740_698.RedEffColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.RedEffColumn), dt740_698.RedEffColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 MyBase.SetField(Me(dt740_698.RedEffColumn), value, dt740_698.RedEffColumn.ColumnName)
@@ -880,16 +851,14 @@ Public Class ds740_698
 
         Public ReadOnly Property RedEff(ByVal bolNegative As Boolean) As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.RedEffColumn), dt740_698.RedEffColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.RedEffColumn), dt740_698.RedEffColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property SpeMan() As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.SpeManColumn), dt740_698.SpeManColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.SpeManColumn), dt740_698.SpeManColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 MyBase.SetField(Me(dt740_698.SpeManColumn), value, dt740_698.SpeManColumn.ColumnName)
@@ -898,16 +867,14 @@ Public Class ds740_698
 
         Public ReadOnly Property SpeMan(ByVal bolNegative As Boolean) As Long
             Get
-                Dim o As Long = MyBase.GetFieldlong(Me(dt740_698.SpeManColumn), dt740_698.SpeManColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldlong(Me(dt740_698.SpeManColumn), dt740_698.SpeManColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property QuoReMagQuoCan() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.QuoReMagQuoCanColumn), dt740_698.QuoReMagQuoCanColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.QuoReMagQuoCanColumn), dt740_698.QuoReMagQuoCanColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.QuoReMagQuoCanColumn), value, dt740_698.QuoReMagQuoCanColumn.ColumnName)
@@ -916,8 +883,7 @@ Public Class ds740_698
 
         Public Property AltriDati() As Short
             Get
-                Dim o As Short = MyBase.GetFieldShort(Me(dt740_698.AltriDatiColumn), dt740_698.AltriDatiColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldShort(Me(dt740_698.AltriDatiColumn), dt740_698.AltriDatiColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 MyBase.SetField(Me(dt740_698.AltriDatiColumn), value, dt740_698.AltriDatiColumn.ColumnName)
@@ -926,8 +892,7 @@ Public Class ds740_698
 
         Public Property OpzCedoSecca() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.OpzCedoSeccaColumn), dt740_698.OpzCedoSeccaColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.OpzCedoSeccaColumn), dt740_698.OpzCedoSeccaColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.OpzCedoSeccaColumn), value, dt740_698.OpzCedoSeccaColumn.ColumnName)
@@ -936,8 +901,7 @@ Public Class ds740_698
 
         Public Property CanoneStab() As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.CanoneStabColumn), dt740_698.CanoneStabColumn.ColumnName, False)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.CanoneStabColumn), dt740_698.CanoneStabColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 MyBase.SetField(Me(dt740_698.CanoneStabColumn), value, dt740_698.CanoneStabColumn.ColumnName)
@@ -946,16 +910,14 @@ Public Class ds740_698
 
         Public ReadOnly Property CanoneStab(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim o As Decimal = MyBase.GetFieldDec(Me(dt740_698.CanoneStabColumn), dt740_698.CanoneStabColumn.ColumnName, bolNegative)
-                Return o
+                Return MyBase.GetFieldDec(Me(dt740_698.CanoneStabColumn), dt740_698.CanoneStabColumn.ColumnName, bolNegative)
             End Get
         End Property
 
 
         Public Property EseImuBar() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.EseImuBarColumn), dt740_698.EseImuBarColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.EseImuBarColumn), dt740_698.EseImuBarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.EseImuBarColumn), value, dt740_698.EseImuBarColumn.ColumnName)
@@ -964,8 +926,7 @@ Public Class ds740_698
 
         Public Property Sys_NumArc() As String
             Get
-                Dim o As String = MyBase.GetFieldString(Me(dt740_698.Sys_NumArcColumn), dt740_698.Sys_NumArcColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldString(Me(dt740_698.Sys_NumArcColumn), dt740_698.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 MyBase.SetField(Me(dt740_698.Sys_NumArcColumn), value, dt740_698.Sys_NumArcColumn.ColumnName)
@@ -974,8 +935,7 @@ Public Class ds740_698
 
         Public Property Sys_Identity() As Integer
             Get
-                Dim o As Integer = MyBase.GetFieldInt(Me(dt740_698.Sys_IdentityColumn), dt740_698.Sys_IdentityColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldInt(Me(dt740_698.Sys_IdentityColumn), dt740_698.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal value As Integer)
                 MyBase.SetField(Me(dt740_698.Sys_IdentityColumn), value, dt740_698.Sys_IdentityColumn.ColumnName)
@@ -984,8 +944,7 @@ Public Class ds740_698
 
         Public Property Sys_NumDic() As Integer
             Get
-                Dim o As Integer = MyBase.GetFieldInt(Me(dt740_698.Sys_NumDicColumn), dt740_698.Sys_NumDicColumn.ColumnName)
-                Return o
+                Return MyBase.GetFieldInt(Me(dt740_698.Sys_NumDicColumn), dt740_698.Sys_NumDicColumn.ColumnName)
             End Get
             Set(ByVal value As Integer)
                 MyBase.SetField(Me(dt740_698.Sys_NumDicColumn), value, dt740_698.Sys_NumDicColumn.ColumnName)
