@@ -17,8 +17,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' The cell goes through GetFieldString rather than a direct cast of
                 ' Me(column). A direct cast to String would throw InvalidCastException on a
                 ' DBNull cell.
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.FILLER017Column), Me.dtF24_005.FILLER017Column.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.FILLER017Column), Me.dtF24_005.FILLER017Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 ' Value is passed on unchanged. This setter does no trimming, no length check
@@ -30,8 +29,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property FILLER018() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.FILLER018Column), Me.dtF24_005.FILLER018Column.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.FILLER018Column), Me.dtF24_005.FILLER018Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.FILLER018Column), Value, Me.dtF24_005.FILLER018Column.ColumnName)
@@ -40,8 +38,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property DebCompPA() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.DebCompPAColumn), Me.dtF24_005.DebCompPAColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.DebCompPAColumn), Me.dtF24_005.DebCompPAColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.DebCompPAColumn), Value, Me.dtF24_005.DebCompPAColumn.ColumnName)
@@ -50,8 +47,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TrasAccontoTASI() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.TrasAccontoTASIColumn), Me.dtF24_005.TrasAccontoTASIColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.TrasAccontoTASIColumn), Me.dtF24_005.TrasAccontoTASIColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.TrasAccontoTASIColumn), Value, Me.dtF24_005.TrasAccontoTASIColumn.ColumnName)
@@ -60,8 +56,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TrasIMUTerDecreto() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.TrasIMUTerDecretoColumn), Me.dtF24_005.TrasIMUTerDecretoColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.TrasIMUTerDecretoColumn), Me.dtF24_005.TrasIMUTerDecretoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.TrasIMUTerDecretoColumn), Value, Me.dtF24_005.TrasIMUTerDecretoColumn.ColumnName)
@@ -75,8 +70,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property [IntDiv2015]() As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2015Column), Me.dtF24_005.IntDiv2015Column.ColumnName, False)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2015Column), Me.dtF24_005.IntDiv2015Column.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
                 ' This is the only way to write the column. The overload that takes
@@ -93,8 +87,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public ReadOnly Property [IntDiv2015](ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2015Column), Me.dtF24_005.IntDiv2015Column.ColumnName, bolNegative)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2015Column), Me.dtF24_005.IntDiv2015Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -104,8 +97,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property [GiorniDiv2015]() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2015Column), Me.dtF24_005.GiorniDiv2015Column.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2015Column), Me.dtF24_005.GiorniDiv2015Column.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.GiorniDiv2015Column), Value, Me.dtF24_005.GiorniDiv2015Column.ColumnName)
@@ -118,8 +110,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property DatRavv() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.DatRavvColumn), Me.dtF24_005.DatRavvColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.DatRavvColumn), Me.dtF24_005.DatRavvColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.DatRavvColumn), Value, Me.dtF24_005.DatRavvColumn.ColumnName)
@@ -128,8 +119,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property RavvPVC() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.RavvPVCColumn), Me.dtF24_005.RavvPVCColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.RavvPVCColumn), Me.dtF24_005.RavvPVCColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.RavvPVCColumn), Value, Me.dtF24_005.RavvPVCColumn.ColumnName)
@@ -138,8 +128,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TrasAccoIMIIMIS() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.TrasAccoIMIIMISColumn), Me.dtF24_005.TrasAccoIMIIMISColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.TrasAccoIMIIMISColumn), Me.dtF24_005.TrasAccoIMIIMISColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.TrasAccoIMIIMISColumn), Value, Me.dtF24_005.TrasAccoIMIIMISColumn.ColumnName)
@@ -153,8 +142,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property [IntDiv2016]() As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2016Column), Me.dtF24_005.IntDiv2016Column.ColumnName, False)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2016Column), Me.dtF24_005.IntDiv2016Column.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
                 Me.SetField(Me(Me.dtF24_005.IntDiv2016Column), Value, Me.dtF24_005.IntDiv2016Column.ColumnName)
@@ -167,8 +155,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public ReadOnly Property [IntDiv2016](ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2016Column), Me.dtF24_005.IntDiv2016Column.ColumnName, bolNegative)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2016Column), Me.dtF24_005.IntDiv2016Column.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -177,8 +164,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property [GiorniDiv2016]() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2016Column), Me.dtF24_005.GiorniDiv2016Column.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2016Column), Me.dtF24_005.GiorniDiv2016Column.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.GiorniDiv2016Column), Value, Me.dtF24_005.GiorniDiv2016Column.ColumnName)
@@ -187,8 +173,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property CodiceZFU() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.CodiceZFUColumn), Me.dtF24_005.CodiceZFUColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.CodiceZFUColumn), Me.dtF24_005.CodiceZFUColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.CodiceZFUColumn), Value, Me.dtF24_005.CodiceZFUColumn.ColumnName)
@@ -197,8 +182,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property NumPerZFU() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.NumPerZFUColumn), Me.dtF24_005.NumPerZFUColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.NumPerZFUColumn), Me.dtF24_005.NumPerZFUColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.NumPerZFUColumn), Value, Me.dtF24_005.NumPerZFUColumn.ColumnName)
@@ -207,8 +191,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property CodFisZFU() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.CodFisZFUColumn), Me.dtF24_005.CodFisZFUColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.CodFisZFUColumn), Me.dtF24_005.CodFisZFUColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.CodFisZFUColumn), Value, Me.dtF24_005.CodFisZFUColumn.ColumnName)
@@ -221,8 +204,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property DataVersamento() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.DataVersamentoColumn), Me.dtF24_005.DataVersamentoColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.DataVersamentoColumn), Me.dtF24_005.DataVersamentoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.DataVersamentoColumn), Value, Me.dtF24_005.DataVersamentoColumn.ColumnName)
@@ -231,8 +213,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property QuadroZFUIrpef() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.QuadroZFUIrpefColumn), Me.dtF24_005.QuadroZFUIrpefColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.QuadroZFUIrpefColumn), Me.dtF24_005.QuadroZFUIrpefColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.QuadroZFUIrpefColumn), Value, Me.dtF24_005.QuadroZFUIrpefColumn.ColumnName)
@@ -241,8 +222,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property QuadroZFUIrap() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.QuadroZFUIrapColumn), Me.dtF24_005.QuadroZFUIrapColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.QuadroZFUIrapColumn), Me.dtF24_005.QuadroZFUIrapColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.QuadroZFUIrapColumn), Value, Me.dtF24_005.QuadroZFUIrapColumn.ColumnName)
@@ -251,8 +231,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property [IntDiv2017]() As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2017Column), Me.dtF24_005.IntDiv2017Column.ColumnName, False)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2017Column), Me.dtF24_005.IntDiv2017Column.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
                 Me.SetField(Me(Me.dtF24_005.IntDiv2017Column), Value, Me.dtF24_005.IntDiv2017Column.ColumnName)
@@ -261,15 +240,13 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public ReadOnly Property [IntDiv2017](ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2017Column), Me.dtF24_005.IntDiv2017Column.ColumnName, bolNegative)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2017Column), Me.dtF24_005.IntDiv2017Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property [GiorniDiv2017]() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2017Column), Me.dtF24_005.GiorniDiv2017Column.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2017Column), Me.dtF24_005.GiorniDiv2017Column.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.GiorniDiv2017Column), Value, Me.dtF24_005.GiorniDiv2017Column.ColumnName)
@@ -282,8 +259,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property AnnoConsDeb() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.AnnoConsDebColumn), Me.dtF24_005.AnnoConsDebColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.AnnoConsDebColumn), Me.dtF24_005.AnnoConsDebColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.AnnoConsDebColumn), Value, Me.dtF24_005.AnnoConsDebColumn.ColumnName)
@@ -296,8 +272,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property TrimConsDeb() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.TrimConsDebColumn), Me.dtF24_005.TrimConsDebColumn.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.TrimConsDebColumn), Me.dtF24_005.TrimConsDebColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.TrimConsDebColumn), Value, Me.dtF24_005.TrimConsDebColumn.ColumnName)
@@ -306,8 +281,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property RataGenerata() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.RataGenerataColumn), Me.dtF24_005.RataGenerataColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.RataGenerataColumn), Me.dtF24_005.RataGenerataColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.RataGenerataColumn), Value, Me.dtF24_005.RataGenerataColumn.ColumnName)
@@ -316,8 +290,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property DebitoRavv() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.DebitoRavvColumn), Me.dtF24_005.DebitoRavvColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.DebitoRavvColumn), Me.dtF24_005.DebitoRavvColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.DebitoRavvColumn), Value, Me.dtF24_005.DebitoRavvColumn.ColumnName)
@@ -330,8 +303,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property Frozen() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.FrozenColumn), Me.dtF24_005.FrozenColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.FrozenColumn), Me.dtF24_005.FrozenColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.FrozenColumn), Value, Me.dtF24_005.FrozenColumn.ColumnName)
@@ -340,8 +312,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property DatPreInt() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.DatPreIntColumn), Me.dtF24_005.DatPreIntColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.DatPreIntColumn), Me.dtF24_005.DatPreIntColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.DatPreIntColumn), Value, Me.dtF24_005.DatPreIntColumn.ColumnName)
@@ -350,8 +321,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TrasDic() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.TrasDicColumn), Me.dtF24_005.TrasDicColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.TrasDicColumn), Me.dtF24_005.TrasDicColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.TrasDicColumn), Value, Me.dtF24_005.TrasDicColumn.ColumnName)
@@ -360,8 +330,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property EseguitoRavvZero() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.EseguitoRavvZeroColumn), Me.dtF24_005.EseguitoRavvZeroColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.EseguitoRavvZeroColumn), Me.dtF24_005.EseguitoRavvZeroColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.EseguitoRavvZeroColumn), Value, Me.dtF24_005.EseguitoRavvZeroColumn.ColumnName)
@@ -370,8 +339,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property PerRavvZero() As String
             Get
-                Dim strResult As String = Me.GetFieldString(Me(Me.dtF24_005.PerRavvZeroColumn), Me.dtF24_005.PerRavvZeroColumn.ColumnName)
-                Return strResult
+                Return Me.GetFieldString(Me(Me.dtF24_005.PerRavvZeroColumn), Me.dtF24_005.PerRavvZeroColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Me.SetField(Me(Me.dtF24_005.PerRavvZeroColumn), Value, Me.dtF24_005.PerRavvZeroColumn.ColumnName)
@@ -384,8 +352,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property [IntDiv2018]() As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2018Column), Me.dtF24_005.IntDiv2018Column.ColumnName, False)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2018Column), Me.dtF24_005.IntDiv2018Column.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
                 Me.SetField(Me(Me.dtF24_005.IntDiv2018Column), Value, Me.dtF24_005.IntDiv2018Column.ColumnName)
@@ -394,15 +361,13 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public ReadOnly Property [IntDiv2018](ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2018Column), Me.dtF24_005.IntDiv2018Column.ColumnName, bolNegative)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.IntDiv2018Column), Me.dtF24_005.IntDiv2018Column.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property [GiorniDiv2018]() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2018Column), Me.dtF24_005.GiorniDiv2018Column.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.GiorniDiv2018Column), Me.dtF24_005.GiorniDiv2018Column.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.GiorniDiv2018Column), Value, Me.dtF24_005.GiorniDiv2018Column.ColumnName)
@@ -415,8 +380,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property E_ImpDovLiqP() As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.E_ImpDovLiqPColumn), Me.dtF24_005.E_ImpDovLiqPColumn.ColumnName, False)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.E_ImpDovLiqPColumn), Me.dtF24_005.E_ImpDovLiqPColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Decimal)
                 Me.SetField(Me(Me.dtF24_005.E_ImpDovLiqPColumn), Value, Me.dtF24_005.E_ImpDovLiqPColumn.ColumnName)
@@ -429,8 +393,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public ReadOnly Property E_ImpDovLiqP(ByVal bolNegative As Boolean) As Decimal
             Get
-                Dim decResult As Decimal = Me.GetFieldDec(Me(Me.dtF24_005.E_ImpDovLiqPColumn), Me.dtF24_005.E_ImpDovLiqPColumn.ColumnName, bolNegative)
-                Return decResult
+                Return Me.GetFieldDec(Me(Me.dtF24_005.E_ImpDovLiqPColumn), Me.dtF24_005.E_ImpDovLiqPColumn.ColumnName, bolNegative)
             End Get
         End Property
 
@@ -440,8 +403,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property MetodoCalcIva() As Short
             Get
-                Dim shortResult As Short = Me.GetFieldShort(Me(Me.dtF24_005.MetodoCalcIvaColumn), Me.dtF24_005.MetodoCalcIvaColumn.ColumnName)
-                Return shortResult
+                Return Me.GetFieldShort(Me(Me.dtF24_005.MetodoCalcIvaColumn), Me.dtF24_005.MetodoCalcIvaColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Me.SetField(Me(Me.dtF24_005.MetodoCalcIvaColumn), Value, Me.dtF24_005.MetodoCalcIvaColumn.ColumnName)
