@@ -23,8 +23,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property DatVar() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.DatVarColumn), dtF24_088.DatVarColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.DatVarColumn), dtF24_088.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.DatVarColumn), Value, dtF24_088.DatVarColumn.ColumnName)
@@ -37,8 +36,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property OldOraVar() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.OldOraVarColumn), dtF24_088.OldOraVarColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.OldOraVarColumn), dtF24_088.OldOraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.OldOraVarColumn), Value, dtF24_088.OldOraVarColumn.ColumnName)
@@ -47,8 +45,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property FlagEdit() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.FlagEditColumn), dtF24_088.FlagEditColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.FlagEditColumn), dtF24_088.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.FlagEditColumn), Value, dtF24_088.FlagEditColumn.ColumnName)
@@ -57,8 +54,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property ChiavePadre() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.ChiavePadreColumn), dtF24_088.ChiavePadreColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.ChiavePadreColumn), dtF24_088.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.ChiavePadreColumn), Value, dtF24_088.ChiavePadreColumn.ColumnName)
@@ -67,8 +63,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property ChiaveCustom() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.ChiaveCustomColumn), dtF24_088.ChiaveCustomColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.ChiaveCustomColumn), dtF24_088.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.ChiaveCustomColumn), Value, dtF24_088.ChiaveCustomColumn.ColumnName)
@@ -77,8 +72,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Var_Data() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Var_DataColumn), dtF24_088.Var_DataColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Var_DataColumn), dtF24_088.Var_DataColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Var_DataColumn), Value, dtF24_088.Var_DataColumn.ColumnName)
@@ -87,8 +81,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property OldVar_Ora() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.OldVar_OraColumn), dtF24_088.OldVar_OraColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.OldVar_OraColumn), dtF24_088.OldVar_OraColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.OldVar_OraColumn), Value, dtF24_088.OldVar_OraColumn.ColumnName)
@@ -97,8 +90,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler001() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler001Column), dtF24_088.Filler001Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler001Column), dtF24_088.Filler001Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler001Column), Value, dtF24_088.Filler001Column.ColumnName)
@@ -107,8 +99,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property PronSta() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.PronStaColumn), dtF24_088.PronStaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.PronStaColumn), dtF24_088.PronStaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.PronStaColumn), Value, dtF24_088.PronStaColumn.ColumnName)
@@ -121,8 +112,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property Forzatura() As Short
             Get
-                Dim objProperty As Short = GetFieldShort(Of Short)(Me(dtF24_088.ForzaturaColumn), dtF24_088.ForzaturaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldShort(Of Short)(Me(dtF24_088.ForzaturaColumn), dtF24_088.ForzaturaColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' The allowed values mirror the combo named in the message below. A new choice
@@ -151,8 +141,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property AggOmnibus() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.AggOmnibusColumn), dtF24_088.AggOmnibusColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.AggOmnibusColumn), dtF24_088.AggOmnibusColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.AggOmnibusColumn), Value, dtF24_088.AggOmnibusColumn.ColumnName)
@@ -161,8 +150,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler01() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler01Column), dtF24_088.Filler01Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler01Column), dtF24_088.Filler01Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler01Column), Value, dtF24_088.Filler01Column.ColumnName)
@@ -171,8 +159,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler02() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler02Column), dtF24_088.Filler02Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler02Column), dtF24_088.Filler02Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler02Column), Value, dtF24_088.Filler02Column.ColumnName)
@@ -181,8 +168,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler03() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler03Column), dtF24_088.Filler03Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler03Column), dtF24_088.Filler03Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler03Column), Value, dtF24_088.Filler03Column.ColumnName)
@@ -191,8 +177,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler04() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler04Column), dtF24_088.Filler04Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler04Column), dtF24_088.Filler04Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler04Column), Value, dtF24_088.Filler04Column.ColumnName)
@@ -201,8 +186,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler05() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler05Column), dtF24_088.Filler05Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler05Column), dtF24_088.Filler05Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler05Column), Value, dtF24_088.Filler05Column.ColumnName)
@@ -211,8 +195,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler06() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler06Column), dtF24_088.Filler06Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler06Column), dtF24_088.Filler06Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler06Column), Value, dtF24_088.Filler06Column.ColumnName)
@@ -221,8 +204,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler07() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler07Column), dtF24_088.Filler07Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler07Column), dtF24_088.Filler07Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler07Column), Value, dtF24_088.Filler07Column.ColumnName)
@@ -231,8 +213,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler08() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler08Column), dtF24_088.Filler08Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler08Column), dtF24_088.Filler08Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler08Column), Value, dtF24_088.Filler08Column.ColumnName)
@@ -241,8 +222,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler09() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Filler09Column), dtF24_088.Filler09Column.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Filler09Column), dtF24_088.Filler09Column.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Filler09Column), Value, dtF24_088.Filler09Column.ColumnName)
@@ -251,8 +231,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TipoStampa() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.TipoStampaColumn), dtF24_088.TipoStampaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.TipoStampaColumn), dtF24_088.TipoStampaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.TipoStampaColumn), Value, dtF24_088.TipoStampaColumn.ColumnName)
@@ -261,8 +240,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property DisplaySt() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.DisplayStColumn), dtF24_088.DisplayStColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.DisplayStColumn), dtF24_088.DisplayStColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.DisplayStColumn), Value, dtF24_088.DisplayStColumn.ColumnName)
@@ -275,8 +253,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property ModVer() As Short
             Get
-                Dim objProperty As Short = GetFieldShort(Of Short)(Me(dtF24_088.ModVerColumn), dtF24_088.ModVerColumn.ColumnName)
-                Return objProperty
+                Return GetFieldShort(Of Short)(Me(dtF24_088.ModVerColumn), dtF24_088.ModVerColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 SetField(Of Short)(Me(dtF24_088.ModVerColumn), Value, dtF24_088.ModVerColumn.ColumnName)
@@ -289,8 +266,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property CodAbi() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.CodAbiColumn), dtF24_088.CodAbiColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.CodAbiColumn), dtF24_088.CodAbiColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.CodAbiColumn), Value, dtF24_088.CodAbiColumn.ColumnName)
@@ -299,8 +275,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property CodCab() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.CodCabColumn), dtF24_088.CodCabColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.CodCabColumn), dtF24_088.CodCabColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.CodCabColumn), Value, dtF24_088.CodCabColumn.ColumnName)
@@ -314,8 +289,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property CodAzINPS() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.CodAzINPSColumn), dtF24_088.CodAzINPSColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.CodAzINPSColumn), dtF24_088.CodAzINPSColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.CodAzINPSColumn), Value, dtF24_088.CodAzINPSColumn.ColumnName)
@@ -324,8 +298,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property CodSede() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.CodSedeColumn), dtF24_088.CodSedeColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.CodSedeColumn), dtF24_088.CodSedeColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.CodSedeColumn), Value, dtF24_088.CodSedeColumn.ColumnName)
@@ -334,8 +307,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property SedeIna() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.SedeInaColumn), dtF24_088.SedeInaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.SedeInaColumn), dtF24_088.SedeInaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.SedeInaColumn), Value, dtF24_088.SedeInaColumn.ColumnName)
@@ -344,8 +316,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Pos1Ina() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Pos1InaColumn), dtF24_088.Pos1InaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Pos1InaColumn), dtF24_088.Pos1InaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Pos1InaColumn), Value, dtF24_088.Pos1InaColumn.ColumnName)
@@ -354,8 +325,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Pos2Ina() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.Pos2InaColumn), dtF24_088.Pos2InaColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.Pos2InaColumn), dtF24_088.Pos2InaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.Pos2InaColumn), Value, dtF24_088.Pos2InaColumn.ColumnName)
@@ -369,8 +339,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property Filler() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.FillerColumn), dtF24_088.FillerColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.FillerColumn), dtF24_088.FillerColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.FillerColumn), Value, dtF24_088.FillerColumn.ColumnName)
@@ -379,8 +348,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property MatrInps() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.MatrInpsColumn), dtF24_088.MatrInpsColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.MatrInpsColumn), dtF24_088.MatrInpsColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.MatrInpsColumn), Value, dtF24_088.MatrInpsColumn.ColumnName)
@@ -389,8 +357,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filiale() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.FilialeColumn), dtF24_088.FilialeColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.FilialeColumn), dtF24_088.FilialeColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.FilialeColumn), Value, dtF24_088.FilialeColumn.ColumnName)
@@ -399,8 +366,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property FillerSim() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.FillerSimColumn), dtF24_088.FillerSimColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.FillerSimColumn), dtF24_088.FillerSimColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.FillerSimColumn), Value, dtF24_088.FillerSimColumn.ColumnName)
@@ -409,8 +375,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Ricalc() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.RicalcColumn), dtF24_088.RicalcColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.RicalcColumn), dtF24_088.RicalcColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.RicalcColumn), Value, dtF24_088.RicalcColumn.ColumnName)
@@ -423,8 +388,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property NoMessag() As Short
             Get
-                Dim objProperty As Short = GetFieldShort(Of Short)(Me(dtF24_088.NoMessagColumn), dtF24_088.NoMessagColumn.ColumnName)
-                Return objProperty
+                Return GetFieldShort(Of Short)(Me(dtF24_088.NoMessagColumn), dtF24_088.NoMessagColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 SetField(Of Short)(Me(dtF24_088.NoMessagColumn), Value, dtF24_088.NoMessagColumn.ColumnName)
@@ -433,8 +397,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property PerCorr() As String
             Get
-                Dim objProperty As String = GetFieldString(Of String)(Me(dtF24_088.PerCorrColumn), dtF24_088.PerCorrColumn.ColumnName)
-                Return objProperty
+                Return GetFieldString(Of String)(Me(dtF24_088.PerCorrColumn), dtF24_088.PerCorrColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 SetField(Of String)(Me(dtF24_088.PerCorrColumn), Value, dtF24_088.PerCorrColumn.ColumnName)
