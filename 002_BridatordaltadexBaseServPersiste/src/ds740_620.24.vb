@@ -16,12 +16,12 @@ Partial Public Class ds740_620
                 ' The local holds the DataColumn object itself, which indexes the row. The name
                 ' passed as the second argument comes from the same column property, so both
                 ' arguments always refer to one field.
-                Dim ColumnName As DataColumn = Me.dt740_620.C16_BarTasssostColumn
-                Return MyBase.GetFieldString(Me(ColumnName), Me.dt740_620.C16_BarTasssostColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16_BarTasssostColumn
+                Return MyBase.GetFieldString(Me(column), Me.dt740_620.C16_BarTasssostColumn.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16_BarTasssostColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16_BarTasssostColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16_BarTasssostColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16_BarTasssostColumn.ColumnName)
             End Set
         End Property
         
@@ -30,12 +30,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C16_BarAssReq As String
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16_BarAssReqColumn
-                Return MyBase.GetFieldString(Me(ColumnName), Me.dt740_620.C16_BarAssReqColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16_BarAssReqColumn
+                Return MyBase.GetFieldString(Me(column), Me.dt740_620.C16_BarAssReqColumn.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16_BarAssReqColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16_BarAssReqColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16_BarAssReqColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16_BarAssReqColumn.ColumnName)
             End Set
         End Property
         
@@ -46,17 +46,17 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C16SommeAssTO As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16SommeAssTOColumn
+                Dim column As DataColumn = Me.dt740_620.C16SommeAssTOColumn
                 ' This False is the default for every plain read of the amount. Changing it
                 ' changes what all callers of the parameterless form receive, while the overload
                 ' is unaffected.
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16SommeAssTOColumn.ColumnName, False)
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16SommeAssTOColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16SommeAssTOColumn
+                Dim column As DataColumn = Me.dt740_620.C16SommeAssTOColumn
                 ' Values are stored only through this parameterless form, so the sign flag never
                 ' affects what is written to the row.
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16SommeAssTOColumn.ColumnName)
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16SommeAssTOColumn.ColumnName)
             End Set
         End Property
         
@@ -66,8 +66,8 @@ Partial Public Class ds740_620
         ''' </summary>
         Public ReadOnly Property C16SommeAssTO(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16SommeAssTOColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16SommeAssTOColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16SommeAssTOColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16SommeAssTOColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -77,37 +77,37 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C16ImpSosDeb As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16ImpSosDebColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16ImpSosDebColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16ImpSosDebColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16ImpSosDebColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16ImpSosDebColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16ImpSosDebColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16ImpSosDebColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16ImpSosDebColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16ImpSosDeb(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16ImpSosDebColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16ImpSosDebColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16ImpSosDebColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16ImpSosDebColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C16EccImp As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16EccImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16EccImpColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16EccImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16EccImpColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16EccImpColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16EccImpColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16EccImpColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16EccImpColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16EccImp(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16EccImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16EccImpColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16EccImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16EccImpColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -117,12 +117,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property NumInsUltRighiC16 As Short
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.NumInsUltRighiC16Column
-                Return MyBase.GetFieldShort(Me(ColumnName), Me.dt740_620.NumInsUltRighiC16Column.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.NumInsUltRighiC16Column
+                Return MyBase.GetFieldShort(Me(column), Me.dt740_620.NumInsUltRighiC16Column.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.NumInsUltRighiC16Column
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.NumInsUltRighiC16Column.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.NumInsUltRighiC16Column
+                MyBase.SetField(Me(column), Value, Me.dt740_620.NumInsUltRighiC16Column.ColumnName)
             End Set
         End Property
         
@@ -132,19 +132,19 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C5_LavSport As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C5_LavSportColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C5_LavSportColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C5_LavSportColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C5_LavSportColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C5_LavSportColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C5_LavSportColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C5_LavSportColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C5_LavSportColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C5_LavSport(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C5_LavSportColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C5_LavSportColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C5_LavSportColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C5_LavSportColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -154,37 +154,37 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C16TotReddSettTur As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotReddSettTurColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotReddSettTurColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16TotReddSettTurColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16TotReddSettTurColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16TotReddSettTur(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotReddSettTurColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16TotReddSettTurColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotReddSettTurColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C16TotTassOrd As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotTassOrdColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotTassOrdColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16TotTassOrdColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotTassOrdColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotTassOrdColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16TotTassOrdColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16TotTassOrdColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16TotTassOrdColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16TotTassOrd(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotTassOrdColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotTassOrdColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16TotTassOrdColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotTassOrdColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -194,37 +194,37 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C16TotImpSost As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotImpSostColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16TotImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotImpSostColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotImpSostColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16TotImpSostColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16TotImpSostColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16TotImpSostColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16TotImpSost(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotImpSostColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16TotImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotImpSostColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C16TotRitImpSost As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotRitImpSostColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotRitImpSostColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C16TotRitImpSostColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C16TotRitImpSostColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C16TotRitImpSost(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C16TotRitImpSostColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C16TotRitImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C16TotRitImpSostColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -234,12 +234,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property NumInsUltRighiC17 As Short
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.NumInsUltRighiC17Column
-                Return MyBase.GetFieldShort(Me(ColumnName), Me.dt740_620.NumInsUltRighiC17Column.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.NumInsUltRighiC17Column
+                Return MyBase.GetFieldShort(Me(column), Me.dt740_620.NumInsUltRighiC17Column.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.NumInsUltRighiC17Column
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.NumInsUltRighiC17Column.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.NumInsUltRighiC17Column
+                MyBase.SetField(Me(column), Value, Me.dt740_620.NumInsUltRighiC17Column.ColumnName)
             End Set
         End Property
         
@@ -249,37 +249,37 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C17MaggReddImp As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17MaggReddImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17MaggReddImpColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17MaggReddImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17MaggReddImpColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17MaggReddImpColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17MaggReddImpColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17MaggReddImpColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17MaggReddImpColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17MaggReddImp(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17MaggReddImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17MaggReddImpColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17MaggReddImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17MaggReddImpColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C17RiduzReddImp As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17RiduzReddImpColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17RiduzReddImpColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17RiduzReddImpColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17RiduzReddImpColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17RiduzReddImp(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17RiduzReddImpColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17RiduzReddImpColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17RiduzReddImpColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -289,55 +289,55 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C17TotBenefBase As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefBaseColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefBaseColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17TotBenefBaseColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17TotBenefBaseColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17TotBenefBase(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefBaseColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefBaseColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefBaseColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C17TotBenefInfMil As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefInfMilColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefInfMilColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17TotBenefInfMilColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17TotBenefInfMilColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17TotBenefInfMil(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefInfMilColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefInfMilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefInfMilColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C17TotBenefSupMil As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefSupMilColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefSupMilColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17TotBenefSupMilColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17TotBenefSupMilColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17TotBenefSupMil(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotBenefSupMilColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17TotBenefSupMilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotBenefSupMilColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -347,37 +347,37 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property C17TotFiglCar As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotFiglCarColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotFiglCarColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17TotFiglCarColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17TotFiglCarColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17TotFiglCar(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotFiglCarColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotFiglCarColumn.ColumnName, bolNegative)
             End Get
         End Property
         
         Public Property C17TotFiglCarInf2Mil As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property C17TotFiglCarInf2Mil(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.C17TotFiglCarInf2MilColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.C17TotFiglCarInf2MilColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -387,19 +387,19 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property ReddLavSport As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.ReddLavSportColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.ReddLavSportColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.ReddLavSportColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.ReddLavSportColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.ReddLavSportColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.ReddLavSportColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.ReddLavSportColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.ReddLavSportColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property ReddLavSport(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.ReddLavSportColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.ReddLavSportColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.ReddLavSportColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.ReddLavSportColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -409,19 +409,19 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property BaseImpSost As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.BaseImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.BaseImpSostColumn.ColumnName, False)
+                Dim column As DataColumn = Me.dt740_620.BaseImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.BaseImpSostColumn.ColumnName, False)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.BaseImpSostColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.BaseImpSostColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.BaseImpSostColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.BaseImpSostColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property BaseImpSost(bolNegative As Boolean) As Long
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.BaseImpSostColumn
-                Return MyBase.GetFieldlong(Me(ColumnName), Me.dt740_620.BaseImpSostColumn.ColumnName, bolNegative)
+                Dim column As DataColumn = Me.dt740_620.BaseImpSostColumn
+                Return MyBase.GetFieldlong(Me(column), Me.dt740_620.BaseImpSostColumn.ColumnName, bolNegative)
             End Get
         End Property
         
@@ -430,12 +430,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property Sys_NumArc As String
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_NumArcColumn
-                Return MyBase.GetFieldString(Me(ColumnName), Me.dt740_620.Sys_NumArcColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_NumArcColumn
+                Return MyBase.GetFieldString(Me(column), Me.dt740_620.Sys_NumArcColumn.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_NumArcColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.Sys_NumArcColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_NumArcColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.Sys_NumArcColumn.ColumnName)
             End Set
         End Property
         
@@ -445,12 +445,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property Sys_Identity As Integer
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_IdentityColumn
-                Return MyBase.GetFieldInt(Me(ColumnName), Me.dt740_620.Sys_IdentityColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_IdentityColumn
+                Return MyBase.GetFieldInt(Me(column), Me.dt740_620.Sys_IdentityColumn.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_IdentityColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.Sys_IdentityColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_IdentityColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
         
@@ -459,12 +459,12 @@ Partial Public Class ds740_620
         ''' </summary>
         Public Property Sys_NumDic As Integer
             Get
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_NumDicColumn
-                Return MyBase.GetFieldInt(Me(ColumnName), Me.dt740_620.Sys_NumDicColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_NumDicColumn
+                Return MyBase.GetFieldInt(Me(column), Me.dt740_620.Sys_NumDicColumn.ColumnName)
             End Get
             Set
-                Dim ColumnName As DataColumn = Me.dt740_620.Sys_NumDicColumn
-                MyBase.SetField(Me(ColumnName), Value, Me.dt740_620.Sys_NumDicColumn.ColumnName)
+                Dim column As DataColumn = Me.dt740_620.Sys_NumDicColumn
+                MyBase.SetField(Me(column), Value, Me.dt740_620.Sys_NumDicColumn.ColumnName)
             End Set
         End Property
     End Class
