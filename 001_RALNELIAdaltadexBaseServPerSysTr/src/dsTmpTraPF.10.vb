@@ -221,7 +221,7 @@ Partial Public Class dsTmpTraPF
         
         ''' <summary>
         ''' The total is stored exactly as assigned. Nothing in this row sums the other inventory
-        ''' columns into it, so it keeps bridator value when those change.
+        ''' columns into it, so it keeps its value when those change.
         ''' </summary>
         Public Property X803_EsIniMerci_Tot() As Decimal
             Get
@@ -494,7 +494,7 @@ Partial Public Class dsTmpTraPF
         
         ''' <summary>
         ''' This text column keeps a single character. Empty text is stored as blank, and longer
-        ''' text is cut to bridator first character, so "AB" is stored and read back as "A".
+        ''' text is cut to its first character, so "AB" is stored and read back as "A".
         ''' </summary>
         Public Property X803_Filler08() As String
             Get
@@ -520,7 +520,7 @@ Partial Public Class dsTmpTraPF
         End Property
         
         ''' <summary>
-        ''' Like X803_EsenteIva, this flag holds only True. Bridator setter does not touch the
+        ''' Like X803_EsenteIva, this flag holds only True. Its setter does not touch the
         ''' compensation amounts below, so they keep their values when the flag is False.
         ''' </summary>
         Public Property X803_FlagComp() As Boolean
@@ -613,7 +613,7 @@ Partial Public Class dsTmpTraPF
         End Property
         
         ''' <summary>
-        ''' The two increase amounts are stored separately. Setting one to zero blanks only bridator own
+        ''' The two increase amounts are stored separately. Setting one to zero blanks only its own
         ''' column.
         ''' </summary>
         Public Property X803_VarAumVal22() As Decimal

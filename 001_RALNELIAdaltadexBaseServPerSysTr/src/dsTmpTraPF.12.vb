@@ -27,7 +27,7 @@ Partial Public Class dsTmpTraPF
         End Sub
 
         ''' <summary>
-        ''' Only the name of the given table is taken. Bridator columns and rows are not copied here, and
+        ''' Only the name of the given table is taken. Its columns and rows are not copied here, and
         ''' InitClass is not called, so this constructor leaves every column field below as Nothing.
         ''' Passing Nothing for table throws NullReferenceException at table.TableName, before
         ''' either setting is made.
@@ -102,7 +102,7 @@ Partial Public Class dsTmpTraPF
         ''' <summary>
         ''' The Filler numbers do not follow declaration order. Filler12 and Filler13 are declared
         ''' before Filler10 and Filler11, and Filler14 to Filler16 come last. Match a Filler field
-        ''' to bridator column by name, never by bridator number or position.
+        ''' to its column by name, never by its number or position.
         ''' </summary>
         Private dcX804_Filler01 As DataColumn
         Private dcX804_SpeAlb As DataColumn
@@ -114,7 +114,7 @@ Partial Public Class dsTmpTraPF
         Private dcX804_VarDivAum As DataColumn
         ''' <summary>
         ''' QuoLeaseBk_03 and QuoLeaseBk_04 are declared far apart, and so are the VarAumVal and
-        ''' VarDimVal groups. Where a field sits in this list says nothing about where bridator column
+        ''' VarDimVal groups. Where a field sits in this list says nothing about where its column
         ''' sits next to similarly named ones.
         ''' </summary>
         Private dcX804_QuoLeaseBk_03 As DataColumn
@@ -370,7 +370,7 @@ Partial Public Class dsTmpTraPF
         Private dcX804_AltriRicProv As DataColumn
         Private dcX804_VarAumVal68 As DataColumn
         ''' <summary>
-        ''' FlagCassa sits among the amount fields. Only bridator name separates it from them, and the
+        ''' FlagCassa sits among the amount fields. Only its name separates it from them, and the
         ''' field's type is DataColumn like every other field here.
         ''' </summary>
         Private dcX804_FlagCassa As DataColumn

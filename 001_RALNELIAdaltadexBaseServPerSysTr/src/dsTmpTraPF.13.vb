@@ -333,7 +333,7 @@ Partial Public Class dsTmpTraPF
         End Property
 
         ''' <summary>
-        ''' This filler gets bridator own accessor like any data column. Removing the property
+        ''' This filler gets its own accessor like any data column. Removing the property
         ''' changes the public surface that compiled callers bind to, even if nothing reads the
         ''' value.
         ''' </summary>
@@ -1006,7 +1006,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' In the S25 and S26 groups the c index runs across both kinds of field: c1 and c3 end
-        ''' in Num, c2 and c4 end in Imp. Code that pairs a Num with bridator Imp must step the index
+        ''' in Num, c2 and c4 end in Imp. Code that pairs a Num with its Imp must step the index
         ''' by one, not look for an Imp with the same c number.
         ''' </summary>
         ReadOnly Property X804_S25_c1NumColumn As DataColumn

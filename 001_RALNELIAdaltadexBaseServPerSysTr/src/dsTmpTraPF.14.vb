@@ -670,7 +670,7 @@ Partial Public Class dsTmpTraPF
                 If (Value = "") Then
                     Me(Me.dtX804RF.X804_CodFisColumn) = System.Convert.DBNull
                 Else
-                    ' Left keeps at most 16 characters. A 20-character value keeps bridator first 16,
+                    ' Left keeps at most 16 characters. A 20-character value keeps its first 16,
                     ' and a 10-character value is stored unchanged.
                     Me(Me.dtX804RF.X804_CodFisColumn) = Microsoft.VisualBasic.Left(Value, 16)
                 End If
@@ -800,7 +800,7 @@ Partial Public Class dsTmpTraPF
                 If (Value = "") Then
                     Me(Me.dtX804RF.X804_F1DesAtColumn) = System.Convert.DBNull
                 Else
-                    ' At most 46 characters. A 50-character input keeps bridator first 46.
+                    ' At most 46 characters. A 50-character input keeps its first 46.
                     Me(Me.dtX804RF.X804_F1DesAtColumn) = Microsoft.VisualBasic.Left(Value, 46)
                 End If
             End Set
@@ -944,7 +944,7 @@ Partial Public Class dsTmpTraPF
                 If (Value = "") Then
                     Me(Me.dtX804RF.X804_CapAtColumn) = System.Convert.DBNull
                 Else
-                    ' At most 5 characters. A 7-character input keeps bridator first 5.
+                    ' At most 5 characters. A 7-character input keeps its first 5.
                     Me(Me.dtX804RF.X804_CapAtColumn) = Microsoft.VisualBasic.Left(Value, 5)
                 End If
             End Set

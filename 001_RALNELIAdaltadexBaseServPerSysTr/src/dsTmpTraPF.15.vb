@@ -191,7 +191,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' The VarAumVal properties from here to X804_VarAumVal57 follow the same rule. Their
-        ''' numeric suffixes are not consecutive, and each one maps only to bridator own column on
+        ''' numeric suffixes are not consecutive, and each one maps only to its own column on
         ''' X804RFDataTable, so adding a property also needs a matching column there.
         ''' </summary>
         Public Property X804_VarAumVal01 As Decimal

@@ -12,7 +12,7 @@ Partial Public Class dsTmpTraPF
         Public Property X804_IncrLavInt() As Decimal
             Get
                 ' Only InvalidCastException is caught. Reading a deleted row, for example, still
-                ' raises bridator own exception instead of returning 0.
+                ' raises its own exception instead of returning 0.
                 Try
                     ' Converting DBNull to Decimal raises InvalidCastException, and that is how a
                     ' missing value becomes 0. Any other stored value that fails the same
@@ -388,7 +388,7 @@ Partial Public Class dsTmpTraPF
         End Property
         ''' <summary>
         ''' Uses the shared mapping. Writing 0 to a field that already holds DBNull still passes
-        ''' through the indexer and bridator change tracking.
+        ''' through the indexer and its change tracking.
         ''' </summary>
         Public Property X804_LeasingBeniMob() As Decimal
             Get

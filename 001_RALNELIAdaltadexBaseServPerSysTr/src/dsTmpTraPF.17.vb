@@ -581,7 +581,7 @@ Partial Public Class dsTmpTraPF
       End Property
 
       ''' <summary>
-      ''' Decimal cell despite bridator name; 0 is stored as DBNull and DBNull reads as 0.
+      ''' Decimal cell despite its name; 0 is stored as DBNull and DBNull reads as 0.
       ''' </summary>
       Public Property X804_Documentazione As Decimal
           Get

@@ -513,9 +513,9 @@ Partial Public Class dsTmpTraPF
         End Sub
         
         ''' <summary>
-        ''' This binds each field by looking up bridator column name. It must run after the columns
+        ''' This binds each field by looking up its column name. It must run after the columns
         ''' exist, and again whenever the collection is replaced, because each field keeps the old
-        ''' column object and not bridator name.
+        ''' column object and not its name.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcX807_DB7402023TCO = MyBase.Columns("X807_DB7402023TCO")

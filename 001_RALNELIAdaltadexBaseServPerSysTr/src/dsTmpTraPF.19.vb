@@ -102,7 +102,7 @@ Partial Public Class dsTmpTraPF
                 If value = "" Then
                     Me(Me.dtX807AC1.X807_CodFisCColumn) = Convert.DBNull
                 Else
-                    ' For example, a 20-character value keeps bridator first 16 characters, and a value
+                    ' For example, a 20-character value keeps its first 16 characters, and a value
                     ' of 16 characters or fewer is stored whole.
                     Me(Me.dtX807AC1.X807_CodFisCColumn) = Left(value, 16)
                 End If
@@ -413,7 +413,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' This constructor does not call InitClass. It takes only the name of the given table and
-        ''' none of bridator columns, so the columns must be added before InitVars can find them.
+        ''' none of its columns, so the columns must be added before InitVars can find them.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
             MyBase.New(table.TableName)
@@ -423,7 +423,7 @@ Partial Public Class dsTmpTraPF
 
         Friend Sub InitVars()
             ' Columns(name) returns Nothing when no column has that name. A missing or renamed
-            ' column therefore raises nothing here and only leaves bridator field Nothing. Each name
+            ' column therefore raises nothing here and only leaves its field Nothing. Each name
             ' must match the column name exactly as it was added to the table.
             Me.dcX808_DB7402023TCO = Me.Columns("X808_DB7402023TCO")
             Me.dcX808_FLAG = Me.Columns("X808_FLAG")

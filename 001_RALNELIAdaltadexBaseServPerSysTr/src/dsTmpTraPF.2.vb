@@ -10,7 +10,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' Builds the columns of the X801Anagra table, one DataColumn per registry field.
-        ''' Columns.Add gives each column bridator ordinal in call order, so inserting, removing or
+        ''' Columns.Add gives each column its ordinal in call order, so inserting, removing or
         ''' moving a block here shifts the ordinal of every later column, and any access by index
         ''' shifts with it. Columns.Add throws DuplicateNameException on a repeated name, so this
         ''' must run only once per table instance.
@@ -20,7 +20,7 @@ Partial Public Class dsTmpTraPF
             ' Each column gets a Nothing expression, so it stores values instead of computing
             ' them, and MappingType.Element, so it is written as a child element when the DataSet
             ' is serialized to XML. This first column sets no MaxLength, so it keeps the default
-            ' of -1 and accepts a string of any length. Bridator ExtLenCampoOrg and ExtTipoCampoOrg of
+            ' of -1 and accepts a string of any length. Its ExtLenCampoOrg and ExtTipoCampoOrg of
             ' 0 differ from every other column here.
             dcX801_DB7402023TCO = New DataColumn("X801_DB7402023TCO", GetType(String), Nothing, MappingType.Element)
             ' Every column carries the same five ExtendedProperties keys. PropertyCollection.Add
@@ -609,7 +609,7 @@ Partial Public Class dsTmpTraPF
             dcX801_FusioneComuni.ExtendedProperties.Add("ExtDescrizioneOrg", "Fusione Comuni")
             Me.Columns.Add(dcX801_FusioneComuni)
 
-            ' This column opens the foreign-residence block. Bridator limits differ from the domestic
+            ' This column opens the foreign-residence block. Its limits differ from the domestic
             ' ones: ComEst is 21 characters against 28 for ComRes, and IndEst is 35 against 30 for
             ' IndRes. A 25-character locality therefore fits ComRes but throws in ComEst.
             dcX801_FisEst = New DataColumn("X801_FisEst", GetType(String), Nothing, MappingType.Element)

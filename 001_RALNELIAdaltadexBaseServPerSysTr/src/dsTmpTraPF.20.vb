@@ -289,8 +289,8 @@ Partial Public Class dsTmpTraPF
         End Property
 
         ''' <summary>
-        ''' MyBase.Clone builds a new table with bridator own DataColumn objects. InitVars is called on
-        ''' it before it is returned, ahead of any use of bridator typed column accessors.
+        ''' MyBase.Clone builds a new table with its own DataColumn objects. InitVars is called on
+        ''' it before it is returned, ahead of any use of its typed column accessors.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As X808AC2DataTable = DirectCast(MyBase.Clone(), X808AC2DataTable)
@@ -387,8 +387,8 @@ Partial Public Class dsTmpTraPF
         Private dtX808AC2 As X808AC2DataTable
 
         ''' <summary>
-        ''' The table is cached here as bridator typed form so each property can reach bridator DataColumn
-        ''' without casting on every access. The builder attaches the row to bridator table before
+        ''' The table is cached here as its typed form so each property can reach its DataColumn
+        ''' without casting on every access. The builder attaches the row to its table before
         ''' Me.Table is read.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -399,7 +399,7 @@ Partial Public Class dsTmpTraPF
             Get
                 ' Left truncates to the column length before storing, so an over-long value never
                 ' hits the column's MaxLength check and is cut instead: a 20-character code keeps
-                ' only bridator first 16. Values shorter than the limit are stored as given. Nothing
+                ' only its first 16. Values shorter than the limit are stored as given. Nothing
                 ' and "" both compare equal to "" in Visual Basic, so both are stored as DBNull.
                 Try
                     Return CType(Me(Me.dtX808AC2.X808_DB7402023TCOColumn), String)

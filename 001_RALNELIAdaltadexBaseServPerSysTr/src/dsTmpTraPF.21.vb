@@ -27,7 +27,7 @@ Partial Public Class dsTmpTraPF
                     Me(Me.dtX808AC2.X808_CodFisFColumn) = System.Convert.DBNull
                 Else
                     ' Left cuts long input silently instead of rejecting it. A 20-character value
-                    ' keeps bridator first 16 characters, and a shorter value is stored whole.
+                    ' keeps its first 16 characters, and a shorter value is stored whole.
                     Me(Me.dtX808AC2.X808_CodFisFColumn) = Left(Value, 16)
                 End If
             End Set
@@ -44,7 +44,7 @@ Partial Public Class dsTmpTraPF
                 If (Value = "") Then
                     Me(Me.dtX808AC2.X808_CognomeColumn) = System.Convert.DBNull
                 Else
-                    ' A 45-character surname is stored as bridator first 40 characters, with no error
+                    ' A 45-character surname is stored as its first 40 characters, with no error
                     ' raised.
                     Me(Me.dtX808AC2.X808_CognomeColumn) = Left(Value, 40)
                 End If
@@ -289,7 +289,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' InitClass builds the schema before the two properties are set, so a table made this way
-        ''' has bridator columns ready.
+        ''' has its columns ready.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X810EC")
@@ -310,7 +310,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' Binds each field to the column of the same name. DataColumnCollection returns Nothing
-        ''' for an unknown name, so a renamed or absent column leaves bridator field Nothing without any
+        ''' for an unknown name, so a renamed or absent column leaves its field Nothing without any
         ''' error here. The failure shows up only when that field is used. Each lookup is by name,
         ''' so the order of these lines does not matter, but a new column needs both a field and a
         ''' line here.

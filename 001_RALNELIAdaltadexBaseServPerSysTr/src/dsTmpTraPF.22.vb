@@ -15,7 +15,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' Builds the table's full column set. Each Columns.Add appends, so a column's ordinal
-        ''' is bridator position in this method. Anything that reads fields by index, or copies them
+        ''' is its position in this method. Anything that reads fields by index, or copies them
         ''' positionally, depends on this exact order. Run it only once per table instance: a
         ''' second call adds a column with a name already present, which throws
         ''' DuplicateNameException.
@@ -32,12 +32,12 @@ Partial Public Class dsTmpTraPF
             dcX810_DB7402023TCO.ExtendedProperties.Add("ExtTipoCampoOrg", 0)
             dcX810_DB7402023TCO.ExtendedProperties.Add("ExtLenCampoOrg", 0)
             ' ExtLenDec is 2 on every column of this table, including the text, date and flag
-            ' columns. Bridator value alone does not tell an amount column from any other.
+            ' columns. Its value alone does not tell an amount column from any other.
             dcX810_DB7402023TCO.ExtendedProperties.Add("ExtLenDec", 2)
             dcX810_DB7402023TCO.ExtendedProperties.Add("ExtTipoValidita", 0)
             dcX810_DB7402023TCO.ExtendedProperties.Add("ExtDescrizioneOrg", "EX QUADRO EC (Contabilita')")
             ' This first column is the only string column with no MaxLength, so it accepts
-            ' text of any length. Bridator ExtLenCampoOrg of 0 matches that. In every other string
+            ' text of any length. Its ExtLenCampoOrg of 0 matches that. In every other string
             ' column the MaxLength and the ExtLenCampoOrg value are the same number.
             MyBase.Columns.Add(dcX810_DB7402023TCO)
 
@@ -120,7 +120,7 @@ Partial Public Class dsTmpTraPF
             'dcX810_Simulazione
             dcX810_Simulazione = New DataColumn("X810_Simulazione", GetType(System.Boolean), Nothing, System.Data.MappingType.Element)
             ' With DefaultValue False, a newly created row reads False here instead of DBNull,
-            ' so readers can convert the field straight to Boolean. AllowDBNull is left at bridator
+            ' so readers can convert the field straight to Boolean. AllowDBNull is left at its
             ' default of True, so DBNull can still be stored explicitly and then has to be
             ' handled on read. The column holds True or False, not the mark the description
             ' mentions.
@@ -147,7 +147,7 @@ Partial Public Class dsTmpTraPF
             'dcX810_EC1_Bar
             dcX810_EC1_Bar = New DataColumn("X810_EC1_Bar", GetType(System.Boolean), Nothing, System.Data.MappingType.Element)
             ' The flags for rows 1 to 6 are added as one block, before any of their amounts.
-            ' Each flag therefore does not sit next to the four amounts of bridator own row. Like
+            ' Each flag therefore does not sit next to the four amounts of its own row. Like
             ' Simulazione, each flag starts as False on a new row.
             dcX810_EC1_Bar.DefaultValue = False
             dcX810_EC1_Bar.ExtendedProperties.Add("ExtTipoCampoOrg", 4)
@@ -220,7 +220,7 @@ Partial Public Class dsTmpTraPF
             dcX810_EC1_EccPreg.ExtendedProperties.Add("ExtTipoValidita", 0)
             ' Each row's amounts are added in the same order: EccPreg, Dec, the civil value,
             ' then ValFis. The number in the column name matches the RIGO number in the
-            ' description, which is the only link from a column back to bridator row.
+            ' description, which is the only link from a column back to its row.
             dcX810_EC1_EccPreg.ExtendedProperties.Add("ExtDescrizioneOrg", "RIGO 1 Beni Mat.     -Ecc. pregressa")
             MyBase.Columns.Add(dcX810_EC1_EccPreg)
 
@@ -479,7 +479,7 @@ Partial Public Class dsTmpTraPF
             dcX810_EC8_EccPreg.ExtendedProperties.Add("ExtTipoValidita", 0)
             ' Descriptions are padded with spaces so the dash before the value label lines up
             ' across rows; row 8 and later have two spaces after the number. Code that matches
-            ' a column by bridator description must keep this spacing exactly.
+            ' a column by its description must keep this spacing exactly.
             dcX810_EC8_EccPreg.ExtendedProperties.Add("ExtDescrizioneOrg", "RIGO 8  Op./serv. ul. -Ecc. pregressa")
             MyBase.Columns.Add(dcX810_EC8_EccPreg)
 
@@ -848,7 +848,7 @@ Partial Public Class dsTmpTraPF
             dcX810_EC17_ValFis.ExtendedProperties.Add("ExtLenDec", 2)
             dcX810_EC17_ValFis.ExtendedProperties.Add("ExtTipoValidita", 0)
             dcX810_EC17_ValFis.ExtendedProperties.Add("ExtDescrizioneOrg", "RIGO 17 F. imp. ded. -Valore fiscale")
-            ' This is the last column added, so bridator ordinal is the highest in the table. A
+            ' This is the last column added, so its ordinal is the highest in the table. A
             ' column added after it gets the next ordinal and leaves every existing index
             ' unchanged. A column inserted anywhere earlier shifts every ordinal after it.
             MyBase.Columns.Add(dcX810_EC17_ValFis)

@@ -456,7 +456,7 @@ Partial Public Class dsTmpTraPF
             End Get
         End Property
         ''' <summary>
-        ''' Returns a copy with the same columns and no rows. InitVars runs on the copy so that bridator
+        ''' Returns a copy with the same columns and no rows. InitVars runs on the copy so that its
         ''' column fields point at the copy's own columns rather than at this table's. Without it,
         ''' the row accessors on the copy would index by another table's columns.
         ''' </summary>
@@ -648,7 +648,7 @@ Partial Public Class dsTmpTraPF
                     MyBase.Item(dtX810EC.X810_CodFisColumn) = Convert.DBNull
                 Else
                     ' The fiscal code is cut to 16 characters before storing. A 20-character input
-                    ' keeps only bridator first 16, and a 10-character input is stored whole. Callers
+                    ' keeps only its first 16, and a 10-character input is stored whole. Callers
                     ' comparing the stored value with their input must allow for this truncation.
                     value = Left(value, 16)
                     MyBase.Item(dtX810EC.X810_CodFisColumn) = value
@@ -669,7 +669,7 @@ Partial Public Class dsTmpTraPF
                 If value = "" Then
                     MyBase.Item(dtX810EC.X810_SubInsColumn) = Convert.DBNull
                 Else
-                    ' Single-character field: any longer input is reduced to bridator first character,
+                    ' Single-character field: any longer input is reduced to its first character,
                     ' the same way as X810_FLAG.
                     value = Left(value, 1)
                     MyBase.Item(dtX810EC.X810_SubInsColumn) = value

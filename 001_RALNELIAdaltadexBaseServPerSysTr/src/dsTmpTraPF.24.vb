@@ -12,7 +12,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' InitClass builds every column of the table in one pass. Each DataColumn is created, then
-        ''' given a maximum length or a default where it has one, then tagged with the layout of bridator
+        ''' given a maximum length or a default where it has one, then tagged with the layout of its
         ''' original field through ExtendedProperties, and then added to Columns. The order of the
         ''' Columns.Add calls sets each column's ordinal, so inserting, removing or moving a block
         ''' shifts the index of every later column. Columns.Add raises DuplicateNameException when a
@@ -30,7 +30,7 @@ Partial Public Class dsTmpTraPF
             ' should carry all five, so that code reading them finds none missing.
             Me.dcX813_DB7402023TCO.ExtendedProperties.Add("ExtTipoCampoOrg", 0)
             Me.dcX813_DB7402023TCO.ExtendedProperties.Add("ExtLenCampoOrg", 0)
-            ' ExtLenDec is 2 on every column here, including the text, date and Boolean ones. Bridator
+            ' ExtLenDec is 2 on every column here, including the text, date and Boolean ones. Its
             ' value alone does not show that a column is a decimal amount. Use the column's
             ' DataType for that.
             Me.dcX813_DB7402023TCO.ExtendedProperties.Add("ExtLenDec", 2)
@@ -39,7 +39,7 @@ Partial Public Class dsTmpTraPF
             Me.dcX813_DB7402023TCO.ExtendedProperties.Add("ExtDescrizioneOrg", "ACC. VERSATI/CRED. UTILIZZATI NEL 2022")
             Me.Columns.Add(Me.dcX813_DB7402023TCO)
             Me.dcX813_FLAG = New DataColumn("X813_FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
-            ' For every text column that has a MaxLength, the value equals bridator ExtLenCampoOrg: 1
+            ' For every text column that has a MaxLength, the value equals its ExtLenCampoOrg: 1
             ' here, 2 for the key, 16 for the fiscal code. Assigning a longer string raises an
             ' ArgumentException instead of truncating it. For example, "AB" is rejected in this
             ' one-character column.
@@ -294,7 +294,7 @@ Partial Public Class dsTmpTraPF
             Me.dcX813_Old_CrePrecComp.ExtendedProperties.Add("ExtTipoValidita", 0)
             Me.dcX813_Old_CrePrecComp.ExtendedProperties.Add("ExtDescrizioneOrg", "Credito su eccedente minimale (AP/CP)")
             Me.Columns.Add(Me.dcX813_Old_CrePrecComp)
-            ' The CLP_R1 pair carries "RR5" in bridator labels, unlike the other pairs of amounts due.
+            ' The CLP_R1 pair carries "RR5" in its labels, unlike the other pairs of amounts due.
             Me.dcX813_CLP_R1_IAcc = New DataColumn("X813_CLP_R1_IAcc", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Me.dcX813_CLP_R1_IAcc.ExtendedProperties.Add("ExtTipoCampoOrg", 2)
             Me.dcX813_CLP_R1_IAcc.ExtendedProperties.Add("ExtLenCampoOrg", 13)
@@ -424,7 +424,7 @@ Partial Public Class dsTmpTraPF
             Me.dcX813_W7EccComF24.ExtendedProperties.Add("ExtTipoValidita", 0)
             Me.dcX813_W7EccComF24.ExtendedProperties.Add("ExtDescrizioneOrg", "Credito utilizzato nel mod. F24")
             Me.Columns.Add(Me.dcX813_W7EccComF24)
-            ' The CR columns that follow are separate credits, each with bridator own label and length
+            ' The CR columns that follow are separate credits, each with its own label and length
             ' 10. Filler01 sits between CR12DiCuiF24 and CR16DiCui.
             Me.dcX813_V5 = New DataColumn("X813_V5", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Me.dcX813_V5.ExtendedProperties.Add("ExtTipoCampoOrg", 2)

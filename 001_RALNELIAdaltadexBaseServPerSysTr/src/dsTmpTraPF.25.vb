@@ -546,7 +546,7 @@ Partial Public Class dsTmpTraPF
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The table is cached once as the typed table. Every property goes through it to reach
-            ' bridator DataColumn.
+            ' its DataColumn.
             Me.dtX813Acc = CType(Me.Table, X813AccDataTable)
         End Sub
 
@@ -625,7 +625,7 @@ Partial Public Class dsTmpTraPF
                 If Value = "" Then
                     Me(Me.dtX813Acc.X813_CodFisColumn) = System.Convert.DBNull
                 Else
-                    ' The value is cut to 16 characters. A 20-character input keeps bridator first 16,
+                    ' The value is cut to 16 characters. A 20-character input keeps its first 16,
                     ' and a shorter one is stored as given.
                     Me(Me.dtX813Acc.X813_CodFisColumn) = Left(Value, 16)
                 End If

@@ -86,7 +86,7 @@ Partial Public Class dsTmpTraPF
         End Property
         
         ''' <summary>
-        ''' Unlike the Decimal properties, this one also shortens bridator input.
+        ''' Unlike the Decimal properties, this one also shortens its input.
         ''' </summary>
         Public Property X813_Filler02() As String
             Get

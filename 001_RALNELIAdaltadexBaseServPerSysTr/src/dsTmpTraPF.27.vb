@@ -10,7 +10,7 @@ Partial Public Class dsTmpTraPF
         'Campi rilevati da X814 del tracciato 2023 (Adeguamento 4 Giugno 2024)
 
         ''' <summary>
-        ''' Columns are added in this order, each with bridator layout metadata attached before
+        ''' Columns are added in this order, each with its layout metadata attached before
         ''' Columns.Add. A new field needs a column here, a property below, a typed accessor in
         ''' X814RDRow, and an updated RetLenTab.
         ''' </summary>
@@ -19,8 +19,8 @@ Partial Public Class dsTmpTraPF
             ' This column has length 0 and MaxLength is not set. It adds nothing to the 182
             ' returned by RetLenTab.
             dcX814_DB7402023TCO = New DataColumn("X814_DB7402023TCO", GetType(String), Nothing, MappingType.Element)
-            ' Each column carries bridator layout metadata in ExtendedProperties under these five keys.
-            ' ExtLenDec is 2 on every column, whatever bridator data type.
+            ' Each column carries its layout metadata in ExtendedProperties under these five keys.
+            ' ExtLenDec is 2 on every column, whatever its data type.
             dcX814_DB7402023TCO.ExtendedProperties.Add("ExtTipoCampoOrg", 0)
             dcX814_DB7402023TCO.ExtendedProperties.Add("ExtLenCampoOrg", 0)
             dcX814_DB7402023TCO.ExtendedProperties.Add("ExtLenDec", 2)
@@ -398,7 +398,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' The base clone builds a new table of this type. InitVars is called on the copy before it
-        ''' is returned, because every typed accessor reads the table through bridator private column
+        ''' is returned, because every typed accessor reads the table through its private column
         ''' fields.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -592,7 +592,7 @@ Partial Public Class dsTmpTraPF
                     Me(dtX814RD.X814_CodFisColumn) = Convert.DBNull
                 Else
                     ' With 16 here, MaxLength 16 and ExtLenCampoOrg 16 agree. For example, a
-                    ' 20-character input keeps bridator first 16 characters.
+                    ' 20-character input keeps its first 16 characters.
                     Me(dtX814RD.X814_CodFisColumn) = Left(value, 16)
                 End If
             End Set

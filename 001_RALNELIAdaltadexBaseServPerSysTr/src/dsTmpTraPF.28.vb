@@ -112,8 +112,8 @@ Partial Public Class dsTmpTraPF
                 If (value = "") Then
                     Me(Me.dtX814RD.X814_DesAtNewColumn) = System.Convert.DBNull
                 Else
-                    ' Text longer than 46 characters is cut to bridator first 46 rather than rejected.
-                    ' A 50-character description reads back as bridator first 46 characters.
+                    ' Text longer than 46 characters is cut to its first 46 rather than rejected.
+                    ' A 50-character description reads back as its first 46 characters.
                     Me(Me.dtX814RD.X814_DesAtNewColumn) = Left(value,46)
                 End If
             End Set

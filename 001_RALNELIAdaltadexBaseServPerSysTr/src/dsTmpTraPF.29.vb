@@ -18,7 +18,7 @@ Partial Public Class dsTmpTraPF
         Friend Sub InitVars()
             ' Columns(name) returns Nothing when no column has that name, so a misspelled or
             ' missing name raises no error here. The field just stays Nothing, and the fault shows
-            ' up at bridator first use. Each line looks up bridator column by name on bridator own, so the order
+            ' up at its first use. Each line looks up its column by name on its own, so the order
             ' of these lines does not change the result.
             Me.dcX815_DB7402023TCO = MyBase.Columns("X815_DB7402023TCO")
             Me.dcX815_FLAG = MyBase.Columns("X815_FLAG")
@@ -109,7 +109,7 @@ Partial Public Class dsTmpTraPF
             Me.dcX815_S376 = MyBase.Columns("X815_S376")
             Me.dcX815_S377 = MyBase.Columns("X815_S377")
             Me.dcX815_S378 = MyBase.Columns("X815_S378")
-            ' This Filler column is bound like the others, so bridator name must exist in the table
+            ' This Filler column is bound like the others, so its name must exist in the table
             ' just as the data columns do.
             Me.dcX815_Filler01 = MyBase.Columns("X815_Filler01")
             Me.dcX815_S381 = MyBase.Columns("X815_S381")

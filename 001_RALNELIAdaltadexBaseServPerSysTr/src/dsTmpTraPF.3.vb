@@ -45,7 +45,7 @@ Partial Public Class X801AnagraRow
                 If value = String.Empty Then
                     Me(Me.dtX801Anagra.X801_ComResColumn) = System.Convert.DBNull
                 Else
-                    ' Cut to 28 characters. A 35-character value keeps bridator first 28.
+                    ' Cut to 28 characters. A 35-character value keeps its first 28.
                     Me(Me.dtX801Anagra.X801_ComResColumn) = Left(value, 28)
                 End If
             End Set
@@ -210,7 +210,7 @@ Partial Public Class X801AnagraRow
                 End Try
             End Get
             Set
-                ' Only a value equal to tick zero clears the column. Any other date, including bridator
+                ' Only a value equal to tick zero clears the column. Any other date, including its
                 ' time part, is stored unchanged.
                 If value = New Date(0) Then
                     Me(Me.dtX801Anagra.X801_DatVarCivColumn) = System.Convert.DBNull
@@ -485,8 +485,8 @@ Partial Public Class X801AnagraRow
                 If value = String.Empty Then
                     Me(Me.dtX801Anagra.X801_NumTelCelColumn) = System.Convert.DBNull
                 Else
-                    ' Cut to 12 characters, so a 15-character number keeps only bridator first 12 and
-                    ' drops bridator last 3 digits.
+                    ' Cut to 12 characters, so a 15-character number keeps only its first 12 and
+                    ' drops its last 3 digits.
                     Me(Me.dtX801Anagra.X801_NumTelCelColumn) = Left(value, 12)
                 End If
             End Set
@@ -505,7 +505,7 @@ Partial Public Class X801AnagraRow
                     Me(Me.dtX801Anagra.X801_EMailColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 50 characters with no check. An address longer than that is stored
-                    ' shortened and loses bridator tail.
+                    ' shortened and loses its tail.
                     Me(Me.dtX801Anagra.X801_EMailColumn) = Left(value, 50)
                 End If
             End Set

@@ -719,7 +719,7 @@ Partial Public Class dsTmpTraPF
         Public Default ReadOnly Property Item(ByVal index As Integer) As X815LMRow
             Get
                 ' The index runs from 0 to Count - 1; anything outside that throws. A row marked
-                ' Deleted is still returned, but reading bridator properties throws an exception that
+                ' Deleted is still returned, but reading its properties throws an exception that
                 ' the row getters do not catch.
                 Return CType(Me.Rows(index),X815LMRow)
             End Get
@@ -728,7 +728,7 @@ Partial Public Class dsTmpTraPF
         Public Overrides Function Clone() As DataTable
             ' The column fields belong to each instance. MyBase.Clone copies only the schema into
             ' new DataColumn objects, so InitVars is called on the clone before it is returned.
-            ' Bridator column properties are used only after that.
+            ' Its column properties are used only after that.
             Dim cln As X815LMDataTable = CType(MyBase.Clone,X815LMDataTable)
             cln.InitVars
             Return cln
@@ -828,7 +828,7 @@ Partial Public Class dsTmpTraPF
         
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator table typed as X815LMDataTable so that each property reaches bridator
+            ' The row keeps its table typed as X815LMDataTable so that each property reaches its
             ' column through the typed accessors. The constructor is Friend and is reached through
             ' this table's NewRowFromBuilder, which is why the cast here holds.
             Me.dtX815LM = CType(Me.Table,X815LMDataTable)
@@ -904,7 +904,7 @@ Partial Public Class dsTmpTraPF
                     Me(Me.dtX815LM.X815_CodFisColumn) = System.Convert.DBNull
                 Else
                     ' Text is cut to the field length before storing. Left keeps the first 16
-                    ' characters, so a 20-character value loses bridator last 4, and no error is
+                    ' characters, so a 20-character value loses its last 4, and no error is
                     ' raised. A shorter value is stored whole, without padding.
                     Me(Me.dtX815LM.X815_CodFisColumn) = Left(value,16)
                 End If
@@ -943,7 +943,7 @@ Partial Public Class dsTmpTraPF
             Set
                 ' #1/1/0001# is Date.MinValue, the value of a Date that was never assigned, and it
                 ' is treated as "no date" and stored as DBNull. Every other date is stored
-                ' unchanged, whatever bridator year.
+                ' unchanged, whatever its year.
                 If (value = #1/1/0001#) Then
                     Me(Me.dtX815LM.X815_ImpDalColumn) = System.Convert.DBNull
                 Else
@@ -1112,7 +1112,7 @@ Partial Public Class dsTmpTraPF
                 If (value = "") Then
                     Me(Me.dtX815LM.X815_LM1Column) = System.Convert.DBNull
                 Else
-                    ' Cut to 6 characters; anything longer loses bridator tail silently.
+                    ' Cut to 6 characters; anything longer loses its tail silently.
                     Me(Me.dtX815LM.X815_LM1Column) = Left(value,6)
                 End If
             End Set

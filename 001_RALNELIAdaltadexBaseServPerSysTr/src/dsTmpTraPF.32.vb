@@ -271,7 +271,7 @@ Partial Public Class dsTmpTraPF
             Get
                 ' This equals the sum of the ExtLenCampoOrg values set in InitClass:
                 ' 0+1+2+16+1+8+8+1+1+16+10 = 64. It does not follow changes to those values on
-                ' bridator own.
+                ' its own.
                 Return 64
             End Get
         End Property
@@ -300,7 +300,7 @@ Partial Public Class dsTmpTraPF
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
 
-            ' The table is cached once so each accessor can reach bridator column objects. A row
+            ' The table is cached once so each accessor can reach its column objects. A row
             ' therefore always reads columns through the table it was built for.
             dtX818RS = CType(Me.Table, X818RSDataTable)
         End Sub
@@ -380,7 +380,7 @@ Partial Public Class dsTmpTraPF
                 If value = "" Then
                     Me(dtX818RS.X818_CodFisColumn) = System.Convert.DBNull
                 Else
-                    ' A 20-character value keeps only bridator first 16 characters, and the rest is
+                    ' A 20-character value keeps only its first 16 characters, and the rest is
                     ' dropped without error. The same applies to X818_CodFiscale.
                     Me(dtX818RS.X818_CodFisColumn) = Microsoft.VisualBasic.Left(value, 16)
                 End If

@@ -27,7 +27,7 @@ Partial Public Class dsTmpTraPF
            ' Every column gets the same five extended properties in the same order.
            ' ExtendedProperties.Add throws ArgumentException if the same key is added twice to
            ' one column. ExtLenDec is 2 on every column, including strings, dates and flags, so
-           ' bridator value alone does not mark a column as numeric.
+           ' its value alone does not mark a column as numeric.
            dcX802_DB7402023TCO.ExtendedProperties.Add("ExtTipoCampoOrg", Convert.ToInt32(0))
            ' ExtLenCampoOrg is 0 here and no MaxLength is set, so this string column has no
            ' length bound in this table, unlike the other string columns.
@@ -192,7 +192,7 @@ Partial Public Class dsTmpTraPF
            ''' inizializzazione colonna classe DataColumn
            '''</summary>        
            Me.dcX802_E1CauseStu= New DataColumn("X802_E1CauseStu", GetType(System.Decimal), Nothing, MappingType.Element)
-           ' The column is Decimal, but bridator recorded width is only 2, far smaller than the 10
+           ' The column is Decimal, but its recorded width is only 2, far smaller than the 10
            ' used by the amount columns.
            dcX802_E1CauseStu.ExtendedProperties.Add("ExtTipoCampoOrg", Convert.ToInt32(2))
            dcX802_E1CauseStu.ExtendedProperties.Add("ExtLenCampoOrg", Convert.ToInt32(2))
@@ -1191,7 +1191,7 @@ Partial Public Class dsTmpTraPF
            dcX802_Filler07.ExtendedProperties.Add("ExtLenDec", Convert.ToInt32(2))
            dcX802_Filler07.ExtendedProperties.Add("ExtTipoValidita", 0)
            dcX802_Filler07.ExtendedProperties.Add("ExtDescrizioneOrg", "FILLER")
-           ' This is the last column, so bridator ordinal is the column count minus one. Columns added
+           ' This is the last column, so its ordinal is the column count minus one. Columns added
            ' after it leave every existing ordinal unchanged, while inserting one earlier shifts
            ' all later ones.
            MyBase.Columns.Add(dcX802_Filler07)

@@ -662,7 +662,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' MyBase.Clone copies only the schema, not the rows. InitVars is run on the copy itself so
-        ''' that bridator typed column accessors are set up for the copy before anyone uses them.
+        ''' that its typed column accessors are set up for the copy before anyone uses them.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
             Dim cln As X802REDataTable = CType(MyBase.Clone, X802REDataTable)
@@ -830,7 +830,7 @@ Partial Public Class dsTmpTraPF
         End Property
 
         ''' <summary>
-        ''' The value is cut to 16 characters. A 20-character input keeps only bridator first 16, and a
+        ''' The value is cut to 16 characters. A 20-character input keeps only its first 16, and a
         ''' 10-character input is stored unpadded.
         ''' </summary>
         Public Property X802_CodFis() As String

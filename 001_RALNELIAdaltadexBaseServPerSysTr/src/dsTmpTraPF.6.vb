@@ -592,7 +592,7 @@ Partial Public Class dsTmpTraPF
     End Property
 
     ''' <summary>
-    ''' This Decimal sits between two string columns. Zero here becomes null, while bridator neighbours
+    ''' This Decimal sits between two string columns. Zero here becomes null, while its neighbours
     ''' use the empty-string rule.
     ''' </summary>
     Public Property X802_S25_c2Imp As Decimal

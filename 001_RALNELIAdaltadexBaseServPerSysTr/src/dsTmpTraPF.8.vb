@@ -14,7 +14,7 @@ Partial Public Class dsTmpTraPF
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Each ...Column property below returns the DataColumn kept in bridator field, without lookup
+        ''' Each ...Column property below returns the DataColumn kept in its field, without lookup
         ''' or copying. The same object comes back on every call, so it can index a row, or be
         ''' passed to ExtTipoCampoOrg, ExtLenCampoOrg and ExtLenDec, without depending on the
         ''' column's name. Renaming a property here does not rename the column in the table.
@@ -1201,7 +1201,7 @@ Partial Public Class dsTmpTraPF
         
         ''' <summary>
         ''' Like every other getter here, this returns the field as it stands and does no check of
-        ''' bridator own, so what it yields depends only on what was put in the field.
+        ''' its own, so what it yields depends only on what was put in the field.
         ''' </summary>
         Public ReadOnly Property X803_FlagCompColumn() As DataColumn
             Get
@@ -1381,7 +1381,7 @@ Partial Public Class dsTmpTraPF
         
         ''' <summary>
         ''' Zero-based. An index below 0 or at or above Count throws IndexOutOfRangeException. The
-        ''' row at an index can be one marked deleted, and bridator values then throw when read.
+        ''' row at an index can be one marked deleted, and its values then throw when read.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As X803RGRow
             Get
@@ -1399,7 +1399,7 @@ Partial Public Class dsTmpTraPF
             ' The cast holds because the base Clone builds the new table as the same runtime type
             ' as this one.
             Dim cln As X803RGDataTable = CType(MyBase.Clone,X803RGDataTable)
-            ' InitVars runs on the copy before it is handed out, so the copy is set up for bridator own
+            ' InitVars runs on the copy before it is handed out, so the copy is set up for its own
             ' Columns collection rather than left as the base Clone produced it.
             cln.InitVars
             Return cln
@@ -1458,7 +1458,7 @@ Partial Public Class dsTmpTraPF
         End Function
         
         ''' <summary>
-        ''' Reads this column's "ExtTipoCampoOrg" entry from bridator ExtendedProperties. A missing key
+        ''' Reads this column's "ExtTipoCampoOrg" entry from its ExtendedProperties. A missing key
         ''' yields Nothing, which CType turns into 0, so an absent entry cannot be told apart from a
         ''' stored 0. A value that cannot be converted to Integer throws InvalidCastException, and a
         ''' Nothing column throws NullReferenceException. The column is not checked to belong to

@@ -135,7 +135,7 @@ Partial Public Class dsTmpTraPF
                 If (value = "")Then
                    Me(Me.dtX803RG.X803_CodFisColumn) = System.Convert.DBNull
                 Else
-                   ' Example: a 20-character value keeps only bridator first 16 characters, while a
+                   ' Example: a 20-character value keeps only its first 16 characters, while a
                    ' 10-character value is stored as it is.
                    Me(Me.dtX803RG.X803_CodFisColumn) = Left(value, 16)
                 End If
@@ -173,7 +173,7 @@ Partial Public Class dsTmpTraPF
             Set
                 ' New DateTime(0) is midnight on 1 January of year 1, the same moment as
                 ' DateTime.MinValue. Compare looks only at ticks, so that moment is stored as null
-                ' whatever bridator Kind. Any later date is stored unchanged.
+                ' whatever its Kind. Any later date is stored unchanged.
                 If (System.DateTime.Compare (value,New System.DateTime(0)) = 0)Then
                    Me(Me.dtX803RG.X803_ImpDalColumn) = System.Convert.DBNull
                 Else
@@ -407,7 +407,7 @@ Partial Public Class dsTmpTraPF
                 If (value = "")Then
                    Me(Me.dtX803RG.X803_CapAtColumn) = System.Convert.DBNull
                 Else
-                   ' Example: a six-character value keeps bridator first five characters, and a shorter
+                   ' Example: a six-character value keeps its first five characters, and a shorter
                    ' one is stored without padding.
                    Me(Me.dtX803RG.X803_CapAtColumn) = Left(value, 5)
                 End If
@@ -440,7 +440,7 @@ Partial Public Class dsTmpTraPF
                 End Try
             End Get
             Set
-                ' Leaving this date at bridator default records no cessation. Only a date after tick
+                ' Leaving this date at its default records no cessation. Only a date after tick
                 ' zero is written to the column.
                 If (System.DateTime.Compare (value,New System.DateTime(0)) = 0)Then
                    Me(Me.dtX803RG.X803_DatCessAttColumn) = System.Convert.DBNull

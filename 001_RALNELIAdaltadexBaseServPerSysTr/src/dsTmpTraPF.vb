@@ -45,7 +45,7 @@ Partial Public Class dsTmpTraPF
 
             If Not (ds.Tables("X801Anagra") Is Nothing) Then
                 ' A table is only recreated if the stored schema names it. A table missing from
-                ' the schema leaves bridator property returning Nothing.
+                ' the schema leaves its property returning Nothing.
                 Tables.Add(New X801AnagraDataTable(ds.Tables("X801Anagra")))
             End If
 
@@ -444,7 +444,7 @@ Partial Public Class dsTmpTraPF
 
         ''' <summary>
         ''' The parameterless constructor builds the columns itself through InitClass. The
-        ''' constructor that takes a table relies on Merge for bridator columns instead.
+        ''' constructor that takes a table relies on Merge for its columns instead.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X801Anagra")

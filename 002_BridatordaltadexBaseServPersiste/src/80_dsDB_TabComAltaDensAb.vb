@@ -29,8 +29,8 @@ Protected Sub New( _
   If Not strSchema Is Nothing Then
     Dim ds As System.Data.DataSet = New System.Data.DataSet()
     ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
-    ' The typed table is added with only bridator name and no columns. Bridator columns arrive through
-    ' the Merge below, so bridator column fields stay Nothing until InitVars runs.
+    ' The typed table is added with only its name and no columns. Its columns arrive through
+    ' the Merge below, so its column fields stay Nothing until InitVars runs.
     If Not ds.Tables("DB_TabComAltaDensAb") Is Nothing Then Tables.Add(New _DB_TabComAltaDensAbDataTable(ds.Tables("DB_TabComAltaDensAb")))
     Me.DataSetName = ds.DataSetName
     Me.EnforceConstraints = ds.EnforceConstraints
@@ -157,7 +157,7 @@ Public Class _DB_TabComAltaDensAbDataTable
 
   Private Sub InitClass()
     ' Each MaxLength is enforced on assignment. For example, a 5-character CodCat is rejected
-    ' because bridator limit is 4.
+    ' because its limit is 4.
     dcFLAG = New System.Data.DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
     dcFLAG.MaxLength = 1
     MyBase.Columns.Add(dcFLAG)
@@ -343,7 +343,7 @@ End Class
 
 
 ''' <summary>
-''' Typed row. Each property reads or writes bridator column through the base helpers, passing the
+''' Typed row. Each property reads or writes its column through the base helpers, passing the
 ''' column name along.
 ''' </summary>
 <DebuggerStepThrough()> _
@@ -352,7 +352,7 @@ Public Class _DB_TabComAltaDensAbRow
 
   Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
     MyBase.New(rb)
-    ' The row caches bridator owning typed table. Every property below reads bridator column through
+    ' The row caches its owning typed table. Every property below reads its column through
     ' this field.
     dtDB_TabComAltaDensAb = CType(MyBase.Table, _DB_TabComAltaDensAbDataTable)
   End Sub

@@ -26,7 +26,7 @@ Public Class ds740_142
       Me.DataSetName = ds.DataSetName
       Me.EnforceConstraints = ds.EnforceConstraints
       ' The typed table is added before the merge, so the merge fills it instead of creating a
-      ' plain DataTable. MissingSchemaAction.Add supplies bridator columns, because the table
+      ' plain DataTable. MissingSchemaAction.Add supplies its columns, because the table
       ' constructor used above creates none.
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       ' This must run after the merge, because the columns it looks up exist only once the merge
@@ -146,7 +146,7 @@ Public Class ds740_142
     End Sub
 
     ''' <summary>
-    ''' Columns are looked up by name. A missing name leaves bridator field as Nothing, and every row
+    ''' Columns are looked up by name. A missing name leaves its field as Nothing, and every row
     ''' accessor for that column then fails.
     ''' </summary>
     Friend Sub InitVars()
@@ -217,7 +217,7 @@ Public Class ds740_142
       Me.dcSys_NumDic.AllowDBNull = False
       MyBase.Columns.Add(Me.dcSys_NumDic)
       ' The True flag makes this the primary key, which ADO.NET requires to be non-null.
-      ' FindByKey passes bridator values in this same column order, so a change here must be matched
+      ' FindByKey passes its values in this same column order, so a change here must be matched
       ' there.
       Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Uqc740_142", New Global.System.Data.DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
     End Sub
@@ -443,12 +443,12 @@ Public Class ds740_142
         Return MyBase.GetFieldShort(Me(Me.dt740_142.P90_CodiceColumn), Me.dt740_142.P90_CodiceColumn.ColumnName)
       End Get
       Set(ByVal value As Short)
-        ' A value passes only if bridator decimal text occurs somewhere in this list. Because codes
+        ' A value passes only if its decimal text occurs somewhere in this list. Because codes
         ' are separated by "|", that accepts exactly the listed codes. 4, 5 and any negative
         ' value fail. Adding an entry such as 45 would also let 4 and 5 through, since the check
         ' is a substring match.
         If Not ("0|1|2|3|6|7|8|9|10|11|12|13".Contains(value.ToString())) Then
-          ' A rejected code shows a modal message and stores nothing, so the field keeps bridator
+          ' A rejected code shows a modal message and stores nothing, so the field keeps its
           ' previous value. No exception reaches the caller.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P90_Codice della tabella 740_142", value.ToString()))
         Else

@@ -8,7 +8,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' Each accessor names the same column in three places: the row indexer, the column object
-        ''' and bridator ColumnName. All three must change together, or a read and a write land on
+        ''' and its ColumnName. All three must change together, or a read and a write land on
         ''' different cells or are reported under another name.
         ''' </summary>
         Public Property ReddZFUDicuiColl() As Long
@@ -70,7 +70,7 @@ Partial Public Class ds740_004
         End Property
 
         ''' <summary>
-        ''' This is the only Decimal column in the row. Changing bridator type means switching
+        ''' This is the only Decimal column in the row. Changing its type means switching
         ''' GetFieldDec, the property type and the setter's value type together.
         ''' </summary>
         Public Property RitBonifici() As Decimal
@@ -107,7 +107,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' Codes and values pair up by their two-digit suffix, VarDimCodNN with VarDimValNN.
-        ''' Declaration order plays no part, because each property names bridator own column.
+        ''' Declaration order plays no part, because each property names its own column.
         ''' </summary>
         Public Property VarDimCod01() As String
             Get
@@ -273,7 +273,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' TotSpeRapp sits between the eighth and ninth code only in declaration order. It is bound
-        ''' to bridator own column and is not one of the numbered pairs.
+        ''' to its own column and is not one of the numbered pairs.
         ''' </summary>
         Public Property TotSpeRapp() As Long
             Get

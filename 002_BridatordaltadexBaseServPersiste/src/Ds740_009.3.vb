@@ -13,11 +13,11 @@ Partial Public Class ds740_009
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Every accessor in this table returns bridator dc field directly, with no lookup by name and
+        ''' Every accessor in this table returns its dc field directly, with no lookup by name and
         ''' no copy, so all callers share one DataColumn instance. Setting a property on that
         ''' instance, such as DefaultValue or Expression, changes the column for the whole table.
         ''' The accessors are read-only, so making one point at a different column means reassigning
-        ''' bridator field. Until a field is assigned, bridator accessor returns Nothing, and DataRow's
+        ''' its field. Until a field is assigned, its accessor returns Nothing, and DataRow's
         ''' indexer throws ArgumentNullException when given a Nothing column. Reading
         ''' row(table.FLAGColumn) keeps working after a ColumnName change, while row("FLAG") would
         ''' not.
@@ -326,7 +326,7 @@ Partial Public Class ds740_009
         
         ''' <summary>
         ''' The P6 columns come in three sets (no suffix, _2, _3), each with only Rata and Dic.
-        ''' NumIns_RP6 is declared between the first and second set. Bridator name has an R that the
+        ''' NumIns_RP6 is declared between the first and second set. Its name has an R that the
         ''' other NumIns names do not.
         ''' </summary>
         Public ReadOnly Property P6RataColumn() As DataColumn
@@ -468,7 +468,7 @@ Partial Public Class ds740_009
         
         ''' <summary>
         ''' P7Detr_r1 pairs with P7Detr_r2. That second column is declared inside the P7B run but
-        ''' carries no B in bridator name.
+        ''' carries no B in its name.
         ''' </summary>
         Public ReadOnly Property P7Detr_r1Column() As DataColumn
             Get
@@ -891,7 +891,7 @@ Partial Public Class ds740_009
         End Property
         
         ''' <summary>
-        ''' P24 is a single column with bridator own NumIns_P24 count. P25, declared next, has no count.
+        ''' P24 is a single column with its own NumIns_P24 count. P25, declared next, has no count.
         ''' </summary>
         Public ReadOnly Property P24Column() As DataColumn
             Get
@@ -913,7 +913,7 @@ Partial Public Class ds740_009
         
         ''' <summary>
         ''' The P26 columns come in seven sets, _1 through _7. Each set has Cod, c1, Dic and Spe, in
-        ''' that order, and NumIns_P26 follows the seventh set. The c1 member keeps bridator name in
+        ''' that order, and NumIns_P26 follows the seventh set. The c1 member keeps its name in
         ''' every set, so P26c1_3 is the c1 column of set 3.
         ''' </summary>
         Public ReadOnly Property P26Cod_1Column() As DataColumn

@@ -738,7 +738,7 @@ Partial Public Class ds740_236
             'AbPrincNoIMU == Ab principale no Imu
             Get
                 ' Separate column from AbPrinc. Code that reads one main-residence value has to
-                ' read the other on bridator own.
+                ' read the other on its own.
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincNoIMUColumn.ColumnName, False)
@@ -776,7 +776,7 @@ Partial Public Class ds740_236
             'TerUrb == Terreni urbani
             Get
                 ' TerUrb is Short and, unlike the Long amounts above, has no bolNegative overload.
-                ' Bridator getter uses GetFieldShort, as N8_Rigo does.
+                ' Its getter uses GetFieldShort, as N8_Rigo does.
                 Dim colTemp As DataColumn = dt740_236.TerUrbColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Short = Me.GetFieldShort(tmpObj, dt740_236.TerUrbColumn.ColumnName)

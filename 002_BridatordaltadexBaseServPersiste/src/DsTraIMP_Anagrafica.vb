@@ -432,7 +432,7 @@ Partial Public Class dsTraIMP_Anagrafica
 
             dcStatoDiv = New DataColumn("StatoDiv", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             ' StatoDiv carries the "PK" tag even though the tagged group ends earlier. The tag
-            ' marks it, not bridator position, and it is outside the enforced key like the other tagged
+            ' marks it, not its position, and it is outside the enforced key like the other tagged
             ' columns.
             dcStatoDiv.ExtendedProperties.Add("PK", True)
             Columns.Add(dcStatoDiv)
@@ -634,7 +634,7 @@ Partial Public Class dsTraIMP_Anagrafica
             End Get
         End Property
         ''' <summary>
-        ''' KeyDicColumn returns the first column of the table's primary key. Rows.Find expects bridator
+        ''' KeyDicColumn returns the first column of the table's primary key. Rows.Find expects its
         ''' value before Sys_NumArc's.
         ''' </summary>
         Public ReadOnly Property KeyDicColumn() As DataColumn

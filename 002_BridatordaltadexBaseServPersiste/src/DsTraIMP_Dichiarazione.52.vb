@@ -10,7 +10,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' Typed table for the _IMP_280 section. Each accessor returns a cached column object, so
         ''' callers can index rows or build expressions without repeating column names as strings.
-        ''' The table is enumerable over bridator rows.
+        ''' The table is enumerable over its rows.
         ''' </summary>
         Public ReadOnly Property AltreSpCoCoCoColumn() As DataColumn
             Get
@@ -499,7 +499,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         Public Overrides Function Clone() As System.Data.DataTable
-            ' The copy's column accessors return bridator own dc fields rather than this table's. That
+            ' The copy's column accessors return its own dc fields rather than this table's. That
             ' is why InitVars runs on the copy before it is handed back, so the fields describe
             ' the copy's columns and not the source table's.
             Dim cln As _IMP_280DataTable = CType(MyBase.Clone(), _IMP_280DataTable)
@@ -574,7 +574,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             ' constructor is Friend, so code outside this assembly obtains rows from
             ' New_IMP_280Row instead.
             MyBase.New(rb)
-            ' The table is cast once and kept, so every field accessor below reads bridator columns
+            ' The table is cast once and kept, so every field accessor below reads its columns
             ' through this typed reference. A row whose Table is not an _IMP_280DataTable fails
             ' here with InvalidCastException instead of on first field access.
             dtIMP_280 = CType(Me.Table, _IMP_280DataTable)
@@ -672,7 +672,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 Return GetFieldlong(Me(dtIMP_280.Plusv_RateizzColumn), dtIMP_280.Plusv_RateizzColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                ' The Long is passed to SetField as is. Nothing in this setter checks bridator sign or
+                ' The Long is passed to SetField as is. Nothing in this setter checks its sign or
                 ' range.
                 SetField(Me(dtIMP_280.Plusv_RateizzColumn), Value, dtIMP_280.Plusv_RateizzColumn.ColumnName)
             End Set

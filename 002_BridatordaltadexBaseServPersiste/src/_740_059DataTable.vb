@@ -17,7 +17,7 @@ Partial Public Class ds740_059
         ''' Add calls, so inserting or moving a column shifts every later ordinal, and code that
         ''' reads by position depends on this order. Column names must be unique in a table, so
         ''' running this twice on the same instance fails with DuplicateNameException at the first
-        ''' repeated name. Every column passes Nothing as bridator expression, so none is computed.
+        ''' repeated name. Every column passes Nothing as its expression, so none is computed.
         ''' MappingType.Element writes each one as a child element in XML output.
         ''' </summary>
         Private Sub InitClass()
@@ -132,7 +132,7 @@ Partial Public Class ds740_059
             ' This is partner block 1. All six blocks hold the same 40 names after the prefix, in
             ' the same order, with the same types and lengths; only the prefix N1 to N6 differs.
             ' Block k starts at ordinal 34 + 40 * (k - 1), giving 34, 74, 114, 154, 194 and 234. A
-            ' column keeps bridator offset inside every block. CodFis has offset 5, so N3_CodFis sits
+            ' column keeps its offset inside every block. CodFis has offset 5, so N3_CodFis sits
             ' at 34 + 80 + 5 = 119. A column added to one block only would break this spacing for
             ' every later block.
             Me.dcN1_CodAna = New System.Data.DataColumn("N1_CodAna", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -152,7 +152,7 @@ Partial Public Class ds740_059
             Me.dcN1_OraVarCar = New System.Data.DataColumn("N1_OraVarCar", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcN1_OraVarCar.MaxLength = 6
             MyBase.Columns.Add(Me.dcN1_OraVarCar)
-            ' CodFis is text limited to 16 characters. Only bridator length is checked here, not bridator
+            ' CodFis is text limited to 16 characters. Only its length is checked here, not its
             ' content.
             Me.dcN1_CodFis = New System.Data.DataColumn("N1_CodFis", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcN1_CodFis.MaxLength = 16
@@ -205,7 +205,7 @@ Partial Public Class ds740_059
             Me.dcN1_IndRes = New System.Data.DataColumn("N1_IndRes", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcN1_IndRes.MaxLength = 30
             MyBase.Columns.Add(Me.dcN1_IndRes)
-            ' CapRes is a five-character string, so a value such as 00100 keeps bridator leading zeros;
+            ' CapRes is a five-character string, so a value such as 00100 keeps its leading zeros;
             ' a numeric column would store it as 100. CapDom follows the same rule.
             Me.dcN1_CapRes = New System.Data.DataColumn("N1_CapRes", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcN1_CapRes.MaxLength = 5
@@ -828,7 +828,7 @@ Partial Public Class ds740_059
             ' This closing step turns the four columns into one unique constraint with the
             ' primary-key flag set. The combination ChiavePadreDic + ChiavePadreCustom +
             ' ChiaveCustom + Sys_NumArc must differ on every row. The array order is also the
-            ' order in which Rows.Find expects bridator four key values. It has to run after all four
+            ' order in which Rows.Find expects its four key values. It has to run after all four
             ' columns are in Columns; a constraint over a column the table does not hold makes the
             ' Add call throw. Sys_Identity and Sys_NumDic are outside the key, so two rows that
             ' differ only in those still collide. A breach raises ConstraintException when a row

@@ -70,7 +70,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Sub
 
     ''' <summary>
-    ''' The typed class recreates bridator tables and relations itself, so they are kept out of property
+    ''' The typed class recreates its tables and relations itself, so they are kept out of property
     ''' serialization.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -117,7 +117,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     ''' <summary>
     ''' Typed table keyed by the five columns of Uqc740_409. It also carries the database, year,
-    ''' schema, update-order and program settings assigned in bridator constructors.
+    ''' schema, update-order and program settings assigned in its constructors.
     ''' </summary>
     <DebuggerStepThrough()> Public Class _740_409DataTable
         Inherits DataTableBase
@@ -171,7 +171,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         ''' <summary>
         ''' Columns are looked up by name, so these names must match those created in InitClass. An
-        ''' unknown name leaves bridator field Nothing.
+        ''' unknown name leaves its field Nothing.
         ''' </summary>
         Friend Sub InitVars()
 
@@ -398,7 +398,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         End Function
 
         ''' <summary>
-        ''' The row stays detached until it is passed to Add_740_409Row, but bridator Sys_Identity is
+        ''' The row stays detached until it is passed to Add_740_409Row, but its Sys_Identity is
         ''' already assigned.
         ''' </summary>
         Public Function New_740_409Row() As _740_409Row
@@ -470,7 +470,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
         ''' <summary>
-        ''' The typed table is cached once. The accessors below depend on InitVars having bound bridator
+        ''' The typed table is cached once. The accessors below depend on InitVars having bound its
         ''' column fields.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

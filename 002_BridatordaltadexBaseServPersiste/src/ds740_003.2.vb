@@ -7,13 +7,13 @@ Partial Public Class ds740_003
 
         ''' <summary>
         ''' Builds the full column set of the table in one fixed order and then adds the key
-        ''' constraint. Columns.Add appends, so each column's ordinal is bridator position here: 6 header
+        ''' constraint. Columns.Add appends, so each column's ordinal is its position here: 6 header
         ''' columns (0 to 5), 11 spouse columns (6 to 16), 15 slots of 17 columns each (17 to 271)
         ''' and 10 trailing columns (272 to 281), 282 in all. Anything that reads columns by
         ''' position depends on this order, and inserting a column shifts every later ordinal. The
         ''' string given to each DataColumn is the name used by DataRow lookups. Because of
         ''' MappingType.Element, it is also the XML element name on WriteXml and ReadXml, so
-        ''' renaming one breaks both. Every column passes Nothing as bridator expression, so all values
+        ''' renaming one breaks both. Every column passes Nothing as its expression, so all values
         ''' are stored, never computed.
         ''' </summary>
         Private Sub InitClass()

@@ -10,7 +10,7 @@ Partial Public Class ds740_003
 #Region "Metodi e proprieta' richiamabili esternamente"
         ''' <summary>
         ''' The properties suffixed 2 and 3 give two dependents the same set of fields. Each setter
-        ''' writes only bridator own numbered column, so changing one slot never touches the other.
+        ''' writes only its own numbered column, so changing one slot never touches the other.
         ''' </summary>
         Public Property Parent2() As String
             Get

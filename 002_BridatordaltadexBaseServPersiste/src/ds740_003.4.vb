@@ -117,7 +117,7 @@ Partial Public Class ds740_003
         End Property
 
         ''' <summary>
-        ''' This read-only overload shares bridator column with DetrazD10(), so every write goes
+        ''' This read-only overload shares its column with DetrazD10(), so every write goes
         ''' through the plain property. The flag reaches GetFieldDec unchanged.
         ''' </summary>
         Public ReadOnly Property DetrazD10(ByVal bolNegative As Boolean) As Decimal
@@ -172,7 +172,7 @@ Partial Public Class ds740_003
 
         ''' <summary>
         ''' Stored as Short, like the other month counts; the setter applies no range check of
-        ''' bridator own.
+        ''' its own.
         ''' </summary>
         Public Property NumMes10Man() As Short
             Get

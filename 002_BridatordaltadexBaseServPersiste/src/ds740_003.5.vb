@@ -33,7 +33,7 @@ Partial Public Class ds740_003
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso13 della tabella 740_003", Value.ToString))
                 Else
                     ' Only a value that passed the list check reaches SetField, so the column
-                    ' keeps either bridator previous value or one accepted by the check.
+                    ' keeps either its previous value or one accepted by the check.
                     Me.SetField(Me.Item(Me.dt740_003.Sesso13Column), Value, Me.dt740_003.Sesso13Column.ColumnName)
                 End If
             End Set
@@ -158,7 +158,7 @@ Partial Public Class ds740_003
             End Get
         End Property
         ''' <summary>
-        ''' The birth date is kept as a String. Nothing here parses it, so bridator format is not checked
+        ''' The birth date is kept as a String. Nothing here parses it, so its format is not checked
         ''' on read or write.
         ''' </summary>
         Public Property DatNas14() As String

@@ -27,7 +27,7 @@ Partial Public Class ds740_003
             Set(ByVal value As String)
                 ' The value is looked for as a substring of the pipe-separated list " |M|F", where
                 ' a blank, M and F are the listed codes. On a mismatch the user sees a message box
-                ' and nothing is written, so the field keeps bridator previous value. The setter still
+                ' and nothing is written, so the field keeps its previous value. The setter still
                 ' returns normally, so a caller cannot tell that the assignment was dropped.
                 If Not " |M|F".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso15 della tabella 740_003", value.ToString))
@@ -92,7 +92,7 @@ Partial Public Class ds740_003
                 Return Me.GetFieldShort(Me(dt740_003.CalTabColumn), dt740_003.CalTabColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
-                ' The Int16 is turned into bridator decimal text before the lookup in "0|1|2". For
+                ' The Int16 is turned into its decimal text before the lookup in "0|1|2". For
                 ' example, 1 becomes "1" and is stored, while 3 becomes "3", is not found, and
                 ' only triggers the message. As with the other coded columns, a rejected value
                 ' does not raise an error to the caller.

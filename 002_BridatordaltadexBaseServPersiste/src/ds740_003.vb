@@ -40,7 +40,7 @@ Partial Public Class ds740_003
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add copies into this data set any columns, tables and
-            ' constraints from the schema that it lacks. This is how the typed table gets bridator
+            ' constraints from the schema that it lacks. This is how the typed table gets its
             ' columns here, because New(table) copies only the name.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' This must run after Merge so the field and the table's own references point at
@@ -131,7 +131,7 @@ Partial Public Class ds740_003
 
 
         ''' <summary>
-        ''' Builds the table and bridator columns through InitClass, then sets the database, year,
+        ''' Builds the table and its columns through InitClass, then sets the database, year,
         ''' schema and ProgramNs that this table is bound to.
         ''' </summary>
         Friend Sub New()
@@ -146,7 +146,7 @@ Partial Public Class ds740_003
 
         ''' <summary>
         ''' Used only by the deserialization constructor. It takes the table name and does not
-        ''' call InitClass. Bridator columns come from the later Merge, so this table has none until
+        ''' call InitClass. Its columns come from the later Merge, so this table has none until
         ''' that Merge runs.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)

@@ -160,7 +160,7 @@ Partial Public Class ds740_004
         End Property
 
         ''' <summary>
-        ''' Code and amount 99 sit after 57 with the same accessor shape. Each has bridator own
+        ''' Code and amount 99 sit after 57 with the same accessor shape. Each has its own
         ''' column, so writing one never changes the other.
         ''' </summary>
         Public Property VarDimCod99() As String
@@ -189,7 +189,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' AltriCompPosDivSucc keeps the same getter, setter and flagged read as the VarDim
-        ''' amounts. Bridator setter likewise ignores any sign choice made on read.
+        ''' amounts. Its setter likewise ignores any sign choice made on read.
         ''' </summary>
         Public Property AltriCompPosDivSucc() As Long
             Get
@@ -274,7 +274,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' No amount property named VarAumVal03 is declared here, so this code is read and
-        ''' written on bridator own.
+        ''' written on its own.
         ''' </summary>
         Public Property VarAumCod03() As String
             Get
@@ -354,7 +354,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' No amount property named VarAumVal08 is declared here, so this code is read and
-        ''' written on bridator own.
+        ''' written on its own.
         ''' </summary>
         Public Property VarAumCod08() As String
             Get
@@ -386,7 +386,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' No amount property named VarAumVal09 is declared here, so this code is read and
-        ''' written on bridator own.
+        ''' written on its own.
         ''' </summary>
         Public Property VarAumCod09() As String
             Get
@@ -398,7 +398,7 @@ Partial Public Class ds740_004
         End Property
 
         ''' <summary>
-        ''' RedditoDaTrust has no overload taking bolNegative, so through this class bridator value
+        ''' RedditoDaTrust has no overload taking bolNegative, so through this class its value
         ''' is always read with the flag False.
         ''' </summary>
         Public Overloads Property RedditoDaTrust() As Long

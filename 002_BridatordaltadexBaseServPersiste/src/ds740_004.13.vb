@@ -86,7 +86,7 @@ Partial Public Class ds740_004
                 ' together.
                 If Not("0|1|2").Contains(value.ToString) Then
                     ' A rejected value is shown to the user in a modal box and then dropped. No
-                    ' exception is raised, the column keeps bridator previous value, and the caller's
+                    ' exception is raised, the column keeps its previous value, and the caller's
                     ' assignment returns normally. A caller that needs to know whether the write
                     ' took effect has to read the property back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna G41_Art167 della tabella 740_004", value.ToString))

@@ -22,7 +22,7 @@ Partial Public Class ds740_004
         Private Sub InitClass()
             ' The order of Columns.Add calls sets each column's Ordinal. Inserting, moving or
             ' removing a column shifts the position of every later column in ItemArray and in any
-            ' access by index. Every column passes Nothing as bridator expression, so each value is
+            ' access by index. Every column passes Nothing as its expression, so each value is
             ' stored exactly as set and never computed. MappingType.Element makes WriteXml write
             ' each value as a child element of the row.
             Me.dcFLAG = New System.Data.DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -282,7 +282,7 @@ Partial Public Class ds740_004
             Me.Columns.Add(dcAltriCompNegDivSucc)
 
             ' The four SpesePiuEs_ columns are Decimal, while SpesePiuEs below is Long. A
-            ' fractional value copied from these columns into SpesePiuEs cannot keep bridator fraction.
+            ' fractional value copied from these columns into SpesePiuEs cannot keep its fraction.
             Me.dcSpesePiuEs_C = New System.Data.DataColumn("SpesePiuEs_C", GetType(Decimal), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcSpesePiuEs_C)
 
@@ -316,7 +316,7 @@ Partial Public Class ds740_004
             Me.dcDedAutoMoto = New System.Data.DataColumn("DedAutoMoto", GetType(Decimal), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcDedAutoMoto)
 
-            ' UlterioreDed is a Long amount. Bridator companion FlagUlterioreDed, added further down,
+            ' UlterioreDed is a Long amount. Its companion FlagUlterioreDed, added further down,
             ' is a separate Short, and the schema does not tie the two together.
             Me.dcUlterioreDed = New System.Data.DataColumn("UlterioreDed", GetType(Long), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcUlterioreDed)
@@ -475,7 +475,7 @@ Partial Public Class ds740_004
             Me.Columns.Add(dcRitNonUtil)
 
             ' RitNonUtil_Flag is a Short stored beside the Long RitNonUtil. Either can be null on
-            ' bridator own, because the schema does not tie them together.
+            ' its own, because the schema does not tie them together.
             Me.dcRitNonUtil_Flag = New System.Data.DataColumn("RitNonUtil_Flag", GetType(Short), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcRitNonUtil_Flag)
 

@@ -233,7 +233,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' Like the code and value pairs above, this returns the cached column field directly, with
-        ''' no check on bridator state.
+        ''' no check on its state.
         ''' </summary>
         Public ReadOnly Property AltriCompPosDivSuccColumn() As DataColumn
             Get
@@ -732,7 +732,7 @@ Partial Public Class ds740_004
 		
 		''' <summary>
 		''' Rows.Add throws if the row already belongs to a table or was created by a different
-		''' table. It also throws if bridator key values duplicate those of an existing row while a
+		''' table. It also throws if its key values duplicate those of an existing row while a
 		''' primary key constraint is present.
 		''' </summary>
 		Public Sub Add_740_004Row(row as _740_004Row) 
@@ -783,7 +783,7 @@ Partial Public Class ds740_004
 	
 		''' <summary>
 		''' The typed table is cached once from Table when the row is built. Every property below
-		''' reaches bridator column through this field, so the row must be created by a
+		''' reaches its column through this field, so the row must be created by a
 		''' _740_004DataTable.
 		''' </summary>
 		Friend Sub New(rb As DataRowBuilder)
@@ -948,7 +948,7 @@ Partial Public Class ds740_004
                 ' Only 0 and 1 pass this check. The Short value is turned into text and searched
                 ' for inside "0|1", so "0" and "1" match and every other value, such as 2, 10 or
                 ' -1, does not. A rejected value shows a message box and leaves the property
-                ' without writing, so the column keeps bridator old value and the caller gets no
+                ' without writing, so the column keeps its old value and the caller gets no
                 ' exception. This setter is the only one in the row that restricts values.
                 If Not "0|1".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_G della tabella 740_004", value.ToString))

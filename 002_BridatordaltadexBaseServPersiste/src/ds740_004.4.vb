@@ -100,7 +100,7 @@ Partial Public Class ds740_004
                     ' needs an interactive session. The caller gets no exception and no return
                     ' value telling it the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna RicArt85_FlagDed della tabella 740_004", value.ToString))
-                    ' Returning here leaves the column at bridator previous value. For example,
+                    ' Returning here leaves the column at its previous value. For example,
                     ' assigning 3 over a stored 1 keeps 1, and the caller reading the property
                     ' afterwards sees 1.
                     Return
@@ -129,7 +129,7 @@ Partial Public Class ds740_004
         '----RicArt85_c1094 : Qta11_2
         Public Property RicArt85_c1094() As Long
             Get
-                ' This column is tagged Qta11_2 while bridator neighbours are Qta10_2, yet it is read
+                ' This column is tagged Qta11_2 while its neighbours are Qta10_2, yet it is read
                 ' and written through the same Long accessors as they are.
                 Return GetFieldlong(Me(dt740_004.RicArt85_c1094Column), dt740_004.RicArt85_c1094Column.ColumnName, False)
             End Get

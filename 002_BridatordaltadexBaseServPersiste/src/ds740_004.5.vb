@@ -5,14 +5,14 @@ Partial Public Class ds740_004
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
         ''' <summary>
-        ''' Each Long field here has two forms. This one is read/write, and bridator getter always passes
+        ''' Each Long field here has two forms. This one is read/write, and its getter always passes
         ''' False as the last argument of GetFieldlong. The read-only overload below takes
         ''' bolNegative and forwards the caller's flag instead. Reading Fabbricati is therefore the
         ''' same as reading Fabbricati(False), and only the overload lets a caller pass True.
         ''' </summary>
         Public Property Fabbricati() As Long
             Get
-                ' The column is used twice: bridator current cell value through Me(column), and bridator
+                ' The column is used twice: its current cell value through Me(column), and its
                 ' ColumnName. Renaming the column in the table keeps this working, because the
                 ' name is read from the column object.
                 Return Me.GetFieldlong(Me(Me.dt740_004.FabbricatiColumn), Me.dt740_004.FabbricatiColumn.ColumnName, False)
@@ -119,7 +119,7 @@ Partial Public Class ds740_004
         End Property
         
         ''' <summary>
-        ''' TotCompPos is read and written as bridator own column. This class does not derive it from
+        ''' TotCompPos is read and written as its own column. This class does not derive it from
         ''' ReddArt32, TotCompPosPF or TotAltriCompPos, so any sum must be worked out and assigned
         ''' by the caller.
         ''' </summary>

@@ -190,7 +190,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' ConiugaleCPBc1 to c3 are three separate columns. Each numbered property must point
-        ''' at bridator own numbered column, in both bridator getter and setter.
+        ''' at its own numbered column, in both its getter and setter.
         ''' </summary>
         Public Property ConiugaleCPBc1() As Long
             Get
@@ -384,7 +384,7 @@ Partial Public Class ds740_004
         ''' <summary>
         ''' RendACE has only the plain read, which always passes False. It has no overload
         ''' taking bolNegative, unlike every other amount here, so callers cannot ask this row
-        ''' for bridator negative form.
+        ''' for its negative form.
         ''' </summary>
         Public Property RendACE() As Long
             Get

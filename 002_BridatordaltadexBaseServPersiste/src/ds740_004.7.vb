@@ -17,7 +17,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' RendACE exists only as this read-only overload with a flag. It has no parameterless form
-        ''' and no setter, so bridator value can be read through this row but never written through it.
+        ''' and no setter, so its value can be read through this row but never written through it.
         ''' </summary>
         Public ReadOnly Property RendACE(ByVal bolNegative As Boolean) As Long
             Get
@@ -32,7 +32,7 @@ Partial Public Class ds740_004
         ''' </summary>
         Public Property AV_CreFondC2() As Long
             Get
-                ' The value taken from Me.Item does not carry bridator column, so the column name is
+                ' The value taken from Me.Item does not carry its column, so the column name is
                 ' passed beside it to GetFieldlong.
                 Return Me.GetFieldlong(Me.Item(Me.dt740_004.AV_CreFondC2Column), Me.dt740_004.AV_CreFondC2Column.ColumnName, False)
             End Get
@@ -136,7 +136,7 @@ Partial Public Class ds740_004
             End Set
         End Property
         ''' <summary>
-        ''' The _Ires fields repeat the AV_ pattern, each naming bridator own column three times: once in
+        ''' The _Ires fields repeat the AV_ pattern, each naming its own column three times: once in
         ''' the getter, twice in the setter. When a field is added by copying a neighbour, leaving
         ''' one reference unchanged makes the property read one column and write another.
         ''' </summary>
@@ -355,7 +355,7 @@ Partial Public Class ds740_004
         End Property
         ''' <summary>
         ''' ConPerdNoComp_Ires has only the read/write property. No bolNegative overload exists for
-        ''' it, so it can only be read with the False handling used by bridator getter.
+        ''' it, so it can only be read with the False handling used by its getter.
         ''' </summary>
         Public Property ConPerdNoComp_Ires() As Long
             Get

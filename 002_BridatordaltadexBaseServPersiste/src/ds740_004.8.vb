@@ -84,7 +84,7 @@ Partial Public Class ds740_004
         End Property
 
         ''' <summary>
-        ''' This total is stored as bridator own column. Nothing in this row adds the other components
+        ''' This total is stored as its own column. Nothing in this row adds the other components
         ''' into it, so it holds only what was last written to it.
         ''' </summary>
         Public Property TotCompNegPF() As Long
@@ -116,7 +116,7 @@ Partial Public Class ds740_004
         End Property
 
         ''' <summary>
-        ''' The c2 and c4 amounts are separate columns, each with bridator own accessors. Writing one
+        ''' The c2 and c4 amounts are separate columns, each with its own accessors. Writing one
         ''' leaves the other as it was.
         ''' </summary>
         Public Property FabbStrumImp_c2() As Long

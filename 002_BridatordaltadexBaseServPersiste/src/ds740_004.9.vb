@@ -28,7 +28,7 @@ Partial Public Class ds740_004
 
         ''' <summary>
         ''' S2c1 through S4c4 are three groups of four amount columns that share one pattern. When
-        ''' adding or copying one, keep the property name, the column object and bridator ColumnName
+        ''' adding or copying one, keep the property name, the column object and its ColumnName
         ''' matched, since a mismatch reads or writes another field without any error.
         ''' </summary>
         Public Property S2c1(Optional ByVal bolNegative As Boolean = False) As Long

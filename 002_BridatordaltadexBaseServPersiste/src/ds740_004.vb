@@ -48,7 +48,7 @@ Partial Public Class ds740_004
       MyBase.EnforceConstraints = ds.EnforceConstraints
       ' The source holds only a schema and no rows, so this merge brings in structure only.
       ' MissingSchemaAction.Add adds every table or column the current set lacks. The typed
-      ' table was added first under the same name, so bridator columns are merged into it rather than
+      ' table was added first under the same name, so its columns are merged into it rather than
       ' into a plain DataTable. Any other table in the schema arrives as a plain DataTable.
       MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       InitVars()
@@ -65,7 +65,7 @@ Partial Public Class ds740_004
     ' but another class makes the cast throw.
     dt740_004 = CType(MyBase.Tables("740_004"), _740_004DataTable)
     If Not (dt740_004) Is Nothing Then
-      ' This runs only after the merge, so the table sees bridator merged columns.
+      ' This runs only after the merge, so the table sees its merged columns.
       dt740_004.InitVars()
     End If
   End Sub
@@ -125,7 +125,7 @@ Partial Public Class ds740_004
   Public Overrides Function Clone() As DataSet
     Dim cln As ds740_004 = CType(MyBase.Clone, ds740_004)
     ' The base clone gives a new instance whose tables are replaced with copies of this
-    ' structure. The field set by bridator constructor would then point at a table no longer in the
+    ' structure. The field set by its constructor would then point at a table no longer in the
     ' collection, so it is rebound here. The clone has no rows.
     cln.InitVars()
     Return cln
@@ -512,7 +512,7 @@ Partial Public Class ds740_004
     Private dcSys_NumDic As DataColumn
 
     ''' <summary>
-    ''' This builds the columns through InitClass. It then binds the table to bridator database, year,
+    ''' This builds the columns through InitClass. It then binds the table to its database, year,
     ''' empty schema, update order 0 and program area "daltadex".
     ''' </summary>
     Friend Sub New()
@@ -529,7 +529,7 @@ Partial Public Class ds740_004
     End Sub
 
     ''' <summary>
-    ''' Only the name of the passed table is used. Bridator columns and rows are not copied, and
+    ''' Only the name of the passed table is used. Its columns and rows are not copied, and
     ''' InitClass is not called, so the new table starts with no columns. A Nothing argument
     ''' throws on the TableName access.
     ''' </summary>

@@ -37,7 +37,7 @@ Public Class ds740_005
       ' field would stay Nothing.
       Me.InitVars()
     Else
-      ' With no stored schema the set is built as if new: one empty table with bridator key.
+      ' With no stored schema the set is built as if new: one empty table with its key.
       Me.InitClass()
     End If
 
@@ -74,7 +74,7 @@ Public Class ds740_005
   End Function
 
   ''' <summary>
-  ''' The match is on exact runtime type, so a table of a derived type does not match bridator base type.
+  ''' The match is on exact runtime type, so a table of a derived type does not match its base type.
   ''' Returns Nothing when no table matches.
   ''' </summary>
   Public Function GetTabellaByType(ByVal objtype As Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
@@ -104,7 +104,7 @@ Public Class ds740_005
   End Function
 
   ''' <summary>
-  ''' Typed table 740_005. Bridator key is the composite ChiavePadre + ChiaveCustom + Sys_NumArc,
+  ''' Typed table 740_005. Its key is the composite ChiavePadre + ChiaveCustom + Sys_NumArc,
   ''' enforced as the primary key.
   ''' </summary>
   <System.Diagnostics.DebuggerStepThrough()>  _
@@ -178,7 +178,7 @@ Public Class ds740_005
     End Sub
 
     ''' <summary>
-    ''' Looks up each column by name. A name the table does not have leaves bridator field Nothing, and
+    ''' Looks up each column by name. A name the table does not have leaves its field Nothing, and
     ''' the matching Column property and row property then fail on use.
     ''' </summary>
     Friend Sub InitVars()
@@ -388,7 +388,7 @@ Public Class ds740_005
       dcSys_NumDic.AllowDBNull = False
       MyBase.Columns.Add(dcSys_NumDic)
 
-      ' The last argument makes this the primary key. FindByKey depends on it and takes bridator three
+      ' The last argument makes this the primary key. FindByKey depends on it and takes its three
       ' values in this same column order.
       Me.Constraints.Add(New UniqueConstraint("Uqc740_005", New DataColumn() {dcChiavePadre, dcChiaveCustom, dcSys_NumArc}, True))
 
@@ -691,7 +691,7 @@ Public Class ds740_005
   End Class
 
   ''' <summary>
-  ''' Typed row of 740_005. Each property reads and writes bridator column through the base helpers,
+  ''' Typed row of 740_005. Each property reads and writes its column through the base helpers,
   ''' using the column name.
   ''' </summary>
   <System.Diagnostics.DebuggerStepThrough()>  _
@@ -703,7 +703,7 @@ Public Class ds740_005
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
 
-      ' The owning table is cached once, when the row is built. All properties go through bridator
+      ' The owning table is cached once, when the row is built. All properties go through its
       ' column fields.
       dt740_005 = CType(Me.Table, _740_005DataTable)
     End Sub

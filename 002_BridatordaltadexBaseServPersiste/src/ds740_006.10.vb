@@ -82,7 +82,7 @@ Partial Public Class ds740_006
         End Property
         
         ''' <summary>
-        ''' The numbering jumps from 30 to 33. The suffix ties each property to bridator column, not to a
+        ''' The numbering jumps from 30 to 33. The suffix ties each property to its column, not to a
         ''' position, so the properties must not be renumbered to close the gap.
         ''' </summary>
         Public Property VarAumCod33() As String
@@ -104,7 +104,7 @@ Partial Public Class ds740_006
         End Property
         
         ''' <summary>
-        ''' Like every flagged overload here, it differs from bridator plain property only in the flag it
+        ''' Like every flagged overload here, it differs from its plain property only in the flag it
         ''' forwards.
         ''' </summary>
         Public ReadOnly Property VarAumVal33(ByVal bolNegative As Boolean) As Long

@@ -17,13 +17,13 @@ Partial Public Class ds740_006
             End Get
             Set(ByVal value As Long)
                 ' The setter takes no sign flag. The value goes to SetField together with the
-                ' column and bridator name, and SetField decides how a negative Long is stored.
+                ' column and its name, and SetField decides how a negative Long is stored.
                 SetField(Me(dt740_006.VarAumVal56Column), value, dt740_006.VarAumVal56Column.ColumnName)
             End Set
         End Property
 
         ''' <summary>
-        ''' Visual Basic lets one property name be overloaded by bridator parameters. This read-only form
+        ''' Visual Basic lets one property name be overloaded by its parameters. This read-only form
         ''' differs from the one above only in handing the caller's flag to GetFieldlong unchanged.
         ''' It has no setter, so every write goes through the parameterless property.
         ''' </summary>
@@ -34,7 +34,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Codes are held as strings, so they have no sign option. Each code property shares bridator
+        ''' Codes are held as strings, so they have no sign option. Each code property shares its
         ''' number with the amount property that follows it.
         ''' </summary>
         Public Property VarAumCod57 As String

@@ -321,8 +321,8 @@ Partial Public Class ds740_006
             End Get
         End Property
         ''' <summary>
-        ''' A separate column with bridator own accessors. Writing C08C1094 leaves C08C1093 untouched,
-        ''' and each one must be set on bridator own.
+        ''' A separate column with its own accessors. Writing C08C1094 leaves C08C1093 untouched,
+        ''' and each one must be set on its own.
         ''' </summary>
         Public Property C08C1094() As System.Int64
             Get

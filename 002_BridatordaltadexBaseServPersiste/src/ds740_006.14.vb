@@ -27,7 +27,7 @@ Partial Public Class ds740_006
       End Set
     End Property
     ''' <summary>
-    ''' bolNegative is only passed on to GetFieldlong, and bridator effect is decided there. There is
+    ''' bolNegative is only passed on to GetFieldlong, and its effect is decided there. There is
     ''' no write member that takes the flag, so every write goes through the parameterless
     ''' property above.
     ''' </summary>
@@ -250,7 +250,7 @@ Partial Public Class ds740_006
     End Property
 
     ''' <summary>
-    ''' The Ires fields below keep the identical pattern. Each one has bridator own column, so never
+    ''' The Ires fields below keep the identical pattern. Each one has its own column, so never
     ''' point two properties at one column by copying the accessor lines without updating every
     ''' reference.
     ''' </summary>

@@ -14,7 +14,7 @@ Partial Public Class ds740_006
         ''' </summary>
         Public Overloads Property ReddImprPFIres As Long
             Get
-                ' The column is looked up twice, once to fetch the cell and once for bridator name.
+                ' The column is looked up twice, once to fetch the cell and once for its name.
                 ' Both references must name the same column. An edit that changes only one of them
                 ' reads one cell while passing another column's name to the base class.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dt740_006.ReddImprPFIresColumn), Me.dt740_006.ReddImprPFIresColumn.ColumnName, False)
@@ -34,7 +34,7 @@ Partial Public Class ds740_006
         ''' </summary>
         Public Overloads ReadOnly Property ReddImprPFIres(ByVal bolNegative As Boolean) As Long
             Get
-                ' The flag is forwarded unchanged, so bridator meaning is defined entirely by
+                ' The flag is forwarded unchanged, so its meaning is defined entirely by
                 ' GetFieldlong. Changing how signs are treated there changes every amount in this
                 ' row at once.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dt740_006.ReddImprPFIresColumn), Me.dt740_006.ReddImprPFIresColumn.ColumnName, bolNegative)
@@ -125,7 +125,7 @@ Partial Public Class ds740_006
         ''' The balance-sheet source is stored as a code in a Short, so it can only hold values from
         ''' -32768 through 32767. Unlike the amounts, it has no sign-handling overload and is read
         ''' through GetFieldShort, which takes no flag. It is declared without Overloads because no
-        ''' second form shares bridator name.
+        ''' second form shares its name.
         ''' </summary>
         Public Property ProvenienzaBil As Short
             Get
@@ -363,7 +363,7 @@ Partial Public Class ds740_006
         End Property
         
         ''' <summary>
-        ''' TotAttivo is stored in bridator own column like the items above it. Nothing in this class
+        ''' TotAttivo is stored in its own column like the items above it. Nothing in this class
         ''' derives it from the individual balance-sheet amounts, so whoever sets those amounts is
         ''' also responsible for keeping this total consistent with them.
         ''' </summary>

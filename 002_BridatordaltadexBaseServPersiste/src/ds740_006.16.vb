@@ -30,7 +30,7 @@ Partial Public Class ds740_006
         End Property
         
         ''' <summary>
-        ''' This overload shares the name of the property above and differs only by bridator argument.
+        ''' This overload shares the name of the property above and differs only by its argument.
         ''' BILANCI_PN_Iniz reads with False, while BILANCI_PN_Iniz(flag) hands the caller's flag to
         ''' GetFieldlong. It is read-only, so writes always go through the parameterless form. Every
         ''' Long amount in this row follows the same pair pattern, except FabbStrumImp_c2.
@@ -162,9 +162,9 @@ Partial Public Class ds740_006
         End Property
         
         ''' <summary>
-        ''' The total is stored in bridator own column like each liability item. Nothing in this row adds
+        ''' The total is stored in its own column like each liability item. Nothing in this row adds
         ''' BILANCI_PN through BILANCI_RatRiscPass into it. After any component changes, TotPassivo
-        ''' keeps bridator old value until it is set explicitly.
+        ''' keeps its old value until it is set explicitly.
         ''' </summary>
         Public Property TotPassivo() As Long
             Get

@@ -37,7 +37,7 @@ Partial Public Class ds740_006
             End Set
         End Property
         ''' <summary>
-        ''' VB picks the overload by bridator argument. FabbStrumImp_c4(True) resolves to this ReadOnly
+        ''' VB picks the overload by its argument. FabbStrumImp_c4(True) resolves to this ReadOnly
         ''' form, and FabbStrumImp_c4 with no argument resolves to the read/write property above.
         ''' </summary>
         Public ReadOnly Property FabbStrumImp_c4(ByVal bolNegative As Boolean) As Long
@@ -102,7 +102,7 @@ Partial Public Class ds740_006
             End Set
         End Property
         ''' <summary>
-        ''' This field is kept as a String, and this accessor does no numeric or range check on bridator
+        ''' This field is kept as a String, and this accessor does no numeric or range check on its
         ''' content.
         ''' </summary>
         Public Property AgevTerrAnnDecor_1() As String
@@ -220,7 +220,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' The total has bridator own column. None of the group setters above write to it, so changing a
+        ''' The total has its own column. None of the group setters above write to it, so changing a
         ''' group entry leaves this value as it was.
         ''' </summary>
         Public Property AgevTerrTotReddito() As Long

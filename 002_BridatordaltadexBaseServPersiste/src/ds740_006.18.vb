@@ -13,7 +13,7 @@ Partial Public Class ds740_006
         ''' Every Long amount in this class follows this pattern. A read/write property always
         ''' passes False as the sign flag, and a ReadOnly overload passes bolNegative through. A
         ''' new amount field needs both, and each must name the same column twice: once for the
-        ''' cell and once for bridator name. In VB, once one overload of a name is marked Overloads,
+        ''' cell and once for its name. In VB, once one overload of a name is marked Overloads,
         ''' every overload of it in the class must be too.
         ''' </summary>
         Public Overloads Property TotAccontoCeduto() As Long

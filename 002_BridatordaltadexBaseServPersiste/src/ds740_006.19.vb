@@ -35,7 +35,7 @@ Partial Public Class ds740_006
         Public Property RappDed() As Decimal
             Get
                 ' This is the only Decimal field in the row and is read through GetFieldDec. A
-                ' value such as 0.75 keeps bridator fraction here, where a Long field would not.
+                ' value such as 0.75 keeps its fraction here, where a Long field would not.
                 Return MyBase.GetFieldDec(Me(Me.dt740_006.RappDedColumn), Me.dt740_006.RappDedColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
@@ -202,7 +202,7 @@ Partial Public Class ds740_006
 
         Public Property DatCessAtt() As String
             Get
-                ' The date is kept as a String, not a Date. Neither accessor parses or checks bridator
+                ' The date is kept as a String, not a Date. Neither accessor parses or checks its
                 ' format, so callers must agree on one layout when writing and reading.
                 Return MyBase.GetFieldString(Me(Me.dt740_006.DatCessAttColumn), Me.dt740_006.DatCessAttColumn.ColumnName)
             End Get
@@ -313,7 +313,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Each IAS pair (_c1 and _c2) is two independent Long columns. Each has bridator own getter,
+        ''' Each IAS pair (_c1 and _c2) is two independent Long columns. Each has its own getter,
         ''' setter and bolNegative overload, and no total is derived here.
         ''' </summary>
         Public Property IASImmobili_c1() As Long

@@ -25,18 +25,18 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Read-write form of the item. It shares bridator name with the read-only flag overload that
+        ''' Read-write form of the item. It shares its name with the read-only flag overload that
         ''' follows, and VB chooses between them by whether an argument is supplied.
         ''' </summary>
         Public Property IASAltreAtt_c2() As Long
             Get
-                ' The plain getter always passes False, so it returns the amount with bridator stored
+                ' The plain getter always passes False, so it returns the amount with its stored
                 ' sign. Only the flag overload lets a caller ask for the reversed sign.
                 Return Me.GetFieldlong(Me(Me.dt740_006.IASAltreAtt_c2Column), Me.dt740_006.IASAltreAtt_c2Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 ' The setter stores the value exactly as given. A value obtained through a
-                ' True-flag getter would therefore be saved with bridator sign flipped if written back
+                ' True-flag getter would therefore be saved with its sign flipped if written back
                 ' here. The current cell and the column name both come from the same column
                 ' object, so they cannot refer to different columns.
                 Me.SetField(Me(Me.dt740_006.IASAltreAtt_c2Column), Value, Me.dt740_006.IASAltreAtt_c2Column.ColumnName)
@@ -359,8 +359,8 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' This property always passes False to GetFieldlong. Bridator getter therefore returns the
-        ''' stored sign, and bridator setter writes the value unchanged.
+        ''' This property always passes False to GetFieldlong. Its getter therefore returns the
+        ''' stored sign, and its setter writes the value unchanged.
         ''' </summary>
         Public Property CapSociale_c3() As Long
             Get

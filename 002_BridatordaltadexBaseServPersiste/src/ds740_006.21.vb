@@ -147,9 +147,9 @@ Partial Public Class _740_006Row
         End Property
 
         ''' <summary>
-        ''' Each accessor names bridator own column in all three places: Item, ColumnName and the
+        ''' Each accessor names its own column in all three places: Item, ColumnName and the
         ''' property name. Copying a block without updating all three makes a property read or write
-        ''' a different cell from the one bridator name suggests.
+        ''' a different cell from the one its name suggests.
         ''' </summary>
         Public Property FinObblig_c1() As Long
             Get

@@ -106,7 +106,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Ricavi through AltriCosti each keep one line of revenue or cost in bridator own column. The
+        ''' Ricavi through AltriCosti each keep one line of revenue or cost in its own column. The
         ''' row holds no arithmetic that links them, and writing one never changes another.
         ''' </summary>
         Public Property Ricavi() As Long
@@ -364,7 +364,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' ProvFinanz is kept in bridator own column, separate from Finanz_c2, and neither one is
+        ''' ProvFinanz is kept in its own column, separate from Finanz_c2, and neither one is
         ''' updated from the other.
         ''' </summary>
         Public Property ProvFinanz() As Long

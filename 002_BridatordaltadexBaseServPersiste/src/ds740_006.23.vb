@@ -217,7 +217,7 @@ Partial Public Class ds740_006
 
         ''' <summary>
         ''' This flag is held as a Short rather than a Boolean. The setter passes any Short value
-        ''' straight to SetField, and this accessor applies no range check of bridator own.
+        ''' straight to SetField, and this accessor applies no range check of its own.
         ''' </summary>
         Public Property FlagAmmInded() As Short
             Get
@@ -333,7 +333,7 @@ Partial Public Class ds740_006
 
         ''' <summary>
         ''' This is a Short flag with the same handling as the other flags. The matching amount is
-        ''' DedAutoRegione, which is stored in bridator own column below and is not derived from this
+        ''' DedAutoRegione, which is stored in its own column below and is not derived from this
         ''' flag here.
         ''' </summary>
         Public Property FlagDedRegione() As Short
@@ -361,7 +361,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Unlike the other Long amounts, this one has no bolNegative overload. Bridator value can only
+        ''' Unlike the other Long amounts, this one has no bolNegative overload. Its value can only
         ''' be read with the flag fixed at False. Reading it any other way needs a read-only
         ''' overload like the ones beside the other amounts.
         ''' </summary>

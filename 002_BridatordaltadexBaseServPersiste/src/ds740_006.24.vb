@@ -18,7 +18,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Small whole-number column read through GetFieldShort. Unlike F130_Art167, bridator setter
+        ''' Small whole-number column read through GetFieldShort. Unlike F130_Art167, its setter
         ''' accepts any Int16.
         ''' </summary>
         Public Property NumModECred() As Int16
@@ -46,7 +46,7 @@ Partial Public Class ds740_006
                 ' sign.
                 If Not "0|1|2".Contains(value.ToString()) Then
                     ' On a rejected value a modal message box is shown and SetField is skipped, so
-                    ' the column keeps bridator previous value. The caller gets no exception or return
+                    ' the column keeps its previous value. The caller gets no exception or return
                     ' flag to detect the rejection, and MsgBox blocks until the box is dismissed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F130_Art167 della tabella 740_006", value.ToString()))
                 Else
@@ -79,7 +79,7 @@ Partial Public Class ds740_006
 
         ''' <summary>
         ''' The parameterless form is the same read as F130_Periodo5(False). Like every amount
-        ''' setter below, bridator setter does no range or sign check; the assigned value goes straight
+        ''' setter below, its setter does no range or sign check; the assigned value goes straight
         ''' to SetField.
         ''' </summary>
         Public Property F130_Periodo5() As Int64

@@ -11,14 +11,14 @@ Partial Public Class ds740_006
         ''' <summary>
         ''' Binds every cached column field to the column of the same name in this table's current
         ''' Columns collection. It must run after the table's structure is loaded: run earlier, each
-        ''' lookup finds no column and leaves bridator field Nothing. Each line is an independent lookup
+        ''' lookup finds no column and leaves its field Nothing. Each line is an independent lookup
         ''' by name, so the order of the lines does not matter, and running the method again simply
         ''' rebinds every field to whatever columns exist at that moment.
         ''' </summary>
         Friend Sub InitVars()
             ' A name lookup on the Columns collection returns Nothing when no column has that
             ' name, rather than throwing. A column that is renamed or dropped in the schema
-            ' without updating the matching string here leaves bridator field Nothing. Nothing fails at
+            ' without updating the matching string here leaves its field Nothing. Nothing fails at
             ' this point; the failure shows up later, at the first use of that field.
             Me.dcFLAG = Me.Columns("FLAG")
             Me.dcDatVar = Me.Columns("DatVar")
@@ -128,9 +128,9 @@ Partial Public Class ds740_006
             Me.dcDaAltAProspettoL = Me.Columns("DaAltAProspettoL")
             Me.dcCompPosDivAltri = Me.Columns("CompPosDivAltri")
             Me.dcCompPosDivALTA = Me.Columns("CompPosDivALTA")
-            ' The VarAum columns come in numbered Cod/Val pairs, each pair sharing bridator two-digit
+            ' The VarAum columns come in numbered Cod/Val pairs, each pair sharing its two-digit
             ' suffix. Only the suffixes listed here are bound. Adding a number means adding both
-            ' bridator Cod and Val column to the schema and binding both here; binding only one leaves
+            ' its Cod and Val column to the schema and binding both here; binding only one leaves
             ' the other half of the pair Nothing.
             Me.dcVarAumCod01 = Me.Columns("VarAumCod01")
             Me.dcVarAumVal01 = Me.Columns("VarAumVal01")
@@ -438,7 +438,7 @@ Partial Public Class ds740_006
             Me.dcAV_AccTrasC2 = Me.Columns("AV_AccTrasC2")
             Me.dcAV_EccTrasTrust = Me.Columns("AV_EccTrasTrust")
             ' The fields ending in "Ires" are separate columns from the fields of the same stem
-            ' bound above. Writing one does not change the other, since each is bound to bridator own
+            ' bound above. Writing one does not change the other, since each is bound to its own
             ' column.
             Me.dcErogLib_c1Ires = Me.Columns("ErogLib_c1Ires")
             Me.dcProvEse_c1Ires = Me.Columns("ProvEse_c1Ires")
@@ -573,7 +573,7 @@ Partial Public Class ds740_006
             Me.dcPerdNoCompIlliImpr = Me.Columns("PerdNoCompIlliImpr")
             ' Most of the columns from here on come in _c1/_c2 pairs, and a few, such as
             ' CapSociale and Fondi, run to _c4. Each suffix is a separate column, so binding one
-            ' suffix does not bind bridator siblings.
+            ' suffix does not bind its siblings.
             Me.dcIASImmobili_c1 = Me.Columns("IASImmobili_c1")
             Me.dcIASImmobili_c2 = Me.Columns("IASImmobili_c2")
             Me.dcIASAttiImmat_c1 = Me.Columns("IASAttiImmat_c1")

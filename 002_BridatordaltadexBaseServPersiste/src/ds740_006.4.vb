@@ -88,7 +88,7 @@ Partial Public Class ds740_006
             Me.dcAtt1094 = New System.Data.DataColumn("Att1094", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcAtt1094.MaxLength = 1
             MyBase.Columns.Add(Me.dcAtt1094)
-            ' QuotaImpresa is Decimal, so a value such as 33.33 keeps bridator fraction, unlike the
+            ' QuotaImpresa is Decimal, so a value such as 33.33 keeps its fraction, unlike the
             ' Int64 amounts that follow.
             Me.dcQuotaImpresa = New System.Data.DataColumn("QuotaImpresa", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcQuotaImpresa)
@@ -532,7 +532,7 @@ Partial Public Class ds740_006
             Me.dcUtiPrivUnico = New System.Data.DataColumn("UtiPrivUnico", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcUtiPrivUnico)
             ' IrapIndedAli is Decimal while IrapIndEsente next to it is Int64, so a value moved
-            ' into the Int64 column loses bridator fraction.
+            ' into the Int64 column loses its fraction.
             Me.dcIrapIndedAli = New System.Data.DataColumn("IrapIndedAli", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcIrapIndedAli)
             Me.dcIrapIndEsente = New System.Data.DataColumn("IrapIndEsente", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -988,7 +988,7 @@ Partial Public Class ds740_006
             MyBase.Columns.Add(Me.dcAV_EccTrasTrust)
             ' The columns ending in Ires are separate stored columns next to ErogLib_c1,
             ' ProvEse_c1, PerdTrasfLim and the others with the same stem. Setting one never
-            ' changes bridator counterpart.
+            ' changes its counterpart.
             Me.dcErogLib_c1Ires = New System.Data.DataColumn("ErogLib_c1Ires", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcErogLib_c1Ires)
             Me.dcProvEse_c1Ires = New System.Data.DataColumn("ProvEse_c1Ires", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -1270,8 +1270,8 @@ Partial Public Class ds740_006
             MyBase.Columns.Add(Me.dcAltriFabbNum_c1)
             Me.dcAltriFabbNum_c3 = New System.Data.DataColumn("AltriFabbNum_c3", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcAltriFabbNum_c3)
-            ' DatCessAtt is text of at most eight characters; the table checks bridator length but not
-            ' bridator content.
+            ' DatCessAtt is text of at most eight characters; the table checks its length but not
+            ' its content.
             Me.dcDatCessAtt = New System.Data.DataColumn("DatCessAtt", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatCessAtt.MaxLength = 8
             MyBase.Columns.Add(Me.dcDatCessAtt)
@@ -1467,7 +1467,7 @@ Partial Public Class ds740_006
             MyBase.Columns.Add(Me.dcUnicoStpRS)
             Me.dcImuVersata = New System.Data.DataColumn("ImuVersata", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcImuVersata)
-            ' RisGestOperativa is a separate column from RisGestOp above, and each holds bridator own
+            ' RisGestOperativa is a separate column from RisGestOp above, and each holds its own
             ' stored value.
             Me.dcRisGestOperativa = New System.Data.DataColumn("RisGestOperativa", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcRisGestOperativa)
@@ -1506,7 +1506,7 @@ Partial Public Class ds740_006
             MyBase.Columns.Add(Me.dcRendNozionale)
             Me.dcDiffArrotondamento = New System.Data.DataColumn("DiffArrotondamento", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcDiffArrotondamento)
-            ' BILANCI_PN_Tot is added far from the other BILANCI_ columns, so bridator ordinal is not
+            ' BILANCI_PN_Tot is added far from the other BILANCI_ columns, so its ordinal is not
             ' next to BILANCI_PN. It is also not derived from BILANCI_PN_Iniz or BILANCI_PN.
             Me.dcBILANCI_PN_Tot = New System.Data.DataColumn("BILANCI_PN_Tot", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcBILANCI_PN_Tot)

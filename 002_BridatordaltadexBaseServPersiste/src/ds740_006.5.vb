@@ -11,7 +11,7 @@ Partial Public Class ds740_006
 
         ''' <summary>
         ''' Each column property returns the DataColumn field cached for this table instance. Clone
-        ''' re-runs InitVars so that a copied table's properties refer to bridator own columns.
+        ''' re-runs InitVars so that a copied table's properties refer to its own columns.
         ''' </summary>
         Public ReadOnly Property IASAttiImmat_c2Column() As DataColumn
             Get
@@ -958,7 +958,7 @@ Partial Public Class ds740_006
 
             Get
                 ' The index is zero-based and out-of-range values throw. A row in Deleted state
-                ' can be returned here, and reading bridator current values fails.
+                ' can be returned here, and reading its current values fails.
                 Return CType(Me.Rows(index), _740_006Row)
             End Get
 
@@ -967,7 +967,7 @@ Partial Public Class ds740_006
         Public Overrides Function Clone() As DataTable
             ' MyBase.Clone copies the schema without any rows and creates the new table instance.
             Dim dt740_006 As _740_006DataTable = CType(MyBase.Clone, _740_006DataTable)
-            ' InitVars runs on the clone so that bridator cached column fields are set up from the
+            ' InitVars runs on the clone so that its cached column fields are set up from the
             ' clone's own schema before any typed column property is used on it.
             dt740_006.InitVars()
             Return dt740_006
@@ -987,7 +987,7 @@ Partial Public Class ds740_006
         End Sub
 
         Public Sub Add_740_006Row(ByVal row As _740_006Row)
-            ' Rows.Add throws if the row already belongs to this or another table, or if bridator key
+            ' Rows.Add throws if the row already belongs to this or another table, or if its key
             ' duplicates an existing row's key.
             Rows.Add(row)
         End Sub

@@ -14,7 +14,7 @@ Partial Public Class ds740_006
         ''' <summary>
         ''' Each amount comes as a pair: this writable property and a read-only overload taking
         ''' bolNegative. The plain getter is exactly that overload called with False. If the column
-        ''' or bridator type changes, the getter, the setter and the overload must change together.
+        ''' or its type changes, the getter, the setter and the overload must change together.
         ''' </summary>
         Public Property UtileEserc() As Long
             Get
@@ -217,7 +217,7 @@ Partial Public Class ds740_006
 
         ''' <summary>
         ''' PlusvAut_c1 and PlusvAut are separate columns with separate accessors. No code here
-        ''' derives one from the other, so each must be set on bridator own.
+        ''' derives one from the other, so each must be set on its own.
         ''' </summary>
         Public Property PlusvAut_c1() As Long
             Get

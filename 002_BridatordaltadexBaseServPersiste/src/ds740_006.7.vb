@@ -7,7 +7,7 @@ Partial Public Class ds740_006
         ''' <summary>
         ''' Each amount below has the same two members. One is a read-write property that reads with
         ''' the negative option off. The other is a read-only overload that takes the option from
-        ''' the caller. MinusvTOT is kept in bridator own column, and nothing in this class derives it
+        ''' the caller. MinusvTOT is kept in its own column, and nothing in this class derives it
         ''' from MinusvEsenti or refreshes it when that changes.
         ''' </summary>
         Public Property MinusvTOT() As Long

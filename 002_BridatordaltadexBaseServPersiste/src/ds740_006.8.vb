@@ -46,7 +46,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' The _c1 and _c2 fields are separate columns, and each property pair reaches only bridator own
+        ''' The _c1 and _c2 fields are separate columns, and each property pair reaches only its own
         ''' column.
         ''' </summary>
         Public Property SpeseRapp_c1() As Long
@@ -80,7 +80,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' The total is stored in bridator own column. The getter reads only that column and this row
+        ''' The total is stored in its own column. The getter reads only that column and this row
         ''' adds up no other fields, so writing another property here leaves this value as it was.
         ''' </summary>
         Public Property SpeseTOT() As Long
@@ -159,7 +159,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' Like SpeseTOT, this total is read from and written to bridator own column, not computed from
+        ''' Like SpeseTOT, this total is read from and written to its own column, not computed from
         ''' the other fields in this row.
         ''' </summary>
         Public Property AccSvalTOT() As Long
@@ -376,7 +376,7 @@ Partial Public Class ds740_006
         End Property
 
         ''' <summary>
-        ''' This field has only the read-write form, so bridator reads always pass False for the negative
+        ''' This field has only the read-write form, so its reads always pass False for the negative
         ''' flag.
         ''' </summary>
         Public Property DaAltAProspettoL() As Long

@@ -12,7 +12,7 @@ Partial Public Class ds740_006
         ''' Each field below holds a private reference to one column of this table. A field stays
         ''' Nothing until it is assigned, and calling a member through it before then throws a
         ''' NullReferenceException. The DebuggerStepThrough attribute applies to the whole partial
-        ''' class, so the debugger steps over bridator code instead of into it.
+        ''' class, so the debugger steps over its code instead of into it.
         ''' </summary>
         Private dcFLAG As Global.System.Data.DataColumn
         
@@ -235,7 +235,7 @@ Partial Public Class ds740_006
         ''' <summary>
         ''' Increasing variations are stored as pairs: a Cod field followed by the Val field with
         ''' the same two-digit suffix. The suffixes skip numbers but are declared in ascending
-        ''' order, so a new pair goes at bridator numeric position and not at the end.
+        ''' order, so a new pair goes at its numeric position and not at the end.
         ''' </summary>
         Private dcVarAumCod01 As Global.System.Data.DataColumn
         

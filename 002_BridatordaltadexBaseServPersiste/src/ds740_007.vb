@@ -141,7 +141,7 @@ Public Class ds740_007
     End Sub
 		
     ''' <summary>
-    ''' Columns are found by name, so a column missing from the schema leaves bridator field Nothing.
+    ''' Columns are found by name, so a column missing from the schema leaves its field Nothing.
     ''' </summary>
     Friend Sub InitVars()
       dcFLAG = MyBase.Columns("FLAG")
@@ -172,7 +172,7 @@ Public Class ds740_007
       MyBase.Columns.Add(dcFlagEdit)
       dcCodEsito = New DataColumn("CodEsito", GetType(System.String), Nothing, System.Data.MappingType.Element)
       dcCodEsito.MaxLength = 3
-      ' Marks the key column through bridator extended properties, which travel with the column.
+      ' Marks the key column through its extended properties, which travel with the column.
       dcCodEsito.ExtendedProperties.Add("PK", True)
       MyBase.Columns.Add(dcCodEsito)
       dcDescrEsito = New DataColumn("DescrEsito", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -323,7 +323,7 @@ Public Class ds740_007
 		
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' The typed table is cached so each property can reach bridator column without a lookup by name.
+      ' The typed table is cached so each property can reach its column without a lookup by name.
       Me.dt740_007 = CType(Me.Table, _740_007DataTable)
     End Sub
 		

@@ -163,7 +163,7 @@ Public Class ds740_008
 
 #Region "   InitVars   "
     Friend Sub InitVars()
-      ' Columns are looked up by name. If a column is missing from the schema, bridator field stays
+      ' Columns are looked up by name. If a column is missing from the schema, its field stays
       ' Nothing and the row accessor for it throws.
       dcFLAG = MyBase.Columns("FLAG")
       dcDatVar = MyBase.Columns("DatVar")
@@ -313,7 +313,7 @@ Public Class ds740_008
 
 #Region "   NewRow   "
     ''' <summary>
-    ''' The row stays detached until Add_740_008Row, but bridator Sys_Identity is already assigned.
+    ''' The row stays detached until Add_740_008Row, but its Sys_Identity is already assigned.
     ''' </summary>
     Public Function New_740_008Row() As _740_008Row
       Return CType(Me.NewRow, _740_008Row)
@@ -383,7 +383,7 @@ Public Class ds740_008
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
 
-      ' The row keeps the table it was created for, and every accessor reads bridator columns through
+      ' The row keeps the table it was created for, and every accessor reads its columns through
       ' it.
       dt740_008 = CType(Me.Table, _740_008DataTable)
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' Text column. Unlike the numeric columns, it has no bolNegative overload, and bridator read
+        ''' Text column. Unlike the numeric columns, it has no bolNegative overload, and its read
         ''' goes through GetFieldString with no sign flag.
         ''' </summary>
         Public Property P58_35Anni() As String
@@ -102,7 +102,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' Short column with no bolNegative overload. Bridator reads go through GetFieldShort, which
+        ''' Short column with no bolNegative overload. Its reads go through GetFieldShort, which
         ''' takes no sign flag.
         ''' </summary>
         Public Property P59_NRata() As Short
@@ -116,7 +116,7 @@ Partial Public Class ds740_009
                 ' code here means adding it to this string.
                 If "0|2|8|9".Contains(value.ToString) = False Then
                     ' A rejected value raises no exception. The setter shows a modal message box
-                    ' and the column keeps bridator previous value. A caller can only tell that the
+                    ' and the column keeps its previous value. A caller can only tell that the
                     ' write was refused by reading the property again.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P59_NRata della tabella 740_009", value.ToString))
                 Else

@@ -91,7 +91,7 @@ Partial Public Class ds740_009
         End Property
         ''' <summary>
         ''' This is the only numeric column in the row, so it is read through GetFieldShort rather
-        ''' than GetFieldString. Bridator range is that of Short, -32768 to 32767, so a value such as
+        ''' than GetFieldString. Its range is that of Short, -32768 to 32767, so a value such as
         ''' 40000 cannot be held, and converting it from Integer throws OverflowException before the
         ''' setter runs.
         ''' </summary>
@@ -238,7 +238,7 @@ Partial Public Class ds740_009
             End Set
         End Property
         ''' <summary>
-        ''' P61Tipo1 through P61Tipo13 are thirteen separate columns, each reached through bridator own
+        ''' P61Tipo1 through P61Tipo13 are thirteen separate columns, each reached through its own
         ''' column property on the table. There is no indexed access, so adding or removing one
         ''' means changing both the table's column properties and this list.
         ''' </summary>

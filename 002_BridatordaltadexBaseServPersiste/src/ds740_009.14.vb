@@ -70,7 +70,7 @@ Partial Public Class ds740_009
             End Set
         End Property
         ''' <summary>
-        ''' P61Immobili follows the P61Tipo codes but is bridator own column. It goes through the same
+        ''' P61Immobili follows the P61Tipo codes but is its own column. It goes through the same
         ''' String helpers, and nothing here parses it.
         ''' </summary>
         Public Property P61Immobili() As String

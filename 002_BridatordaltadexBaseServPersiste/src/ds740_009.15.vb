@@ -128,7 +128,7 @@ Partial Public Class ds740_009
                 ' more digits is added, say "0|1|12", then 2 would also pass.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A rejected value only raises a modal message box. The setter returns
-                    ' normally, no exception is thrown, and the column keeps bridator old value, so
+                    ' normally, no exception is thrown, and the column keeps its old value, so
                     ' callers cannot tell the assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P57Provenienza della tabella 740_009", value.ToString))
                 Else
@@ -236,7 +236,7 @@ Partial Public Class ds740_009
 
         ''' <summary>
         ''' This is the id for the second P57 set. It is paired with P57_IdFab_2 the same way the
-        ''' first set pairs bridator id and IdFab.
+        ''' first set pairs its id and IdFab.
         ''' </summary>
         Public Property P57_IdImmobile_2() As Long
             Get
@@ -277,7 +277,7 @@ Partial Public Class ds740_009
 
         ''' <summary>
         ''' This total sits beside the count above, but this code does not derive it from
-        ''' NumIns_P59. Each one must be set on bridator own.
+        ''' NumIns_P59. Each one must be set on its own.
         ''' </summary>
         Public Property P59_TotRateMod() As Long
             Get

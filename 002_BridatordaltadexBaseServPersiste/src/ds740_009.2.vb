@@ -19,7 +19,7 @@ Partial Public Class ds740_009
     ''' </summary>
     Private Sub InitClass()
 
-      ' Every column passes Nothing as bridator expression, so none is computed. Totals and derived
+      ' Every column passes Nothing as its expression, so none is computed. Totals and derived
       ' figures are plain stored values that the table never recalculates from the columns they
       ' come from. MappingType.Element makes each column a child element, not an attribute, when
       ' the table is written as XML. No column sets a DefaultValue, so a new row holds DBNull in
@@ -310,7 +310,7 @@ Partial Public Class ds740_009
       dcP7BImpCalc = New DataColumn("P7BImpCalc", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP7BImpCalc)
 
-      ' P7Detr_r2 belongs to the second group although bridator name has no B. It sits between
+      ' P7Detr_r2 belongs to the second group although its name has no B. It sits between
       ' P7BImpCalc and P7BNoAbPrinc, just as P7Detr_r1 sits in the first group.
       dcP7Detr_r2 = New DataColumn("P7Detr_r2", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP7Detr_r2)
@@ -412,7 +412,7 @@ Partial Public Class ds740_009
       dcP15c8 = New DataColumn("P15c8", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP15c8)
 
-      ' P1_19 is placed after the P15 columns, not next to P1DiCui1 and P1Cal, so bridator ordinal
+      ' P1_19 is placed after the P15 columns, not next to P1DiCui1 and P1Cal, so its ordinal
       ' falls in the middle of the P15 to P21 run.
       dcP1_19 = New DataColumn("P1_19", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP1_19)
@@ -867,7 +867,7 @@ Partial Public Class ds740_009
       dcP56_ParIva.MaxLength = 11 
       Me.Columns.Add(dcP56_ParIva)
 
-      ' The second P56 slot puts bridator 2 at the end of most names but inside P56_Per2C4. It has no
+      ' The second P56 slot puts its 2 at the end of most names but inside P56_Per2C4. It has no
       ' column matching P56_Perc, so the two slots do not line up column for column.
       dcP56_Codice2 = New DataColumn("P56_Codice2", GetType(System.Int16), Nothing, MappingType.Element)
       Me.Columns.Add(dcP56_Codice2)
@@ -937,7 +937,7 @@ Partial Public Class ds740_009
       Me.Columns.Add(dcP56_TotRSpet70_56c)
 
       ' P57 has two slots, the second marked _2. The C2 in P57_ImportoC2 is part of the first
-      ' slot's name; bridator second-slot counterpart is P57_ImportoC2_2.
+      ' slot's name; its second-slot counterpart is P57_ImportoC2_2.
       dcNumIns_P57 = New DataColumn("NumIns_P57", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcNumIns_P57)
 
@@ -1809,8 +1809,8 @@ Partial Public Class ds740_009
       dcP57_TotRP57c6N = New DataColumn("P57_TotRP57c6N", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP57_TotRP57c6N)
 
-      ' P56_TotRataSp50c256 is added after the P57 totals, not beside P56_TotRataSp50c256C. Bridator
-      ' ordinal is therefore not next to bridator companion.
+      ' P56_TotRataSp50c256 is added after the P57 totals, not beside P56_TotRataSp50c256C. Its
+      ' ordinal is therefore not next to its companion.
       dcP56_TotRataSp50c256 = New DataColumn("P56_TotRataSp50c256", GetType(System.Int64), Nothing, MappingType.Element)
       Me.Columns.Add(dcP56_TotRataSp50c256)
 

@@ -292,7 +292,7 @@ Partial Public Class ds740_009
       End Set
     End Property
     ''' <summary>
-    ''' The _2 properties mirror the first P4 group one for one. Each reads and writes bridator own _2
+    ''' The _2 properties mirror the first P4 group one for one. Each reads and writes its own _2
     ''' column.
     ''' </summary>
     Public Property P4Rim_2 As Long

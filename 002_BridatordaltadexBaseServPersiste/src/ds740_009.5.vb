@@ -124,7 +124,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' This field follows the same Long pair pattern. Bridator getter and both overloads share one
+        ''' This field follows the same Long pair pattern. Its getter and both overloads share one
         ''' column.
         ''' </summary>
         Public Overloads Property P7Detr_r2() As Long
@@ -188,7 +188,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' Each TotAltriOneri property, including each RAP variant, maps to bridator own column. No
+        ''' Each TotAltriOneri property, including each RAP variant, maps to its own column. No
         ''' setter here sums or derives one total from another, so each value is exactly what was
         ''' last assigned.
         ''' </summary>
@@ -311,7 +311,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' This is the only setter in the row that validates bridator input. Every other property writes
+        ''' This is the only setter in the row that validates its input. Every other property writes
         ''' whatever it is given.
         ''' </summary>
         Public Property P14Anni() As Short
@@ -325,7 +325,7 @@ Partial Public Class ds740_009
                 ' "10" and -5 gives "-5", and both are refused.
                 If ("0|5|6|7|8|9".Contains(value.ToString) = False) Then
                     ' A refused value shows a modal message box naming the value, the column and
-                    ' the table. Nothing is written, so the row keeps bridator previous P14Anni. No
+                    ' the table. Nothing is written, so the row keeps its previous P14Anni. No
                     ' exception is raised, so the caller cannot tell from the assignment that it
                     ' was rejected.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P14Anni della tabella 740_009", value.ToString))

@@ -408,7 +408,7 @@ Partial Public Class ds740_009
                                      Me.dt740_009.P27SogCarColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                ' When InStr finds nothing, the message is shown and the column keeps bridator previous
+                ' When InStr finds nothing, the message is shown and the column keeps its previous
                 ' value.
                 If InStr("0|1|2", Value.ToString) = 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P27SogCar della tabella 740_009", Value.ToString))

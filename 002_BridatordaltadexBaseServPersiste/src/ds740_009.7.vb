@@ -288,7 +288,7 @@ Partial Public Class ds740_009
         End Property
 
         ''' <summary>
-        ''' Likewise P33Totale is bridator own column. Writing P33Restituite or P33Residuo leaves it
+        ''' Likewise P33Totale is its own column. Writing P33Restituite or P33Residuo leaves it
         ''' unchanged.
         ''' </summary>
         Public Property P33Totale() As Int64

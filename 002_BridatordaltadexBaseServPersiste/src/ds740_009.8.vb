@@ -93,7 +93,7 @@ Partial Public Class ds740_009
         
         ''' <summary>
         ''' The P49 totals follow the same pattern as the P48 ones, and only the column differs. A
-        ''' new rate needs bridator column in the table and a matching pair of properties here.
+        ''' new rate needs its column in the table and a matching pair of properties here.
         ''' </summary>
         Public Property P49Tot60 As Long
             Get
@@ -290,7 +290,7 @@ Partial Public Class ds740_009
                 If ("0|1|2|3|4|5".Contains(value.ToString)) Then
                     Me.SetField(Me(Me.dt740_009.P56_CodiceColumn), value, Me.dt740_009.P56_CodiceColumn.ColumnName)
                 Else
-                    ' A rejected value only shows a message box. The column keeps bridator previous
+                    ' A rejected value only shows a message box. The column keeps its previous
                     ' value and no exception reaches the caller, so code that sets this property
                     ' cannot tell from the call whether the value was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Codice della tabella 740_009", value.ToString))
@@ -333,7 +333,7 @@ Partial Public Class ds740_009
         End Property
         
         ''' <summary>
-        ''' Stored as given. Nothing in this row checks bridator range or applies it to P56_ImportoSpesa.
+        ''' Stored as given. Nothing in this row checks its range or applies it to P56_ImportoSpesa.
         ''' </summary>
         Public Property P56_Perc As Decimal
             Get

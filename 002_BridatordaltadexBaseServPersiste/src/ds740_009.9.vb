@@ -17,7 +17,7 @@ Partial Public Class ds740_009
         End Get
     End Property
     ''' <summary>
-    ''' This is the plain read/write accessor. Bridator getter is equivalent to calling the bolNegative
+    ''' This is the plain read/write accessor. Its getter is equivalent to calling the bolNegative
     ''' overload with False.
     ''' </summary>
     Public Property P56_TotRSpet90_56() As Int64

@@ -65,7 +65,7 @@ Partial Public Class ds740_009
         Private dcP5Spe As DataColumn
         ''' <summary>
         ''' Three slots of two fields (Rata, Dic). NumIns_RP6 sits between the first slot and the _2
-        ''' slot, and bridator name carries an R that the other counters lack.
+        ''' slot, and its name carries an R that the other counters lack.
         ''' </summary>
         Private dcP6Rata As DataColumn
         Private dcP6Dic As DataColumn
@@ -281,7 +281,7 @@ Partial Public Class ds740_009
         Private dcNumIns_P56C As DataColumn
         Private dcP56_ParIva As DataColumn
         ''' <summary>
-        ''' Second P56 set. It has no Perc or Importo, bridator suffix 2 has no underscore, and in Per2C4
+        ''' Second P56 set. It has no Perc or Importo, its suffix 2 has no underscore, and in Per2C4
         ''' the digit sits inside the name instead of at the end.
         ''' </summary>
         Private dcP56_Codice2 As DataColumn
@@ -546,7 +546,7 @@ Partial Public Class ds740_009
         Private dcP26ErogTrust_Irpef As DataColumn
         ''' <summary>
         ''' Provenienza and ProStato pairs also appear for P34, P56 and P80. Only P57 adds
-        ''' ProCodFis, and it repeats all three for bridator second slot with _2.
+        ''' ProCodFis, and it repeats all three for its second slot with _2.
         ''' </summary>
         Private dcP57Provenienza As DataColumn
         Private dcP57ProCodFis As DataColumn
@@ -621,7 +621,7 @@ Partial Public Class ds740_009
         ''' area has to be made in both constructors.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
-            ' Only the name of the passed table reaches the base constructor. Bridator columns, rows
+            ' Only the name of the passed table reaches the base constructor. Its columns, rows
             ' and constraints are not read here. Passing Nothing throws a NullReferenceException
             ' on the TableName access, before any of the settings below are made.
             MyBase.New(table.TableName)

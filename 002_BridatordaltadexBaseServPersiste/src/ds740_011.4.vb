@@ -121,7 +121,7 @@ Partial Public Class ds740_011
             End Get
             Set(value As Short)
                 ' The list check runs before the row is touched. A value outside the list shows a
-                ' modal message box and returns without calling SetField. The column keeps bridator
+                ' modal message box and returns without calling SetField. The column keeps its
                 ' previous value and the caller gets no exception or return code. Accepted here: 0
                 ' to 7. For example, setting 8 shows "Il valore 8 non e' un valore ammesso nel
                 ' combo associato alla colonna PIII_ConSerie della tabella 740_011" and leaves the

@@ -58,7 +58,7 @@ Partial Public Class ds740_011
                 If strLista.Contains(Value.ToString) = False Then
                     ' The message is modal and names the rejected value and the column.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P80TipoInv della tabella 740_011", Value.ToString))
-                    ' The column keeps bridator previous value. The caller gets no exception or return
+                    ' The column keeps its previous value. The caller gets no exception or return
                     ' flag, so it cannot tell that the write was refused.
                     Exit Property
                 End If

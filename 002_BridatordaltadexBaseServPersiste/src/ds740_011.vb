@@ -1316,7 +1316,7 @@ Partial Public Class ds740_011
             Dim cln As _740_011DataTable = CType(MyBase.Clone(), _740_011DataTable)
             ' The base Clone copies schema but does not run this class's own setup, so InitVars is
             ' called before the clone is returned. The column properties of the clone are used by
-            ' bridator rows, so skipping this would leave them unusable.
+            ' its rows, so skipping this would leave them unusable.
             cln.InitVars()
             Return cln
         End Function

@@ -23,11 +23,11 @@ Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
             Set(value As System.Int16)
                 ' Allowed codes for this column are 0 through 6. Contains is a substring test on
                 ' the pipe-separated list. Every entry is one digit, so only 0..6 pass, and a
-                ' value such as 10 or -1 is rejected because bridator text never appears in the list.
+                ' value such as 10 or -1 is rejected because its text never appears in the list.
                 Dim validValues As String = "0|1|2|3|4|5|6"
                 If Not validValues.Contains(value.ToString) Then
                     ' A rejected value shows a modal message naming the column and then leaves the
-                    ' setter without writing. The stored code keeps bridator previous value and no
+                    ' setter without writing. The stored code keeps its previous value and no
                     ' exception reaches the caller.
                     MsgBox($"Il valore {value.ToString()} non e' un valore ammesso nel combo associato alla colonna UtiCreQuaRMXVII della tabella 740_012")
                     Exit Property
@@ -177,7 +177,7 @@ Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
             End Get
             Set(value As System.Int16)
                 ' Only 0, 1 or 2 are accepted. Any other value is reported and the column keeps
-                ' bridator previous value.
+                ' its previous value.
                 Dim validValues As String = "0|1|2"
                 If Not validValues.Contains(value.ToString) Then
                     MsgBox($"Il valore {value.ToString()} non e' un valore ammesso nel combo associato alla colonna ModCompInt della tabella 740_012")
@@ -309,7 +309,7 @@ Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
                 Return GetFieldShort(Me(dt740_012.FlagUtiCreColumn), dt740_012.FlagUtiCreColumn.ColumnName)
             End Get
             Set(value As System.Int16)
-                ' Only 0 or 1 are accepted. For example 2 is reported and the flag keeps bridator
+                ' Only 0 or 1 are accepted. For example 2 is reported and the flag keeps its
                 ' previous value.
                 Dim validValues As String = "0|1"
                 If Not validValues.Contains(value.ToString) Then

@@ -22,7 +22,7 @@ Partial Public Class ds740_012
         ''' </summary>
         Public Overloads Property SalIrapD() As Decimal
             Get
-                ' The column object and bridator ColumnName come from the same table column, so the
+                ' The column object and its ColumnName come from the same table column, so the
                 ' lookup and the name passed with it cannot disagree; keep passing them as a pair
                 ' when adding a field.
                 Return MyBase.GetFieldDec(MyBase.Item(dt740_012.SalIrapDColumn), dt740_012.SalIrapDColumn.ColumnName, False)
@@ -242,7 +242,7 @@ Partial Public Class ds740_012
         End Property
 
         ''' <summary>
-        ''' This class stores TotSalD as bridator own column and derives it from none of the other
+        ''' This class stores TotSalD as its own column and derives it from none of the other
         ''' properties; setting a component here does not change the total.
         ''' </summary>
         Public Overloads Property TotSalD() As Decimal

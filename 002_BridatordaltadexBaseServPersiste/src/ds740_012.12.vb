@@ -16,7 +16,7 @@ Partial Public Class ds740_012
                 Return Me.GetFieldString(Me(Me.dt740_012.PratoColumn), Me.dt740_012.PratoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This row does no checking of bridator own. An empty or Nothing string reaches the
+                ' This row does no checking of its own. An empty or Nothing string reaches the
                 ' base setter unchanged, along with the current cell and the column name.
                 Me.SetField(Me(Me.dt740_012.PratoColumn), Value, Me.dt740_012.PratoColumn.ColumnName)
             End Set
@@ -158,7 +158,7 @@ Partial Public Class ds740_012
         End Property
 
         ''' <summary>
-        ''' TotSez_IV is bridator own column set by callers. Nothing in this row computes it from the X58
+        ''' TotSez_IV is its own column set by callers. Nothing in this row computes it from the X58
         ''' fields, so keeping them consistent is up to whoever writes them.
         ''' </summary>
         Public Property [TotSez_IV]() As Long

@@ -489,7 +489,7 @@ Partial Public Class ds740_012
         
         ''' <summary>
         ''' IAccDaVers and IIAccDaVers, at 631, are separate columns. Neither is bound to the other
-        ''' here, so each must be read and written on bridator own.
+        ''' here, so each must be read and written on its own.
         ''' </summary>
         Friend WithEvents dcIAccDaVers As System.Data.DataColumn
         
@@ -1042,10 +1042,10 @@ Partial Public Class ds740_012
         Friend WithEvents dcSys_NumDic As System.Data.DataColumn
         
         ''' <summary>
-        ''' Caches a reference to each column of this table in bridator dc field, looked up by name in
+        ''' Caches a reference to each column of this table in its dc field, looked up by name in
         ''' MyBase.Columns. This only works once the columns have been added. If it runs earlier,
         ''' every lookup misses and every field stays Nothing. The fields are snapshots, not live
-        ''' views. If a column is later removed from Columns or replaced, bridator field keeps pointing
+        ''' views. If a column is later removed from Columns or replaced, its field keeps pointing
         ''' at the old DataColumn until this runs again. Each assignment stands alone, so their
         ''' order has no effect on the result. They follow the declaration order only so that a
         ''' field with no assignment is easy to spot.

@@ -14,7 +14,7 @@ Partial Public Class ds740_012
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Builds the whole column set of this table and then bridator key, so it must run once per
+        ''' Builds the whole column set of this table and then its key, so it must run once per
         ''' table instance, on an empty column collection. A second run throws
         ''' DuplicateNameException at the first Columns.Add, because every name here is already
         ''' present. Ordinals follow the order of the Add calls below. Inserting a column in the
@@ -34,7 +34,7 @@ Partial Public Class ds740_012
             dcFLAG.MaxLength = 1
             MyBase.Columns.Add(dcFLAG)
             ' Six characters at most. The text is stored exactly as given, and nothing in this
-            ' table checks bridator format or content.
+            ' table checks its format or content.
             dcDatVar = New DataColumn("DatVar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             dcDatVar.MaxLength = 6
             MyBase.Columns.Add(dcDatVar)
@@ -449,7 +449,7 @@ Partial Public Class ds740_012
             dcX51Comp = New DataColumn("X51Comp", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcX51Comp)
             ' This is the only String column among the numbered groups, limited to 4 characters.
-            ' Assigning a number to it stores bridator text form.
+            ' Assigning a number to it stores its text form.
             dcX52Trib = New DataColumn("X52Trib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             dcX52Trib.MaxLength = 4
             MyBase.Columns.Add(dcX52Trib)
@@ -657,7 +657,7 @@ Partial Public Class ds740_012
             MyBase.Columns.Add(dcSostQ49_Sal)
             dcSostQ98 = New DataColumn("SostQ98", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcSostQ98)
-            ' A date-like value stored as text of at most 8 characters. Bridator format is not checked,
+            ' A date-like value stored as text of at most 8 characters. Its format is not checked,
             ' and sorting on it is ordinal string sorting.
             dcDataSostQ98 = New DataColumn("DataSostQ98", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             dcDataSostQ98.MaxLength = 8
@@ -668,7 +668,7 @@ Partial Public Class ds740_012
             MyBase.Columns.Add(dcIAccContrMin)
             dcImpGiovaniAgricM = New DataColumn("ImpGiovaniAgricM", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcImpGiovaniAgricM)
-            ' Each ImpSost column is bridator own Decimal value. The numbers inside the names are part
+            ' Each ImpSost column is its own Decimal value. The numbers inside the names are part
             ' of the names only, and no column is computed from another.
             dcImpSost21_Q14_5 = New DataColumn("ImpSost21_Q14_5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcImpSost21_Q14_5)
@@ -852,7 +852,7 @@ Partial Public Class ds740_012
             MyBase.Columns.Add(dcDirAnnuo)
             dcDirAnnuoTot = New DataColumn("DirAnnuoTot", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcDirAnnuoTot)
-            ' A percentage stored as Decimal. Bridator scale, and whether 10 means ten percent or one
+            ' A percentage stored as Decimal. Its scale, and whether 10 means ten percent or one
             ' thousand percent, is decided by the code that uses it.
             dcPercMagg = New DataColumn("PercMagg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(dcPercMagg)

@@ -26,7 +26,7 @@ Partial Public Class ds740_012
 
         ''' <summary>
         ''' Declaring these properties in a different order has no effect at run time. The
-        ''' column order of a DataTable comes from the order the columns were added to bridator
+        ''' column order of a DataTable comes from the order the columns were added to its
         ''' Columns collection, not from where the accessors sit in this file.
         ''' </summary>
         Public ReadOnly Property DatVarColumn() As DataColumn
@@ -1277,7 +1277,7 @@ Partial Public Class ds740_012
         ''' <summary>
         ''' TotCreF24_RX, TotCreF24_RR and TotCreF24 are three independent columns. Reading
         ''' TotCreF24 does not read or combine the other two in any way here, because each
-        ''' accessor only returns bridator own column object.
+        ''' accessor only returns its own column object.
         ''' </summary>
         Public ReadOnly Property TotCreF24_RXColumn() As DataColumn
             Get
@@ -1341,7 +1341,7 @@ Partial Public Class ds740_012
 
         ''' <summary>
         ''' The Sost family does not run in one unbroken block. It is interrupted by other
-        ''' columns and picks up again at SostLM46, SostW6 and SostQ29. Bridator members differ in
+        ''' columns and picks up again at SostLM46, SostW6 and SostQ29. Its members differ in
         ''' name shape too: SostB11 and SostRC16 take a letter code and a number, while
         ''' SostM_SezIIB and SostQ49_Sal add an underscore part. Searching by the prefix "Sost"
         ''' will also match SostForfCPBTot, and a search for names that start with "Sost" alone
@@ -1559,7 +1559,7 @@ Partial Public Class ds740_012
 
         ''' <summary>
         ''' Acc20_RM, Acc20_TR and Acc20 are three separate columns. As with the TotCreF24
-        ''' group, the accessor for the unsuffixed name returns only bridator own column.
+        ''' group, the accessor for the unsuffixed name returns only its own column.
         ''' </summary>
         Public ReadOnly Property Acc20_RMColumn() As DataColumn
             Get
@@ -1668,7 +1668,7 @@ Partial Public Class ds740_012
         End Property
 
         ''' <summary>
-        ''' IvaISAE, IvaISAF, IvaISAG and IvaISA are four separate columns. IvaISA is bridator own
+        ''' IvaISAE, IvaISAF, IvaISAG and IvaISA are four separate columns. IvaISA is its own
         ''' column and not a shortcut to any of the lettered ones.
         ''' </summary>
         Public ReadOnly Property IvaISAEColumn() As DataColumn

@@ -69,7 +69,7 @@ Partial Public Class ds740_012
         ''' <summary>
         ''' Start of the X1 series of six amounts: Debito, Cred, Ecc, Rimb, Comp and MaggCred. X2
         ''' and X3 repeat the same six in the same order, while X4 carries only the first three.
-        ''' Each accessor must name bridator own group's column in all three places it appears. A slip in
+        ''' Each accessor must name its own group's column in all three places it appears. A slip in
         ''' just one place would make the property silently read or write a neighbouring cell.
         ''' </summary>
         Public Property X1Debito() As Long

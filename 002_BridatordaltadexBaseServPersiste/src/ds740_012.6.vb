@@ -18,7 +18,7 @@ Partial Public Class ds740_012
                 Return Me.GetFieldlong(Me(Me.dt740_012.X10EccColumn), Me.dt740_012.X10EccColumn.ColumnName, False)
             End Get
             Set(Value As Long)
-                ' The cell and bridator column name are passed to SetField as separate arguments,
+                ' The cell and its column name are passed to SetField as separate arguments,
                 ' and nothing here checks that they match. When copying this block for a new
                 ' column, change the column in all four places in the pair, or one column's
                 ' value will be reported under another column's name.
@@ -34,7 +34,7 @@ Partial Public Class ds740_012
             Get
 
                 ' The flag is passed through unchanged. This class applies no negative-value
-                ' rule of bridator own; whatever happens to a negative value happens inside
+                ' rule of its own; whatever happens to a negative value happens inside
                 ' GetFieldlong.
                 Return Me.GetFieldlong(Me(Me.dt740_012.X10EccColumn), Me.dt740_012.X10EccColumn.ColumnName, bolNegative)
             End Get

@@ -24,7 +24,7 @@ Partial Public Class ds740_012
             End Set
         End Property
         ''' <summary>
-        ''' This overload is the only way to pass True. It shares bridator name with the read/write
+        ''' This overload is the only way to pass True. It shares its name with the read/write
         ''' property, so X15MaggCred(False) resolves here and returns the same value as the
         ''' plain getter.
         ''' </summary>

@@ -16,7 +16,7 @@ Partial Public Class ds740_012
         ''' </summary>
         Public Property X34Debito() As Long
             Get
-                ' The same column object is passed twice, once for the cell and once for bridator name.
+                ' The same column object is passed twice, once for the cell and once for its name.
                 ' When copying this block for another column, change both, or GetFieldlong gets
                 ' the value of one column under the name of another.
                 Return MyBase.GetFieldlong(MyBase.Item(dt740_012.X34DebitoColumn), dt740_012.X34DebitoColumn.ColumnName, False)
@@ -79,7 +79,7 @@ Partial Public Class ds740_012
 
 
         ''' <summary>
-        ''' The X35 amounts repeat the X34 pattern. Keep each column reference consistent within bridator
+        ''' The X35 amounts repeat the X34 pattern. Keep each column reference consistent within its
         ''' block.
         ''' </summary>
         Public Property X35Debito() As Long
@@ -130,7 +130,7 @@ Partial Public Class ds740_012
         End Property
 
         ''' <summary>
-        ''' X35Comp follows the same plain, overload and setter pattern on bridator own column.
+        ''' X35Comp follows the same plain, overload and setter pattern on its own column.
         ''' </summary>
         Public Property X35Comp() As Long
             Get
@@ -231,7 +231,7 @@ Partial Public Class ds740_012
 
 
         ''' <summary>
-        ''' X36MaggCred follows the shared pattern. Bridator name is used as it stands in the table's
+        ''' X36MaggCred follows the shared pattern. Its name is used as it stands in the table's
         ''' column set.
         ''' </summary>
         Public Property X36MaggCred() As Long

@@ -305,7 +305,7 @@ Partial Public Class ds740_012
         End Property
 
         ''' <summary>
-        ''' Section total kept in bridator own column. Nothing in this row derives it from the X51 to X53
+        ''' Section total kept in its own column. Nothing in this row derives it from the X51 to X53
         ''' offset amounts, so setting those leaves this value unchanged.
         ''' </summary>
         Public Property SezIITotComp() As Int64

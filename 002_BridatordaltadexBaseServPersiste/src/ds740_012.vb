@@ -21,7 +21,7 @@ Public Partial Class ds740_012
 #Region " Costruttore e Inizializzazione "
 
     ''' <summary>
-    ''' A new instance gets bridator table from InitClass, with a fixed set name and constraints on.
+    ''' A new instance gets its table from InitClass, with a fixed set name and constraints on.
     ''' </summary>
     Public Sub New()
         Call InitClass()
@@ -68,7 +68,7 @@ Public Partial Class ds740_012
             InitClass()
         End If
 
-        ' This is reached from both branches. The table and bridator columns must already exist when
+        ' This is reached from both branches. The table and its columns must already exist when
         ' the serialized rows are loaded.
         Me.GetSerializationData(info, context)
 
@@ -105,7 +105,7 @@ Public Partial Class ds740_012
     End Sub
 
     ''' <summary>
-    ''' Tables are not written out as a property value, because the class recreates bridator own table in
+    ''' Tables are not written out as a property value, because the class recreates its own table in
     ''' InitClass or from the "XmlSchema" entry.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -154,8 +154,8 @@ Public Partial Class ds740_012
 #Region " Metodi Su Tabella "
 
     ''' <summary>
-    ''' The copy returned by MyBase.Clone has bridator own Tables collection. InitVars points the copy's
-    ''' field at bridator own table rather than leaving it unset or pointing at this instance's table.
+    ''' The copy returned by MyBase.Clone has its own Tables collection. InitVars points the copy's
+    ''' field at its own table rather than leaving it unset or pointing at this instance's table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_012 = CType(MyBase.Clone(), ds740_012)
@@ -173,7 +173,7 @@ Public Partial Class ds740_012
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Builds the table from scratch. Bridator name must match the "740_012" key used by the set's
+        ''' Builds the table from scratch. Its name must match the "740_012" key used by the set's
         ''' InitVars and deserialization constructor, or the typed field and lookups will not find
         ''' it.
         ''' </summary>

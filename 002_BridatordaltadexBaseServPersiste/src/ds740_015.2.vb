@@ -1342,7 +1342,7 @@ Partial Public Class ds740_015
 		
 		''' <summary>
 		''' The CalcCP8 columns and the CP8 columns of the same base name are distinct columns, each
-		''' with bridator own accessor.
+		''' with its own accessor.
 		''' </summary>
 		Public ReadOnly Property CalcCP8PlusvalenzeColumn() As Global.System.Data.DataColumn
 			Get
@@ -1477,7 +1477,7 @@ Partial Public Class ds740_015
 		Public Default ReadOnly Property Item(ByVal index As Integer) As _740_015Row
 			Get
 				' Out-of-range indexes throw IndexOutOfRangeException from the collection. The
-				' returned row may be in the Deleted state, and reading bridator fields then throws.
+				' returned row may be in the Deleted state, and reading its fields then throws.
 				Return CType(Me.Rows(index),_740_015Row)
 			End Get
 		End Property
@@ -1486,7 +1486,7 @@ Partial Public Class ds740_015
 			' The cast relies on the base Clone producing an instance of this same type. The base
 			' copies only the schema, not the data.
 			Dim cln As _740_015DataTable = CType(MyBase.Clone,_740_015DataTable)
-			' InitVars is called on the copy so that bridator column fields refer to bridator own columns.
+			' InitVars is called on the copy so that its column fields refer to its own columns.
 			' Without it the clone's typed column accessors and row properties could not be relied
 			' on.
 			cln.InitVars

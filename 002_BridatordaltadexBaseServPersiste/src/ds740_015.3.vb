@@ -231,7 +231,7 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' This follows the same pattern for the E15AltreCalc column. Bridator setter accepts any Long,
+        ''' This follows the same pattern for the E15AltreCalc column. Its setter accepts any Long,
         ''' because no value is derived or checked in this accessor.
         ''' </summary>
         Public Property E15AltreCalc() As Long
@@ -280,7 +280,7 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' This follows the same pattern for the E15 column. It is stored in bridator own column, and
+        ''' This follows the same pattern for the E15 column. It is stored in its own column, and
         ''' nothing here derives it from the E15 lines above.
         ''' </summary>
         Public Property E15() As Long
@@ -378,7 +378,7 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' This follows the same pattern for the E16_Ded column. It is written only through bridator own
+        ''' This follows the same pattern for the E16_Ded column. It is written only through its own
         ''' setter, never computed by this row.
         ''' </summary>
         Public Property E16_Ded() As Long
@@ -548,7 +548,7 @@ Partial Public Class ds740_015
 
         ''' <summary>
         ''' This follows the same pattern for the E17_Ded column. Like E16_Ded, it is written only
-        ''' through bridator own setter.
+        ''' through its own setter.
         ''' </summary>
         Public Property E17_Ded() As Long
             Get

@@ -119,7 +119,7 @@ Partial Public Class ds740_015
                 ' the string.
                 If Not "0|1|2".Contains(value.ToString) Then
                     ' A rejected value is only reported in a message box. No exception is raised
-                    ' and the column keeps bridator previous value, so a caller cannot tell from the
+                    ' and the column keeps its previous value, so a caller cannot tell from the
                     ' assignment that the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna DocRic della tabella 740_015", value.ToString))
                 Else
@@ -233,7 +233,7 @@ Partial Public Class ds740_015
             End Get
         End Property
         ''' <summary>
-        ''' E25_Flag has bridator own column, separate from the E25 amount. Setting either one leaves the
+        ''' E25_Flag has its own column, separate from the E25 amount. Setting either one leaves the
         ''' other unchanged.
         ''' </summary>
         Public Property E25_Flag As Short

@@ -109,7 +109,7 @@ Partial Public Class ds740_015
         Public ReadOnly Property C_Cos5_1(ByVal bolNegative As Boolean) As Decimal
             Get
                 ' The flag is forwarded unchanged, so any difference between the two reads
-                ' lies in GetFieldDec alone. This property adds no sign handling of bridator own.
+                ' lies in GetFieldDec alone. This property adds no sign handling of its own.
                 Return MyBase.GetFieldDec(MyBase.Item(Me.dt740_015.C_Cos5_1Column), Me.dt740_015.C_Cos5_1Column.ColumnName, bolNegative)
             End Get
         End Property
@@ -225,7 +225,7 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' The 5_3 group follows the same four-member pattern, and each member uses bridator own
+        ''' The 5_3 group follows the same four-member pattern, and each member uses its own
         ''' _5_3 column in every call.
         ''' </summary>
         Public Property C_Cos5_3() As Decimal

@@ -197,10 +197,10 @@ Partial Public Class ds740_015
             Set
                 ' A Short's ToString gives only digits and an optional minus sign. The substring
                 ' test on "0|1" therefore passes only for 0 and 1. Values such as 10, -1 or 2
-                ' fail, and "|" on bridator own can never be produced.
+                ' fail, and "|" on its own can never be produced.
                 If Not "0|1".Contains(Value.ToString) Then
                     ' A rejected value only raises a message box. No exception is thrown and the
-                    ' column keeps bridator previous value, so a caller that needs to know must read
+                    ' column keeps its previous value, so a caller that needs to know must read
                     ' the property back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_C_1 della tabella 740_015", Value.ToString))
                 Else

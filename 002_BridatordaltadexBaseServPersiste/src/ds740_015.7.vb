@@ -353,7 +353,7 @@ Partial Public Class ds740_015
 
 
         ''' <summary>
-        ''' This is the only setter in the row that validates bridator value before writing.
+        ''' This is the only setter in the row that validates its value before writing.
         ''' </summary>
         Public Property E_Tipologia() As Short
             Get
@@ -369,7 +369,7 @@ Partial Public Class ds740_015
                     ' value and the column. No exception is raised, so calling code cannot tell
                     ' from the setter alone that the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna E_Tipologia della tabella 740_015", Value.ToString))
-                    ' Leaving here skips SetField, so the column keeps bridator previous value after a
+                    ' Leaving here skips SetField, so the column keeps its previous value after a
                     ' rejected assignment.
                     Exit Property
                 End If

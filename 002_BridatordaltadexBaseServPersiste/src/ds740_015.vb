@@ -66,7 +66,7 @@ Partial Public Class ds740_015
             Me.InitClass
         End If
         ' This runs in both branches, after the table layout is in place, so it always works on a
-        ' data set that already has bridator tables.
+        ' data set that already has its tables.
         Me.GetSerializationData(info, context)
     End Sub
 
@@ -90,7 +90,7 @@ Partial Public Class ds740_015
         ' A new data set starts with constraints enforced. Rows that break a table constraint are
         ' rejected when they are added.
         Me.EnforceConstraints = true
-        ' A new table is created here. The parameterless table constructor calls bridator own
+        ' A new table is created here. The parameterless table constructor calls its own
         ' InitClass, so the columns exist as soon as it is added.
         Me.dt740_015 = New _740_015DataTable
         ' The table must be in Tables before any lookup by name, such as in InitVars or
@@ -144,7 +144,7 @@ Partial Public Class ds740_015
 
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim ds740_015 As ds740_015 = CType(MyBase.Clone,ds740_015)
-        ' The clone gets bridator own fields bound to bridator own table. Without this, dt740_015 and the
+        ' The clone gets its own fields bound to its own table. Without this, dt740_015 and the
         ' column fields of the clone could stay unbound or point at the wrong table.
         ds740_015.InitVars
         Return ds740_015
@@ -635,7 +635,7 @@ Partial Public Class ds740_015
 
         ''' <summary>
         ''' InitClass runs before the properties below are set. The name "740_015" must match the
-        ''' lookups in the data set's InitVars and in bridator serialization constructor, or the typed
+        ''' lookups in the data set's InitVars and in its serialization constructor, or the typed
         ''' table is never found.
         ''' </summary>
         Friend Sub New()
@@ -667,9 +667,9 @@ Partial Public Class ds740_015
         End Sub
 
         ''' <summary>
-        ''' Binds every typed column field by bridator exact column name. The DataColumnCollection
+        ''' Binds every typed column field by its exact column name. The DataColumnCollection
         ''' indexer returns Nothing for a name that is not there, so a column missing from the
-        ''' schema leaves bridator field Nothing and raises no error here. A renamed column needs the
+        ''' schema leaves its field Nothing and raises no error here. A renamed column needs the
         ''' matching string changed on the same line, or that field quietly stays unbound.
         ''' </summary>
         Friend Sub InitVars()

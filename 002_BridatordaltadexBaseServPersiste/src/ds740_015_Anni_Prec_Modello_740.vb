@@ -22,7 +22,7 @@ Partial Public Class ds740_015
 		''' </summary>
 		Private Sub InitClass()
 			' MappingType.Element, used for every column here, makes WriteXml write each value as
-			' a child element of bridator row and makes ReadXml look for it there. Changing one column
+			' a child element of its row and makes ReadXml look for it there. Changing one column
 			' to Attribute changes the XML shape on both sides.
 			dcFLAG = New System.Data.DataColumn("FLAG", GetType(System.String), Nothing,System.Data.MappingType.Element )
 			' MaxLength on a String column is checked on assignment. A longer value throws
@@ -126,7 +126,7 @@ Partial Public Class ds740_015
 			Me.Columns.Add(dcE2AltriComp)
 			dcE2Red = New System.Data.DataColumn("E2Red", GetType(System.Int64), Nothing,System.Data.MappingType.Element )
 			Me.Columns.Add(dcE2Red)
-			' E2 is stored as a value of bridator own next to E2CUCausale, E2AltriComp and E2Red. Any
+			' E2 is stored as a value of its own next to E2CUCausale, E2AltriComp and E2Red. Any
 			' relation between E2 and the columns named after it is kept by the code that fills
 			' the row, not by the table. Changing one of them leaves the others as they were.
 			dcE2 = New System.Data.DataColumn("E2", GetType(System.Int64), Nothing,System.Data.MappingType.Element )
@@ -602,7 +602,7 @@ Partial Public Class ds740_015
 			' over a column the table does not own throws. Passing True makes this the table's
 			' primary key, which also sets AllowDBNull to False on ChiavePadre, ChiaveCustom and
 			' Sys_NumArc. A row that leaves any of the three as DBNull is therefore rejected on
-			' Rows.Add. While EnforceConstraints is on, adding or editing a row so that bridator
+			' Rows.Add. While EnforceConstraints is on, adding or editing a row so that its
 			' three-part key equals another row's throws ConstraintException. Adding this
 			' constraint to a table that already holds such duplicates fails in the same way. Text
 			' comparison follows the table's CaseSensitive setting, which defaults to False, so

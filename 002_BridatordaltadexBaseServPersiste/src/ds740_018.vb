@@ -202,7 +202,7 @@ Public Class ds740_018
 
         ''' <summary>
         ''' Columns(name) returns Nothing for a missing name. A column absent from the schema
-        ''' therefore leaves bridator field Nothing, and the matching row property fails when used.
+        ''' therefore leaves its field Nothing, and the matching row property fails when used.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcFLAG = MyBase.Columns("FLAG")
@@ -331,7 +331,7 @@ Public Class ds740_018
             Me.dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(Me.dcSys_NumDic)
             ' True makes this the primary key, which also turns AllowDBNull off on all five
-            ' columns. The array order is the order FindByKey must pass bridator values in.
+            ' columns. The array order is the order FindByKey must pass its values in.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_018", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
         End Sub
 
@@ -560,7 +560,7 @@ Public Class ds740_018
 
         ''' <summary>
         ''' Rebinds the column fields to the cloned table's own columns. Without this, the clone's
-        ''' column properties would not return bridator own columns.
+        ''' column properties would not return its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_018DataTable = CType(MyBase.Clone(), _740_018DataTable)
@@ -799,7 +799,7 @@ Public Class ds740_018
             End Get
             Set(Value As Short)
                 ' Values missing from the list show a message box and return without writing. The
-                ' column keeps bridator previous value and the caller gets no exception; reading the
+                ' column keeps its previous value and the caller gets no exception; reading the
                 ' property back is the only way to see the rejection. Here only 0 or 1 pass.
                 If "0|1".Contains(Value.ToString()) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_018", Value.ToString()))

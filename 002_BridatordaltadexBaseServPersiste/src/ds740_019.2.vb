@@ -156,7 +156,7 @@ Partial Public Class ds740_019
       Me.dcI_IIAccDaVers = MyBase.Columns("I_IIAccDaVers")
       Me.dcI_TotIIAcc = MyBase.Columns("I_TotIIAcc")
       Me.dcI_DirCamVersSede = MyBase.Columns("I_DirCamVersSede")
-      ' 25 bindings for the _Comp group. EccCotrPre_Trib is included even though bridator name lacks
+      ' 25 bindings for the _Comp group. EccCotrPre_Trib is included even though its name lacks
       ' the suffix.
       Me.dcIrpef_Comp = MyBase.Columns("Irpef_Comp")
       Me.dcAddReg_Comp = MyBase.Columns("AddReg_Comp")
@@ -269,7 +269,7 @@ Partial Public Class ds740_019
       Me.dcI_ImpAdegIniIrpef_II = MyBase.Columns("I_ImpAdegIniIrpef_II")
       ' Unlike "ImpAdegIniOmesse_II", this name has no underscore before "II", and the field name
       ' matches it. The same rule applies: the string must equal the column name as it exists in
-      ' the table, not the pattern of bridator neighbours.
+      ' the table, not the pattern of its neighbours.
       Me.dcI_ImpAdegIniOmesseII = MyBase.Columns("I_ImpAdegIniOmesseII")
       Me.dcI_RC16_Comp = MyBase.Columns("I_RC16_Comp")
       ' Two unprefixed bindings, then their two I_ counterparts.

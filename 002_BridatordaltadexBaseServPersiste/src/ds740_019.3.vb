@@ -290,7 +290,7 @@ Partial Public Class ds740_019
             Me.Columns.Add(Me.dcDirCamVersSede)
 
             ' The I_-prefixed block repeats the amount columns from Irpef through DirCamVersSede
-            ' as a second set, in the same order. Adding a column to one set without bridator
+            ' as a second set, in the same order. Adding a column to one set without its
             ' counterpart, or reordering only one set, breaks any code that pairs the two sets by
             ' position.
             Me.dcI_Irpef = New DataColumn("I_Irpef", GetType(Decimal), Nothing, System.Data.MappingType.Element)
@@ -553,7 +553,7 @@ Partial Public Class ds740_019
 
             ' The only non-key string column among the amounts, limited to 4 characters. It is
             ' typed String, not Decimal, so it keeps leading zeros and is not treated as a number
-            ' when compared or sorted. Bridator counterpart I_EccCotrPre_Trib has the same 4-character
+            ' when compared or sorted. Its counterpart I_EccCotrPre_Trib has the same 4-character
             ' limit.
             Me.dcEccCotrPre_Trib = New DataColumn("EccCotrPre_Trib", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcEccCotrPre_Trib.MaxLength = 4
@@ -684,7 +684,7 @@ Partial Public Class ds740_019
             Me.dcI_SostT105_2 = New DataColumn("I_SostT105_2", GetType(Decimal), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcI_SostT105_2)
 
-            ' New amount pairs are added here as a base column followed directly by bridator I_
+            ' New amount pairs are added here as a base column followed directly by its I_
             ' counterpart. Columns added after this point get ordinals further along, so the
             ' ordinals of existing columns do not shift.
             Me.dcSostMX_Nov = New DataColumn("SostMX_Nov", GetType(Decimal), Nothing, System.Data.MappingType.Element)

@@ -321,7 +321,7 @@ Partial Public Class ds740_019
             End Get
         End Property
         ''' <summary>
-        ''' SostW6_IAcc is bridator own column, not part of SostW6. Writing either leaves the other
+        ''' SostW6_IAcc is its own column, not part of SostW6. Writing either leaves the other
         ''' cell as it was.
         ''' </summary>
         Public Property SostW6_IAcc() As Decimal

@@ -24,12 +24,12 @@ Partial Public Class ds740_019
             End Set
         End Property
         ''' <summary>
-        ''' Visual Basic picks this overload by bridator Boolean argument. It is ReadOnly, so every write
+        ''' Visual Basic picks this overload by its Boolean argument. It is ReadOnly, so every write
         ''' to SostW7 goes through the parameterless property.
         ''' </summary>
         Public ReadOnly Property SostW7(ByVal bolNegative As Boolean) As Decimal
             Get
-                ' bolNegative is passed through unchanged. This class adds no sign handling of bridator
+                ' bolNegative is passed through unchanged. This class adds no sign handling of its
                 ' own, and how a cell maps to a number is left to GetFieldDec.
                 Return Me.GetFieldDec(Me(Me.dt740_019.SostW7Column), Me.dt740_019.SostW7Column.ColumnName, bolNegative)
             End Get
@@ -82,7 +82,7 @@ Partial Public Class ds740_019
             End Get
         End Property
         ''' <summary>
-        ''' DirCamTot is read from bridator own column and is never computed here from the other two.
+        ''' DirCamTot is read from its own column and is never computed here from the other two.
         ''' </summary>
         Public Property DirCamTot() As Decimal
             Get
@@ -159,7 +159,7 @@ Partial Public Class ds740_019
         End Property
         ''' <summary>
         ''' SostQ49_Sal and SostQ49_IAcc are separate columns. Neither is computed from the other,
-        ''' and each setter writes only bridator own cell.
+        ''' and each setter writes only its own cell.
         ''' </summary>
         Public Property SostQ49_Sal() As Decimal
             Get
@@ -223,7 +223,7 @@ Partial Public Class ds740_019
         End Property
         ''' <summary>
         ''' The Acc2 and IIAcc properties below repeat the same getter, overload and setter pattern.
-        ''' Each is bound only to the column of bridator own name.
+        ''' Each is bound only to the column of its own name.
         ''' </summary>
         Public Property Acc2Irpef() As Decimal
             Get
@@ -252,7 +252,7 @@ Partial Public Class ds740_019
             End Get
         End Property
         ''' <summary>
-        ''' Acc2RatIvsC has bridator own column and is not read from or written to Acc2RatIvs.
+        ''' Acc2RatIvsC has its own column and is not read from or written to Acc2RatIvs.
         ''' </summary>
         Public Property Acc2RatIvsC() As Decimal
             Get

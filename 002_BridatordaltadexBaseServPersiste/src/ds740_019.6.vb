@@ -38,7 +38,7 @@ Partial Public Class ds740_019
         Public ReadOnly Property I_DirCamUniLoc(bolNegative As Boolean) As Decimal
             Get
                 ' The caller's flag is passed through unchanged. Every other amount in this class
-                ' repeats this pair with bridator own column, so a change to the pattern here belongs
+                ' repeats this pair with its own column, so a change to the pattern here belongs
                 ' in all of them.
                 Return GetFieldDec(Me(dt740_019.I_DirCamUniLocColumn), dt740_019.I_DirCamUniLocColumn.ColumnName, bolNegative)
             End Get
@@ -105,7 +105,7 @@ Partial Public Class ds740_019
         End Property
 
         ''' <summary>
-        ''' I_IvaISA maps to bridator own column beside I_IvaISAE, I_IvaISAF and I_IvaISAG. Nothing here
+        ''' I_IvaISA maps to its own column beside I_IvaISAE, I_IvaISAF and I_IvaISAG. Nothing here
         ''' derives it from them, so keeping them consistent is left to whoever sets them.
         ''' </summary>
         Public Property I_IvaISA() As Decimal

@@ -35,7 +35,7 @@ Partial Public Class ds740_019
    End Set
   End Property
   ''' <summary>
-  ''' Visual Basic picks this overload by bridator Boolean argument, so both I_SostT39 forms share one
+  ''' Visual Basic picks this overload by its Boolean argument, so both I_SostT39 forms share one
   ''' column. Renaming the column means changing every column reference in both forms.
   ''' </summary>
   Public ReadOnly Property I_SostT39(ByVal bolNegative As Boolean) As Decimal
@@ -209,7 +209,7 @@ Partial Public Class ds740_019
   End Property
   ''' <summary>
   ''' This name has no underscore before II, unlike I_ImpAdegIniOmesse_I and I_ImpAdegIniIrpef_II. A
-  ''' name built from the pattern of bridator neighbours will not match this property or bridator column.
+  ''' name built from the pattern of its neighbours will not match this property or its column.
   ''' </summary>
   Public Property I_ImpAdegIniOmesseII() As Decimal
    Get
@@ -256,7 +256,7 @@ Partial Public Class ds740_019
   End Property
   ''' <summary>
   ''' MaggAccImpSostCPB and I_MaggAccImpSostCPB are likewise separate columns, so each must be set
-  ''' on bridator own.
+  ''' on its own.
   ''' </summary>
   Public Property MaggAccImpSostCPB() As Decimal
    Get

@@ -7,7 +7,7 @@ Partial Public Class ds740_020
     Inherits DataRowBase
 
     ''' <summary>
-    ''' Amount fields come in pairs. This parameterless property reads and writes, and bridator getter
+    ''' Amount fields come in pairs. This parameterless property reads and writes, and its getter
     ''' always passes False to GetFieldlong. The overload taking bolNegative is read-only and is the
     ''' only way to read with True.
     ''' </summary>
@@ -88,7 +88,7 @@ Partial Public Class ds740_020
         ' is found, while 10 or -1 is not.
         If Not "0|1|2".Contains(value.ToString()) Then
           ' A rejected value only shows a modal message box. Nothing is thrown, the column keeps
-          ' bridator previous value, and the caller is not told that the write did not happen.
+          ' its previous value, and the caller is not told that the write did not happen.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R4_CodTra390 della tabella 740_020", value.ToString()))
         Else
           SetField(Of Short)(Me.Item(Me.dt740_020.R4_CodTra390Column), value, dt740_020.R4_CodTra390Column.ColumnName)

@@ -11,7 +11,7 @@ Inherits DataSetBase
 	'------------------------------------------------------------------
 	Public Property R8_AzzGG() As String
 	Get
-    ' Every accessor reaches bridator column through dt740_020, so that reference must point at the
+    ' Every accessor reaches its column through dt740_020, so that reference must point at the
     ' owning table before any property is used; otherwise the first access fails with a null
     ' reference.
     Return Me.GetFieldString(Me(Me.dt740_020.R8_AzzGGColumn), Me.dt740_020.R8_AzzGGColumn.ColumnName)

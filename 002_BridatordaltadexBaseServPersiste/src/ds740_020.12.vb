@@ -72,8 +72,8 @@ Partial Public Class ds740_020
             End Set
         End Property
 		''' <summary>
-		''' C5_TotRedd is stored in bridator own column. This class does not derive it from the other
-		''' amounts, so bridator value is whatever was last assigned through the setter.
+		''' C5_TotRedd is stored in its own column. This class does not derive it from the other
+		''' amounts, so its value is whatever was last assigned through the setter.
 		''' </summary>
 		Public Property C5_TotRedd As Long
             Get

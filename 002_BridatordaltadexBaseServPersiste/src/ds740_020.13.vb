@@ -28,7 +28,7 @@ Partial Public Class ds740_020
                 ' -1 fails on the minus sign.
                 If Not "0|1".Contains(Value.ToString) Then
                     ' A rejected value only shows a modal message. The setter returns normally and
-                    ' throws nothing, and the column keeps bridator previous content. Callers cannot
+                    ' throws nothing, and the column keeps its previous content. Callers cannot
                     ' tell from the assignment that it was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna DatiModCU_II della tabella 740_020", Value.ToString))
                 Else
@@ -343,10 +343,10 @@ Partial Public Class ds740_020
             End Get
             Set(ByVal Value As Int16)
                 ' This is the same "0|1|5" substring test as C7_AltriDati. Each AltriDati setter
-                ' holds bridator own copy of the list, so a change to the allowed codes must be made in
+                ' holds its own copy of the list, so a change to the allowed codes must be made in
                 ' every copy.
                 If Not "0|1|5".Contains(Value.ToString) Then
-                    ' A rejected value shows a message only. The column keeps bridator previous value
+                    ' A rejected value shows a message only. The column keeps its previous value
                     ' and no exception is raised.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna C8_AltriDati della tabella 740_020", Value.ToString))
                 Else
@@ -566,7 +566,7 @@ Partial Public Class ds740_020
                 ' This is the same "0|1|5" substring test as C7_AltriDati and C8_AltriDati. It
                 ' must stay in step with those copies when the allowed codes change.
                 If Not "0|1|5".Contains(Value.ToString) Then
-                    ' A rejected value shows a message only. The column keeps bridator previous value
+                    ' A rejected value shows a message only. The column keeps its previous value
                     ' and no exception is raised.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna C8B_AltriDati della tabella 740_020", Value.ToString))
                 Else

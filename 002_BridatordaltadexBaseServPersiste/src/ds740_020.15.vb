@@ -113,7 +113,7 @@ Partial Public Class ds740_020
 
     Public Property R17_CodTra390 As Short
         Get
-            ' This getter does no list check of bridator own, so only values set through this property
+            ' This getter does no list check of its own, so only values set through this property
             ' are guaranteed to pass the 0|1|2 rule.
             Return GetFieldShort(Me.Item(dt740_020.R17_CodTra390Column), dt740_020.R17_CodTra390Column.ColumnName)
         End Get
@@ -123,7 +123,7 @@ Partial Public Class ds740_020
                 ' while 3, 12 ("12" never appears) and -1 are rejected.
                 If Not "0|1|2".Contains(value.ToString) Then
                     ' A rejected value only shows a message box. SetField is skipped, so the
-                    ' column keeps bridator previous value, and this setter gives the caller no
+                    ' column keeps its previous value, and this setter gives the caller no
                     ' exception or return flag. The box is modal, so this path needs an
                     ' interactive session.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R17_CodTra390 della tabella 740_020", value.ToString))

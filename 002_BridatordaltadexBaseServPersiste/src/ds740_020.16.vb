@@ -37,7 +37,7 @@ Partial Public Class ds740_020
                     ' -1 or 12 go to the message branch.
                     Me.SetField(Me(Me.dt740_020.R18_CodTra390Column), value, Me.dt740_020.R18_CodTra390Column.ColumnName)
                 Else
-                    ' A rejected value raises no exception. The column keeps bridator previous value,
+                    ' A rejected value raises no exception. The column keeps its previous value,
                     ' and the setter returns normally once the modal message box is dismissed, so
                     ' the caller cannot tell that the assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R18_CodTra390 della tabella 740_020", value.ToString))
@@ -135,7 +135,7 @@ Partial Public Class ds740_020
                 Return Me.GetFieldString(Me(Me.dt740_020.R18_DaCUColumn), Me.dt740_020.R18_DaCUColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The string is passed to SetField as given, with no check on bridator content or
+                ' The string is passed to SetField as given, with no check on its content or
                 ' length in this accessor.
                 Me.SetField(Me(Me.dt740_020.R18_DaCUColumn), value, Me.dt740_020.R18_DaCUColumn.ColumnName)
             End Set

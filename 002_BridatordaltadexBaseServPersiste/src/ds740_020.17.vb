@@ -446,7 +446,7 @@ Partial Public Class ds740_020
 
         ''' <summary>
         ''' The R20 group repeats the R19 amount fields with the same accessor pattern, each bound
-        ''' to bridator own R20 column.
+        ''' to its own R20 column.
         ''' </summary>
         Public Property R20_RedLav721() As Int64
             Get
@@ -532,7 +532,7 @@ Partial Public Class ds740_020
                 End If
 
                 ' Only a value that passed the list check is written. Otherwise R21_CodPen keeps
-                ' bridator previous content.
+                ' its previous content.
                 MyBase.SetField(Of Int16)(Me.Item(dt740_020.R21_CodPenColumn), _
                                    Value, _
                                    dt740_020.R21_CodPenColumn.ColumnName)

@@ -44,7 +44,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         ''' <summary>
-        ''' This overload shares bridator name with the parameterless R22_RITA. A read without an
+        ''' This overload shares its name with the parameterless R22_RITA. A read without an
         ''' argument binds to that one and uses False, so a caller wanting the other handling must
         ''' pass True here.
         ''' </summary>
@@ -308,7 +308,7 @@ Partial Public Class ds740_020
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato " & _
                                          "alla colonna R23_CodPen della tabella 740_020", _
                                         Value.ToString), , Nothing)
-                    ' On rejection the column keeps bridator old value and the message box blocks until
+                    ' On rejection the column keeps its old value and the message box blocks until
                     ' the user closes it, so this setter should not be driven from code that runs
                     ' without a user interface.
                     Exit Property

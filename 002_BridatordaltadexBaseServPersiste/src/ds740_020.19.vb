@@ -34,7 +34,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' This overload differs from the property above only by bridator argument. It is read-only, so
+        ''' This overload differs from the property above only by its argument. It is read-only, so
         ''' writes always go through the plain property.
         ''' </summary>
         Public ReadOnly Property R24_RedLav721(ByVal bolNegative As Boolean) As Long

@@ -47,7 +47,7 @@ Partial Public Class ds740_020
             Me.dcC1_AccCor = MyBase.Columns("C1_AccCor")
             Me.dcC1_CodTra390 = MyBase.Columns("C1_CodTra390")
             Me.dcC1_Tra391 = MyBase.Columns("C1_Tra391")
-            ' QuoReddEse here keeps bridator underscore after the group prefix. The C14 column of
+            ' QuoReddEse here keeps its underscore after the group prefix. The C14 column of
             ' the same suffix is named without one, so the two spellings are not
             ' interchangeable.
             Me.dcC1_QuoReddEse = MyBase.Columns("C1_QuoReddEse")
@@ -100,7 +100,7 @@ Partial Public Class ds740_020
             Me.dcC3_GGBonus726 = MyBase.Columns("C3_GGBonus726")
             Me.dcC3_DaCU = MyBase.Columns("C3_DaCU")
             ' This is one of four NumInsUltRighi columns: SezI here, then C4, C16 and C17.
-            ' Each has bridator own column and field, and none belongs to the repeated row groups.
+            ' Each has its own column and field, and none belongs to the repeated row groups.
             Me.dcNumInsUltRighiSezI = MyBase.Columns("NumInsUltRighiSezI")
             ' The C4_ columns form a single set and are not repeated per row like the C1_ to
             ' C3_ groups. Names such as TotTassazOrd or TotPremio are separate columns.
@@ -112,7 +112,7 @@ Partial Public Class ds740_020
             Me.dcC4_Benefit = MyBase.Columns("C4_Benefit")
             Me.dcC4_BenefitTassOrd = MyBase.Columns("C4_BenefitTassOrd")
             ' The casing "Tassord" differs from "TassazOrd" a few lines above. Both strings
-            ' must stay as the table names bridator columns.
+            ' must stay as the table names its columns.
             Me.dcC4_BarTassord = MyBase.Columns("C4_BarTassord")
             Me.dcC4_BarImpostaSost = MyBase.Columns("C4_BarImpostaSost")
             Me.dcC4_BarAssRequisiti = MyBase.Columns("C4_BarAssRequisiti")
@@ -328,7 +328,7 @@ Partial Public Class ds740_020
             Me.dcC5_ReddFront = MyBase.Columns("C5_ReddFront")
             Me.dcC5_CampIta = MyBase.Columns("C5_CampIta")
             Me.dcC5_EsePens = MyBase.Columns("C5_EsePens")
-            ' C5_GGTot shares bridator suffix with the row groups' GGTot but is bridator own column. The
+            ' C5_GGTot shares its suffix with the row groups' GGTot but is its own column. The
             ' value is not derived from the row columns here.
             Me.dcC5_GGTot = MyBase.Columns("C5_GGTot")
             Me.dcC5_TotRedd = MyBase.Columns("C5_TotRedd")
@@ -428,7 +428,7 @@ Partial Public Class ds740_020
             Me.dcC14_RedLav721 = MyBase.Columns("C14_RedLav721")
             Me.dcC14_Bonus723 = MyBase.Columns("C14_Bonus723")
             ' C14_BarRestitBonus has no counterpart in the row groups or the C5_ columns. It
-            ' is bound on bridator own.
+            ' is bound on its own.
             Me.dcC14_BarRestitBonus = MyBase.Columns("C14_BarRestitBonus")
             Me.dcC14_GGBonus726 = MyBase.Columns("C14_GGBonus726")
             ' The three C15_ columns are single columns, not a repeated group.
@@ -802,7 +802,7 @@ Partial Public Class ds740_020
             Me.dcR30_GGBonus726 = MyBase.Columns("R30_GGBonus726")
             Me.dcR30_DaCU = MyBase.Columns("R30_DaCU")
             ' Among the C16 columns, some names have no underscore after C16 (C16ReddSettTur,
-            ' C16TassOrd) and some do (C16_BarTassord). Each string has to match bridator column as
+            ' C16TassOrd) and some do (C16_BarTassord). Each string has to match its column as
             ' it stands.
             Me.dcC16ReddSettTur = MyBase.Columns("C16ReddSettTur")
             Me.dcC16TassOrd = MyBase.Columns("C16TassOrd")
@@ -819,7 +819,7 @@ Partial Public Class ds740_020
             Me.dcC16_BarAssReq = MyBase.Columns("C16_BarAssReq")
             ' C16SommeAssTO is a C16 column that uses the no-underscore form.
             Me.dcC16SommeAssTO = MyBase.Columns("C16SommeAssTO")
-            ' C16ImpSosDeb is distinct from C16ImpSostDeb above. Each column has bridator own
+            ' C16ImpSosDeb is distinct from C16ImpSostDeb above. Each column has its own
             ' field.
             Me.dcC16ImpSosDeb = MyBase.Columns("C16ImpSosDeb")
             Me.dcC16EccImp = MyBase.Columns("C16EccImp")
@@ -847,9 +847,9 @@ Partial Public Class ds740_020
             Me.dcC17TotBenefSupMil = MyBase.Columns("C17TotBenefSupMil")
             Me.dcC17TotFiglCar = MyBase.Columns("C17TotFiglCar")
             Me.dcC17TotFiglCarInf2Mil = MyBase.Columns("C17TotFiglCarInf2Mil")
-            ' ReddLavSport is a different column from C5_LavSport, with bridator own field.
+            ' ReddLavSport is a different column from C5_LavSport, with its own field.
             Me.dcReddLavSport = MyBase.Columns("ReddLavSport")
-            ' BaseImpSost has no group prefix. Bridator field is dc plus the plain name.
+            ' BaseImpSost has no group prefix. Its field is dc plus the plain name.
             Me.dcBaseImpSost = MyBase.Columns("BaseImpSost")
             ' The three Sys_ columns are bound exactly like the data columns. This method sets
             ' no key, read-only or other setting on them.

@@ -102,13 +102,13 @@ Partial Public Class ds740_020
 
                 arTemp = "0|1|2"
                 ' The allowed codes are one string joined with pipes and matched as text, so a
-                ' value is accepted only when bridator decimal form appears in "0|1|2". Every
+                ' value is accepted only when its decimal form appears in "0|1|2". Every
                 ' listed code is a single digit with pipes between, so negative or multi-digit
                 ' values never match.
                 If arTemp.Contains(Value.ToString) Then
                     Me.SetField(Me(Me.dt740_020.R27_CodTra390Column), Value, Me.dt740_020.R27_CodTra390Column.ColumnName)
                 Else
-                    ' When a code is rejected, the column keeps bridator previous value and a modal
+                    ' When a code is rejected, the column keeps its previous value and a modal
                     ' message box names the value and column. The setter still returns
                     ' normally, so the caller gets neither an exception nor a flag and must
                     ' read the property back to see whether the write took effect.
@@ -235,7 +235,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         ''' <summary>
-        ''' Coded field with bridator own accepted list (0, 1, 2). Values outside the list are never
+        ''' Coded field with its own accepted list (0, 1, 2). Values outside the list are never
         ''' written through this setter.
         ''' </summary>
         Public Overloads Property R28_TfrAssente() As Short

@@ -76,7 +76,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         ''' <summary>
-        ''' Coded field: the setter accepts only the codes listed in bridator check, and the getter
+        ''' Coded field: the setter accepts only the codes listed in its check, and the getter
         ''' returns whatever is stored.
         ''' </summary>
         Public Property R30_CodPen() As Short
@@ -91,7 +91,7 @@ Partial Public Class ds740_020
                 ' and "2" through as substrings.
                 If (Not "0|1|2|3|4|7|8|9".Contains(value.ToString)) Then
                     ' A rejected value raises no exception. A modal message is shown and the
-                    ' stored field keeps bridator previous value, so the caller cannot tell from the
+                    ' stored field keeps its previous value, so the caller cannot tell from the
                     ' setter alone that the write was skipped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R30_CodPen della tabella 740_020", value.ToString))
                 Else
@@ -147,7 +147,7 @@ Partial Public Class ds740_020
             End Get
         End Property
         ''' <summary>
-        ''' Coded field with a gap in bridator permitted set: 4 is not accepted, while 5 and 6 are.
+        ''' Coded field with a gap in its permitted set: 4 is not accepted, while 5 and 6 are.
         ''' </summary>
         Public Property R30_ReddEsteri() As Short
             Get
@@ -249,7 +249,7 @@ Partial Public Class ds740_020
                 Return Me.GetFieldShort(Me(dt740_020.R30_CodTra390Column), dt740_020.R30_CodTra390Column.ColumnName)
             End Get
             Set(ByVal value As Short)
-                ' For example, assigning 3 shows the warning and the field keeps bridator earlier code,
+                ' For example, assigning 3 shows the warning and the field keeps its earlier code,
                 ' while assigning 2 is written.
                 If (Not "0|1|2".Contains(value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R30_CodTra390 della tabella 740_020", value.ToString))

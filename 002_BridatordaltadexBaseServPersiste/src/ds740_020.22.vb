@@ -256,7 +256,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' This follows the same Short rule as NumInsUltRighiC16, but for bridator own column. Changing
+        ''' This follows the same Short rule as NumInsUltRighiC16, but for its own column. Changing
         ''' one counter never changes the other.
         ''' </summary>
         Public Property NumInsUltRighiC17() As Short

@@ -270,7 +270,7 @@ Partial Public Class ds740_020
 			Me.Columns.Add(Me.dcC3_DaCU)
 			'NumInsUltRighiSezI
 			Me.dcNumInsUltRighiSezI = New DataColumn("NumInsUltRighiSezI", GetType(Short), Nothing, MappingType.Element)
-			' Short counter stored after the C3 group, which fixes bridator position in the column
+			' Short counter stored after the C3 group, which fixes its position in the column
 			' order.
 			Me.Columns.Add(Me.dcNumInsUltRighiSezI)
 			'C4_CodPremio
@@ -2374,7 +2374,7 @@ Partial Public Class ds740_020
 			Me.Columns.Add(Me.dcSys_NumArc)
 			'Sys_Identity
 			Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, MappingType.Element)
-			' A new row gets bridator value automatically, so the column never needs to allow null.
+			' A new row gets its value automatically, so the column never needs to allow null.
 			Me.dcSys_Identity.AllowDBNull = False
 			' Values start at 1 and rise by 1 for each row created in this table instance, for
 			' example 1, 2, 3. Values loaded or merged from elsewhere keep their own numbers.

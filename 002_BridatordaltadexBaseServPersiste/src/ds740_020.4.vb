@@ -7,10 +7,10 @@ Partial Public Class ds740_020
 #Region "Accessors"
 
         ''' <summary>
-        ''' Every accessor in this region only hands back bridator dc field, with no lookup by column
+        ''' Every accessor in this region only hands back its dc field, with no lookup by column
         ''' name. Callers that use these properties with the DataRow indexer therefore still reach
-        ''' the same column if bridator ColumnName changes. The properties are ReadOnly, so the column a
-        ''' property yields can only change by reassigning bridator dc field inside this class.
+        ''' the same column if its ColumnName changes. The properties are ReadOnly, so the column a
+        ''' property yields can only change by reassigning its dc field inside this class.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As System.Data.DataColumn
             Get
@@ -56,7 +56,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' Provenienza and Provenienza2 are two separate columns. Each accessor returns only bridator
+        ''' Provenienza and Provenienza2 are two separate columns. Each accessor returns only its
         ''' own field, and neither falls back to the other when empty.
         ''' </summary>
         Public ReadOnly Property ProvenienzaColumn() As System.Data.DataColumn
@@ -497,7 +497,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' C4 does not reuse the C1 suffixes. It has bridator own set from CodPremio to TotPremio, so
+        ''' C4 does not reuse the C1 suffixes. It has its own set from CodPremio to TotPremio, so
         ''' code that treats C1, C2 and C3 alike cannot pass C4 through the same path.
         ''' </summary>
         Public ReadOnly Property C4_CodPremioColumn() As System.Data.DataColumn
@@ -607,7 +607,7 @@ Partial Public Class ds740_020
 
         ''' <summary>
         ''' C4_SomImpSost and C4_SommeImpostaSost are two distinct columns with similar names. Each
-        ''' property returns only bridator own field, so check the name before picking one.
+        ''' property returns only its own field, so check the name before picking one.
         ''' </summary>
         Public ReadOnly Property C4_SomImpSostColumn() As System.Data.DataColumn
             Get

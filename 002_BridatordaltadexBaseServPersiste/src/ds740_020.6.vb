@@ -56,7 +56,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' Provenienza2 has the same Description text as Provenienza but bridator own column. Only
+        ''' Provenienza2 has the same Description text as Provenienza but its own column. Only
         ''' the DisplayName tells the two apart in a property grid.
         ''' </summary>
         <Description("Provenienza          - {pk}"), _
@@ -73,7 +73,7 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' No check on this setter: any string is stored, whatever bridator length or the null note
+        ''' No check on this setter: any string is stored, whatever its length or the null note
         ''' in the Description.
         ''' </summary>
         <Description("Forza quadro         - % Allow null % {lun=1}"), _

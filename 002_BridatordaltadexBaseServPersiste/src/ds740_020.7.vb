@@ -8,7 +8,7 @@ Partial Public Class ds740_020
 
     ''' <summary>
     ''' The same getter and setter pattern repeats for every column; the helper receives the column
-    ''' name as well, presumably for bridator own messages.
+    ''' name as well, presumably for its own messages.
     ''' </summary>
     Public Property C1_GGBonus726() As Short
 
@@ -45,11 +45,11 @@ Partial Public Class ds740_020
       End Get
       Set(ByVal Value As Short)
         ' The permitted codes are kept as one pipe-separated string and rebuilt on every
-        ' assignment, so changing a permitted list means editing this literal and bridator twin in
+        ' assignment, so changing a permitted list means editing this literal and its twin in
         ' C3_CodPen.
         Dim combo_C2_CodPen As String _
         = "0|1|2|3|4|7|8|9"
-        ' A value is accepted when bridator decimal text occurs in the list string. For example, 7
+        ' A value is accepted when its decimal text occurs in the list string. For example, 7
         ' gives "7" and is accepted, while 5 gives "5", which is not in the list, and is rejected.
         If Not combo_C2_CodPen.Contains(Value.ToString()) Then
           ' The message is in Italian and names the column and the literal table name "740_020".
@@ -135,7 +135,7 @@ Partial Public Class ds740_020
       End Set
     End Property
     ''' <summary>
-    ''' This overload has the same name as the read-write property and is chosen by bridator single
+    ''' This overload has the same name as the read-write property and is chosen by its single
     ''' argument. It has no setter and passes bolNegative on to GetFieldlong, which decides how the
     ''' flag affects the result.
     ''' </summary>

@@ -75,11 +75,11 @@ Partial Public Class ds740_020
                 ' fails. 4 does not appear, a negative value brings a minus sign that does not
                 ' appear, and no two-digit value such as 12 or 23 can match because a bar
                 ' separates every digit. If a code with two or more digits is ever added, each
-                ' piece of bridator text also passes. For example, adding "14" would let 4 through
+                ' piece of its text also passes. For example, adding "14" would let 4 through
                 ' as well.
                 If Not "0|1|2|3|5|6".Contains(value.ToString) Then
                     ' A refused value only shows a modal message box. No exception is raised
-                    ' and the column keeps bridator previous content, so code that assigns the
+                    ' and the column keeps its previous content, so code that assigns the
                     ' property cannot tell that the assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna C3_ReddEsteri della tabella 740_020", value.ToString))
                 Else
@@ -446,7 +446,7 @@ Partial Public Class ds740_020
             End Get
             Set(value As Int16)
                 ' Any Int16 value is handed to SetField, because this setter does no range
-                ' check of bridator own.
+                ' check of its own.
                 Dim column As DataColumn = dt740_020.C3_GGBonus726Column
                 Dim localValue As Object = Me(column)
                 Me.SetField(localValue, value, dt740_020.C3_GGBonus726Column.ColumnName)
@@ -473,7 +473,7 @@ Partial Public Class ds740_020
             End Set
         End Property
         ''' <summary>
-        ''' This is an Int16 counter column with no overload and no check of bridator own, so
+        ''' This is an Int16 counter column with no overload and no check of its own, so
         ''' negatives and zero are passed on to SetField like any other value.
         ''' </summary>
         Public Property NumInsUltRighiSezI() As Int16

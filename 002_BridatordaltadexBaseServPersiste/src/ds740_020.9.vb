@@ -30,7 +30,7 @@ Partial Public Class ds740_020
             End Get
             Set(ByVal value As String)
                 ' SetField gets the current cell value, the new value and the column name. This
-                ' setter makes no code check of bridator own, unlike the R4 code setters further down.
+                ' setter makes no code check of its own, unlike the R4 code setters further down.
                 Me.SetField(Me(Me.dt740_020.C4_BarImpostaSostColumn), value, Me.dt740_020.C4_BarImpostaSostColumn.ColumnName)
             End Set
         End Property
@@ -468,7 +468,7 @@ Partial Public Class ds740_020
                 ' never occurs in the list.
                 If Not "0|1|2|3|4|7|8|9".Contains(value.ToString()) Then
                     ' For a refused value a modal message box is shown and the setter returns
-                    ' normally. The cell keeps bridator previous value, and the caller gets no
+                    ' normally. The cell keeps its previous value, and the caller gets no
                     ' exception or return value saying the write was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R4_CodPen della tabella 740_020", value.ToString()))
                 Else

@@ -867,7 +867,7 @@ Partial Public Class ds740_020
         Private dcC16TotRitImpSost As DataColumn
         ''' <summary>
         ''' This field comes before the C17 fields, while dcNumInsUltRighiC4 and dcNumInsUltRighiC16
-        ''' come after their sections. Do not infer a field's section from bridator position in the list.
+        ''' come after their sections. Do not infer a field's section from its position in the list.
         ''' </summary>
         Private dcNumInsUltRighiC17 As DataColumn
         ''' <summary>

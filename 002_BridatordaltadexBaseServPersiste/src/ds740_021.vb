@@ -117,7 +117,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 	Public Overrides Function Clone() As DataSet
 		Dim cln As ds740_021 = CType(MyBase.Clone(), ds740_021)
 
-		' The copy must bind bridator own table field. Without this, the [_740_021] property of the
+		' The copy must bind its own table field. Without this, the [_740_021] property of the
 		' clone would not point at the clone's table.
 		cln.InitVars()
 
@@ -165,7 +165,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 		End Sub
 
 		''' <summary>
-		''' This constructor skips InitClass and adds no columns. Bridator column fields stay Nothing
+		''' This constructor skips InitClass and adds no columns. Its column fields stay Nothing
 		''' until InitVars runs after the schema has been merged in.
 		''' </summary>
 		Friend Sub New(ByVal table As DataTable)
@@ -278,7 +278,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 			dcSys_NumDic.AllowDBNull = False
 			MyBase.Columns.Add(dcSys_NumDic)
 			' The True flag makes this five-column unique constraint the primary key.
-			' FindByKey depends on it, and bridator arguments must follow this column order.
+			' FindByKey depends on it, and its arguments must follow this column order.
 			' Because Sys_Identity auto-increments, two new rows with the same other four keys
 			' still differ.
 			MyBase.Constraints.Add(New UniqueConstraint("Uqc740_021", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, dcSys_NumArc, Me.dcSys_Identity}, True))
@@ -448,7 +448,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 		Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
 
-			' The typed table is cached once here. Every property reads bridator column through
+			' The typed table is cached once here. Every property reads its column through
 			' this field.
 			Me.dt740_021 = CType(Me.Table, _740_021DataTable)
 		End Sub

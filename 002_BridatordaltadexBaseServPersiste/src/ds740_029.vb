@@ -1,7 +1,7 @@
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' DebuggerStepThrough makes the debugger step over the members of this class and bridator nested
+''' DebuggerStepThrough makes the debugger step over the members of this class and its nested
 ''' classes.
 ''' </summary>
 <Serializable()> _
@@ -1128,7 +1128,7 @@ Public Class ds740_029
         End Property
 
         ''' <summary>
-        ''' TipContr is the only property here that checks bridator value before storing it.
+        ''' TipContr is the only property here that checks its value before storing it.
         ''' </summary>
         Public Property TipContr() As Short
             Get
@@ -1141,7 +1141,7 @@ Public Class ds740_029
                 ' and -1 becomes "-1", which is also not found.
                 If Not "0|1|2".Contains(Value.ToString) Then
                     ' A rejected value raises no exception. A modal message box is shown and
-                    ' the column keeps bridator previous value, so the caller's code cannot tell
+                    ' the column keeps its previous value, so the caller's code cannot tell
                     ' from the call that the value was refused. MsgBox waits for the user to
                     ' close it, so the setter blocks until then.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipContr della tabella 740_029", Value.ToString))

@@ -13,7 +13,7 @@ Partial Public Class ds740_030
         Implements IEnumerable
 
         ''' <summary>
-        ''' Builds the column schema in a fixed sequence. Each column's ordinal is bridator position in
+        ''' Builds the column schema in a fixed sequence. Each column's ordinal is its position in
         ''' that sequence, starting at 0 with FLAG, so inserting or moving a line here shifts the
         ''' ordinal of every later column. It must run only once per table instance: a second call
         ''' would add the same column names again, and Columns.Add would throw a
@@ -27,7 +27,7 @@ Partial Public Class ds740_030
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' MaxLength limits only string values. Assigning a longer string throws an
             ' ArgumentException instead of truncating, so FLAG takes at most one character. The
-            ' same rule holds for every string column below, with bridator limit set next to it.
+            ' same rule holds for every string column below, with its limit set next to it.
             dcFLAG.MaxLength = 1
             Columns.Add(dcFLAG)
             ' DatVar and OraVar are plain strings, not DateTime columns, so ADO.NET checks only

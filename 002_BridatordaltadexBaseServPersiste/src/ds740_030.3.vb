@@ -1041,7 +1041,7 @@ Partial Public Class ds740_030
 		End Sub
 		
 		''' <summary>
-		''' This enumerates plain DataRow objects. A For Each over the table can still declare bridator
+		''' This enumerates plain DataRow objects. A For Each over the table can still declare its
 		''' loop variable as _740_030Row, because every row here is built by NewRowFromBuilder.
 		''' </summary>
 		Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
@@ -1083,7 +1083,7 @@ Partial Public Class ds740_030
 		Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
 			' The owning table is cast and kept once, at construction. A row never changes table,
-			' and every accessor reads bridator column through this field, not through Me.Table. The
+			' and every accessor reads its column through this field, not through Me.Table. The
 			' cast only succeeds for rows built by _740_030DataTable.
 			Me.dt740_030 = CType(Me.Table,_740_030DataTable)
 		End Sub

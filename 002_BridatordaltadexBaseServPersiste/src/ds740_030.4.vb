@@ -38,7 +38,7 @@ Partial Public Class ds740_030
         End Property
 
         ''' <summary>
-        ''' bolNegative is passed to GetFieldDec unchanged, so bridator effect on the returned value is
+        ''' bolNegative is passed to GetFieldDec unchanged, so its effect on the returned value is
         ''' decided entirely in that helper.
         ''' </summary>
         Public ReadOnly Property IAccF24_LM45(ByVal bolNegative As Boolean) As Decimal

@@ -34,7 +34,7 @@ Partial Public Class ds740_030
     End Property
 
     ''' <summary>
-    ''' The paid-by-F24 counterpart of W6IAccDov, read and written through bridator own column.
+    ''' The paid-by-F24 counterpart of W6IAccDov, read and written through its own column.
     ''' </summary>
     Public Property W6IAccVerF24() As [Decimal]
       Get

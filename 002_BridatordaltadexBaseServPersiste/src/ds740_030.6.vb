@@ -30,7 +30,7 @@ Partial Public Class ds740_030
     ''' <param name="bolNegative">Se True, ritorna il valore dello scostamento cambiato di segno</param>
     Public ReadOnly Property LibProf_IAccF24(ByVal bolNegative As Boolean) As Decimal
       Get
-        ' With bolNegative True the amount is returned with bridator sign reversed. For example, a
+        ' With bolNegative True the amount is returned with its sign reversed. For example, a
         ' stored 150.00 reads as -150.00 and a stored -20.00 reads as 20.00. With False the
         ' result equals the plain property. This overload only reads, so the stored value never
         ' changes through it.
@@ -275,9 +275,9 @@ Partial Public Class ds740_030
         ' The allowed choices are checked by looking for the value's text inside "0|1|2". For a
         ' Short only 0, 1 and 2 pass: -1 becomes "-1" and 10 becomes "10", and neither text
         ' appears in the list. Because the test matches substrings, adding a longer choice such
-        ' as 15 to the list would also let bridator single digits through, so 5 would pass as well.
+        ' as 15 to the list would also let its single digits through, so 5 would pass as well.
         If Not "0|1|2".Contains(value.ToString) Then
-          ' A rejected value is not stored and no exception is raised. The column keeps bridator
+          ' A rejected value is not stored and no exception is raised. The column keeps its
           ' previous content, the setter returns normally, and the only signal is a modal
           ' message box. A caller that needs to know the outcome must read the property back.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Rivalsa della tabella 740_030", value.ToString))

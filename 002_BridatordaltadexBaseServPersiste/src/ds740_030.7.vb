@@ -211,7 +211,7 @@ Partial Public Class ds740_030
         End Property
 
         ''' <summary>
-        ''' CR17DiCui is bridator own column and is not derived from CR17Credito. Each must be written
+        ''' CR17DiCui is its own column and is not derived from CR17Credito. Each must be written
         ''' separately.
         ''' </summary>
         Public Overloads Property CR17DiCui() As Long

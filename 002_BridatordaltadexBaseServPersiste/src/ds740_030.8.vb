@@ -242,7 +242,7 @@ Partial Public Class ds740_030
     End Property
 
     ''' <summary>
-    ''' This coded option has no bolNegative overload and bridator getter passes no flag. Only the setter
+    ''' This coded option has no bolNegative overload and its getter passes no flag. Only the setter
     ''' restricts the value.
     ''' </summary>
     Public Property TipoCalcolo As Short
@@ -293,7 +293,7 @@ Partial Public Class ds740_030
     ''' <summary>
     ''' The decimal amounts use the same pair pattern as the Long ones, but they read through
     ''' GetFieldDec and write with SetField(Of Decimal). Swapping in the Long helpers would change
-    ''' the column's type and bridator read path.
+    ''' the column's type and its read path.
     ''' </summary>
     Public Property IAccIrpef_Dov As Decimal
       Get

@@ -37,7 +37,7 @@ Partial Public Class ds740_030
             ' EnforceConstraints is copied before Merge, so the merge runs with the constraint
             ' setting from the schema rather than the default.
             EnforceConstraints = ds.EnforceConstraints
-            ' Merge with MissingSchemaAction.Add gives the empty typed table added above bridator
+            ' Merge with MissingSchemaAction.Add gives the empty typed table added above its
             ' columns from the schema, matched by table name. Any other tables in the schema
             ' are also added, as plain DataTable instances.
             Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -91,7 +91,7 @@ Partial Public Class ds740_030
         Return False
     End Function
     ''' <summary>
-    ''' Matches the exact runtime type, so a table of a derived type is not returned for bridator
+    ''' Matches the exact runtime type, so a table of a derived type is not returned for its
     ''' base type. The first match wins. Returns Nothing when no table matches. If objtype is
     ''' not a DataTableBase type, a matching table makes CType throw InvalidCastException.
     ''' </summary>
@@ -301,7 +301,7 @@ Partial Public Class ds740_030
         Private dcSys_NumDic As DataColumn
 
         ''' <summary>
-        ''' Builds the table with bridator full column layout through InitClass, then sets the
+        ''' Builds the table with its full column layout through InitClass, then sets the
         ''' database, year and program settings. This constructor is used for a fresh data set.
         ''' </summary>
         Friend Sub New()

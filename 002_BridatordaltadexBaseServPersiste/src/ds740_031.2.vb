@@ -351,8 +351,8 @@ Partial Public Class ds740_031
 
         ''' <summary>
         ''' The base Clone copies only the table's schema and type. InitVars then runs on the copy
-        ''' so that bridator column fields belong to the copy's own columns. Without it, the accessors on
-        ''' the clone would not point at bridator own columns.
+        ''' so that its column fields belong to the copy's own columns. Without it, the accessors on
+        ''' the clone would not point at its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
 
@@ -382,7 +382,7 @@ Partial Public Class ds740_031
         End Sub
 
         ''' <summary>
-        ''' Rows.Add throws if the row already belongs to a table. It also throws if bridator key values
+        ''' Rows.Add throws if the row already belongs to a table. It also throws if its key values
         ''' repeat an existing row's, or if a constraint fails.
         ''' </summary>
         Public Sub Add_740_031Row(ByVal row As _740_031Row)
@@ -430,7 +430,7 @@ Partial Public Class ds740_031
 
         ''' <summary>
         ''' This is Friend, so rows are built only through the table's NewRowFromBuilder. The owning
-        ''' table is cast and kept once here, and every accessor reads bridator columns through it. The
+        ''' table is cast and kept once here, and every accessor reads its columns through it. The
         ''' table that builds the row is always a _740_031DataTable, so the cast holds.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -440,7 +440,7 @@ Partial Public Class ds740_031
 
         ''' <summary>
         ''' All string accessors read through GetFieldString and write through SetField(Of String),
-        ''' using the same column object for the value and bridator name.
+        ''' using the same column object for the value and its name.
         ''' </summary>
         Public Property FLAG() As String
             Get
@@ -547,7 +547,7 @@ Partial Public Class ds740_031
             End Get
             Set(ByVal value As Int64)
                 ' Every amount setter passes the column name along with the value. A renamed
-                ' column must keep bridator ColumnName matching what the base class expects.
+                ' column must keep its ColumnName matching what the base class expects.
                 Me.SetField(Of Int64)(Me.Item(dt740_031.EC1_EccPregColumn), value, dt740_031.EC1_EccPregColumn.ColumnName)
             End Set
         End Property

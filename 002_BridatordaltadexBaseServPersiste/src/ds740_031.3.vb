@@ -26,14 +26,14 @@ Partial Public Class ds740_031
             End Get
             Set(ByVal value As Int64)
                 ' Writes take no negative-handling choice; the flag exists only on the read side.
-                ' The cell and bridator column name both come from the same column object, so a renamed
+                ' The cell and its column name both come from the same column object, so a renamed
                 ' column cannot leave them out of step.
                 Me.SetField(Me(dt740_031.EC12_ValCivColumn), value, dt740_031.EC12_ValCivColumn.ColumnName)
             End Set
         End Property
 
         ''' <summary>
-        ''' Visual Basic tells this overload apart from the read/write one by bridator argument list.
+        ''' Visual Basic tells this overload apart from the read/write one by its argument list.
         ''' Because it is ReadOnly, assigning through EC12_ValCiv(True) does not compile, and writes
         ''' must go through the parameterless form.
         ''' </summary>
@@ -160,7 +160,7 @@ Partial Public Class ds740_031
         End Property
 
         ''' <summary>
-        ''' EC14 repeats the EC13 set one to one. A new amount added to one middle block needs bridator
+        ''' EC14 repeats the EC13 set one to one. A new amount added to one middle block needs its
         ''' pair added to the others as well, or loops over the blocks will meet a gap.
         ''' </summary>
         Public Property EC14_EccPreg As Int64

@@ -6,8 +6,8 @@ Partial Public Class ds740_031
         
         Public Property EC16_EccResidua() As Long
             Get
-                ' This getter does no DBNull or range check of bridator own. The raw cell value, the
-                ' column and bridator name all go straight to GetFieldlong, so any handling of an empty
+                ' This getter does no DBNull or range check of its own. The raw cell value, the
+                ' column and its name all go straight to GetFieldlong, so any handling of an empty
                 ' cell happens there.
                 Return Me.GetFieldlong(Me(Me.dt740_031.EC16_EccResiduaColumn), Me.dt740_031.EC16_EccResiduaColumn.ColumnName, False)
             End Get

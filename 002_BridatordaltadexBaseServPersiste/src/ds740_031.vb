@@ -7,12 +7,12 @@ Partial Public Class ds740_031
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Columns are created and added in a fixed order, and each column's ordinal is bridator
+        ''' Columns are created and added in a fixed order, and each column's ordinal is its
         ''' position in that order. Inserting, removing or moving a column here shifts the
         ''' ordinal of every column after it. That matters to any access by index rather than by
         ''' name. Column names must be unique within the table, ignoring case, and a duplicate
         ''' name makes Columns.Add throw. Every column uses MappingType.Element, so each value
-        ''' is written as bridator own child element when the data is serialized to XML.
+        ''' is written as its own child element when the data is serialized to XML.
         ''' </summary>
         Private Sub InitClass()
             ' MaxLength is enforced on string columns, so assigning a longer value throws
@@ -450,7 +450,7 @@ Partial Public Class ds740_031
             dcSys_Identity.AutoIncrementStep = 1
             Columns.Add(dcSys_Identity)
 
-            ' Sys_NumDic is a plain Int32 with no auto-increment, so bridator value always comes
+            ' Sys_NumDic is a plain Int32 with no auto-increment, so its value always comes
             ' from the caller.
             dcSys_NumDic = New System.Data.DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             ' No default value is set and nulls are refused. Every row must therefore get a
@@ -464,7 +464,7 @@ Partial Public Class ds740_031
             ' row, and none of the three may be null. Adding a row that repeats an existing
             ' triple throws a ConstraintException instead of replacing the old row. The
             ' constraint must be added after all three columns are in Columns, because a
-            ' constraint over a column the table does not own is refused. Bridator name must stay
+            ' constraint over a column the table does not own is refused. Its name must stay
             ' unique among this table's constraints, or adding it throws.
             Constraints.Add(New System.Data.UniqueConstraint("Uqc740_031", New System.Data.DataColumn() {dcChiavePadre, dcChiaveCustom, dcSys_NumArc}, True))
         End Sub 'InitClass

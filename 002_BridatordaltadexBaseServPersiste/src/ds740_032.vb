@@ -31,7 +31,7 @@ Imports System.Collections.Generic
       Dim ds As System.Data.DataSet = New System.Data.DataSet
       ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
       If (Not (ds.Tables("740_032")) Is Nothing) Then
-        ' The typed table starts empty and takes bridator columns from the Merge below. InitVars must
+        ' The typed table starts empty and takes its columns from the Merge below. InitVars must
         ' therefore run after Merge, or the column fields stay Nothing.
         Me.Tables.Add(New _740_032DataTable(ds.Tables("740_032")))
       End If
@@ -138,7 +138,7 @@ Imports System.Collections.Generic
       Me.ProgramNs = "daltadex"
     End Sub
     ''' <summary>
-    ''' Looks up columns by name. A column missing from the table leaves bridator field Nothing, and
+    ''' Looks up columns by name. A column missing from the table leaves its field Nothing, and
     ''' that row property then fails when accessed.
     ''' </summary>
     Friend Overloads Sub InitVars()
@@ -387,7 +387,7 @@ Imports System.Collections.Generic
 #Region " Overrides di DataRow "
     Private dt740_032 As _740_032DataTable
     ''' <summary>
-    ''' The owning table is cached once, so every property below reads bridator column objects from
+    ''' The owning table is cached once, so every property below reads its column objects from
     ''' that table.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)

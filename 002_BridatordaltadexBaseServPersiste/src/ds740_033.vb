@@ -10,7 +10,7 @@ Imports System.Xml
 
 
 ''' <summary>
-''' Typed data set for table "740_033". It keeps bridator schema across serialization through the
+''' Typed data set for table "740_033". It keeps its schema across serialization through the
 ''' "XmlSchema" entry, and typed access depends on InitVars running after every path that creates or
 ''' copies the table.
 ''' </summary>
@@ -166,7 +166,7 @@ Public Class ds740_033
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by exact name, and a missing name leaves bridator field Nothing. This
+        ''' Columns are looked up by exact name, and a missing name leaves its field Nothing. This
         ''' must run after the columns exist, whether they came from InitClass, Merge or Clone.
         ''' </summary>
         Friend Sub InitVars()
@@ -445,14 +445,14 @@ Public Class ds740_033
 
         Public Overrides Function Clone() As DataTable
             ' InitVars rebinds the column fields to the clone's own columns. Otherwise typed
-            ' access on the clone would not use bridator columns.
+            ' access on the clone would not use its columns.
             Dim dt As _740_033DataTable = CType(MyBase.Clone, _740_033DataTable)
             dt.InitVars()
             Return dt
         End Function
 
         Public Function New_740_033Row() As _740_033Row
-            ' The new row is detached and gets bridator Sys_Identity value, but it takes part in the
+            ' The new row is detached and gets its Sys_Identity value, but it takes part in the
             ' key constraint only after Add_740_033Row.
             Return CType(Me.NewRow, _740_033Row)
         End Function
@@ -494,7 +494,7 @@ Public Class ds740_033
 
     ''' <summary>
     ''' Typed row for table "740_033". Every property reads and writes through the column cached on
-    ''' bridator owning table.
+    ''' its owning table.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _740_033Row
@@ -647,7 +647,7 @@ Public Class ds740_033
                 If ("0|1|2|3|4|5|6|7|8").Contains(Value.ToString) Then
                     SetField(Of Short)(MyBase.Item(Me.dt740_033.TipoFamColumn), Value, Me.dt740_033.TipoFamColumn.ColumnName)
                 Else
-                    ' A rejected value throws no exception. The field keeps bridator previous value and
+                    ' A rejected value throws no exception. The field keeps its previous value and
                     ' only a message box is shown, so callers cannot tell from the return that the
                     ' assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoFam della tabella 740_033", Value.ToString))

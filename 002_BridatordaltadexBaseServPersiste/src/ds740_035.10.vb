@@ -21,7 +21,7 @@ Partial Public Class ds740_035
         ''' </summary>
         Public Property S9Ill_6() As Long
 			Get
-                ' The column object and bridator ColumnName are both taken from dt740_035 on every
+                ' The column object and its ColumnName are both taken from dt740_035 on every
                 ' call. Renaming a column in the table therefore changes both arguments together.
                 Return Me.GetFieldlong(Me.Item(Me.dt740_035.S9Ill_6Column), Me.dt740_035.S9Ill_6Column.ColumnName, False)
 			End Get
@@ -125,7 +125,7 @@ Partial Public Class ds740_035
 		
         ''' <summary>
         ''' This is the only Short column in the table and the only setter with a range check. It
-        ''' has no bolNegative overload, so bridator getter always reads through GetFieldShort without
+        ''' has no bolNegative overload, so its getter always reads through GetFieldShort without
         ''' any sign option.
         ''' </summary>
         Public Property Calc_Perd_Ires() As Short
@@ -140,7 +140,7 @@ Partial Public Class ds740_035
                 ' accidentally accept a longer number.
                 If Not ("0|1|2".Contains(Value.ToString)) Then
 					' A rejected value shows a modal message and returns without writing. The
-					' column keeps bridator previous value and no exception reaches the caller, so code
+					' column keeps its previous value and no exception reaches the caller, so code
 					' that sets this property cannot tell from the call alone whether the write
 					' happened.
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_Perd_Ires della tabella 740_035", Value.ToString))

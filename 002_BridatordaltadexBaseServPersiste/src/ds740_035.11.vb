@@ -38,7 +38,7 @@ Partial Public Class ds740_035
         End Property
 
         ''' <summary>
-        ''' Visual Basic lets this read-only overload share bridator name with the read-write
+        ''' Visual Basic lets this read-only overload share its name with the read-write
         ''' property above. A call such as S284c8_1_Ires(True) binds here and cannot be assigned
         ''' to, so writes must use the parameterless form.
         ''' </summary>

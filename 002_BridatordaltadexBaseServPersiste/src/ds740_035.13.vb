@@ -69,7 +69,7 @@ Partial Public Class ds740_035
         End Set
     End Property
     ''' <summary>
-    ''' The VAT numbers are six fixed columns, ParIva1 to ParIva6, each with bridator own accessor.
+    ''' The VAT numbers are six fixed columns, ParIva1 to ParIva6, each with its own accessor.
     ''' Holding a seventh needs a new column in the table and a matching property here.
     ''' </summary>
     Public Property ParIva1() As String

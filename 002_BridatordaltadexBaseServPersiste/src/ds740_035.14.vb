@@ -24,7 +24,7 @@ Partial Public Class ds740_035
 
         ''' <summary>
         ''' The getter, the setter and the signed overload below each name ReddAgeZES_RDColumn
-        ''' twice, once as the column and once for bridator ColumnName. When copying this block for a new
+        ''' twice, once as the column and once for its ColumnName. When copying this block for a new
         ''' field, all six references must change together, or reads and writes will touch different
         ''' columns.
         ''' </summary>
@@ -134,7 +134,7 @@ Partial Public Class ds740_035
 
         ''' <summary>
         ''' Each of the three S495 columns gets the usual getter, setter and signed read. No
-        ''' accessor in this block computes S495_Totale from them, because it is read from bridator own
+        ''' accessor in this block computes S495_Totale from them, because it is read from its own
         ''' column.
         ''' </summary>
         Public Property S495_RF() As Long
@@ -202,7 +202,7 @@ Partial Public Class ds740_035
 
         ''' <summary>
         ''' This counter follows the same pattern as NumModIdNazionale: one Short getter and setter
-        ''' on bridator own column, with no sign flag.
+        ''' on its own column, with no sign flag.
         ''' </summary>
         Public Property NumModRiconciliaNaz() As Short
             Get
@@ -269,7 +269,7 @@ Partial Public Class ds740_035
 
         ''' <summary>
         ''' The _1_CP and _2_CP groups repeat the same fields with only the suffix changed. Each
-        ''' suffix has bridator own columns and the two groups share no code, so a change made to one
+        ''' suffix has its own columns and the two groups share no code, so a change made to one
         ''' group is not carried to the other.
         ''' </summary>
         Public Property LMAut_1_CP() As Long

@@ -14,7 +14,7 @@ Partial Public Class ds740_035
         ''' </summary>
         Public Property S8Ill_2_CP() As Long
             Get
-                ' The column object and bridator ColumnName must name the same column. If a copied
+                ' The column object and its ColumnName must name the same column. If a copied
                 ' accessor keeps one stale reference, the value is read from one column and
                 ' reported under another's name.
                 Return Me.GetFieldlong(Me(dt740_035.S8Ill_2_CPColumn), dt740_035.S8Ill_2_CPColumn.ColumnName, False)
@@ -310,7 +310,7 @@ Partial Public Class ds740_035
             End Get
         End Property
         ''' <summary>
-        ''' PerdPartRHContOrd_CP is read and written only through bridator own column. No accessor here
+        ''' PerdPartRHContOrd_CP is read and written only through its own column. No accessor here
         ''' derives it from NoLimitHContOrd_CP.
         ''' </summary>
         Public Property PerdPartRHContOrd_CP() As Long
@@ -327,7 +327,7 @@ Partial Public Class ds740_035
             End Get
         End Property
         ''' <summary>
-        ''' Unlike the other columns, this one has only the parameterless property, so bridator reads
+        ''' Unlike the other columns, this one has only the parameterless property, so its reads
         ''' always pass False to GetFieldlong. Code that needs the flag for this column has no
         ''' overload to call.
         ''' </summary>

@@ -20,9 +20,9 @@ Partial Public Class ds740_035
 		''' </summary>
 		Public ReadOnly Property ReddLM36_Impr_CP(bolNegative As Boolean) As Long
 			Get
-				' The column object and bridator ColumnName go into the base call together. Both
+				' The column object and its ColumnName go into the base call together. Both
 				' arguments must come from the same column, which is why every accessor names
-				' bridator column twice.
+				' its column twice.
 				Return MyBase.GetFieldlong(MyBase.Item(dt740_035.ReddLM36_Impr_CPColumn), dt740_035.ReddLM36_Impr_CPColumn.ColumnName, bolNegative)
 			End Get
 		End Property
@@ -85,8 +85,8 @@ Partial Public Class ds740_035
 		End Property
 
 		''' <summary>
-		''' From here the columns come in numbered groups, _1_ and _2_, and each is bridator own
-		''' stored column. This class never copies or links a _1_ amount to bridator _2_ counterpart.
+		''' From here the columns come in numbered groups, _1_ and _2_, and each is its own
+		''' stored column. This class never copies or links a _1_ amount to its _2_ counterpart.
 		''' </summary>
 		Public Property F_1_CP() As Long
 			Get

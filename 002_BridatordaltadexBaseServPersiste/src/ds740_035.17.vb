@@ -38,7 +38,7 @@ Partial Public Class ds740_035
       End Set
     End Property
     ''' <summary>
-    ''' VB picks the property by bridator argument list. TotPerdite_2_CP with no argument resolves to the
+    ''' VB picks the property by its argument list. TotPerdite_2_CP with no argument resolves to the
     ''' read/write form above, and TotPerdite_2_CP(True) resolves to this one. Both call
     ''' GetFieldlong on the same column, so this overload with False returns what the plain getter
     ''' returns.
@@ -53,7 +53,7 @@ Partial Public Class ds740_035
 #Region " intero() "
     ''' <summary>
     ''' The HContOrd, LM, Misura80, S9, PerdIll, S9Ill and TotPerdite names recur with different
-    ''' numeric infixes. Each infix maps to bridator own column, so changing one group's mapping does not
+    ''' numeric infixes. Each infix maps to its own column, so changing one group's mapping does not
     ''' carry over to the others.
     ''' </summary>
     Public Property [HContOrd_3_CP]() As Int64

@@ -11,7 +11,7 @@ Partial Public Class ds740_035
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Each ...Column property returns the DataColumn held in bridator dc field, so callers and row
+        ''' Each ...Column property returns the DataColumn held in its dc field, so callers and row
         ''' accessors avoid name lookups in Columns. On a clone these fields refer to the clone's
         ''' columns only after InitVars has run there.
         ''' </summary>
@@ -1212,7 +1212,7 @@ Partial Public Class ds740_035
         ''' <summary>
         ''' MyBase.Clone makes a new instance of this type and copies the schema. Private fields of
         ''' that instance are not copied from this table. InitVars therefore runs on the copy, after
-        ''' the columns exist, so bridator column properties work against bridator own columns and not this
+        ''' the columns exist, so its column properties work against its own columns and not this
         ''' table's.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
@@ -1288,7 +1288,7 @@ Partial Public Class ds740_035
         ''' through, so callers must test the result.
         ''' </summary>
         Public Function FindByKey(ByVal ChiavePadre As String, ByVal ChiaveCustom As String, ByVal Sys_NumArc As String) As _740_035Row
-            ' Each value is converted to bridator key column's type before comparing. A Nothing
+            ' Each value is converted to its key column's type before comparing. A Nothing
             ' argument is not matched by this lookup the way DBNull is.
             Return CType(Me.Rows.Find(New Object() {ChiavePadre, ChiaveCustom, Sys_NumArc}), _740_035Row)
         End Function
@@ -1319,7 +1319,7 @@ Partial Public Class ds740_035
         Public Property FLAG() As String
             Get
                 ' Me(column) reads the Current version of the field. On a row whose state is
-                ' Deleted, or a detached row after bridator values are cleared, that read throws before
+                ' Deleted, or a detached row after its values are cleared, that read throws before
                 ' GetFieldString runs.
                 Return GetFieldString(Me(Me.dt740_035.FLAGColumn), Me.dt740_035.FLAGColumn.ColumnName)
             End Get

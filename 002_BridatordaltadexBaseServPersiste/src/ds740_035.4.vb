@@ -100,7 +100,7 @@ Partial Public Class ds740_035
                 ' as well.
                 If "0|1".Contains(value.ToString()) = False Then
                     ' A rejected value only raises a modal message box, and the setter waits until
-                    ' the user closes it. The column keeps bridator previous value, and no exception or
+                    ' the user closes it. The column keeps its previous value, and no exception or
                     ' result reaches the caller, so the calling code cannot tell that the write
                     ' was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_S della tabella 740_035", value.ToString))
@@ -174,7 +174,7 @@ Partial Public Class ds740_035
         End Property
         ''' <summary>
         ''' This read-only overload reads the same column as S8Ecc1. VB allows a property to be
-        ''' overloaded on bridator parameters, so S8Ecc1 and S8Ecc1(True) coexist, and writing goes only
+        ''' overloaded on its parameters, so S8Ecc1 and S8Ecc1(True) coexist, and writing goes only
         ''' through the parameterless form.
         ''' </summary>
         Public ReadOnly Property S8Ecc1(ByVal bolNegative As Boolean) As Long
@@ -290,7 +290,7 @@ Partial Public Class ds740_035
         End Property
         ''' <summary>
         ''' If this column is renamed on the table, it must be renamed here in both getters. Each
-        ''' getter reads the column object and bridator ColumnName separately.
+        ''' getter reads the column object and its ColumnName separately.
         ''' </summary>
         Public ReadOnly Property S8NoLimit(ByVal bolNegative As Boolean) As Long
             Get

@@ -54,7 +54,7 @@ Partial Public Class ds740_035
         End Property
 
         ''' <summary>
-        ''' PerdIll and PerdIllLM are separate columns, and each has bridator own property and get_
+        ''' PerdIll and PerdIllLM are separate columns, and each has its own property and get_
         ''' method.
         ''' </summary>
         Public Overloads Property PerdIll() As Int64
@@ -85,13 +85,13 @@ Partial Public Class ds740_035
                 ' Only 0 and 1 pass. The test is a substring match on "0|1", and no other Short
                 ' renders as "0", "1" or a longer piece of that string, so 10 and -1 are both
                 ' rejected. Adding a code means editing this string, and a multi-digit code can
-                ' let bridator own digits through: with "0|1|12", the value 2 would also pass.
+                ' let its own digits through: with "0|1|12", the value 2 would also pass.
                 If Not "0|1".Contains(Value.ToString()) Then
                     ' A rejected value is reported through a modal message box, so this setter
                     ' waits for the user and needs an interactive session. No exception reaches
                     ' the caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna UtiPerd_LM della tabella 740_035", Value.ToString()))
-                    ' Leaving here skips the write, so the column keeps bridator previous value. The
+                    ' Leaving here skips the write, so the column keeps its previous value. The
                     ' caller gets no signal from the setter that the assignment was dropped.
                     Exit Property
                 End If
@@ -338,7 +338,7 @@ Partial Public Class ds740_035
         End Property
 
         ''' <summary>
-        ''' ReddEse_RE and ReddEseC5_RE are distinct columns. Each setter writes only bridator own
+        ''' ReddEse_RE and ReddEseC5_RE are distinct columns. Each setter writes only its own
         ''' column, and nothing here keeps the two in sync.
         ''' </summary>
         Public Overloads Property ReddEse_RE() As Int64

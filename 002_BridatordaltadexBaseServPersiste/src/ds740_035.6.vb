@@ -8,12 +8,12 @@ Partial Public Class ds740_035
 
         ''' <summary>
         ''' Each figure is exposed twice under one name: this read/write form and a read-only form
-        ''' that takes bolNegative. Writes go only through this form, and bridator getter always passes
+        ''' that takes bolNegative. Writes go only through this form, and its getter always passes
         ''' False as the negative-value flag.
         ''' </summary>
         Public Property LMAut_1() As Int64
             Get
-                ' The cell value, bridator column name and the flag all go to GetFieldlong. Any
+                ' The cell value, its column name and the flag all go to GetFieldlong. Any
                 ' handling of DBNull or of negative figures therefore lives in the base class and
                 ' is the same for every column of this row.
                 Return MyBase.GetFieldlong(Me(Me.dt740_035.LMAut_1Column), Me.dt740_035.LMAut_1Column.ColumnName, False)
@@ -33,7 +33,7 @@ Partial Public Class ds740_035
         ''' </summary>
         Public ReadOnly Property LMAut_1(ByVal bolNegative As Boolean) As Int64
             Get
-                ' bolNegative is forwarded unchanged; this row applies no sign rule of bridator own.
+                ' bolNegative is forwarded unchanged; this row applies no sign rule of its own.
                 Return MyBase.GetFieldlong(Me(Me.dt740_035.LMAut_1Column), Me.dt740_035.LMAut_1Column.ColumnName, bolNegative)
             End Get
         End Property
@@ -89,7 +89,7 @@ Partial Public Class ds740_035
         End Property
 
         ''' <summary>
-        ''' TotPerditeAut_1 is bridator own stored column with an independent setter. Nothing in this row
+        ''' TotPerditeAut_1 is its own stored column with an independent setter. Nothing in this row
         ''' recomputes it from the other figures of period 1, so a caller that changes a component
         ''' must update the total as well.
         ''' </summary>
@@ -173,7 +173,7 @@ Partial Public Class ds740_035
         End Property
 
         ''' <summary>
-        ''' As with period 1, this total is written only by bridator own setter and is not derived from
+        ''' As with period 1, this total is written only by its own setter and is not derived from
         ''' the period 2 figures.
         ''' </summary>
         Public Property TotPerditeAut_2() As Int64

@@ -166,7 +166,7 @@ Partial Public Class ds740_035
                 ' cannot form an unintended match.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A rejected value raises no exception. The user sees a modal message box, the
-                    ' setter returns, and the column keeps bridator previous content. Callers therefore
+                    ' setter returns, and the column keeps its previous content. Callers therefore
                     ' cannot tell from the call itself that nothing was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna UtiPerdImpr_LM della tabella 740_035", value.ToString))
                 Else
@@ -181,7 +181,7 @@ Partial Public Class ds740_035
         ''' <summary>
         ''' PerdImprLM_1 to PerdImprLM_5 share one shape and differ only in the column they use. A
         ''' new slot needs both properties of the pair and a matching column on the table, because
-        ''' each accessor names bridator column on dt740_035 directly.
+        ''' each accessor names its column on dt740_035 directly.
         ''' </summary>
         Public Property PerdImprLM_1 As Long
             Get

@@ -25,7 +25,7 @@ Partial Public Class ds740_035
         ''' <summary>
         ''' This overload is ReadOnly. Writes to the column always go through the parameterless
         ''' property, whatever flag a reader used. The flag is forwarded to GetFieldlong unchanged,
-        ''' and this property does no handling of bridator own.
+        ''' and this property does no handling of its own.
         ''' </summary>
         Public Overloads ReadOnly Property NoLimitS284c14(ByVal bolNegative As Boolean) As Int64
             Get
@@ -36,7 +36,7 @@ Partial Public Class ds740_035
         End Property
         ''' <summary>
         ''' The same pair pattern repeats for every column that follows. Only the column object and
-        ''' bridator name change, and each property uses bridator own column for both the value and the name.
+        ''' its name change, and each property uses its own column for both the value and the name.
         ''' Copying a pair to add a column means changing all four references together; a mismatch
         ''' would read one column and label it with another.
         ''' </summary>

@@ -13,7 +13,7 @@ Partial Public Class ds740_035
         ''' </summary>
         Public ReadOnly Property S284c8_4(ByVal bolNegative As Boolean) As Long
             Get
-                ' The row is indexed by the DataColumn object, not by bridator name. The value read
+                ' The row is indexed by the DataColumn object, not by its name. The value read
                 ' therefore stays tied to this table's column even if ColumnName is changed, and
                 ' the name travels only as an argument to GetFieldlong.
                 Return Me.GetFieldlong(Me(Me.dt740_035.S284c8_4Column), Me.dt740_035.S284c8_4Column.ColumnName, bolNegative)
@@ -41,7 +41,7 @@ Partial Public Class ds740_035
         End Property
         
         ''' <summary>
-        ''' VB lets a property be overloaded by bridator parameter list. S9_4 with no argument can be
+        ''' VB lets a property be overloaded by its parameter list. S9_4 with no argument can be
         ''' read and written, while S9_4(bolNegative) is read-only. An assignment must therefore use
         ''' the form without an argument, and the flagged form is not accepted as an assignment
         ''' target.
@@ -154,7 +154,7 @@ Partial Public Class ds740_035
         Public Property F_5() As Long
             Get
                 ' The accessors for the _5 amounts follow the same pattern as the _4 ones, and
-                ' each suffix reads and writes bridator own column. A value set under one suffix is
+                ' each suffix reads and writes its own column. A value set under one suffix is
                 ' never visible under another.
                 Return Me.GetFieldlong(Me(Me.dt740_035.F_5Column), Me.dt740_035.F_5Column.ColumnName, False)
             End Get

@@ -198,7 +198,7 @@ Public Class ds740_036 : Inherits DataSetBase
    Private Sub InitClass()
 			dcFLAG = New DataColumn("FLAG", System.Type.GetType("System.String"), Nothing, System.Data.MappingType.Element)
 			' MaxLength is enforced on assignment, so a longer value throws ArgumentException. For
-			' example, a 7-character DatVar fails against bridator limit of 6.
+			' example, a 7-character DatVar fails against its limit of 6.
 			dcFLAG.MaxLength = 1
 			MyBase.Columns.Add(dcFLAG)
 			dcDatVar = New DataColumn("DatVar", System.Type.GetType("System.String"), Nothing, System.Data.MappingType.Element)

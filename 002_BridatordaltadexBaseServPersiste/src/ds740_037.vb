@@ -91,7 +91,7 @@ Public Class ds740_037
 
   Public Overrides Function Clone() As System.Data.DataSet
     ' InitVars rebinds the typed field to the table that belongs to the clone, so _740_037 on the
-    ' clone returns bridator own table.
+    ' clone returns its own table.
     Dim cln As ds740_037 = CType(MyBase.Clone, ds740_037)
     cln.InitVars()
     Return cln
@@ -215,7 +215,7 @@ Public Class ds740_037
       ' NoNullAllowedException.
       Me.dcSys_NumDic.AllowDBNull = False
       MyBase.Columns.Add(Me.dcSys_NumDic)
-      ' A VB upper bound of 4 gives five elements. FindByKey passes bridator values in this same order.
+      ' A VB upper bound of 4 gives five elements. FindByKey passes its values in this same order.
       Dim pk740_037(4) As DataColumn
       pk740_037(0) = Me.dcChiavePadreDic
       pk740_037(1) = Me.dcChiavePadreCustom
@@ -322,7 +322,7 @@ Public Class ds740_037
 End Function
 
     ''' <summary>
-    ''' The new row is detached and gets bridator auto-increment identity, but it is not in the table
+    ''' The new row is detached and gets its auto-increment identity, but it is not in the table
     ''' until Add_740_037Row.
     ''' </summary>
     Public Function New_740_037Row() As _740_037Row

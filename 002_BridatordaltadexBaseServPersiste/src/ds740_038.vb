@@ -59,7 +59,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
   End Sub
 
   ''' <summary>
-  ''' Re-points the cached table field and bridator column fields at the objects currently in Tables. If
+  ''' Re-points the cached table field and its column fields at the objects currently in Tables. If
   ''' the table is missing, the field stays Nothing and the _740_038 property returns Nothing.
   ''' </summary>
   Friend Sub InitVars()
@@ -227,7 +227,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Sub
 
     ''' <summary>
-    ''' Rebinds every column field by name. A name missing from the current schema leaves bridator field
+    ''' Rebinds every column field by name. A name missing from the current schema leaves its field
     ''' Nothing, and the matching row property then fails when used.
     ''' </summary>
     Friend Sub InitVars()
@@ -1113,7 +1113,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       Set(ByVal Value As Short)
         ' Setters bound to a combo check the value against a pipe-separated list of allowed codes,
         ' here 0, 1 and 2. When the check fails, the user sees a message box and the field keeps
-        ' bridator previous value. No exception reaches the caller, so code that sets several fields in
+        ' its previous value. No exception reaches the caller, so code that sets several fields in
         ' a row continues after a rejected one.
         If (Not "0|1|2".Contains(Value.ToString)) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_038", Value.ToString))

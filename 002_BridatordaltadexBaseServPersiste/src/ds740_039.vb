@@ -93,7 +93,7 @@ Public Class ds740_039
 	Public Overrides Function Clone() As System.Data.DataSet
 		Dim oDs As ds740_039
 		' MyBase.Clone creates new table and column objects. InitVars points this instance's
-		' cached fields at them, so the clone's _740_039 property refers to bridator own table.
+		' cached fields at them, so the clone's _740_039 property refers to its own table.
 		oDs = CType(MyBase.Clone, ds740_039)
 		oDs.InitVars()
 		Return oDs
@@ -124,7 +124,7 @@ Public Class ds740_039
 #Region " Costruzione e Inizializzazione "
         ''' <summary>
         ''' Both constructors must set the same persistence values. The second one skips InitClass
-        ''' because bridator columns come from a schema merge.
+        ''' because its columns come from a schema merge.
         ''' </summary>
         Friend Sub New()
             MyBase.New("740_039")
@@ -340,7 +340,7 @@ Public Class ds740_039
 
         ' Add new row (017)
         Public Function New_740_039Row() As _740_039Row
-            ' The row is detached and already holds bridator Sys_Identity from the auto-increment. It
+            ' The row is detached and already holds its Sys_Identity from the auto-increment. It
             ' joins the table only through Add_740_039Row.
             Return CType(MyBase.NewRow, _740_039Row)
         End Function
@@ -359,7 +359,7 @@ Public Class ds740_039
         End Sub
 
         ''' <summary>
-        ''' Shadows the base enumerator so that For Each over the table yields bridator rows, deleted
+        ''' Shadows the base enumerator so that For Each over the table yields its rows, deleted
         ''' ones included.
         ''' </summary>
         Public Shadows Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
@@ -410,7 +410,7 @@ Public Class ds740_039
         Public Property FLAG() As System.String
             Get
                 ' After reading, obj is assigned back to the column, so every getter here is also
-                ' a column assignment, with bridator events and constraints. The setters follow the
+                ' a column assignment, with its events and constraints. The setters follow the
                 ' same read, change, write-back sequence.
                 Dim obj As Object = Me.Item(dt740_039.FLAGColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.FLAGColumn.ColumnName)

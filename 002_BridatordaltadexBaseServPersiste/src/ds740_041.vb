@@ -47,7 +47,7 @@ Public Class ds740_041
             MyBase.EnforceConstraints = ds.EnforceConstraints
             ' This merge must follow the Tables.Add above. The empty typed table is then
             ' filled with the schema's columns through MissingSchemaAction.Add, instead of a
-            ' plain DataTable being created in bridator place.
+            ' plain DataTable being created in its place.
             MyBase.Merge(ds, False, Data.MissingSchemaAction.Add)
             ' InitVars runs only after Merge, because the column fields can be bound only once
             ' the columns exist. Running it earlier would leave every typed accessor holding
@@ -127,7 +127,7 @@ Public Class ds740_041
         Return obj
     End Function
     ''' <summary>
-    ''' This is the typed table for section 740_041. Bridator columns exist only after InitClass or
+    ''' This is the typed table for section 740_041. Its columns exist only after InitClass or
     ''' InitVars has run.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -265,7 +265,7 @@ Public Class ds740_041
             dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(dcSys_NumDic)
             ' The last argument True makes these five columns the table's primary key, and
-            ' Rows.Find in FindByKey depends on that. FindByKey must pass bridator values in this
+            ' Rows.Find in FindByKey depends on that. FindByKey must pass its values in this
             ' same column order. Because Sys_Identity is auto-numbered, two rows with equal
             ' parent, custom and archive keys still differ. With EnforceConstraints on, adding
             ' a duplicate five-part key throws ConstraintException.
@@ -472,7 +472,7 @@ Public Class ds740_041
     End Class
 
     ''' <summary>
-    ''' This is the typed row. Bridator properties read and write through the column objects cached
+    ''' This is the typed row. Its properties read and write through the column objects cached
     ''' on the owning table.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -8,7 +8,7 @@ Partial Public Class ds740_042
 
 #Region " Column _740_042DataTable.FLAGColumn "
         ''' <summary>
-        ''' Each column accessor returns the DataColumn stored in bridator field, not a lookup by name,
+        ''' Each column accessor returns the DataColumn stored in its field, not a lookup by name,
         ''' so it returns whatever that field holds on this instance. The row properties reach their
         ''' cells through these accessors.
         ''' </summary>
@@ -2066,7 +2066,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' Overridden so callers get the typed table back, with bridator column accessors set up on the
+        ''' Overridden so callers get the typed table back, with its column accessors set up on the
         ''' copy rather than shared with this table.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable

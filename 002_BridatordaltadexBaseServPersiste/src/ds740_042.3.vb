@@ -61,7 +61,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' Provenienza is a Short with no range check in bridator setter, unlike the coded fields
+        ''' Provenienza is a Short with no range check in its setter, unlike the coded fields
         ''' further down. Any Short value is written as given.
         ''' </summary>
         Public Property Provenienza() As Short
@@ -131,7 +131,7 @@ Partial Public Class ds740_042
 
         ''' <summary>
         ''' Each lettered group (L1, L1B, L1C, L1D, L1E) opens with a Tipo code limited to 0 through
-        ''' 11. Bridator Uti, Red and Rit amounts follow as Long columns.
+        ''' 11. Its Uti, Red and Rit amounts follow as Long columns.
         ''' </summary>
         Public Property L1Tipo() As Short
             Get
@@ -146,7 +146,7 @@ Partial Public Class ds740_042
                 ' list holding only "0|12" would let 1 and 2 through.
                 If "0|1|2|3|4|5|6|7|8|9|10|11".Contains(Value.ToString) = False Then
                     ' The message names the column and table so the user can tell which combo held
-                    ' the rejected value. The row keeps bridator previous value.
+                    ' the rejected value. The row keeps its previous value.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna L1Tipo della tabella 740_042", Value.ToString))
                 Else
                     Me.SetField(Me(Me.dt740_042.L1TipoColumn), Value, _
@@ -229,7 +229,7 @@ Partial Public Class ds740_042
 
         ''' <summary>
         ''' The L1B type code repeats the 0 to 11 substring rule of L1Tipo. Keep the lists identical
-        ''' if the allowed codes change, because each setter carries bridator own copy of the string.
+        ''' if the allowed codes change, because each setter carries its own copy of the string.
         ''' </summary>
         Public Property L1BTipo() As Short
             Get
@@ -303,7 +303,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' The L1C type code has the same rule and bridator own copy of the list. A rejected value is
+        ''' The L1C type code has the same rule and its own copy of the list. A rejected value is
         ''' reported and never stored.
         ''' </summary>
         Public Property L1CTipo() As Short
@@ -378,7 +378,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' The L1D type code repeats the rule. Bridator amounts below follow the same default-False
+        ''' The L1D type code repeats the rule. Its amounts below follow the same default-False
         ''' getter plus flag overload pattern.
         ''' </summary>
         Public Property L1DTipo() As Short
@@ -451,7 +451,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' The L1E type code has the same 0 to 11 rule, again with bridator own copy of the list string.
+        ''' The L1E type code has the same 0 to 11 rule, again with its own copy of the list string.
         ''' </summary>
         Public Property L1ETipo() As Short
             Get
@@ -471,7 +471,7 @@ Partial Public Class ds740_042
         End Property
 
         ''' <summary>
-        ''' L1EUti follows the amount pattern of the other groups. Bridator getter passes bolNegative =
+        ''' L1EUti follows the amount pattern of the other groups. Its getter passes bolNegative =
         ''' False.
         ''' </summary>
         Public Property L1EUti() As Long

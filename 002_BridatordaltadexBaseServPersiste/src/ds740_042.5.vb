@@ -239,7 +239,7 @@ Partial Public Class ds740_042
       End Get
     End Property
     ''' <summary>
-    ''' Unlike the amount columns, this one is read as Int16 with no bolNegative overload. Bridator
+    ''' Unlike the amount columns, this one is read as Int16 with no bolNegative overload. Its
     ''' setter is the only one here that limits the value to fixed choices.
     ''' </summary>
     Public Property L10CS() As Int16
@@ -249,7 +249,7 @@ Partial Public Class ds740_042
       End Get
       Set(ByVal Value As Int16)
         ' The check is a substring test on the text "0|1|2", not a list lookup. Because the value
-        ' is an Int16, bridator text is only digits with an optional minus sign, so only 0, 1 and 2
+        ' is an Int16, its text is only digits with an optional minus sign, so only 0, 1 and 2
         ' pass; 10, 12 and -1 are rejected. If a choice is added here, keep every allowed value
         ' out of being a substring of another, or this test will admit extra values.
         If "0|1|2".Contains(Value.ToString) = False Then
@@ -335,7 +335,7 @@ Partial Public Class ds740_042
       End Get
     End Property
     ''' <summary>
-    ''' This total has no bolNegative overload, so it is read only in bridator stored form. Bridator setter
+    ''' This total has no bolNegative overload, so it is read only in its stored form. Its setter
     ''' stores whatever it is given and does not recompute the value from the other lines of the
     ''' row.
     ''' </summary>

@@ -76,7 +76,7 @@ Partial Public Class ds740_042
 
 
         ''' <summary>
-        ''' Option code stored as Short. The setter writes only values found in bridator allowed list.
+        ''' Option code stored as Short. The setter writes only values found in its allowed list.
         ''' Any other value leaves the column as it was.
         ''' </summary>
         Public Property SoggPrev() As Short
@@ -195,7 +195,7 @@ Partial Public Class ds740_042
 
         ''' <summary>
         ''' The block starting here repeats the first group of amounts and codes for the B columns.
-        ''' Each property reads and writes bridator own B column, so the two groups are stored
+        ''' Each property reads and writes its own B column, so the two groups are stored
         ''' independently.
         ''' </summary>
         Public Property L15BPunto4CU_M() As Long
@@ -272,7 +272,7 @@ Partial Public Class ds740_042
             End Get
             Set(ByVal Value As Short)
                 ' If this list changes, keep it in step with SoggPrev's list when both columns
-                ' must accept the same codes. Each setter checks only bridator own constant.
+                ' must accept the same codes. Each setter checks only its own constant.
                 Const strElencoValidi As String = "0|1"
                 If strElencoValidi.Contains(Value.ToString()) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SoggPrevB della tabella 740_042", Value.ToString))

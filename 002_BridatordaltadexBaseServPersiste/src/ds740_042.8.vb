@@ -7,7 +7,7 @@ Partial Public Class ds740_042
 
 
         ''' <summary>
-        ''' Coded field: the setter only stores the values listed in bridator check, while the getter
+        ''' Coded field: the setter only stores the values listed in its check, while the getter
         ''' returns whatever the column already holds.
         ''' </summary>
         Public Property L26_ReddCassPrev() As Short
@@ -15,10 +15,10 @@ Partial Public Class ds740_042
                 Return Me.GetFieldShort(Me(Me.dt740_042.L26_ReddCassPrevColumn), Me.dt740_042.L26_ReddCassPrevColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
-                ' The value is accepted only when bridator decimal text appears somewhere in this
+                ' The value is accepted only when its decimal text appears somewhere in this
                 ' string. The string holds single digits separated by "|", and a Short's text
                 ' never contains "|", so only 0, 1, 2, 3 and 4 pass. For example, 12 fails because
-                ' the string holds "1|2", not "12", and -1 fails on bridator minus sign.
+                ' the string holds "1|2", not "12", and -1 fails on its minus sign.
                 If "0|1|2|3|4".Contains(value.ToString) Then
                     Me.SetField(Me(Me.dt740_042.L26_ReddCassPrevColumn), value, Me.dt740_042.L26_ReddCassPrevColumn.ColumnName)
                 Else

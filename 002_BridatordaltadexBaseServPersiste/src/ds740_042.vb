@@ -114,7 +114,7 @@ Partial Public Class ds740_042
         Friend Sub New()
             MyBase.New("740_042")
             InitClass()
-            ' These settings tie the table to bridator yearly database. They are repeated in the other
+            ' These settings tie the table to its yearly database. They are repeated in the other
             ' constructor and must be kept in step with it.
             NomeDatabase = "BNSTUDIO-2025"
             YearForDbUnico = "2025"

@@ -35,7 +35,7 @@ Public Class ds740_043
             ' The schema is read into a scratch DataSet that has no rows, so the Merge below
             ' brings over columns and constraints only.
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
-            ' The typed table is added empty before the merge, so Merge fills bridator columns into
+            ' The typed table is added empty before the merge, so Merge fills its columns into
             ' this instance instead of adding a plain DataTable under the same name. If the schema
             ' has no "740_043" table, no typed table is created and _740_043 returns Nothing.
             If ds.Tables("740_043") IsNot Nothing Then
@@ -127,7 +127,7 @@ Public Class ds740_043
     Public Overrides Function Clone() As DataSet
         Dim copy As ds740_043 = DirectCast(MyBase.Clone(), ds740_043)
         ' MyBase.Clone builds the copy's tables itself, so the copy's field is rebound here to the
-        ' table in bridator own Tables collection. Otherwise _740_043 on the copy would not return the
+        ' table in its own Tables collection. Otherwise _740_043 on the copy would not return the
         ' copy's table.
         copy.InitVars()
         Return copy
@@ -135,7 +135,7 @@ Public Class ds740_043
 #End Region
 
     ''' <summary>
-    ''' Typed table for 740_043. Bridator column fields are bound by InitClass for a new table, or by
+    ''' Typed table for 740_043. Its column fields are bound by InitClass for a new table, or by
     ''' InitVars for a table built from a schema or a clone.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -618,7 +618,7 @@ Public Class ds740_043
 
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_043DataTable = CType(MyBase.Clone, _740_043DataTable)
-            ' The clone has bridator own DataColumn objects. Without this rebinding the column fields
+            ' The clone has its own DataColumn objects. Without this rebinding the column fields
             ' would still point at columns that are not the clone's, and row accessors on the
             ' clone would fail when they index by column.
             cln.InitVars()
@@ -670,7 +670,7 @@ Public Class ds740_043
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the base class, and the coded
+    ''' Typed row. Each property reads and writes its column through the base class, and the coded
     ''' setters Calc_CE and CredIndir refuse values outside their lists.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _

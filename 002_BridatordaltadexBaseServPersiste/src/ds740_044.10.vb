@@ -172,7 +172,7 @@ Partial Public Class _740_044Row
 #Region "Situazione"
 
         ''' <summary>
-        ''' Situazione is the only property in this row that checks bridator value before storing it.
+        ''' Situazione is the only property in this row that checks its value before storing it.
         ''' </summary>
         Public Property Situazione() As Int16
             Get
@@ -207,7 +207,7 @@ Partial Public Class _740_044Row
 #Region "AV_CreFondC1"
 
         ''' <summary>
-        ''' Each C1 and C2 pair maps to two distinct columns. Setting one leaves bridator partner as it
+        ''' Each C1 and C2 pair maps to two distinct columns. Setting one leaves its partner as it
         ''' was.
         ''' </summary>
         Public Property AV_CreFondC1() As Int64
@@ -461,7 +461,7 @@ Partial Public Class _740_044Row
 
         ''' <summary>
         ''' AV_AccTrasC1 and AV_AccTrasC2 use the same pattern, with the bolNegative overload
-        ''' passing bridator flag through unchanged.
+        ''' passing its flag through unchanged.
         ''' </summary>
         Public Property AV_AccTrasC1() As Int64
             Get

@@ -15,7 +15,7 @@ Partial Public Class ds740_044
     ''' </summary>
     Public Property PerditeComp_c3_Ires() As Long
       Get
-        ' The column object picks the cell, and bridator ColumnName is passed to the base class as
+        ' The column object picks the cell, and its ColumnName is passed to the base class as
         ' well. Renaming a column in the table definition changes the name that GetFieldlong and
         ' SetField receive.
         Return MyBase.GetFieldlong(Me(dt740_044.PerditeComp_c3_IresColumn), dt740_044.PerditeComp_c3_IresColumn.ColumnName, False)

@@ -133,7 +133,7 @@ Partial Public Class ds740_044
                 ' optional minus sign, and no two-character piece of this string is all digits. So
                 ' only 0, 1 and 2 match. For example, 12 and -1 are refused, and 1 is accepted.
                 If Not ("0|1|2").Contains(Value.ToString) Then
-                    ' A refused value only shows a message box. The column keeps bridator previous
+                    ' A refused value only shows a message box. The column keeps its previous
                     ' value and no exception is raised, so a caller cannot tell from the setter
                     ' that nothing was stored. This also means the setter needs an interactive
                     ' session to run.

@@ -250,7 +250,7 @@ Partial Public Class ds740_044
             End Get
             Set(ByVal Value As Short)
                 ' Invalid codes do not throw. The setter shows a modal message box and returns
-                ' without writing, so the column keeps bridator previous value. A caller that needs to
+                ' without writing, so the column keeps its previous value. A caller that needs to
                 ' know whether the value was stored must read it back.
                 Dim bolFind As Boolean
                 ' This is a substring test on the literal list. Single digits are separated by
@@ -373,7 +373,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This total has only the read-write property, so bridator reads always pass False to
+        ''' This total has only the read-write property, so its reads always pass False to
         ''' GetFieldlong.
         ''' </summary>
         Public Property TotRettPerdCred() As Long

@@ -361,7 +361,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' G35c5Man and G35c5 are separate fields, and each must be read through bridator own property.
+        ''' G35c5Man and G35c5 are separate fields, and each must be read through its own property.
         ''' </summary>
         Public ReadOnly Property G35c5ManColumn() As DataColumn
             Get
@@ -472,7 +472,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' From here on, each _Ires property returns bridator own field, separate from the one named
+        ''' From here on, each _Ires property returns its own field, separate from the one named
         ''' without the suffix. A value set through one is not read back through the other.
         ''' </summary>
         Public ReadOnly Property DifferenzaRid_IresColumn() As DataColumn
@@ -578,7 +578,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This name starts with RedPerd, while bridator counterpart ReddPerd_EncSpPfColumn starts with
+        ''' This name starts with RedPerd, while its counterpart ReddPerd_EncSpPfColumn starts with
         ''' ReddPerd. The two names cannot be derived from each other by adding a suffix.
         ''' </summary>
         Public ReadOnly Property RedPerd_EncSpPf_IresColumn() As DataColumn
@@ -600,7 +600,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This name ends in _Ire, not _Ires like bridator neighbours. Code that builds the name from
+        ''' This name ends in _Ire, not _Ires like its neighbours. Code that builds the name from
         ''' the non-suffixed property plus "_Ires" will not find it.
         ''' </summary>
         Public ReadOnly Property ConPerdNoCompIll_IreColumn() As DataColumn
@@ -1111,7 +1111,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This name ends in SopravvAttiv, while bridator CP6_ partner ends in SopravvAttive. The pair
+        ''' This name ends in SopravvAttiv, while its CP6_ partner ends in SopravvAttive. The pair
         ''' cannot be matched by appending a prefix alone.
         ''' </summary>
         Public ReadOnly Property CalcCP6_SopravvAttivColumn() As DataColumn
@@ -1163,7 +1163,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This name ends in SopravvPassi, while bridator CP6_ partner ends in SopravvPassive.
+        ''' This name ends in SopravvPassi, while its CP6_ partner ends in SopravvPassive.
         ''' </summary>
         Public ReadOnly Property CalcCP6_SopravvPassiColumn() As DataColumn
             Get
@@ -1214,7 +1214,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This is the only CalcCP7_ property; bridator partner is CP7_ReddMinColumn, which returns a
+        ''' This is the only CalcCP7_ property; its partner is CP7_ReddMinColumn, which returns a
         ''' separate field.
         ''' </summary>
         Public ReadOnly Property CalcCP7_ReddMinColumn() As DataColumn
@@ -1484,10 +1484,10 @@ Partial Public Class ds740_044
         Inherits DataRowBase
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
-            ' The base constructor binds the row to bridator table through the builder. Me.Table is
+            ' The base constructor binds the row to its table through the builder. Me.Table is
             ' only usable after this call.
             MyBase.New(rb)
-            ' The owning table is cast once and kept, so each property below reaches bridator column
+            ' The owning table is cast once and kept, so each property below reaches its column
             ' without casting Me.Table again. The constructor is Friend and takes a
             ' DataRowBuilder, which only ADO.NET's row creation can supply. Callers therefore get
             ' rows through New_740_044Row and never construct them directly.

@@ -27,7 +27,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' VB tells this property apart from the one above only by bridator Boolean parameter. A second
+        ''' VB tells this property apart from the one above only by its Boolean parameter. A second
         ''' overload with the same name and a single Boolean parameter would not compile.
         ''' </summary>
         Public ReadOnly Property VarAumVal17(ByVal bolNegative As Boolean) As Long
@@ -195,7 +195,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' The component is stored as bridator own column and is set independently of TotAltriCompPos
+        ''' The component is stored as its own column and is set independently of TotAltriCompPos
         ''' below.
         ''' </summary>
         Public Property AltriCompPosDivSucc() As Long
@@ -214,7 +214,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This total is a stored column like any other. Nothing in this class adds up bridator
+        ''' This total is a stored column like any other. Nothing in this class adds up its
         ''' components, so whoever changes a component must also set the total.
         ''' </summary>
         Public Property TotAltriCompPos() As Long
@@ -401,7 +401,7 @@ Partial Public Class ds740_044
         ''' <summary>
         ''' The day count is a Short read through GetFieldShort, and unlike every Long amount it has
         ''' no bolNegative overload. A value must fit in -32,768 to 32,767. A larger Integer fails
-        ''' in bridator conversion to Short before SetField runs.
+        ''' in its conversion to Short before SetField runs.
         ''' </summary>
         Public Property NumGGIta() As Short
             Get

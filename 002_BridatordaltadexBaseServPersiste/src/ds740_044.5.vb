@@ -34,7 +34,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This overload differs from the property above only by bridator parameter and is
+        ''' This overload differs from the property above only by its parameter and is
         ''' read-only, so assigning through SpeDedParziale(True) does not compile. Writes go
         ''' through the parameterless form.
         ''' </summary>
@@ -120,7 +120,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' SpeAlbDed has bridator own column and is not derived from SpeAlb in this class, so the
+        ''' SpeAlbDed has its own column and is not derived from SpeAlb in this class, so the
         ''' two can disagree unless callers keep them in step.
         ''' </summary>
         Public Property SpeAlbDed() As Long
@@ -369,7 +369,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' The total is read from bridator own column rather than summed from CompNegDivAltriPF and
+        ''' The total is read from its own column rather than summed from CompNegDivAltriPF and
         ''' CompNegDivAltAPF. Setting those two leaves this value unchanged until it is set as
         ''' well.
         ''' </summary>

@@ -23,7 +23,7 @@ Partial Public Class ds740_044
             Set(ByVal Value As Long)
                 ' The static type of Value picks the SetField overload at compile time: Long for
                 ' amounts, String for codes and Short for the IRAP flag. Changing a property's
-                ' type changes which helper runs. If SetField takes bridator first argument ByRef,
+                ' type changes which helper runs. If SetField takes its first argument ByRef,
                 ' Visual Basic writes the result back through the row indexer after the call. That
                 ' write-back would be lost if Me(column) were replaced by a local copy.
                 SetField(Me(dt740_044.AltriCompNegDivSuccColumn), Value, dt740_044.AltriCompNegDivSuccColumn.ColumnName)
@@ -31,7 +31,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' This overload differs from the property above only by bridator Boolean parameter. The flag
+        ''' This overload differs from the property above only by its Boolean parameter. The flag
         ''' goes to GetFieldlong unchanged, so AltriCompNegDivSucc(False) returns the same as
         ''' AltriCompNegDivSucc. Writes go through the parameterless property.
         ''' </summary>
@@ -59,7 +59,7 @@ Partial Public Class ds740_044
         ''' <summary>
         ''' Codes are strings read by GetFieldString, which takes no negative option, so no code
         ''' property has a Boolean overload. A VarDimCodNN and the VarDimValNN with the same number
-        ''' are separate columns. Each setter here writes only bridator own column, so code and value
+        ''' are separate columns. Each setter here writes only its own column, so code and value
         ''' must be set one by one.
         ''' </summary>
         Public Property VarDimCod02() As String
@@ -369,7 +369,7 @@ Partial Public Class ds740_044
 
         ''' <summary>
         ''' The flag is a Short read with GetFieldShort. Unlike the amounts it has no bolNegative
-        ''' overload, and bridator setter takes a Short, so a Long or Boolean value needs an explicit
+        ''' overload, and its setter takes a Short, so a Long or Boolean value needs an explicit
         ''' conversion under Option Strict.
         ''' </summary>
         Public Property FlagIrapVirtuale10() As Short

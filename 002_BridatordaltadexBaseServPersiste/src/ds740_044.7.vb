@@ -6,8 +6,8 @@ Partial Public Class ds740_044
 
         ''' <summary>
         ''' Code and value columns come in pairs sharing a numeric suffix. The suffixes are not
-        ''' consecutive, so each new pair needs bridator own VarDimCodNN and VarDimValNN columns in the
-        ''' table and bridator own accessors.
+        ''' consecutive, so each new pair needs its own VarDimCodNN and VarDimValNN columns in the
+        ''' table and its own accessors.
         ''' </summary>
         Public Property VarDimCod31() As String
             Get
@@ -35,7 +35,7 @@ Partial Public Class ds740_044
         End Property
 
         ''' <summary>
-        ''' Overloads the property above by bridator parameter. Being ReadOnly, it cannot be assigned, so
+        ''' Overloads the property above by its parameter. Being ReadOnly, it cannot be assigned, so
         ''' all writes go through the parameterless form.
         ''' </summary>
         Public ReadOnly Property VarDimVal31(ByVal bolNegative As Boolean) As Long

@@ -11,7 +11,7 @@ Partial Public Class ds740_044
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         ''' <summary>
         ''' Code fields are strings and, unlike the amounts, have no overload taking bolNegative.
-        ''' Each accessor passes both the cell, looked up by bridator DataColumn object, and that same
+        ''' Each accessor passes both the cell, looked up by its DataColumn object, and that same
         ''' column's name, so the value and the name always come from one column.
         ''' </summary>
         Public Overloads Property VarDimCod54() As String
@@ -19,7 +19,7 @@ Partial Public Class ds740_044
                 Return Me.GetFieldString(Me(Me.dt740_044.VarDimCod54Column), Me.dt740_044.VarDimCod54Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Writing a code leaves bridator paired VarDimVal54 untouched; the code and the amount
+                ' Writing a code leaves its paired VarDimVal54 untouched; the code and the amount
                 ' are separate columns and are set independently.
                 Me.SetField(Me(Me.dt740_044.VarDimCod54Column), Value, Me.dt740_044.VarDimCod54Column.ColumnName)
             End Set
@@ -116,7 +116,7 @@ Partial Public Class ds740_044
             End Get
         End Property
         ''' <summary>
-        ''' Code 99 follows 57 with the same accessor pattern. A further code needs bridator own column
+        ''' Code 99 follows 57 with the same accessor pattern. A further code needs its own column
         ''' in _740_044DataTable and the same trio here: code, plain amount and flagged amount.
         ''' </summary>
         Public Overloads Property VarDimCod99() As String
@@ -250,7 +250,7 @@ Partial Public Class ds740_044
         End Property
         ''' <summary>
         ''' ReddDetTOT is a stored column, not a sum worked out by this row. It changes only when
-        ''' assigned, so bridator value matches the other fields only if whoever writes them also writes
+        ''' assigned, so its value matches the other fields only if whoever writes them also writes
         ''' it.
         ''' </summary>
         Public Overloads Property ReddDetTOT() As Long
@@ -341,7 +341,7 @@ Partial Public Class ds740_044
         End Property
         ''' <summary>
         ''' ReddPart_c3a has only the read-write form, with no ReddPart_c3a(bolNegative) overload.
-        ''' Bridator getter always passes False, and callers cannot ask for the flagged read of this
+        ''' Its getter always passes False, and callers cannot ask for the flagged read of this
         ''' field through the row.
         ''' </summary>
         Public Overloads Property ReddPart_c3a() As Long

@@ -24,7 +24,7 @@ Partial Public Class ds740_044
                 Return Me.GetFieldlong(Me(Me.dt740_044.ReddPart_c3bColumn),Me.dt740_044.ReddPart_c3bColumn.ColumnName,False)
             End Get
             Set
-                ' The column object and bridator name are passed together, so both must name the same
+                ' The column object and its name are passed together, so both must name the same
                 ' column. When copying this block for another field, change both.
                 Me.SetField(Of Global.System.Int64)(Me(Me.dt740_044.ReddPart_c3bColumn), value, Me.dt740_044.ReddPart_c3bColumn.ColumnName)
             End Set
@@ -52,7 +52,7 @@ Partial Public Class ds740_044
         End Property
         
         ''' <summary>
-        ''' This property has a single form, so it is declared without Overloads. It takes bridator
+        ''' This property has a single form, so it is declared without Overloads. It takes its
         ''' setter argument explicitly as Int16, the same type the getter returns.
         ''' </summary>
         Public Property ReddPart_c3d() As Global.System.Int16

@@ -34,7 +34,7 @@ Partial Public Class ds740_044
 
             dcDatVar = New System.Data.DataColumn("DatVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' Text of up to 6 characters. Only the length is checked here, not the content or
-            ' bridator format.
+            ' its format.
             dcDatVar.MaxLength = 6
             Me.Columns.Add(dcDatVar)
 
@@ -109,7 +109,7 @@ Partial Public Class ds740_044
             dcComAt.MaxLength = 28
             Me.Columns.Add(dcComAt)
 
-            ' Held as text rather than a number, so a value such as 00123 keeps bridator leading
+            ' Held as text rather than a number, so a value such as 00123 keeps its leading
             ' zeros, which a numeric column would drop. Five characters at most.
             dcCapAt = New System.Data.DataColumn("CapAt", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcCapAt.MaxLength = 5
@@ -176,7 +176,7 @@ Partial Public Class ds740_044
             Me.Columns.Add(dcRicArt85_DedForf)
 
             ' A Short flag among Long amounts; the amount columns next to it are not tied to
-            ' bridator value by the table.
+            ' its value by the table.
             dcRicArt85_FlagDed = New System.Data.DataColumn("RicArt85_FlagDed", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcRicArt85_FlagDed)
 
@@ -264,12 +264,12 @@ Partial Public Class ds740_044
             ' Codes and amounts of this block are added as separate columns: each 2-character
             ' VarAumCodNN is followed by a Long column. For most numbers the amount column is
             ' VarAumValNN. Codes 03, 08, 09, 10 and 11 have no VarAumValNN; the column after
-            ' each of them carries bridator own name, such as AlloggiSociali. Code that builds the
+            ' each of them carries its own name, such as AlloggiSociali. Code that builds the
             ' amount column name from the code number must handle these cases.
             dcVarAumCod01 = New System.Data.DataColumn("VarAumCod01", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' Numbering is not contiguous. VarAum codes 05, 07, 18, 19, 20 and 23 have no
             ' columns, and VarDim codes 01, 18, 24, 25, 32, 33, 35, 39, 40, 46, 48, 51 and 52
-            ' have none. A loop over a numeric range must skip the missing numbers, or bridator
+            ' have none. A loop over a numeric range must skip the missing numbers, or its
             ' lookups by name fail.
             dcVarAumCod01.MaxLength = 2
             Me.Columns.Add(dcVarAumCod01)
@@ -586,7 +586,7 @@ Partial Public Class ds740_044
             dcNumAutoMoto = New System.Data.DataColumn("NumAutoMoto", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcNumAutoMoto)
 
-            ' DedAutoMoto is Decimal, unlike the Long deduction columns around it, so bridator
+            ' DedAutoMoto is Decimal, unlike the Long deduction columns around it, so its
             ' fraction survives until it is copied into a Long column.
             dcDedAutoMoto = New System.Data.DataColumn("DedAutoMoto", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcDedAutoMoto)
@@ -1131,14 +1131,14 @@ Partial Public Class ds740_044
             Me.Columns.Add(dcFiller02)
 
             ' The Short flag and the two Long amounts after it are independent stored values;
-            ' the DiCui column is not checked against bridator total here.
+            ' the DiCui column is not checked against its total here.
             dcFlagCredACEInn = New System.Data.DataColumn("FlagCredACEInn", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcFlagCredACEInn)
 
             dcCredACEInn = New System.Data.DataColumn("CredACEInn", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcCredACEInn)
 
-            ' Not checked against CredACEInn by the table; a part larger than bridator total is
+            ' Not checked against CredACEInn by the table; a part larger than its total is
             ' stored without complaint.
             dcCredACEInnDiCui = New System.Data.DataColumn("CredACEInnDiCui", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcCredACEInnDiCui)
@@ -1495,7 +1495,7 @@ Partial Public Class ds740_044
             Me.Columns.Add(dcErogLib_c2_Flag)
 
             ' These three columns are Decimal while the surrounding amounts are Long. A sum of
-            ' them written into a Long total loses bridator fraction by half-to-even rounding:
+            ' them written into a Long total loses its fraction by half-to-even rounding:
             ' 10.25 plus 0.25 gives 10.5, which is stored as 10.
             dcRicVendPrest = New System.Data.DataColumn("RicVendPrest", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcRicVendPrest)
@@ -1754,7 +1754,7 @@ Partial Public Class ds740_044
             ' three Columns.Add calls, since a constraint over a column that does not belong
             ' to this table is refused. A table holds only one primary-key constraint, and the
             ' name Uqc740_044 may appear only once in Constraints. Unless CaseSensitive is
-            ' turned on for the table or bridator DataSet, key strings that differ only in letter
+            ' turned on for the table or its DataSet, key strings that differ only in letter
             ' case count as equal: "a1" and "A1" in ChiaveCustom collide.
             Me.Constraints.Add(New System.Data.UniqueConstraint("Uqc740_044", New System.Data.DataColumn() {dcChiavePadre, dcChiaveCustom, dcSys_NumArc}, True))
         End Sub 'InitClass

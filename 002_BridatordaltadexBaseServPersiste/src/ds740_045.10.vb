@@ -28,7 +28,7 @@ Partial Public Class ds740_045
             ' runs.
             If Not " |M|F".Contains(value.ToString) Then
                ' A rejected value opens a modal message box and the setter returns without
-               ' writing. The column keeps bridator previous value, and the caller gets no exception or
+               ' writing. The column keeps its previous value, and the caller gets no exception or
                ' return flag to detect the rejection. This also ties the setter to an interactive
                ' session.
                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N6_Sesso della tabella 740_045", value.ToString))

@@ -14,7 +14,7 @@ Partial Public Class ds740_045
 
         ''' <summary>
         ''' Builds the whole schema of the table: 351 columns in a fixed order, then one four-column
-        ''' primary key. Every column passes Nothing as bridator expression, so every value is stored and
+        ''' primary key. Every column passes Nothing as its expression, so every value is stored and
         ''' none is computed. No total is recalculated when a partner share changes, and nothing
         ''' here checks that the shares add up to a total. The order of the Columns.Add calls sets
         ''' each column's ordinal, so any code that reads rows by index depends on it. Inserting a
@@ -82,7 +82,7 @@ Partial Public Class ds740_045
                                 , GetType(System.String) _
                                 , Nothing _
                                 , System.Data.MappingType.Element)
-            ' First key column, at most 4 characters. Bridator non-null rule comes from the primary
+            ' First key column, at most 4 characters. Its non-null rule comes from the primary
             ' key, not from AllowDBNull on this line.
             dcChiavePadreDic.MaxLength = 4
             ' Adds a primary key
@@ -116,7 +116,7 @@ Partial Public Class ds740_045
                                 , Nothing _
                                 , System.Data.MappingType.Element)
             ' Third key column, at most 3 characters. It is third in the constraint's column
-            ' array, which fixes bridator position in Rows.Find calls.
+            ' array, which fixes its position in Rows.Find calls.
             dcChiaveCustom.MaxLength = 3
             ' Adds a primary key
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
@@ -357,7 +357,7 @@ Partial Public Class ds740_045
                                         , Nothing _
                                         , System.Data.MappingType.Element)
             ' This column has no Tot prefix, but it sits in the totals block between TotQuoCre and
-            ' TotEccImp. Bridator partner counterpart is Nk_UtiCreLim.
+            ' TotEccImp. Its partner counterpart is Nk_UtiCreLim.
             Columns.Add(dcUtiCreLim)
 
 
@@ -486,7 +486,7 @@ Partial Public Class ds740_045
                                         , GetType(System.Int64) _
                                         , Nothing _
                                         , System.Data.MappingType.Element)
-            ' Last of the 19 totals. Adding a total here without also adding bridator share to all six
+            ' Last of the 19 totals. Adding a total here without also adding its share to all six
             ' partner blocks breaks the one-to-one layout between totals and partner amounts.
             Columns.Add(dcTotRedEffettCPB_Ires)
 
@@ -951,7 +951,7 @@ Partial Public Class ds740_045
                                         , GetType(System.Decimal) _
                                         , Nothing _
                                         , System.Data.MappingType.Element)
-            ' Decimal, like MaggAccCPB and TotQuoMaggAccCPB, so the partner's share keeps bridator
+            ' Decimal, like MaggAccCPB and TotQuoMaggAccCPB, so the partner's share keeps its
             ' fraction. All other per-partner amounts are Int64 and are rounded on assignment.
             Columns.Add(dcN1_QuoMaggAccCPB)
 
@@ -3175,7 +3175,7 @@ Partial Public Class ds740_045
                                         , GetType(System.Decimal) _
                                         , Nothing _
                                         , System.Data.MappingType.Element)
-            ' Decimal, added after the partner blocks, so bridator ordinal comes after every partner
+            ' Decimal, added after the partner blocks, so its ordinal comes after every partner
             ' column.
             Columns.Add(dcPerPart)
 
@@ -3186,8 +3186,8 @@ Partial Public Class ds740_045
                                         , Nothing _
                                         , System.Data.MappingType.Element)
             ' The company-level ACE is added here, far from TotACE in the totals block and from
-            ' Nk_ACE inside each partner block. Code that walks a company amount, bridator total and
-            ' bridator shares by ordinal would not find them next to each other.
+            ' Nk_ACE inside each partner block. Code that walks a company amount, its total and
+            ' its shares by ordinal would not find them next to each other.
             Columns.Add(dcACE)
 
             ' ..................... ReddEseZFU ...............
@@ -3206,10 +3206,10 @@ Partial Public Class ds740_045
                                         , GetType(System.Int64) _
                                         , Nothing _
                                         , System.Data.MappingType.Element)
-            ' From here on, each amount uses a grouped layout: the company value, then bridator total,
+            ' From here on, each amount uses a grouped layout: the company value, then its total,
             ' then the six partner shares N1 to N6, all next to each other. This is unlike the
             ' earlier amounts, whose shares are spread across the 46-column partner blocks. Code
-            ' that reads a partner's values by walking bridator block will not reach ReddAgeZES,
+            ' that reads a partner's values by walking its block will not reach ReddAgeZES,
             ' CredACEInn or RecAgeZES.
             Columns.Add(dcReddAgeZES)
 
@@ -3360,7 +3360,7 @@ Partial Public Class ds740_045
                                         , GetType(System.Int64) _
                                         , Nothing _
                                         , System.Data.MappingType.Element)
-            ' Total for the RecAgeZES group, stored and not recomputed from bridator six shares.
+            ' Total for the RecAgeZES group, stored and not recomputed from its six shares.
             Columns.Add(dcTotRecAgeZES)
 
             ' ..................... N1_RecAgeZES ...............

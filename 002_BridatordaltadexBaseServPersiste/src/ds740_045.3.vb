@@ -30,9 +30,9 @@ Partial Public Class ds740_045
 			End Set
 		End Property
 		''' <summary>
-		''' Reading with a flag is an overload of the same property, told apart only by bridator Boolean
+		''' Reading with a flag is an overload of the same property, told apart only by its Boolean
 		''' argument. It is read-only, so all writes go through the parameterless form. The flag is
-		''' passed straight to GetFieldlong, and this class adds no sign logic of bridator own.
+		''' passed straight to GetFieldlong, and this class adds no sign logic of its own.
 		''' </summary>
 		Public ReadOnly Property RedImpSostCPB(ByVal bolNegative As Boolean) As Long
 			Get
@@ -91,8 +91,8 @@ Partial Public Class ds740_045
 		'------------------------------------------------------
 		Public Property MaggAccCPB() As Decimal
 			Get
-				' Unlike most of bridator neighbours, this column is Decimal and is read with
-				' GetFieldDec. Bridator flagged overload must keep the same type and helper, because an
+				' Unlike most of its neighbours, this column is Decimal and is read with
+				' GetFieldDec. Its flagged overload must keep the same type and helper, because an
 				' overload that differed only in return type would not compile.
 				Return GetFieldDec(dt740_045.MaggAccCPBColumn)
 			End Get
@@ -350,7 +350,7 @@ Partial Public Class ds740_045
 		Public Property TotQuoMin_Ires() As Long
 			Get
 				' TotQuoMin_Ires pairs with TotQuoMin in the same way. Each setter writes only
-				' through bridator own column property.
+				' through its own column property.
 				Return GetFieldlong(dt740_045.TotQuoMin_IresColumn)
 			End Get
 

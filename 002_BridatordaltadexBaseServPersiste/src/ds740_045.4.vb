@@ -35,7 +35,7 @@ Partial Public Class ds740_045
         End Property
 
         ''' <summary>
-        ''' This read-only overload is picked when a Boolean argument is given. Bridator only
+        ''' This read-only overload is picked when a Boolean argument is given. Its only
         ''' difference from the parameterless getter is that it forwards bolNegative instead of
         ''' False. It has no setter, so writes always go through the parameterless property.
         ''' </summary>
@@ -67,7 +67,7 @@ Partial Public Class ds740_045
 
         ''' <summary>
         ''' The day count is a Short. GetFieldShort takes no bolNegative argument, so this is
-        ''' the only field here without a negative-reading overload, and bridator getter has nothing
+        ''' the only field here without a negative-reading overload, and its getter has nothing
         ''' to forward.
         ''' </summary>
         Public Property N1_GGPer() As Short
@@ -84,7 +84,7 @@ Partial Public Class ds740_045
         ''' <summary>
         ''' The Long fields from here on share one shape: the getter passes False, the overload
         ''' forwards bolNegative, and the setter writes the Long as given. A new field needs
-        ''' both the property and bridator overload to offer the same two readings.
+        ''' both the property and its overload to offer the same two readings.
         ''' </summary>
         Public Property N1_QuoImp() As Long
             Get
@@ -231,7 +231,7 @@ Partial Public Class ds740_045
 
         ''' <summary>
         ''' This is a column separate from N1_QuoMin. As with the other _Ires pair, each setter
-        ''' writes only bridator own column.
+        ''' writes only its own column.
         ''' </summary>
         Public Property N1_QuoMin_Ires() As Long
             Get
@@ -354,8 +354,8 @@ Partial Public Class ds740_045
         End Property
 
         ''' <summary>
-        ''' This is the only Decimal in the run of CPB fields, which are otherwise Long. Bridator
-        ''' getter and bridator overload both use GetFieldDec and return Decimal, so code that mixes
+        ''' This is the only Decimal in the run of CPB fields, which are otherwise Long. Its
+        ''' getter and its overload both use GetFieldDec and return Decimal, so code that mixes
         ''' it with the neighbouring Long values works in Decimal.
         ''' </summary>
         Public Property N1_QuoMaggAccCPB() As Decimal

@@ -142,7 +142,7 @@ Partial Public Class ds740_045
         End Property
 
         ''' <summary>
-        ''' This is the only property whose setter validates bridator value before storing it.
+        ''' This is the only property whose setter validates its value before storing it.
         ''' </summary>
         Public Property N2_Sesso() As String
             Get
@@ -387,7 +387,7 @@ Partial Public Class ds740_045
         End Property
 
         ''' <summary>
-        ''' Unlike the other amounts, this column has no overload that takes a sign flag, so bridator
+        ''' Unlike the other amounts, this column has no overload that takes a sign flag, so its
         ''' getter always passes False.
         ''' </summary>
         Public Property N2_UtiCreLim() As Long

@@ -46,7 +46,7 @@ Partial Public Class ds740_045
                 Dim objField As Object = Me(Me.dt740_045.N2_EccImpColumn)
                 ' The setter gives the new value to SetField together with the column name. The
                 ' assignment on the next line is the step in this accessor that stores objField in
-                ' the row. The setter does no range or sign check of bridator own.
+                ' the row. The setter does no range or sign check of its own.
                 Me.SetField(objField, Value, Me.dt740_045.N2_EccImpColumn.ColumnName)
                 ' The setter also ends by assigning the cell, so the same column events fire on
                 ' writes as on reads.
@@ -185,7 +185,7 @@ Partial Public Class ds740_045
 		Public Property N2_ACE As long
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_ACEColumn)
-                ' Each getter with False and bridator overload with a flag read the same cell in the
+                ' Each getter with False and its overload with a flag read the same cell in the
                 ' same way. Only the flag passed to the helper differs, so one column may give two
                 ' different results depending on which property is used.
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_ACEColumn.ColumnName, False)
@@ -325,7 +325,7 @@ Partial Public Class ds740_045
 		
 		''' <summary>
 		''' This is the only amount column typed as Decimal, and it goes through GetFieldDec instead
-		''' of GetFieldlong. A value such as 12.5 keeps bridator fraction here, which a Long accessor
+		''' of GetFieldlong. A value such as 12.5 keeps its fraction here, which a Long accessor
 		''' could not hold. Switching it to Long would drop fractional parts on every read.
 		''' </summary>
 		Public Property N2_QuoMaggAccCPB As decimal
@@ -394,7 +394,7 @@ Partial Public Class ds740_045
 			Set
                 Dim objField As Object = Me(Me.dt740_045.N3_CodAnaColumn)
                 ' Whatever string arrives, including Nothing or an empty string, is passed to
-                ' SetField unchanged. This setter does no length, trim or format check of bridator own.
+                ' SetField unchanged. This setter does no length, trim or format check of its own.
                 Me.SetField(objField, Value, Me.dt740_045.N3_CodAnaColumn.ColumnName)
                 Me(Me.dt740_045.N3_CodAnaColumn) = objField
 			End Set 
@@ -473,7 +473,7 @@ Partial Public Class ds740_045
 			End Get 
 			Set
                 Dim objField As Object = Me(Me.dt740_045.N3_CodFisColumn)
-                ' The tax code is stored exactly as given. No check of bridator length or characters
+                ' The tax code is stored exactly as given. No check of its length or characters
                 ' happens in this class, so an invalid or empty code reaches the row unchanged.
                 Me.SetField(objField, Value, Me.dt740_045.N3_CodFisColumn.ColumnName)
                 Me(Me.dt740_045.N3_CodFisColumn) = objField

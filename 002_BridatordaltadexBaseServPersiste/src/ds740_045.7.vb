@@ -254,7 +254,7 @@ Partial Public Class ds740_045
 
 
         ''' <summary>
-        ''' Same Decimal handling and same False default as N3_Quota, on bridator own column.
+        ''' Same Decimal handling and same False default as N3_Quota, on its own column.
         ''' </summary>
         Public Property N3_QuotaPer() As Decimal
             Get
@@ -599,7 +599,7 @@ Partial Public Class ds740_045
 
         ''' <summary>
         ''' Same Long pattern as N3_QuoImp. It is the last column of this row type, and a new column
-        ''' needs bridator own parameterless property and, for amounts, a flag overload in the same form.
+        ''' needs its own parameterless property and, for amounts, a flag overload in the same form.
         ''' </summary>
         Public Property N3_ACE() As Long
             Get

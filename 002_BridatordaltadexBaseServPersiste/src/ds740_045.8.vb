@@ -183,7 +183,7 @@ Partial Public Class ds740_045
                 ' at ToString before the test runs.
                 If Not (" |M|F".Contains(value.ToString())) Then
                     ' A refused value raises no exception. The user gets a modal box, the
-                    ' setter returns normally and the column keeps bridator earlier value, so a
+                    ' setter returns normally and the column keeps its earlier value, so a
                     ' caller cannot tell from the call alone that the assignment was dropped.
                     MsgBox(
                         String.Format(
@@ -202,7 +202,7 @@ Partial Public Class ds740_045
         End Property
         ''' <summary>
         ''' The residence fields follow the same rule as the birth place fields: each column is
-        ''' set on bridator own with no cross-check.
+        ''' set on its own with no cross-check.
         ''' </summary>
         Public Property N5_CodComR() As [String]
 

@@ -188,7 +188,7 @@ Partial Public Class ds740_045
         End Property
         ''' <summary>
         ''' This is the only amount held as Decimal and read with GetFieldDec; all the others are
-        ''' Long. Changing bridator type means changing the getter helper, the setter parameter and the
+        ''' Long. Changing its type means changing the getter helper, the setter parameter and the
         ''' overload below together, or the two forms would disagree.
         ''' </summary>
         Public Property N5_QuoMaggAccCPB() As Decimal

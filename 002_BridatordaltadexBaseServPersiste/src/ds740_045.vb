@@ -42,7 +42,7 @@ Partial Public Class ds740_045
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(xs)))
 
             ' The typed table made here takes only the source table's name and gets no columns
-            ' from it. Bridator columns and constraints arrive through the Merge below, and
+            ' from it. Its columns and constraints arrive through the Merge below, and
             ' MissingSchemaAction.Add lets that Merge add them. If the serialized schema has
             ' no "740_045" table, no typed table is added, and the Merge then adds whatever
             ' tables the schema does contain as plain DataTables.
@@ -56,7 +56,7 @@ Partial Public Class ds740_045
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
             ' This has to run after the Merge, so that the cached table field refers to the
-            ' table that now sits in Tables and the table can rebind bridator own column
+            ' table that now sits in Tables and the table can rebind its own column
             ' references.
             InitVars()
         Else
@@ -75,7 +75,7 @@ Partial Public Class ds740_045
     End Sub
 
     Private Sub InitClass()
-        ' The deserialization path takes bridator name from the serialized schema instead, so this
+        ' The deserialization path takes its name from the serialized schema instead, so this
         ' name applies only to data sets built with New.
         DataSetName = "ds740_045"
 
@@ -90,7 +90,7 @@ Partial Public Class ds740_045
 
 
     ''' <summary>
-    ''' Returning False keeps the Tables collection from being persisted on bridator own, because the
+    ''' Returning False keeps the Tables collection from being persisted on its own, because the
     ''' schema is rebuilt by InitClass or from the serialized "XmlSchema" instead.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -512,7 +512,7 @@ Partial Public Class ds740_045
         Private dcSys_NumDic As DataColumn
 
         ''' <summary>
-        ''' InitClass must run before the settings below, so that the table has bridator columns as
+        ''' InitClass must run before the settings below, so that the table has its columns as
         ''' soon as it exists.
         ''' </summary>
         Friend Sub New()

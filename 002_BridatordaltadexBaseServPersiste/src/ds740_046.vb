@@ -7,9 +7,9 @@ Imports System.Data.Common
 
 
 ''' <summary>
-''' Typed DataSet holding the single table 740_046. It is marked Serializable, and bridator
+''' Typed DataSet holding the single table 740_046. It is marked Serializable, and its
 ''' deserialization constructor rebuilds it from the stored XML schema. DebuggerStepThrough makes
-''' the debugger step over bridator members, so stepping into one of them requires removing the
+''' the debugger step over its members, so stepping into one of them requires removing the
 ''' attribute.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
@@ -45,7 +45,7 @@ Public Class ds740_046
 
             'crea un dataset provvisorio per leggere lo schema
             Dim dsSchema As New DataSet
-            ' A throwaway DataSet parses the stored schema. Bridator table then only supplies a name
+            ' A throwaway DataSet parses the stored schema. Its table then only supplies a name
             ' for the typed table and serves as the source for Merge, so the typed class is the
             ' one that ends up in Tables.
             dsSchema.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
@@ -53,7 +53,7 @@ Public Class ds740_046
             'inizializza le var oggetto
             If dsSchema.Tables("740_046") IsNot Nothing Then Tables.Add(New _740_046DataTable(dsSchema.Tables("740_046")))
             ' On this path the name is taken from the stored schema, not forced to "ds740_046". A
-            ' set that was renamed keeps bridator name across serialization.
+            ' set that was renamed keeps its name across serialization.
             Me.DataSetName = dsSchema.DataSetName
             ' The enforcement setting stored with the schema is restored before Merge. This way
             ' the merge and every later edit follow the same rule the set had when it was
@@ -158,8 +158,8 @@ Public Class ds740_046
         ' With Option Strict Off, the DataSet returned by the base Clone is converted to ds740_046
         ' at run time.
         Dim clone740_046 As ds740_046 = MyBase.Clone
-        ' The base clone copies structure only, never rows, and bridator table is a different instance
-        ' from the one the clone built in bridator own constructor. InitVars points the cached
+        ' The base clone copies structure only, never rows, and its table is a different instance
+        ' from the one the clone built in its own constructor. InitVars points the cached
         ' dt740_046 at the table actually held in the clone's Tables. Without it, _740_046 on the
         ' clone would return a table that is not part of it.
         clone740_046.InitVars()
@@ -303,7 +303,7 @@ Public Class ds740_046
         Friend Sub InitVars()
 
             ' Each field is bound by column name. Every name here must match the one used in
-            ' InitClass character for character. A mismatch leaves that field Nothing, and bridator row
+            ' InitClass character for character. A mismatch leaves that field Nothing, and its row
             ' property fails the first time it is used.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")
@@ -429,7 +429,7 @@ Public Class ds740_046
             dcChiaveCustom.MaxLength = 3
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(dcChiaveCustom)
-            ' Calc_AZ is a Short. Bridator row setter accepts only 0 and 1.
+            ' Calc_AZ is a Short. Its row setter accepts only 0 and 1.
             dcCalc_AZ = New DataColumn("Calc_AZ", GetType(Short), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCalc_AZ)
             dcCodAna = New DataColumn("CodAna", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -651,7 +651,7 @@ Public Class ds740_046
             ' Add_740_046Row, or Rows.Add raises NoNullAllowedException.
             dcSys_NumDic.AllowDBNull = False
             ' Every key column is in Columns before the UniqueConstraint that follows is added,
-            ' since a constraint can only use columns of bridator own table. Passing True makes the
+            ' since a constraint can only use columns of its own table. Passing True makes the
             ' four columns the table's PrimaryKey. As a result DBNull is refused in all four, two
             ' rows with the same four values are rejected while constraints are enforced, and
             ' Rows.Find in FindByKey has a key to search.
@@ -1197,7 +1197,7 @@ Public Class ds740_046
 
             Dim clone740_046 As _740_046DataTable = MyBase.Clone
             ' As with the set, Clone copies columns and constraints but no rows. InitVars binds
-            ' the column fields to the clone's own columns so that bridator xxxColumn properties and
+            ' the column fields to the clone's own columns so that its xxxColumn properties and
             ' row accessors use them.
             clone740_046.InitVars()
             Return clone740_046
@@ -1207,7 +1207,7 @@ Public Class ds740_046
         'Metodo di creazione di una nuova riga
         Public Function New_740_046Row() As _740_046Row
 
-            ' NewRow returns a detached row that already holds bridator next Sys_Identity value. Until
+            ' NewRow returns a detached row that already holds its next Sys_Identity value. Until
             ' Add_740_046Row, the row is not in the table: Count, Item and FindByKey do not see
             ' it, and the unique key is not checked.
             Return CType(MyBase.NewRow, _740_046Row)
@@ -1284,7 +1284,7 @@ Public Class ds740_046
         'Costruzione della riga
         Friend Sub New(ByVal rb As DataRowBuilder)
 
-            ' The builder attaches the row to bridator table, so Me.Table can be read right after
+            ' The builder attaches the row to its table, so Me.Table can be read right after
             ' MyBase.New. The typed reference is cached once, because a DataRow stays with the
             ' table that created it.
             MyBase.New(rb)
@@ -1295,7 +1295,7 @@ Public Class ds740_046
         'Metodi di accesso ai dati della riga per ogni colonna
         Public Property FLAG() As String
             Get
-                ' Each accessor reaches bridator column through dt740_046's column fields. It depends
+                ' Each accessor reaches its column through dt740_046's column fields. It depends
                 ' on InitClass or InitVars having bound them, and passes the column name along
                 ' with the value to the base helper.
                 Return MyBase.GetFieldString(Me.Item(dt740_046.FLAGColumn), dt740_046.FLAGColumn.ColumnName)
@@ -1445,7 +1445,7 @@ Public Class ds740_046
         End Property
 
         ''' <summary>
-        ''' CodFis is limited to 16 characters by bridator column; a longer value raises
+        ''' CodFis is limited to 16 characters by its column; a longer value raises
         ''' ArgumentException on assignment.
         ''' </summary>
         Public Property CodFis() As String
@@ -1835,7 +1835,7 @@ Public Class ds740_046
             End Get
             Set(ByVal Value As String)
                 ' This is the same check as Calc_AZ, on the list " |M|F". A blank, "M" or "F"
-                ' passes. "X" is not found, so the message is shown and Sesso keeps bridator old value.
+                ' passes. "X" is not found, so the message is shown and Sesso keeps its old value.
                 ' Contains is case-sensitive, so "m" and "f" are refused too.
                 Dim _strAmmessi As String = " |M|F"
                 If Not _strAmmessi.Contains(Value.ToString) Then

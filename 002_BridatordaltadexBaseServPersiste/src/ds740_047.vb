@@ -95,7 +95,7 @@ Imports System.Collections
         Dim dt As DataTable
         For Each dt In Me.Tables
             ' This is an exact type match through Equals, so a table of a derived type is not
-            ' returned when bridator base type is asked for. The first match wins, and Nothing
+            ' returned when its base type is asked for. The first match wins, and Nothing
             ' comes back when none matches.
             If System.Object.Equals(dt.GetType(), objtype) Then
                 Return dt
@@ -111,7 +111,7 @@ Imports System.Collections
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The base clone gives the copy bridator own tables, so the cached reference is rebound on
+        ' The base clone gives the copy its own tables, so the cached reference is rebound on
         ' the copy. Without InitVars, the clone's _740_047 property would not point at the
         ' clone's own table.
         Dim cln As ds740_047 = CType(MyBase.Clone, ds740_047)
@@ -120,7 +120,7 @@ Imports System.Collections
     End Function
 
     ''' <summary>
-    ''' Typed table with the columns below. Bridator primary key is ChiavePadreDic,
+    ''' Typed table with the columns below. Its primary key is ChiavePadreDic,
     ''' ChiavePadreCustom, ChiaveCustom and Sys_NumArc.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _740_047DataTable
@@ -178,7 +178,7 @@ Imports System.Collections
         End Sub
 
         ''' <summary>
-        ''' Columns are found by name, so a column missing from the table leaves bridator field, and
+        ''' Columns are found by name, so a column missing from the table leaves its field, and
         ''' the matching ...Column property, set to Nothing.
         ''' </summary>
         Friend Sub InitVars()
@@ -518,7 +518,7 @@ Imports System.Collections
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the DataRowBase helpers,
+    ''' Typed row. Each property reads and writes its column through the DataRowBase helpers,
     ''' passing the column name along.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _740_047Row
@@ -528,7 +528,7 @@ Imports System.Collections
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The typed table is cached once here. Every property below reaches bridator column
+            ' The typed table is cached once here. Every property below reaches its column
             ' through it.
             Me.dt740_047 = CType(Me.Table, _740_047DataTable)
         End Sub
@@ -605,7 +605,7 @@ Imports System.Collections
                 ' contained in it, so 0 and 1 pass, while 2, 10 or -1 do not. A Short can
                 ' never format as "|" or "0|1".
                 If "0|1".Contains(Value.ToString) = False Then
-                    ' A rejected value only shows a message box. The field keeps bridator previous
+                    ' A rejected value only shows a message box. The field keeps its previous
                     ' value and the caller gets no exception, so code that must know whether
                     ' the value was accepted has to read Calcolo back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_047", Value.ToString))

@@ -586,7 +586,7 @@ Public Class ds740_049 : Inherits DataSetBase
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached when the row is built. Every property below reads bridator column
+            ' The table is cached when the row is built. Every property below reads its column
             ' through the table's fields, so the table must have had InitClass or InitVars run
             ' first.
             dt740_049 = CType(Me.Table, _740_049DataTable)
@@ -736,7 +736,7 @@ Public Class ds740_049 : Inherits DataSetBase
                 ' and an empty string are stored. A Nothing value throws on ToString before the
                 ' check runs.
                 If Not (" |M|F".Contains(Value.ToString)) Then
-                    ' A rejected value only shows a message box. The field keeps bridator previous
+                    ' A rejected value only shows a message box. The field keeps its previous
                     ' content and the caller gets no exception, so the caller cannot tell that the
                     ' assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_049", Value.ToString))

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet holding the single table "740_051". It is serializable, and bridator deserialization
+''' Typed DataSet holding the single table "740_051". It is serializable, and its deserialization
 ''' constructor rebuilds the structure from a stored schema. DebuggerStepThrough makes the debugger
 ''' step over the members of this class.
 ''' </summary>
@@ -162,8 +162,8 @@ Public Class ds740_051
 #Region " Table Structure "
 
     ''' <summary>
-    ''' Typed table for the foreign tax credit rows. Bridator primary key is the five columns given at
-    ''' the end of InitClass. DebuggerStepThrough makes the debugger step over bridator members.
+    ''' Typed table for the foreign tax credit rows. Its primary key is the five columns given at
+    ''' the end of InitClass. DebuggerStepThrough makes the debugger step over its members.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _740_051DataTable
@@ -173,7 +173,7 @@ Public Class ds740_051
 
         Friend Sub New()
 
-            ' The DataSet's InitVars and bridator deserialization constructor find this table by the
+            ' The DataSet's InitVars and its deserialization constructor find this table by the
             ' name "740_051". Renaming it here means renaming it in both places.
             MyBase.New("740_051")
 
@@ -190,9 +190,9 @@ Public Class ds740_051
         End Sub
 
         ''' <summary>
-        ''' This overload uses the given table only for bridator name and creates no columns. The
+        ''' This overload uses the given table only for its name and creates no columns. The
         ''' dataset's deserialization constructor calls it; there the columns arrive afterwards
-        ''' through Merge, and InitVars binds the column fields. Used on bridator own, it yields a table
+        ''' through Merge, and InitVars binds the column fields. Used on its own, it yields a table
         ''' with no columns.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -216,7 +216,7 @@ Public Class ds740_051
 
         ''' <summary>
         ''' Each column is looked up by name, so these names must match those in InitClass and in
-        ''' any serialized schema exactly. A name that is not found leaves bridator field Nothing, and
+        ''' any serialized schema exactly. A name that is not found leaves its field Nothing, and
         ''' the matching row property then fails with a NullReferenceException.
         ''' </summary>
         Friend Sub InitVars()
@@ -738,7 +738,7 @@ Public Class ds740_051
 
         ''' <summary>
         ''' The column accessors return the fields bound by InitClass or InitVars. Each one is
-        ''' Nothing if bridator column was absent from a loaded schema.
+        ''' Nothing if its column was absent from a loaded schema.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
@@ -1293,7 +1293,7 @@ Public Class ds740_051
 #Region " RowClass "
 
     ''' <summary>
-    ''' Typed row for table 740_051. Each property reads and writes bridator column through the
+    ''' Typed row for table 740_051. Each property reads and writes its column through the
     ''' DataRowBase helpers, passing the column name together with the current value.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -1305,7 +1305,7 @@ Public Class ds740_051
 
         ''' <summary>
         ''' Table is the table whose builder created this row. The typed reference is cached so that
-        ''' each property can reach bridator column without a cast.
+        ''' each property can reach its column without a cast.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)

@@ -634,7 +634,7 @@ Public Class ds740_052
 
 
         ''' <summary>
-        ''' Caches the owning table so the property accessors can reach bridator column fields. These
+        ''' Caches the owning table so the property accessors can reach its column fields. These
         ''' fields are bound only once the table has run InitClass or InitVars.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

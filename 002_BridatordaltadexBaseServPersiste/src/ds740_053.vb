@@ -98,7 +98,7 @@ Public Class ds740_053
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The base clone holds bridator own table instance, so InitVars rebinds the field to it.
+        ' The base clone holds its own table instance, so InitVars rebinds the field to it.
         ' Without this the field would be left unbound.
         Dim cln As ds740_053 = CType(MyBase.Clone, ds740_053)
         cln.InitVars()
@@ -163,7 +163,7 @@ Public Class ds740_053
         Private Sub InitClass()
             Me.dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' String columns with MaxLength reject longer values when assigned. For example, a
-            ' 7-character DatVar fails against bridator limit of 6.
+            ' 7-character DatVar fails against its limit of 6.
             Me.dcFLAG.MaxLength = 1
             Me.Columns.Add(Me.dcFLAG)
             Me.dcDatVar = New DataColumn("DatVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -202,7 +202,7 @@ Public Class ds740_053
             Me.Columns.Add(Me.dcSys_Identity)
             ' The final True makes (KeyMemo, Sys_NumArc) the primary key, so both columns refuse
             ' nulls. While EnforceConstraints is True, adding a duplicate pair raises a
-            ' ConstraintException. FindByKey depends on this key and bridator column order.
+            ' ConstraintException. FindByKey depends on this key and its column order.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_053", New DataColumn() {Me.dcKeyMemo, Me.dcSys_NumArc}, True))
         End Sub
 
@@ -337,7 +337,7 @@ Public Class ds740_053
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table once. Every accessor reads bridator columns through this field.
+            ' Caches the owning table once. Every accessor reads its columns through this field.
             Me.dt740_053 = CType(Me.Table, _740_053DataTable)
         End Sub
 

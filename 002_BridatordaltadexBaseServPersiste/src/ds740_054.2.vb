@@ -8,7 +8,7 @@ Partial Public Class ds740_054
 
         ''' <summary>
         ''' Only the flag-taking read-only form is declared for this column in this block, with no
-        ''' setter beside it. The flag goes to GetFieldlong unchanged, so bridator effect depends
+        ''' setter beside it. The flag goes to GetFieldlong unchanged, so its effect depends
         ''' entirely on that method.
         ''' </summary>
         Public Overloads ReadOnly Property TotCod1Perdite(ByVal bolNegative As Boolean) As Long
@@ -225,7 +225,7 @@ Partial Public Class ds740_054
         End Property
         ''' <summary>
         ''' The ZFU-suffixed totals are separate columns from the unsuffixed ones above. Keep each
-        ''' accessor on bridator own suffixed column when editing.
+        ''' accessor on its own suffixed column when editing.
         ''' </summary>
         Public Overloads Property TotReddOrd_I_ZFU() As Long
             Get
@@ -303,7 +303,7 @@ Partial Public Class ds740_054
         End Property
         ''' <summary>
         ''' TotSogliaCPB_I and TotSogliaCPBc2_I below also differ only by c2. Each getter, setter
-        ''' and flag overload must reference bridator own column, or the two values silently share one
+        ''' and flag overload must reference its own column, or the two values silently share one
         ''' column.
         ''' </summary>
         Public Overloads Property TotSogliaCPB_I() As Long

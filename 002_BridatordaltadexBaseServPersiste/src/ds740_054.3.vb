@@ -40,7 +40,7 @@ Partial Public Class ds740_054
 
         ''' <summary>
         ''' This and the following Int64 columns repeat the TotSogliaCPBc3_I pattern exactly. A new
-        ''' column needs the same three calls, each naming bridator own column in all three places.
+        ''' column needs the same three calls, each naming its own column in all three places.
         ''' </summary>
         Property RedMin_II() As Int64
             Get

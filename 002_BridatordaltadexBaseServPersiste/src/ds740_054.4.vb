@@ -35,7 +35,7 @@ Partial Public Class ds740_054
 		End Property
 		
 		''' <summary>
-		''' VB lets a property be overloaded by bridator parameters, so ImpArtCom and ImpArtCom(True)
+		''' VB lets a property be overloaded by its parameters, so ImpArtCom and ImpArtCom(True)
 		''' can both be read. Only the parameterless form can be assigned.
 		''' </summary>
 		Public ReadOnly Property ImpArtCom(ByVal bolNegative As Boolean) As Long
@@ -236,7 +236,7 @@ Partial Public Class ds740_054
 		End Property
 		
 		''' <summary>
-		''' Calc_Acc is the only property here whose setter checks bridator value before it is
+		''' Calc_Acc is the only property here whose setter checks its value before it is
 		''' stored. Reading it is not checked, so a value already in the column is returned as
 		''' it is.
 		''' </summary>
@@ -251,7 +251,7 @@ Partial Public Class ds740_054
 				' "-1", and neither appears in "0|1".
 				If Not "0|1".Contains(Value.ToString) Then
 					' A rejected value only shows a modal message box. Nothing is thrown and
-					' the row keeps bridator previous value, so the caller cannot tell that the
+					' the row keeps its previous value, so the caller cannot tell that the
 					' assignment was dropped. Code that runs without a user interface will
 					' block on this dialog.
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_Acc della tabella 740_054", Value.ToString))
@@ -373,7 +373,7 @@ Partial Public Class ds740_054
 		End Property
 		
 		''' <summary>
-		''' TotCod1_II_Ires has only the read/write form in this class, so bridator getter always
+		''' TotCod1_II_Ires has only the read/write form in this class, so its getter always
 		''' passes False for the sign option.
 		''' </summary>
 		Public Property TotCod1_II_Ires() As Long

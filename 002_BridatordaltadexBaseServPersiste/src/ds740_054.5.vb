@@ -24,7 +24,7 @@ Partial Public Class ds740_054
 
         ''' <summary>
         ''' Amount accessors come in pairs. This read/write property always passes False as the
-        ''' third argument of GetFieldlong. The ReadOnly overload with the same name forwards bridator
+        ''' third argument of GetFieldlong. The ReadOnly overload with the same name forwards its
         ''' own flag instead. Any new amount column should follow the same pair, so both paths read
         ''' one column through one call.
         ''' </summary>

@@ -7,7 +7,7 @@ Partial Public Class ds740_054
         Inherits DataRowBase
 
         ''' <summary>
-        ''' Each accessor passes the same column for lookup and for bridator name, so both stay
+        ''' Each accessor passes the same column for lookup and for its name, so both stay
         ''' consistent with the table's column definition.
         ''' </summary>
         Public Property Sys_Identity() As Integer

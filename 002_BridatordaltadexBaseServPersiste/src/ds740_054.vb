@@ -13,10 +13,10 @@ Partial Public Class ds740_054
         Implements System.Collections.IEnumerable
         ''' <summary>
         ''' Builds the table schema in one pass. Columns.Add appends, so each column's ordinal
-        ''' is bridator position in this list. Inserting or moving a column shifts the ordinal of
-        ''' every column after it. Every column is created with Nothing as bridator expression, so
+        ''' is its position in this list. Inserting or moving a column shifts the ordinal of
+        ''' every column after it. Every column is created with Nothing as its expression, so
         ''' each value is stored, never computed. MappingType.Element makes WriteXml write each
-        ''' value as a child element of bridator row.
+        ''' value as a child element of its row.
         ''' </summary>
         Private Sub InitClass()
             ' String columns with MaxLength reject longer values. Assigning a 2-character
@@ -106,7 +106,7 @@ Partial Public Class ds740_054
             dcTotPartArtProfZFU = New DataColumn("TotPartArtProfZFU", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcTotPartArtProfZFU)
             ' This is one of only two Decimal columns in the table. It can keep a fractional
-            ' part that the surrounding Int64 amounts cannot. Bridator _II counterpart is
+            ' part that the surrounding Int64 amounts cannot. Its _II counterpart is
             ' TotQuoMaggAcc_II_CPB.
             dcTotQuoMaggAcc_I_CPB = New DataColumn("TotQuoMaggAcc_I_CPB", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcTotQuoMaggAcc_I_CPB)
@@ -118,7 +118,7 @@ Partial Public Class ds740_054
             MyBase.Columns.Add(dcTotSogliaCPBc3_I)
             ' The columns from RedMin_II through TotSogliaCPB_II repeat earlier names with an
             ' _II suffix. Each one is a separate stored column, and the table enforces no link
-            ' between it and bridator counterpart.
+            ' between it and its counterpart.
             dcRedMin_II = New DataColumn("RedMin_II", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcRedMin_II)
             dcTotCod1_II = New DataColumn("TotCod1_II", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -251,7 +251,7 @@ Partial Public Class ds740_054
             dcCalc_Acc = New DataColumn("Calc_Acc", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCalc_Acc)
             ' The _Ires columns likewise repeat earlier names as independent stored columns.
-            ' Changing the type or length of one does not change bridator counterpart.
+            ' Changing the type or length of one does not change its counterpart.
             dcRedMin_Ires = New DataColumn("RedMin_Ires", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcRedMin_Ires)
             dcTotCod1_Ires = New DataColumn("TotCod1_Ires", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -388,7 +388,7 @@ Partial Public Class ds740_054
             dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(dcSys_NumDic)
             ' The three-column constraint is created with isPrimaryKey True, so it also
-            ' becomes the table's PrimaryKey and bridator columns stop accepting DBNull. While
+            ' becomes the table's PrimaryKey and its columns stop accepting DBNull. While
             ' constraints are enforced, adding a row whose ChiavePadre, ChiaveCustom and
             ' Sys_NumArc all match an existing row throws ConstraintException. Rows.Find takes
             ' the key values in this order: ChiavePadre, ChiaveCustom, Sys_NumArc. The
@@ -422,7 +422,7 @@ Partial Public Class ds740_054
         End Property
         ''' <summary>
         ''' This is the first key column. Together with ChiaveCustom and Sys_NumArc it
-        ''' identifies a row, and bridator value is at most 4 characters.
+        ''' identifies a row, and its value is at most 4 characters.
         ''' </summary>
         Public ReadOnly Property ChiavePadreColumn() As DataColumn
             Get

@@ -18,13 +18,13 @@ Partial Public Class ds740_055
         ''' </summary>
         Private Sub InitClass()
             ' A Nothing expression makes this a stored column, not a computed one.
-            ' MappingType.Element writes bridator value as a child element when the table is saved
+            ' MappingType.Element writes its value as a child element when the table is saved
             ' as XML.
             Me.dcFLAG = New System.Data.DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' On a string column, assigning a value longer than MaxLength throws
             ' ArgumentException, so FLAG accepts one character at most. MaxLength is not
             ' checked on the numeric columns below, which set none. An empty string is
-            ' accepted, and so is DBNull, because AllowDBNull is left at bridator default of True.
+            ' accepted, and so is DBNull, because AllowDBNull is left at its default of True.
             Me.dcFLAG.MaxLength = 1
             MyBase.Columns.Add(Me.dcFLAG)
 
@@ -648,7 +648,7 @@ Partial Public Class ds740_055
             MyBase.Columns.Add(Me.dcN46_CS)
 
             ' The AddReg and AddCom amounts are stored Int64 values like the rest. Each one is
-            ' set on bridator own, with no link to the others inside the table.
+            ' set on its own, with no link to the others inside the table.
             Me.dcReddImpAdd = New System.Data.DataColumn("ReddImpAdd", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcReddImpAdd)
 
@@ -740,18 +740,18 @@ Partial Public Class ds740_055
             ' Sys_NumDic is Int32 and required, but unlike Sys_Identity it is neither
             ' generated nor part of the unique key. Two rows may share the same Sys_NumDic.
             Me.dcSys_NumDic = New System.Data.DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
-            ' Sys_NumDic has no default value and is not auto-incremented, so bridator DefaultValue
+            ' Sys_NumDic has no default value and is not auto-incremented, so its DefaultValue
             ' stays DBNull. Every new row must be given a number here before it is added. A
             ' row left null here is refused with NoNullAllowedException while constraints are
             ' enforced.
             Me.dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(Me.dcSys_NumDic)
 
-            ' This constraint is passed True as bridator last argument, so adding it makes these
+            ' This constraint is passed True as its last argument, so adding it makes these
             ' four columns the table's primary key, and ADO.NET then sets AllowDBNull to False
             ' on each of them. It must stay after the Columns.Add of all four columns,
             ' Sys_NumArc included. A column not yet in this table's collection makes the Add
-            ' throw. While constraints are enforced, adding or editing a row so that bridator
+            ' throw. While constraints are enforced, adding or editing a row so that its
             ' ChiavePadreDic, ChiavePadreCustom, ChiaveCustom and Sys_NumArc match another
             ' row's raises ConstraintException. A null in any of the four is rejected as well.
             ' String keys are compared under the table's CaseSensitive and Locale settings, so

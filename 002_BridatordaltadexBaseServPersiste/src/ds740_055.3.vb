@@ -1304,9 +1304,9 @@ End Property
 ''' <summary>
 ''' Returns a copy with this table's structure and no rows. MyBase.Clone builds the
 ''' copy, and InitVars then runs on it before it is returned. Every column property
-''' reads a dc field of bridator own instance, so the copy has to be set up before any caller
+''' reads a dc field of its own instance, so the copy has to be set up before any caller
 ''' uses those properties. Without the InitVars call, those properties on the copy would
-''' return whatever the base clone left in bridator fields.
+''' return whatever the base clone left in its fields.
 ''' </summary>
 Public Overloads Overrides Function Clone() As DataTable
 ' This cast works only because the base clone makes an instance of the runtime
@@ -1393,7 +1393,7 @@ Inherits DataRowBase
 
 ''' <summary>
 ''' The constructor is Friend so that rows come only from NewRowFromBuilder. The builder
-''' has already tied the row to bridator table when MyBase.New returns, so Me.Table is set by
+''' has already tied the row to its table when MyBase.New returns, so Me.Table is set by
 ''' the next line.
 ''' </summary>
 Friend Sub New(ByVal rb As DataRowBuilder)
@@ -1404,7 +1404,7 @@ dt740_055 = CType(Me.Table, _740_055DataTable)
 End Sub
 
 ''' <summary>
-''' Each accessor passes both the column's current value and bridator name to the DataRowBase
+''' Each accessor passes both the column's current value and its name to the DataRowBase
 ''' helpers. Reading Me(column) on a row marked Deleted throws
 ''' DeletedRowInaccessibleException before any helper runs.
 ''' </summary>

@@ -13,7 +13,7 @@ Partial Public Class ds740_055
         Public ReadOnly Property N1RedMin_Ires(ByVal bolNegative As Boolean) As Long
             Get
                 ' Same call shape as the other amount columns: the column object selects the cell
-                ' and bridator ColumnName goes along as the field name.
+                ' and its ColumnName goes along as the field name.
                 Return GetFieldlong(Me.Item(dt740_055.N1RedMin_IresColumn), dt740_055.N1RedMin_IresColumn.ColumnName, bolNegative)
             End Get
         End Property
@@ -32,7 +32,7 @@ Partial Public Class ds740_055
             End Set
         End Property
         ''' <summary>
-        ''' VB allows a property to be overloaded by bridator parameter list. This read-only form passes
+        ''' VB allows a property to be overloaded by its parameter list. This read-only form passes
         ''' the Boolean through to GetFieldlong, which decides how the sign is applied. The
         ''' parameterless form above reads with GetFieldlong's default, and writes go only through
         ''' that form.

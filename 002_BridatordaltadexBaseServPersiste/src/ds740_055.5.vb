@@ -23,7 +23,7 @@ Partial Public Class ds740_055
         End Property
 
         ''' <summary>
-        ''' This read-write property shares bridator name with the read-only overload that takes
+        ''' This read-write property shares its name with the read-only overload that takes
         ''' bolNegative. VB tells them apart only by argument count, so a rename has to change both.
         ''' </summary>
         Public Property N13c6_Acc() As Long
@@ -134,7 +134,7 @@ Partial Public Class ds740_055
 
         ''' <summary>
         ''' This column uses the Ires suffix instead of Acc, but the accessor pattern is the same.
-        ''' Renaming the column property on the table breaks both this property and bridator overload.
+        ''' Renaming the column property on the table breaks both this property and its overload.
         ''' </summary>
         Public Property N16c2_Ires() As Long
             Get
@@ -545,7 +545,7 @@ Partial Public Class ds740_055
         End Property
 
         ''' <summary>
-        ''' N31_AccColumn follows the shared pattern. Bridator place in the file has no effect on column
+        ''' N31_AccColumn follows the shared pattern. Its place in the file has no effect on column
         ''' order in the table.
         ''' </summary>
         Public Property N31_Acc() As Long

@@ -20,7 +20,7 @@ Partial Public Class ds740_055
             End Get
             Set
                 ' The cell and the column name are both taken from the same column object. When
-                ' this block is copied for a new field, change both together, or the value and bridator
+                ' this block is copied for a new field, change both together, or the value and its
                 ' name will refer to different columns.
                 MyBase.SetField(Me(Me.dt740_055.N32C17_AccColumn), value, Me.dt740_055.N32C17_AccColumn.ColumnName)
             End Set
@@ -43,7 +43,7 @@ Partial Public Class ds740_055
 		'''</summary>
         Public Property N32C18_Acc As Long
             Get
-                ' Shares bridator summary with N32C17_Acc and N32C19_Acc. Only the column distinguishes
+                ' Shares its summary with N32C17_Acc and N32C19_Acc. Only the column distinguishes
                 ' the three, so getter, overload and setter must all name the same column.
                 Return MyBase.GetFieldlong(Me(Me.dt740_055.N32C18_AccColumn),Me.dt740_055.N32C18_AccColumn.ColumnName,False)
             End Get
@@ -288,7 +288,7 @@ Partial Public Class ds740_055
 		'''</summary>
         Public Property N47c6_Acc As Long
             Get
-                ' This amount lives in bridator own column, separate from N47c6_Acc_Flag. Setting one
+                ' This amount lives in its own column, separate from N47c6_Acc_Flag. Setting one
                 ' never changes the other, even though both share the same summary.
                 Return MyBase.GetFieldlong(Me(Me.dt740_055.N47c6_AccColumn),Me.dt740_055.N47c6_AccColumn.ColumnName,False)
             End Get

@@ -34,7 +34,7 @@ Partial Public Class ds740_055
             Set(ByVal value As Long)
                 ' The current cell is read as the first argument before SetField runs. Assigning
                 ' on a deleted row therefore throws from the indexer, and SetField is never
-                ' called. The property does no range check of bridator own, so a Long outside the
+                ' called. The property does no range check of its own, so a Long outside the
                 ' column's storage range is left to SetField and the DataColumn to accept or
                 ' reject.
                 SetField(Me(Me.dt740_055.N47c32_AccColumn), value, Me.dt740_055.N47c32_AccColumn.ColumnName)

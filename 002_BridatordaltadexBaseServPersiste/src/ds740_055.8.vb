@@ -371,7 +371,7 @@ Partial Public Class ds740_055
         End Property
         ''' <summary>
         ''' Sys_Identity is an Integer, not a Long like the amounts, and it has no flag overload.
-        ''' Bridator setter accepts only values within Integer range.
+        ''' Its setter accepts only values within Integer range.
         ''' </summary>
         Public Property Sys_Identity() As Integer
             Get

@@ -60,13 +60,13 @@ Partial Public Class ds740_055
         End If
 
         ' The base reads the serialized data last, once the tables and columns built above already
-        ' exist. It runs on both branches, so a stream without a schema still gets bridator data step
+        ' exist. It runs on both branches, so a stream without a schema still gets its data step
         ' on top of the fresh table from InitClass.
         Call MyBase.GetSerializationData(info, context)
     End Sub
 
     ''' <summary>
-    ''' This rebinds the cached table and bridator column fields after the table collection has been
+    ''' This rebinds the cached table and its column fields after the table collection has been
     ''' rebuilt from outside InitClass. The deserialization constructor and Clone both depend on it.
     ''' </summary>
     Friend Sub InitVars()
@@ -74,7 +74,7 @@ Partial Public Class ds740_055
         ' column binding. It throws if a table with that name exists but is not a
         ' _740_055DataTable.
         dt740_055 = CType(MyBase.Tables("740_055"), _740_055DataTable)
-        ' Column binding is skipped when the table is absent. Every column field then keeps bridator
+        ' Column binding is skipped when the table is absent. Every column field then keeps its
         ' previous value, which is Nothing on a newly built set.
         If Not dt740_055 Is Nothing Then
             dt740_055.InitVars()
@@ -160,7 +160,7 @@ Partial Public Class ds740_055
 
         ''' <summary>
         ''' Every column field stays Nothing until InitVars runs. A field also stays Nothing when
-        ''' bridator column is absent from the table, so code that reads these fields needs InitVars to
+        ''' its column is absent from the table, so code that reads these fields needs InitVars to
         ''' have run against the final schema first.
         ''' </summary>
         Private dcFLAG As System.Data.DataColumn
@@ -412,7 +412,7 @@ Partial Public Class ds740_055
 
 
         ''' <summary>
-        ''' This binds each cached column field by bridator exact name in the Columns collection. A
+        ''' This binds each cached column field by its exact name in the Columns collection. A
         ''' lookup by a name that is not present returns Nothing rather than throwing, so a column
         ''' missing from the schema, or a name mistyped here, fails silently and leaves that field
         ''' Nothing. Every added column needs both a field and a line here, spelled exactly as in

@@ -26,7 +26,7 @@ Public Class ds740_056
     Private dt740_056 As _740_056DataTable
 
     ''' <summary>
-    ''' Builds an empty dataset whose table already has bridator columns and bridator five-column primary
+    ''' Builds an empty dataset whose table already has its columns and its five-column primary
     ''' key.
     ''' </summary>
     Public Sub New()
@@ -49,7 +49,7 @@ Public Class ds740_056
             ' reader throw instead of processing it.
             reader.DtdProcessing = DtdProcessing.Prohibit
             ds.ReadXmlSchema(reader)
-            ' The table is matched by bridator exact name. If the name differs, no typed table is
+            ' The table is matched by its exact name. If the name differs, no typed table is
             ' created, and the Merge below brings that table in as a plain DataTable.
             If ds.Tables("740_056") IsNot Nothing Then
                 ' The typed table is added before the Merge so the Merge finds it by name and
@@ -78,7 +78,7 @@ Public Class ds740_056
     End Sub
     ''' <summary>
     ''' Re-reads dt740_056 and the table's column fields from whatever is now in Tables. Call it
-    ''' after any step that replaces the table or bridator columns.
+    ''' after any step that replaces the table or its columns.
     ''' </summary>
     Friend Sub InitVars()
         dt740_056 = CType(Tables("740_056"), _740_056DataTable)
@@ -144,7 +144,7 @@ Public Class ds740_056
     End Function
 
     ''' <summary>
-    ''' Typed table 740_056. Bridator column fields are filled by InitClass when the table is built
+    ''' Typed table 740_056. Its column fields are filled by InitClass when the table is built
     ''' from code, or by InitVars when the columns come from a schema. Until one of these has
     ''' run, the column properties return Nothing.
     ''' </summary>
@@ -246,7 +246,7 @@ Public Class ds740_056
 
         End Sub
         ''' <summary>
-        ''' Each column is looked up by name. A column missing from the table leaves bridator field
+        ''' Each column is looked up by name. A column missing from the table leaves its field
         ''' Nothing, and the row property for that column then throws on every access.
         ''' </summary>
         Friend Sub InitVars()
@@ -317,7 +317,7 @@ Public Class ds740_056
 
         ''' <summary>
         ''' The order of Columns.Add fixes the column ordinals. The primary key is added last
-        ''' because all five of bridator columns must already be in the table.
+        ''' because all five of its columns must already be in the table.
         ''' </summary>
         Private Sub InitClass()
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, MappingType.Element)
@@ -507,7 +507,7 @@ Public Class ds740_056
             dcSys_NumDic.AllowDBNull = False
             Columns.Add(dcSys_NumDic)
             ' The final True makes this the table's primary key. That also makes all five
-            ' columns non-nullable and enables Rows.Find, and FindByKey passes bridator values in
+            ' columns non-nullable and enables Rows.Find, and FindByKey passes its values in
             ' this same order. With EnforceConstraints on, adding a second row with the same
             ' five values throws ConstraintException.
             Constraints.Add(New UniqueConstraint( _
@@ -942,7 +942,7 @@ Public Class ds740_056
 
 
         ''' <summary>
-        ''' Caches the owning table once. Every property reads bridator column from this reference on
+        ''' Caches the owning table once. Every property reads its column from this reference on
         ''' each access.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -1106,11 +1106,11 @@ Public Class ds740_056
                 ' Codes are checked by searching for the value's text inside a "|"-separated
                 ' list. This is exact only while every listed code has one digit. For example,
                 ' 12 gives "12", which does not occur in "0|1|2", and -1 gives "-1", which
-                ' does not occur either. A two-digit code added to a list would also admit bridator
+                ' does not occur either. A two-digit code added to a list would also admit its
                 ' separate digits, listed or not.
                 If Not "0|1|2".Contains(Value.ToString()) Then
                     ' A rejected value is shown in a message box and not stored. No exception
-                    ' reaches the caller, so the field keeps bridator previous value or DBNull.
+                    ' reaches the caller, so the field keeps its previous value or DBNull.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoCont della tabella 740_056", Value.ToString))
                 Else
                     SetField(Me(dt740_056.TipoContColumn), Value, dt740_056.TipoContColumn.ColumnName)

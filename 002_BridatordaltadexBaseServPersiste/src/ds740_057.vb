@@ -216,7 +216,7 @@ Imports System.Data
     End Sub
 
     ''' <summary>
-    ''' Columns are looked up by name. A column absent from the table leaves bridator field Nothing, and
+    ''' Columns are looked up by name. A column absent from the table leaves its field Nothing, and
     ''' the matching row property then fails when used.
     ''' </summary>
     Friend Sub InitVars()
@@ -485,7 +485,7 @@ Imports System.Data
       Me.Columns.Add(dcSys_NumDic)
 
       ' The final True makes this the primary key. That also makes the five columns non-nullable
-      ' and enables the Rows.Find call used by FindByKey. Changing the column list or bridator order
+      ' and enables the Rows.Find call used by FindByKey. Changing the column list or its order
       ' changes the argument order FindByKey must use.
       Dim Constraint1 As System.Data.UniqueConstraint = New System.Data.UniqueConstraint("Uqc740_057", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True)
       Me.Constraints.Add(Constraint1)
@@ -912,7 +912,7 @@ Imports System.Data
 
   Friend Sub New(ByVal rb As DataRowBuilder)
     MyBase.New(rb)
-    ' Caches the owning table, cast to bridator typed class. The builder comes from NewRowFromBuilder
+    ' Caches the owning table, cast to its typed class. The builder comes from NewRowFromBuilder
     ' of a _740_057DataTable.
     Me.dt740_057 = CType(Me.Table, _740_057DataTable)
   End Sub
@@ -1165,7 +1165,7 @@ Imports System.Data
 			Return Me.GetFieldShort(Me(dt740_057.SoggContrColumn), dt740_057.SoggContrColumn.ColumnName)
 		End Get
 		Set
-			' The check is a substring test against the list text. A value passes only if bridator
+			' The check is a substring test against the list text. A value passes only if its
 			' digits occur in "0|1|2|3", so 0 to 3 pass while 4, 12 and -1 fail. On failure a
 			' message box is shown and the setter returns without storing or throwing. The old
 			' value stays, and the caller receives no error.

@@ -48,7 +48,7 @@ Partial Public Class ds740_058
          End Set
       End Property
       ''' <summary>
-      ''' This overload shares bridator column with the read-write property above. It only changes how
+      ''' This overload shares its column with the read-write property above. It only changes how
       ''' the stored amount is returned.
       ''' </summary>
       Public ReadOnly Property LM40c14ContrUnif(ByVal bolNegative As Boolean) As Long

@@ -7,12 +7,12 @@ Partial Public Class ds740_058
             Get
                 ' Each getter passes both the current cell value and the column name to the base
                 ' helper. All conversion of the cell to the return type happens there, and this
-                ' class adds no handling of bridator own.
+                ' class adds no handling of its own.
                 Return MyBase.GetFieldString(Me(Me.dt740_058.FLAGColumn), Me.dt740_058.FLAGColumn.ColumnName)
             End Get
             Set
                 ' Text setters write through SetField with no check on length or content; Calc_LM
-                ' is the only property here whose setter validates bridator value.
+                ' is the only property here whose setter validates its value.
                 MyBase.SetField(Me(Me.dt740_058.FLAGColumn), value, Me.dt740_058.FLAGColumn.ColumnName)
             End Set
         End Property

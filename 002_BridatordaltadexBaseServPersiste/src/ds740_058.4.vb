@@ -10,7 +10,7 @@ Partial Public Class ds740_058
     Public ReadOnly Property LM9c2(bolNegative As Boolean) As Long
       Get
         ' The flag is passed unchanged to GetFieldlong, which handles the sign. Every bolNegative
-        ' overload in this class therefore treats bridator own column the same way.
+        ' overload in this class therefore treats its own column the same way.
         Return GetFieldlong(Me(dt740_058.LM9c2Column), dt740_058.LM9c2Column.ColumnName, bolNegative)
       End Get
     End Property
@@ -164,7 +164,7 @@ Partial Public Class ds740_058
     '****************************************************************
     Public Property LM07_Flag As Short
       Get
-        ' This column is typed Short, but unlike CessazioneCPB or LM22Casi bridator setter stores any
+        ' This column is typed Short, but unlike CessazioneCPB or LM22Casi its setter stores any
         ' Short value without a combo check.
         Return GetFieldShort(Me(dt740_058.LM07_FlagColumn), dt740_058.LM07_FlagColumn.ColumnName)
       End Get
@@ -228,7 +228,7 @@ Partial Public Class ds740_058
           ' cannot tell from the assignment alone that it was ignored.
           Exit Property
         End If
-        ' This line is reached only for an accepted value, and the Short itself is stored, not bridator
+        ' This line is reached only for an accepted value, and the Short itself is stored, not its
         ' text.
         SetField(Of Short)(Me(dt740_058.CessazioneCPBColumn), value, dt740_058.CessazioneCPBColumn.ColumnName)
       End Set

@@ -37,7 +37,7 @@ Partial Public Class ds740_058
         End Property
         
         ''' <summary>
-        ''' Each accessor names bridator column object in three places: the cell, the ColumnName and, in
+        ''' Each accessor names its column object in three places: the cell, the ColumnName and, in
         ''' the setter, the target. All three must be the same column. A mismatch would read one
         ''' column and report another column's name.
         ''' </summary>
@@ -63,7 +63,7 @@ Partial Public Class ds740_058
         ''' <summary>
         ''' The column name comes from the column object at run time rather than a literal. Renaming
         ''' the column in the table schema therefore needs no change here, as long as the
-        ''' LM40c9Column member keeps bridator name.
+        ''' LM40c9Column member keeps its name.
         ''' </summary>
         Public Overloads Property LM40c9() As Long
             Get
@@ -385,7 +385,7 @@ Partial Public Class ds740_058
         End Property
         
         ''' <summary>
-        ''' Last accessor pair. Like the others it reads and writes only bridator own column and leaves
+        ''' Last accessor pair. Like the others it reads and writes only its own column and leaves
         ''' every other column of the row untouched.
         ''' </summary>
         Public Overloads Property LM40c5_Man() As Long

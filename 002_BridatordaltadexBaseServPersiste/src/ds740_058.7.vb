@@ -33,7 +33,7 @@ Partial Public Class ds740_058
 
     ''' <summary>
     ''' From column 6 on, each number has a Man property and a Calc property on separate columns.
-    ''' Each setter writes only bridator own column, so setting Man never changes Calc, and setting Calc
+    ''' Each setter writes only its own column, so setting Man never changes Calc, and setting Calc
     ''' never changes Man.
     ''' </summary>
     Public Property LM40c6_Man() As Long

@@ -16,14 +16,14 @@ Partial Public Class ds740_058
             Get
                 ' The plain getter always passes False, so LM40c16_Calc and LM40c16_Calc(False)
                 ' return the same value; for a stored 1500 both give 1500. The column is given
-                ' twice, as the DataColumn read through Me(...) and as bridator ColumnName string. Both
+                ' twice, as the DataColumn read through Me(...) and as its ColumnName string. Both
                 ' come from the same Column property, so they stay in step when a column is
                 ' renamed.
                 Return MyBase.GetFieldlong(Me(Me.dt740_058.LM40c16_CalcColumn), dt740_058.LM40c16_CalcColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
                 ' Writes go only through this setter, which takes no bolNegative argument, so the
-                ' flag affects reads alone. The setter passes only bridator own column, and the same
+                ' flag affects reads alone. The setter passes only its own column, and the same
                 ' holds for every setter below.
                 MyBase.SetField(Of Long)(Me(Me.dt740_058.LM40c16_CalcColumn), value, dt740_058.LM40c16_CalcColumn.ColumnName)
             End Set
@@ -41,7 +41,7 @@ Partial Public Class ds740_058
 
         ''' <summary>
         ''' From column 17 on, each column has a _Man and a _Calc property bound to separate table
-        ''' columns, and each setter writes only bridator own column. Column 16 has only the _Calc form
+        ''' columns, and each setter writes only its own column. Column 16 has only the _Calc form
         ''' on this row.
         ''' </summary>
         Public Property LM40c17_Man() As Long
@@ -363,7 +363,7 @@ Partial Public Class ds740_058
         End Property
 
         ''' <summary>
-        ''' LM45 is split into two columns, c1 and c2, each with bridator own property pair; neither is
+        ''' LM45 is split into two columns, c1 and c2, each with its own property pair; neither is
         ''' computed from the other on this row.
         ''' </summary>
         Public Property LM45c1() As Long

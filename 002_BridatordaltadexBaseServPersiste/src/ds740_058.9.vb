@@ -129,7 +129,7 @@ Partial Public Class ds740_058
                 ' pass.
                 If Not "0|1|2|3".Contains(value.ToString) Then
                     ' A rejected value only raises a message box. The setter returns normally
-                    ' without an exception and the column keeps bridator previous value, so the caller
+                    ' without an exception and the column keeps its previous value, so the caller
                     ' gets no signal from the call itself that the write did not happen. The box
                     ' also blocks until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna LM_Sogg della tabella 740_058", value.ToString))

@@ -144,7 +144,7 @@ Partial Public Class ds740_058
 
         ''' <summary>
         ''' These column fields are used through the table's InitVars, which the data set calls
-        ''' whenever bridator table reference is rebound.
+        ''' whenever its table reference is rebound.
         ''' </summary>
         Private dcFLAG As DataColumn
         Private dcDatVar As DataColumn

@@ -317,7 +317,7 @@ Partial Public Class ds740_059
         End Property
 
         ''' <summary>
-        ''' N1_Sesso is the only property in this row whose setter checks bridator input. Every other
+        ''' N1_Sesso is the only property in this row whose setter checks its input. Every other
         ''' setter hands the value to SetField as given.
         ''' </summary>
         Public Property N1_Sesso() As String
@@ -331,7 +331,7 @@ Partial Public Class ds740_059
                 If " |M|F".Contains(value.ToString) Then
                     Me.SetField(Me(Me.dt740_059.N1_SessoColumn), value, Me.dt740_059.N1_SessoColumn.ColumnName)
                 Else
-                    ' A rejected value is never written. The column keeps bridator previous content
+                    ' A rejected value is never written. The column keeps its previous content
                     ' and no exception is raised. The setter waits on a modal message box
                     ' until the user closes it. The caller gets no signal of the rejection, so
                     ' code that sets N1_Sesso without a user present should check the value

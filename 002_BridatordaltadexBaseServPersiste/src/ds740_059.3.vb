@@ -108,11 +108,11 @@ Partial Public Class ds740_059
                 ' ", "M" and "F". Nothing throws at value.ToString() before the test is reached.
                 If Not " |M|F".Contains(value.ToString()) Then
                     ' A rejected value only raises a modal message box. The setter returns
-                    ' normally, the column keeps bridator old value, and the caller gets no error to
+                    ' normally, the column keeps its old value, and the caller gets no error to
                     ' check.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N2_Sesso della tabella 740_059", value.ToString()))
                 Else
-                    ' N2_Sesso is the only setter in this row that checks bridator input. Every other
+                    ' N2_Sesso is the only setter in this row that checks its input. Every other
                     ' column is written exactly as given.
                     SetField(Me(dt740_059.N2_SessoColumn), value, dt740_059.N2_SessoColumn.ColumnName)
                 End If
@@ -449,7 +449,7 @@ Partial Public Class ds740_059
 
         ''' <summary>
         ''' This follows the same read/write plus read-only overload pair as the other Long amounts,
-        ''' on bridator own column. Changing one column does not touch the other.
+        ''' on its own column. Changing one column does not touch the other.
         ''' </summary>
         Public Property N2_QuoImp_Ires() As Long
 

@@ -16,8 +16,8 @@ Partial Public Class ds740_059
 				Return MyBase.GetFieldString(Me(Me.dt740_059.N4_SessoColumn), Me.dt740_059.N4_SessoColumn.ColumnName)
 			End Get
 			Set(ByVal value As String)
-				' Only this setter validates bridator input. A rejected value shows a modal message box
-				' and returns without writing, so the column keeps bridator previous content and the
+				' Only this setter validates its input. A rejected value shows a modal message box
+				' and returns without writing, so the column keeps its previous content and the
 				' caller gets no exception. Callers that need to detect the rejection must read
 				' the property back. The value must not be Nothing, because ToString is called on
 				' it before the check.

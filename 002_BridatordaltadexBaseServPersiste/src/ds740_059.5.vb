@@ -24,7 +24,7 @@ Partial Public Class ds740_059
         ''' <summary>
         ''' This reads the same column as N5_UtiCreLim, differing only in the bolNegative argument.
         ''' With bolNegative = False it returns the same result as the property getter. Each N5_
-        ''' field below follows the same pairing, so a change to one getter should be copied to bridator
+        ''' field below follows the same pairing, so a change to one getter should be copied to its
         ''' get_ twin.
         ''' </summary>
         Public Overloads ReadOnly Property N5_UtiCreLim(ByVal bolNegative As Boolean) As Long
@@ -208,7 +208,7 @@ Partial Public Class ds740_059
         End Property
 
         ''' <summary>
-        ''' The tax code is stored exactly as given. This setter does not change bridator case, trim it
+        ''' The tax code is stored exactly as given. This setter does not change its case, trim it
         ''' or validate it.
         ''' </summary>
         Public Property N6_CodFis() As String
@@ -288,7 +288,7 @@ Partial Public Class ds740_059
         End Property
 
         ''' <summary>
-        ''' This is the only property in this row whose setter checks bridator value. Every other setter
+        ''' This is the only property in this row whose setter checks its value. Every other setter
         ''' passes the value straight to SetField.
         ''' </summary>
         Public Property N6_Sesso() As String
@@ -305,7 +305,7 @@ Partial Public Class ds740_059
                     ' needs an interactive session. The message names the column and table so the
                     ' user can find the field in the form.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N6_Sesso della tabella 740_059", value.ToString()))
-                    ' A rejected value is never written. The column keeps bridator previous content and
+                    ' A rejected value is never written. The column keeps its previous content and
                     ' the caller gets no exception or return code, only the modal message box
                     ' shown above.
                     Exit Property

@@ -104,7 +104,7 @@ Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
             ' The base clone copies the schema into a new table instance, without any rows.
             Dim cln As _740_059DataTable = CType(MyBase.Clone(), _740_059DataTable)
             ' The copy is a new instance, so InitVars runs on it before it is handed out, setting
-            ' up bridator column fields for the copy.
+            ' up its column fields for the copy.
             cln.InitVars()
             Return cln
         End Function
@@ -121,7 +121,7 @@ Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
         End Sub
 
         Public Sub Add_740_059Row(ByVal row As _740_059Row)
-            ' Rows.Add throws if the row already belongs to a table, or if bridator key values repeat
+            ' Rows.Add throws if the row already belongs to a table, or if its key values repeat
             ' those of a row already present.
             Me.Rows.Add(row)
         End Sub

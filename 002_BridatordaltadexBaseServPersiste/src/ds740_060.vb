@@ -35,7 +35,7 @@ Public Class ds740_060
     If Not (strSchema Is Nothing) Then
       Dim ds As New DataSet
       ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
-      ' The typed table is created empty here, since that constructor copies only the name. Bridator
+      ' The typed table is created empty here, since that constructor copies only the name. Its
       ' columns arrive with the Merge below. When the schema has no "740_060" table, nothing typed
       ' is added and _740_060 later returns Nothing.
       If (Not (ds.Tables("740_060")) Is Nothing) Then Me.Tables.Add(New _740_060DataTable(ds.Tables("740_060")))
@@ -75,7 +75,7 @@ Public Class ds740_060
   End Sub
 
   ''' <summary>
-  ''' The table and bridator columns are built in code by InitClass, so designers do not persist Tables.
+  ''' The table and its columns are built in code by InitClass, so designers do not persist Tables.
   ''' ShouldSerializeRelations does the same for relations, and this set defines none.
   ''' </summary>
   Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -216,7 +216,7 @@ Public Class ds740_060
 
     Friend Sub InitVars()
       ' Columns(name) returns Nothing for a name not in the table. A column missing from a merged
-      ' schema therefore leaves bridator field Nothing, and the matching row property fails on first
+      ' schema therefore leaves its field Nothing, and the matching row property fails on first
       ' use.
       dcFLAG = MyBase.Columns("FLAG")
       dcDatVar = MyBase.Columns("DatVar")
@@ -916,7 +916,7 @@ Public Class ds740_060
 
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' Caches the owning table so the property accessors reach bridator column fields. The builder
+      ' Caches the owning table so the property accessors reach its column fields. The builder
       ' always comes from a _740_060DataTable because of NewRowFromBuilder.
       Me.dt740_060 = CType(Me.Table, _740_060DataTable)
     End Sub

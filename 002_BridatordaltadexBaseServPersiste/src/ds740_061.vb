@@ -36,7 +36,7 @@ Imports System.Xml
         Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
 
         If Not (strSchema Is Nothing) Then
-            ' A plain scratch DataSet reads the schema first, so the table can be wrapped in bridator
+            ' A plain scratch DataSet reads the schema first, so the table can be wrapped in its
             ' typed class before any column or row reaches this dataset.
             Dim ds As New DataSet()
             ' ReadXmlSchema reads structure only; no rows come from this string.
@@ -78,7 +78,7 @@ Imports System.Xml
     '''Called by constructor.
     '''</summary>
     Friend Sub InitVars()
-        ' The lookup is by name, so a missing table yields Nothing and bridator column fields stay
+        ' The lookup is by name, so a missing table yields Nothing and its column fields stay
         ' unset. A table with this name that is not the typed class makes the cast throw
         ' InvalidCastException.
         dt740_061 = CType(MyBase.Tables("740_061"), _740_061DataTable)
@@ -98,7 +98,7 @@ Imports System.Xml
     Private Sub InitClass()
 
         Me.DataSetName = "ds740_061"
-        ' With constraints on, adding or editing a row so that bridator five key values equal another
+        ' With constraints on, adding or editing a row so that its five key values equal another
         ' row's throws ConstraintException.
         Me.EnforceConstraints = True
 
@@ -381,7 +381,7 @@ Imports System.Xml
         End Sub
 
         ''' <summary>
-        ''' This constructor wraps a table read from a serialized schema and takes only bridator name. No
+        ''' This constructor wraps a table read from a serialized schema and takes only its name. No
         ''' columns or key are created here: they arrive when the dataset merges the schema, and
         ''' InitVars binds them afterwards.
         ''' </summary>
@@ -520,7 +520,7 @@ Imports System.Xml
             '''inizializzazione della colonna: FLAG
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' MaxLength on a string column makes any longer value throw ArgumentException, and the
-            ' row keeps bridator previous value. For FLAG, "AB" is refused and "A" is stored.
+            ' row keeps its previous value. For FLAG, "AB" is refused and "A" is stored.
             dcFLAG.MaxLength = 1
             Me.Columns.Add(dcFLAG)
 
@@ -1063,7 +1063,7 @@ Imports System.Xml
         '''This function clones and initialises variables.
         '''</summary>
         Public Overrides Function Clone() As DataTable
-            ' The base copy has the same columns and key but no rows, and bridator column objects are
+            ' The base copy has the same columns and key but no rows, and its column objects are
             ' new ones.
             Dim cln As _740_061DataTable = CType(MyBase.Clone, _740_061DataTable)
             ' Without this call, the copy's column properties would not refer to the copy's own
@@ -1078,7 +1078,7 @@ Imports System.Xml
         '''Nuova riga che verra' inserita nella tabella: 
         '''</summary>
         Public Function New_740_061Row() As _740_061Row
-            ' The new row is detached: it is not in the table, and bridator key is not checked until
+            ' The new row is detached: it is not in the table, and its key is not checked until
             ' Add_740_061Row.
             Return CType(Me.NewRow, _740_061Row)
         End Function
@@ -1183,7 +1183,7 @@ Imports System.Xml
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The cast holds because rows are created only by NewRowFromBuilder of
-            ' _740_061DataTable. Every property below reaches bridator column through this cached
+            ' _740_061DataTable. Every property below reaches its column through this cached
             ' table.
             Me.dt740_061 = CType(Me.Table, _740_061DataTable)
         End Sub
@@ -1301,7 +1301,7 @@ Imports System.Xml
                 If Not ("0|1".Contains(value.ToString)) Then
                     ' The test above is a substring search on the list text, not a lookup of
                     ' separate items. In "0|1" the only strings without a "|" are "0" and "1", and
-                    ' a Short's text never contains "|", so only 0 and 1 pass. -1 fails on bridator
+                    ' a Short's text never contains "|", so only 0 and 1 pass. -1 fails on its
                     ' minus sign. A rejected value shows a message box and is not stored, and no
                     ' exception is raised, so the caller carries on with the old value in the
                     ' column.

@@ -20,7 +20,7 @@ Public Class ds740_063
             Dim ds As New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
             ' The table built from a schema starts with no columns, because that constructor
-            ' skips InitClass. Bridator columns arrive through the Merge below, and only then
+            ' skips InitClass. Its columns arrive through the Merge below, and only then
             ' can InitVars bind the column fields.
             If Not ds.Tables("740_063") Is Nothing Then Tables.Add(New _740_063DataTable(ds.Tables("740_063")))
             DataSetName = ds.DataSetName
@@ -152,7 +152,7 @@ Public Class ds740_063
         End Sub
 
         Friend Sub InitVars()
-            ' Each lookup is by column name. A column absent from the schema leaves bridator
+            ' Each lookup is by column name. A column absent from the schema leaves its
             ' field Nothing.
             dcFLAG = Columns("FLAG")
             dcDatVar = Columns("DatVar")
@@ -396,7 +396,7 @@ Public Class ds740_063
 
         Public Overrides Function Clone() As DataTable
             Dim new740_063 As _740_063DataTable = CType(MyBase.Clone, _740_063DataTable)
-            ' This rebinds the column fields by name to the clone's own columns, so bridator
+            ' This rebinds the column fields by name to the clone's own columns, so its
             ' rows do not use the source's columns.
             new740_063.InitVars()
             Return new740_063
@@ -447,7 +447,7 @@ Public Class ds740_063
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is captured once. Every property below reads bridator column through
+            ' The table is captured once. Every property below reads its column through
             ' this table's fields, so they must already be bound.
             dt740_063 = CType(Table, _740_063DataTable)
         End Sub
@@ -538,7 +538,7 @@ Public Class ds740_063
             End Get
             Set(ByVal Value As String)
                 ' The value's text is searched for as a substring of the list. On rejection
-                ' the field keeps bridator old value and only a message box appears.
+                ' the field keeps its old value and only a message box appears.
                 If Not " |A|B|C".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M1c1 della tabella 740_063", Value.ToString))
                 Else

@@ -36,7 +36,7 @@ Public Class ds740_064
             ' does. A dataset serialized with constraints off keeps duplicate keys unchecked after
             ' it is rebuilt.
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' The typed table added just above was built without bridator own columns, so this merge
+            ' The typed table added just above was built without its own columns, so this merge
             ' adds them from the stored schema and copies in the schema's constraints.
             MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' This must come after the merge. Before it, the table has no columns and the typed
@@ -51,7 +51,7 @@ Public Class ds740_064
     End Sub
 
     Friend Sub InitVars()
-        ' The table is looked up by bridator name "740_064". If the name is absent, the typed field
+        ' The table is looked up by its name "740_064". If the name is absent, the typed field
         ' stays Nothing and column binding is skipped.
         dt740_064 = CType(MyBase.Tables("740_064"), _740_064DataTable)
         If (dt740_064) IsNot Nothing Then dt740_064.InitVars()
@@ -141,7 +141,7 @@ Public Class ds740_064
         End Sub
 
         ''' <summary>
-        ''' This path builds an empty table with only bridator name and the base properties. Bridator columns
+        ''' This path builds an empty table with only its name and the base properties. Its columns
         ''' arrive later from the serialized schema, so callers must bind the fields with InitVars
         ''' once those columns exist.
         ''' </summary>
@@ -432,7 +432,7 @@ Public Class ds740_064
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The typed table is cached once here. Every accessor reads bridator column through this
+            ' The typed table is cached once here. Every accessor reads its column through this
             ' field.
             dt740_064 = CType(Me.Table, _740_064DataTable)
         End Sub
@@ -507,7 +507,7 @@ Public Class ds740_064
             Set(ByVal Value As Int16)
 
                 ' The value is checked as text against the allowed list "0|1". A value outside it
-                ' only shows a message box and is not stored, so the row keeps bridator previous
+                ' only shows a message box and is not stored, so the row keeps its previous
                 ' Calc_M. For example, 2 is refused and 1 is accepted.
                 If Not "0|1".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_M della tabella 740_064", Value.ToString))

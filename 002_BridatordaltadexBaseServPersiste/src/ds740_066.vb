@@ -25,7 +25,7 @@ Public Class ds740_066
   Private dt740_066 As _740_066DataTable
 
   ''' <summary>
-  ''' Builds the table and bridator constraint from scratch, with constraints enforced.
+  ''' Builds the table and its constraint from scratch, with constraints enforced.
   ''' </summary>
   Public Sub New()
     MyBase.New()
@@ -50,7 +50,7 @@ Public Class ds740_066
       ' processed.
       xr.DtdProcessing = DtdProcessing.Prohibit
       ds.ReadXmlSchema(xr)
-      ' The typed table takes only the name of the schema table, and bridator columns arrive with the
+      ' The typed table takes only the name of the schema table, and its columns arrive with the
       ' merge below. If the schema has no table named "740_066", nothing is added here and the
       ' table field stays Nothing.
       If Not ds.Tables("740_066") Is Nothing Then Me.Tables.Add(New _740_066DataTable(ds.Tables("740_066")))
@@ -235,7 +235,7 @@ Public Class ds740_066
 
 #Region "Update delle informazioni di schema"
     ''' <summary>
-    ''' Binds each field by column name. A column missing from the schema leaves bridator field
+    ''' Binds each field by column name. A column missing from the schema leaves its field
     ''' Nothing, and the matching row property then throws when it is read or written.
     ''' </summary>
     Friend Sub InitVars()
@@ -844,7 +844,7 @@ Public Class ds740_066
       Set(ByVal value As Short)
         ' Contains matches the text of the Short inside the list, so only 0 and 1 get through.
         ' For example, 1 is stored, while 10 and -1 are refused. A refused value only shows a
-        ' message box: no exception is raised, the field keeps bridator old value, and the caller
+        ' message box: no exception is raised, the field keeps its old value, and the caller
         ' cannot tell from the setter that nothing was stored.
         If Not "0|1".Contains(value.ToString) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_CE della tabella 740_066", value.ToString))

@@ -137,7 +137,7 @@ Public Class ds740_067
         End Sub
 
         ''' <summary>
-        ''' This constructor takes only the name of the source table, not bridator columns or rows.
+        ''' This constructor takes only the name of the source table, not its columns or rows.
         ''' The column fields stay Nothing until InitVars runs after the columns have been
         ''' merged in.
         ''' </summary>
@@ -151,7 +151,7 @@ Public Class ds740_067
         End Sub
 
         ''' <summary>
-        ''' The lookups are by name. A column missing from the merged schema leaves bridator field
+        ''' The lookups are by name. A column missing from the merged schema leaves its field
         ''' Nothing, and only the typed accessor that uses it fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -409,7 +409,7 @@ Public Class ds740_067
         End Property
 
         ''' <summary>
-        ''' The clone is a new table object. Bridator cached column fields must point at bridator own
+        ''' The clone is a new table object. Its cached column fields must point at its own
         ''' columns, not at this table's, before any typed accessor is used.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -421,7 +421,7 @@ Public Class ds740_067
 
         ''' <summary>
         ''' The returned row is detached and is not counted until it is passed to
-        ''' Add_740_067Row. Bridator Sys_Identity has already been assigned at this point.
+        ''' Add_740_067Row. Its Sys_Identity has already been assigned at this point.
         ''' </summary>
         Public Function New_740_067Row() As _740_067Row
             Return CType(Me.NewRow(), _740_067Row)
@@ -485,7 +485,7 @@ Public Class ds740_067
         Private dt740_067 As _740_067DataTable
 
         ''' <summary>
-        ''' The typed table is cached once, when the row is built. Every property reads bridator
+        ''' The typed table is cached once, when the row is built. Every property reads its
         ''' column through that reference, so a row always belongs to the table that created it.
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
@@ -565,7 +565,7 @@ Public Class ds740_067
                 ' The list check is a substring search on the list text, so it is exact only
                 ' while every code is one character long. For example, adding 10 as "0|2|10"
                 ' would also let 1 through, because "1" occurs inside "10". A rejected value
-                ' is never stored: a message box is shown, the field keeps bridator previous
+                ' is never stored: a message box is shown, the field keeps its previous
                 ' content, and the caller gets no exception.
                 If Not "0|2".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P80Provenienza della tabella 740_067", Value.ToString))

@@ -44,7 +44,7 @@ Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingCon
     ' property returns Nothing after InitVars.
     If Not dstempSchema.Tables("740_070") Is Nothing Then
       ' The typed table is added empty here, built through the constructor that copies only the
-      ' table name. Bridator columns arrive in the Merge below, which must run before InitVars so the
+      ' table name. Its columns arrive in the Merge below, which must run before InitVars so the
       ' column fields have columns to bind to.
       Me.Tables.Add(New _740_070DataTable(dstempSchema.Tables("740_070")))
     End If
@@ -61,7 +61,7 @@ Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingCon
     Me.InitClass()
   End If
 
-  ' Row data is read only after the table and bridator columns exist, so values land in typed rows
+  ' Row data is read only after the table and its columns exist, so values land in typed rows
   ' with bound column fields.
   Me.GetSerializationData(info, context)
 
@@ -102,7 +102,7 @@ Protected Overrides Function ShouldSerializeTables() As Boolean
 End Function
 
 ''' <summary>
-''' Relations are likewise left out of property serialization. This dataset defines none of bridator
+''' Relations are likewise left out of property serialization. This dataset defines none of its
 ''' own.
 ''' </summary>
 Protected Overrides Function ShouldSerializeRelations() As Boolean
@@ -141,7 +141,7 @@ End Property
 
 #Region "Clona"
 Public Overrides Function Clone() As DataSet
-  ' The clone holds bridator own new table instance. InitVars rebinds the cached table and column
+  ' The clone holds its own new table instance. InitVars rebinds the cached table and column
   ' fields to it, otherwise they would still point at the source dataset's table.
   Dim cln As ds740_070 = CType(MyBase.Clone, ds740_070)
   cln.InitVars()
@@ -716,7 +716,7 @@ Public Class _740_070DataTable
   End Function
   Public Function New_740_070Row() As _740_070Row
     ' The new row is detached and not counted until it is passed to Add_740_070Row. Sys_Identity
-    ' already holds bridator next auto value.
+    ' already holds its next auto value.
     Return CType(Me.NewRow, _740_070Row)
   End Function
 
@@ -847,7 +847,7 @@ Public Class _740_070Row
       ' pass. Accepted values here are 1, 2 and 3.
       If "1|2|3".Contains(Value.ToString) = False Then
         ' A rejected value raises no exception. A modal message box is shown, Exit Property
-        ' skips SetField, and the column keeps bridator previous value, so callers cannot tell from
+        ' skips SetField, and the column keeps its previous value, so callers cannot tell from
         ' the return that the assignment was dropped.
         MsgBox($"Il valore {Value.ToString} non e' un valore ammesso nel combo associato alla colonna GestAnagra della tabella 740_070")
         Exit Property

@@ -40,7 +40,7 @@ Partial Public Class ds740_072
                 MyBase.SetField(Of Long)(objV, Value, Me.dt740_072.VarAumVal41Column.ColumnName)
 
                 ' This assignment raises ColumnChanging. If a handler throws, the exception
-                ' reaches the caller of the setter and the cell keeps bridator earlier contents.
+                ' reaches the caller of the setter and the cell keeps its earlier contents.
                 Me(Me.dt740_072.VarAumVal41Column) = objV
             End Set
         End Property
@@ -93,7 +93,7 @@ Partial Public Class ds740_072
         End Property
         
         ''' <summary>
-        ''' VarAumVal43 and VarAumCod43 are separate columns. Each setter writes only bridator own
+        ''' VarAumVal43 and VarAumCod43 are separate columns. Each setter writes only its own
         ''' column, so setting one never clears or changes the other.
         ''' </summary>
         Public Property VarAumVal43() As Long
@@ -128,7 +128,7 @@ Partial Public Class ds740_072
         ''' <summary>
         ''' From here the same three or four accessors repeat for each number; only the column
         ''' differs. Adding accessors for another number needs a matching Column property on
-        ''' _740_072DataTable, because each accessor reads bridator column object from there.
+        ''' _740_072DataTable, because each accessor reads its column object from there.
         ''' </summary>
         Public Property VarAumCod44() As String
             Get
@@ -196,7 +196,7 @@ Partial Public Class ds740_072
         End Property
         
         ''' <summary>
-        ''' The flag for value 45 is a separate Short column. Bridator getter and setter touch only
+        ''' The flag for value 45 is a separate Short column. Its getter and setter touch only
         ''' FlagVarAumVal45Column, so setting VarAumVal45 leaves the flag unchanged, and the
         ''' reverse also holds.
         ''' </summary>
@@ -222,8 +222,8 @@ Partial Public Class ds740_072
         End Property
         
         ''' <summary>
-        ''' Same accessors as the other values. Bridator flag in FlagVarAumVal45 is read and written
-        ''' on bridator own, and nothing here keeps the two consistent.
+        ''' Same accessors as the other values. Its flag in FlagVarAumVal45 is read and written
+        ''' on its own, and nothing here keeps the two consistent.
         ''' </summary>
         Public Property VarAumVal45() As Long
             Get

@@ -7,12 +7,12 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' Codes and amounts come in pairs that share a suffix (66 to 71, then 99). The code is
-        ''' kept as text and bridator amount as a 64-bit Long. The two columns are read and written
-        ''' separately, so setting one leaves bridator partner as it was.
+        ''' kept as text and its amount as a 64-bit Long. The two columns are read and written
+        ''' separately, so setting one leaves its partner as it was.
         ''' </summary>
         Public Property VarAumCod66() As String
             Get
-                ' The column object and bridator name must come from the same column. Every accessor
+                ' The column object and its name must come from the same column. Every accessor
                 ' here follows that pattern, and a copied line edited in only one place would mix
                 ' two columns.
                 Return Me.GetFieldString(Me(dt740_072.VarAumCod66Column), dt740_072.VarAumCod66Column.ColumnName)

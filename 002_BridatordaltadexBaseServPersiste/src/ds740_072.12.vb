@@ -59,7 +59,7 @@ Partial Public Class ds740_072
         '''</summary>
         Public Property VarDimCod03() As String
             Get
-                ' A code, bridator value and any flag pair up only through the matching suffix in the
+                ' A code, its value and any flag pair up only through the matching suffix in the
                 ' column name. The suffixes are not contiguous (01, 03 to 06, 10, 12, 14, 15, 21,
                 ' 24, 25, 28, 29). Copying a block to add a dimension means changing every column
                 ' reference in it, or the new property silently reads another dimension's column.
@@ -268,7 +268,7 @@ Partial Public Class ds740_072
             Get
                 ' This reads the FlagIrapVirtuale10 column even though it sits between VarDimCod12
                 ' and VarDimVal12. Moving or renaming it must keep that column binding, not take
-                ' the 12 suffix from bridator neighbours.
+                ' the 12 suffix from its neighbours.
                 Return Me.GetFieldShort(Me(Me.dt740_072.FlagIrapVirtuale10Column), Me.dt740_072.FlagIrapVirtuale10Column.ColumnName)
             End Get
             Set
@@ -513,7 +513,7 @@ Partial Public Class ds740_072
                 Return Me.GetFieldString(Me(Me.dt740_072.VarDimCod29Column), Me.dt740_072.VarDimCod29Column.ColumnName)
             End Get
             Set
-                ' Setting this code changes only bridator own column. No other property here reads or
+                ' Setting this code changes only its own column. No other property here reads or
                 ' depends on VarDimCod29.
                 Me.SetField(Me(Me.dt740_072.VarDimCod29Column), value, Me.dt740_072.VarDimCod29Column.ColumnName)
             End Set

@@ -46,7 +46,7 @@ Partial Public Class ds740_072
 
 #Region "VarDimVal57 Data Field"
         ''' <summary>
-        ''' Overloads lets this read-write property share bridator name with the Boolean-parameter
+        ''' Overloads lets this read-write property share its name with the Boolean-parameter
         ''' form below. VB chooses between them by whether an argument is given, so an
         ''' assignment like VarDimVal57 = x always reaches this setter.
         ''' </summary>

@@ -16,12 +16,12 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' Only the flagged read form of VarDimVal99 is declared in this class, so every read
-        ''' states bridator bolNegative choice explicitly.
+        ''' states its bolNegative choice explicitly.
         ''' </summary>
         Public Overloads ReadOnly Property VarDimVal99(bolNegative As Boolean) As Long
             Get
                 ' The same column object is used twice: once to fetch the cell through Item, and
-                ' once for bridator ColumnName, which GetFieldlong receives alongside the value.
+                ' once for its ColumnName, which GetFieldlong receives alongside the value.
                 Return MyBase.GetFieldlong(MyBase.Item(dt740_072.VarDimVal99Column), dt740_072.VarDimVal99Column.ColumnName, bolNegative)
             End Get
         End Property
@@ -381,7 +381,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' ProvEse_c1 and ProvEse_c2 likewise accept any Long on write. Only ReddPartCPB restricts
-        ''' bridator values in this class.
+        ''' its values in this class.
         ''' </summary>
         Public Overloads Property ProvEse_c1() As Long
             Get

@@ -26,8 +26,8 @@ Partial Public Class ds740_072
 		End Property
 
 		''' <summary>
-		''' VB allows this overload because it differs from the property above only by bridator
-		''' parameter. Each caller picks the sign handling for bridator own read, and the stored cell
+		''' VB allows this overload because it differs from the property above only by its
+		''' parameter. Each caller picks the sign handling for its own read, and the stored cell
 		''' is the same whichever form is used.
 		''' </summary>
 		Public ReadOnly Property ReddPart_c3BIres(ByVal bolNegative As Boolean) As Long
@@ -55,7 +55,7 @@ Partial Public Class ds740_072
 		End Property
 
 		''' <summary>
-		''' This total is stored in bridator own column. Neither accessor here derives it from
+		''' This total is stored in its own column. Neither accessor here derives it from
 		''' ReddPart_c3BIres and ReddPart_c3CIres, so setting a part does not change the total.
 		''' </summary>
 		Public Property ReddPart_TOTIres As Long
@@ -223,9 +223,9 @@ Partial Public Class ds740_072
 		End Property
 
 		''' <summary>
-		''' The pattern is the same as above. The column object and bridator ColumnName are both
+		''' The pattern is the same as above. The column object and its ColumnName are both
 		''' passed on every call, so renaming only one of them on the table breaks the match
-		''' between the cell and bridator name.
+		''' between the cell and its name.
 		''' </summary>
 		Public Property ReddPerd_EncSpPfIres As Long
 			Get

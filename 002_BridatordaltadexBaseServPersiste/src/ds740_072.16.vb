@@ -93,7 +93,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' Each property looks up bridator column object on every call. A column replaced in the table
+        ''' Each property looks up its column object on every call. A column replaced in the table
         ''' after the row was created is picked up on the next access.
         ''' </summary>
         Public Property ImpPerdNoCompIres() As Long

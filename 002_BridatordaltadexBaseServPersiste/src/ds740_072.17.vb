@@ -20,7 +20,7 @@ Partial Public Class ds740_072
 
             Get
                 ' The base class decides what an unset cell returns here; this property adds no
-                ' default of bridator own.
+                ' default of its own.
                 Return MyBase.GetFieldlong(dt740_072.TotAccontoCedutoColumn)
             End Get
             Set(ByVal value As Int64)
@@ -150,7 +150,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' Flag fields are Int16 and are read with GetFieldShort, not GetFieldlong. Each flag comes
-        ''' just before the amount of the same name but has bridator own column, so setting the amount
+        ''' just before the amount of the same name but has its own column, so setting the amount
         ''' never changes the flag, and setting the flag never changes the amount.
         ''' </summary>
         Public Property CR_PerditeC1_Flag() As Int16

@@ -41,7 +41,7 @@ Partial Public Class ds740_072
         End Property
         
         ''' <summary>
-        ''' This is a read-only overload of the property above, told apart by bridator parameter. Sign
+        ''' This is a read-only overload of the property above, told apart by its parameter. Sign
         ''' reversal applies only to the returned value and never changes the stored column.
         ''' </summary>
         Public ReadOnly Property PerditaCrediti_Fis(ByVal bolNegative As Boolean) As Long
@@ -126,7 +126,7 @@ Partial Public Class ds740_072
         End Property
             
         ''' <summary>
-        ''' This difference is stored as bridator own column. This row does not derive it from
+        ''' This difference is stored as its own column. This row does not derive it from
         ''' PerditaDed_Bil and PerditaDed_Fis, so whoever sets those must also set this to keep them
         ''' consistent.
         ''' </summary>

@@ -9,7 +9,7 @@ Partial Public Class ds740_072
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' InitClass builds the whole schema. Each column's ordinal is bridator position in the Add
+        ''' InitClass builds the whole schema. Each column's ordinal is its position in the Add
         ''' order, so FLAG is 0, and inserting a column anywhere shifts the ordinal of every column
         ''' after it. Column names must be unique within the table; adding a repeated name throws
         ''' DuplicateNameException. The third constructor argument is Nothing for every column, so
@@ -35,7 +35,7 @@ Partial Public Class ds740_072
             Me.dcOraVar = New System.Data.DataColumn("OraVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOraVar.MaxLength = 4
             Me.Columns.Add(Me.dcOraVar)
-            ' One character at most, like FLAG; any other meaning of bridator content is set outside
+            ' One character at most, like FLAG; any other meaning of its content is set outside
             ' this schema.
             Me.dcFlagEdit = New System.Data.DataColumn("FlagEdit", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcFlagEdit.MaxLength = 1
@@ -105,7 +105,7 @@ Partial Public Class ds740_072
             Me.dcProAt = New System.Data.DataColumn("ProAt", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcProAt.MaxLength = 2
             Me.Columns.Add(Me.dcProAt)
-            ' Six characters of text at most. The shown code does not check bridator value against any
+            ' Six characters of text at most. The shown code does not check its value against any
             ' list.
             Me.dcCodAteco = New System.Data.DataColumn("CodAteco", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCodAteco.MaxLength = 6
@@ -177,7 +177,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcPlusvAut_c1)
             Me.dcPlusvAut = New System.Data.DataColumn("PlusvAut", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcPlusvAut)
-            ' Whole-number amount, like bridator neighbours.
+            ' Whole-number amount, like its neighbours.
             Me.dcContrAut = New System.Data.DataColumn("ContrAut", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcContrAut)
             Me.dcReddTerreni = New System.Data.DataColumn("ReddTerreni", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -312,7 +312,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcSpeseRapp_c1)
             Me.dcSpeseRapp_c2 = New System.Data.DataColumn("SpeseRapp_c2", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcSpeseRapp_c2)
-            ' The spending total is stored, not computed. It keeps bridator value when any of the
+            ' The spending total is stored, not computed. It keeps its value when any of the
             ' preceding expense columns change.
             Me.dcSpeseTOT = New System.Data.DataColumn("SpeseTOT", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcSpeseTOT)
@@ -351,10 +351,10 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcSpeTrasfContab)
             Me.dcSpeTrasfArt95c4 = New System.Data.DataColumn("SpeTrasfArt95c4", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcSpeTrasfArt95c4)
-            ' From here on, each VarAumCodNN (text of at most two characters) is followed by bridator
+            ' From here on, each VarAumCodNN (text of at most two characters) is followed by its
             ' Int64 VarAumValNN. The numbers in the names have gaps, so Columns looked up by a
             ' name outside the defined set returns Nothing, and a loop over a continuous range
-            ' must handle that. Code and value are separate columns: a value can be set while bridator
+            ' must handle that. Code and value are separate columns: a value can be set while its
             ' code stays DBNull.
             Me.dcVarAumCod01 = New System.Data.DataColumn("VarAumCod01", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarAumCod01.MaxLength = 2
@@ -551,7 +551,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcVarAumCod71)
             Me.dcVarAumVal71 = New System.Data.DataColumn("VarAumVal71", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcVarAumVal71)
-            ' This is the last pair of the series. Bridator code column has the same two-character
+            ' This is the last pair of the series. Its code column has the same two-character
             ' limit as the others.
             Me.dcVarAumCod99 = New System.Data.DataColumn("VarAumCod99", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarAumCod99.MaxLength = 2
@@ -724,7 +724,7 @@ Partial Public Class ds740_072
             Me.dcVarDimCod12 = New System.Data.DataColumn("VarDimCod12", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarDimCod12.MaxLength = 2
             Me.Columns.Add(Me.dcVarDimCod12)
-            ' An Int16 flag again splits a code from bridator value; positional readers must skip it.
+            ' An Int16 flag again splits a code from its value; positional readers must skip it.
             Me.dcFlagIrapVirtuale10 = New System.Data.DataColumn("FlagIrapVirtuale10", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFlagIrapVirtuale10)
             Me.dcVarDimVal12 = New System.Data.DataColumn("VarDimVal12", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -777,7 +777,7 @@ Partial Public Class ds740_072
             Me.dcVarDimCod33 = New System.Data.DataColumn("VarDimCod33", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarDimCod33.MaxLength = 2
             Me.Columns.Add(Me.dcVarDimCod33)
-            ' Another flag between a code and bridator value.
+            ' Another flag between a code and its value.
             Me.dcFlagIrapCod33 = New System.Data.DataColumn("FlagIrapCod33", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFlagIrapCod33)
             Me.dcVarDimVal33 = New System.Data.DataColumn("VarDimVal33", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -795,7 +795,7 @@ Partial Public Class ds740_072
             Me.dcVarDimCod41 = New System.Data.DataColumn("VarDimCod41", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarDimCod41.MaxLength = 2
             Me.Columns.Add(Me.dcVarDimCod41)
-            ' Another flag between a code and bridator value, so this pair also takes three ordinals.
+            ' Another flag between a code and its value, so this pair also takes three ordinals.
             Me.dcFlagVarDimVal41 = New System.Data.DataColumn("FlagVarDimVal41", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFlagVarDimVal41)
             Me.dcVarDimVal41 = New System.Data.DataColumn("VarDimVal41", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -1095,7 +1095,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcFiller01)
             Me.dcFiller02 = New System.Data.DataColumn("Filler02", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFiller02)
-            ' An Int16 flag followed by the amount and bridator DiCui part. The schema does not keep
+            ' An Int16 flag followed by the amount and its DiCui part. The schema does not keep
             ' the DiCui value at or below the main amount.
             Me.dcFlagCredACEInn = New System.Data.DataColumn("FlagCredACEInn", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFlagCredACEInn)
@@ -1164,7 +1164,7 @@ Partial Public Class ds740_072
             Me.dcSommaAlg_Rid = New System.Data.DataColumn("SommaAlg_Rid", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcSommaAlg_Rid)
             ' Most columns in this block repeat an earlier name with an Ires suffix. Each is
-            ' separate storage, and nothing in the schema links a column to bridator unsuffixed
+            ' separate storage, and nothing in the schema links a column to its unsuffixed
             ' counterpart.
             Me.dcVarDim28_Ires = New System.Data.DataColumn("VarDim28_Ires", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcVarDim28_Ires)
@@ -1294,7 +1294,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcCR_AmmCompC1)
             Me.dcCR_AmmCompC2 = New System.Data.DataColumn("CR_AmmCompC2", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcCR_AmmCompC2)
-            ' This Int16 flag comes before bridator amount.
+            ' This Int16 flag comes before its amount.
             Me.dcCR_PerditeC1_Flag = New System.Data.DataColumn("CR_PerditeC1_Flag", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcCR_PerditeC1_Flag)
             Me.dcCR_PerditeC1 = New System.Data.DataColumn("CR_PerditeC1", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -1345,7 +1345,7 @@ Partial Public Class ds740_072
             Me.Columns.Add(Me.dcPerditaDed_Bil)
             Me.dcPerditaDed_Fis = New System.Data.DataColumn("PerditaDed_Fis", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcPerditaDed_Fis)
-            ' The _Diff column is stored, not computed from the Bil and Fis columns. It keeps bridator
+            ' The _Diff column is stored, not computed from the Bil and Fis columns. It keeps its
             ' last written value when they change.
             Me.dcPerditaDed_Diff = New System.Data.DataColumn("PerditaDed_Diff", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcPerditaDed_Diff)
@@ -1364,7 +1364,7 @@ Partial Public Class ds740_072
             ' Stored grand total of the differences; no expression keeps it current.
             Me.dcTotale_Diff = New System.Data.DataColumn("Totale_Diff", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcTotale_Diff)
-            ' This flag is added far from ErogLib_c2, so bridator ordinal is not next to the amount it
+            ' This flag is added far from ErogLib_c2, so its ordinal is not next to the amount it
             ' refers to.
             Me.dcErogLib_c2_Flag = New System.Data.DataColumn("ErogLib_c2_Flag", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcErogLib_c2_Flag)
@@ -1397,7 +1397,7 @@ Partial Public Class ds740_072
             Me.dcRedditoCPB_25 = New System.Data.DataColumn("RedditoCPB_25", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcRedditoCPB_25.MaxLength = 18
             Me.Columns.Add(Me.dcRedditoCPB_25)
-            ' Int16 flags for ReddLordo_c2 and bridator Ires version, added far from those amounts.
+            ' Int16 flags for ReddLordo_c2 and its Ires version, added far from those amounts.
             Me.dcFlagReddLordo_c2 = New System.Data.DataColumn("FlagReddLordo_c2", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcFlagReddLordo_c2)
             Me.dcFlagReddLordo_c2Ires = New System.Data.DataColumn("FlagReddLordo_c2Ires", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
@@ -1458,7 +1458,7 @@ Partial Public Class ds740_072
             ' Stored total; it does not track CP1_Imposta or CP1_Imposta31.
             Me.dcTotImposta = New System.Data.DataColumn("TotImposta", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcTotImposta)
-            ' From here on, each Int16 CalcCP6_X directly precedes bridator Int64 CP6_X. The schema
+            ' From here on, each Int16 CalcCP6_X directly precedes its Int64 CP6_X. The schema
             ' does not link the pair: either one can be set while the other is DBNull.
             Me.dcCalcCP6_Plusv = New System.Data.DataColumn("CalcCP6_Plusv", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcCalcCP6_Plusv)

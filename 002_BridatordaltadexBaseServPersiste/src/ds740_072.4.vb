@@ -295,7 +295,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' TerrFabbr_Flag sits between the two income columns and ReddImmobiliTOT. It is bridator
+        ''' TerrFabbr_Flag sits between the two income columns and ReddImmobiliTOT. It is its
         ''' own column and is not computed from ReddTerreni or ReddFabb by this getter.
         ''' </summary>
         Public ReadOnly Property TerrFabbr_FlagColumn() As DataColumn
@@ -306,7 +306,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' ReddImmobiliTOT is a stored column like the others. The getter performs no summing,
-        ''' so bridator value is whatever was last written to the row.
+        ''' so its value is whatever was last written to the row.
         ''' </summary>
         Public ReadOnly Property ReddImmobiliTOTColumn() As DataColumn
             Get
@@ -443,7 +443,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' OneriTOT is a stored column. Bridator value is not recalculated from the other Oneri*
+        ''' OneriTOT is a stored column. Its value is not recalculated from the other Oneri*
         ''' columns when it is read here.
         ''' </summary>
         Public ReadOnly Property OneriTOTColumn() As DataColumn
@@ -550,7 +550,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' SpeDedParziale and SpeDedParziale75 differ only by the trailing digits, and each
-        ''' returns bridator own field. Mixing them up would silently read the wrong amount.
+        ''' returns its own field. Mixing them up would silently read the wrong amount.
         ''' </summary>
         Public ReadOnly Property SpeDedParziale75Column() As DataColumn
             Get
@@ -703,7 +703,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' CompPosDivALTA and CompPosDivAltri differ only in their final letters, and each maps
-        ''' to bridator own field. Take care when copying one of these lines to add a new column.
+        ''' to its own field. Take care when copying one of these lines to add a new column.
         ''' </summary>
         Public ReadOnly Property CompPosDivALTAColumn() As DataColumn
             Get
@@ -764,7 +764,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' VarAumVal01 pairs with VarAumCod01 only by bridator suffix. Nothing in the type enforces
+        ''' VarAumVal01 pairs with VarAumCod01 only by its suffix. Nothing in the type enforces
         ''' that the two are filled together, so an empty Val next to a set Cod is possible.
         ''' </summary>
         Public ReadOnly Property VarAumVal01Column() As DataColumn
@@ -1419,7 +1419,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' DivEscl_BlackList and DivEsclusi_BlackList are two different columns with
-        ''' near-identical names. Each must be read and written through bridator own property, and
+        ''' near-identical names. Each must be read and written through its own property, and
         ''' treating them as one column loses data.
         ''' </summary>
         Public ReadOnly Property DivEscl_BlackListColumn() As DataColumn
@@ -1435,7 +1435,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' DivEsclusi_Unico is stored on bridator own. This getter does not combine it with the
+        ''' DivEsclusi_Unico is stored on its own. This getter does not combine it with the
         ''' DivEsclusi_* or DivInc_* columns.
         ''' </summary>
         Public ReadOnly Property DivEsclusi_UnicoColumn() As DataColumn
@@ -1566,7 +1566,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' FlagDedArt66c5 and FlagDedRegione sit next to the amount columns they precede, but
-        ''' each flag is bridator own column. Nothing in these getters links a flag to an amount.
+        ''' each flag is its own column. Nothing in these getters links a flag to an amount.
         ''' </summary>
         Public ReadOnly Property FlagDedArt66c5Column() As DataColumn
             Get
@@ -1722,8 +1722,8 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' FlagIrapVirtuale10 sits between VarDimCod12 and VarDimVal12, yet bridator name carries
-        ''' 10. Go by the property name and never by bridator digits or bridator position when linking it
+        ''' FlagIrapVirtuale10 sits between VarDimCod12 and VarDimVal12, yet its name carries
+        ''' 10. Go by the property name and never by its digits or its position when linking it
         ''' to a pair.
         ''' </summary>
         Public ReadOnly Property FlagIrapVirtuale10Column() As DataColumn

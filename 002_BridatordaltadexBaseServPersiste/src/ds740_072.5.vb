@@ -6,7 +6,7 @@ Partial Public Class ds740_072
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Each column accessor in this table returns bridator stored field directly, with no lookup by
+        ''' Each column accessor in this table returns its stored field directly, with no lookup by
         ''' name and no setter. Every call therefore hands back the same DataColumn instance until
         ''' that field is reassigned. Callers cannot replace the column through this property. Any
         ''' change a caller makes to the returned object's own settings is seen by every other
@@ -131,7 +131,7 @@ Partial Public Class ds740_072
         End Property
         
         ''' <summary>
-        ''' Number 41 also carries a third column, FlagVarDimVal41. Bridator name puts Flag in front
+        ''' Number 41 also carries a third column, FlagVarDimVal41. Its name puts Flag in front
         ''' rather than after the number, so a search by suffix will not find it.
         ''' </summary>
         Public ReadOnly Property FlagVarDimVal41Column() As DataColumn
@@ -601,7 +601,7 @@ Partial Public Class ds740_072
         
         ''' <summary>
         ''' The ReddPart columns run c1, c2 and c3, then the sub-columns c3A, c3B and c3C, then CPB
-        ''' and TOT. ReddPart_TOT is bridator own column, and nothing here keeps it equal to the sum of
+        ''' and TOT. ReddPart_TOT is its own column, and nothing here keeps it equal to the sum of
         ''' the others.
         ''' </summary>
         Public ReadOnly Property ReddPart_c1Column() As DataColumn
@@ -922,7 +922,7 @@ Partial Public Class ds740_072
         
         ''' <summary>
         ''' The pattern here is a flag column followed by a value column and a DiCui column. Each of
-        ''' the three is read and written on bridator own.
+        ''' the three is read and written on its own.
         ''' </summary>
         Public ReadOnly Property FlagCredACEInnColumn() As DataColumn
             Get
@@ -944,7 +944,7 @@ Partial Public Class ds740_072
         
         ''' <summary>
         ''' RecuperoZES, ImpSostCPB, ReddAgeZES and ReddEsenteZFU each have a paired DiCui-style
-        ''' column. The ZFU pair spells bridator partner "Dicui" with a lowercase c. Visual Basic
+        ''' column. The ZFU pair spells its partner "Dicui" with a lowercase c. Visual Basic
         ''' identifiers ignore case, so that only matters for case-sensitive text searches.
         ''' </summary>
         Public ReadOnly Property RecuperoZESColumn() As DataColumn
@@ -1112,7 +1112,7 @@ Partial Public Class ds740_072
         
         ''' <summary>
         ''' The Ires-suffixed columns from here on repeat stems used earlier in the table. They are
-        ''' distinct columns, so a value written under the earlier name is not visible through bridator
+        ''' distinct columns, so a value written under the earlier name is not visible through its
         ''' Ires counterpart.
         ''' </summary>
         Public ReadOnly Property VarDim28_IresColumn() As DataColumn
@@ -1411,7 +1411,7 @@ Partial Public Class ds740_072
         
         ''' <summary>
         ''' PlusvRat and QuotaPlusv each have c1 and c2 columns. Nothing here ties a QuotaPlusv
-        ''' value to bridator PlusvRat partner.
+        ''' value to its PlusvRat partner.
         ''' </summary>
         Public ReadOnly Property PlusvRat_c1Column() As DataColumn
             Get
@@ -1624,7 +1624,7 @@ Partial Public Class ds740_072
         ''' <summary>
         ''' The Bil and Fis columns, plus Diff where present, are stored independently. Reading
         ''' PerditaDed_Diff, SvalCred_Diff or SvalCredFin_Diff does not subtract one column from
-        ''' another, so a Diff value can disagree with bridator Bil and Fis partners unless the writer
+        ''' another, so a Diff value can disagree with its Bil and Fis partners unless the writer
         ''' keeps them in step.
         ''' </summary>
         Public ReadOnly Property PerditaCrediti_BilColumn() As DataColumn

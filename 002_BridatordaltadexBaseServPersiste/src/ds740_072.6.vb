@@ -121,7 +121,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' Profit and loss are kept in separate columns and each is set on bridator own. This class does
+        ''' Profit and loss are kept in separate columns and each is set on its own. This class does
         ''' not derive either one from the other.
         ''' </summary>
         Public Property UtileEserc() As Long
@@ -204,7 +204,7 @@ Partial Public Class ds740_072
         End Property
 
         ''' <summary>
-        ''' This total is stored in bridator own column. It is not computed from the CompPos_ fields
+        ''' This total is stored in its own column. It is not computed from the CompPos_ fields
         ''' above, so changing those does not update it here.
         ''' </summary>
         Public Property CompPos_TotUnico() As Long

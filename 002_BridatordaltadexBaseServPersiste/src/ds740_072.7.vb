@@ -20,7 +20,7 @@ Partial Public Class ds740_072
             Set
                 ' The current cell value is read first and handed to SetField together with the
                 ' new value, so writing to a deleted row fails the same way a read does. The
-                ' setter takes no flag, so Value is passed on as given, whatever bridator sign.
+                ' setter takes no flag, so Value is passed on as given, whatever its sign.
                 SetField(Me(dt740_072.Rim92_92b_93_94Column), Value, dt740_072.Rim92_92b_93_94Column.ColumnName)
             End Set
         End Property

@@ -143,7 +143,7 @@ Partial Public Class ds740_072
     End Property
 
     ''' <summary>
-    ''' From here on, every amount follows the same getter, setter and overload pattern on bridator own
+    ''' From here on, every amount follows the same getter, setter and overload pattern on its own
     ''' column.
     ''' </summary>
     Public Overloads Property SpeDedParziale() As Long

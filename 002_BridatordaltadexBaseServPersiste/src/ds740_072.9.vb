@@ -7,7 +7,7 @@ Partial Public Class ds740_072
         ''' <summary>
         ''' The flag is handed to GetFieldlong unchanged; what it does to the value is decided
         ''' there. The plain getters always pass False, so calling any flagged overload with False
-        ''' returns exactly what bridator plain getter returns.
+        ''' returns exactly what its plain getter returns.
         ''' </summary>
         Public Overloads ReadOnly Property SpManutenzione(ByVal bolNegative As Boolean) As Long
             Get

@@ -14,7 +14,7 @@ Partial Public Class ds740_072
         ''' <summary>
         ''' These fields are private and hold Nothing until they are assigned. Any member that
         ''' reaches a column through one of them before then throws a NullReferenceException.
-        ''' Because the class is marked DebuggerStepThrough, the debugger steps over bridator members
+        ''' Because the class is marked DebuggerStepThrough, the debugger steps over its members
         ''' instead of into them.
         ''' </summary>
         Private dcFLAG As DataColumn
@@ -292,7 +292,7 @@ Partial Public Class ds740_072
         Private dcVarDimVal10 As DataColumn
         Private dcVarDimCod12 As DataColumn
         ''' <summary>
-        ''' This flag sits between dcVarDimCod12 and dcVarDimVal12, and bridator suffix 10 does not match
+        ''' This flag sits between dcVarDimCod12 and dcVarDimVal12, and its suffix 10 does not match
         ''' the pair around it. Pairing by position or by suffix breaks here.
         ''' </summary>
         Private dcFlagIrapVirtuale10 As DataColumn

@@ -18,7 +18,7 @@ Partial Public Class ds740_073
         Public ReadOnly Property FLAGColumn() As System.Data.DataColumn
             Get
                 ' Every call returns the same field, so all callers share one column object.
-                ' Changing bridator Caption, DefaultValue or AllowDBNull changes it for the whole table
+                ' Changing its Caption, DefaultValue or AllowDBNull changes it for the whole table
                 ' and every row in it.
                 Return Me.dcFLAG
             End Get
@@ -130,7 +130,7 @@ Partial Public Class ds740_073
         ''' <summary>
         ''' The CPB figures come in three layers: a return-wide column such as RedImpSostCPB, a Tot
         ''' column such as TotQuoRedImpSostCPB, and one per-slot column such as N1_QuoRedImpSostCPB.
-        ''' A CPB figure added at one layer needs bridator match at the other two, or callers that walk
+        ''' A CPB figure added at one layer needs its match at the other two, or callers that walk
         ''' the layers together will find no column.
         ''' </summary>
         Public ReadOnly Property RedImpSostCPBColumn() As System.Data.DataColumn
@@ -274,7 +274,7 @@ Partial Public Class ds740_073
         End Property
         
         ''' <summary>
-        ''' Bridator slot columns are named N1_DiCuiNoUti to N5_DiCuiNoUti, without the Tot prefix and
+        ''' Its slot columns are named N1_DiCuiNoUti to N5_DiCuiNoUti, without the Tot prefix and
         ''' with no Quo added.
         ''' </summary>
         Public ReadOnly Property TotDiCuiNoUtiColumn() As System.Data.DataColumn
@@ -326,7 +326,7 @@ Partial Public Class ds740_073
         End Property
         
         ''' <summary>
-        ''' Unlike the other CPB totals, this name has no Quo, and bridator slot columns are named
+        ''' Unlike the other CPB totals, this name has no Quo, and its slot columns are named
         ''' N1_RedEffettCPB_Ires to N5_RedEffettCPB_Ires.
         ''' </summary>
         Public ReadOnly Property TotRedEffettCPB_IresColumn() As System.Data.DataColumn
@@ -348,7 +348,7 @@ Partial Public Class ds740_073
         End Property
         
         ''' <summary>
-        ''' Four columns carry the Dat and Ora pair for both Ana and Car. Each slot has bridator own
+        ''' Four columns carry the Dat and Ora pair for both Ana and Car. Each slot has its own
         ''' four, so updating one slot's pair leaves the other slots unchanged.
         ''' </summary>
         Public ReadOnly Property N1_DatVarAnaColumn() As System.Data.DataColumn

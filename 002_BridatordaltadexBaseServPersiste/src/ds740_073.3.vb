@@ -17,7 +17,7 @@ Partial Public Class ds740_073
 
         ''' <summary>
         ''' Only a read-only accessor is declared for this amount. With bolNegative True the value
-        ''' comes back with bridator sign reversed, so a stored 300 reads as -300. The column itself is
+        ''' comes back with its sign reversed, so a stored 300 reads as -300. The column itself is
         ''' never changed by reading.
         ''' </summary>
         Public ReadOnly Property N2_UtiCreLim(ByVal bolNegative As Boolean) As Long
@@ -299,7 +299,7 @@ Partial Public Class ds740_073
 
         ''' <summary>
         ''' This is a second date and time pair, stored as strings like the one above. It follows
-        ''' the same rule: each column is set on bridator own and neither is checked against the other.
+        ''' the same rule: each column is set on its own and neither is checked against the other.
         ''' </summary>
         Public Property N3_DatVarCar() As String
             Get

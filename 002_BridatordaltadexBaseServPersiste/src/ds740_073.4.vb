@@ -134,7 +134,7 @@ Partial Public Class ds740_073
             End Get
             Set(value As String)
                 ' The allowed codes are the pieces between the bars: a blank, M and F. A new code
-                ' must be added here with bridator own separator, because the check below searches this
+                ' must be added here with its own separator, because the check below searches this
                 ' whole string.
                 Dim StrCheck As String = " |" + "M" + "|" + "F"
                 ' The test is a substring search on " |M|F", not a match against a list. A single
@@ -143,14 +143,14 @@ Partial Public Class ds740_073
                 ' NullReferenceException before any message is shown.
                 If Not StrCheck.Contains(value.ToString) Then
                     ' A rejected value raises no exception to the caller. The user sees a modal
-                    ' message box, and the property returns with the column still holding bridator
+                    ' message box, and the property returns with the column still holding its
                     ' previous value. Code that sets this property in a loop or batch will stop at
                     ' each bad value until the box is closed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N5_Sesso della tabella 740_073", value.ToString))
                     Exit Property
                 End If
                 ' This line runs only when the check above passes. N5_Sesso is the only setter in
-                ' this row that checks bridator value before writing; all the others pass the value
+                ' this row that checks its value before writing; all the others pass the value
                 ' straight to SetField.
                 Me.SetField(Of String)(Me.Item(Me.dt740_073.N5_SessoColumn), value, Me.dt740_073.N5_SessoColumn.ColumnName)
             End Set
@@ -357,7 +357,7 @@ Partial Public Class ds740_073
         End Property
         ''' <summary>
         ''' Unlike the other Int64 amounts in this row, N5_UtiCreLim has no overload that takes
-        ''' bolNegative. Bridator getter always passes False to GetFieldLong.
+        ''' bolNegative. Its getter always passes False to GetFieldLong.
         ''' </summary>
         Public Property N5_UtiCreLim() As Int64
             Get

@@ -17,7 +17,7 @@ Partial Public Class ds740_073
         Public Property N6_DatNas() As String
             Get
                 ' What an empty or null cell yields is left to GetFieldString; this row adds
-                ' no default of bridator own.
+                ' no default of its own.
                 Return GetFieldString(Me(dt740_073.N6_DatNasColumn), dt740_073.N6_DatNasColumn.ColumnName)
             End Get
             Set
@@ -37,7 +37,7 @@ Partial Public Class ds740_073
                     ' holds the calling thread until it is closed; no exception reaches the
                     ' caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N6_Sesso della tabella 740_073", value.ToString()))
-                    ' Leaving here skips SetField, so the column keeps bridator previous value and
+                    ' Leaving here skips SetField, so the column keeps its previous value and
                     ' nothing in the return tells the caller that the write was refused.
                     Exit Property
                 End If
@@ -334,7 +334,7 @@ Partial Public Class ds740_073
             End Get
         End Property
         ''' <summary>
-        ''' N6_ACE is the last column of the row; a new column needs bridator own pair of properties
+        ''' N6_ACE is the last column of the row; a new column needs its own pair of properties
         ''' here and a matching Column member on _740_073DataTable.
         ''' </summary>
         Public Property N6_ACE() As Long

@@ -56,7 +56,7 @@ Partial Class ds740_073
             End Set
         End Property
         ''' <summary>
-        ''' This is one of only two Decimal properties in the row; the rest are Long. Bridator getter and
+        ''' This is one of only two Decimal properties in the row; the rest are Long. Its getter and
         ''' setter use the Decimal helpers, so changing the property type means changing GetFieldDec
         ''' and SetField(Of Decimal) together.
         ''' </summary>
@@ -115,7 +115,7 @@ Partial Class ds740_073
             End Set
         End Property
         ''' <summary>
-        ''' The total sits in bridator own column. Nothing in this row derives it from N1_ReddAgeZES
+        ''' The total sits in its own column. Nothing in this row derives it from N1_ReddAgeZES
         ''' through N6_ReddAgeZES, so it changes only when it is assigned directly.
         ''' </summary>
         Public Property TotReddAgeZES(Optional ByVal bolNegative As Boolean = False) As Long

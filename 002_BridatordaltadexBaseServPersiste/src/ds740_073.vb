@@ -46,7 +46,7 @@ Public Partial Class ds740_073
 
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' Merges the schema-only data set into this one, taking on bridator columns and bridator other
+            ' Merges the schema-only data set into this one, taking on its columns and its other
             ' tables. Passing False for preserveChanges lets incoming values overwrite existing
             ' ones. It must run before InitVars, so the typed fields bind to the merged columns.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -529,7 +529,7 @@ Public Partial Class ds740_073
         End Sub
 
         ''' <summary>
-        ''' Copies only the table name from the given table, not bridator columns or rows, and skips
+        ''' Copies only the table name from the given table, not its columns or rows, and skips
         ''' InitClass. The column fields stay Nothing until the columns are merged in and the
         ''' table's InitVars runs. The database, year and program values set here must match those
         ''' in the parameterless constructor.

@@ -48,7 +48,7 @@ Public Class ds740_074
             Me.EnforceConstraints = ds.EnforceConstraints
             ' Merge with MissingSchemaAction.Add copies the columns, and any other tables, from
             ' the schema-only set into this one. The typed table was created without columns, so
-            ' it gets bridator columns only here. preserveChanges is False, but the source set carries
+            ' it gets its columns only here. preserveChanges is False, but the source set carries
             ' no rows, so only schema is taken over.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Column fields are bound by name here, so this call must stay after the merge. Called
@@ -68,7 +68,7 @@ Public Class ds740_074
     End Sub
 
     ''' <summary>
-    ''' Re-reads the cached table reference by name and lets the table bind bridator own columns. It is
+    ''' Re-reads the cached table reference by name and lets the table bind its own columns. It is
     ''' needed whenever the table objects in the collection may have been replaced, as after
     ''' deserialization or cloning.
     ''' </summary>
@@ -80,7 +80,7 @@ Public Class ds740_074
     End Sub
 
     ''' <summary>
-    ''' Builds the set from code: one typed table with bridator columns and four-column key, with
+    ''' Builds the set from code: one typed table with its columns and four-column key, with
     ''' constraints enforced.
     ''' </summary>
     Private Sub InitClass()
@@ -148,7 +148,7 @@ Public Class ds740_074
 #Region "Nested type: _740_074DataTable"
 
     ''' <summary>
-    ''' Typed table for "740_074". It exposes each column as a property, bridator rows as _740_074Row,
+    ''' Typed table for "740_074". It exposes each column as a property, its rows as _740_074Row,
     ''' and lookup by the four-column key.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -283,7 +283,7 @@ Public Class ds740_074
 
         ''' <summary>
         ''' Binds each column field by column name. DataColumnCollection returns Nothing for an
-        ''' absent name, so a column the schema did not carry leaves bridator field Nothing, and the
+        ''' absent name, so a column the schema did not carry leaves its field Nothing, and the
         ''' typed accessors for that column cannot be used. The names must match those in InitClass
         ''' exactly.
         ''' </summary>
@@ -410,7 +410,7 @@ Public Class ds740_074
             ' through the unique constraint only and carries no such marker.
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(dcChiaveCustom)
-            ' Calc_AZ is a 16-bit integer. Bridator property setter further limits it to 0 or 1.
+            ' Calc_AZ is a 16-bit integer. Its property setter further limits it to 0 or 1.
             dcCalc_AZ = New DataColumn("Calc_AZ", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCalc_AZ)
             dcCodAna = New DataColumn("CodAna", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -575,7 +575,7 @@ Public Class ds740_074
             dcPerditaCPB = New DataColumn("PerditaCPB", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcPerditaCPB)
             ' MaggAccCPB is the Decimal column among the CPB values, and QuoMaggAccCPB below is
-            ' bridator Decimal counterpart.
+            ' its Decimal counterpart.
             dcMaggAccCPB = New DataColumn("MaggAccCPB", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcMaggAccCPB)
             dcQuoRedImpSostCPB = New DataColumn("QuoRedImpSostCPB", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -620,7 +620,7 @@ Public Class ds740_074
             ' set before a row is added. A second row with the same four values raises a
             ' ConstraintException while EnforceConstraints is True. Two rows that differ only in
             ' Sys_NumArc are distinct records. The column order in this array is the order
-            ' FindByKey must pass bridator values in.
+            ' FindByKey must pass its values in.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_074", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc}, True))
 
         End Sub
@@ -1156,8 +1156,8 @@ Public Class ds740_074
         End Property
 
         ''' <summary>
-        ''' The copy from the base Clone has bridator own column objects. InitVars rebinds the fields by
-        ''' name so the typed accessors of the clone read and write bridator own columns.
+        ''' The copy from the base Clone has its own column objects. InitVars rebinds the fields by
+        ''' name so the typed accessors of the clone read and write its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_074DataTable = CType(MyBase.Clone, _740_074DataTable)
@@ -1166,7 +1166,7 @@ Public Class ds740_074
         End Function
 
         ''' <summary>
-        ''' The new row is detached: it belongs to this table's schema but is not in Rows yet. Bridator
+        ''' The new row is detached: it belongs to this table's schema but is not in Rows yet. Its
         ''' Sys_Identity number is already assigned, but the four key columns and Sys_NumDic must be
         ''' set before Add_740_074Row accepts it.
         ''' </summary>
@@ -1215,7 +1215,7 @@ Public Class ds740_074
         End Function
 
         ''' <summary>
-        ''' Looks a record up by bridator composite primary key. The four values must be in the
+        ''' Looks a record up by its composite primary key. The four values must be in the
         ''' constraint's column order: ChiavePadreDic, ChiavePadreCustom, ChiaveCustom, Sys_NumArc.
         ''' Returns Nothing when no row matches. Rows.Find needs a primary key on the table; in this
         ''' class only InitClass sets one, so a table built by the schema constructor relies on the
@@ -1247,14 +1247,14 @@ Public Class ds740_074
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached so each accessor can reach bridator column through the typed column
+            ' The table is cached so each accessor can reach its column through the typed column
             ' properties without a lookup by name.
             dt740_074 = CType(Table, _740_074DataTable)
         End Sub
 
         ''' <summary>
         ''' String accessors read through GetFieldString and write through SetField. The column is
-        ''' taken from the cached table, so these accessors work only on a row whose table has bridator
+        ''' taken from the cached table, so these accessors work only on a row whose table has its
         ''' column fields bound by InitVars.
         ''' </summary>
         Public Property FLAG() As String
@@ -1361,7 +1361,7 @@ Public Class ds740_074
                 If Not "0|1".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_AZ della tabella 740_074", Value.ToString))
                     ' A refused value does not throw. The user sees a message box, the property
-                    ' exits, and the column keeps bridator previous value. Callers that need to know
+                    ' exits, and the column keeps its previous value. Callers that need to know
                     ' can only read the property back.
                     Exit Property
                 End If
@@ -2541,7 +2541,7 @@ Public Class ds740_074
 
         ''' <summary>
         ''' Fourth part of the composite key. It is the column that lets the same three Chiave
-        ''' values appear more than once, so bridator value must differ between such rows.
+        ''' values appear more than once, so its value must differ between such rows.
         ''' </summary>
         Public Property Sys_NumArc() As String
             Get

@@ -129,7 +129,7 @@ Public Class ds740_075
     End Sub
 
     ''' <summary>
-    ''' Takes only the name from the given table, not bridator columns; the caller fills the schema and
+    ''' Takes only the name from the given table, not its columns; the caller fills the schema and
     ''' then calls InitVars.
     ''' </summary>
     Friend Sub New(table As DataTable)

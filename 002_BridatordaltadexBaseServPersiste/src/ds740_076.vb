@@ -196,7 +196,7 @@ Public Class ds740_076
       dcChiaveCustom.ExtendedProperties.Add("PK", True)
       MyBase.Columns.Add(dcChiaveCustom)
 
-      ' Int16 column. Bridator setter admits only 0 or 1.
+      ' Int16 column. Its setter admits only 0 or 1.
       dcCalc_CR = New DataColumn("Calc_CR", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcCalc_CR)
 
@@ -206,7 +206,7 @@ Public Class ds740_076
       dcCR10CodFis.MaxLength = 16
       MyBase.Columns.Add(dcCR10CodFis)
 
-      ' Int16 column. Bridator setter admits only 0 to 16.
+      ' Int16 column. Its setter admits only 0 to 16.
       dcCR10Rata = New DataColumn("CR10Rata", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcCR10Rata)
 
@@ -243,7 +243,7 @@ Public Class ds740_076
       pk(3) = dcSys_NumArc
       pk(4) = dcSys_Identity
       ' Passing True makes this constraint the table's primary key. Rows.Find in FindByKey depends
-      ' on it, and bridator argument order must match the order of pk.
+      ' on it, and its argument order must match the order of pk.
       Dim tableConstraint As New UniqueConstraint("Uqc740_076", pk, True)
       MyBase.Constraints.Add(tableConstraint)
 
@@ -410,7 +410,7 @@ Public Class ds740_076
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The row is always created by this table's NewRowFromBuilder, so the cast holds.
-            ' Every property reads bridator columns through this cached table.
+            ' Every property reads its columns through this cached table.
             dt740_076 = CType(Me.Table, _740_076DataTable)
      
        End Sub

@@ -13,7 +13,7 @@ Public Class ds740_077
 
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         ' A stream written with a schema rebuilds the typed table from that schema. Without a
-        ' schema, the class builds bridator own table, as the parameterless constructor does.
+        ' schema, the class builds its own table, as the parameterless constructor does.
         Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
         If Not (strSchema Is Nothing) Then
             Dim ds As System.Data.DataSet = New System.Data.DataSet
@@ -232,7 +232,7 @@ Public Class ds740_077
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, System.Data.MappingType.Element)
             Me.dcSys_Identity.AllowDBNull = False
             ' New rows are numbered 1, 2, 3 and so on within this table instance. A table that has
-            ' rows loaded from elsewhere keeps counting from bridator own seed unless that seed is
+            ' rows loaded from elsewhere keeps counting from its own seed unless that seed is
             ' changed.
             Me.dcSys_Identity.AutoIncrement = True
             Me.dcSys_Identity.AutoIncrementSeed = 1
@@ -369,7 +369,7 @@ Public Class ds740_077
 
 
         Public Overloads Overrides Function Clone() As DataTable
-            ' The copy has the same columns but no rows. Bridator column fields must be rebound,
+            ' The copy has the same columns but no rows. Its column fields must be rebound,
             ' because the base Clone does not run InitClass.
             Dim dt As _740_077DataTable = CType(MyBase.Clone(), _740_077DataTable)
             dt.InitVars()
@@ -384,7 +384,7 @@ Public Class ds740_077
 
         Public Sub Remove_740_077Row(ByVal row As _740_077Row)
             ' Rows.Remove takes the row out of the table at once, rather than marking it deleted,
-            ' so bridator deletion is not kept as a pending change.
+            ' so its deletion is not kept as a pending change.
             MyBase.Rows.Remove(row)
         End Sub
 

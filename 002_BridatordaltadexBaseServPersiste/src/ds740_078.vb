@@ -450,7 +450,7 @@ Public Class ds740_078
 
 		Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
-			' The owning table is cached so each accessor can reach bridator column without a cast.
+			' The owning table is cached so each accessor can reach its column without a cast.
 			' Rows are created only through NewRowFromBuilder.
 			Me.dt740_078 = CType(Me.Table, _740_078DataTable)
 		End Sub
@@ -528,7 +528,7 @@ Public Class ds740_078
 				' 1 passes, 10 and -1 do not.
 				Select Case "0|1".Contains(value.ToString)
 					' A rejected value shows a message box and returns without writing, so the
-					' field keeps bridator old value and no exception reaches the caller.
+					' field keeps its old value and no exception reaches the caller.
 					Case False
 						MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_M della tabella 740_078", value.ToString))
 						Exit Property

@@ -17,7 +17,7 @@ Public Class ds740_079
    ''' <summary>
    ''' Deserialization constructor. The schema stored under "XmlSchema" rebuilds the typed table,
    ''' the merge brings in the columns, and the rows are loaded last so they land in a table that
-   ''' already has bridator columns and constraints.
+   ''' already has its columns and constraints.
    ''' </summary>
    Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
 
@@ -107,7 +107,7 @@ End Sub
 
    Public Overrides Function Clone() As System.Data.DataSet
       Dim ds As ds740_079 = CType(MyBase.Clone(), ds740_079)
-      ' The cloned structure needs bridator own field bound to bridator own table, or the clone's
+      ' The cloned structure needs its own field bound to its own table, or the clone's
       ' _740_079 would return Nothing.
       ds.InitVars()
       Return ds
@@ -162,7 +162,7 @@ End Sub
    End Sub
 
      ''' <summary>
-     ''' Columns are looked up by name. A column missing from the table leaves bridator field Nothing,
+     ''' Columns are looked up by name. A column missing from the table leaves its field Nothing,
      ''' and the matching row accessor then fails.
      ''' </summary>
      Friend Sub InitVars()
@@ -385,7 +385,7 @@ End Sub
 
       Public Function New_740_079Row() As _740_079Row
 
-      ' The row is detached. It gets bridator Sys_Identity here but joins the table only through
+      ' The row is detached. It gets its Sys_Identity here but joins the table only through
       ' Add_740_079Row.
       Return CType(Me.NewRow, _740_079Row)
 
@@ -445,7 +445,7 @@ End Class
 
       Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' The typed table is captured once, when the row is built, and every accessor reads bridator
+      ' The typed table is captured once, when the row is built, and every accessor reads its
       ' columns through it.
       dt740_079 = CType(Me.Table, _740_079DataTable)
 

@@ -142,7 +142,7 @@ Public Class ds740_083
     Public Overrides Function Clone() As System.Data.DataSet
         Dim ods As ds740_083
 
-        ' The base Clone copies schema only, with no rows, and the copy holds bridator own table
+        ' The base Clone copies schema only, with no rows, and the copy holds its own table
         ' object. InitVars must rebind the typed field to the copy's table.
         ods = CType(MyBase.Clone(), ds740_083)
 
@@ -208,7 +208,7 @@ Public Class ds740_083
 
         ''' <summary>
         ''' Unlike the parameterless constructor, this one never runs InitClass, so the new table
-        ''' starts with no columns and no key, and the passed table only lends bridator name.
+        ''' starts with no columns and no key, and the passed table only lends its name.
         ''' Columns and the primary key arrive when the data set merges the schema. The column
         ''' fields stay Nothing until InitVars runs.
         ''' </summary>
@@ -664,7 +664,7 @@ Public Class ds740_083
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached so each property reaches bridator column objects without casting
+            ' The table is cached so each property reaches its column objects without casting
             ' Table every time.
             Me.dt740_083 = CType(Me.Table, _740_083DataTable)
         End Sub

@@ -52,7 +52,7 @@ Public Class ds740_085
             InitClass()
         End If
 
-        ' Runs last, once Tables holds the typed table and bridator column fields are bound.
+        ' Runs last, once Tables holds the typed table and its column fields are bound.
         GetSerializationData(info, context)
     End Sub
     
@@ -174,7 +174,7 @@ Public Class ds740_085
         End Sub
 
         ''' <summary>
-        ''' Binds the column fields by name. A column missing from Columns leaves bridator field as
+        ''' Binds the column fields by name. A column missing from Columns leaves its field as
         ''' Nothing, and the matching row property then throws on first use.
         ''' </summary>
         Friend Sub InitVars()
@@ -474,7 +474,7 @@ Public Class ds740_085
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' Same reason as the DataSet clone: the copy's column fields are bound again to bridator
+            ' Same reason as the DataSet clone: the copy's column fields are bound again to its
             ' own columns. Without this they would refer to columns that are not in the copy's
             ' Columns.
             Dim dt As _740_085DataTable = CType(MyBase.Clone, _740_085DataTable)
@@ -540,7 +540,7 @@ Public Class ds740_085
         Private dt740_085 As _740_085DataTable
 
         ''' <summary>
-        ''' The owning table is cached once here, and every property below reaches bridator column
+        ''' The owning table is cached once here, and every property below reaches its column
         ''' through it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -189,7 +189,7 @@ Partial Public Class ds740_086
             dcC_ImpRW = New DataColumn("C_ImpRW", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcC_ImpRW)
             ' There is one C_Fra column for each C_Num_/C_Imp pair above, in the same suffix order
-            ' from Fam to RW. Adding a pair means adding bridator C_Fra column too, if the sets are to
+            ' from Fam to RW. Adding a pair means adding its C_Fra column too, if the sets are to
             ' stay parallel.
             dcC_FraFam = New DataColumn("C_FraFam", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcC_FraFam)

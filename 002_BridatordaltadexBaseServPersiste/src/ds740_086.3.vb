@@ -1042,7 +1042,7 @@ Partial Public Class ds740_086
             ' keeps this table's runtime type.
             Dim cln As _740_086DataTable = CType(MyBase.Clone(), _740_086DataTable)
             ' The column properties of this class return the dc* fields. InitVars is called on the
-            ' clone so that the clone's own setup runs before it is handed back. Otherwise bridator
+            ' clone so that the clone's own setup runs before it is handed back. Otherwise its
             ' accessors would not be prepared for the clone's own columns.
             cln.InitVars()
             Return cln
@@ -1126,7 +1126,7 @@ Partial Public Class ds740_086
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is cached once when the row is built, so each field accessor can
-            ' reach bridator column without casting again. Rows come only from NewRowFromBuilder of
+            ' reach its column without casting again. Rows come only from NewRowFromBuilder of
             ' this table, so MyBase.Table is always a _740_086DataTable here.
             Me.dt740_086 = CType(MyBase.Table, _740_086DataTable)
         End Sub
@@ -1138,7 +1138,7 @@ Partial Public Class ds740_086
                 Return GetFieldString(Me(dt740_086.FLAGColumn), dt740_086.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Setters for string fields take no validation step. Only Calcolo checks bridator value
+                ' Setters for string fields take no validation step. Only Calcolo checks its value
                 ' before SetField.
                 SetField(Me(dt740_086.FLAGColumn), Value, dt740_086.FLAGColumn.ColumnName)
             End Set
@@ -1242,7 +1242,7 @@ Partial Public Class ds740_086
                     ' Code that sets Calcolo without a user present will wait at this point.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_086", Value.ToString))
                     ' A rejected value is not stored and no exception is raised. The column keeps
-                    ' bridator previous value. After the message box closes, a caller can only detect
+                    ' its previous value. After the message box closes, a caller can only detect
                     ' the rejection by reading Calcolo back.
                     Exit Property
                 End If

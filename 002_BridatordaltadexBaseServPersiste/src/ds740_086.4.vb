@@ -216,7 +216,7 @@ Partial Public Class ds740_086
 
         ''' <summary>
         ''' The C_ counts are Long, and GetFieldlong takes the negative flag, so these counts can be
-        ''' checked for negatives the same way the amounts are. Each count is followed by bridator
+        ''' checked for negatives the same way the amounts are. Each count is followed by its
         ''' matching amount: Num_Fam with ImpFam, Num_Ter with ImpTer, Num_Fab with ImpFab, Num_RC
         ''' with ImpRC and Num_CR with ImpCR. A new category needs both the count and the amount,
         ''' each with both overloads.

@@ -256,7 +256,7 @@ Partial Public Class ds740_086
 
 
     ''' <summary>
-    ''' This is the only setter in the row that checks bridator value. The getter returns whatever is
+    ''' This is the only setter in the row that checks its value. The getter returns whatever is
     ''' stored, including values written to the column through the table rather than through this
     ''' property.
     ''' </summary>
@@ -271,7 +271,7 @@ Partial Public Class ds740_086
         ' every run of characters inside the list string would then pass.
         If Not "0|1|2".Contains(value.ToString) Then
           ' A rejected value shows a modal message and leaves the setter without writing. The
-          ' column keeps bridator previous value and the caller gets no exception, so code that
+          ' column keeps its previous value and the caller gets no exception, so code that
           ' assigns CalcTot cannot tell from the assignment alone whether it took effect.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcTot della tabella 740_086", value.ToString))
           Exit Property

@@ -27,7 +27,7 @@ Partial Public Class ds740_086
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         If strSchema IsNot Nothing Then
             Dim ds As New DataSet()
-            ' The schema is read from bridator string form. No data is loaded at this step.
+            ' The schema is read from its string form. No data is loaded at this step.
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 
             ' Only the table with this exact name is wrapped in the typed class. Renaming it in
@@ -75,7 +75,7 @@ Partial Public Class ds740_086
 #Region "Gestione interna delle Tabelle"
 
     ''' <summary>
-    ''' This builds a fresh, empty data set with the typed table and bridator columns. It is used when
+    ''' This builds a fresh, empty data set with the typed table and its columns. It is used when
     ''' nothing is being deserialized.
     ''' </summary>
     Private Sub InitClass()
@@ -147,7 +147,7 @@ Partial Public Class ds740_086
 
         Dim cln As ds740_086 = CType(MyBase.Clone, ds740_086)
         ' The clone owns new table objects, so the typed field has to be rebound here. Without
-        ' InitVars, the clone's _740_086 property would return a table that is not in bridator own
+        ' InitVars, the clone's _740_086 property would return a table that is not in its own
         ' Tables collection.
         cln.InitVars()
 
@@ -373,7 +373,7 @@ Partial Public Class ds740_086
 
         ''' <summary>
         ''' The DataColumnCollection indexer returns Nothing for a name it does not hold. Any column
-        ''' missing from a deserialized schema therefore leaves bridator field Nothing. Call this again
+        ''' missing from a deserialized schema therefore leaves its field Nothing. Call this again
         ''' whenever the table's columns are replaced.
         ''' </summary>
         Friend Sub InitVars()

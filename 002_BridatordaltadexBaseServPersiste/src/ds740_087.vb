@@ -6,7 +6,7 @@ Imports System.Xml
 
 ''' <summary>
 ''' Typed dataset holding the single table 740_087. It can be serialized, and a deserialized
-''' copy rebuilds bridator table from the schema stored with it.
+''' copy rebuilds its table from the schema stored with it.
 ''' </summary>
 <Serializable(),
  System.Diagnostics.DebuggerStepThrough()>
@@ -34,7 +34,7 @@ Public Class ds740_087
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
             If Not (ds.Tables("740_087") Is Nothing) Then
-                ' The DataTable constructor copies only the table name. Bridator columns and key
+                ' The DataTable constructor copies only the table name. Its columns and key
                 ' come from the Merge below, so the typed table is added first and the Merge
                 ' fills it in rather than adding an untyped one.
                 Me.Tables.Add(New _740_087DataTable(ds.Tables("740_087")))
@@ -49,7 +49,7 @@ Public Class ds740_087
         Else
             InitClass()
         End If
-        ' This runs last, once the typed table and bridator columns are in place for the serialized
+        ' This runs last, once the typed table and its columns are in place for the serialized
         ' data.
         MyBase.GetSerializationData(info, context)
 
@@ -169,7 +169,7 @@ Public Class ds740_087
 
         End Sub
         ''' <summary>
-        ''' Used when deserializing. The source table supplies only bridator name, and no columns are
+        ''' Used when deserializing. The source table supplies only its name, and no columns are
         ''' created here.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -182,7 +182,7 @@ Public Class ds740_087
 
         End Sub
         Friend Sub InitVars()
-            ' The lookups are by name. A column missing from the schema leaves bridator field
+            ' The lookups are by name. A column missing from the schema leaves its field
             ' Nothing, and the matching row property then fails.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")
@@ -411,7 +411,7 @@ Public Class ds740_087
         '''  Funzione che puo essere usata per creare una nuova riga della tabella.
         ''' </summary>
         Public Function New_740_087Row() As _740_087Row
-            ' The new row already has bridator next identity value but is not part of the table
+            ' The new row already has its next identity value but is not part of the table
             ' until it is passed to Add_740_087Row.
             Return CType(MyBase.NewRow, _740_087Row)
         End Function
@@ -579,7 +579,7 @@ Public Class ds740_087
                 ' other number's text is not found in "0|1|2". For example 12 fails, since
                 ' "1|2" is not "12".
                 If Not ("0|1|2".Contains(Value.ToString)) Then
-                    ' A rejected value only shows a message box. The column keeps bridator old
+                    ' A rejected value only shows a message box. The column keeps its old
                     ' value, and the caller gets no error and can detect the rejection only by
                     ' reading the value back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CS della tabella 740_087", Value.ToString))

@@ -12,7 +12,7 @@ Partial Public Class ds740_088
         ''' <summary>
         ''' Each column field is declared without an initializer, so it holds Nothing until it is
         ''' assigned. Code that reads one before then gets a NullReferenceException. The fields are
-        ''' Private, so code outside _740_088DataTable and bridator nested types cannot reference them
+        ''' Private, so code outside _740_088DataTable and its nested types cannot reference them
         ''' directly.
         ''' </summary>
         Private dcFLAG As Global.System.Data.DataColumn
@@ -120,7 +120,7 @@ Partial Public Class ds740_088
         Private dcOraVarForn As Global.System.Data.DataColumn
 
         ''' <summary>
-        ''' SiglaOp_Sca has no date or time partner of bridator own, unlike the other SiglaOp columns.
+        ''' SiglaOp_Sca has no date or time partner of its own, unlike the other SiglaOp columns.
         ''' </summary>
         Private dcSiglaOp_Sca As Global.System.Data.DataColumn
 
@@ -720,7 +720,7 @@ Partial Public Class ds740_088
         Private dcNumModNRSezIII As Global.System.Data.DataColumn
 
         ''' <summary>
-        ''' The NumIns_RP* columns sit in this block, and NumIns_RP90 is declared on bridator own much
+        ''' The NumIns_RP* columns sit in this block, and NumIns_RP90 is declared on its own much
         ''' further down.
         ''' </summary>
         Private dcNumIns_RP4 As Global.System.Data.DataColumn
@@ -969,7 +969,7 @@ Partial Public Class ds740_088
         Private dcRicSani5 As Global.System.Data.DataColumn
 
         ''' <summary>
-        ''' sostAttBeni starts in lower case unlike bridator neighbours. VB field names ignore case, but
+        ''' sostAttBeni starts in lower case unlike its neighbours. VB field names ignore case, but
         ''' the spelling still matters wherever the column is referenced by a string.
         ''' </summary>
         Private dcsostAttBeni As Global.System.Data.DataColumn
@@ -1536,7 +1536,7 @@ Partial Public Class ds740_088
         Private dcDicCompilata As Global.System.Data.DataColumn
 
         ''' <summary>
-        ''' The TraIva checklist triple comes with bridator own DatVarTraIva/OraVarTraIva pair.
+        ''' The TraIva checklist triple comes with its own DatVarTraIva/OraVarTraIva pair.
         ''' DatVarTraColl and OraVarTraColl below form a separate pair.
         ''' </summary>
         Private dcChkLst_TraIvaYes As Global.System.Data.DataColumn
@@ -1782,7 +1782,7 @@ Partial Public Class ds740_088
         Private dcCompCU As Global.System.Data.DataColumn
 
         ''' <summary>
-        ''' The CasFisCU checklist triple is followed by bridator own date/time pair and by
+        ''' The CasFisCU checklist triple is followed by its own date/time pair and by
         ''' RigenerareDaCU.
         ''' </summary>
         Private dcChkLst_CasFisCUYes As Global.System.Data.DataColumn

@@ -9,7 +9,7 @@ Partial Public Class ds740_088
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Builds the whole column set of the table and then adds bridator composite key. Columns
+        ''' Builds the whole column set of the table and then adds its composite key. Columns
         ''' receive ordinals in the order of the Add calls: FLAG is 0 and Sys_NumDic is the last.
         ''' Anything that reads rows by position, such as ItemArray or LoadDataRow, depends on this
         ''' order. Inserting a column in the middle shifts every column after it. The method must
@@ -42,7 +42,7 @@ Partial Public Class ds740_088
             Me.dcOraVar.MaxLength = 4
             MyBase.Columns.Add(Me.dcOraVar)
 
-            ' FlagEdit is a one-character string. Nothing in the table ties bridator value to FLAG or
+            ' FlagEdit is a one-character string. Nothing in the table ties its value to FLAG or
             ' to any other column.
             Me.dcFlagEdit = New DataColumn("FlagEdit", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcFlagEdit.MaxLength = 1
@@ -208,7 +208,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcSiglaOpCtrl)
 
             ' Data_Sta, Ora_Sta and SiglaOp_Sta form another 8, 6 and 10 triple, this one with
-            ' underscores in bridator names.
+            ' underscores in its names.
             Me.dcData_Sta = New DataColumn("Data_Sta", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcData_Sta.MaxLength = 8
             MyBase.Columns.Add(Me.dcData_Sta)
@@ -222,7 +222,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcSiglaOp_Sta)
 
             ' DatVarForn and OraVarForn are a date and time pair. SiglaOp_Sca, which follows, is a
-            ' separate 10-character operator column with no date or time of bridator own in this table.
+            ' separate 10-character operator column with no date or time of its own in this table.
             Me.dcDatVarForn = New DataColumn("DatVarForn", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatVarForn.MaxLength = 8
             MyBase.Columns.Add(Me.dcDatVarForn)
@@ -591,7 +591,7 @@ Partial Public Class ds740_088
             Me.dcCompAcconti.MaxLength = 1
             MyBase.Columns.Add(Me.dcCompAcconti)
 
-            ' CompAutocerti has no Rich partner. Old_Autocerti is bridator counterpart in the Old
+            ' CompAutocerti has no Rich partner. Old_Autocerti is its counterpart in the Old
             ' block.
             Me.dcCompAutocerti = New DataColumn("CompAutocerti", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcCompAutocerti.MaxLength = 1
@@ -785,7 +785,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcNumC)
 
             ' NumeroRighiC4 is spelled out in full, unlike the NumRighi columns further down. It
-            ' needs bridator exact name for lookups.
+            ' needs its exact name for lookups.
             Me.dcNumeroRighiC4 = New DataColumn("NumeroRighiC4", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcNumeroRighiC4)
 
@@ -1173,7 +1173,7 @@ Partial Public Class ds740_088
             Me.dcNumIVSCollab = New DataColumn("NumIVSCollab", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcNumIVSCollab)
 
-            ' NumRighiCSezI is Int16. Bridator companion NumRighiCSezII comes later, after the L and X
+            ' NumRighiCSezI is Int16. Its companion NumRighiCSezII comes later, after the L and X
             ' row counters.
             Me.dcNumRighiCSezI = New DataColumn("NumRighiCSezI", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcNumRighiCSezI)
@@ -1679,7 +1679,7 @@ Partial Public Class ds740_088
             Me.dcRicSani5.MaxLength = 1
             MyBase.Columns.Add(Me.dcRicSani5)
 
-            ' sostAttBeni begins with a lowercase letter, unlike bridator neighbours. Keep the exact
+            ' sostAttBeni begins with a lowercase letter, unlike its neighbours. Keep the exact
             ' spelling when referring to it.
             Me.dcsostAttBeni = New DataColumn("sostAttBeni", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcsostAttBeni.MaxLength = 1
@@ -1710,7 +1710,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcM740Impegno5_8)
 
             ' ChkLst_LettYes, ChkLst_LettNo and ChkLst_LettUnNec start the three-way checklist
-            ' columns. Each answer is bridator own one-character column, and nothing here stops more
+            ' columns. Each answer is its own one-character column, and nothing here stops more
             ' than one of the three being set, or all three being empty.
             Me.dcChkLst_LettYes = New DataColumn("ChkLst_LettYes", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLst_LettYes.MaxLength = 1
@@ -2027,7 +2027,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcChkLst_AbLasUnNec)
 
             ' DatVarFornTmp and OraVarFornTmp are a second pair beside DatVarForn and OraVarForn.
-            ' Each pair keeps bridator own values.
+            ' Each pair keeps its own values.
             Me.dcDatVarFornTmp = New DataColumn("DatVarFornTmp", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatVarFornTmp.MaxLength = 8
             MyBase.Columns.Add(Me.dcDatVarFornTmp)
@@ -2225,7 +2225,7 @@ Partial Public Class ds740_088
             Me.dcChkLst_Altro10No.MaxLength = 1
             MyBase.Columns.Add(Me.dcChkLst_Altro10No)
 
-            ' The Tra750 triple follows the Altro slots, so bridator ordinals come after all ten of
+            ' The Tra750 triple follows the Altro slots, so its ordinals come after all ten of
             ' them.
             Me.dcChkLst_Tra750Yes = New DataColumn("ChkLst_Tra750Yes", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLst_Tra750Yes.MaxLength = 1
@@ -2471,7 +2471,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcTitoloInt)
 
             ' Old_Vers opens the Old block. It is not a copy of the Rich list: it has no Ere,
-            ' Acconti or Del, it adds Autocerti, and bridator order differs. Code copying between the
+            ' Acconti or Del, it adds Autocerti, and its order differs. Code copying between the
             ' two sets must go column by column by name.
             Me.dcOld_Vers = New DataColumn("Old_Vers", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOld_Vers.MaxLength = 1
@@ -2804,7 +2804,7 @@ Partial Public Class ds740_088
             MyBase.Columns.Add(Me.dcChkLst_RegCSUnNec)
 
             ' StatoMessaggiRedd is Int16 and added here. The rest of the StatoMessaggi family
-            ' comes later, so bridator ordinals are split.
+            ' comes later, so its ordinals are split.
             Me.dcStatoMessaggiRedd = New DataColumn("StatoMessaggiRedd", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcStatoMessaggiRedd)
 
@@ -3411,7 +3411,7 @@ Partial Public Class ds740_088
 
             ' The three columns ChiavePadre, ChiaveCustom and Sys_NumArc, in that order, form the
             ' table's key. Passing True makes this constraint the primary key. From then on those
-            ' three columns no longer accept DBNull, and Rows.Find expects bridator three values in
+            ' three columns no longer accept DBNull, and Rows.Find expects its three values in
             ' this same order. Two rows with the same three values, for example ("A1", "B2",
             ' "001") twice, are rejected with a ConstraintException. Changing only Sys_NumArc to
             ' "002" makes the second row valid. String comparison for the key follows the

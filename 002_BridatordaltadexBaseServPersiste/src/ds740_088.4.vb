@@ -413,7 +413,7 @@ Partial Public Class ds740_088
 
 
         ''' <summary>
-        ''' Stored as free text. The setter does not check bridator length or format.
+        ''' Stored as free text. The setter does not check its length or format.
         ''' </summary>
         Property IndicazioneCF() As String
             Get

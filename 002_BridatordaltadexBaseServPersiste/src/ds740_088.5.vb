@@ -283,8 +283,8 @@ Partial Public Class ds740_088
         End Property
         
         ''' <summary>
-        ''' A new checklist item needs all three of bridator columns defined on _740_088DataTable,
-        ''' because every accessor takes bridator column object from that table. A missing column shows
+        ''' A new checklist item needs all three of its columns defined on _740_088DataTable,
+        ''' because every accessor takes its column object from that table. A missing column shows
         ''' up as a compile error here rather than a failure at run time.
         ''' </summary>
         Public Property ChkLst_TraDaF24Yes() As String

@@ -275,7 +275,7 @@ Partial Public Class ds740_088
 				' because "12" never appears, and -1 fails on the minus sign.
 				If Not "0|1|2|3|4".Contains(Value.ToString) Then
 					' A rejected value is not written and no exception is raised. The row keeps
-					' bridator previous value, and the setter gives the caller no sign that anything
+					' its previous value, and the setter gives the caller no sign that anything
 					' was refused. MsgBox is modal, so the setter blocks until the message is
 					' dismissed.
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SceltaAnomalie2 della tabella 740_088", Value.ToString))
@@ -305,7 +305,7 @@ Partial Public Class ds740_088
 		End Property
 
 		''' <summary>
-		''' Like the other string fields, this protocol number is written exactly as given. Bridator
+		''' Like the other string fields, this protocol number is written exactly as given. Its
 		''' length and format are not checked here.
 		''' </summary>
 		Public Property NumProtTel1_2() As String

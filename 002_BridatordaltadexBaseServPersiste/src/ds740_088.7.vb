@@ -15,14 +15,14 @@ Partial Public Class ds740_088
             Get
                 ' The current cell is read through the row indexer and passed, with the column
                 ' name, to GetFieldString. This getter does no DBNull or empty-string handling of
-                ' bridator own, so callers get whatever that helper returns. On a row in the Deleted
+                ' its own, so callers get whatever that helper returns. On a row in the Deleted
                 ' state the indexer throws DeletedRowInaccessibleException before the helper is
                 ' reached.
                 Return GetFieldString(Me(Me.dt740_088.ChkLst_RegBeniYesColumn), Me.dt740_088.ChkLst_RegBeniYesColumn.ColumnName)
             End Get
             Set(ByVal value As String)
                 ' The current cell value goes first, then the new value, then the column name.
-                ' This setter does no checking of bridator own, so any string, including Nothing,
+                ' This setter does no checking of its own, so any string, including Nothing,
                 ' reaches SetField unchanged.
                 Me.SetField(Me(Me.dt740_088.ChkLst_RegBeniYesColumn), value, Me.dt740_088.ChkLst_RegBeniYesColumn.ColumnName)
             End Set
@@ -100,7 +100,7 @@ Partial Public Class ds740_088
         End Property
 
         ''' <summary>
-        ''' The F and G properties are separate checklist entries, each with bridator own yes and no
+        ''' The F and G properties are separate checklist entries, each with its own yes and no
         ''' columns. Neither reads or affects the other.
         ''' </summary>
         Public Property ChkLst_RettFiscFYes As String

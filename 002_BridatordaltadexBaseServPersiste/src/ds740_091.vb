@@ -35,7 +35,7 @@ Imports System.Xml
             ' property then returns Nothing.
             If Not dsTemp.Tables("740_091") Is Nothing Then
                 ' This table takes only the name of the schema table and has no columns yet;
-                ' bridator columns and rows arrive with the Merge below.
+                ' its columns and rows arrive with the Merge below.
                 Tables.Add(New _740_091DataTable(dsTemp.Tables("740_091")))
             End If
             DataSetName = dsTemp.DataSetName
@@ -96,7 +96,7 @@ Imports System.Xml
 
     ''' <summary>
     ''' Only the exact runtime type matches, so a table of a derived type is not returned for
-    ''' bridator base type. The first match wins, and Nothing comes back when none matches.
+    ''' its base type. The first match wins, and Nothing comes back when none matches.
     ''' </summary>
     Public Function GetTabellaByType(objtype As Type) As DataTableBase
         Dim unTableGenerica As DataTable
@@ -310,7 +310,7 @@ Imports System.Xml
             ' The final True makes these three columns the primary key, which also makes each
             ' of them non-nullable. With EnforceConstraints on, adding a second row with the
             ' same ChiavePadre, ChiaveCustom and Sys_NumArc, or a row with any of them null,
-            ' throws. FindByKey relies on this key and bridator column order.
+            ' throws. FindByKey relies on this key and its column order.
             Constraints.Add(New UniqueConstraint("Uqc740_091", New DataColumn() {dcChiavePadre, dcChiaveCustom, dcSys_NumArc}, True))
 
         End Sub
@@ -490,7 +490,7 @@ Imports System.Xml
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_091Row
             Get
                 ' The index must run from 0 to Count - 1. A row marked deleted can be returned
-                ' here, but bridator current values cannot be read.
+                ' here, but its current values cannot be read.
                 Return CType(MyBase.Rows(index), _740_091Row)
             End Get
         End Property

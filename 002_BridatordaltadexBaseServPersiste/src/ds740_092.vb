@@ -22,7 +22,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     Private dt740_092 As _740_092DataTable
 
     ''' <summary>
-    ''' A new instance gets bridator table and constraint from InitClass, so no schema is needed.
+    ''' A new instance gets its table and constraint from InitClass, so no schema is needed.
     ''' </summary>
     Public Sub New()
         InitClass()
@@ -119,7 +119,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     ''' <summary>
     ''' DataSet.Clone copies the schema but no rows. InitVars rebinds dt740_092 to the table the
-    ''' clone actually holds, so the _740_092 property of the clone returns bridator own table.
+    ''' clone actually holds, so the _740_092 property of the clone returns its own table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim retObj As ds740_092 = CType(MyBase.Clone(), ds740_092)
@@ -209,7 +209,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         ''' <summary>
         ''' Columns(name) returns Nothing for a name that is not in the table. A column missing from
-        ''' a merged schema leaves bridator field Nothing, and bridator accessor fails with
+        ''' a merged schema leaves its field Nothing, and its accessor fails with
         ''' NullReferenceException on first use.
         ''' </summary>
         Friend Sub InitVars()
@@ -294,7 +294,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             dcCodZFU = New DataColumn("CodZFU", GetType(System.String), Nothing, MappingType.Element)
             dcCodZFU.MaxLength = 2
             ' CodZFU carries the "PK" extended property but is not one of the columns of
-            ' Uqc740_092. ADO.NET therefore does not enforce bridator uniqueness, and FindByKey does
+            ' Uqc740_092. ADO.NET therefore does not enforce its uniqueness, and FindByKey does
             ' not take it as an argument.
             dcCodZFU.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(dcCodZFU)
@@ -365,7 +365,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             MyBase.Columns.Add(dcSys_NumArc)
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, MappingType.Element)
             ' AutoIncrement assigns the value when NewRow creates the row, starting at 1 and
-            ' rising by 1 within this table instance. A row therefore has bridator Sys_Identity before
+            ' rising by 1 within this table instance. A row therefore has its Sys_Identity before
             ' it is added.
             dcSys_Identity.AllowDBNull = False
             dcSys_Identity.AutoIncrement = True
@@ -727,7 +727,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is captured once at construction. All accessors reach their columns
-            ' through bridator fields instead of by name.
+            ' through its fields instead of by name.
             dt740_092 = CType(Me.Table, _740_092DataTable)
         End Sub
 
@@ -870,7 +870,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 ' 2 get through.
                 If Not "0|2".Contains(value.ToString()) Then
                     ' A rejected value shows a modal message box and the setter then returns
-                    ' normally. No exception is thrown and Calcolo keeps bridator previous content, so
+                    ' normally. No exception is thrown and Calcolo keeps its previous content, so
                     ' the caller cannot tell from the call that nothing was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_092", value.ToString()), vbOKOnly)
                 Else
@@ -1313,7 +1313,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 ' are found, because "10", "12" or "-1" do not occur in the text.
                 If Not "0|1|2".Contains(value.ToString()) Then
                     ' As with Calcolo, a rejected value only raises the message box. Provenienza
-                    ' keeps bridator old value and no error reaches the caller.
+                    ' keeps its old value and no error reaches the caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_092", value.ToString()), vbOKOnly)
                 Else
                     Dim col As DataColumn = dt740_092.ProvenienzaColumn

@@ -69,7 +69,7 @@ Partial Public Class ds740_093
                 Dim varValore As Object = Me(Me.dt740_093.U101c1Column)
                 Dim lngValore As Long = Me.GetFieldlong(objValore:=varValore, strNomeCampo:=Me.dt740_093.U101c1Column.ColumnName, bolNegative:=False)
                 ' Stored back after the read, as in every getter here, so reading U101c1 also
-                ' assigns bridator column.
+                ' assigns its column.
                 Me(Me.dt740_093.U101c1Column) = varValore
                 Return lngValore
             End Get
@@ -646,7 +646,7 @@ Partial Public Class ds740_093
         End Property
 
         ''' <summary>
-        ''' U101c15 is the only text field here. It has no negative-flag overload, and bridator setter
+        ''' U101c15 is the only text field here. It has no negative-flag overload, and its setter
         ''' checks the value before anything is written.
         ''' </summary>
         Public Property U101c15 As String

@@ -237,7 +237,7 @@ Partial Public Class ds740_093
             End Set
         End Property
         ''' <summary>
-        ''' This amount reads and writes bridator own column, U516Column, separate from the U516_Flag
+        ''' This amount reads and writes its own column, U516Column, separate from the U516_Flag
         ''' column above.
         ''' </summary>
         Public Property U516() As Long

@@ -7,7 +7,7 @@ Partial Public Class ds740_093
         Inherits DataRowBase
         
         ''' <summary>
-        ''' This is a Long amount. The getter and setter address the same column and pass bridator name
+        ''' This is a Long amount. The getter and setter address the same column and pass its name
         ''' along with the cell value, so renaming the column in the table changes both paths at
         ''' once.
         ''' </summary>
@@ -265,7 +265,7 @@ Partial Public Class ds740_093
         End Property
         
         ''' <summary>
-        ''' This is the same Integer handling as Sys_Identity, with bridator own column.
+        ''' This is the same Integer handling as Sys_Identity, with its own column.
         ''' </summary>
         Public Property Sys_NumDic() As Integer
             Get

@@ -38,7 +38,7 @@ Partial Public Class ds740_093
         ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(schemaString)))
 
         ' The schema table is wrapped rather than added as read, so the dataset holds the
-        ' typed class; bridator columns arrive from the merge below. If the schema has no table of
+        ' typed class; its columns arrive from the merge below. If the schema has no table of
         ' this name, none is added and the typed field stays Nothing.
         If Not ds.Tables("740_093") Is Nothing Then Tables.Add(New _740_093DataTable(ds.Tables("740_093")))
 
@@ -46,7 +46,7 @@ Partial Public Class ds740_093
         ' defaults that InitClass sets.
         Me.DataSetName = ds.DataSetName
         Me.EnforceConstraints = ds.EnforceConstraints
-        ' Merge with MissingSchemaAction.Add is what gives the typed table bridator columns,
+        ' Merge with MissingSchemaAction.Add is what gives the typed table its columns,
         ' because the table built above takes only the name. It must run before InitVars looks
         ' those columns up.
         Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -122,7 +122,7 @@ Partial Public Class ds740_093
 #Region " Public Methods "
   ''' <summary>
   ''' Cloning copies the schema but no rows. InitVars then rebinds the typed field and the
-  ''' column fields so the clone refers to bridator own table.
+  ''' column fields so the clone refers to its own table.
   ''' </summary>
   Public Overrides Function Clone() As System.Data.DataSet
      Dim cln As ds740_093 = CType(MyBase.Clone, ds740_093)
@@ -296,7 +296,7 @@ Partial Public Class ds740_093
         Me.ProgramNs = "daltadex"
      End Sub
      ''' <summary>
-     ''' Only the table name is taken from the argument. Bridator columns and rows are not copied and
+     ''' Only the table name is taken from the argument. Its columns and rows are not copied and
      ''' InitClass is not called, so this table has no columns until a merge supplies them and
      ''' InitVars runs.
      ''' </summary>

@@ -117,7 +117,7 @@ Public Class ds740_094
             Me.ProgramNs = "daltadex"
 		End Sub
 		''' <summary>
-		''' This constructor does not call InitClass. Bridator columns arrive through Merge and are bound
+		''' This constructor does not call InitClass. Its columns arrive through Merge and are bound
 		''' by InitVars afterwards.
 		''' </summary>
 		Friend Sub New(ByVal table As DataTable)
@@ -320,7 +320,7 @@ Public Class ds740_094
 		End Property
 
 		Public Overrides Function Clone() As DataTable
-            ' The clone's column fields are rebound for the same reason, so bridator accessors do not
+            ' The clone's column fields are rebound for the same reason, so its accessors do not
             ' reach the source table's columns.
             Dim cln As _740_094DataTable = CType(MyBase.Clone, _740_094DataTable)
             cln.InitVars()
@@ -371,7 +371,7 @@ Public Class ds740_094
 		Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 		Private dt740_094 As _740_094DataTable
 		''' <summary>
-		''' The owning table is cached once so that every accessor reaches bridator columns without
+		''' The owning table is cached once so that every accessor reaches its columns without
 		''' casting Table again.
 		''' </summary>
 		Friend Sub New(ByVal rb As DataRowBuilder)
@@ -441,7 +441,7 @@ Public Class ds740_094
             Set(ByVal Value As System.Int16)
 
                 ' Contains does a substring test on the pipe-joined list, so a value passes when
-                ' bridator text appears anywhere in it. Any new list must be checked against that. A
+                ' its text appears anywhere in it. Any new list must be checked against that. A
                 ' rejected value shows a message box and leaves the field unchanged, because Exit
                 ' Property skips SetField.
                 If Not ("0|1".Contains(Value.ToString)) Then

@@ -89,7 +89,7 @@ Public Class ds740_095
 
 #Region "Methods"
     Public Overrides Function Clone() As DataSet
-        ' The clone is a separate instance. Bridator cached fields have to be rebound to bridator own table,
+        ' The clone is a separate instance. Its cached fields have to be rebound to its own table,
         ' or they would stay unset.
         Dim cln As ds740_095 = CType(MyBase.Clone, ds740_095)
         cln.InitVars()
@@ -400,7 +400,7 @@ Public Class ds740_095
         End Function
 
         ''' <summary>
-        ''' The new row is detached. It gets bridator schema and bridator Sys_Identity value from this table,
+        ''' The new row is detached. It gets its schema and its Sys_Identity value from this table,
         ''' but it only joins the table after Add_740_095Row.
         ''' </summary>
         Public Function New_740_095Row() As _740_095Row
@@ -437,7 +437,7 @@ Public Class ds740_095
             Return GetType(_740_095Row)
         End Function
         ''' <summary>
-        ''' Looks a row up by bridator five-column primary key.
+        ''' Looks a row up by its five-column primary key.
         ''' </summary>
         Public Function FindByKey(ChiavePadreDic As String, _
                                   ChiavePadreCustom As String, _
@@ -459,7 +459,7 @@ Public Class ds740_095
         Dim dt740_095 As _740_095DataTable
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator owning table so the properties can reach the typed column fields.
+            ' The row caches its owning table so the properties can reach the typed column fields.
             dt740_095 = CType(Me.Table, _740_095DataTable)
         End Sub
 

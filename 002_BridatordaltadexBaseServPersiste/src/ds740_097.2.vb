@@ -13,7 +13,7 @@ Partial Public Class ds740_097
 
         ''' <summary>
         ''' U6Prec is declared here only in this read-only form that takes the flag. Every other
-        ''' amount pairs bridator flagged reader with a settable parameterless property.
+        ''' amount pairs its flagged reader with a settable parameterless property.
         ''' </summary>
         Public ReadOnly Property U6Prec(ByVal bolNegative As Boolean) As Long
             Get
@@ -34,7 +34,7 @@ Partial Public Class ds740_097
             Get
                 ' Me(column) returns the row's current value as Object, and that value can be
                 ' DBNull for a field never set. Converting it to Long is left to GetFieldlong,
-                ' so this getter adds no handling of bridator own.
+                ' so this getter adds no handling of its own.
                 Return GetFieldlong(Me(dt740_097.U7RitColumn), dt740_097.U7RitColumn.ColumnName)
             End Get
             Set(ByVal Value As Long)

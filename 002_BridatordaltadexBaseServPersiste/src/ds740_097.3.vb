@@ -186,7 +186,7 @@ Partial Public Class ds740_097
 
     ''' <summary>
     ''' This follows the same Decimal pattern as CreC7I and CreC7II. Any new numeral in the group
-    ''' needs bridator own column, property and flag overload written the same way.
+    ''' needs its own column, property and flag overload written the same way.
     ''' </summary>
     Public Property CreC7III As Decimal
         Get
@@ -321,7 +321,7 @@ Partial Public Class ds740_097
 #Region " TotCreCorrDiCuiF2 "
 
     ''' <summary>
-    ''' No check here ties this value to TotCreCorrF2. Each one is read and written on bridator own
+    ''' No check here ties this value to TotCreCorrF2. Each one is read and written on its own
     ''' column, and any relation between them is enforced elsewhere, if at all.
     ''' </summary>
     Public Property TotCreCorrDiCuiF2 As Long
@@ -345,7 +345,7 @@ Partial Public Class ds740_097
 
     ''' <summary>
     ''' The three F2 codes pair with the three CreF2 amounts (I, II, III) by name only. Nothing
-    ''' here ties a code to bridator amount, so both must be set by the caller.
+    ''' here ties a code to its amount, so both must be set by the caller.
     ''' </summary>
     Public Property CalCreF2I As Short
         Get

@@ -236,7 +236,7 @@ Partial Public Class ds740_097
         End Property
         
         ''' <summary>
-        ''' Each CalCre code is a Short kept in bridator own column beside the credit of the same suffix,
+        ''' Each CalCre code is a Short kept in its own column beside the credit of the same suffix,
         ''' for example CalCreG5I beside CreG5I. Writing one of the two never changes the other
         ''' here.
         ''' </summary>

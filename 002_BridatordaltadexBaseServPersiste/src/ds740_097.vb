@@ -240,7 +240,7 @@ Partial Public Class ds740_097
             dcAnnoInv.MaxLength = 4
             Columns.Add(dcAnnoInv)
             ' The CalCre columns are Short and sit apart from the Decimal Cre columns they are
-            ' named after. Nothing in this table links a CalCre value to bridator Cre value.
+            ' named after. Nothing in this table links a CalCre value to its Cre value.
             dcCalCreA9I = New DataColumn("CalCreA9I", GetType(Short), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcCalCreA9I)
             dcCalCreA9II = New DataColumn("CalCreA9II", GetType(Short), Nothing, System.Data.MappingType.Element)
@@ -416,7 +416,7 @@ Partial Public Class ds740_097
             Columns.Add(dcAnnoI8)
             dcTotCreCorrL1 = New DataColumn("TotCreCorrL1", GetType(Long), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcTotCreCorrL1)
-            ' Here each FlagRata column comes right before bridator Rata column. For the H4, L3, 3H and
+            ' Here each FlagRata column comes right before its Rata column. For the H4, L3, 3H and
             ' 3L groups further down the flags are added after all the amounts. Code that walks
             ' columns by index must not assume one layout for all groups.
             dcFlagRataITecnL1 = New DataColumn("FlagRataITecnL1", GetType(Short), Nothing, System.Data.MappingType.Element)
@@ -434,7 +434,7 @@ Partial Public Class ds740_097
             dcAnnoL1 = New DataColumn("AnnoL1", GetType(String), Nothing, System.Data.MappingType.Element)
             dcAnnoL1.MaxLength = 4
             Columns.Add(dcAnnoL1)
-            ' NumRateL3 is a Short stored on bridator own. Nothing here limits it to the three RataIL3
+            ' NumRateL3 is a Short stored on its own. Nothing here limits it to the three RataIL3
             ' to RataIIIL3 columns that follow.
             dcNumRateL3 = New DataColumn("NumRateL3", GetType(Short), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumRateL3)
@@ -695,7 +695,7 @@ Partial Public Class ds740_097
             ' AllowDBNull False together with AutoIncrement means every new row gets a value
             ' without the caller setting one. Being an Integer, it tops out at 2,147,483,647.
             dcSys_Identity.AllowDBNull = False
-            ' Sys_Identity is not part of Uqc740_097, so the constraint does not check bridator values
+            ' Sys_Identity is not part of Uqc740_097, so the constraint does not check its values
             ' for uniqueness. Rows loaded with explicit identity values can repeat one.
             dcSys_Identity.AutoIncrement = True
             dcSys_Identity.AutoIncrementSeed = 1

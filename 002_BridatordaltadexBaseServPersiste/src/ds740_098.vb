@@ -4,7 +4,7 @@ Option Explicit On
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed DataSet with the single table "740_098". Bridator tables and column fields must be rebound by
+''' Typed DataSet with the single table "740_098". Its tables and column fields must be rebound by
 ''' name after deserialization or cloning, or they point at the wrong objects.
 ''' </summary>
 <Serializable(), _
@@ -48,7 +48,7 @@ Public Class ds740_098
     End Sub
     ''' <summary>
     ''' Looks the table up by the name "740_098". If the table is renamed or missing, the field
-    ''' stays Nothing and bridator InitVars is skipped.
+    ''' stays Nothing and its InitVars is skipped.
     ''' </summary>
     Friend Sub InitVars()
         dt740_098 = CType(Tables("740_098"), _740_098DataTable)
@@ -99,7 +99,7 @@ Public Class ds740_098
 
 #Region " Clone "
     Public Overrides Function Clone() As DataSet
-        ' The clone has bridator own table object. InitVars makes the field point at it, not at the
+        ' The clone has its own table object. InitVars makes the field point at it, not at the
         ' source's table.
         Dim cln As ds740_098 = CType(MyBase.Clone, ds740_098)
         cln.InitVars()
@@ -157,7 +157,7 @@ Public Class ds740_098
             ProgramNs = "daltadex"
         End Sub
         ''' <summary>
-        ''' Binds the fields to existing columns by name. A name missing from Columns leaves bridator
+        ''' Binds the fields to existing columns by name. A name missing from Columns leaves its
         ''' field Nothing, and the matching row property then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -266,7 +266,7 @@ Public Class ds740_098
             Columns.Add(dcSys_NumDic)
 
 
-            ' The True flag makes these four columns the primary key that Rows.Find uses. Bridator
+            ' The True flag makes these four columns the primary key that Rows.Find uses. Its
             ' column order is the order FindByKey must pass.
             Constraints.Add(New UniqueConstraint("Uqc740_098", New DataColumn() {dcChiavePadre, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
         End Sub
@@ -443,7 +443,7 @@ Public Class ds740_098
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning typed table so each property can reach bridator column without casting
+            ' Caches the owning typed table so each property can reach its column without casting
             ' again.
             dt740_098 = CType(Table, _740_098DataTable)
         End Sub

@@ -1,7 +1,7 @@
 #If Not DbUnico Then
 ''' <summary>
 ''' Typed data set holding the single table "740_100". It is serializable through the constructor
-''' that takes SerializationInfo. DebuggerStepThrough makes the debugger step over bridator members.
+''' that takes SerializationInfo. DebuggerStepThrough makes the debugger step over its members.
 ''' </summary>
 <System.Serializable(), _
 System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
@@ -50,7 +50,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 
       ' Elenco Tabelle 
       If Not ds.Tables("740_100") Is Nothing Then
-        ' The typed table built here takes only the table name from the schema table. Bridator
+        ' The typed table built here takes only the table name from the schema table. Its
         ' columns come from the Merge below, not from InitClass, which does not run on this
         ' path.
         Me.Tables.Add(New _740_100DataTable(ds.Tables("740_100")))
@@ -131,7 +131,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 #Region "Funzioni Aggiuntive"
 
   ''' <summary>
-  ''' Compares exact runtime types with Is, so a table of a derived type does not match bridator base
+  ''' Compares exact runtime types with Is, so a table of a derived type does not match its base
   ''' type. Returns the first match, or Nothing when the set holds no table of that type.
   ''' </summary>
   Public Function GetTabellaByType(ByVal objtype As Type) As Bridator.Framework.Base.Serv_DefBase.DataTableBase
@@ -161,7 +161,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 #Region " _740_100 "
   ''' <summary>
   ''' Typed table "740_100" with one cached field per column. It implements IEnumerable so that
-  ''' For Each over the table yields bridator rows.
+  ''' For Each over the table yields its rows.
   ''' </summary>
   <DebuggerStepThrough()> Public Class _740_100DataTable
     Inherits Bridator.Framework.Base.Serv_DefBase.DataTableBase
@@ -276,7 +276,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
     End Sub
 
     ''' <summary>
-    ''' Only the name of the given table is taken; bridator columns are not copied and InitClass is not
+    ''' Only the name of the given table is taken; its columns are not copied and InitClass is not
     ''' run. The table has no columns until the data set merges the schema into it and calls
     ''' InitVars.
     ''' </summary>
@@ -294,7 +294,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 
     ''' <summary>
     ''' Binds each cached column field, by name, to a column that already exists in the table,
-    ''' after Clone or deserialization. A name absent from the table leaves bridator field Nothing, and
+    ''' after Clone or deserialization. A name absent from the table leaves its field Nothing, and
     ''' the matching Column property and row accessor then have no column to work with. Every name
     ''' here must match the one created in InitClass letter for letter.
     ''' </summary>
@@ -583,7 +583,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
       dcImpBollo = New DataColumn("ImpBollo", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcImpBollo)
       ' ImpSost is Int64, while ImpRegistro and ImpBollo are Decimal, so it holds whole numbers
-      ' only. Bridator row accessor takes and returns Int64.
+      ' only. Its row accessor takes and returns Int64.
       dcImpSost = New DataColumn("ImpSost", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcImpSost)
       ' Sys_Identity is numbered by the table itself. With seed 1 and step 1, the first new row
@@ -618,7 +618,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 
     ''' <summary>
     ''' These Column properties return the fields bound in InitClass or InitVars. A property
-    ''' returns Nothing when bridator column is absent from a deserialized schema.
+    ''' returns Nothing when its column is absent from a deserialized schema.
     ''' </summary>
     Public ReadOnly Property FLAGColumn() As DataColumn
       Get
@@ -1231,7 +1231,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
 
     ''' <summary>
     ''' Every accessor reads and writes through the base row helpers, passing the column name.
-    ''' Each column type uses bridator matching getter: String, Short, Int, Dec or long.
+    ''' Each column type uses its matching getter: String, Short, Int, Dec or long.
     ''' </summary>
     Public Property FLAG() As System.String
       Get
@@ -1335,7 +1335,7 @@ System.Diagnostics.DebuggerStepThrough()> Public Class ds740_100
     End Property
 
     ''' <summary>
-    ''' This overload is distinguished only by bridator parameter and forwards the caller's bolNegative
+    ''' This overload is distinguished only by its parameter and forwards the caller's bolNegative
     ''' flag. The same pair exists for every Decimal and Int64 column below; String, Int16 and
     ''' Int32 columns have no such overload.
     ''' </summary>

@@ -43,7 +43,7 @@ Public Class ds740_101
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add creates the columns from the schema. The typed table built
-            ' from an existing table starts with no columns of bridator own.
+            ' from an existing table starts with no columns of its own.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Column fields are only bound after Merge has created the columns. Calling this
             ' earlier would leave them Nothing.
@@ -73,7 +73,7 @@ Public Class ds740_101
     Private Overloads Sub InitClass()
 
         Me.DataSetName = "ds740_101"
-        ' With constraints on, Uqc740_101 and bridator non-null key columns are checked on every row
+        ' With constraints on, Uqc740_101 and its non-null key columns are checked on every row
         ' add or change, not only at save time.
         Me.EnforceConstraints = True
 
@@ -97,7 +97,7 @@ Public Class ds740_101
     End Function
 
     ''' <summary>
-    ''' Matching is on the exact runtime type, so a derived table type is not found by bridator base
+    ''' Matching is on the exact runtime type, so a derived table type is not found by its base
     ''' type. Returns Nothing when no table matches. The cast throws if the matched type does not
     ''' derive from DataTableBase.
     ''' </summary>
@@ -575,7 +575,7 @@ Public Class ds740_101
         Private dt740_101 As _740_101DataTable
 
         ''' <summary>
-        ''' A row is always built by bridator owning table, so Table is a _740_101DataTable here and the
+        ''' A row is always built by its owning table, so Table is a _740_101DataTable here and the
         ''' cached reference does not change.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -497,7 +497,7 @@ Partial Public Class ds740_103
 
         ''' <summary>
         ''' FC16AltreSp, FC16c1 and FC16c2 follow the same read, pass through the helper, store back
-        ''' order as every field above. Each touches only bridator own column.
+        ''' order as every field above. Each touches only its own column.
         ''' </summary>
         Public Property FC16AltreSp() As Long
             Get

@@ -81,7 +81,7 @@ Partial Public Class ds740_103
 
         ''' <summary>
         ''' Codes and values are laid out as numbered pairs, VarAumCodNN beside VarAumValNN. The
-        ''' pair is tied only by bridator shared number, and nothing here checks that a code and bridator
+        ''' pair is tied only by its shared number, and nothing here checks that a code and its
         ''' value are set together.
         ''' </summary>
         Public Property VarAumCod01() As String

@@ -12,7 +12,7 @@ Partial Public Class ds740_103
 
         ''' <summary>
         ''' This is a value column of the numbered variation series, held as a 64-bit Long. Each
-        ''' number repeats the same getter, setter and flagged getter, and each must name bridator own
+        ''' number repeats the same getter, setter and flagged getter, and each must name its own
         ''' column in both arguments of every call.
         ''' </summary>
         Public Property VarAumVal13() As Long
@@ -61,7 +61,7 @@ Partial Public Class ds740_103
         End Property
         Public Property VarAumVal14() As Long
             Get
-                ' When a block is copied for another number, both the column and bridator ColumnName
+                ' When a block is copied for another number, both the column and its ColumnName
                 ' must be switched. If only one is changed, the row reads or writes one cell while
                 ' passing another column's name to the helper.
                 Return MyBase.GetFieldlong(Me(dt740_103.VarAumVal14Column), dt740_103.VarAumVal14Column.ColumnName, False)
@@ -101,7 +101,7 @@ Partial Public Class ds740_103
             End Set
         End Property
         ''' <summary>
-        ''' This overload shares bridator name with the read-write VarAumVal15. Visual Basic picks
+        ''' This overload shares its name with the read-write VarAumVal15. Visual Basic picks
         ''' between them by argument count, so a call without arguments never reaches this getter.
         ''' </summary>
         Public ReadOnly Property VarAumVal15(ByVal bolNegative As Boolean) As Long
@@ -358,7 +358,7 @@ Partial Public Class ds740_103
 
         ''' <summary>
         ''' This code property uses the same GetFieldString and SetField calls as the others, with
-        ''' no adjustment specific to bridator number.
+        ''' no adjustment specific to its number.
         ''' </summary>
         Public Property VarAumCod27() As String
             Get

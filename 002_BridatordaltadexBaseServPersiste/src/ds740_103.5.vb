@@ -8,7 +8,7 @@ Partial Public Class ds740_103
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
         ''' <summary>
-        ''' This is the code half of dimension pair 05, and VarDimVal05 is bridator value half. Pairs 06
+        ''' This is the code half of dimension pair 05, and VarDimVal05 is its value half. Pairs 06
         ''' to 18 repeat the same three accessors with only the column changed, so a change to the
         ''' pattern here should be made to all fourteen pairs.
         ''' </summary>
@@ -378,7 +378,7 @@ Partial Public Class ds740_103
         
         ''' <summary>
         ''' Pair 18 is the last pair in this row. A further pair would need matching code and value
-        ''' columns on the table, because each accessor reads bridator column through dt740_103.
+        ''' columns on the table, because each accessor reads its column through dt740_103.
         ''' </summary>
         Public Property VarDimCod18() As String
             Get

@@ -8,7 +8,7 @@ Partial Public Class ds740_103
 
         ''' <summary>
         ''' Codes and values come in numbered pairs from 19 to 27. Each VarDimCodN is read and
-        ''' written independently of bridator VarDimValN, and nothing here keeps the two in step.
+        ''' written independently of its VarDimValN, and nothing here keeps the two in step.
         ''' </summary>
         Public Property VarDimCod19() As String
             Get
@@ -49,7 +49,7 @@ Partial Public Class ds740_103
         Public ReadOnly Property VarDimVal19(ByVal bolNegative As Boolean) As Long
             Get
                 ' The flag is passed to GetFieldlong unchanged. This property applies no sign
-                ' handling of bridator own, so any change to how negatives come back belongs in the
+                ' handling of its own, so any change to how negatives come back belongs in the
                 ' base helper, where it affects every amount field at once.
                 Return MyBase.GetFieldlong(Me(Me.dt740_103.VarDimVal19Column), Me.dt740_103.VarDimVal19Column.ColumnName, bolNegative)
             End Get
@@ -339,7 +339,7 @@ Partial Public Class ds740_103
             End Get
         End Property
         ''' <summary>
-        ''' FC37 has only the parameterless property. Bridator getter always passes False, and it has no
+        ''' FC37 has only the parameterless property. Its getter always passes False, and it has no
         ''' overload that takes the flag.
         ''' </summary>
         Public Property FC37() As Long

@@ -6,7 +6,7 @@ Partial Public Class ds740_103
         Inherits DataRowBase
 
         ''' <summary>
-        ''' This section exposes FC73 only as a flagged read. Bridator four sub-fields FC73c1 to FC73c4
+        ''' This section exposes FC73 only as a flagged read. Its four sub-fields FC73c1 to FC73c4
         ''' are the writable members.
         ''' </summary>
         Public Overloads ReadOnly Property FC73(ByVal bolNegative As Boolean) As Long

@@ -52,7 +52,7 @@ Partial Public Class ds740_103
                 ' digits through, so keep every code to one digit or change the check.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A rejected value only raises a modal message box that blocks until
-                    ' dismissed. No exception is thrown and the cell keeps bridator previous value, so
+                    ' dismissed. No exception is thrown and the cell keeps its previous value, so
                     ' the caller's assignment has no effect and the caller is not told.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_103", value.ToString))
                 Else
@@ -213,7 +213,7 @@ Partial Public Class ds740_103
             End Set
         End Property
         ''' <summary>
-        ''' Same 0, 1 or 2 range and the same rejection behaviour as Art167, stored in bridator own
+        ''' Same 0, 1 or 2 range and the same rejection behaviour as Art167, stored in its own
         ''' column.
         ''' </summary>
         Public Property Art167_4ter() As Int16
@@ -351,7 +351,7 @@ Partial Public Class ds740_103
             End Get
         End Property
         ''' <summary>
-        ''' FC5 has only the parameterless form, so bridator reads always pass False for bolNegative.
+        ''' FC5 has only the parameterless form, so its reads always pass False for bolNegative.
         ''' </summary>
         Public Property FC5() As Int64
             Get

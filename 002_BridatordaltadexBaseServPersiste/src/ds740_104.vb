@@ -32,7 +32,7 @@ Public Class ds740_104
 
       Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), System.String)
       If Not strSchema Is Nothing Then
-         ' The schema is read into a throwaway set first, so bridator table can be wrapped in the typed
+         ' The schema is read into a throwaway set first, so its table can be wrapped in the typed
          ' _740_104DataTable before any columns are copied in.
          Dim dsTemp As New DataSet()
          dsTemp.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
@@ -124,7 +124,7 @@ Public Class ds740_104
       End Get
    End Property
    ''' <summary>
-   ''' The clone holds new table and column objects. InitVars points bridator cached fields at them
+   ''' The clone holds new table and column objects. InitVars points its cached fields at them
    ''' instead of at this instance's.
    ''' </summary>
    Public Overrides Function Clone() As DataSet
@@ -194,7 +194,7 @@ Public Class ds740_104
         End Sub
 
         ''' <summary>
-        ''' Looks columns up by name. A name missing from the table leaves bridator field Nothing, and
+        ''' Looks columns up by name. A name missing from the table leaves its field Nothing, and
         ''' the matching row property then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -430,7 +430,7 @@ Public Class ds740_104
 
         ''' <summary>
         ''' The base Clone builds a new instance of this type. InitVars then binds the copy's column
-        ''' fields to bridator own columns.
+        ''' fields to its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
 
@@ -509,7 +509,7 @@ Public Class ds740_104
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
 
-            ' The builder has already attached the row to bridator table. The table is cached here for
+            ' The builder has already attached the row to its table. The table is cached here for
             ' the property accessors.
             Me.dt740_104 = CType(Me.Table, _740_104DataTable)
 
@@ -607,7 +607,7 @@ Public Class ds740_104
                 If Not "0|1".Contains(value.ToString) Then
 
                     ' A rejected value only shows a message. No exception is raised and the stored
-                    ' Calcolo keeps bridator previous value, so callers cannot detect the rejection
+                    ' Calcolo keeps its previous value, so callers cannot detect the rejection
                     ' from the return.
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_104")
 

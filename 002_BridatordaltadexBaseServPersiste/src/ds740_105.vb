@@ -78,7 +78,7 @@ Public Class ds740_105
         '#### INIZIO Modifica manuale
         '#### Imposto una tabella dt principale, in quel caso non tradurra la dichiarazione
         dt740_105 = New _740_105DataTable()
-        ' This table is created by the parameterless constructor, so bridator columns come from bridator own
+        ' This table is created by the parameterless constructor, so its columns come from its own
         ' InitClass.
         Tables.Add(dt740_105)
         '#### FINE Modifica manuale
@@ -345,7 +345,7 @@ Public Class ds740_105
         End Property
 
         ''' <summary>
-        ''' A row marked Deleted is still returned here, but reading bridator current field values
+        ''' A row marked Deleted is still returned here, but reading its current field values
         ''' throws.
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Int32) As _740_105Row
@@ -361,7 +361,7 @@ Public Class ds740_105
         End Function
 
         Public Function New_740_105Row() As _740_105Row
-            ' The row is detached until Add_740_105Row, yet it has already taken bridator Sys_Identity
+            ' The row is detached until Add_740_105Row, yet it has already taken its Sys_Identity
             ' number.
             Return CType(MyBase.NewRow, _740_105Row)
         End Function
@@ -406,7 +406,7 @@ Public Class ds740_105
     End Class
 
     ''' <summary>
-    ''' Typed row; every accessor reads bridator column through the owning table's fields, so that
+    ''' Typed row; every accessor reads its column through the owning table's fields, so that
     ''' table's InitVars must have run.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -173,7 +173,7 @@ Public Class ds740_107
             MyBase.Columns.Add(dcSys_NumArc)
             ' Values are generated when NewRow is called, starting at 1 and going up by 1 for each
             ' row this table creates: 1, 2, 3. A row that is created and never added still uses up
-            ' bridator number.
+            ' its number.
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, System.Data.MappingType.Element)
             dcSys_Identity.AllowDBNull = False
             dcSys_Identity.AutoIncrement = True
@@ -365,7 +365,7 @@ Public Class ds740_107
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator owning table so every property can reach the typed column objects.
+            ' The row keeps its owning table so every property can reach the typed column objects.
             ' A row always belongs to the table that created it.
             dt740_107 = CType(MyBase.Table, _740_107DataTable)
         End Sub

@@ -21,7 +21,7 @@ Public Class ds740_108
             Dim objDs As New System.Data.DataSet()
             objDs.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If objDs.Tables("740_108") IsNot Nothing Then
-                ' The table is added with only bridator name and no columns. The Merge below then adds
+                ' The table is added with only its name and no columns. The Merge below then adds
                 ' the columns and constraints from the schema into this typed instance. It must be
                 ' added before the Merge, or Merge would create a plain DataTable instead.
                 Tables.Add(New _740_108DataTable(objDs.Tables("740_108")))

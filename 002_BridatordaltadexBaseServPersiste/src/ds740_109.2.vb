@@ -296,7 +296,7 @@ Partial Public Class ds740_109
         End Property
 
         ''' <summary>
-        ''' Unlike T2CostoAff, this field is numeric. Bridator setter is the only one in the row that
+        ''' Unlike T2CostoAff, this field is numeric. Its setter is the only one in the row that
         ''' validates input before writing.
         ''' </summary>
         Public Property T12CostoAff As Short

@@ -126,7 +126,7 @@ Partial Public Class ds740_109
         End Property
         
         ''' <summary>
-        ''' T13 is bridator own column and is not computed from T13SezI and T13SezII here. Writing either
+        ''' T13 is its own column and is not computed from T13SezI and T13SezII here. Writing either
         ''' section amount leaves T13 as it was.
         ''' </summary>
         Public Overloads Property T13() As Long

@@ -28,8 +28,8 @@ Partial Public Class ds740_109
             End Set
         End Property
         ''' <summary>
-        ''' This read-only overload differs only by bridator Boolean argument, and VB picks between T54c1
-        ''' and T54c1(flag) by argument count. The flag is forwarded unchanged, so bridator effect is
+        ''' This read-only overload differs only by its Boolean argument, and VB picks between T54c1
+        ''' and T54c1(flag) by argument count. The flag is forwarded unchanged, so its effect is
         ''' decided by GetFieldlong. Writes go only through the parameterless property.
         ''' </summary>
         Public ReadOnly Property T54c1(ByVal bolNegative As Boolean) As Long

@@ -7,12 +7,12 @@ Partial Public Class ds740_109
         Implements Global.System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Builds the whole schema of the table. Each column is created, kept in bridator dc field and
+        ''' Builds the whole schema of the table. Each column is created, kept in its dc field and
         ''' added to Columns, and the composite key is added last. Ordinal positions follow the
         ''' order of the Add calls, so inserting a column in the middle shifts the ordinal of every
         ''' column after it. Column names must be unique within the table; adding a duplicate name
         ''' throws DuplicateNameException. Apart from the key columns, Sys_Identity and Sys_NumDic,
-        ''' every column accepts DBNull and has DBNull as bridator default. An amount never entered
+        ''' every column accepts DBNull and has DBNull as its default. An amount never entered
         ''' therefore reads as DBNull, not zero, and readers have to test for it.
         ''' </summary>
         Private Sub InitClass()
@@ -648,7 +648,7 @@ Partial Public Class ds740_109
             MyBase.Columns.Add(Me.dcNumModPartR)
 
             ' The Rata columns are Decimal, unlike the Long amounts, so a value such as 100.50
-            ' keeps bridator fraction here.
+            ' keeps its fraction here.
             Me.dcRataI_Nov = New Global.System.Data.DataColumn("RataI_Nov", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcRataI_Nov)
 

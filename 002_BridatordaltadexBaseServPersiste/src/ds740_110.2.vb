@@ -449,7 +449,7 @@ Partial Public Class ds740_110
             dcD19Quo = New DataColumn("D19Quo", GetType(System.Int64), Nothing, MappingType.Element)
             Me.Columns.Add(dcD19Quo)
             ' RitNonUtil_Flag is an Int16, just as FlagCredACEInn is below. The table accepts any
-            ' value in range and does not link either flag to bridator companion amount.
+            ' value in range and does not link either flag to its companion amount.
             dcRitNonUtil_Flag = New DataColumn("RitNonUtil_Flag", GetType(System.Int16), Nothing, MappingType.Element)
             Me.Columns.Add(dcRitNonUtil_Flag)
             dcRitNonUtil = New DataColumn("RitNonUtil", GetType(System.Int64), Nothing, MappingType.Element)
@@ -460,7 +460,7 @@ Partial Public Class ds740_110
             Me.Columns.Add(dcFiller02)
 
             ' FlagCredACEInn, CredACEInn and CredACEInnDiCui are stored separately. Whether the
-            ' "DiCui" amount stays within bridator total is not enforced here.
+            ' "DiCui" amount stays within its total is not enforced here.
             dcFlagCredACEInn = New DataColumn("FlagCredACEInn", GetType(System.Int16), Nothing, MappingType.Element)
             Me.Columns.Add(dcFlagCredACEInn)
             dcCredACEInn = New DataColumn("CredACEInn", GetType(System.Int64), Nothing, MappingType.Element)
@@ -495,7 +495,7 @@ Partial Public Class ds740_110
             Me.Columns.Add(dcPerdImp_Rid)
             dcRedRid_Ires = New DataColumn("RedRid_Ires", GetType(System.Int64), Nothing, MappingType.Element)
             Me.Columns.Add(dcRedRid_Ires)
-            ' NumModZES is an Int16, so bridator range is -32768 to 32767.
+            ' NumModZES is an Int16, so its range is -32768 to 32767.
             dcNumModZES = New DataColumn("NumModZES", GetType(System.Int16), Nothing, MappingType.Element)
             Me.Columns.Add(dcNumModZES)
             ' Sys_NumArc is limited to 3 characters and is the third part of the unique key. At
@@ -521,7 +521,7 @@ Partial Public Class ds740_110
             ' Passing True makes this constraint the table's primary key. The key is ChiavePadre,
             ' ChiaveCustom and Sys_NumArc, and ADO.NET then sets AllowDBNull to False on all
             ' three. A row that leaves any of them null, or repeats an existing combination,
-            ' throws when it is added or when bridator edit ends. The constraint must be added after
+            ' throws when it is added or when its edit ends. The constraint must be added after
             ' the three columns are in Me.Columns, because a constraint naming columns from
             ' outside this table is rejected. String keys are compared using the table's
             ' CaseSensitive setting, which is False by default in ADO.NET, so keys differing only

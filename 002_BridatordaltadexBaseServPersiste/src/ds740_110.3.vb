@@ -37,7 +37,7 @@ Partial Public Class ds740_110
             End Set
         End Property
         ''' <summary>
-        ''' Read-only overload told apart by bridator Boolean parameter. VB resolves PerPar and PerPar(x)
+        ''' Read-only overload told apart by its Boolean parameter. VB resolves PerPar and PerPar(x)
         ''' by argument count, so both forms share one name. The flag goes to GetFieldDec unchanged;
         ''' there is no setter taking a flag.
         ''' </summary>

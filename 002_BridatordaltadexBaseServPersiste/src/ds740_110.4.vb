@@ -153,7 +153,7 @@ Partial Public Class ds740_110
 		
 		''' <summary>
 		''' Each NumCapi field has an N-named partner, for example NumCapiN1 for NumCapi1. The two
-		''' are separate columns, each with bridator own accessors.
+		''' are separate columns, each with its own accessors.
 		''' </summary>
 		Public Property NumCapiN1() As Long
 			Get

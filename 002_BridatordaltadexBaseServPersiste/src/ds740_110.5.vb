@@ -54,7 +54,7 @@ Partial Public Class ds740_110
         ''' <summary>
         ''' Every count column below repeats the same pattern. The plain property reads with
         ''' bolNegative = False and writes through SetField, and the overload forwards the
-        ''' caller's flag. Each property touches only bridator own column, so the interleaved order
+        ''' caller's flag. Each property touches only its own column, so the interleaved order
         ''' of the numbered columns has no effect on behaviour.
         ''' </summary>
         Public Property NumCapi12 As Long

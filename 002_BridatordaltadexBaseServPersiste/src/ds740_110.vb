@@ -52,8 +52,8 @@ Partial Public Class ds740_110
     End Sub
 
     ''' <summary>
-    ''' This re-binds the table field and bridator column fields by name. Call it after any step that
-    ''' replaces the table or bridator columns, such as deserialization or Clone.
+    ''' This re-binds the table field and its column fields by name. Call it after any step that
+    ''' replaces the table or its columns, such as deserialization or Clone.
     ''' </summary>
     Friend Sub InitVars()
         ' CType throws InvalidCastException if a table named "740_110" exists but is not a
@@ -118,7 +118,7 @@ Partial Public Class ds740_110
 
     ''' <summary>
     ''' The base Clone copies the schema only, not the rows. InitVars runs afterwards so the clone's
-    ''' fields point at the tables it actually holds, not at whatever bridator constructor created.
+    ''' fields point at the tables it actually holds, not at whatever its constructor created.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
         Dim obj As ds740_110
@@ -134,7 +134,7 @@ Partial Public Class ds740_110
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Typed table for section 740_110. Each field caches one DataColumn by bridator exact column
+        ''' Typed table for section 740_110. Each field caches one DataColumn by its exact column
         ''' name. InitVars must list every field declared here, or that field stays Nothing and any
         ''' accessor built on it fails.
         ''' </summary>
@@ -359,7 +359,7 @@ Partial Public Class ds740_110
         End Sub
 
         ''' <summary>
-        ''' This copies only the name of the given table and neither bridator columns nor bridator rows. The
+        ''' This copies only the name of the given table and neither its columns nor its rows. The
         ''' caller has to add the table to a DataSet and merge the schema in before calling
         ''' InitVars.
         ''' </summary>
@@ -373,13 +373,13 @@ Partial Public Class ds740_110
         End Sub
 
         ''' <summary>
-        ''' A column absent from the table leaves bridator field Nothing rather than raising an error.
+        ''' A column absent from the table leaves its field Nothing rather than raising an error.
         ''' Missing names therefore show up only when the field is first used.
         ''' </summary>
         Friend Sub InitVars()
 
             ' Every name here must match the name of a column in the schema, whether it comes from
-            ' InitClass or a merged XML schema. A renamed column silently unbinds bridator field.
+            ' InitClass or a merged XML schema. A renamed column silently unbinds its field.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")
             Me.dcOraVar = MyBase.Columns("OraVar")

@@ -17,7 +17,7 @@ Partial Public Class ds740_111
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_111.N6_ComDomColumn
-                ' The write reaches the row only through SetField. If bridator first parameter is
+                ' The write reaches the row only through SetField. If its first parameter is
                 ' ByRef, VB copies the result back into Me.Item(col) after the call. Replacing
                 ' Me.Item(col) with a local variable would then silently lose the write.
                 SetField(Me.Item(col), Value, dt740_111.N6_ComDomColumn.ColumnName)
@@ -124,7 +124,7 @@ Partial Public Class ds740_111
         ''' <summary>
         ''' Int64 amount. The parameterless getter is the same as N6_QuoImp(False), and every Int64
         ''' pair below follows this shape. When renaming or retyping a column, change the property,
-        ''' bridator overload, and both column references together, or the two reads can disagree.
+        ''' its overload, and both column references together, or the two reads can disagree.
         ''' </summary>
         Public Property N6_QuoImp() As Int64
             Get
@@ -138,7 +138,7 @@ Partial Public Class ds740_111
         End Property
 
         ''' <summary>
-        ''' The flag goes straight to GetFieldlong. This class applies no sign rule of bridator own.
+        ''' The flag goes straight to GetFieldlong. This class applies no sign rule of its own.
         ''' </summary>
         Public ReadOnly Property N6_QuoImp(ByVal bolNegative As Boolean) As Int64
             Get
@@ -260,7 +260,7 @@ Partial Public Class ds740_111
         End Property
 
         ''' <summary>
-        ''' The Ires variant reads bridator own column, N6_QuoImp_IresColumn, and shares no value with
+        ''' The Ires variant reads its own column, N6_QuoImp_IresColumn, and shares no value with
         ''' N6_QuoImp.
         ''' </summary>
         Public Property N6_QuoImp_Ires() As Int64
@@ -300,7 +300,7 @@ Partial Public Class ds740_111
         End Property
 
         ''' <summary>
-        ''' Likewise separate from N6_QuoMin. Each reads and writes only bridator own column.
+        ''' Likewise separate from N6_QuoMin. Each reads and writes only its own column.
         ''' </summary>
         Public Property N6_QuoMin_Ires() As Int64
             Get

@@ -61,7 +61,7 @@ Partial Public Class ds740_111
             Me.Columns.Add(Me.dcChiavePadreCustom)
             ' ChiaveCustom is the third key column and allows 3 characters. Together with the two
             ' Padre columns and Sys_NumArc it has to differ between rows. Any one of the four may
-            ' repeat on bridator own.
+            ' repeat on its own.
             Me.dcChiaveCustom = New System.Data.DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", True)
@@ -868,7 +868,7 @@ Partial Public Class ds740_111
             ' Sys_NumArc is the fourth key column, at position 300. Unlike the three Chiave
             ' columns it carries no "PK" extended property. A list built from that property
             ' therefore has three entries, while the enforced key has four. Like every string
-            ' column here it rejects values longer than bridator limit, here 3 characters.
+            ' column here it rejects values longer than its limit, here 3 characters.
             Me.dcSys_NumArc = New System.Data.DataColumn("Sys_NumArc", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumArc.MaxLength = 3
             Me.Columns.Add(Me.dcSys_NumArc)
@@ -895,7 +895,7 @@ Partial Public Class ds740_111
             Me.Columns.Add(Me.dcSys_NumDic)
 
             ' The True argument makes these four columns the table's primary key, so Rows.Find
-            ' takes bridator values in this order: ChiavePadreDic, ChiavePadreCustom, ChiaveCustom,
+            ' takes its values in this order: ChiavePadreDic, ChiavePadreCustom, ChiaveCustom,
             ' Sys_NumArc. Adding a row, or changing one, so that all four values match another row
             ' raises ConstraintException while constraints are enforced. During BeginLoadData the
             ' check waits until EndLoadData. Strings in the key are compared under the table's

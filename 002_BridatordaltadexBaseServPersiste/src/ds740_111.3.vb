@@ -14,7 +14,7 @@ Partial Public Class ds740_111
         
         ''' <summary>
         ''' Every accessor in this table returns the DataColumn object itself, not a copy. Changing
-        ''' bridator properties, such as Caption, DefaultValue or AllowDBNull, therefore changes the
+        ''' its properties, such as Caption, DefaultValue or AllowDBNull, therefore changes the
         ''' schema for every user of the table. Passing the returned column to a DataRow indexer
         ''' also skips the name lookup that a string key would need.
         ''' </summary>
@@ -143,7 +143,7 @@ Partial Public Class ds740_111
         
         ''' <summary>
         ''' RedMin and RedMin_Ires follow the same split as RedImp and RedImp_Ires. Each suffix is
-        ''' bridator own column.
+        ''' its own column.
         ''' </summary>
         Public ReadOnly Property RedMinColumn() As DataColumn
             Get
@@ -159,7 +159,7 @@ Partial Public Class ds740_111
         
         ''' <summary>
         ''' PercTit is a single section-level column with no per-participant counterpart among the
-        ''' accessors shown. Each participant's share is held in bridator own N_Quota and N_QuotaPer
+        ''' accessors shown. Each participant's share is held in its own N_Quota and N_QuotaPer
         ''' columns instead.
         ''' </summary>
         Public ReadOnly Property PercTitColumn() As DataColumn
@@ -258,7 +258,7 @@ Partial Public Class ds740_111
         ''' <summary>
         ''' From here on the columns repeat in participant groups prefixed N1_ to N6_. A full group
         ''' has 40 accessors in the same order, from CodAna to ImpContrEst. So the N2 counterpart of
-        ''' an N1 column sits 40 accessors further down: N1_QuoImpColumn is the 28th in bridator group,
+        ''' an N1 column sits 40 accessors further down: N1_QuoImpColumn is the 28th in its group,
         ''' and so is N2_QuoImpColumn. If column names are ever built as text from a participant
         ''' number, the prefix and suffix must stay identical across groups.
         ''' </summary>
@@ -269,7 +269,7 @@ Partial Public Class ds740_111
         End Property
         
         ''' <summary>
-        ''' Each participant has bridator own DatVarAna/OraVarAna and DatVarCar/OraVarCar pairs. These
+        ''' Each participant has its own DatVarAna/OraVarAna and DatVarCar/OraVarCar pairs. These
         ''' are separate from the section-level DatVar and OraVar, and nothing in these getters ties
         ''' the pairs together.
         ''' </summary>

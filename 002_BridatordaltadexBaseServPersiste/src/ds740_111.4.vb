@@ -227,7 +227,7 @@ Partial Public Class ds740_111
         Public Overloads Overrides Function Clone() As DataTable
             Dim cln As _740_111DataTable = CType(MyBase.Clone, _740_111DataTable)
             ' The base Clone copies the schema into a new instance of this typed table. InitVars
-            ' runs on that copy so bridator column properties refer to bridator own columns before anyone
+            ' runs on that copy so its column properties refer to its own columns before anyone
             ' uses it.
             cln.InitVars()
             Return cln
@@ -302,7 +302,7 @@ Partial Public Class ds740_111
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' A row's table never changes, so the typed table is cast once here and every accessor
-            ' below reads bridator columns through it.
+            ' below reads its columns through it.
             Me.dt740_111 = CType(Me.Table, _740_111DataTable)
         End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class ds740_111
         End Property
 
         ''' <summary>
-        ''' Calc_If is read as a Short through GetFieldShort, and bridator setter stores only 0 or 1.
+        ''' Calc_If is read as a Short through GetFieldShort, and its setter stores only 0 or 1.
         ''' </summary>
         Public Property Calc_If() As Short
             Get
@@ -568,7 +568,7 @@ Partial Public Class ds740_111
 
         ''' <summary>
         ''' PercTit is read with GetFieldDec as a Decimal, not a Long, so a fractional percentage
-        ''' keeps bridator decimals; the bolNegative overload follows the same pattern.
+        ''' keeps its decimals; the bolNegative overload follows the same pattern.
         ''' </summary>
         Public Property PercTit() As Decimal
             Get

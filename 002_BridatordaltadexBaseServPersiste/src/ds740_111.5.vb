@@ -5,7 +5,7 @@ Partial Public Class ds740_111
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
         ''' <summary>
-        ''' Text properties pass the cell and bridator column name to the base-class helpers. They take
+        ''' Text properties pass the cell and its column name to the base-class helpers. They take
         ''' no sign flag, so reads and writes go straight through GetFieldString and SetField.
         ''' </summary>
         Public Property N1_IndRes() As String
@@ -97,7 +97,7 @@ Partial Public Class ds740_111
         
         ''' <summary>
         ''' This follows the same pattern as N1_Quota. The value is Decimal, unlike the Long amounts
-        ''' further down, so changing bridator type changes the type every caller receives.
+        ''' further down, so changing its type changes the type every caller receives.
         ''' </summary>
         Public Property N1_QuotaPer() As Decimal
             Get

@@ -29,7 +29,7 @@ Partial Public Class ds740_111
                 ' values, so the empty string also passes and is stored.
                 If " |M|F".Contains(value.ToString) = False Then
                     ' A rejected value raises no exception. The user sees a modal message and the
-                    ' column keeps bridator previous content, so the caller cannot tell from the
+                    ' column keeps its previous content, so the caller cannot tell from the
                     ' assignment that nothing was written.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N4_Sesso della tabella 740_111", value.ToString))
                 Else

@@ -35,7 +35,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     If schema IsNot Nothing Then
       Dim _ds As New Data.DataSet
       _ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(schema)))
-      ' The typed table built here has no columns yet, because bridator constructor copies only the
+      ' The typed table built here has no columns yet, because its constructor copies only the
       ' table name. The columns come from the Merge below, which adds the schema's columns to it
       ' because MissingSchemaAction is Add. If the schema has no "740_111" table, nothing is
       ' added and the typed accessor stays Nothing.
@@ -71,7 +71,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
   Private Sub InitClass()
     ' Constraints are on for a newly built DataSet. A deserialized one takes the setting from
-    ' bridator schema instead.
+    ' its schema instead.
     Me.DataSetName = "ds740_111"
     Me.EnforceConstraints = True
 

@@ -51,7 +51,7 @@ Public Class ds740_113
             ' constructor.
             InitClass()
         End If
-        ' The row data is read last, once the typed table and bridator columns are in place to receive
+        ' The row data is read last, once the typed table and its columns are in place to receive
         ' it.
         MyBase.GetSerializationData(info, context)
 
@@ -223,7 +223,7 @@ Public Class ds740_113
     ''' <summary>
     ''' The order of Columns.Add fixes each column's ordinal position. MaxLength on string columns
     ''' is enforced, so writing a longer value raises an exception. For example, a 7-character
-    ''' DatVar fails because bridator limit is 6.
+    ''' DatVar fails because its limit is 6.
     ''' </summary>
     Private Sub InitClass()
       dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -293,7 +293,7 @@ Public Class ds740_113
       dcN1_ProdVeg.MaxLength = 1
       Columns.Add(dcN1_ProdVeg)
       ' Sys_Identity is numbered per table, starting at 1 and rising by 1 for each new row (1, 2,
-      ' 3 and so on). It is not part of the key, so bridator value plays no part in finding a row.
+      ' 3 and so on). It is not part of the key, so its value plays no part in finding a row.
       dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
       dcSys_Identity.AllowDBNull = False
       dcSys_Identity.AutoIncrement = True
@@ -501,7 +501,7 @@ Public Class ds740_113
 
 
     ''' <summary>
-    ''' The new row is detached until Add_740_113Row is called. Bridator key columns must be filled
+    ''' The new row is detached until Add_740_113Row is called. Its key columns must be filled
     ''' first, because they refuse nulls.
     ''' </summary>
     Public Function New_740_113Row() As _740_113Row

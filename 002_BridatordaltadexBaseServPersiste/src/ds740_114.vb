@@ -28,11 +28,11 @@ Public Class ds740_114
         Dim XmlSchema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
         If Not XmlSchema Is Nothing Then
             Dim ds As New DataSet()
-            ' Only the schema is read into the temporary data set, so bridator tables have columns and
+            ' Only the schema is read into the temporary data set, so its tables have columns and
             ' constraints but no rows.
             ds.ReadXmlSchema(New XmlTextReader(New IO.StringReader(XmlSchema)))
             If Not ds.Tables("740_114") Is Nothing Then
-                ' The typed table is added with no columns yet. The Merge below fills bridator columns
+                ' The typed table is added with no columns yet. The Merge below fills its columns
                 ' in because the table names match. If the name here drifted from "740_114", Merge
                 ' would add a second, untyped table and InitVars would find nothing.
                 Tables.Add(New _740_114DataTable(ds.Tables("740_114")))
@@ -181,7 +181,7 @@ Public Class ds740_114
 
         ''' <summary>
         ''' Rebinds every cached column field to the table's current columns by name. A name missing
-        ''' from the loaded schema leaves bridator field Nothing, and the matching row property then
+        ''' from the loaded schema leaves its field Nothing, and the matching row property then
         ''' throws when used. Needed after deserialization and cloning, because InitClass does not
         ''' run there.
         ''' </summary>
@@ -516,7 +516,7 @@ Public Class ds740_114
 
         ''' <summary>
         ''' Throws if the row belongs to another table, duplicates the primary key, or holds a
-        ''' string longer than bridator column's MaxLength.
+        ''' string longer than its column's MaxLength.
         ''' </summary>
         Public Sub Add_740_114Row(ByVal row As _740_114Row)
             Rows.Add(row)

@@ -125,7 +125,7 @@ Public Class ds740_115
   ''' Returns the schema only; no rows are copied.
   ''' </summary>
   Public overrides Function Clone() As System.Data.DataSet
-     ' The base clone builds a new instance whose table is not the one bridator dt740_115 field
+     ' The base clone builds a new instance whose table is not the one its dt740_115 field
      ' referenced. InitVars re-points the field and the column fields at the clone's own table.
      Dim ds As ds740_115 = CType(MyBase.Clone(), ds740_115)
 
@@ -464,7 +464,7 @@ Public Class ds740_115
     End Function
     
     ''' <summary>
-    ''' The new row is detached and gets bridator Sys_Identity value immediately. It joins the table
+    ''' The new row is detached and gets its Sys_Identity value immediately. It joins the table
     ''' only through Add_740_115Row.
     ''' </summary>
     Public Function New_740_115Row() As _740_115Row
@@ -522,7 +522,7 @@ Public Class ds740_115
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
     
-      ' The owning table is cached once. Every property reaches bridator column through this field,
+      ' The owning table is cached once. Every property reaches its column through this field,
       ' which relies on the table's column fields already being bound.
       dt740_115 = CType(Me.Table, _740_115DataTable)
 	End Sub

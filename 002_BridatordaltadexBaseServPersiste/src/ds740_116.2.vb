@@ -26,7 +26,7 @@ Partial Public Class ds740_116
         ''' </summary>
         Public Property R2PerDal() As String
             Get
-                ' The column object and bridator ColumnName are passed separately, and they must name
+                ' The column object and its ColumnName are passed separately, and they must name
                 ' the same column in every accessor. The compiler would not catch a mismatch left
                 ' after copying one of these blocks.
                 Return GetFieldString(Me.Item(dt740_116.R2PerDalColumn), dt740_116.R2PerDalColumn.ColumnName)

@@ -26,7 +26,7 @@ Partial Public Class ds740_116
         End Property
 
         ''' <summary>
-        ''' The parameterless form is the only writable one. Bridator getter makes the same call as
+        ''' The parameterless form is the only writable one. Its getter makes the same call as
         ''' R2ImpCol31(False), so the two always return the same number.
         ''' </summary>
         Public Property R2ImpCol31() As Long
@@ -43,7 +43,7 @@ Partial Public Class ds740_116
 
 
         ''' <summary>
-        ''' This read-only overload differs from the property above only by bridator Boolean parameter.
+        ''' This read-only overload differs from the property above only by its Boolean parameter.
         ''' Passing True is the only way to reach GetFieldlong with that flag set, and nothing can
         ''' be assigned through this form.
         ''' </summary>

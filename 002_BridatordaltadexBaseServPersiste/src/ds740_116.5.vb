@@ -37,7 +37,7 @@ Partial Public Class ds740_116
 
         ''' <summary>
         ''' Codes are Short and take no sign option, since GetFieldShort gets no third argument.
-        ''' Each code is written independently of bridator paired amount, and nothing here keeps the
+        ''' Each code is written independently of its paired amount, and nothing here keeps the
         ''' two consistent.
         ''' </summary>
         Public Property R5CodiceReddito_3() As Short
@@ -128,7 +128,7 @@ Partial Public Class ds740_116
         End Property
 
         ''' <summary>
-        ''' The period start is kept as a String. Nothing here parses or validates it, so bridator
+        ''' The period start is kept as a String. Nothing here parses or validates it, so its
         ''' format is whatever the caller stores.
         ''' </summary>
         Public Property R5PerDal() As String

@@ -9,7 +9,7 @@ Partial Public Class ds740_116
 
         ''' <summary>
         ''' Each column accessor only hands back a DataColumn field cached on the table. Clone calls
-        ''' InitVars so that the copy sets these fields for bridator own columns.
+        ''' InitVars so that the copy sets these fields for its own columns.
         ''' </summary>
         Public ReadOnly Property R2RedColumn() As DataColumn
             Get
@@ -707,7 +707,7 @@ Partial Public Class ds740_116
         End Property
         ''' <summary>
         ''' Index runs from 0 to Count - 1, and anything else throws IndexOutOfRangeException. The
-        ''' row returned may be in the Deleted state, and reading bridator fields then throws
+        ''' row returned may be in the Deleted state, and reading its fields then throws
         ''' DeletedRowInaccessibleException.
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As _740_116Row
@@ -722,7 +722,7 @@ Partial Public Class ds740_116
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_116DataTable = DirectCast(MyBase.Clone(), _740_116DataTable)
-            ' Without this call the clone would keep column fields that are not set for bridator own
+            ' Without this call the clone would keep column fields that are not set for its own
             ' Columns collection. The typed column properties would then not return the clone's
             ' columns.
             cln.InitVars()
@@ -803,7 +803,7 @@ Partial Public Class ds740_116
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' MyBase.New has already attached the row to bridator table through the builder. CType
+            ' MyBase.New has already attached the row to its table through the builder. CType
             ' therefore yields the _740_116DataTable that created this row.
             dt740_116 = CType(Me.Table, _740_116DataTable)
         End Sub
@@ -905,7 +905,7 @@ Partial Public Class ds740_116
             End Set
         End Property
         ''' <summary>
-        ''' VB lets a property be overloaded by bridator parameters. This form passes bolNegative on to
+        ''' VB lets a property be overloaded by its parameters. This form passes bolNegative on to
         ''' GetFieldDec and has no setter.
         ''' </summary>
         Public ReadOnly Property R1QuoPart(ByVal bolNegative As Boolean) As Decimal

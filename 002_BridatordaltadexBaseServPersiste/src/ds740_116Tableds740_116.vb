@@ -60,7 +60,7 @@ Partial Public Class ds740_116
             dcR1AttPart = New System.Data.DataColumn("R1AttPart", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcR1AttPart)
             ' R1QuoPart is the only Decimal column. Every other amount is Int64 and holds whole
-            ' numbers only, so a fractional value written to one of them does not keep bridator
+            ' numbers only, so a fractional value written to one of them does not keep its
             ' fraction.
             dcR1QuoPart = New System.Data.DataColumn("R1QuoPart", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcR1QuoPart)
@@ -420,7 +420,7 @@ Partial Public Class ds740_116
 #Region "Column get"
         ''' <summary>
         ''' Every getter in this region returns the field set by InitClass and returns Nothing if
-        ''' InitClass has not run. The returned object is the column the table uses, so changing bridator
+        ''' InitClass has not run. The returned object is the column the table uses, so changing its
         ''' properties changes the table's schema.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As System.Data.DataColumn

@@ -61,7 +61,7 @@ Imports System.Runtime.Serialization
             ' this step. The source set was filled only by ReadXmlSchema, so it has no rows to
             ' merge.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
-            ' Binds the table field and bridator column fields to the objects Merge just created; the
+            ' Binds the table field and its column fields to the objects Merge just created; the
             ' row properties would otherwise hit Nothing fields.
             InitVars()
         Else
@@ -80,7 +80,7 @@ Imports System.Runtime.Serialization
     End Sub
 
     Private Sub InitClass()
-        ' The name of a freshly built set; a deserialized set takes the name stored in bridator schema
+        ' The name of a freshly built set; a deserialized set takes the name stored in its schema
         ' instead.
         Me.DataSetName = "ds740_117"
         ' The unique key is checked as rows are added or changed only while this is True. With it
@@ -89,7 +89,7 @@ Imports System.Runtime.Serialization
         Me.EnforceConstraints = True
         dt740_117 = New _740_117DataTable()
         ' Adding the table makes it part of this set, so the EnforceConstraints setting above
-        ' applies to bridator key.
+        ' applies to its key.
         Tables.Add(dt740_117)
     End Sub
 
@@ -347,8 +347,8 @@ Imports System.Runtime.Serialization
             Columns.Add(dcCodAzINPS)
             ' Amounts use two types: Int64 for most amounts and totals, and Decimal for the Per
             ' and Con pairs, RedMin_RM, TotContributi_RM and the two Rata columns. Each row
-            ' property exposes the same type as bridator column, so changing a column type here means
-            ' changing bridator property as well.
+            ' property exposes the same type as its column, so changing a column type here means
+            ' changing its property as well.
             dcOld_TRedIvs = New DataColumn("Old_TRedIvs", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcOld_TRedIvs)
             dcRedMin = New DataColumn("RedMin", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
@@ -807,7 +807,7 @@ Imports System.Runtime.Serialization
 #Region " Clone "
 
         Public Overrides Function Clone() As DataTable
-            ' The clone has bridator own column objects. InitVars rebinds the column fields by name so
+            ' The clone has its own column objects. InitVars rebinds the column fields by name so
             ' that row properties on the clone read the clone's columns.
             Dim cln As _740_117DataTable = CType(MyBase.Clone, _740_117DataTable)
             cln.InitVars()
@@ -844,7 +844,7 @@ Imports System.Runtime.Serialization
 #Region " IEnumerable "
 
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements IEnumerable.GetEnumerator
-            ' Yields the rows of Rows, each a _740_117Row, so a For Each loop can type bridator
+            ' Yields the rows of Rows, each a _740_117Row, so a For Each loop can type its
             ' variable that way. Adding or removing rows during the loop throws
             ' InvalidOperationException.
             Return Me.Rows.GetEnumerator()
@@ -904,7 +904,7 @@ End Function
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The cast holds because this constructor is reached through NewRowFromBuilder of
-            ' _740_117DataTable, whose rows are built with bridator own DataRowBuilder.
+            ' _740_117DataTable, whose rows are built with its own DataRowBuilder.
             dt740_117 = CType(Table, _740_117DataTable)
         End Sub
 

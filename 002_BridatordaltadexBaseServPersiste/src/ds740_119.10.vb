@@ -21,7 +21,7 @@ Partial Public Class ds740_119
             End Get
             Set(ByVal Value As Long)
                 ' The value goes to SetField unchanged. This setter makes no sign or range check
-                ' of bridator own, so any rule on negative or oversized amounts lies in SetField.
+                ' of its own, so any rule on negative or oversized amounts lies in SetField.
                 SetField(Me(dt740_119.S325Column), Value, dt740_119.S325Column.ColumnName)
             End Set
         End Property
@@ -93,7 +93,7 @@ Partial Public Class ds740_119
 
         ''' <summary>
         ''' N19, N20 and N21 are three separate columns that share a prefix. Each getter and setter
-        ''' must name bridator own column, because a line copied from a sibling would read or write that
+        ''' must name its own column, because a line copied from a sibling would read or write that
         ''' sibling instead.
         ''' </summary>
         Public Property S347StartUpN19() As Long
@@ -330,7 +330,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' S347DedStartUp is bridator own column, separate from the three S347StartUpN columns above. A
+        ''' S347DedStartUp is its own column, separate from the three S347StartUpN columns above. A
         ''' value set there is not read back here.
         ''' </summary>
         Public Property S347DedStartUp() As Long

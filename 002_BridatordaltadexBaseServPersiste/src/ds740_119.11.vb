@@ -154,7 +154,7 @@ Partial Public Class ds740_119
     Public Property S402ParIva1 As String
       Get
         ' The VAT numbers sit in six separate columns rather than a collection, so a seventh
-        ' number would need bridator own column in the table and bridator own property here.
+        ' number would need its own column in the table and its own property here.
         Return MyBase.GetFieldString(item(dt740_119.S402ParIva1Column), dt740_119.S402ParIva1Column.ColumnName)
       End Get
       Set

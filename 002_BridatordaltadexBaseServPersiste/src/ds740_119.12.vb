@@ -221,7 +221,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' Each of the three S493ZES_ amounts is stored in bridator own column. This row never derives
+        ''' Each of the three S493ZES_ amounts is stored in its own column. This row never derives
         ''' S493ZES_Totale from the other two, so whoever writes the amounts sets the total.
         ''' </summary>
         Public Property S493ZES_Reddito() As Long
@@ -374,7 +374,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' This uses bridator own column, separate from S530Beni. Writing one never changes the other.
+        ''' This uses its own column, separate from S530Beni. Writing one never changes the other.
         ''' </summary>
         Public Property S531Beni() As Long
             Get

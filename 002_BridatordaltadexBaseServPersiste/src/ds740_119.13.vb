@@ -140,7 +140,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' S347Unificato is a column of bridator own. It is not computed from S347SpeSanRat here; it
+        ''' S347Unificato is a column of its own. It is not computed from S347SpeSanRat here; it
         ''' holds whatever was last set.
         ''' </summary>
         Public Property S347Unificato() As Int64
@@ -183,7 +183,7 @@ Partial Public Class ds740_119
         ''' <summary>
         ''' S494Importo1 to S494Importo7 are separate columns with identical access code. Adding
         ''' another would need a matching column property on _740_119DataTable, because each
-        ''' accessor names bridator column at compile time.
+        ''' accessor names its column at compile time.
         ''' </summary>
         Public Property S494Importo1() As Int64
             Get

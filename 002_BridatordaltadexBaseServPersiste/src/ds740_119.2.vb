@@ -12,7 +12,7 @@ Partial Public Class ds740_119
         ''' the old columns.
         ''' </summary>
         Friend Sub InitVars()
-            ' The column name string is the only link between a field and bridator column. Renaming a
+            ' The column name string is the only link between a field and its column. Renaming a
             ' field does not change the lookup, and renaming a column in the schema without
             ' changing the string here leaves the field as Nothing.
             Me.dcFLAG = MyBase.Columns("FLAG")
@@ -64,7 +64,7 @@ Partial Public Class ds740_119
             Me.dcS13c2 = MyBase.Columns("S13c2")
             ' The S21 group and the S22 group below use the same ten suffixes. Each column is
             ' looked up separately, so a suffix added to one group does not appear in the other
-            ' unless it gets bridator own line.
+            ' unless it gets its own line.
             Me.dcS21_Trasparenza = MyBase.Columns("S21_Trasparenza")
             Me.dcS21_CodFisCont = MyBase.Columns("S21_CodFisCont")
             Me.dcS21_Denom1 = MyBase.Columns("S21_Denom1")

@@ -8,7 +8,7 @@ Partial Public Class ds740_119
         ''' <summary>
         ''' Each column property returns a cached DataColumn field rather than looking it up in
         ''' Columns by name. The field must belong to this table instance, which is why Clone has to
-        ''' refresh the fields on bridator copy.
+        ''' refresh the fields on its copy.
         ''' </summary>
         Public ReadOnly Property S401CodRegBaseColumn() As DataColumn
             Get
@@ -954,7 +954,7 @@ Partial Public Class ds740_119
             End Get
         End Property
         ''' <summary>
-        ''' Last value in the FindByKey key array. Bridator position there must match the position of
+        ''' Last value in the FindByKey key array. Its position there must match the position of
         ''' this column in the primary key.
         ''' </summary>
         Public ReadOnly Property Sys_UserNumberColumn() As DataColumn
@@ -984,7 +984,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' DataTable.Clone copies only the schema, so the copy comes back with no rows and bridator own
+        ''' DataTable.Clone copies only the schema, so the copy comes back with no rows and its own
         ''' DataColumn objects. InitVars runs on the copy before it is returned, so the column
         ''' properties of the copy are set up before any caller reads them.
         ''' </summary>
@@ -1024,7 +1024,7 @@ Partial Public Class ds740_119
 
         ''' <summary>
         ''' Enumeration yields the rows as Object, in the same order as Rows. A For Each loop that
-        ''' declares bridator variable as _740_119Row converts each one, and rows marked Deleted are
+        ''' declares its variable as _740_119Row converts each one, and rows marked Deleted are
         ''' included.
         ''' </summary>
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
@@ -1066,7 +1066,7 @@ Partial Public Class ds740_119
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         ''' <summary>
         ''' Friend because rows are only meant to be built by the table through NewRowFromBuilder.
-        ''' The builder has already tied the row to bridator table, so Me.Table is set here.
+        ''' The builder has already tied the row to its table, so Me.Table is set here.
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)

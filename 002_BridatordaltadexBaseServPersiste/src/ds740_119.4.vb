@@ -17,7 +17,7 @@ Partial Public Class ds740_119
         Public ReadOnly Property S2PlusvRat_c1(ByVal bolNegative As Boolean) As Long
             Get
                 ' The flag goes to GetFieldlong exactly as received. This property applies no sign
-                ' of bridator own, so any change to the returned value comes from that helper.
+                ' of its own, so any change to the returned value comes from that helper.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dt740_119.S2PlusvRat_c1Column), Me.dt740_119.S2PlusvRat_c1Column.ColumnName, bolNegative)
             End Get
         End Property
@@ -27,8 +27,8 @@ Partial Public Class ds740_119
         '''</summary>
         Public Property S2PlusvRat_c2() As Long
             Get
-                ' The column is located by bridator DataColumn object rather than by name or ordinal,
-                ' so bridator position in the table does not matter here. The column name is passed
+                ' The column is located by its DataColumn object rather than by name or ordinal,
+                ' so its position in the table does not matter here. The column name is passed
                 ' alongside for GetFieldlong's own use.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dt740_119.S2PlusvRat_c2Column), Me.dt740_119.S2PlusvRat_c2Column.ColumnName)
             End Get
@@ -44,7 +44,7 @@ Partial Public Class ds740_119
         '''</summary>
         Public ReadOnly Property S2PlusvRat_c2(ByVal bolNegative As Boolean) As Long
             Get
-                ' This shares bridator name with the read/write property above, and VB picks between
+                ' This shares its name with the read/write property above, and VB picks between
                 ' them by argument count. S2PlusvRat_c2 alone uses the read/write form, and
                 ' S2PlusvRat_c2(flag) uses this read-only form. Assignments must always go through
                 ' the form without an argument.
@@ -443,7 +443,7 @@ Partial Public Class ds740_119
         Public Property S8Ecc4() As Long
             Get
                 ' S8Ecc4 and S8Ecc5 are declared before S8Ecc1 and S8Ecc2. Every accessor finds
-                ' bridator column by object, so this declaration order has no bearing on which column
+                ' its column by object, so this declaration order has no bearing on which column
                 ' is read or written.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dt740_119.S8Ecc4Column), Me.dt740_119.S8Ecc4Column.ColumnName)
             End Get

@@ -290,7 +290,7 @@ Partial Public Class ds740_119
             End Set
         End Property
         ''' <summary>
-        ''' S32CompPositivi and S32CompNegativi are separate columns, each with bridator own bolNegative
+        ''' S32CompPositivi and S32CompNegativi are separate columns, each with its own bolNegative
         ''' read form. Reading one never involves the other.
         ''' </summary>
         Public Overloads Property S32CompPositivi As Long

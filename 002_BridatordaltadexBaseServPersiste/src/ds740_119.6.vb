@@ -25,7 +25,7 @@ Partial Public Class ds740_119
             End Get
             Set(ByVal Value As Long)
                 ' The column name is passed separately because the cell value carries no name of
-                ' bridator own. Writes always go through SetField rather than straight to Me(column),
+                ' its own. Writes always go through SetField rather than straight to Me(column),
                 ' so any handling there applies to every field.
                 Me.SetField(Me(dt740_119.Filler16Column), Value, dt740_119.Filler16Column.ColumnName)
             End Set
@@ -192,7 +192,7 @@ Partial Public Class ds740_119
             End Set
         End Property
         ''' <summary>
-        ''' The payment date is a plain String with no parsing or validation here. Bridator format is
+        ''' The payment date is a plain String with no parsing or validation here. Its format is
         ''' whatever the writer supplies, so readers must not assume a particular date layout.
         ''' </summary>
         Public Property S41_DataVer() As String

@@ -45,7 +45,7 @@ Partial Public Class ds740_119
             End Set
         End Property
         ''' <summary>
-        ''' VB tells this overload apart from the writable property by bridator single Boolean
+        ''' VB tells this overload apart from the writable property by its single Boolean
         ''' parameter. S51CR_SvalC1 with no argument is the read and write form, and
         ''' S51CR_SvalC1(True) or (False) only reads. An assignment must use the form without an
         ''' argument, since this one has no setter.
@@ -63,7 +63,7 @@ Partial Public Class ds740_119
 
         ''' <summary>
         ''' The C1 and C2 pairs are separate columns with separate properties. Copying a block
-        ''' without renaming both the column member and bridator ColumnName would read one column and
+        ''' without renaming both the column member and its ColumnName would read one column and
         ''' report the other's name.
         ''' </summary>
         Public Property S51CR_SvalC2 As Int64
@@ -150,7 +150,7 @@ Partial Public Class ds740_119
 
         ''' <summary>
         ''' From here on the names drop the CR_ infix and the C1/C2 suffix. Each property name
-        ''' still has to match bridator generated Column member exactly, or the code will not
+        ''' still has to match its generated Column member exactly, or the code will not
         ''' compile.
         ''' </summary>
         Public Property S97ImmImmat As Int64
@@ -338,7 +338,7 @@ Partial Public Class ds740_119
         End Property
 
         ''' <summary>
-        ''' S107 has two columns, one for c1 and one for c2, each with bridator own read-only
+        ''' S107 has two columns, one for c1 and one for c2, each with its own read-only
         ''' overload. Writing one never changes the other.
         ''' </summary>
         Public Property S107_c1PNIniz As Int64

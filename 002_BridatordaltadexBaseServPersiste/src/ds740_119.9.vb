@@ -32,7 +32,7 @@ Partial Public Class ds740_119
     End Property
 
     ''' <summary>
-    ''' This overload differs from the property above only by bridator parameter. It is read-only, so
+    ''' This overload differs from the property above only by its parameter. It is read-only, so
     ''' writes always go through the parameterless form.
     ''' </summary>
     Public ReadOnly Property S280AmmAgev(ByVal bolNegative As Boolean) As Long
@@ -57,7 +57,7 @@ Partial Public Class ds740_119
     End Property
 
     ''' <summary>
-    ''' Differenza is bridator own stored column and is not computed here. Setting S280AmmAgev or
+    ''' Differenza is its own stored column and is not computed here. Setting S280AmmAgev or
     ''' S280AmmUtAcc leaves it unchanged, so callers must write it themselves to keep the three
     ''' values in step.
     ''' </summary>

@@ -38,7 +38,7 @@ Partial Public Class ds740_119
         Dim schema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), System.String)
         If schema Is Nothing = False Then
             ' This is a temporary set used only to parse the stored schema. It is discarded
-            ' once bridator tables and columns have been merged.
+            ' once its tables and columns have been merged.
             Dim ds As New DataSet()
 
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(schema)))
@@ -88,7 +88,7 @@ Partial Public Class ds740_119
     End Sub
 
     ''' <summary>
-    ''' InitClass builds an empty set with bridator single typed table. It is used by the public
+    ''' InitClass builds an empty set with its single typed table. It is used by the public
     ''' constructor, and by deserialization when no schema was stored.
     ''' </summary>
     Private Sub InitClass()
@@ -110,7 +110,7 @@ Partial Public Class ds740_119
     End Function
 
     ''' <summary>
-    ''' This works the same way as ShouldSerializeTables. This set defines no relations of bridator
+    ''' This works the same way as ShouldSerializeTables. This set defines no relations of its
     ''' own, so there is nothing to persist.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
@@ -127,7 +127,7 @@ Partial Public Class ds740_119
         Dim table As DataTable
         For Each table In MyBase.Tables
             ' Object.Equals on the two Type objects compares type identity, so a derived table
-            ' type never matches bridator base type.
+            ' type never matches its base type.
             If Object.Equals(table.GetType, objtype) Then
                 Return CType(table, DataTableBase)
             End If
@@ -646,8 +646,8 @@ Partial Public Class ds740_119
         End Sub
 
         ''' <summary>
-        ''' This constructor is used on deserialization. The table takes bridator name from the given
-        ''' table, which at the call in ds740_119 is always "740_119". Bridator columns come from the
+        ''' This constructor is used on deserialization. The table takes its name from the given
+        ''' table, which at the call in ds740_119 is always "740_119". Its columns come from the
         ''' Merge that follows in the data set constructor.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)

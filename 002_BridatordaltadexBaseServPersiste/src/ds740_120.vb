@@ -23,7 +23,7 @@ Public Class ds740_120
 
     ''' <summary>
     ''' Deserialization path. When the stream carries an "XmlSchema" entry, the table is rebuilt
-    ''' from that schema, not from InitClass, so bridator columns come only from what the schema
+    ''' from that schema, not from InitClass, so its columns come only from what the schema
     ''' declares.
     ''' </summary>
     Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
@@ -55,7 +55,7 @@ Public Class ds740_120
         Me.GetSerializationData(info, context)
     End Sub
     ''' <summary>
-    ''' Reads the table by bridator name "740_120" and rebinds the typed field and that table's column
+    ''' Reads the table by its name "740_120" and rebinds the typed field and that table's column
     ''' fields. Callers need this after any path that adds the table without InitClass.
     ''' </summary>
     Friend Sub InitVars()
@@ -162,7 +162,7 @@ Public Class ds740_120
             Me.ProgramNs = "daltadex"
         End Sub
         ''' <summary>
-        ''' Looks up columns by name. A column missing from the table leaves bridator field Nothing, so
+        ''' Looks up columns by name. A column missing from the table leaves its field Nothing, so
         ''' these names must match those used in InitClass.
         ''' </summary>
         Friend Sub InitVars()

@@ -124,7 +124,7 @@ Public Class ds740_122
     End Property
 
     ''' <summary>
-    ''' MyBase.Clone gives a copy of the same runtime type with bridator structure but no rows. Bridator typed
+    ''' MyBase.Clone gives a copy of the same runtime type with its structure but no rows. Its typed
     ''' fields are unbound until InitVars runs.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -260,7 +260,7 @@ Public Class ds740_122
 
         ''' <summary>
         ''' Column order, types and lengths here define the table layout. The constraint at the end
-        ''' must be added after all bridator columns.
+        ''' must be added after all its columns.
         ''' </summary>
         Private Sub InitClass()
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -385,7 +385,7 @@ Public Class ds740_122
 
             ' Passing True makes these five columns the table's primary key. That forbids nulls in
             ' all five, turns a duplicate key into a ConstraintException while constraints are
-            ' enforced, and enables Rows.Find in FindByKey. Changing the column list or bridator order
+            ' enforced, and enables Rows.Find in FindByKey. Changing the column list or its order
             ' changes what FindByKey expects.
             Constraints.Add(New UniqueConstraint("Uqc740_122", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
 
@@ -663,7 +663,7 @@ Public Class ds740_122
         End Property
 
         ''' <summary>
-        ''' Same rebinding as the DataSet Clone. The copy's fields must point at bridator own columns,
+        ''' Same rebinding as the DataSet Clone. The copy's fields must point at its own columns,
         ''' not at this table's.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -848,7 +848,7 @@ Public Class ds740_122
                 If Not ("0|1".Contains(Value.ToString)) Then
                     ' The message box is modal and blocks until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_122", Value.ToString))
-                    ' A rejected value is dropped without an exception. The field keeps bridator
+                    ' A rejected value is dropped without an exception. The field keeps its
                     ' previous value, and the caller cannot tell from the return that the set
                     ' failed.
                     Exit Property

@@ -11,7 +11,7 @@ Imports System.Xml
 
 ''' <summary>
 ''' Typed DataSet holding the single table "740_125". It is serializable, and the debugger steps
-''' over bridator members.
+''' over its members.
 ''' </summary>
 <Serializable(),  _
  System.Diagnostics.DebuggerStepThrough()>  _
@@ -177,7 +177,7 @@ Public Class _740_125DataTable
     End Sub
 
     ''' <summary>
-    ''' Looks columns up by name. A column missing from the schema leaves bridator field Nothing, and the
+    ''' Looks columns up by name. A column missing from the schema leaves its field Nothing, and the
     ''' matching row accessor then fails.
     ''' </summary>
     Friend Sub InitVars()
@@ -486,7 +486,7 @@ Public Class _740_125Row
     Inherits DataRowBase
     Private dt740_125 As _740_125DataTable
     ''' <summary>
-    ''' The row is always built by _740_125DataTable.NewRowFromBuilder, so bridator table is of that type
+    ''' The row is always built by _740_125DataTable.NewRowFromBuilder, so its table is of that type
     ''' and the cast holds.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)

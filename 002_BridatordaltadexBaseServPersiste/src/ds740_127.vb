@@ -117,7 +117,7 @@ Imports System.Runtime.Serialization
 
     #Region " *** Clone: Duplica schema e struttura "
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        ' MyBase.Clone builds a new instance with bridator own table. The cached table and column
+        ' MyBase.Clone builds a new instance with its own table. The cached table and column
         ' references must be rebound to that copy, or they would point to objects that do not
         ' belong to it.
         Dim cln As ds740_127 = CType(MyBase.Clone(), ds740_127)
@@ -194,7 +194,7 @@ Imports System.Runtime.Serialization
   '''<remarks>Viene chiamato dopo la deserializzazione e dopo la clonazione</remarks>
   Friend Sub InitVars()
 
-        ' Looks the columns up by name, so a column missing from a loaded schema leaves bridator field
+        ' Looks the columns up by name, so a column missing from a loaded schema leaves its field
         ' as Nothing.
         Me.dcFLAG = MyBase.Columns("FLAG")
         Me.dcDatVar = MyBase.Columns("DatVar")
@@ -411,7 +411,7 @@ Imports System.Runtime.Serialization
 #Region " *** Clone: Duplica schema e struttura "
 
     Public Overrides Function Clone() As Global.System.Data.DataTable
-      ' The copy has bridator own DataColumn objects. Without InitVars, the typed column properties
+      ' The copy has its own DataColumn objects. Without InitVars, the typed column properties
       ' would return Nothing or columns of another table.
       Dim cln As _740_127DataTable = CType(MyBase.Clone(), _740_127DataTable)
       cln.InitVars()

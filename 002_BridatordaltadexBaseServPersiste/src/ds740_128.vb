@@ -69,7 +69,7 @@ Public Class ds740_128
     End Sub
 
     ''' <summary>
-    ''' Normal construction path, where the table builds bridator own columns and key.
+    ''' Normal construction path, where the table builds its own columns and key.
     ''' </summary>
     Private Sub InitClass()
         MyBase.DataSetName = "ds740_128"
@@ -199,7 +199,7 @@ Public Class ds740_128
         End Sub
 
         ''' <summary>
-        ''' A column name missing from the table leaves bridator field Nothing. The matching accessor
+        ''' A column name missing from the table leaves its field Nothing. The matching accessor
         ''' then fails when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -502,7 +502,7 @@ Public Class ds740_128
 
 #Region "Metodi della classe"
         ''' <summary>
-        ''' The clone has the columns but no rows, and bridator column fields are rebound by InitVars.
+        ''' The clone has the columns but no rows, and its column fields are rebound by InitVars.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
             Dim dt As [_740_128DataTable] = CType(MyBase.Clone, [_740_128DataTable])
@@ -575,7 +575,7 @@ Public Class ds740_128
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached once at construction. Bridator column fields must already be bound,
+            ' The table is cached once at construction. Its column fields must already be bound,
             ' or every accessor fails.
             dt740_128 = CType(Me.Table, [_740_128DataTable])
         End Sub

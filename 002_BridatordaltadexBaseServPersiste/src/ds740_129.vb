@@ -110,7 +110,7 @@ Public Class ds740_129
       End Sub
 
       ''' <summary>
-      ''' Rebinds the cached column fields by name. A field stays Nothing if bridator column is missing.
+      ''' Rebinds the cached column fields by name. A field stays Nothing if its column is missing.
       ''' </summary>
       Friend Sub InitVars()
          Me.dcFLAG = MyBase.Columns("FLAG")
@@ -314,7 +314,7 @@ Public Class ds740_129
       End Property
 
       ''' <summary>
-      ''' The copy's column fields are rebound so bridator accessors point at bridator own columns, not the
+      ''' The copy's column fields are rebound so its accessors point at its own columns, not the
       ''' original's.
       ''' </summary>
       Public Overrides Function Clone() As System.Data.DataTable
@@ -381,7 +381,7 @@ Public Class ds740_129
       Inherits DataRowBase
 
       ''' <summary>
-      ''' The row caches bridator typed table. Every accessor goes through the table's column fields, so
+      ''' The row caches its typed table. Every accessor goes through the table's column fields, so
       ''' those must already be bound by InitClass or InitVars.
       ''' </summary>
       Friend Sub New(ByVal rb As DataRowBuilder)
@@ -497,7 +497,7 @@ Public Class ds740_129
          Set(ByVal Value As Int16)
             ' The test is a substring match on the decimal text, but no two digits sit next to
             ' each other in "0|1|2", so only 0, 1 and 2 pass; 12 or -1 fail. A rejected value is
-            ' not stored: the row keeps bridator previous value, a message box is shown and no
+            ' not stored: the row keeps its previous value, a message box is shown and no
             ' exception reaches the caller.
             If "0|1|2".Contains(Value.ToString()) = False Then
                MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TR_Tassazione della tabella 740_129", Value.ToString()))
@@ -578,7 +578,7 @@ Public Class ds740_129
    End Property
 
    ''' <summary>
-   ''' The copied data set rebinds bridator table field for the same reason as the table's Clone.
+   ''' The copied data set rebinds its table field for the same reason as the table's Clone.
    ''' </summary>
    Public Overrides Function Clone() As System.Data.DataSet
       Dim cln As ds740_129 = CType(MyBase.Clone, ds740_129)

@@ -27,7 +27,7 @@ Public Class ds740_130
             Dim ds As DataSet = New DataSet()
             ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If Not (ds.Tables("740_130") Is Nothing) Then
-                ' The new table is created with only the name, so the Merge below must add bridator
+                ' The new table is created with only the name, so the Merge below must add its
                 ' columns from the schema before InitVars can bind them.
                 Tables.Add(New _740_130DataTable(ds.Tables("740_130")))
             End If
@@ -98,7 +98,7 @@ Public Class ds740_130
 
     Public Overrides Function Clone() As DataSet
 
-        ' The copy gets bridator own table and column objects. InitVars points the copy's cached fields
+        ' The copy gets its own table and column objects. InitVars points the copy's cached fields
         ' at them.
         Dim cln As ds740_130 = CType(MyBase.Clone(), ds740_130)
         cln.InitVars()
@@ -159,7 +159,7 @@ Public Class ds740_130
 
         ''' <summary>
         ''' Column names are looked up in the current Columns collection. A name that is missing
-        ''' leaves bridator field Nothing and does not raise an error.
+        ''' leaves its field Nothing and does not raise an error.
         ''' </summary>
         Friend Sub InitVars()
 
@@ -425,7 +425,7 @@ Public Class ds740_130
         Private dt740_130 As _740_130DataTable
 
         ''' <summary>
-        ''' The builder attaches the row to bridator table, so Table is already set here and can be cast
+        ''' The builder attaches the row to its table, so Table is already set here and can be cast
         ''' to the typed table.
         ''' </summary>
         Friend Sub New(rb As DataRowBuilder)

@@ -177,7 +177,7 @@ Public Class ds740_132
         End Sub
 
         ''' <summary>
-        ''' Column lookups are by name. A column absent from the schema leaves bridator field Nothing,
+        ''' Column lookups are by name. A column absent from the schema leaves its field Nothing,
         ''' and that row accessor then fails.
         ''' </summary>
         Friend Sub InitVars()

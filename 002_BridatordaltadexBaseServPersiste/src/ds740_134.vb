@@ -104,7 +104,7 @@ Public Class ds740_134
 
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_134 = CType(MyBase.Clone, ds740_134)
-        ' The base clone is a new instance whose cached table field does not point at bridator own
+        ' The base clone is a new instance whose cached table field does not point at its own
         ' table. InitVars binds the field to the clone's table.
         cln.InitVars()
         Return cln
@@ -112,7 +112,7 @@ Public Class ds740_134
 
 
     ''' <summary>
-    ''' Typed table for 740_134. Bridator column fields are filled either by InitClass for a new table or
+    ''' Typed table for 740_134. Its column fields are filled either by InitClass for a new table or
     ''' by InitVars for a table rebuilt from a schema.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -364,7 +364,7 @@ Public Class ds740_134
 
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_134DataTable = CType(MyBase.Clone, _740_134DataTable)
-            ' This binds the clone's cached columns to bridator own columns. Without it, the typed
+            ' This binds the clone's cached columns to its own columns. Without it, the typed
             ' accessors would return the columns of the source table.
             cln.InitVars()
             Return cln
@@ -425,7 +425,7 @@ Public Class ds740_134
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator typed table, so the property accessors can reach the typed column
+            ' The row caches its typed table, so the property accessors can reach the typed column
             ' objects.
             dt740_134 = CType(Me.Table, _740_134DataTable)
         End Sub

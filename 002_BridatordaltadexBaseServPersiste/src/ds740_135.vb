@@ -36,9 +36,9 @@ Public Class ds740_135
             End If
             MyBase.DataSetName = ds.DataSetName
             MyBase.EnforceConstraints = ds.EnforceConstraints
-            ' Merge with MissingSchemaAction.Add is what gives the typed table bridator columns,
+            ' Merge with MissingSchemaAction.Add is what gives the typed table its columns,
             ' because the constructor used just above creates it empty. The schema's columns land
-            ' in the typed table of the same name, which keeps bridator class.
+            ' in the typed table of the same name, which keeps its class.
             MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' InitVars has to run after the merge. If it ran earlier, every column field would
             ' stay Nothing because the columns would not exist yet.
@@ -46,7 +46,7 @@ Public Class ds740_135
         Else
             Call InitClass()
         End If
-        ' Row data is read from the serialization info only here, once the table and bridator columns
+        ' Row data is read from the serialization info only here, once the table and its columns
         ' exist to receive it.
         MyBase.GetSerializationData(info, context)
     End Sub
@@ -146,7 +146,7 @@ Public Class ds740_135
         Friend Sub New()
             MyBase.New("740_135")
             InitClass()
-            ' Ties the table to bridator yearly database and year; the same values are repeated in the
+            ' Ties the table to its yearly database and year; the same values are repeated in the
             ' other constructor.
             Me.NomeDatabase = "TELROTRO-2025"
             Me.YearForDbUnico = "2025"
@@ -156,7 +156,7 @@ Public Class ds740_135
         End Sub
 
         ''' <summary>
-        ''' Creates an empty table that carries only the given name. Bridator columns come from the
+        ''' Creates an empty table that carries only the given name. Its columns come from the
         ''' caller's merge, and InitVars must be called after that merge.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -170,7 +170,7 @@ Public Class ds740_135
         End Sub
 
         Friend Sub InitVars()
-            ' Columns are looked up by name. A column missing from the table leaves bridator field
+            ' Columns are looked up by name. A column missing from the table leaves its field
             ' Nothing, and the matching row property then fails on use.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")
@@ -540,7 +540,7 @@ Public Class ds740_135
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table so the property accessors can reach bridator column objects. A
+            ' Caches the owning table so the property accessors can reach its column objects. A
             ' row built for any other table type fails this cast.
             Me.dt740_135 = CType(Me.Table, _740_135DataTable)
         End Sub

@@ -28,7 +28,7 @@ Public Class ds740_136
 
       Me.DataSetName = ds.DataSetName
       Me.EnforceConstraints = ds.EnforceConstraints
-      ' The typed table was built with only the name, so MissingSchemaAction.Add brings in bridator
+      ' The typed table was built with only the name, so MissingSchemaAction.Add brings in its
       ' columns from the schema. InitVars must run after this, or the column fields stay Nothing.
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       Me.InitVars()
@@ -317,7 +317,7 @@ Public Class ds740_136
 
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' Every property accessor reads bridator column through this cached table reference.
+      ' Every property accessor reads its column through this cached table reference.
       Me.dt740_136 = CType(Table, _740_136DataTable)
     End Sub
 

@@ -482,7 +482,7 @@ Partial Public Class ds740_138
         Default Public ReadOnly Property Item(ByVal index As Integer) As _740_138Row
             Get
                 ' Throws IndexOutOfRangeException for an index outside 0 to Count - 1. A row
-                ' returned here may be in the Deleted state, and reading bridator fields then throws
+                ' returned here may be in the Deleted state, and reading its fields then throws
                 ' DeletedRowInaccessibleException.
                 Return CType(Me.Rows(index), _740_138Row)
             End Get

@@ -97,7 +97,7 @@ End Property
 #Region " Property SpesaOnereCorr_5 "
 
 ''' <summary>
-''' The corrected amount is kept in bridator own column next to the original one. Writing one never
+''' The corrected amount is kept in its own column next to the original one. Writing one never
 ''' touches the other, so callers must set each of them.
 ''' </summary>
 Public Property [SpesaOnereCorr_5]() As Long

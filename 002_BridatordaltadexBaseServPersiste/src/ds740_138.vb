@@ -38,13 +38,13 @@ Partial Public Class ds740_138
             Me.Columns.Add(dcChiavePadre)
             dcChiaveCustom = New System.Data.DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcChiaveCustom.MaxLength = 3
-            ' This is the second key part, at most 3 characters. Bridator marker is likewise only
+            ' This is the second key part, at most 3 characters. Its marker is likewise only
             ' metadata.
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
             Me.Columns.Add(dcChiaveCustom)
             dcChiaveMov = New System.Data.DataColumn("ChiaveMov", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcChiaveMov.MaxLength = 4
-            ' This is the third key part, at most 4 characters. Bridator marker is likewise only
+            ' This is the third key part, at most 4 characters. Its marker is likewise only
             ' metadata.
             dcChiaveMov.ExtendedProperties.Add("PK", True)
             Me.Columns.Add(dcChiaveMov)
@@ -319,7 +319,7 @@ Partial Public Class ds740_138
             dcSpesaOnereCorr_35 = New System.Data.DataColumn("SpesaOnereCorr_35", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(dcSpesaOnereCorr_35)
             ' Sys_Identity is not part of the key or the unique constraint, so two rows with the
-            ' same identity value are not rejected here. Bridator values are numbered inside this table
+            ' same identity value are not rejected here. Its values are numbered inside this table
             ' instance, and no database generates them.
             dcSys_Identity = New System.Data.DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             ' Auto-increment normally fills this column, so the null ban only matters when a

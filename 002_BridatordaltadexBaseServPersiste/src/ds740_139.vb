@@ -91,7 +91,7 @@ Public Class ds740_139
   End Property	
   
   Public Overrides Function Clone() As DataSet
-    ' The copy's typed fields must be re-pointed at bridator own tables, hence InitVars on the clone.
+    ' The copy's typed fields must be re-pointed at its own tables, hence InitVars on the clone.
     Dim cln As ds740_139 = CType(MyBase.Clone, ds740_139)
     cln.InitVars
     Return cln 	 
@@ -235,7 +235,7 @@ Public Class ds740_139
     dcSys_NumDic.AllowDBNull = false
     MyBase.Columns.Add(dcSys_NumDic)
     ' Passing True makes this the table's primary key, which Rows.Find in FindByKey needs. Key
-    ' columns become non-null. FindByKey must pass bridator values in this same column order.
+    ' columns become non-null. FindByKey must pass its values in this same column order.
     MyBase.Constraints.Add(New UniqueConstraint("Uqc740_139", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True))
 
   End Sub	
@@ -405,7 +405,7 @@ End Class
 	Private dt740_139 As _740_139DataTable
 	
   ''' <summary>
-  ''' The owning table is cached once; every property reads bridator column through it, so a row works
+  ''' The owning table is cached once; every property reads its column through it, so a row works
   ''' only inside a _740_139DataTable.
   ''' </summary>
   Friend Sub New(ByVal rb As DataRowBuilder)

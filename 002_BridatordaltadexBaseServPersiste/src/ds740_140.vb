@@ -37,7 +37,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add creates the columns from the schema. The typed table built
-            ' from another table starts with none of bridator own.
+            ' from another table starts with none of its own.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Column fields can only be bound once Merge has added the columns.
             Me.InitVars()
@@ -174,8 +174,8 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 #Region "Inizializza Variabili Dichiarate"
         ''' <summary>
-        ''' Binds by column name. A name missing from the table leaves bridator field Nothing, and so
-        ''' does bridator matching property.
+        ''' Binds by column name. A name missing from the table leaves its field Nothing, and so
+        ''' does its matching property.
         ''' </summary>
         Friend Sub InitVars()
             dcFLAG = Me.Columns("FLAG")
@@ -424,7 +424,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 #Region "DataRow _740_140Row"
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the table cached at
+    ''' Typed row. Each property reads and writes its column through the table cached at
     ''' construction.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _740_140Row
@@ -432,7 +432,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dt740_140 As _740_140DataTable
 
         ''' <summary>
-        ''' Caches the owning table so property accessors reach bridator column fields without casting
+        ''' Caches the owning table so property accessors reach its column fields without casting
         ''' Me.Table each time.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -44,7 +44,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       ' setting as the source.
       Me.EnforceConstraints = ds.EnforceConstraints
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
-      ' This must run after the Merge, because the typed table gets bridator columns only from the
+      ' This must run after the Merge, because the typed table gets its columns only from the
       ' merged schema. Before that, every column field would be Nothing.
       InitVars()
     Else
@@ -171,7 +171,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Sub
     ''' <summary>
     ''' This constructor adds no columns. The caller must add the table to a DataSet, merge the
-    ''' schema into it and then call InitVars, as the serialization constructor does. Bridator database
+    ''' schema into it and then call InitVars, as the serialization constructor does. Its database
     ''' settings repeat the other constructor's and must stay identical to them.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -184,7 +184,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     End Sub
     ''' <summary>
-    ''' The columns are looked up by name. A column missing from the collection leaves bridator field
+    ''' The columns are looked up by name. A column missing from the collection leaves its field
     ''' Nothing, and the matching row properties then fail.
     ''' </summary>
     Friend Sub InitVars()
@@ -231,7 +231,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       ' The "PK" flag is an extended property for the base framework and is separate from the
       ' primary key built below. The flagged columns are ChiavePadreDic, ChiavePadreCustom,
       ' ChiaveCustom and CR31Codice. The key columns are the first three plus Sys_NumArc and
-      ' Sys_Identity. Keep each set in step with bridator own users.
+      ' Sys_Identity. Keep each set in step with its own users.
       Me.dcChiavePadreDic.ExtendedProperties.Add("PK", True)
       MyBase.Columns.Add(dcChiavePadreDic)
       Me.dcChiavePadreCustom = New DataColumn("ChiavePadreCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -439,7 +439,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 #End Region
     Public Overrides Function Clone() As DataTable
-      ' The copy's column fields must be rebound by name to bridator own Columns collection, because
+      ' The copy's column fields must be rebound by name to its own Columns collection, because
       ' every row accessor goes through those fields.
       Dim cln As _740_141DataTable = CType(MyBase.Clone, _740_141DataTable)
       cln.InitVars()

@@ -66,7 +66,7 @@ Public Class ds740_148
   End Sub
 
   ''' <summary>
-  ''' Re-reads the table by bridator name "740_148". If the set has no such table the field becomes
+  ''' Re-reads the table by its name "740_148". If the set has no such table the field becomes
   ''' Nothing and column binding is skipped. If the table exists but is not the typed class, the
   ''' CType throws InvalidCastException.
   ''' </summary>
@@ -136,7 +136,7 @@ Public Class ds740_148
   End Property
 
   ''' <summary>
-  ''' The clone holds bridator own table objects. InitVars re-reads the table from the clone's Tables so
+  ''' The clone holds its own table objects. InitVars re-reads the table from the clone's Tables so
   ''' that the cached field and the _740_148 property refer to what the clone actually holds.
   ''' </summary>
   Public Overrides Function Clone() As DataSet
@@ -147,7 +147,7 @@ Public Class ds740_148
 
   ''' <summary>
   ''' Typed table 740_148, with at most one row per KEYCAF. The dc fields cache the column objects.
-  ''' InitClass sets them when the table builds bridator own schema, and InitVars rebinds them when the
+  ''' InitClass sets them when the table builds its own schema, and InitVars rebinds them when the
   ''' columns come from a merge or a clone.
   ''' </summary>
   <DebuggerStepThrough()> Public Class _740_148DataTable
@@ -247,7 +247,7 @@ Public Class ds740_148
     Private dcSys_Identity As DataColumn
 
     ''' <summary>
-    ''' Builds bridator own columns through InitClass. The framework properties set here are also set by
+    ''' Builds its own columns through InitClass. The framework properties set here are also set by
     ''' the other constructor, and the two must be kept the same.
     ''' </summary>
     Friend Sub New()
@@ -263,7 +263,7 @@ Public Class ds740_148
     End Sub
     ''' <summary>
     ''' Used by the deserialization path. It takes only the table name from the schema-read table
-    ''' and copies none of bridator columns, so the table stays empty until the Merge adds columns and
+    ''' and copies none of its columns, so the table stays empty until the Merge adds columns and
     ''' InitVars binds the fields. The framework properties match the other constructor and must
     ''' change together with it.
     ''' </summary>
@@ -381,7 +381,7 @@ Public Class ds740_148
       dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
       dcFLAG.MaxLength = 1
       MyBase.Columns.Add(dcFLAG)
-      ' KEYCAF holds at most 3 characters. It is flagged "PK" in bridator extended properties, and the
+      ' KEYCAF holds at most 3 characters. It is flagged "PK" in its extended properties, and the
       ' constraint at the end of this method makes it the primary key.
       dcKEYCAF = New DataColumn("KEYCAF", GetType(String), Nothing, System.Data.MappingType.Element)
       dcKEYCAF.MaxLength = 3
@@ -532,7 +532,7 @@ Public Class ds740_148
       dcTitolo = New DataColumn("Titolo", GetType(String), Nothing, System.Data.MappingType.Element)
       dcTitolo.MaxLength = 8
       MyBase.Columns.Add(dcTitolo)
-      ' Firma is a Short with no default. Bridator row setter accepts one value more than the other
+      ' Firma is a Short with no default. Its row setter accepts one value more than the other
       ' Firma columns.
       dcFirma = New DataColumn("Firma", GetType(Short), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcFirma)
@@ -1206,7 +1206,7 @@ Public Class ds740_148
 
     ''' <summary>
     ''' No bounds check here: an index outside 0 to Count - 1 throws from Rows. A row marked Deleted
-    ''' is returned as well, and reading bridator fields throws.
+    ''' is returned as well, and reading its fields throws.
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal index As Integer) As _740_148Row
       Get
@@ -1242,7 +1242,7 @@ Public Class ds740_148
     End Sub
 
     ''' <summary>
-    ''' Throws if the row already belongs to a table, or if bridator KEYCAF is missing or already present
+    ''' Throws if the row already belongs to a table, or if its KEYCAF is missing or already present
     ''' while constraints are enforced.
     ''' </summary>
     Public Sub Add_740_148Row(ByVal row As _740_148Row)
@@ -1289,7 +1289,7 @@ Public Class ds740_148
   <DebuggerStepThrough()> Public Class _740_148Row
     Inherits Framework.Base.Serv_DefBase.DataRowBase
     ''' <summary>
-    ''' Owning table, cached once when the row is built. Every property reaches bridator column through
+    ''' Owning table, cached once when the row is built. Every property reaches its column through
     ''' this field.
     ''' </summary>
     Private dt740_148 As _740_148DataTable
@@ -1346,7 +1346,7 @@ Public Class ds740_148
       End Get
       Set(ByVal Value As Short)
         ' The allowed TipoSog values are kept in this pipe-separated text. The Short is turned
-        ' into bridator decimal text (13 becomes "13") and that text is searched for inside the list.
+        ' into its decimal text (13 becomes "13") and that text is searched for inside the list.
         If "10|11|12|13".Contains(Value.ToString) = False Then
           ' A rejected value only shows a modal MsgBox and leaves the stored value as it was. No
           ' error reaches the caller, so the calling code carries on as if the assignment had

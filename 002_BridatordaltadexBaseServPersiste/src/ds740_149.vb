@@ -27,7 +27,7 @@
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If (ds.Tables("740_149") IsNot Nothing) Then
-                ' This constructor does not call InitClass, so the table gets bridator columns and
+                ' This constructor does not call InitClass, so the table gets its columns and
                 ' key only from the serialized schema.
                 Tables.Add(New _740_149DataTable(ds.Tables("740_149")))
             End If
@@ -141,7 +141,7 @@
 
         ''' <summary>
         ''' Builds the full schema through InitClass. The constructor below takes only the table
-        ''' name and gets bridator columns later.
+        ''' name and gets its columns later.
         ''' </summary>
         Friend Sub New()
             MyBase.New("740_149")
@@ -171,7 +171,7 @@
 
         ''' <summary>
         ''' Looks columns up by name, for tables whose columns came from Merge or Clone rather than
-        ''' InitClass. A column missing from the schema leaves bridator field Nothing, and bridator
+        ''' InitClass. A column missing from the schema leaves its field Nothing, and its
         ''' typed property then fails on use.
         ''' </summary>
         Friend Sub InitVars()
@@ -425,7 +425,7 @@
         Private dt740_149 As _740_149DataTable
 
         ''' <summary>
-        ''' Keeps the owning table typed once, so each field accessor reaches bridator column
+        ''' Keeps the owning table typed once, so each field accessor reaches its column
         ''' without casting again.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -564,7 +564,7 @@
                 Return GetFieldInt(Me(Me.dt740_149.Sys_IdentityColumn), Me.dt740_149.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                ' Overwriting Sys_Identity on a row already in the table changes bridator key and
+                ' Overwriting Sys_Identity on a row already in the table changes its key and
                 ' can breach the unique key.
                 SetField(Me(Me.dt740_149.Sys_IdentityColumn), Value, Me.dt740_149.Sys_IdentityColumn.ColumnName)
             End Set

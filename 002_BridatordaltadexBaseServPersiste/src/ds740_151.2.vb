@@ -354,7 +354,7 @@ Partial Public Class ds740_151
             Columns.Add(dcR5CodiceContrSosp)
             dcR5ContrSosp = New DataColumn("R5ContrSosp", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcR5ContrSosp)
-            ' R5BaseImp, like R5Codice, is a one-character string, unlike bridator Int64 neighbours
+            ' R5BaseImp, like R5Codice, is a one-character string, unlike its Int64 neighbours
             ' in the block.
             dcR5BaseImp = New DataColumn("R5BaseImp", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcR5BaseImp.MaxLength = 1
@@ -745,7 +745,7 @@ Partial Public Class ds740_151
             Columns.Add(dcSys_NumDic)
             ' Adding this constraint with isPrimaryKey True makes ChiavePadre, ChiaveCustom,
             ' ChiaveMov and Sys_NumArc the table's PrimaryKey, in that order. Rows.Find
-            ' therefore takes bridator key values in that same sequence. It also sets AllowDBNull
+            ' therefore takes its key values in that same sequence. It also sets AllowDBNull
             ' to False on all four, so a row with any of them null is rejected with
             ' NoNullAllowedException when it reaches the table.
             Constraints.Add(New UniqueConstraint("Uqc740_151", New DataColumn() {dcChiavePadre, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))

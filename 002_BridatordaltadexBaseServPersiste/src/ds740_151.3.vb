@@ -146,8 +146,8 @@ Partial Public Class ds740_151
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' The base Clone builds the copy through the typed table but not bridator column fields.
-            ' InitVars runs on the copy so that bridator column properties point at the copy's own
+            ' The base Clone builds the copy through the typed table but not its column fields.
+            ' InitVars runs on the copy so that its column properties point at the copy's own
             ' columns.
             Dim cln as _740_151DataTable = CType(MyBase.Clone,_740_151DataTable)
             ' This must run before the copy is returned. Otherwise the row properties of any row
@@ -157,7 +157,7 @@ Partial Public Class ds740_151
         End Function
 
         Public Function New_740_151Row() As _740_151Row
-            ' The new row is detached until it is passed to Add_740_151Row. Bridator columns hold their
+            ' The new row is detached until it is passed to Add_740_151Row. Its columns hold their
             ' default values until they are set.
             Return CType(Me.NewRow,_740_151Row)
         End Function
@@ -181,7 +181,7 @@ Partial Public Class ds740_151
         End Function
 
         ''' <summary>
-        ''' NewRow builds bridator rows here, so every row of this table is a _740_151Row. The cast in
+        ''' NewRow builds its rows here, so every row of this table is a _740_151Row. The cast in
         ''' New_740_151Row depends on this.
         ''' </summary>
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
@@ -255,7 +255,7 @@ Partial Public Class ds740_151
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
 
-            ' The typed table is cached once here, and every property below reads bridator columns
+            ' The typed table is cached once here, and every property below reads its columns
             ' through it. The cast holds because of the constructor rule above.
             Me.dt740_151 = CType(Me.Table, _740_151DataTable)
 
@@ -264,7 +264,7 @@ Partial Public Class ds740_151
         Public Property FLAG As string
             Get
                 ' Every getter reads the row value and passes the column name along. Null and type
-                ' handling is left to GetFieldString and bridator sibling methods.
+                ' handling is left to GetFieldString and its sibling methods.
                 Return Me.GetFieldString(Me(Me.dt740_151.FLAGColumn), Me.dt740_151.FLAGColumn.ColumnName)
             End Get
             Set
@@ -443,7 +443,7 @@ Partial Public Class ds740_151
                 Return Me.GetFieldShort(Me(Me.dt740_151.R1AffittaColumn), Me.dt740_151.R1AffittaColumn.ColumnName)
             End Get
             Set
-                ' Only 0, 1 or 2 pass. The field keeps bridator old value when the message is shown.
+                ' Only 0, 1 or 2 pass. The field keeps its old value when the message is shown.
                 If Not "0|1|2".Contains (Value.ToString) Then
                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R1Affitta della tabella 740_151", Value.ToString))
                 Else

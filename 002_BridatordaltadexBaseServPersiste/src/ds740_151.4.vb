@@ -262,7 +262,7 @@ Partial Public Class ds740_151
         End Property
         ''' <summary>
         ''' This field is held as a String, unlike the neighbouring Long amounts. These accessors do
-        ''' no conversion, so any parsing of bridator content happens in the caller.
+        ''' no conversion, so any parsing of its content happens in the caller.
         ''' </summary>
         Public Property NewNumRataMin() As String
             Get

@@ -28,7 +28,7 @@ Partial Public Class ds740_151
                 If ("0|1".Contains(value.ToString())) Then
                     Me.SetField(Me(Me.dt740_151.TrasF24Column), value, Me.dt740_151.TrasF24Column.ColumnName)
                 Else
-                    ' A rejected value is reported in a message box and the column keeps bridator
+                    ' A rejected value is reported in a message box and the column keeps its
                     ' previous value. No exception reaches the caller, so code that sets this
                     ' property cannot tell the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TrasF24 della tabella 740_151", value.ToString()))

@@ -7,7 +7,7 @@ Partial Public Class ds740_151
 		Inherits DataRowBase
 
 	''' <summary>
-	''' Coded field: the setter stores a value only if bridator text appears in the list "0|1|2|3".
+	''' Coded field: the setter stores a value only if its text appears in the list "0|1|2|3".
 	''' </summary>
 	Public Property R5CodiceContrSosp As Short
 		Get
@@ -19,7 +19,7 @@ Partial Public Class ds740_151
 			'' Controllo che il valore previsto dal tabellato esista altrimenti visualizzo il messaggio di errore
 			If Not "0|1|2|3".Contains(value.ToString()) Then
 				' On rejection only a message box is shown. The setter returns normally, the
-				' column keeps bridator previous value and the caller gets no exception. For example, 4
+				' column keeps its previous value and the caller gets no exception. For example, 4
 				' gives "4", which is absent from the list, so it is rejected; -1 gives "-1" and
 				' is rejected too.
 				MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5CodiceContrSosp della tabella 740_151", value.ToString))
@@ -105,7 +105,7 @@ Partial Public Class ds740_151
 		End Get
 	End Property
 	''' <summary>
-	''' R5BCodiceReddito and bridator _2 to _5 variants all check the same list, "0|1|2|3|4|5|6|7|8". A
+	''' R5BCodiceReddito and its _2 to _5 variants all check the same list, "0|1|2|3|4|5|6|7|8". A
 	''' two-digit value such as 10 gives "10", which does not occur in the list, so it is rejected.
 	''' </summary>
 	Public Property R5BCodiceReddito As Short
@@ -273,7 +273,7 @@ Partial Public Class ds740_151
 	End Property
 	''' <summary>
 	''' The period bounds are free text. Neither R5BPerDal nor R5BPerAl is checked for a date format
-	''' or for bridator order against the other.
+	''' or for its order against the other.
 	''' </summary>
 	Public Property R5BPerDal As String
 		Get

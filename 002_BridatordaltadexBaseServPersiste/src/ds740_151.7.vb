@@ -10,7 +10,7 @@ Partial Public Class ds740_151
         Inherits DataRowBase
 
         ''' <summary>
-        ''' Stored as text with no check on bridator content, unlike the coded fields below.
+        ''' Stored as text with no check on its content, unlike the coded fields below.
         ''' </summary>
         Public Property R5BBaseImp() As String
             Get
@@ -240,7 +240,7 @@ Partial Public Class ds740_151
         End Property
 
         ''' <summary>
-        ''' A string code, unlike the numeric codes above. Bridator allowed values are a blank and the
+        ''' A string code, unlike the numeric codes above. Its allowed values are a blank and the
         ''' letters A, B and C.
         ''' </summary>
         Public Property R5CCodice() As String
@@ -249,7 +249,7 @@ Partial Public Class ds740_151
             End Get
             Set(ByVal value As String)
                 ' This is a substring test on the text. A blank, A, B or C is stored, while D is
-                ' rejected and the field keeps bridator old value.
+                ' rejected and the field keeps its old value.
                 If Not " |A|B|C".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5CCodice della tabella 740_151", value.ToString))
                     Exit Property

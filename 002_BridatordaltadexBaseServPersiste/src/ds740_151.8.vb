@@ -256,7 +256,7 @@ Partial Public Class ds740_151
         ' "12" would also let 2 through.
         If ("0|1").Contains(value.ToString) = False Then
           ' A rejected value only raises a message box. The setter neither throws nor writes, so
-          ' the row keeps bridator previous value and the caller gets no signal except by reading the
+          ' the row keeps its previous value and the caller gets no signal except by reading the
           ' property back.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcSezRate della tabella 740_151", value.ToString))
         Else

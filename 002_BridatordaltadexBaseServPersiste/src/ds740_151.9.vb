@@ -152,7 +152,7 @@ Partial Public Class ds740_151
                 ' are rejected because their text does not occur in "0|1".
                 If Not "0|1".Contains(Value.ToString) Then
                     ' A rejected value only shows a modal message box and leaves the setter. The
-                    ' column keeps bridator previous content and the caller gets no exception, so code
+                    ' column keeps its previous content and the caller gets no exception, so code
                     ' that sets this property cannot tell whether the write was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalF24Min della tabella 740_151", Value.ToString))
                     Exit Property

@@ -40,13 +40,13 @@ Partial Public Class ds740_151
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
 
-            ' The typed table built here gets only the name from the schema table, not bridator
+            ' The typed table built here gets only the name from the schema table, not its
             ' columns. The columns arrive through the Merge below, so this Add must come before
             ' it.
             If (Not (ds.Tables("740_151")) Is Nothing) Then Me.Tables.Add(New _740_151DataTable(ds.Tables("740_151")))
 
             ' The set name is taken from the stored schema rather than from InitClass, so a
-            ' renamed set keeps bridator name across serialization.
+            ' renamed set keeps its name across serialization.
             Me.DataSetName = ds.DataSetName
             ' The constraint setting is copied from the stored schema rather than forced on, so a
             ' stream saved with checking off loads with checking off.
@@ -149,7 +149,7 @@ Partial Public Class ds740_151
 
         ' The clone carries the structure only; rows are not copied.
         Dim cln As ds740_151 = CType(MyBase.Clone, ds740_151)
-        ' The cloned set must rebind bridator own field. Otherwise _740_151 on the clone would not
+        ' The cloned set must rebind its own field. Otherwise _740_151 on the clone would not
         ' return the clone's table.
         cln.InitVars()
 

@@ -846,7 +846,7 @@ Partial Public Class ds740_152
         ''' <summary>
         ''' This throws IndexOutOfRangeException when index is outside 0 to Count - 1. The cast
         ''' succeeds because NewRowFromBuilder makes every row of this table a _740_152Row. The
-        ''' returned row may be in the Deleted state, and reading bridator properties then throws.
+        ''' returned row may be in the Deleted state, and reading its properties then throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_152Row
             Get
@@ -859,14 +859,14 @@ Partial Public Class ds740_152
         ''' </summary>
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _740_152DataTable = CType(MyBase.Clone, _740_152DataTable)
-            ' InitVars runs on the copy before it is returned, so bridator column fields are set up
+            ' InitVars runs on the copy before it is returned, so its column fields are set up
             ' before a caller or a new row reads them through the accessors above.
             cln.InitVars()
             Return cln
         End Function
         ''' <summary>
         ''' The new row is detached and belongs to this table's schema. It holds column defaults
-        ''' until bridator properties are set. It only joins Rows through Add_740_152Row.
+        ''' until its properties are set. It only joins Rows through Add_740_152Row.
         ''' </summary>
         Public Function New_740_152Row() As _740_152Row
             Return CType(Me.NewRow, _740_152Row)
@@ -1088,7 +1088,7 @@ Partial Public Class _740_152Row
                 ' test, since a substring search could match across the separators.
                 If Not "0|1|2".Contains(value.ToString()) Then
                     ' A rejected value only shows a modal message box. Nothing is thrown, the
-                    ' column keeps bridator previous value, and the caller gets no signal that the
+                    ' column keeps its previous value, and the caller gets no signal that the
                     ' assignment did not happen.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_Ivs della tabella 740_152", _
                               value.ToString()))

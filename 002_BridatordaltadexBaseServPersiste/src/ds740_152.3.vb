@@ -56,7 +56,7 @@ Partial Public Class ds740_152
                 ' "0|1|2". For example, 10 and -1 both fail. Adding a code means extending the
                 ' list string.
                 If Not "0|1|2".Contains(value.ToString) Then
-                    ' A rejected value is only reported. The column keeps bridator previous value and
+                    ' A rejected value is only reported. The column keeps its previous value and
                     ' no exception is raised, so a caller can tell the assignment failed only by
                     ' reading the property back. The message names the column and the table
                     ' literally, so it has to follow any rename.
@@ -75,7 +75,7 @@ Partial Public Class ds740_152
                 ' The allowed codes are a space, A and B, matched as a substring of the list.
                 ' New_TipoRid checks against the same list, so the two must be changed together. A
                 ' Nothing value fails at value.ToString before the check, so neither field can be
-                ' set to Nothing through bridator property.
+                ' set to Nothing through its property.
                 If Not " |A|B".Contains(value.ToString) Then
                     ' On rejection the stored value is left untouched and nothing is thrown, as
                     ' with Affitta.

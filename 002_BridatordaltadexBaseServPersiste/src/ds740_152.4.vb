@@ -19,7 +19,7 @@ Partial Public Class ds740_152
                 Return MyBase.GetFieldShort(Me(dt740_152.New_MesiT1Column), dt740_152.New_MesiT1Column.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                ' This property does no range or sign check of bridator own; SetField gets the cell,
+                ' This property does no range or sign check of its own; SetField gets the cell,
                 ' the new value and the column name.
                 MyBase.SetField(Me(dt740_152.New_MesiT1Column), Value, dt740_152.New_MesiT1Column.ColumnName)
             End Set
@@ -248,7 +248,7 @@ Partial Public Class ds740_152
         End Property
 
         ''' <summary>
-        ''' Short flag stored on bridator own column. Setting it does not change Maternita, and setting
+        ''' Short flag stored on its own column. Setting it does not change Maternita, and setting
         ''' Maternita does not change it.
         ''' </summary>
         Public Property CalcMat() As Short
@@ -291,7 +291,7 @@ Partial Public Class ds740_152
         End Property
 
         ''' <summary>
-        ''' Same for this flag and ContrVersSucc: each is written on bridator own, and the flag value
+        ''' Same for this flag and ContrVersSucc: each is written on its own, and the flag value
         ''' does not gate the amount here.
         ''' </summary>
         Public Property ContrVers_Flag() As Short
@@ -334,7 +334,7 @@ Partial Public Class ds740_152
         End Property
 
         ''' <summary>
-        ''' Carried-over credit and bridator F24 counterpart are separate columns; this row does not
+        ''' Carried-over credit and its F24 counterpart are separate columns; this row does not
         ''' derive one from the other or check that they agree.
         ''' </summary>
         Public Property CredAnnoPrec() As Long

@@ -358,7 +358,7 @@ Partial Public Class ds740_152
         End Property
 
         ''' <summary>
-        ''' This total is stored in bridator own column. Nothing in this class recomputes it when
+        ''' This total is stored in its own column. Nothing in this class recomputes it when
         ''' RedMin_RM, IVSMin_RM, Maternita_RM or QuoteAss_RM are set.
         ''' </summary>
         Public Property TotContributi_RM() As Decimal

@@ -19,7 +19,7 @@ Partial Public Class ds740_152
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         ' SerializationInfo.GetValue throws when no "XmlSchema" entry exists, so the stream
-        ' must always carry it, even when bridator value is Nothing.
+        ' must always carry it, even when its value is Nothing.
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(System.String)))
         If (Not (strSchema) Is Nothing) Then
             Dim ds As DataSet = New DataSet
@@ -49,7 +49,7 @@ Partial Public Class ds740_152
     End Sub 'New
 
     ''' <summary>
-    ''' Rebinds the table field and bridator column fields by name. If no table is named "740_152",
+    ''' Rebinds the table field and its column fields by name. If no table is named "740_152",
     ''' the field becomes Nothing. If a table of that name exists but is not the typed class,
     ''' CType throws InvalidCastException.
     ''' </summary>
@@ -292,7 +292,7 @@ Partial Public Class ds740_152
         Private dcSys_NumDic As System.Data.DataColumn
 
         ''' <summary>
-        ''' Creates the table with bridator full column set. InitClass runs first, and the database
+        ''' Creates the table with its full column set. InitClass runs first, and the database
         ''' settings below are applied after it.
         ''' </summary>
         Friend Sub New()
@@ -329,7 +329,7 @@ Partial Public Class ds740_152
 
         ''' <summary>
         ''' Each lookup returns Nothing when the column is absent, with no error. A renamed or
-        ''' dropped column therefore surfaces only when bridator field is first used. Every string
+        ''' dropped column therefore surfaces only when its field is first used. Every string
         ''' here must match a column name in the table's schema.
         ''' </summary>
         Friend Sub InitVars()
@@ -361,7 +361,7 @@ Partial Public Class ds740_152
             dcCalcCodInps = MyBase.Columns("CalcCodInps")
             dcCodiceINPS = MyBase.Columns("CodiceINPS")
             ' Columns prefixed Old_ and New_ come in pairs holding the same figure before and
-            ' after. A column added to one group usually needs bridator twin in the other, both
+            ' after. A column added to one group usually needs its twin in the other, both
             ' here and in the field list.
             dcOld_MesiT1 = MyBase.Columns("Old_MesiT1")
             dcOld_MesiC1 = MyBase.Columns("Old_MesiC1")
@@ -411,7 +411,7 @@ Partial Public Class ds740_152
             dcCredCompe = MyBase.Columns("CredCompe")
             ' The two income bands, each with a lower and upper limit, feed the per-band
             ' contribution and rate columns that follow. Each band number must stay aligned
-            ' between bridator Limite, RedIvs, Con and Per columns.
+            ' between its Limite, RedIvs, Con and Per columns.
             dcOld_Limite1Da = MyBase.Columns("Old_Limite1Da")
             dcOld_Limite1A = MyBase.Columns("Old_Limite1A")
             dcOld_Limite2Da = MyBase.Columns("Old_Limite2Da")
@@ -510,7 +510,7 @@ Partial Public Class ds740_152
             dcIVRataTit = MyBase.Columns("IVRataTit")
             dcIVRataTitReddMin = MyBase.Columns("IVRataTitReddMin")
             ' The Sys_ columns are bound the same way as the data columns. Like every other
-            ' lookup here, a missing one leaves bridator field Nothing.
+            ' lookup here, a missing one leaves its field Nothing.
             dcSys_NumArc = MyBase.Columns("Sys_NumArc")
             dcSys_Identity = MyBase.Columns("Sys_Identity")
             dcSys_NumDic = MyBase.Columns("Sys_NumDic")

@@ -215,7 +215,7 @@ Partial Public Class ds740_153
         End Property
 
         ''' <summary>
-        ''' InsMan is the only setter in this row that validates bridator input before writing.
+        ''' InsMan is the only setter in this row that validates its input before writing.
         ''' </summary>
         Public Property InsMan As Short
 
@@ -229,7 +229,7 @@ Partial Public Class ds740_153
                 ' rejected.
                 If Not "0|1|2|3".Contains(Value.ToString) Then
                     ' A rejected value raises no exception. The message box blocks until it is
-                    ' dismissed, and the stored InsMan keeps bridator previous value, so a caller can
+                    ' dismissed, and the stored InsMan keeps its previous value, so a caller can
                     ' only detect the rejection by reading the property back.
                     MsgBox($"Il valore {Value.ToString} non e' un valore ammesso nel combo associato alla colonna InsMan della tabella 740_153")
                 Else
@@ -322,7 +322,7 @@ Partial Public Class ds740_153
         End Property
 
         ''' <summary>
-        ''' ForzaQuadro is stored as given; this row applies no check to bridator content.
+        ''' ForzaQuadro is stored as given; this row applies no check to its content.
         ''' </summary>
         Public Property ForzaQuadro As String
 
@@ -456,7 +456,7 @@ Partial Public Class ds740_153
         End Property
 
         ''' <summary>
-        ''' R1B_Reddito has only the parameterless form, so bridator reads always pass False as
+        ''' R1B_Reddito has only the parameterless form, so its reads always pass False as
         ''' bolNegative.
         ''' </summary>
         Public Property R1B_Reddito As Long

@@ -228,7 +228,7 @@ Partial Public Class ds740_153
             End Get
             Set(ByVal Value As String)
                 ' R1B_BaseImp is a String column, unlike the Int16 and Long fields around it, and
-                ' bridator setter stores any text without checking.
+                ' its setter stores any text without checking.
                 With dt740_153.R1B_BaseImpColumn
                     Me.SetField(Of String)(Me.Item(.Ordinal), Value, .ColumnName)
                 End With

@@ -58,7 +58,7 @@ Partial Public Class ds740_153
             Set(ByVal value As Short)
                 ' Only 0 or 1 passes. A Short's text never contains "|", and any substring of two
                 ' or more characters here would need one, so values such as 10 or -1 fail. Adding
-                ' a multi-digit code to this list would also let bridator shorter substrings through.
+                ' a multi-digit code to this list would also let its shorter substrings through.
                 ' For example, "0|1|12" would accept 2.
                 If Not "0|1".Contains(value.ToString()) Then
                     ' A rejected value opens a modal MsgBox and leaves the column unchanged. No

@@ -9,7 +9,7 @@ Partial Public Class ds740_153
     Private dt740_153 As _740_153DataTable
 
     ''' <summary>
-    ''' A new instance gets bridator table and name from InitClass only. Nothing is loaded here.
+    ''' A new instance gets its table and name from InitClass only. Nothing is loaded here.
     ''' </summary>
     Public Sub New()
         InitClass()
@@ -27,7 +27,7 @@ Partial Public Class ds740_153
         If Not strSchema Is Nothing Then
             Dim ds As New DataSet
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' The typed table is added empty, with only bridator name, before the merge. The merge
+            ' The typed table is added empty, with only its name, before the merge. The merge
             ' then fills this instance instead of creating a plain DataTable with the same
             ' name. If the schema has no "740_153" table, nothing is added and dt740_153 stays
             ' Nothing.
@@ -37,7 +37,7 @@ Partial Public Class ds740_153
             ' InitClass sets.
             Me.EnforceConstraints = ds.EnforceConstraints
             ' With MissingSchemaAction.Add, every column in the stream's schema that the empty
-            ' typed table lacks is added to it. That is how the typed table gets bridator columns
+            ' typed table lacks is added to it. That is how the typed table gets its columns
             ' on this path. Passing False as preserveChanges lets incoming values overwrite
             ' current ones.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -298,7 +298,7 @@ Partial Public Class ds740_153
 
         ''' <summary>
         ''' A new, empty typed table built by InitClass, plus the settings the shared
-        ''' persistence layer reads to load and save bridator rows.
+        ''' persistence layer reads to load and save its rows.
         ''' </summary>
         Friend Sub New()
             MyBase.New("740_153")
@@ -334,7 +334,7 @@ Partial Public Class ds740_153
 
         ''' <summary>
         ''' Binds each cached field to the column of the same name. A name with no column leaves
-        ''' bridator field Nothing instead of failing here, so a field can be Nothing after a schema
+        ''' its field Nothing instead of failing here, so a field can be Nothing after a schema
         ''' without that column. Call this again whenever the column set is replaced.
         ''' </summary>
         Friend Sub InitVars()

@@ -13,11 +13,11 @@ Partial Public Class ds740_154
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Each accessor in this table returns bridator DataColumn field as it stands. It builds nothing
+        ''' Each accessor in this table returns its DataColumn field as it stands. It builds nothing
         ''' and does no lookup, so it returns Nothing until the field has been set, and indexing a
         ''' DataRow with a Nothing column raises an exception instead of giving a value. The
         ''' accessors are declared in a fixed sequence: record keys and flags first, then groups A,
-        ''' B, C and D, each closing with bridator own totals and notes.
+        ''' B, C and D, each closing with its own totals and notes.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
@@ -658,7 +658,7 @@ Partial Public Class ds740_154
         
         ''' <summary>
         ''' Group C differs from A and B. It starts with day-count pairs for suffixes 06 to 11, then
-        ''' a block of 96 Cos, Spe, Ded and Res accessors. Bridator Calc_C_nn accessors are declared
+        ''' a block of 96 Cos, Spe, Ded and Res accessors. Its Calc_C_nn accessors are declared
         ''' together rather than one per row, and it carries one extra row, 12, which stretches the
         ''' Plus and Tot ranges to 16.
         ''' </summary>

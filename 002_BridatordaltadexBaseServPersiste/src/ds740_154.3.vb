@@ -61,7 +61,7 @@ Partial Public Class ds740_154
             End Get
             Set(value As Short)
                 ' Only 0 to 4 match. Negatives and numbers of two or more digits are refused with
-                ' a message, and the column keeps bridator old value.
+                ' a message, and the column keeps its old value.
                 If Not "0|1|2|3|4".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna A_Calc_11 della tabella 740_154", value.ToString))
                     Exit Property
@@ -428,7 +428,7 @@ Partial Public Class ds740_154
             End Get
             Set(value As Short)
                 ' "0|1" admits only the digits 0 and 1. For example, 2 gives "2", which is not
-                ' found, so it is refused with a message and the column keeps bridator old value.
+                ' found, so it is refused with a message and the column keeps its old value.
                 If Not "0|1".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_A_07 della tabella 740_154", value.ToString))
                     Exit Property

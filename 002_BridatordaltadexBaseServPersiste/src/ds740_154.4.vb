@@ -30,7 +30,7 @@ Partial Public Class ds740_154
     End Property
 
     ''' <summary>
-    ''' Read and write form. Bridator getter is the flag form with False hard-coded, so C_Spe11_10 and
+    ''' Read and write form. Its getter is the flag form with False hard-coded, so C_Spe11_10 and
     ''' C_Spe11_10(False) always return the same value.
     ''' </summary>
     Public Property C_Spe11_10 As Decimal
@@ -53,7 +53,7 @@ Partial Public Class ds740_154
     End Property
 
     ''' <summary>
-    ''' VB lets this parameterized property share bridator name with the plain one as an overload. The
+    ''' VB lets this parameterized property share its name with the plain one as an overload. The
     ''' compiler chooses it whenever an argument is given, as in C_Spe11_10(True). It has no setter,
     ''' so a value read with the flag can never be written back through it.
     ''' </summary>
@@ -120,7 +120,7 @@ Partial Public Class ds740_154
     End Property
 
     ''' <summary>
-    ''' Each column gets bridator own accessor pair. Adding a column means adding both forms and pointing
+    ''' Each column gets its own accessor pair. Adding a column means adding both forms and pointing
     ''' all three Item calls in each accessor at the new column. A mismatched column in any one of
     ''' them would read from one cell and write to another.
     ''' </summary>

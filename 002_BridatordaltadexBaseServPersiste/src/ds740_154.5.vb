@@ -48,7 +48,7 @@ Partial Public Class ds740_154
                 ' produced by a Short.
                 If Not ("0|1").Contains(Value.ToString) Then
                     ' On rejection the dialog is the only signal. No exception is raised, nothing
-                    ' is written, and the row keeps bridator previous value, so callers cannot tell the
+                    ' is written, and the row keeps its previous value, so callers cannot tell the
                     ' assignment failed.
                     MsgBox(("Il valore " & Value.ToString & " non e' un valore ammesso nel combo associato alla colonna Calc_E_07 della tabella 740_154"))
                 Else
@@ -73,7 +73,7 @@ Partial Public Class ds740_154
         End Property
 		
         ''' <summary>
-        ''' This overload has the same name as E_07_Imp, so it is told apart only by bridator Boolean
+        ''' This overload has the same name as E_07_Imp, so it is told apart only by its Boolean
         ''' argument. Removing either form breaks callers that use the other.
         ''' </summary>
         Public ReadOnly Property E_07_Imp(ByVal bolNegative As Boolean) As Decimal
@@ -98,8 +98,8 @@ Partial Public Class ds740_154
         End Property
 		
         ''' <summary>
-        ''' Same 0/1 rule as Calc_E_07. The message names bridator own column, so each copy of the text
-        ''' has to stay paired with bridator property.
+        ''' Same 0/1 rule as Calc_E_07. The message names its own column, so each copy of the text
+        ''' has to stay paired with its property.
         ''' </summary>
         Public Property Calc_E_08 As Short
             Get

@@ -11,7 +11,7 @@ Partial Public Class ds740_154
         ''' <summary>
         ''' Each amount column has two accessors: this read/write property, and a read-only overload
         ''' with the same name that takes bolNegative. The getter here always passes False, so it
-        ''' returns the amount with bridator stored sign.
+        ''' returns the amount with its stored sign.
         ''' </summary>
         Public Property E_11_13() As Decimal
             Get
@@ -167,7 +167,7 @@ Partial Public Class ds740_154
             End Set
         End Property
         ''' <summary>
-        ''' Calc_F is a flag. Bridator setter stores it only when the value is 0 or 1, matching the two
+        ''' Calc_F is a flag. Its setter stores it only when the value is 0 or 1, matching the two
         ''' entries of the combo bound to this column.
         ''' </summary>
         Public Property Calc_F() As Int16
@@ -182,7 +182,7 @@ Partial Public Class ds740_154
                 ' and "-1" are both rejected. If the allowed set changes, the literal must be
                 ' edited with that in mind, because a set like "1|10" would also accept 0.
                 If Not "0|1".Contains(value.ToString) Then
-                    ' A rejected value is not stored, so the column keeps bridator previous content. No
+                    ' A rejected value is not stored, so the column keeps its previous content. No
                     ' exception is raised, so the caller cannot tell from the assignment that it
                     ' was refused. MsgBox shows a modal dialog, so this setter needs an
                     ' interactive UI thread.

@@ -18,7 +18,7 @@ Partial Public Class ds740_154
                 ' Contains is a substring test on the pipe-separated list, not a match against
                 ' whole entries. It works only because every listed code is one digit: 1 passes,
                 ' but 10 and -1 are rejected because "10" and "-1" do not occur in "0|1". If a
-                ' multi-digit code is ever listed, bridator digit substrings pass as well; listing 12,
+                ' multi-digit code is ever listed, its digit substrings pass as well; listing 12,
                 ' for example, would also let 2 through.
                 If Not "0|1".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_G_09 della tabella 740_154", value.ToString))

@@ -8,7 +8,7 @@ Partial Public Class ds740_154
 
         ''' <summary>
         ''' Flag column that accepts only 0 or 1. Any other value is discarded after a message box,
-        ''' and the column keeps bridator old value.
+        ''' and the column keeps its old value.
         ''' </summary>
         Public Property Calc_I_10() As Int16
             Get

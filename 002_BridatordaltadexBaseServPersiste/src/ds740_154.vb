@@ -134,7 +134,7 @@ Partial Public Class ds740_154
 
     ''' <summary>
     ''' MyBase.Clone copies only the structure, with no rows. The new set's Tables collection
-    ''' then holds newly cloned tables. InitVars repoints the clone's cached field at bridator own
+    ''' then holds newly cloned tables. InitVars repoints the clone's cached field at its own
     ''' table, so _740_154 on the clone does not return a table from another set.
     ''' </summary>
     Public Overrides Function Clone() As DataSet

@@ -46,7 +46,7 @@ Partial Public Class ds740_155
                 ' because "0" and "1" occur inside it.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A refused value only raises a modal message box, which blocks the calling
-                    ' thread until it is dismissed. No exception is thrown, the column keeps bridator
+                    ' thread until it is dismissed. No exception is thrown, the column keeps its
                     ' previous value and the caller carries on as if the set succeeded. Reading
                     ' the property back is the only way to see that the value was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_E_07 della tabella 740_155", value.ToString))
@@ -118,7 +118,7 @@ Partial Public Class ds740_155
         '''</summary>
         Public Property E_08_Imp() As Decimal
             Get
-                ' The summary is shared with Calc_E_08 and bridator sub-amounts E_08_11 and E_08_12. No
+                ' The summary is shared with Calc_E_08 and its sub-amounts E_08_11 and E_08_12. No
                 ' property here ties their values to each other or to the flag, so any totals or
                 ' consistency between them are outside this row.
                 Return GetFieldDec(Me(dt740_155.E_08_ImpColumn), dt740_155.E_08_ImpColumn.ColumnName, False)
@@ -191,7 +191,7 @@ Partial Public Class ds740_155
         '''</summary>
         Public Property E_09_Imp() As Decimal
             Get
-                ' The summary is shared with Calc_E_09 and bridator sub-amounts E_09_11 to E_09_13.
+                ' The summary is shared with Calc_E_09 and its sub-amounts E_09_11 to E_09_13.
                 ' Writing any of them does not change the flag or the other amounts.
                 Return GetFieldDec(Me(dt740_155.E_09_ImpColumn), dt740_155.E_09_ImpColumn.ColumnName, False)
             End Get
@@ -281,7 +281,7 @@ Partial Public Class ds740_155
         Public Property E_10_Imp() As Decimal
             Get
                 ' This is the same pattern for Calc_E_10 and E_10_11 to E_10_14. Each property
-                ' writes only bridator own column.
+                ' writes only its own column.
                 Return GetFieldDec(Me(dt740_155.E_10_ImpColumn), dt740_155.E_10_ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
@@ -387,7 +387,7 @@ Partial Public Class ds740_155
         Public Property E_11_Imp() As Decimal
             Get
                 ' This is the same pattern for Calc_E_11, E_11_11 and E_11_12. Each property
-                ' writes only bridator own column.
+                ' writes only its own column.
                 Return GetFieldDec(Me(dt740_155.E_11_ImpColumn), dt740_155.E_11_ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)

@@ -5,7 +5,7 @@ Partial Public Class ds740_155
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
         ''' <summary>
-        ''' Flag column limited to the choices of bridator combo. Only the setter enforces them; the
+        ''' Flag column limited to the choices of its combo. Only the setter enforces them; the
         ''' getter returns whatever GetFieldShort reads.
         ''' </summary>
         Public Property Calc_G_09 As Short
@@ -18,7 +18,7 @@ Partial Public Class ds740_155
                 ' -1 is not found in "0|1".
                 If Not "0|1".Contains(value.ToString) Then
                     ' A rejected value is reported with a message box and then dropped. The setter
-                    ' returns without raising an error, so the column keeps bridator previous value and
+                    ' returns without raising an error, so the column keeps its previous value and
                     ' the caller is not told.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_G_09 della tabella 740_155",
                                          value.ToString))

@@ -28,7 +28,7 @@ Partial Public Class ds740_155
             Me.dcTipoIns = MyBase.Columns("TipoIns")
             ' Section A layout, repeated exactly by B, G and I. It has one Calc_A column, then
             ' five Calc, five Imp and five Plus columns. After those come a Calc_A_yy column and
-            ' bridator split columns for each year. The section closes with five Tot columns and two
+            ' its split columns for each year. The section closes with five Tot columns and two
             ' notes. That is 1 + 5 + 5 + 5 + 5 + 15 + 5 + 2 = 43 columns.
             Me.dcCalc_A = MyBase.Columns("Calc_A")
             Me.dcA_Calc_07 = MyBase.Columns("A_Calc_07")
@@ -125,7 +125,7 @@ Partial Public Class ds740_155
             Me.dcB_Tot_15 = MyBase.Columns("B_Tot_15")
             Me.dcB_Annota1 = MyBase.Columns("B_Annota1")
             Me.dcB_Annota2 = MyBase.Columns("B_Annota2")
-            ' Section C has bridator own layout. Bridator year groups start at 06 instead of 07, and bridator
+            ' Section C has its own layout. Its year groups start at 06 instead of 07, and its
             ' split and total columns reach suffix 16. It maps 149 columns in all.
             Me.dcCalc_C = MyBase.Columns("Calc_C")
             ' One GGPeriodo and GGAnnoSol pair for each year from 06 to 11, which gives 12
@@ -380,7 +380,7 @@ Partial Public Class ds740_155
             Me.dcE_Tot_15 = MyBase.Columns("E_Tot_15")
             Me.dcE_Annota1 = MyBase.Columns("E_Annota1")
             Me.dcE_Annota2 = MyBase.Columns("E_Annota2")
-            ' Section F has a single year group, 07. Bridator Plus and Tot rows carry Imp and Spe
+            ' Section F has a single year group, 07. Its Plus and Tot rows carry Imp and Spe
             ' columns plus suffixes 11 and 12, while the year row carries Imp, Spe and 11. That is
             ' 14 columns including the notes.
             Me.dcCalc_F = MyBase.Columns("Calc_F")

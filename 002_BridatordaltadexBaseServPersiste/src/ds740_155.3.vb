@@ -17,7 +17,7 @@ Partial Public Class ds740_155
         ''' a column named FLAG already exists.
         ''' </summary>
         Private Sub InitClass()
-            ' Every column here is built with a Nothing expression, so each stores bridator own
+            ' Every column here is built with a Nothing expression, so each stores its own
             ' value and none is computed from others. MappingType.Element makes DataSet XML
             ' write each column as a child element named after the column, so renaming a
             ' column changes the XML produced. FLAG accepts at most one character, and a
@@ -368,7 +368,7 @@ Partial Public Class ds740_155
 
             ' Section C does not follow A's layout and has no C_Calc_yy or C_Imp_yy columns.
             ' It opens with two Short columns per year, C_GGPeriodo_yy and C_GGAnnoSol_yy,
-            ' added as pairs year by year. Bridator years start at 06, one year earlier than A's
+            ' added as pairs year by year. Its years start at 06, one year earlier than A's
             ' 07.
             dcCalc_C = New System.Data.DataColumn("Calc_C", GetType(Short), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCalc_C)
@@ -843,7 +843,7 @@ Partial Public Class ds740_155
             dcC_Annota2.MaxLength = 60
             MyBase.Columns.Add(dcC_Annota2)
 
-            ' Section D has no per-year flags ahead of bridator amounts. Instead, each year from 07
+            ' Section D has no per-year flags ahead of its amounts. Instead, each year from 07
             ' to 11 has an amount D_Imp_yy followed directly by a Short code D_Cod_yy, so
             ' amounts and codes alternate in ordinal order.
             dcCalc_D = New System.Data.DataColumn("Calc_D", GetType(Short), Nothing, System.Data.MappingType.Element)
@@ -982,7 +982,7 @@ Partial Public Class ds740_155
             dcD_Annota2.MaxLength = 60
             MyBase.Columns.Add(dcD_Annota2)
 
-            ' Section E has no list of yearly amounts. Bridator values sit in the Plus, triangle
+            ' Section E has no list of yearly amounts. Its values sit in the Plus, triangle
             ' and Tot blocks, each of which starts with an Imp column.
             dcCalc_E = New System.Data.DataColumn("Calc_E", GetType(Short), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCalc_E)
@@ -1115,7 +1115,7 @@ Partial Public Class ds740_155
             dcE_Annota2.MaxLength = 60
             MyBase.Columns.Add(dcE_Annota2)
 
-            ' Section F covers year 07 only. Bridator Plus block, bridator single triangle row and bridator
+            ' Section F covers year 07 only. Its Plus block, its single triangle row and its
             ' Tot block each hold two extra amount kinds, Imp and Spe, always in that order
             ' and always before the numbered columns.
             dcCalc_F = New System.Data.DataColumn("Calc_F", GetType(Short), Nothing, System.Data.MappingType.Element)
@@ -1451,7 +1451,7 @@ Partial Public Class ds740_155
             MyBase.Columns.Add(dcSys_NumArc)
 
             ' Sys_Identity is numbered by this DataTable instance, not by any store. Each
-            ' table built by InitClass starts bridator own count, so values from two tables can
+            ' table built by InitClass starts its own count, so values from two tables can
             ' repeat. It is the only column in the table that is filled without being
             ' assigned. Because it is part of the unique constraint, it is what lets two rows
             ' share every other key value.
@@ -1461,7 +1461,7 @@ Partial Public Class ds740_155
             dcSys_Identity.AllowDBNull = False
             dcSys_Identity.AutoIncrement = True
             ' Seed 1 and step 1 give the first new row 1 and each later row one more: 1, 2, 3.
-            ' A deleted row does not return bridator number, so the values can have gaps. Order by
+            ' A deleted row does not return its number, so the values can have gaps. Order by
             ' Sys_Identity follows creation order only for rows numbered by the table itself.
             dcSys_Identity.AutoIncrementSeed = 1
             dcSys_Identity.AutoIncrementStep = 1

@@ -20,7 +20,7 @@ Partial Public Class ds740_155
                 ' never contains "|", so only the single digits 0 to 4 match. For example, 12 and
                 ' -1 become "12" and "-1", which are not found, so they are refused.
                 If Not "0|1|2|3|4".Contains(value.ToString) Then
-                    ' A refused value is not written and no exception is raised. The row keeps bridator
+                    ' A refused value is not written and no exception is raised. The row keeps its
                     ' previous value and the caller carries on. MsgBox is modal, so the setter
                     ' blocks until the message is dismissed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna A_Calc_10 della tabella 740_155", value.ToString))
@@ -31,7 +31,7 @@ Partial Public Class ds740_155
         End Property
         
         ''' <summary>
-        ''' Same 0 to 4 rule and refusal behaviour as A_Calc_10, applied to bridator own column.
+        ''' Same 0 to 4 rule and refusal behaviour as A_Calc_10, applied to its own column.
         ''' </summary>
         Public Property A_Calc_11() As Short
             Get
@@ -222,7 +222,7 @@ Partial Public Class ds740_155
                 ' This is the same substring test with only 0 and 1 listed. For example, 2 and 10
                 ' are refused because "2" and "10" do not occur in "0|1".
                 If Not "0|1".Contains(value.ToString) Then
-                    ' As with A_Calc_10, the column keeps bridator previous value after the message and
+                    ' As with A_Calc_10, the column keeps its previous value after the message and
                     ' the caller is not told the write failed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_A_07 della tabella 740_155", value.ToString))
                 Else

@@ -206,7 +206,7 @@ Partial Public Class ds740_155
 
         ''' <summary>
         ''' Amount listed next to Calc_B_07. Nothing here links the two: each is read and stored on
-        ''' bridator own, whatever the flag holds.
+        ''' its own, whatever the flag holds.
         ''' </summary>
         Public Property B_07_11() As Decimal
             Get

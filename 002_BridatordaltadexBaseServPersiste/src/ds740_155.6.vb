@@ -349,13 +349,13 @@ Partial Public Class ds740_155
             End Set
         End Property
         ''' <summary>
-        ''' Flag column. Only bridator setter restricts the value to 0 or 1.
+        ''' Flag column. Only its setter restricts the value to 0 or 1.
         ''' </summary>
         Public Property Calc_C() As Short
             Get
                 Dim strColName As DataColumn = dt740_155.Calc_CColumn
                 Dim objValue As Object = Me(strColName)
-                ' The getter applies no 0/1 check of bridator own. A value that reached the cell by
+                ' The getter applies no 0/1 check of its own. A value that reached the cell by
                 ' another path is returned as GetFieldShort yields it.
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.Calc_CColumn.ColumnName)
                 Me(strColName) = objValue
@@ -368,7 +368,7 @@ Partial Public Class ds740_155
                 ' which are not.
                 If Not "0|1".Contains(value.ToString()) Then
                     ' A rejected value only shows a modal message. No exception is thrown and the
-                    ' cell keeps bridator previous value, so the caller cannot tell from the return
+                    ' cell keeps its previous value, so the caller cannot tell from the return
                     ' that the assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calc_C della tabella 740_155", value.ToString()))
                 Else

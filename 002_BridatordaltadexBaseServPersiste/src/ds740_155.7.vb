@@ -11,7 +11,7 @@ Partial Public Class ds740_155
         ''' </summary>
         Public ReadOnly Property C_Cos15_07(ByVal bolNegative As Boolean) As Decimal
             Get
-                ' The same column object supplies both the cell and bridator name. If the column is
+                ' The same column object supplies both the cell and its name. If the column is
                 ' changed, change both arguments together, or the helper gets the value of one
                 ' column and the name of another.
                 Return GetFieldDec(Me(dt740_155.C_Cos15_07Column), dt740_155.C_Cos15_07Column.ColumnName, bolNegative)
@@ -78,7 +78,7 @@ Partial Public Class ds740_155
         End Property
 
         ''' <summary>
-        ''' The next group has the same shape with bridator own columns. When a group is added or copied,
+        ''' The next group has the same shape with its own columns. When a group is added or copied,
         ''' point both the Me(...) index and the ColumnName at that group's column, since a leftover
         ''' from the copied group still compiles.
         ''' </summary>

@@ -4,7 +4,7 @@ Partial Public Class ds740_155
     Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
     ''' <summary>
-    ''' This is the read-only overload with a sign flag. Passing True returns the amount with bridator
+    ''' This is the read-only overload with a sign flag. Passing True returns the amount with its
     ''' sign reversed, so a stored 250.00 reads back as -250.00 and a stored -40.00 as 40.00.
     ''' Passing False returns the stored value.
     ''' </summary>

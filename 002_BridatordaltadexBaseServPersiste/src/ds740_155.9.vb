@@ -73,7 +73,7 @@ Partial Public Class ds740_155
 
         Public Property C_Res11_10() As Decimal
             Get
-                ' This getter and bridator signed overload below must both name C_Res11_10Column.
+                ' This getter and its signed overload below must both name C_Res11_10Column.
                 Return GetFieldDec(Me(dt740_155.C_Res11_10Column), dt740_155.C_Res11_10Column.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
@@ -372,7 +372,7 @@ Partial Public Class ds740_155
         End Property
 
         ''' <summary>
-        ''' This getter passes False, the same as the other plain getters, so bridator result matches
+        ''' This getter passes False, the same as the other plain getters, so its result matches
         ''' a signed read that passes False.
         ''' </summary>
         Public Property C_Ded15_11() As Decimal

@@ -10,9 +10,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
 ''' <summary>
-''' Typed DataSet that holds the single table "740_156". When serialized, it rebuilds bridator schema
+''' Typed DataSet that holds the single table "740_156". When serialized, it rebuilds its schema
 ''' from an XML schema stored under the "XmlSchema" entry, and the rows follow through the base
-''' serialization data. DebuggerStepThrough makes the debugger step over this class and bridator members
+''' serialization data. DebuggerStepThrough makes the debugger step over this class and its members
 ''' unless that setting is changed.
 ''' </summary>
 <System.Serializable(),  _
@@ -28,7 +28,7 @@ Public Class ds740_156
     Private dt740_156 As _740_156DataTable
 
     ''' <summary>
-    ''' Fresh, empty instance: builds the typed table with all bridator columns and bridator key constraint in
+    ''' Fresh, empty instance: builds the typed table with all its columns and its key constraint in
     ''' code.
     ''' </summary>
     Public Sub New()
@@ -57,8 +57,8 @@ Public Class ds740_156
             ' accessors never see.
             If Not (ds.Tables("740_156") Is Nothing) Then
                 ' The typed table must be in Tables before Merge. Merge then fills this instance
-                ' and does not create an untyped table with the same name. The table gets only bridator
-                ' name from this constructor; bridator columns come from Merge.
+                ' and does not create an untyped table with the same name. The table gets only its
+                ' name from this constructor; its columns come from Merge.
                 Me.Tables.Add(New _740_156DataTable(ds.Tables("740_156")))
             End If
 
@@ -83,7 +83,7 @@ Public Class ds740_156
     End Sub
 
     ''' <summary>
-    ''' Re-reads the typed table reference and bridator column references by name. Call it whenever the
+    ''' Re-reads the typed table reference and its column references by name. Call it whenever the
     ''' Tables collection has been filled from outside InitClass, as after Merge or Clone.
     ''' </summary>
     Friend Sub InitVars()
@@ -161,7 +161,7 @@ Public Class ds740_156
 
     ''' <summary>
     ''' The base Clone copies schema only, not rows. The clone's cached references have to be
-    ''' re-read from bridator own Tables collection.
+    ''' re-read from its own Tables collection.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim ds As ds740_156 = CType(MyBase.Clone(), ds740_156)
@@ -257,7 +257,7 @@ Public Class ds740_156
         Private dcSys_NumDic As DataColumn
 
         ''' <summary>
-        ''' Constructor used when the dataset builds bridator layout in code. InitClass runs before the
+        ''' Constructor used when the dataset builds its layout in code. InitClass runs before the
         ''' base settings below are assigned.
         ''' </summary>
         Friend Sub New()
@@ -275,7 +275,7 @@ Public Class ds740_156
 
         ''' <summary>
         ''' Constructor used on the deserialization path. Only the argument's TableName is taken.
-        ''' Bridator columns, constraints and rows are not copied, and InitClass does not run, so the
+        ''' Its columns, constraints and rows are not copied, and InitClass does not run, so the
         ''' table starts with no columns.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -291,7 +291,7 @@ Public Class ds740_156
 
         ''' <summary>
         ''' Binds each cached field to the column of the same name. DataColumnCollection returns
-        ''' Nothing for a name it does not hold, so a renamed column leaves bridator field Nothing
+        ''' Nothing for a name it does not hold, so a renamed column leaves its field Nothing
         ''' without raising an error here.
         ''' </summary>
         Friend Sub InitVars()
@@ -407,7 +407,7 @@ Public Class ds740_156
             Me.dcChiavePadreCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(Me.dcChiavePadreCustom)
             ' Third marked key column, at most 3 characters. Together with the two above it, it
-            ' locates a record under bridator parent; the full key adds Sys_NumArc and Sys_Identity.
+            ' locates a record under its parent; the full key adds Sys_NumArc and Sys_Identity.
             Me.dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", True)
@@ -1063,7 +1063,7 @@ Public Class ds740_156
 
         ''' <summary>
         ''' Positional access into Rows. An index outside 0 to Count - 1 throws. A row returned here
-        ''' can be in the Deleted state, and reading bridator properties then throws.
+        ''' can be in the Deleted state, and reading its properties then throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_156Row
             Get
@@ -1077,7 +1077,7 @@ Public Class ds740_156
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim dt As _740_156DataTable = CType(MyBase.Clone(), _740_156DataTable)
-            ' Re-reads the cached column fields from the clone's own Columns collection, so bridator
+            ' Re-reads the cached column fields from the clone's own Columns collection, so its
             ' accessors and rows do not use this table's columns.
             dt.InitVars()
             Return dt
@@ -1154,7 +1154,7 @@ Public Class ds740_156
     Public Class _740_156Row
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         ''' <summary>
-        ''' The owning table, kept so the properties can reach bridator cached columns without a cast on
+        ''' The owning table, kept so the properties can reach its cached columns without a cast on
         ''' each access.
         ''' </summary>
         Private dt740_156 As _740_156DataTable

@@ -33,7 +33,7 @@ Public Class ds740_157
             If Not ds.Tables("740_157") Is Nothing Then
                 ' The typed table is added before Merge so that Merge fills this _740_157DataTable
                 ' and does not create a plain DataTable with the same name. This constructor of
-                ' the typed table adds no columns of bridator own.
+                ' the typed table adds no columns of its own.
                 MyBase.Tables.Add(New _740_157DataTable(ds.Tables("740_157")))
             End If
 
@@ -168,7 +168,7 @@ Public Class ds740_157
         End Sub
 
         ''' <summary>
-        ''' Rebinds every column field by name. A column absent from a merged schema leaves bridator
+        ''' Rebinds every column field by name. A column absent from a merged schema leaves its
         ''' field Nothing, and the matching row property then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -433,7 +433,7 @@ Public Class ds740_157
         Private dt740_157 As _740_157DataTable
 
         ''' <summary>
-        ''' Caches the owning typed table once. Every property reads bridator columns from it, so the row
+        ''' Caches the owning typed table once. Every property reads its columns from it, so the row
         ''' must belong to a _740_157DataTable.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -1,6 +1,6 @@
 Imports Bridator.Framework.Base.Serv_DefBase
 ''' <summary>
-''' Typed data set with the single table 740_163. A new instance builds bridator schema in code. A
+''' Typed data set with the single table 740_163. A new instance builds its schema in code. A
 ''' deserialized one rebuilds it from the schema text stored under "XmlSchema". EnforceConstraints
 ''' starts True, so the primary key and the non-null Sys_NumDic are checked on every add.
 ''' </summary>
@@ -140,7 +140,7 @@ Public Class ds740_163
 #End Region
 
 	''' <summary>
-	''' Copies the schema without rows. InitVars is re-run on the copy so bridator _740_163 property
+	''' Copies the schema without rows. InitVars is re-run on the copy so its _740_163 property
 	''' points at the copy's own table.
 	''' </summary>
 	Public Overrides Function Clone() As DataSet
@@ -153,7 +153,7 @@ Public Class ds740_163
 #Region "Tabelle"
 
 	''' <summary>
-	''' Typed table "740_163". Bridator column fields are created by InitClass for a new instance, or
+	''' Typed table "740_163". Its column fields are created by InitClass for a new instance, or
 	''' found by name in InitVars after a merge or Clone. Every row property reads and writes
 	''' through them.
 	''' </summary>
@@ -266,7 +266,7 @@ Public Class ds740_163
 
 		''' <summary>
 		''' The name must stay "740_163". The data set finds the table by that string in InitVars
-		''' and in bridator deserialization constructor.
+		''' and in its deserialization constructor.
 		''' </summary>
 		Friend Sub New()
 			MyBase.New("740_163")
@@ -300,7 +300,7 @@ Public Class ds740_163
 
 		''' <summary>
 		''' Binds each field to the column of the same name. The collection returns Nothing for an
-		''' unknown name. A schema lacking a column therefore leaves bridator field Nothing, and the
+		''' unknown name. A schema lacking a column therefore leaves its field Nothing, and the
 		''' matching row property fails only when it is used. The names here must match those given
 		''' in InitClass.
 		''' </summary>
@@ -1310,7 +1310,7 @@ Public Class ds740_163
 
 		''' <summary>
 		''' Copies the schema only. InitVars then rebinds the copy's column fields to the copy's own
-		''' columns by name, so bridator row properties do not reach columns of the source table.
+		''' columns by name, so its row properties do not reach columns of the source table.
 		''' </summary>
 		Public Overrides Function Clone() As DataTable
 			Dim cln As _740_163DataTable = CType(MyBase.Clone, _740_163DataTable)
@@ -1320,7 +1320,7 @@ Public Class ds740_163
 
 		''' <summary>
 		''' The new row is detached: it is not in Rows until Add_740_163Row, yet Sys_Identity
-		''' already holds bridator number. Discarding the row does not give that number back.
+		''' already holds its number. Discarding the row does not give that number back.
 		''' </summary>
 		Public Function New_740_163Row() As _740_163Row
 			Return CType(NewRow, _740_163Row)

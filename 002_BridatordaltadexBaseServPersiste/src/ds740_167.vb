@@ -49,7 +49,7 @@ Public Class ds740_167
             ' the typed table lacks is added rather than dropped.
             Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' InitVars must run after the merge. The typed table was created without columns
-            ' (bridator DataTable constructor skips InitClass), so bridator column fields are bound only
+            ' (its DataTable constructor skips InitClass), so its column fields are bound only
             ' here.
             InitVars()
         Else
@@ -152,7 +152,7 @@ Public Class ds740_167
         End Sub
 
         ''' <summary>
-        ''' Looks columns up by name. A column absent from the table leaves bridator field Nothing,
+        ''' Looks columns up by name. A column absent from the table leaves its field Nothing,
         ''' and the matching row property will then fail.
         ''' </summary>
         Friend Sub InitVars()
@@ -182,7 +182,7 @@ Public Class ds740_167
 
         ''' <summary>
         ''' MaxLength on string columns is enforced by ADO.NET. Assigning a longer value raises
-        ''' ArgumentException, e.g. a 12-character P56_ParIva against bridator limit of 11.
+        ''' ArgumentException, e.g. a 12-character P56_ParIva against its limit of 11.
         ''' </summary>
         Private Sub InitClass()
             dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, MappingType.Element)
@@ -512,7 +512,7 @@ Public Class ds740_167
         Private dt740_167 As _740_167DataTable
 
         ''' <summary>
-        ''' Caches the typed table so the properties below can reach bridator column objects. The
+        ''' Caches the typed table so the properties below can reach its column objects. The
         ''' row's columns must already be bound by InitVars.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -628,7 +628,7 @@ Public Class ds740_167
             Set(ByVal Value As String)
                 ' Same substring test on strings. The four-space entry, matching MaxLength 4,
                 ' lets a blank year through. A rejected value is reported by message box and
-                ' the field keeps bridator old value.
+                ' the field keeps its old value.
                 If "    |2019|2020|2021|2022|2023|2024".Contains(Value.ToString) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore " + _
                     "ammesso nel combo associato alla colonna P56_Anno2 " + _

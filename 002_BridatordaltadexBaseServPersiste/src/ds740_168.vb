@@ -46,7 +46,7 @@ Public Class ds740_168
             Me.InitClass()
         End If
 
-        ' Runs after both branches so it acts on a data set that already has bridator table.
+        ' Runs after both branches so it acts on a data set that already has its table.
         Me.GetSerializationData(info, context)
     End Sub
 
@@ -417,7 +417,7 @@ Public Class ds740_168
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
 
-            ' The row keeps bridator table at construction. Every property below reads and writes
+            ' The row keeps its table at construction. Every property below reads and writes
             ' through this field's column objects.
             dt740_168 = DirectCast(Me.Table, _740_168DataTable)
 

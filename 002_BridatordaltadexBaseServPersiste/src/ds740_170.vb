@@ -352,7 +352,7 @@ Public Class ds740_170
         End Function
 
         ''' <summary>
-        ''' The row is detached until it is passed to Add_740_170Row. Bridator Sys_Identity is
+        ''' The row is detached until it is passed to Add_740_170Row. Its Sys_Identity is
         ''' already taken at this point.
         ''' </summary>
         Public Function New_740_170Row() As _740_170Row
@@ -400,7 +400,7 @@ Public Class ds740_170
 
 
         ''' <summary>
-        ''' The builder has already attached the row to bridator table. The typed table is cached
+        ''' The builder has already attached the row to its table. The typed table is cached
         ''' here so each accessor avoids the cast.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

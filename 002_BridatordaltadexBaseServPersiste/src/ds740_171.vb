@@ -26,7 +26,7 @@ Public Class ds740_171
 
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' The schema-only copy gives the empty table bridator columns and constraints, and must run
+            ' The schema-only copy gives the empty table its columns and constraints, and must run
             ' before InitVars binds the column fields by name.
             Me.Merge(ds, False, Data.MissingSchemaAction.Add)
             Call InitVars()
@@ -81,7 +81,7 @@ Public Class ds740_171
     End Property
     Public Overrides Function Clone() As Data.DataSet
         Dim cln As ds740_171 = CType(MyBase.Clone, ds740_171)
-        ' The copy must point bridator typed field at bridator own table, not the one copied from.
+        ' The copy must point its typed field at its own table, not the one copied from.
         Call cln.InitVars()
         Return cln
     End Function
@@ -104,7 +104,7 @@ Public Class ds740_171
 
         ''' <summary>
         ''' Used when deserializing, so it does not build columns. They arrive later through Merge,
-        ''' and bridator column fields stay Nothing until InitVars runs.
+        ''' and its column fields stay Nothing until InitVars runs.
         ''' </summary>
         Friend Sub New(table As Data.DataTable)
             MyBase.New(table.TableName)
@@ -119,7 +119,7 @@ Public Class ds740_171
         End Sub
 
         ''' <summary>
-        ''' A column missing from the table leaves bridator field Nothing, and the matching row property
+        ''' A column missing from the table leaves its field Nothing, and the matching row property
         ''' then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -284,7 +284,7 @@ Public Class ds740_171
 
         Friend Sub New(rb As Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Cached once, because every property below reads bridator column through this table.
+            ' Cached once, because every property below reads its column through this table.
             dt740_171 = CType(Me.Table, _740_171DataTable)
         End Sub
 

@@ -28,7 +28,7 @@ Public Class ds740_172
 
             If (Not (_ds.Tables("740_172")) Is Nothing) Then
                 ' The typed table is created empty here, because the table-based constructor
-                ' copies only the name. Bridator columns come from the Merge below. It must be added
+                ' copies only the name. Its columns come from the Merge below. It must be added
                 ' before the Merge so the merged schema lands in this typed table rather than in a
                 ' plain one.
                 Tables.Add(New _740_172DataTable(_ds.Tables("740_172")))
@@ -165,7 +165,7 @@ Public Class ds740_172
 
         Friend Sub InitVars()
             ' Columns are looked up by name, so these strings must match the ones used in
-            ' InitClass. A name absent from the schema leaves bridator field Nothing, and the matching
+            ' InitClass. A name absent from the schema leaves its field Nothing, and the matching
             ' row property then fails when used.
             dcFLAG = MyBase.Columns("FLAG")
             dcChiavePadre = MyBase.Columns("ChiavePadre")
@@ -257,7 +257,7 @@ Public Class ds740_172
             MyBase.Columns.Add(dcSys_UserNumber)
 
             ' The final True makes these five columns the primary key, in this order. That order
-            ' is the one FindByKey must pass bridator values in. As a primary key the five columns also
+            ' is the one FindByKey must pass its values in. As a primary key the five columns also
             ' stop accepting nulls, so Sys_ProcessId and Sys_UserNumber must be set before a row
             ' is added. While EnforceConstraints is True, a second row with the same five values
             ' is rejected with a ConstraintException.
@@ -387,7 +387,7 @@ Public Class ds740_172
 
         Public Sub Remove_740_172Row(ByVal row As _740_172Row)
             ' Rows.Remove takes the row out of the table outright instead of marking it Deleted.
-            ' Bridator removal is therefore not among the table's pending changes.
+            ' Its removal is therefore not among the table's pending changes.
             MyBase.Rows.Remove(row)
         End Sub
 
@@ -425,7 +425,7 @@ Public Class ds740_172
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.new(rb)
-            ' The owning table is cached so every property reads bridator column from it.
+            ' The owning table is cached so every property reads its column from it.
             Me.dt740_172 = CType(Me.Table, _740_172DataTable)
 
         End Sub

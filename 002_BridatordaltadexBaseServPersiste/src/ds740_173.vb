@@ -179,7 +179,7 @@ Option Explicit On
 
 		Private Sub InitClass()
 			dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
-			' Each string column's MaxLength caps bridator length, and ADO.NET rejects any longer
+			' Each string column's MaxLength caps its length, and ADO.NET rejects any longer
 			' value when it is set.
 			dcFLAG.MaxLength = 1
 			MyBase.Columns.Add(dcFLAG)
@@ -327,7 +327,7 @@ Option Explicit On
 			End Get
 		End Property
 		Public Overrides Function Clone() As System.Data.DataTable
-			' The clone needs bridator own column fields bound to bridator own columns, so InitVars
+			' The clone needs its own column fields bound to its own columns, so InitVars
 			' rebinds them.
 			Dim cln As _740_173DataTable = CType(MyBase.Clone, _740_173DataTable)
 
@@ -337,7 +337,7 @@ Option Explicit On
 		End Function
 
 		''' <summary>
-		''' The new row is detached and gets bridator Sys_Identity value here. It joins the table and
+		''' The new row is detached and gets its Sys_Identity value here. It joins the table and
 		''' is checked against the unique key only in Add_740_173Row.
 		''' </summary>
 		Public Function New_740_173Row() As _740_173Row
@@ -401,7 +401,7 @@ Option Explicit On
 		Private dt740_173 As _740_173DataTable
 
 		''' <summary>
-		''' The typed table is cached once so that every property reaches bridator column through it.
+		''' The typed table is cached once so that every property reaches its column through it.
 		''' The row must be created by this table type for the cast to succeed.
 		''' </summary>
 		Friend Sub New(ByVal rb As System.Data.DataRowBuilder)

@@ -378,7 +378,7 @@ Public Class ds740_175
         Private dt740_175 As _740_175DataTable
 
         ''' <summary>
-        ''' The typed table is cached once, so every property reads bridator column objects from the
+        ''' The typed table is cached once, so every property reads its column objects from the
         ''' table that built the row.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -66,7 +66,7 @@ Public Class ds740_176
 	
     Private Overloads Sub InitClass()
         Me.DataSetName = "ds740_176"
-        ' Constraints are enforced from the start, so a duplicate key is rejected as soon as bridator
+        ' Constraints are enforced from the start, so a duplicate key is rejected as soon as its
         ' row is added.
         Me.EnforceConstraints = True
 
@@ -114,7 +114,7 @@ Public Class ds740_176
     End Function
 	
     ''' <summary>
-    ''' Typed table with fourteen columns. It can be created either with bridator columns (InitClass) or
+    ''' Typed table with fourteen columns. It can be created either with its columns (InitClass) or
     ''' empty, to be filled by Merge and then bound with InitVars.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>  _
@@ -152,7 +152,7 @@ Public Class ds740_176
         End Sub
 
         ''' <summary>
-        ''' This constructor does not call InitClass, so it adds no columns. Bridator metadata
+        ''' This constructor does not call InitClass, so it adds no columns. Its metadata
         ''' assignments must stay identical to those in the parameterless constructor.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -244,7 +244,7 @@ Public Class ds740_176
 
             Columns.Add(dcSys_NumDic)
             ' The unique constraint is also the primary key (True) over five columns. FindByKey
-            ' must pass bridator values in this same order. Because Sys_Identity is part of it, rows
+            ' must pass its values in this same order. Because Sys_Identity is part of it, rows
             ' that share the other four values are still distinct.
             Constraints.Add(New UniqueConstraint("Uqc740_176", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True))
 
@@ -406,7 +406,7 @@ Public Class ds740_176
 		
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once, because every accessor below reads bridator column
+            ' The owning table is cached once, because every accessor below reads its column
             ' fields through it.
             Me.dt740_176 = CType(Table, _740_176DataTable)
         End Sub

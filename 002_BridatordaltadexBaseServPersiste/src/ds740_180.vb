@@ -3,7 +3,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 ''' <summary>
 ''' Typed dataset holding the single table 740_180. The Serializable attribute and the protected
 ''' constructor below let it cross runtime serialization. DebuggerStepThrough makes Step Into
-''' skip bridator members.
+''' skip its members.
 ''' </summary>
 <Serializable(),
  System.Diagnostics.DebuggerStepThrough()>
@@ -15,7 +15,7 @@ Public Class ds740_180
 
 
     ''' <summary>
-    ''' Builds the dataset with bridator fixed layout when it is created in code.
+    ''' Builds the dataset with its fixed layout when it is created in code.
     ''' </summary>
     Sub New()
         InitClass()
@@ -37,7 +37,7 @@ Public Class ds740_180
             ' If the schema has no table named 740_180, no typed table is added and the
             ' _740_180 property later returns Nothing.
             If dtstemp.Tables("740_180") IsNot Nothing Then
-                ' The typed table is created empty, under the schema table's name only. Bridator
+                ' The typed table is created empty, under the schema table's name only. Its
                 ' columns come from the Merge below, not from this constructor.
                 Me.Tables.Add(New _740_180DataTable(dtstemp.Tables("740_180")))
             End If
@@ -130,7 +130,7 @@ Public Class ds740_180
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The clone holds bridator own table instances. InitVars rebinds dt740_180 and bridator column
+        ' The clone holds its own table instances. InitVars rebinds dt740_180 and its column
         ' fields, by name, to the tables the clone actually holds.
         Dim cln As ds740_180 = CType(MyBase.Clone, ds740_180)
         cln.InitVars()
@@ -223,7 +223,7 @@ Public Class ds740_180
 
         <System.Diagnostics.DebuggerStepThrough()> _
         Friend Sub InitVars()
-            ' Looks each column up by name. A name missing from the table leaves bridator field
+            ' Looks each column up by name. A name missing from the table leaves its field
             ' Nothing, and the matching row property fails on first use.
             Me.dcFLAG = Columns("FLAG")
             Me.dcChiavePadre = Columns("ChiavePadre")
@@ -297,7 +297,7 @@ Public Class ds740_180
             Me.dcChiaveMov.MaxLength = 4
             Me.dcChiaveMov.ExtendedProperties.Add("PK", True)
             Columns.Add(Me.dcChiaveMov)
-            ' The amount columns keep AllowDBNull at bridator default of True and have no default
+            ' The amount columns keep AllowDBNull at its default of True and have no default
             ' value, so a new row holds DBNull in each of them until it is set.
             Me.dcSpeCod8 = New DataColumn("SpeCod8", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(Me.dcSpeCod8)
@@ -403,7 +403,7 @@ Public Class ds740_180
 
         ''' <summary>
         ''' Returns the fields bound in InitClass or InitVars. They are Nothing if the table was
-        ''' built with the name-only constructor and InitVars was not called after bridator columns
+        ''' built with the name-only constructor and InitVars was not called after its columns
         ''' were added.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
@@ -747,7 +747,7 @@ Public Class ds740_180
         End Property
 
         ''' <summary>
-        ''' Can return a row in the Deleted state; reading bridator fields then throws
+        ''' Can return a row in the Deleted state; reading its fields then throws
         ''' DeletedRowInaccessibleException.
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As _740_180Row
@@ -758,7 +758,7 @@ Public Class ds740_180
         End Property
 
         ''' <summary>
-        ''' The cloned table needs bridator column fields rebound by name to bridator own columns; without
+        ''' The cloned table needs its column fields rebound by name to its own columns; without
         ''' InitVars they would not refer to the clone's columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -845,7 +845,7 @@ Public Class ds740_180
         Private dt740_180 As _740_180DataTable
 
         ''' <summary>
-        ''' Caches the owning table so that each property reaches bridator column through the typed
+        ''' Caches the owning table so that each property reaches its column through the typed
         ''' table rather than by looking it up by name.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

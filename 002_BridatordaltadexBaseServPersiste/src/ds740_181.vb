@@ -140,7 +140,7 @@ Public Class ds740_181
 
 
     ''' <summary>
-    ''' Builds the typed shell without InitClass. Bridator columns arrive later through the Merge in the
+    ''' Builds the typed shell without InitClass. Its columns arrive later through the Merge in the
     ''' serialization constructor, and the column fields stay Nothing until InitVars runs.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -386,7 +386,7 @@ Public Class ds740_181
     Private dt740_181 As _740_181DataTable
 
     ''' <summary>
-    ''' The owning table is cached once here, and every property reads bridator columns through it.
+    ''' The owning table is cached once here, and every property reads its columns through it.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)

@@ -5,7 +5,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed data set holding the single table "740_182", with at most one row per ChiavePadre.
-''' DebuggerStepThrough makes the debugger step over bridator members.
+''' DebuggerStepThrough makes the debugger step over its members.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
 Public Class ds740_182
@@ -20,7 +20,7 @@ Public Class ds740_182
 	End Sub
 	''' <summary>
 	''' Deserialization path. The table is rebuilt from the "XmlSchema" string rather than by
-	''' InitClass, so bridator columns, key and constraint come only from that schema. When the entry
+	''' InitClass, so its columns, key and constraint come only from that schema. When the entry
 	''' holds Nothing, the set is built fresh by InitClass instead. GetValue throws
 	''' SerializationException if the entry is missing altogether.
 	''' </summary>
@@ -189,7 +189,7 @@ Public Class ds740_182
 		''' <summary>
 		''' Binds each field to the column of that name. The string indexer of
 		''' DataColumnCollection returns Nothing for a missing name. A column absent from the
-		''' schema therefore leaves bridator field Nothing, and the matching row property fails when
+		''' schema therefore leaves its field Nothing, and the matching row property fails when
 		''' used.
 		''' </summary>
 		Friend Sub InitVars()
@@ -549,7 +549,7 @@ Public Class ds740_182
 			End Get
 		End Property
 		''' <summary>
-		''' Same reason as the set's Clone: the clone's column fields are rebound by name to bridator
+		''' Same reason as the set's Clone: the clone's column fields are rebound by name to its
 		''' own columns rather than left pointing at the source table's.
 		''' </summary>
 		Public Overrides Function Clone() As DataTable
@@ -604,7 +604,7 @@ Public Class ds740_182
 		Inherits DataRowBase
 		Private dt740_182 As _740_182DataTable
 		''' <summary>
-		''' The owning table is cached once. Every property reads bridator column fields, so those
+		''' The owning table is cached once. Every property reads its column fields, so those
 		''' must already be bound by InitClass or InitVars.
 		''' </summary>
 		Friend Sub New(ByVal rb As DataRowBuilder)

@@ -9,7 +9,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed DataSet with the single table "740_183". DebuggerStepThrough makes the debugger step over
-''' bridator code.
+''' its code.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> Public Class ds740_183
     Inherits DataSetBase
@@ -24,7 +24,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     '--------------------------------------------------------------------------------------------
     Public Sub New()
         MyBase.New()
-        ' Builds the table, bridator columns and the key constraint in code.
+        ' Builds the table, its columns and the key constraint in code.
         InitClass()
     End Sub
 
@@ -41,14 +41,14 @@ Imports Bridator.Framework.Base.Serv_DefBase
             ' leaves the cached table field as Nothing, and the _740_183 property returns Nothing.
             If ds.Tables("740_183") Is Nothing = False Then
                 ' The copy constructor below takes only the table name, so this table starts with
-                ' no columns. Bridator columns arrive from the Merge two steps later.
+                ' no columns. Its columns arrive from the Merge two steps later.
                 Me.Tables.Add(New _740_183DataTable(ds.Tables("740_183")))
             End If
             ' Name and constraint enforcement come from the stored schema, not the defaults that
             ' InitClass sets.
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' The schema-only DataSet holds no rows, so this Merge only adds bridator columns and
+            ' The schema-only DataSet holds no rows, so this Merge only adds its columns and
             ' constraints to the tables already registered. MissingSchemaAction.Add is what
             ' creates the columns in the empty typed table added above.
             Me.Merge(ds, False, MissingSchemaAction.Add)
@@ -84,7 +84,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         MyBase.EnforceConstraints = True
 
         ' The parameterless table constructor builds all columns and the key constraint through
-        ' bridator own InitClass.
+        ' its own InitClass.
         Me.dt740_183 = New _740_183DataTable()
         Me.Tables.Add(Me.dt740_183)
     End Sub
@@ -217,7 +217,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         '--------------------------------------------------------------------------------------------
         Friend Sub InitVars()
             ' Every column is looked up by the exact name used in InitClass, so a rename must be
-            ' made in both places. A name missing from Columns leaves bridator field as Nothing, and
+            ' made in both places. A name missing from Columns leaves its field as Nothing, and
             ' the matching row property then fails when it indexes the row.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")
@@ -655,7 +655,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Inherits DataRowBase
 
         ''' <summary>
-        ''' Cached table reference; every property below reads bridator columns through it.
+        ''' Cached table reference; every property below reads its columns through it.
         ''' </summary>
         Private dt740_183 As _740_183DataTable
 

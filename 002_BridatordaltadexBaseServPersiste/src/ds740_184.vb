@@ -21,11 +21,11 @@ Public Class ds740_184
                 Me.Tables.Add(New _740_184DataTable(ds.Tables("740_184")))
             End If
             Me.DataSetName = ds.DataSetName
-            ' The schema's own setting is taken over before merging bridator content.
+            ' The schema's own setting is taken over before merging its content.
             Me.EnforceConstraints = ds.EnforceConstraints
             ' Merge with MissingSchemaAction.Add brings in any tables and columns from the schema
             ' that are not present yet. This is how the table added above, which starts with no
-            ' columns, gets bridator columns.
+            ' columns, gets its columns.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' InitVars must run after the merge, because it binds fields by name to the tables and
             ' columns that now exist in this data set.
@@ -306,7 +306,7 @@ Public Class ds740_184
     Private dt740_184 As _740_184DataTable
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator table once, and every property reads columns through that table's
+            ' The row caches its table once, and every property reads columns through that table's
             ' fields. Those fields must be bound by InitClass or InitVars before any property is
             ' used.
             dt740_184 = CType(Me.Table, _740_184DataTable)

@@ -43,7 +43,7 @@ Partial Public Class ds740_187
 		  Me.Columns.Add(Me.dcFlagEdit)
 
 		  ' The "PK" entry in ExtendedProperties is free-form metadata that ADO.NET does not act
-		  ' on. Both the key and bridator uniqueness come from the constraint added at the end of this
+		  ' on. Both the key and its uniqueness come from the constraint added at the end of this
 		  ' method.
 		  Me.dcChiavePadre = New System.Data.DataColumn("ChiavePadre", GetType(System.String), Nothing, System.Data.MappingType.Element)
 		  Me.dcChiavePadre.MaxLength = 4
@@ -590,7 +590,7 @@ Partial Public Class ds740_187
 		  Me.dcSys_Identity.AllowDBNull = false
 		  Me.dcSys_Identity.AutoIncrement = true
 		  ' With seed 1 and step 1, the first three rows made by NewRow in a fresh table get 1, 2
-		  ' and 3. Deleting a row does not give bridator number back.
+		  ' and 3. Deleting a row does not give its number back.
 		  Me.dcSys_Identity.AutoIncrementSeed = 1
 		  Me.dcSys_Identity.AutoIncrementStep = 1
 		  Me.Columns.Add(Me.dcSys_Identity)
@@ -603,10 +603,10 @@ Partial Public Class ds740_187
 
 
         ' Makes ChiavePadre, ChiaveCustom and Sys_NumArc together the table's primary key, so
-        ' Rows.Find takes bridator values in that order. Being primary-key columns, all three also
+        ' Rows.Find takes its values in that order. Being primary-key columns, all three also
         ' refuse DBNull, so a row missing any part of the key fails on Rows.Add. A second row with
         ' the same three values raises ConstraintException. Unless CaseSensitive is turned on for
-        ' the table or bridator DataSet, key values that differ only in letter case count as the same.
+        ' the table or its DataSet, key values that differ only in letter case count as the same.
         ' This line must stay after the Columns.Add of all three columns, because a constraint on
         ' columns not yet in the table is refused.
         Me.Constraints.Add(New System.Data.UniqueConstraint("Uqc740_187", new System.Data.DataColumn() {Me.dcChiavePadre,Me.dcChiaveCustom,Me.dcSys_NumArc} , True))

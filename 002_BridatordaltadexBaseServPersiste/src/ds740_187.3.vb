@@ -108,7 +108,7 @@ Partial Public Class ds740_187
          End Property
            ''' <summary>
            ''' The N1_ to N4_ blocks hold the same set of columns for each of four co-holders.
-           ''' Anything added to one block needs bridator twin in the other three, in both the table
+           ''' Anything added to one block needs its twin in the other three, in both the table
            ''' and the row.
            ''' </summary>
            Public ReadOnly Property N1_CodAnaColumn() As DataColumn
@@ -751,7 +751,7 @@ Partial Public Class ds740_187
              Public ReadOnly Property Count() As Integer
                  Get
                      ' DataRowCollection.Count includes rows marked Deleted but not yet
-                     ' accepted. Indexing such a row through Item succeeds, but reading bridator
+                     ' accepted. Indexing such a row through Item succeeds, but reading its
                      ' fields throws until changes are accepted or rejected.
                      Return Rows.Count
                  End Get
@@ -770,9 +770,9 @@ Partial Public Class ds740_187
                  ' this class, so the cast succeeds.
                  Dim obj As _740_187DataTable = CType(MyBase.Clone, _740_187DataTable)
                  ' InitVars runs on the copy before it is returned, so the copy is set up for
-                 ' bridator own columns and not left with the source table's.
+                 ' its own columns and not left with the source table's.
                  obj.InitVars()
-                 ' The caller gets an empty table with the same columns and key, ready for bridator
+                 ' The caller gets an empty table with the same columns and key, ready for its
                  ' own rows.
                  Return obj
              End Function
@@ -800,7 +800,7 @@ Partial Public Class ds740_187
 
          Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
              ' The enumerator yields DataRow items straight from Rows, deleted ones included.
-             ' Adding or removing rows while enumerating makes the enumerator throw on bridator next
+             ' Adding or removing rows while enumerating makes the enumerator throw on its next
              ' move.
              Return Rows.GetEnumerator
          End Function
@@ -912,7 +912,7 @@ Partial Public Class ds740_187
        End Property
 
             ''' <summary>
-            ''' Calcolo is the only column in this row whose setter checks bridator value before
+            ''' Calcolo is the only column in this row whose setter checks its value before
             ''' storing it.
             ''' </summary>
             Property Calcolo() As Short
@@ -930,7 +930,7 @@ Partial Public Class ds740_187
          ' without a user interface will block here.
          MsgBox (String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_187", Value.ToString()))
          ' Leaving here keeps the stored Calcolo unchanged, so after a refused assignment the
-         ' field still holds bridator previous value.
+         ' field still holds its previous value.
          Exit Property
       End If
                 ' Reached only for 0 or 1.

@@ -241,7 +241,7 @@ Partial Public Class ds740_187
         End Property
 
         ''' <summary>
-        ''' This is the only setter in the class that screens bridator input before writing.
+        ''' This is the only setter in the class that screens its input before writing.
         ''' </summary>
         Public Property N1_Sesso() As String
             Get
@@ -314,7 +314,7 @@ Partial Public Class ds740_187
 
         ''' <summary>
         ''' The domicile fields follow the same pattern as the residence fields and are not copied
-        ''' from them. Each must be set on bridator own.
+        ''' from them. Each must be set on its own.
         ''' </summary>
         Public Property N1_CodComD() As String
             Get

@@ -68,7 +68,7 @@ Partial Public Class ds740_187
 
         ''' <summary>
         ''' The text fields from here on are passed to SetField as received, with no length or
-        ''' format check in this class. Only N3_Sesso filters bridator input.
+        ''' format check in this class. Only N3_Sesso filters its input.
         ''' </summary>
         Public Property N3_CodAna() As String
             Get

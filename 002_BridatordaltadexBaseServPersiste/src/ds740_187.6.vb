@@ -158,7 +158,7 @@ Public Class ds740_188
         Private dt740_188 As _740_188DataTable
 
         ''' <summary>
-        ''' The row keeps bridator typed table so that every property can reach the column objects
+        ''' The row keeps its typed table so that every property can reach the column objects
         ''' without casting.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -339,7 +339,7 @@ Public Class ds740_188
             Me.Columns.Add(dcFLAG)
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(String), vbNullString, MappingType.Element)
             dcChiavePadre.MaxLength = 4
-            ' Flags the column as a key column in bridator extended properties. The same three
+            ' Flags the column as a key column in its extended properties. The same three
             ' keys, plus process and user, make up the unique constraint below.
             dcChiavePadre.ExtendedProperties.Add("PK", True)
             Me.Columns.Add(dcChiavePadre)
@@ -516,7 +516,7 @@ Public Class ds740_188
     End Property
 
     ''' <summary>
-    ''' Same reason as the table Clone: the copy's table field has to be rebound to bridator own
+    ''' Same reason as the table Clone: the copy's table field has to be rebound to its own
     ''' table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet

@@ -36,7 +36,7 @@ Public Class ds740_189
             Dim ds As DataSet
             ds = New System.Data.DataSet()
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' The typed table built here takes only the table name from the schema table. Bridator
+            ' The typed table built here takes only the table name from the schema table. Its
             ' columns and key arrive through the Merge below, with MissingSchemaAction.Add.
             If Not (ds.Tables("740_189") Is Nothing) Then
                 Tables.Add(New _740_189DataTable(ds.Tables("740_189")))
@@ -56,7 +56,7 @@ Public Class ds740_189
             InitClass()
         End If
 
-        ' This runs after the table exists and bridator fields are bound, so whatever it reads lands in
+        ' This runs after the table exists and its fields are bound, so whatever it reads lands in
         ' the typed table.
         MyBase.GetSerializationData(info, context)
 
@@ -76,7 +76,7 @@ Public Class ds740_189
     End Sub
 
     ''' <summary>
-    ''' Builds the empty set with bridator single typed table. With EnforceConstraints on, a duplicate or
+    ''' Builds the empty set with its single typed table. With EnforceConstraints on, a duplicate or
     ''' null key throws as soon as a row is added.
     ''' </summary>
     Private Sub InitClass()
@@ -204,7 +204,7 @@ Public Class ds740_189
         End Sub
 
         ''' <summary>
-        ''' Looks each column up by name. A missing column leaves bridator field Nothing, and the
+        ''' Looks each column up by name. A missing column leaves its field Nothing, and the
         ''' matching row property then fails.
         ''' </summary>
         Friend Sub InitVars()

@@ -20,7 +20,7 @@ Public Class ds740_193 : Inherits DataSetBase
 			Dim ds As New DataSet()
 			ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 			If (ds.Tables("740_193") IsNot Nothing) Then
-				' The typed table made from an existing table copies only bridator name and has no
+				' The typed table made from an existing table copies only its name and has no
 				' columns yet. The Merge below adds them.
 				MyBase.Tables.Add(New _740_193DataTable(ds.Tables("740_193")))
 			End If
@@ -230,7 +230,7 @@ Public Class ds740_193 : Inherits DataSetBase
 			dcP80AmmDetr50 = New DataColumn("P80AmmDetr50", GetType(Long), Nothing, MappingType.Element)
 			MyBase.Columns.Add(dcP80AmmDetr50)
 			' Numbered per table instance. The first new row gets 1, the next 2, and so on.
-			' This column is not part of the key, so it does not identify a row on bridator own.
+			' This column is not part of the key, so it does not identify a row on its own.
 			dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, MappingType.Element)
 			dcSys_Identity.AllowDBNull = False
 			dcSys_Identity.AutoIncrement = True

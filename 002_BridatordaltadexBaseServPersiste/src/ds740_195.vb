@@ -353,7 +353,7 @@ Public Class ds740_195
 
         Public Function FindByKey(ByVal ChiavePadreDic As String, ByVal ChiavePadreCustom As String, ByVal ChiaveCustom As String, ByVal ChiaveMov As String, ByVal Sys_NumArc As String) As _740_195Row
             ' Rows.Find depends on the primary key set in InitClass. The values must follow
-            ' bridator column order: ChiavePadreDic, ChiavePadreCustom, ChiaveCustom, ChiaveMov,
+            ' its column order: ChiavePadreDic, ChiavePadreCustom, ChiaveCustom, ChiaveMov,
             ' Sys_NumArc. It returns Nothing when no row matches.
             Return CType(MyBase.Rows.Find(New Object() {ChiavePadreDic, ChiavePadreCustom, ChiaveCustom, ChiaveMov, Sys_NumArc}), _740_195Row)
         End Function
@@ -369,7 +369,7 @@ Public Class ds740_195
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator owning table as the typed table. A row built for any other
+            ' The row caches its owning table as the typed table. A row built for any other
             ' table type fails this cast with InvalidCastException.
             Me.dt740_195 = CType(Me.Table, ds740_195._740_195DataTable)
         End Sub
@@ -609,14 +609,14 @@ Public Class ds740_195
         Else
             InitClass()
         End If
-        ' Row data is read here, after the typed table and bridator columns are in place, so loaded
+        ' Row data is read here, after the typed table and its columns are in place, so loaded
         ' rows become _740_195Row instances.
         MyBase.GetSerializationData(info, context)
     End Sub
 
     Friend Sub InitVars()
         dt740_195 = CType(MyBase.Tables("740_195"), _740_195DataTable)
-        ' The table can be absent after deserialization, so bridator column fields are rebound only
+        ' The table can be absent after deserialization, so its column fields are rebound only
         ' when it exists.
         If Not dt740_195 Is Nothing Then dt740_195.InitVars()
     End Sub

@@ -592,7 +592,7 @@ Partial Public Class ds740_196
 
     ' override delle funzioni della collection
     Public Overrides Function Clone() As DataTable
-      ' The base Clone copies the schema into a new instance of this class. Bridator column fields are
+      ' The base Clone copies the schema into a new instance of this class. Its column fields are
       ' not yet set up.
       Dim cln As _740_196DataTable = CType(MyBase.Clone, _740_196DataTable)
       ' InitVars sets up the clone's own column fields before it is returned. Without this call,
@@ -682,7 +682,7 @@ Partial Public Class ds740_196
 #Region " field property "
     Public Property FLAG() As String
       Get
-        ' Reads and writes go through the column's name as well as bridator value, so the base helpers
+        ' Reads and writes go through the column's name as well as its value, so the base helpers
         ' can name the column in their own handling.
         Return GetFieldString(Me(Me.dt740_196.FLAGColumn), Me.dt740_196.FLAGColumn.ColumnName)
       End Get
@@ -796,7 +796,7 @@ Partial Public Class ds740_196
     End Property
     ''' <summary>
     ''' This is the same read as the parameterless OnereDic, which passes False for bolNegative.
-    ''' Pass True to ask GetFieldDec for bridator negative handling.
+    ''' Pass True to ask GetFieldDec for its negative handling.
     ''' </summary>
     Public ReadOnly Property OnereDic(ByVal bolNegative As Boolean) As Decimal
       Get

@@ -151,7 +151,7 @@ Partial Public Class ds740_196
 
         ''' <summary>
         ''' The percentage is stored as given. This row neither derives it from RettaFiglio nor
-        ''' checks bridator range.
+        ''' checks its range.
         ''' </summary>
         Public Property PercRettaFiglio As Decimal
             Get
@@ -248,7 +248,7 @@ Partial Public Class ds740_196
                 ' two are accepted. Values such as 10 or -1 fail.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A refused value is neither stored nor raised as an exception. The user sees
-                    ' a modal box and the column keeps bridator previous content, so a caller that
+                    ' a modal box and the column keeps its previous content, so a caller that
                     ' needs to know whether the write took effect must read the property back.
                     ' Because the box is shown from inside the setter, assigning an invalid value
                     ' from a path with no user present still blocks on it.

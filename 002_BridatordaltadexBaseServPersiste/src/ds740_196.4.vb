@@ -98,7 +98,7 @@ Partial Public Class ds740_196
                 ' gives "10", which is not in "0|1", and -1 gives "-1", which is also rejected.
                 If Not "0|1".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P8CalcTotInt della tabella 740_196", Value.ToString), MsgBoxStyle.OkOnly)
-                    ' On a rejected value the user sees a modal box and the field keeps bridator
+                    ' On a rejected value the user sees a modal box and the field keeps its
                     ' previous value. The caller gets no exception and no return flag, so it must
                     ' read the property back to see whether the write took effect.
                     Return
@@ -251,7 +251,7 @@ Partial Public Class ds740_196
             End Get
             Set(ByVal Value As Int16)
                 ' This list matches P8CalcTotInt. The P8B fields repeat the P8 fields for the
-                ' second loan, so a change to the options of one should be made to bridator twin too.
+                ' second loan, so a change to the options of one should be made to its twin too.
                 If Not "0|1".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P8BCalcTotInt della tabella 740_196", Value.ToString), MsgBoxStyle.OkOnly)
                     Return

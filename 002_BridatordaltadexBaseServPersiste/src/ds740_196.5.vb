@@ -188,7 +188,7 @@ Partial Public Class ds740_196
 
         ''' <summary>
         ''' Rate held as Decimal, so fractional values are kept exactly rather than rounded. Nothing
-        ''' here limits bridator range.
+        ''' here limits its range.
         ''' </summary>
         Public Property P10BAli() As Decimal
             Get
@@ -244,7 +244,7 @@ Partial Public Class ds740_196
 
         ''' <summary>
         ''' Count field held as Short. Like CalcP10B it is read with no sign flag, but unlike
-        ''' CalcP10B bridator setter takes any Short without a list check.
+        ''' CalcP10B its setter takes any Short without a list check.
         ''' </summary>
         Public Property P10_NumIns() As Short
             Get

@@ -104,7 +104,7 @@ Partial Public Class ds740_196
 
 #Region " Campo di tipo FISSO NUMERICO, senza cifre decimali "
         ''' <summary>
-        ''' This field is Long and read through GetFieldlong, while bridator neighbours are Decimal. With
+        ''' This field is Long and read through GetFieldlong, while its neighbours are Decimal. With
         ''' Option Strict Off, assigning a Decimal here converts implicitly with banker's rounding:
         ''' 2.5 becomes 2 and 3.5 becomes 4.
         ''' </summary>
@@ -154,7 +154,7 @@ Partial Public Class ds740_196
                 ' is refused.
                 If Not "0|1|2".Contains(Value.ToString()) Then
                     ' A refused value is only reported in a message box. No exception is raised
-                    ' and the column keeps bridator previous value, so a caller cannot tell from the
+                    ' and the column keeps its previous value, so a caller cannot tell from the
                     ' property that the write was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Provenienza della tabella 740_196", Value.ToString()))
                 Else

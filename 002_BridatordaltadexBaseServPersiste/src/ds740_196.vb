@@ -158,7 +158,7 @@ dcChiaveCustom.ExtendedProperties.Add("PK", True)
             dcAliquota = New DataColumn("Aliquota", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcAliquota)
 
-            ' TotaleSpesa_2 to _5, each with bridator Aliquota, repeat the TotaleSpesa/Aliquota pair
+            ' TotaleSpesa_2 to _5, each with its Aliquota, repeat the TotaleSpesa/Aliquota pair
             ' with the same types: an Int64 amount followed by a Decimal rate.
             dcTotaleSpesa_2 = New DataColumn("TotaleSpesa_2", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcTotaleSpesa_2)
@@ -501,7 +501,7 @@ dcChiaveCustom.ExtendedProperties.Add("PK", True)
             dcSys_Identity.AllowDBNull = False
             ' Values come from this DataTable instance, not from a database. The first row created
             ' gets 1 and each later one gets the previous value plus 1. A removed row does not
-            ' give bridator number back.
+            ' give its number back.
             dcSys_Identity.AutoIncrement = True
             dcSys_Identity.AutoIncrementSeed = 1
             dcSys_Identity.AutoIncrementStep = 1
@@ -528,7 +528,7 @@ dcChiaveCustom.ExtendedProperties.Add("PK", True)
         ''' <summary>
         ''' Returns the same DataColumn instance that InitClass added to this table, so it can index
         ''' a row of this table directly instead of using the column name. Each property below does
-        ''' the same for bridator own column.
+        ''' the same for its own column.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get

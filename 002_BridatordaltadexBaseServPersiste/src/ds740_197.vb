@@ -124,7 +124,7 @@ Imports System.Xml
         ' The base Clone copies structure but no rows and creates an instance of the same runtime
         ' type, which is why this cast holds.
         Dim cln As ds740_197 = CType(MyBase.Clone, ds740_197)
-        ' Points dt740_197 and bridator column fields at the clone's own table, so the clone does not
+        ' Points dt740_197 and its column fields at the clone's own table, so the clone does not
         ' work through the source's objects.
         cln.InitVars
         Return cln
@@ -200,7 +200,7 @@ Imports System.Xml
 
             ''' <summary>
             ''' Rebinds each column field, by name, to the columns already in the table. A name the
-            ''' table lacks leaves bridator field Nothing.
+            ''' table lacks leaves its field Nothing.
             ''' </summary>
             Friend Sub InitVars()
                 dcFLAG = MyBase.Columns("FLAG")
@@ -328,7 +328,7 @@ Imports System.Xml
                 ' rejected with NoNullAllowedException.
                 dcSys_NumDic.AllowDBNull = False
                 MyBase.Columns.Add(dcSys_NumDic)
-                ' Passing True makes this the table's primary key. Bridator five columns become
+                ' Passing True makes this the table's primary key. Its five columns become
                 ' non-null and unique as a set. These are not the columns flagged "PK" above, and
                 ' FindByKey follows this constraint, not the flags. While constraints are
                 ' enforced, adding or editing a row that repeats all five values throws

@@ -81,7 +81,7 @@ Public Class ds740_198
     End Function
     
     ''' <summary>
-    ''' Matches the exact runtime type only, so a table of a derived type is not returned for bridator
+    ''' Matches the exact runtime type only, so a table of a derived type is not returned for its
     ''' base type. Returns Nothing when no table matches. If objtype does not derive from
     ''' DataTableBase, the conversion of the found table throws InvalidCastException.
     ''' </summary>
@@ -100,7 +100,7 @@ Public Class ds740_198
     End Property
     
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        ' The base clone does not carry over the cached field. InitVars points the clone at bridator
+        ' The base clone does not carry over the cached field. InitVars points the clone at its
         ' own table, so it does not keep a reference to this set's table.
         Dim cln As ds740_198 = CType(MyBase.Clone,ds740_198)
         cln.InitVars

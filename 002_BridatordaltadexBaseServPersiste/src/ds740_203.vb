@@ -306,7 +306,7 @@ Imports System.Runtime.Serialization
     End Function
 
     Public Function FindByKey(ByVal ChiavePadre As System.String, ByVal ChiaveCustom As System.String, ByVal ChiaveMov As System.String, ByVal Sys_ProcessId As System.Int32, ByVal Sys_UserNumber As System.Int32) As _740_203Row
-      ' Rows.Find relies on the primary key set in InitClass and takes values in bridator column order.
+      ' Rows.Find relies on the primary key set in InitClass and takes values in its column order.
       ' It returns Nothing when no row matches.
       Return CType(Me.Rows.Find(New Object() {ChiavePadre, ChiaveCustom, ChiaveMov, Sys_ProcessId, Sys_UserNumber}), _740_203Row)
     End Function
@@ -325,7 +325,7 @@ Imports System.Runtime.Serialization
 
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' The table is cached once so every accessor can reach bridator column objects.
+      ' The table is cached once so every accessor can reach its column objects.
       Me.dt740_203 = CType(Me.Table, _740_203DataTable)
     End Sub
 

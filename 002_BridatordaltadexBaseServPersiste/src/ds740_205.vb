@@ -404,7 +404,7 @@ Public Class ds740_205
 #Region " Constructors "
 		Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
-			' The row keeps bridator owning typed table so each accessor can reach that table's
+			' The row keeps its owning typed table so each accessor can reach that table's
 			' column fields.
 			dt740_205 = CType(Me.Table, _740_205DataTable)
 		End Sub

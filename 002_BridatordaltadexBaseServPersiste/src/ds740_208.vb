@@ -184,7 +184,7 @@ Public Class ds740_208
 
         '--- INIZIALIZZA I CAMPO PRIVATI DELLA TABELLA
         Friend Sub InitVars()
-            ' Columns are looked up by name; a column absent from the table leaves bridator field
+            ' Columns are looked up by name; a column absent from the table leaves its field
             ' Nothing, and the matching row property then fails when used.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")
@@ -445,7 +445,7 @@ Public Class ds740_208
         '--- COSTRUTTORE
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator table for bridator lifetime; every property below reads bridator columns
+            ' The row keeps its table for its lifetime; every property below reads its columns
             ' through this field.
             dt740_208 = CType(MyBase.Table, _740_208DataTable)
         End Sub
@@ -454,7 +454,7 @@ Public Class ds740_208
         '--- VALORI DI COLONNA DELLA RIGA
         Public Property FLAG() As String
             Get
-                ' Every accessor passes both the column and bridator name to the base class, so
+                ' Every accessor passes both the column and its name to the base class, so
                 ' renaming a column only needs the InitClass definition changed.
                 Return MyBase.GetFieldString(MyBase.Item(dt740_208.FLAGColumn), dt740_208.FLAGColumn.ColumnName)
             End Get

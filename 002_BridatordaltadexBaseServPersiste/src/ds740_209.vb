@@ -39,7 +39,7 @@ Public Class ds740_209
       ' Earlier, every column field would stay Nothing.
       InitVars()
     Else
-      ' No schema was serialized, so the table is built with bridator default columns.
+      ' No schema was serialized, so the table is built with its default columns.
       InitClass()
     End If
     ' Runs last so the serialized rows load into the table built above.
@@ -97,7 +97,7 @@ Public Class ds740_209
   End Property
 
   ''' <summary>
-  ''' InitVars rebinds the cached table and bridator column fields by name to the tables the clone
+  ''' InitVars rebinds the cached table and its column fields by name to the tables the clone
   ''' actually holds.
   ''' </summary>
   Public Overrides Function Clone() As DataSet
@@ -155,7 +155,7 @@ Public Class ds740_209
     End Sub
 
     ''' <summary>
-    ''' Columns are bound by name, and a missing name leaves bridator field Nothing. Any row property
+    ''' Columns are bound by name, and a missing name leaves its field Nothing. Any row property
     ''' on that column would then fail.
     ''' </summary>
     Friend Sub InitVars()
@@ -462,7 +462,7 @@ Public Class ds740_209
     End Function
 
     ''' <summary>
-    ''' FindByKey relies on the primary key made by Uqc740_209, and bridator arguments must follow the
+    ''' FindByKey relies on the primary key made by Uqc740_209, and its arguments must follow the
     ''' same seven-column order as UqcKey0. It returns Nothing when no row matches.
     ''' </summary>
     Public Function FindByKey(ByVal ChiavePadreDic As String, ByVal ChiavePadreCustom As String, ByVal ChiaveFiglioCustom As String, ByVal ChiaveFiglioMov As String, ByVal ChiaveCustom As String, ByVal ChiaveMov As String, ByVal Sys_NumArc As String) As _740_209Row
@@ -479,7 +479,7 @@ Public Class ds740_209
 
     ''' <summary>
     ''' The table is cached once because a row never moves to another table. Every property reads
-    ''' bridator column through this field.
+    ''' its column through this field.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)

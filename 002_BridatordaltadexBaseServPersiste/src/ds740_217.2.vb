@@ -12,7 +12,7 @@ Partial Public Class ds740_217
         ''' assigned only here.
         ''' </summary>
         Private Sub InitClass()
-            ' MappingType.Element writes each column as bridator own child element when the DataSet is
+            ' MappingType.Element writes each column as its own child element when the DataSet is
             ' serialized to XML, so these column names are also the element names. MaxLength is
             ' checked on assignment: a FLAG value longer than one character raises an
             ' ArgumentException instead of being truncated.

@@ -749,14 +749,14 @@ Partial Public Class ds740_217
     ''' </summary>
     Public Overrides Function Clone() As DataTable
       Dim cln As _740_217DataTable = CType(MyBase.Clone(), _740_217DataTable)
-      ' The copy's column fields must be bound to bridator own DataColumn objects before it is used.
+      ' The copy's column fields must be bound to its own DataColumn objects before it is used.
       ' Every ...Column property and every row accessor reads through those fields, so keep this
       ' call whenever Clone is changed.
       cln.InitVars()
       Return cln
     End Function
     Public Function New_740_217Row() As _740_217Row
-      ' NewRow fills each field from bridator column default and returns a detached row. Until it is
+      ' NewRow fills each field from its column default and returns a detached row. Until it is
       ' passed to Add_740_217Row, it is not in Rows, not counted and not returned by FindByKey.
       Return CType(Me.NewRow(), _740_217Row)
     End Function
@@ -806,7 +806,7 @@ Partial Public Class ds740_217
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
       ' The owning table is cast and cached once, at construction, and every accessor below
-      ' finds bridator column through this field. The constructor is Friend, so code outside this
+      ' finds its column through this field. The constructor is Friend, so code outside this
       ' assembly cannot build rows directly; here it is reached from NewRowFromBuilder, which is
       ' why Me.Table is always a _740_217DataTable.
       Me.dt740_217 = CType(Me.Table, _740_217DataTable)
@@ -863,7 +863,7 @@ Partial Public Class ds740_217
       End Set
     End Property
     ''' <summary>
-    ''' VB overloads the property by bridator parameter list, so this read-only form lets the caller
+    ''' VB overloads the property by its parameter list, so this read-only form lets the caller
     ''' choose bolNegative for the same column. AliEroLib, AliEroSpe, AliEroMus and AliEroCos
     ''' follow the same pair of one read-write property without parameters and one read-only
     ''' property with bolNegative.

@@ -8,7 +8,7 @@ Partial Public Class ds740_217
         ''' whose getter always reads with negative amounts not allowed. The second is a read-only
         ''' overload with the same name that takes the flag from the caller. Across the pair, the
         ''' same column object is named six times: three times as the item key and three times for
-        ''' bridator name. When a pair is copied to add a column, all six must change together. Otherwise
+        ''' its name. When a pair is copied to add a column, all six must change together. Otherwise
         ''' a value could be read from one column and written to, or reported under, another.
         ''' </summary>
         Public Property E_LimDetMed As Decimal
@@ -34,7 +34,7 @@ Partial Public Class ds740_217
         Public ReadOnly Property E_LimDetMed(bolNegative As Boolean) As Decimal
             Get
                 ' The flag is passed to GetFieldDec unchanged. This overload adds no sign handling
-                ' of bridator own, and it has no setter, so writes always go through the plain
+                ' of its own, and it has no setter, so writes always go through the plain
                 ' property.
                 Return MyBase.GetFieldDec(MyBase.Item(dt740_217.E_LimDetMedColumn), dt740_217.E_LimDetMedColumn.ColumnName, bolNegative)
             End Get

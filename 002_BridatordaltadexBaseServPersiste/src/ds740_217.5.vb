@@ -61,7 +61,7 @@ Partial Public Class ds740_217
 #Region "Campi della riga: E_ImpTerGiovani"
 
         ''' <summary>
-        ''' When a field is added or renamed, all three column references in bridator region must name
+        ''' When a field is added or renamed, all three column references in its region must name
         ''' the same column. If one is left over from a copied region, the setter writes one cell
         ''' while the getters read another.
         ''' </summary>

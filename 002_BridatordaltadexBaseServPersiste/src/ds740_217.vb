@@ -45,7 +45,7 @@ Partial Public Class ds740_217
             Me.InitClass()
         End If
 
-        ' Runs on both branches, after the table and bridator columns exist, so the serialized rows
+        ' Runs on both branches, after the table and its columns exist, so the serialized rows
         ' have columns to land in.
         Me.GetSerializationData(info, context)
 
@@ -91,7 +91,7 @@ Partial Public Class ds740_217
     ''' <summary>
     ''' objtype should be a type derived from DataTableBase, because the match is returned as
     ''' one. The comparison is on the exact runtime type, so an instance of a derived table type
-    ''' is not found by bridator base type. Returns the first match, or Nothing when no table has
+    ''' is not found by its base type. Returns the first match, or Nothing when no table has
     ''' that type.
     ''' </summary>
     Public Function GetTabellaByType(objtype As System.Type) As DataTableBase
@@ -116,11 +116,11 @@ Partial Public Class ds740_217
 
     Public Overrides Function Clone() As System.Data.DataSet
         ' The base clone copies the schema into a new ds740_217. That copy's dt740_217 field
-        ' must be re-read from bridator own Tables collection, so InitVars runs on it before it is
+        ' must be re-read from its own Tables collection, so InitVars runs on it before it is
         ' returned.
         Dim _newds As ds740_217 = CType(MyBase.Clone(), ds740_217)
         _newds.InitVars()
-        ' The caller receives a dataset with the same schema and no rows, with bridator typed table
+        ' The caller receives a dataset with the same schema and no rows, with its typed table
         ' field already bound.
         Return _newds
     End Function
@@ -313,7 +313,7 @@ Partial Public Class ds740_217
         End Sub
 
         ''' <summary>
-        ''' Binds each field by bridator schema column name. DataColumnCollection.Item(String)
+        ''' Binds each field by its schema column name. DataColumnCollection.Item(String)
         ''' returns Nothing for a name it cannot find instead of throwing. A renamed or dropped
         ''' column therefore only shows up later, as a NullReferenceException wherever that
         ''' field is used.

@@ -61,11 +61,11 @@ Public Class ds740_218
             ' as in InitClass. A deserialized instance can therefore have constraint checking
             ' switched off, and duplicate or missing keys are then not rejected on add.
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' MissingSchemaAction.Add is what gives the column-less typed table bridator columns and
+            ' MissingSchemaAction.Add is what gives the column-less typed table its columns and
             ' constraints. With Ignore the table would stay empty of columns, and InitVars would
             ' leave every column field Nothing.
             Me.Merge(ds, False, MissingSchemaAction.Add)
-            ' Rebinds the cached table and bridator column fields now that the merge has created the
+            ' Rebinds the cached table and its column fields now that the merge has created the
             ' columns.
             InitVars()
         Else
@@ -79,7 +79,7 @@ Public Class ds740_218
     End Sub
 
     ''' <summary>
-    ''' Rebinds the cached table and bridator column fields by name. It must run after any step that
+    ''' Rebinds the cached table and its column fields by name. It must run after any step that
     ''' builds or replaces the tables outside InitClass, as deserialization and Clone do. The CType
     ''' throws an InvalidCastException if a table named "740_218" exists but is a plain DataTable.
     ''' </summary>
@@ -93,13 +93,13 @@ Public Class ds740_218
 
     ''' <summary>
     ''' Builds the schema in code under the name "ds740_218". Because constraints are enforced from
-    ''' the start, a duplicate or missing ChiavePadre is rejected as soon as the row is added or bridator
+    ''' the start, a duplicate or missing ChiavePadre is rejected as soon as the row is added or its
     ''' key changed.
     ''' </summary>
     Private Sub InitClass()
         Me.DataSetName = "ds740_218"
         Me.EnforceConstraints = True
-        ' The table's own constructor runs bridator InitClass and binds bridator column fields, so no
+        ' The table's own constructor runs its InitClass and binds its column fields, so no
         ' InitVars call is needed on this path.
         Me.dt740_218 = New _740_218DataTable()
         Me.Tables.Add(Me.dt740_218)
@@ -114,7 +114,7 @@ Public Class ds740_218
     End Function
 
     ''' <summary>
-    ''' The same applies to Relations; this dataset defines no relations of bridator own.
+    ''' The same applies to Relations; this dataset defines no relations of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -150,7 +150,7 @@ Public Class ds740_218
     ' 14092006
     Public Overrides Function Clone() As DataSet
         ' The base Clone copies the structure into a new instance of this type, without any rows.
-        ' InitVars then points the clone's cached table field and bridator column fields at the tables
+        ' InitVars then points the clone's cached table field and its column fields at the tables
         ' the clone actually holds.
         Dim objClone As ds740_218
         objClone = CType(MyBase.Clone, ds740_218)
@@ -171,7 +171,7 @@ Public Class ds740_218
 
         ''' <summary>
         ''' Each field caches one column of this table. A field is Nothing until InitVars has bound
-        ''' it, or when bridator column is missing from the schema, and the matching row property then
+        ''' it, or when its column is missing from the schema, and the matching row property then
         ''' fails when used.
         ''' </summary>
         Private dcFLAG As DataColumn
@@ -244,7 +244,7 @@ Public Class ds740_218
 
         ' inizializza le variabili di classe (colonne)
         Friend Sub InitVars()
-            ' Columns are bound by name. A renamed or missing column leaves bridator field Nothing
+            ' Columns are bound by name. A renamed or missing column leaves its field Nothing
             ' without any error here; the failure only shows when the row property is used.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")
@@ -384,7 +384,7 @@ Public Class ds740_218
             MyBase.Columns.Add(Me.dcSys_Identity)
 
             ' A unique constraint with isPrimaryKey True makes ChiavePadre the table's PrimaryKey
-            ' and sets bridator AllowDBNull to False. FindByKey depends on this key, because Rows.Find
+            ' and sets its AllowDBNull to False. FindByKey depends on this key, because Rows.Find
             ' throws a MissingPrimaryKeyException on a table without one. While constraints are
             ' enforced, adding a second row with key "001" throws a ConstraintException.
             Dim uk As UniqueConstraint
@@ -627,7 +627,7 @@ Public Class ds740_218
 
         ''' <summary>
         ''' index is the position in Rows, from 0 to Count - 1, and a value outside that range
-        ''' throws an IndexOutOfRangeException. A Deleted row keeps bridator position, but reading bridator
+        ''' throws an IndexOutOfRangeException. A Deleted row keeps its position, but reading its
         ''' values throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_218Row
@@ -698,7 +698,7 @@ Public Class ds740_218
 
 
         ''' <summary>
-        ''' Looks up a row by bridator primary key and returns Nothing when no row matches. String keys
+        ''' Looks up a row by its primary key and returns Nothing when no row matches. String keys
         ''' are compared according to the table's CaseSensitive setting, which is False by default,
         ''' so "ab1" and "AB1" find the same row.
         ''' </summary>
@@ -718,7 +718,7 @@ Public Class ds740_218
         Private dt740_218 As _740_218DataTable
 
         ''' <summary>
-        ''' The row caches bridator table at construction. All property accessors go through this
+        ''' The row caches its table at construction. All property accessors go through this
         ''' reference, so a row stays tied to the table that built it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

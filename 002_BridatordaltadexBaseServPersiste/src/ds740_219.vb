@@ -48,11 +48,11 @@ Public Class ds740_219
             MyBase.EnforceConstraints = ds.EnforceConstraints
             ' preserveChanges is False and MissingSchemaAction.Add lets the merge add every column
             ' of the received schema to the empty typed table. It also adds any other table in
-            ' that schema as a plain DataTable, which GetTabellaByType can then return only if bridator
+            ' that schema as a plain DataTable, which GetTabellaByType can then return only if its
             ' exact type is asked for.
             MyBase.Merge(ds, false, System.Data.MissingSchemaAction.Add)
             ' Must follow the Merge. Before the merge the typed table has no columns, so every
-            ' name lookup in the table's InitVars would leave bridator field as Nothing and each row
+            ' name lookup in the table's InitVars would leave its field as Nothing and each row
             ' accessor would then fail on ColumnName.
             Me.InitVars
         Else
@@ -96,7 +96,7 @@ Public Class ds740_219
     
     ''' <summary>
     ''' Same as for Tables: the relations are not written as a property, and this set defines none
-    ''' of bridator own.
+    ''' of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return false
@@ -117,7 +117,7 @@ Public Class ds740_219
             End If
         Next dt
         
-        ' Nothing means no table in Tables has exactly objtype as bridator type.
+        ' Nothing means no table in Tables has exactly objtype as its type.
         Return Nothing
     End Function
     
@@ -294,7 +294,7 @@ Public Class ds740_219
         End Sub
         
         ''' <summary>
-        ''' Rebinds every cached column field by column name. A name the table lacks leaves bridator
+        ''' Rebinds every cached column field by column name. A name the table lacks leaves its
         ''' field as Nothing, and the matching row property then throws when it reads ColumnName.
         ''' These strings must therefore stay identical to the names given in InitClass.
         ''' </summary>
@@ -867,7 +867,7 @@ Public Class ds740_219
         
         ''' <summary>
         ''' The new row is detached, and it is not counted, enumerated or key-checked until
-        ''' Add_740_219Row is called. Bridator Sys_Identity value is taken from the auto-increment
+        ''' Add_740_219Row is called. Its Sys_Identity value is taken from the auto-increment
         ''' counter already at this point, so a row made and never added still consumes a number.
         ''' </summary>
         Public Function New_740_219Row() As _740_219Row
@@ -1456,7 +1456,7 @@ Public Class ds740_219
         End Property
         
         ''' <summary>
-        ''' The Ini member of this group is spelled DetAltRed while bridator Fin and total members are
+        ''' The Ini member of this group is spelled DetAltRed while its Fin and total members are
         ''' spelled DedAltRed. The same holds for the N2 and N3 groups. Column name, field, InitVars
         ''' lookup and property must be renamed together, or the lookup leaves the field as Nothing.
         ''' </summary>

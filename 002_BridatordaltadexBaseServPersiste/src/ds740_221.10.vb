@@ -357,7 +357,7 @@ Partial Public Class ds740_221
                     ' exception and can tell the write was refused only by reading the
                     ' property back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna LD571_Codice della tabella 740_221", value.ToString))
-                    ' Leaving here skips the SetField call below, so the column keeps bridator
+                    ' Leaving here skips the SetField call below, so the column keeps its
                     ' previous value, including DBNull on a new row.
                     Exit Property
                 End If

@@ -128,7 +128,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' Relationship code for the first slot. Bridator allowed list is shorter than the one shared by
+        ''' Relationship code for the first slot. Its allowed list is shorter than the one shared by
         ''' F_Parent2 to F_Parent4.
         ''' </summary>
         Public Property F_Parent1() As String
@@ -146,7 +146,7 @@ Partial Public Class ds740_221
                 ' runs.
                 If "  |F1|1D".Contains(value.ToString) = False Then
 		            ' A rejected value only raises a modal message box. No exception reaches the
-		            ' caller and the column keeps bridator previous content, so the assignment has no
+		            ' caller and the column keeps its previous content, so the assignment has no
 		            ' effect on the row.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent1 della tabella 740_221", value.ToString))
 		        Else
@@ -291,7 +291,7 @@ Partial Public Class ds740_221
             Set
                 ' Single-letter codes are padded to two characters with a trailing space, matching
                 ' the blank pair at the start of the list. Because the test is a substring match,
-                ' a letter without bridator padding space passes as well.
+                ' a letter without its padding space passes as well.
                 If "  |F |A |FD|F1|1D".Contains(value.ToString) = False Then
 		            ' As in F_Parent1, a rejected value is only reported in a message box. The
 		            ' column is left as it was and the caller gets no exception.
@@ -420,7 +420,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' Relationship code for the third slot. Bridator allowed list and substring test are the same
+        ''' Relationship code for the third slot. Its allowed list and substring test are the same
         ''' as in F_Parent2 and F_Parent4.
         ''' </summary>
         Public Property F_Parent3() As String
@@ -561,7 +561,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' Relationship code for the fourth slot. Bridator list and substring test are the same as in
+        ''' Relationship code for the fourth slot. Its list and substring test are the same as in
         ''' F_Parent2 and F_Parent3.
         ''' </summary>
         Public Property F_Parent4() As String

@@ -53,7 +53,7 @@ Partial Public Class ds740_221
                 ' A single-letter code is padded with a trailing space, and the blank code is two
                 ' spaces.
                 If Not "  |F |A |FD|F1|1D".Contains(Value.ToString()) Then
-                    ' A rejected value only raises a message box. The cell keeps bridator previous
+                    ' A rejected value only raises a message box. The cell keeps its previous
                     ' value and no exception reaches the caller, so code that sets this property
                     ' cannot tell from the call whether the value was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent14 della tabella 740_221", Value.ToString()))

@@ -16,7 +16,7 @@ Partial Public Class ds740_221
         ''' </summary>
         Public Property NumMod059() As Short
             Get
-                ' The cell is found by bridator DataColumn object, not by name, so the lookup does not
+                ' The cell is found by its DataColumn object, not by name, so the lookup does not
                 ' depend on the column's name text. The name is passed separately as a plain
                 ' string. Both arguments must refer to the same column, or the helper gets one
                 ' cell together with another column's name.
@@ -32,7 +32,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' This count is kept apart from NumMod060Sintetico. Each count must be read and written
-        ''' through bridator own column in both the getter and the setter.
+        ''' through its own column in both the getter and the setter.
         ''' </summary>
         Public Property NumMod060() As Short
             Get
@@ -44,7 +44,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' This count has bridator own column, separate from NumMod060. Writing either one leaves the
+        ''' This count has its own column, separate from NumMod060. Writing either one leaves the
         ''' other unchanged, so a caller that needs both in step must set both.
         ''' </summary>
         Public Property NumMod060Sintetico() As Short
@@ -199,7 +199,7 @@ Partial Public Class ds740_221
         End Property
         ''' <summary>
         ''' This count is kept apart from NumMod072Sintetico. Each count must be read and written
-        ''' through bridator own column in both the getter and the setter.
+        ''' through its own column in both the getter and the setter.
         ''' </summary>
         Public Property NumMod072() As Short
             Get
@@ -210,7 +210,7 @@ Partial Public Class ds740_221
             End Set
         End Property
         ''' <summary>
-        ''' This count has bridator own column, separate from NumMod072. Writing either one leaves the
+        ''' This count has its own column, separate from NumMod072. Writing either one leaves the
         ''' other unchanged, so a caller that needs both in step must set both.
         ''' </summary>
         Public Property NumMod072Sintetico() As Short

@@ -83,7 +83,7 @@ Partial Public Class ds740_221
         
         ''' <summary>
         ''' TD893_TotImpon and TD899_TotImpon share a name suffix but are separate columns, and each
-        ''' accessor reads only bridator own. Swapping the column reference inside a With block would
+        ''' accessor reads only its own. Swapping the column reference inside a With block would
         ''' silently read or write the other amount.
         ''' </summary>
         Public Property TD893_TotImpon() As Decimal
@@ -470,7 +470,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' TD920_ImpSostRivTFR is a column of bridator own. Reading or writing it does not touch
+        ''' TD920_ImpSostRivTFR is a column of its own. Reading or writing it does not touch
         ''' TD911_RivTFR, even though the names overlap.
         ''' </summary>
         Public Property TD920_ImpSostRivTFR() As Decimal

@@ -22,7 +22,7 @@ Partial Public Class ds740_221
             Set
                 ' The current value is read as the first argument before the new one is stored, so
                 ' a setter on a deleted row fails the same way a getter does. In every accessor
-                ' the column object and bridator ColumnName must come from the same column; keep them
+                ' the column object and its ColumnName must come from the same column; keep them
                 ' paired when adding a field.
                 Me.SetField(Me(Me.dt740_221.TA53_ImponibileColumn), Value, Me.dt740_221.TA53_ImponibileColumn.ColumnName)
             End Set
@@ -355,7 +355,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' NumIns262 is declared after 263 and 264. The order of the properties does not matter,
-        ''' since each one finds bridator value through bridator column object, not through bridator position.
+        ''' since each one finds its value through its column object, not through its position.
         ''' </summary>
         Public Property NumIns262() As Short
             Get

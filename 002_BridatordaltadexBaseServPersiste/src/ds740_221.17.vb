@@ -51,7 +51,7 @@ Partial Public Class ds740_221
         Public Property StampataxZoom() As String
             Get
                 ' The layout declares a one-character bool, but the value is read and written as a
-                ' String. Nothing in this property limits bridator length or bridator allowed characters, so
+                ' String. Nothing in this property limits its length or its allowed characters, so
                 ' whatever the caller writes is passed on.
                 Return GetFieldString(Me(dt740_221.StampataxZoomColumn), dt740_221.StampataxZoomColumn.ColumnName)
             End Get
@@ -268,7 +268,7 @@ Partial Public Class ds740_221
                 ' value, including 10 and -1, is rejected.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A rejected value shows a modal message box and returns without writing. The
-                    ' row keeps bridator previous RipDati, and the caller gets no exception and no
+                    ' row keeps its previous RipDati, and the caller gets no exception and no
                     ' return signal. Because MsgBox is modal, the setter blocks until the box is
                     ' closed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna RipDati della tabella 740_221", value.ToString))

@@ -8,7 +8,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' Builds every column of the table in one pass, then adds the unique key. A column's
-        ''' ordinal is bridator position in this sequence, so inserting, removing or moving an Add shifts
+        ''' ordinal is its position in this sequence, so inserting, removing or moving an Add shifts
         ''' the ordinal of every later column. Code that reads rows by index rather than by name
         ''' then gets different data. Running this twice on the same table throws a
         ''' DuplicateNameException at the first Add, because every name is already in Columns. The
@@ -2355,7 +2355,7 @@ Partial Public Class ds740_221
             ' Sys_NumArc is the fourth column of the unique key added right after the last Add,
             ' and it is the only one of the four without the "PK" extended property. The
             ' constraint can only be built once all four columns belong to this table, so it has
-            ' to stay below the last Add. Bridator isPrimaryKey argument is True, so the key becomes
+            ' to stay below the last Add. Its isPrimaryKey argument is True, so the key becomes
             ' the table's PrimaryKey and makes ChiavePadre, ChiaveCustom, ChiaveMov and Sys_NumArc
             ' non-nullable. While constraints are enforced, a second row with the same four values
             ' raises a ConstraintException. Rows.Find takes the four values in that order.
@@ -2365,7 +2365,7 @@ Partial Public Class ds740_221
 
             ' The table numbers new rows itself: with seed 1 and step 1, three rows added one
             ' after another get 1, 2 and 3. Sys_Identity is not part of the unique key, and
-            ' AutoIncrement on bridator own enforces no uniqueness, so equal values are not rejected
+            ' AutoIncrement on its own enforces no uniqueness, so equal values are not rejected
             ' here. The column is an Integer, so the sequence cannot go past 2,147,483,647.
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, System.Data.MappingType.Element)
             dcSys_Identity.AllowDBNull = False
@@ -2374,7 +2374,7 @@ Partial Public Class ds740_221
             dcSys_Identity.AutoIncrementStep = 1
             Me.Columns.Add(dcSys_Identity)
 
-            ' Sys_NumDic rejects null but has no default value and no auto-increment, so bridator
+            ' Sys_NumDic rejects null but has no default value and no auto-increment, so its
             ' default stays DBNull. A row added without an explicit value fails with a
             ' NoNullAllowedException.
             dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(Integer), Nothing, System.Data.MappingType.Element)

@@ -6,7 +6,7 @@ Partial Public Class ds740_221
         Implements IEnumerable
 
         ''' <summary>
-        ''' Every accessor in this table returns bridator stored DataColumn object itself. DataColumn is
+        ''' Every accessor in this table returns its stored DataColumn object itself. DataColumn is
         ''' a reference type, so each call hands out the same instance and makes no copy. ReadOnly
         ''' only stops the field being replaced through the property. Setting Caption, AllowDBNull,
         ''' DefaultValue or MaxLength on the returned object changes the schema for every row and
@@ -243,7 +243,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' CodComRes, CodComFisPrec, CodComFusionePrec, CodComFisCorr and CodComFusioneCorr are
-        ''' five separate code columns, each kept beside bridator own Com and Pro columns where they
+        ''' five separate code columns, each kept beside its own Com and Pro columns where they
         ''' exist. A value written to one group is not copied to another.
         ''' </summary>
         Public ReadOnly Property CodComResColumn() As DataColumn
@@ -1495,7 +1495,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' Three columns end in TotRitSosp: LD483, LD500 and LD514. Each has bridator own accessor, and
+        ''' Three columns end in TotRitSosp: LD483, LD500 and LD514. Each has its own accessor, and
         ''' nothing here links them.
         ''' </summary>
         Public ReadOnly Property LD483_TotRitSospColumn() As DataColumn

@@ -1057,7 +1057,7 @@ Partial Public Class ds740_221
         End Function
 
         ''' <summary>
-        ''' Looks up one row by bridator full four-part key; partial keys are not supported, so every
+        ''' Looks up one row by its full four-part key; partial keys are not supported, so every
         ''' part must be given.
         ''' </summary>
         Public Function FindByKey(ByVal ChiavePadre As String, ByVal ChiaveCustom As String, ByVal ChiaveMov As String, ByVal Sys_NumArc As String) As _740_221Row
@@ -1081,7 +1081,7 @@ Partial Public Class ds740_221
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table once per row; every property below reaches bridator column
+            ' Caches the owning table once per row; every property below reaches its column
             ' through this field. Me.Table is set by the builder before this line runs. The cast
             ' succeeds only for rows built by a _740_221DataTable.
             Me.dt740_221 = CType(Me.Table, _740_221DataTable)

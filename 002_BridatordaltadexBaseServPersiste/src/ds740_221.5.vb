@@ -18,7 +18,7 @@ Partial Public Class ds740_221
             End Get
             Set
                 ' Every setter follows this pattern: current cell, new value, then column name.
-                ' SetField receives all three, so a change to bridator signature affects every property
+                ' SetField receives all three, so a change to its signature affects every property
                 ' of this row.
                 Me.SetField(Me(Me.dt740_221.CognomeRColumn), value, Me.dt740_221.CognomeRColumn.ColumnName)
             End Set

@@ -47,7 +47,7 @@ Partial Public Class ds740_221
         Public Property LD131_AccSosp() As Decimal
             Get
                 ' The column name passed to GetFieldDec comes from the column object rather than a
-                ' literal, so a renamed column still passes bridator current name.
+                ' literal, so a renamed column still passes its current name.
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD131_AccSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 ' False here is the only difference from the parameterized read. Changing it would
@@ -64,7 +64,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' VB allows a read-only overload, told apart by bridator parameter, next to the read-write
+        ''' VB allows a read-only overload, told apart by its parameter, next to the read-write
         ''' property; callers choose it by passing the flag, as in LD131_AccSosp(True). This
         ''' overload has no setter, so writes always go through the plain property.
         ''' </summary>
@@ -80,7 +80,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' This follows the same read and write-back pattern as LD131_AccSosp, on bridator own column.
+        ''' This follows the same read and write-back pattern as LD131_AccSosp, on its own column.
         ''' </summary>
         Public Property LD132_AccAddComSosp() As Decimal
             Get
@@ -107,7 +107,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' This follows the same pattern on bridator own column. Every line of a block must name the
+        ''' This follows the same pattern on its own column. Every line of a block must name the
         ''' same column, or the property reads one column and writes another.
         ''' </summary>
         Public Property LD133_AccCedSecSosp() As Decimal
@@ -399,7 +399,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' This follows the same pattern as the other amount fields, on bridator own column.
+        ''' This follows the same pattern as the other amount fields, on its own column.
         ''' </summary>
         Public Property LD165_ImpSost() As Decimal
             Get
@@ -426,7 +426,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' This follows the same pattern as the other amount fields, on bridator own column.
+        ''' This follows the same pattern as the other amount fields, on its own column.
         ''' </summary>
         Public Property LD166_CedSeccaLoc() As Decimal
             Get

@@ -27,7 +27,7 @@ Partial Public Class ds740_221
         ''' <summary>
         ''' This overload differs from the plain getter only in passing bolNegative through to
         ''' GetFieldDec unchanged. The same pair is repeated for every Decimal amount below, so a
-        ''' change to how one amount is read belongs in both members of bridator pair.
+        ''' change to how one amount is read belongs in both members of its pair.
         ''' </summary>
         Public ReadOnly Property LD327_IIAccCedSec(ByVal bolNegative As Boolean) As Decimal
             Get
@@ -261,7 +261,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' This is a Short read through GetFieldShort. Like LD328_RichMinAcc, it has no bolNegative
-        ''' overload. It lives in bridator own column, apart from LD374_TotDetr, and these accessors
+        ''' overload. It lives in its own column, apart from LD374_TotDetr, and these accessors
         ''' never write one when the other is set.
         ''' </summary>
         Public Property CalcTotDetr() As Short
@@ -274,7 +274,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' The total is read from bridator own column, not summed from the deduction and credit fields
+        ''' The total is read from its own column, not summed from the deduction and credit fields
         ''' above. Nothing in this class keeps it in step with them, so whoever sets those fields
         ''' has to update this one too.
         ''' </summary>
@@ -294,7 +294,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' The value is read from bridator own column like every other amount. No accessor here derives
+        ''' The value is read from its own column like every other amount. No accessor here derives
         ''' it from LD361_ImpLorda or LD374_TotDetr, so changing those leaves this value as it was.
         ''' </summary>
         Public Property LD375_ImpNetta() As Decimal

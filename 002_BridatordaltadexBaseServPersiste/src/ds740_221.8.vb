@@ -22,7 +22,7 @@ Partial Public Class ds740_221
         End Property
         ''' <summary>
         ''' This read-only overload passes bolNegative through to GetFieldDec. With True, the amount
-        ''' comes back with bridator sign reversed. Writes still go through the parameterless property.
+        ''' comes back with its sign reversed. Writes still go through the parameterless property.
         ''' Callers pick this overload by giving the argument, as in LD383_CompErog(True).
         ''' </summary>
         Public ReadOnly Property LD383_CompErog(bolNegative As Boolean) As Decimal
@@ -333,7 +333,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' This amount has only the read/write property, and bridator getter always passes False. A
+        ''' This amount has only the read/write property, and its getter always passes False. A
         ''' caller that needs the reversed sign has to negate the returned value itself.
         ''' </summary>
         Public Property LD457_LDPensOrfNoCI() As Decimal

@@ -40,7 +40,7 @@ Partial Public Class ds740_221
 
         ''' <summary>
         ''' Each amount comes as a pair: this settable property and a ReadOnly overload taking
-        ''' bolNegative. Visual Basic picks the overload by bridator argument, so LD459_AltriRed(True)
+        ''' bolNegative. Visual Basic picks the overload by its argument, so LD459_AltriRed(True)
         ''' reads and LD459_AltriRed = x writes.
         ''' </summary>
         Public Property LD459_AltriRed As Decimal
@@ -220,7 +220,7 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' Shares the LD474 number with LD474_ErogNat but binds bridator own column,
+        ''' Shares the LD474 number with LD474_ErogNat but binds its own column,
         ''' LD474_BenefitColumn. The numeric prefix is not unique in this row, so match columns by
         ''' the full name.
         ''' </summary>
@@ -290,8 +290,8 @@ Partial Public Class ds740_221
         End Property
 
         ''' <summary>
-        ''' Stored as bridator own column. No accessor in this row derives it from the other amounts, so
-        ''' it changes only through bridator setter.
+        ''' Stored as its own column. No accessor in this row derives it from the other amounts, so
+        ''' it changes only through its setter.
         ''' </summary>
         Public Property LD481_TotRedd As Decimal
             Get

@@ -5,7 +5,7 @@ Partial Public Class ds740_221
         Inherits Bridator.Framework.Base.Serv_DefBase.DataTableBase
 
         ''' <summary>
-        ''' Stores a reference to each column of this table in bridator dc field, looked up by column
+        ''' Stores a reference to each column of this table in its dc field, looked up by column
         ''' name. When no column has the given name, the DataColumnCollection name indexer returns
         ''' Nothing instead of throwing. A misspelled or renamed name here therefore compiles and
         ''' runs without error, and the problem only appears later as a NullReferenceException
@@ -43,7 +43,7 @@ Partial Public Class ds740_221
             Me.dcAggImpTelem = Me.Columns("AggImpTelem")
             Me.dcCodSede = Me.Columns("CodSede")
             ' CodFis, CodFisR, CodFisAna, LD641_CodFis, LA71_CodFis to LA73_CodFis and F_CodFis1
-            ' to F_CodFis15 are all separate columns, each with bridator own field. Assigning one of
+            ' to F_CodFis15 are all separate columns, each with its own field. Assigning one of
             ' them never changes another through these bindings.
             Me.dcCodFis = Me.Columns("CodFis")
             Me.dcCognome = Me.Columns("Cognome")
@@ -264,7 +264,7 @@ Partial Public Class ds740_221
             Me.dcLD473_CasiPar = Me.Columns("LD473_CasiPar")
             ' LD474 and LD475 each appear twice with different suffixes: LD474_ErogNat and
             ' LD474_Benefit, LD475_BonCarb and LD475_FigliCarico. These are four separate columns.
-            ' Code must use the full name or the matching field, because selecting a column by bridator
+            ' Code must use the full name or the matching field, because selecting a column by its
             ' numeric prefix alone can return the wrong one.
             Me.dcLD474_ErogNat = Me.Columns("LD474_ErogNat")
             Me.dcLD475_BonCarb = Me.Columns("LD475_BonCarb")
@@ -490,7 +490,7 @@ Partial Public Class ds740_221
             Me.dcLA71_CodFis = Me.Columns("LA71_CodFis")
             Me.dcLA72_CodFis = Me.Columns("LA72_CodFis")
             Me.dcLA73_CodFis = Me.Columns("LA73_CodFis")
-            ' CalcTipoOp and T_TipoOp are separate columns. Writing one through bridator field leaves
+            ' CalcTipoOp and T_TipoOp are separate columns. Writing one through its field leaves
             ' the other unchanged.
             Me.dcCalcTipoOp = Me.Columns("CalcTipoOp")
             ' The transmission columns follow a fixed pattern for LavDip, LavAut and LocBre. Each
@@ -543,8 +543,8 @@ Partial Public Class ds740_221
             Me.dcStaScheda = Me.Columns("StaScheda")
             ' DataVarCU, OraVarCU and SiglaOpVarCU are bound as three independent columns, and so
             ' are DataStaCU, OraStaCU and SiglaOpStaCU. The same applies to DatVar and OraVar.
-            ' Nothing in these bindings keeps a date, bridator time and bridator Sigla column in step, so
-            ' each one must be written on bridator own.
+            ' Nothing in these bindings keeps a date, its time and its Sigla column in step, so
+            ' each one must be written on its own.
             Me.dcDataVarCU = Me.Columns("DataVarCU")
             Me.dcOraVarCU = Me.Columns("OraVarCU")
             Me.dcSiglaOpVarCU = Me.Columns("SiglaOpVarCU")
@@ -553,7 +553,7 @@ Partial Public Class ds740_221
             Me.dcSiglaOpStaCU = Me.Columns("SiglaOpStaCU")
             ' The NumMod numbers are not in numeric order and have gaps, for example 050, 070, 074
             ' and 075 are absent. Only 054, 036, 060 and 072 have a Sintetico counterpart. Each
-            ' Sintetico column is separate from bridator plain column.
+            ' Sintetico column is separate from its plain column.
             Me.dcNumMod049 = Me.Columns("NumMod049")
             Me.dcNumMod051 = Me.Columns("NumMod051")
             Me.dcNumMod052 = Me.Columns("NumMod052")
@@ -633,7 +633,7 @@ Partial Public Class ds740_221
             Me.dcTD619_PremiTassOrd = Me.Columns("TD619_PremiTassOrd")
             Me.dcTD620_BenefitTuir = Me.Columns("TD620_BenefitTuir")
             ' The TDTot_ columns share suffixes with TD615 to TD620 and with several LD57x and
-            ' LD59x columns, but each one is stored on bridator own. No total is calculated when these
+            ' LD59x columns, but each one is stored on its own. No total is calculated when these
             ' columns are bound.
             Me.dcTDTot_PremiImpSos = Me.Columns("TDTot_PremiImpSos")
             Me.dcTDTot_Benefit = Me.Columns("TDTot_Benefit")

@@ -73,7 +73,7 @@ Public Class ds740_222
     End Sub
 
     ''' <summary>
-    ''' Builds the empty set with bridator one typed table. EnforceConstraints True makes duplicate or
+    ''' Builds the empty set with its one typed table. EnforceConstraints True makes duplicate or
     ''' null ChiavePadre values fail as soon as rows are added.
     ''' </summary>
     Private Sub InitClass()
@@ -100,7 +100,7 @@ Public Class ds740_222
     End Function
 
     ''' <summary>
-    ''' Finds a table in this set by bridator exact type.
+    ''' Finds a table in this set by its exact type.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
         For Each objtabella As System.Data.DataTable In Me.Tables
@@ -277,7 +277,7 @@ Public Class ds740_222
         End Sub
         ''' <summary>
         ''' Binds each field to the column of the same name. A column missing from the table leaves
-        ''' bridator field Nothing, and the row properties for that column then fail.
+        ''' its field Nothing, and the row properties for that column then fail.
         ''' </summary>
         Friend Sub InitVars()
             dcFLAG = MyBase.Columns("FLAG")
@@ -396,7 +396,7 @@ Public Class ds740_222
             MyBase.Columns.Add(dcFlagEdit)
             dcChiavePadre = New System.Data.DataColumn("ChiavePadre", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' At most 3 characters. Assigning a longer string raises an ArgumentException, and the
-            ' row keeps bridator previous key.
+            ' row keeps its previous key.
             dcChiavePadre.MaxLength = 3
             ' This extended property is only a marker on the column. Uniqueness and non-null are
             ' enforced by the constraint added at the end of InitClass.
@@ -1153,7 +1153,7 @@ Public Class ds740_222
         Default Public ReadOnly Property Item(ByVal index As Integer) As _740_222Row
             Get
                 ' Index must be between 0 and Count minus 1, or the Rows collection throws. A row
-                ' marked Deleted is returned like any other, but reading bridator fields throws.
+                ' marked Deleted is returned like any other, but reading its fields throws.
                 Return CType(MyBase.Rows(index), _740_222Row)
             End Get
         End Property
@@ -1161,7 +1161,7 @@ Public Class ds740_222
         Public Overrides Function Clone() As System.Data.DataTable
             Dim cln As _740_222DataTable = CType(MyBase.Clone, _740_222DataTable)
             ' Rebinds every column field to the columns of the cloned table. Without this, the
-            ' clone's accessors would keep field values that do not belong to bridator own Columns.
+            ' clone's accessors would keep field values that do not belong to its own Columns.
             cln.InitVars()
             Return cln
         End Function
@@ -1332,7 +1332,7 @@ Public Class ds740_222
                 Dim obj As Object = MyBase.Item(dc)
                 SetField(obj, Value, dt740_222.ChiavePadreColumn.ColumnName)
                 ' Changing the key of a row already in the table is checked against the unique
-                ' key. A duplicate raises a ConstraintException, and the row keeps bridator old key.
+                ' key. A duplicate raises a ConstraintException, and the row keeps its old key.
                 MyBase.Item(dc) = obj
             End Set
         End Property
@@ -2533,7 +2533,7 @@ Public Class ds740_222
                     MyBase.Item(dc) = obj
                 Else
                     ' A rejected value shows a modal message box naming the value and returns
-                    ' without storing it or raising an error. The column keeps bridator previous value,
+                    ' without storing it or raising an error. The column keeps its previous value,
                     ' and the caller can only tell by reading it again.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalAcII della tabella 740_222", Value.ToString))
                 End If

@@ -487,12 +487,12 @@ Partial Public Class ds740_223
 
         Protected Overrides Function GetRowType() As System.Type
             ' This must name the same type that NewRowFromBuilder builds, because the DataTable
-            ' uses it when it creates arrays of bridator rows.
+            ' uses it when it creates arrays of its rows.
             Return GetType(_740_223Row)
         End Function
 
         ''' <summary>
-        ''' FindByKey looks a row up by bridator primary key value and returns the typed row, or Nothing.
+        ''' FindByKey looks a row up by its primary key value and returns the typed row, or Nothing.
         ''' </summary>
         Public Function FindByKey(ByVal Codice As String) As _740_223Row
             ' Rows.Find throws MissingPrimaryKeyException if the table has no primary key. The
@@ -522,7 +522,7 @@ Partial Public Class ds740_223
 
         Public Property [FLAG]() As String
             Get
-                ' Each accessor passes the column object to the row indexer and bridator ColumnName
+                ' Each accessor passes the column object to the row indexer and its ColumnName
                 ' separately to the helper. Both come from the same cached column, so they always
                 ' refer to the same field.
                 Return Me.GetFieldString(Me(Me.dt740_223.FLAGColumn), Me.dt740_223.FLAGColumn.ColumnName)

@@ -66,7 +66,7 @@ Partial Public Class ds740_223
         End Property
 
         ''' <summary>
-        ''' Mov_CR sits among the R-prefixed members but follows the identical pattern. Bridator getter
+        ''' Mov_CR sits among the R-prefixed members but follows the identical pattern. Its getter
         ''' and setter use Mov_CRColumn, like the other Mov_ members use theirs.
         ''' </summary>
         Public Property Mov_CR() As Decimal

@@ -35,9 +35,9 @@ Partial Public Class ds740_223
         Public ReadOnly Property Fra_RW(ByVal bolNegative As Boolean) As Decimal
             Get
                 ' This overload is ReadOnly and passes bolNegative through to GetFieldDec. With
-                ' True the amount comes back with bridator sign inverted, so a stored 120.50 reads as
+                ' True the amount comes back with its sign inverted, so a stored 120.50 reads as
                 ' -120.50 and a stored -3.00 as 3.00. Zero reads as zero either way, and negating
-                ' a Decimal cannot overflow because bridator range is symmetric around zero. Writes
+                ' a Decimal cannot overflow because its range is symmetric around zero. Writes
                 ' must go through the parameterless Fra_RW.
                 Return Me.GetFieldDec(Me(dt740_223.Fra_RWColumn), dt740_223.Fra_RWColumn.ColumnName, bolNegative)
             End Get
@@ -451,7 +451,7 @@ Partial Public Class ds740_223
 
         ''' <summary>
         ''' Comp_RU is the only amount here declared without a bolNegative overload. Callers that
-        ''' need bridator inverted value must negate the result themselves.
+        ''' need its inverted value must negate the result themselves.
         ''' </summary>
         Public Property Comp_RU() As Decimal
             Get

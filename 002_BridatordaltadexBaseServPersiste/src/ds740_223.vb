@@ -28,7 +28,7 @@ Partial Public Class ds740_223
             ' When the schema has no "740_223" table, no typed table is added. The _740_223
             ' property then returns Nothing after deserialization.
             If (ds.Tables("740_223") IsNot Nothing) Then
-                ' The table is built with only the schema's table name and no columns. Bridator
+                ' The table is built with only the schema's table name and no columns. Its
                 ' columns arrive through the Merge below, so the typed table must be added
                 ' before Merge runs.
                 MyBase.Tables.Add(New _740_223DataTable(ds.Tables("740_223")))
@@ -79,7 +79,7 @@ Partial Public Class ds740_223
     End Function
 
     ''' <summary>
-    ''' Relations are likewise not persisted this way; this DataSet defines none of bridator own.
+    ''' Relations are likewise not persisted this way; this DataSet defines none of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -111,7 +111,7 @@ Partial Public Class ds740_223
     End Property
 
     ''' <summary>
-    ''' Clone produces a copy with bridator own tables. InitVars reruns so dt740_223 and bridator column
+    ''' Clone produces a copy with its own tables. InitVars reruns so dt740_223 and its column
     ''' fields refer to the clone's table rather than this instance's.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
@@ -434,7 +434,7 @@ Partial Public Class ds740_223
         End Sub
 
         ''' <summary>
-        ''' Each column is found by name. A name missing from the table leaves bridator field Nothing
+        ''' Each column is found by name. A name missing from the table leaves its field Nothing
         ''' without raising an error, so a renamed column must also be renamed in the string
         ''' here.
         ''' </summary>

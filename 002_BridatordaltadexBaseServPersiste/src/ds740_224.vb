@@ -25,7 +25,7 @@ Public Class ds740_224
 
     ''' <summary>
     ''' Deserialization constructor. The schema string is applied first and the row data is read
-    ''' last, so the incoming rows land in a typed table that already has bridator columns. The
+    ''' last, so the incoming rows land in a typed table that already has its columns. The
     ''' "XmlSchema" entry must be present: SerializationInfo.GetValue throws SerializationException
     ''' for a missing name. A present entry holding Nothing falls back to a fresh InitClass
     ''' structure.
@@ -43,7 +43,7 @@ Public Class ds740_224
             ' leaves the cached field Nothing, and the _740_224 property returns Nothing.
             If Not (ds.Tables("740_224") Is Nothing) Then
                 ' The (table) constructor does not run InitClass, so this table starts with no
-                ' columns and no unique constraint. Bridator columns and constraints come only from the
+                ' columns and no unique constraint. Its columns and constraints come only from the
                 ' Merge below, which adds them from the schema because MissingSchemaAction.Add is
                 ' used. The table name must match for Merge to fill this typed table rather than
                 ' add a second plain one.
@@ -88,7 +88,7 @@ Public Class ds740_224
     End Sub
 
     ''' <summary>
-    ''' Builds the schema from code for a fresh instance: one typed table with all bridator columns and
+    ''' Builds the schema from code for a fresh instance: one typed table with all its columns and
     ''' the composite unique key.
     ''' </summary>
     Private Sub InitClass()
@@ -255,7 +255,7 @@ Public Class ds740_224
 
         ''' <summary>
         ''' Constructor used during deserialization. Only the name is taken from the given table;
-        ''' bridator columns are not copied. InitClass is deliberately skipped, because the columns
+        ''' its columns are not copied. InitClass is deliberately skipped, because the columns
         ''' arrive afterwards through Merge. InitVars must be called once they exist.
         ''' </summary>
         Friend Sub New(ByVal table As System.Data.DataTable)
@@ -500,7 +500,7 @@ Public Class ds740_224
             ' order. As a primary key, all five columns stop accepting nulls. Adding a row with
             ' any of them empty throws NoNullAllowedException, and a second row with the same five
             ' values throws ConstraintException. This key is what Rows.Find in FindByKey searches,
-            ' so bridator column order defines the argument order there.
+            ' so its column order defines the argument order there.
             Me.Constraints.Add(New System.Data.UniqueConstraint("Uqc740_224", New System.Data.DataColumn() {Me.dcChiavePadre, Me.dcChiaveCustom, Me.dcChiaveMov, Me.dcSys_ProcessId, Me.dcSys_UserNumber}, True))
 
         End Sub
@@ -883,7 +883,7 @@ Public Class ds740_224
 
         ''' <summary>
         ''' DataTable.Clone copies columns and constraints without rows. InitVars then rebinds the
-        ''' column fields to the clone's own columns, so bridator row properties do not use this table's
+        ''' column fields to the clone's own columns, so its row properties do not use this table's
         ''' columns.
         ''' </summary>
         Public Overloads Overrides Function Clone() As DataTable
@@ -906,7 +906,7 @@ Public Class ds740_224
 
         ''' <summary>
         ''' Rows.Remove takes the row out of the collection at once instead of marking it Deleted.
-        ''' Bridator removal therefore does not appear among the table's pending changes. A row not in
+        ''' Its removal therefore does not appear among the table's pending changes. A row not in
         ''' this table causes an exception.
         ''' </summary>
         Public Sub Remove_740_224Row(ByVal row As _740_224Row)
@@ -981,7 +981,7 @@ Public Class ds740_224
         Inherits DataRowBase
 
         ''' <summary>
-        ''' The owning typed table, cached once at construction. Every property reads bridator column
+        ''' The owning typed table, cached once at construction. Every property reads its column
         ''' handles from it, so those handles must already be bound when the row is used.
         ''' </summary>
         Private dt740_224 As _740_224DataTable

@@ -43,7 +43,7 @@ Public Class ds740_229
             End If
 
             Me.DataSetName = ds.DataSetName
-            ' The deserialized set takes bridator constraint checking from the schema, not the True
+            ' The deserialized set takes its constraint checking from the schema, not the True
             ' that InitClass sets.
             Me.EnforceConstraints = ds.EnforceConstraints
             ' Here ds carries schema and no rows. With MissingSchemaAction.Add, the Merge creates
@@ -93,7 +93,7 @@ Public Class ds740_229
     End Function
 
     ''' <summary>
-    ''' Relations are likewise not written out. This set defines no relations of bridator own.
+    ''' Relations are likewise not written out. This set defines no relations of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -125,7 +125,7 @@ Public Class ds740_229
     End Property
 
     ''' <summary>
-    ''' MyBase.Clone copies only the schema, with no rows. InitVars must run on the copy so that bridator
+    ''' MyBase.Clone copies only the schema, with no rows. InitVars must run on the copy so that its
     ''' dt740_229 field refers to the table actually held in the copy's Tables collection. Without
     ''' it, the field would point at the table built by the copy's own constructor, which is not the
     ''' one in use.
@@ -214,7 +214,7 @@ Public Class ds740_229
         End Sub
 
         ''' <summary>
-        ''' Each column is looked up by name. If a name is missing from the table, bridator dc field is
+        ''' Each column is looked up by name. If a name is missing from the table, its dc field is
         ''' left as Nothing, and the matching row property then fails when it is read or set.
         ''' </summary>
         Friend Sub InitVars()
@@ -283,7 +283,7 @@ Public Class ds740_229
             MyBase.Columns.Add(Me.dcDedFigli3Anni)
             Me.dcDetraAltriFamCar = New System.Data.DataColumn("DetraAltriFamCar", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcDetraAltriFamCar)
-            ' Nothing in this table checks that an Ini value is below bridator Fin value, or that the
+            ' Nothing in this table checks that an Ini value is below its Fin value, or that the
             ' R1 to R3 and R1 to R5 ranges are ordered or free of overlap. Callers must keep them
             ' consistent.
             Me.dcR1_ConDetraIni = New System.Data.DataColumn("R1_ConDetraIni", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)

@@ -170,7 +170,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dcSys_Identity As Data.DataColumn
 
         Friend Sub New()
-            ' The name "740_230" is also looked up by the dataset in InitVars and in bridator
+            ' The name "740_230" is also looked up by the dataset in InitVars and in its
             ' deserialization constructor, and all three must match.
             MyBase.New("740_230")
             InitClass()
@@ -201,7 +201,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         End Sub
 
         ''' <summary>
-        ''' Binds the fields by column name. A name missing from Columns leaves bridator field
+        ''' Binds the fields by column name. A name missing from Columns leaves its field
         ''' Nothing, and the row property for that column then fails when used. It is needed
         ''' wherever the structure was created outside InitClass, as in deserialization and
         ''' Clone.
@@ -629,7 +629,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dt740_230 As _740_230DataTable
 
         ''' <summary>
-        ''' The row keeps the table that built it, and every property reaches bridator column through
+        ''' The row keeps the table that built it, and every property reaches its column through
         ''' this reference. The table's column fields must therefore be bound before any
         ''' property is used.
         ''' </summary>

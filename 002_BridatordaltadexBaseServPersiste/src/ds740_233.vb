@@ -1,7 +1,7 @@
 Imports Bridator.Framework.Base.Serv_DefBase
 ''' <summary>
 ''' Typed data set holding the one table "740_233". The serialization constructor and Clone rebuild
-''' the typed table, and InitVars must then rebind bridator column fields.
+''' the typed table, and InitVars must then rebind its column fields.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()>
  Public Class ds740_233
@@ -27,7 +27,7 @@ Inherits DataSetBase
 			' With preserveChanges False, incoming values replace current ones.
 			' MissingSchemaAction.Add keeps any columns the typed table does not define.
 			Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
-			' The table built from a schema never runs bridator own InitClass, so bridator column fields
+			' The table built from a schema never runs its own InitClass, so its column fields
 			' stay Nothing until this call.
 			Me.InitVars()
 		Else
@@ -346,7 +346,7 @@ Inherits DataSetBase
 		Private dt740_233 As _740_233DataTable
 		''' <summary>
 		''' Rows are only created through NewRowFromBuilder of _740_233DataTable, so this cast
-		''' holds. The typed table is cached so each accessor reaches bridator column directly.
+		''' holds. The typed table is cached so each accessor reaches its column directly.
 		''' </summary>
 		Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
 			MyBase.New(rb)

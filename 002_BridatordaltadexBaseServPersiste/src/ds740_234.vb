@@ -30,7 +30,7 @@ Public Class ds740_234
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             If (Not (ds.Tables("740_234")) Is Nothing) Then
-                ' The table is added with only bridator name here. Bridator columns come from the Merge
+                ' The table is added with only its name here. Its columns come from the Merge
                 ' below, so the typed column fields are still unset at this point.
                 MyBase.Tables.Add(New _740_234DataTable(ds.Tables("740_234")))
             End If
@@ -121,7 +121,7 @@ Public Class ds740_234
 
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_234 = CType(MyBase.Clone, ds740_234)
-        ' The clone has bridator own Tables collection. InitVars points the typed field at that table
+        ' The clone has its own Tables collection. InitVars points the typed field at that table
         ' instead of leaving it unset.
         cln.InitVars()
         Return cln
@@ -215,7 +215,7 @@ Public Class ds740_234
         Private Sub InitClass()
 
             ' String columns have a MaxLength. Assigning a longer value throws instead of
-            ' truncating; for example, an 18-character KeyCodFis fails against bridator limit of 17.
+            ' truncating; for example, an 18-character KeyCodFis fails against its limit of 17.
             Me.dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcFLAG.MaxLength = 1
             Me.Columns.Add(Me.dcFLAG)
@@ -247,7 +247,7 @@ Public Class ds740_234
             Me.dcChiusa = New DataColumn("Chiusa", GetType(String), Nothing, System.Data.MappingType.Element)
             Me.dcChiusa.MaxLength = 1
             Me.Columns.Add(Me.dcChiusa)
-            ' TipoDich is the only Short column, and bridator typed accessor reads it with
+            ' TipoDich is the only Short column, and its typed accessor reads it with
             ' GetFieldShort.
             Me.dcTipoDich = New DataColumn("TipoDich", GetType(Short), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcTipoDich)
@@ -436,7 +436,7 @@ Public Class ds740_234
         ' PUBLIC METHODS
 
         Public Function New_740_234Row() As _740_234Row
-            ' The row takes this table's schema and bridator Sys_Identity value, but it is not part of
+            ' The row takes this table's schema and its Sys_Identity value, but it is not part of
             ' Rows until Add_740_234Row is called.
             Return CType(Me.NewRow, _740_234Row)
         End Function
@@ -489,7 +489,7 @@ Public Class ds740_234
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps a reference to bridator owning table so the property accessors can take
+            ' The row keeps a reference to its owning table so the property accessors can take
             ' column names from the typed column fields.
             Me.dt740_234 = CType(Me.Table, _740_234DataTable)
         End Sub

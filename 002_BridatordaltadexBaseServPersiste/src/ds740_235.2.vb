@@ -28,7 +28,7 @@ Partial Public Class ds740_235
         End Property
 
         ''' <summary>
-        ''' This variant is ReadOnly, so writes always go through the parameterless property. Bridator
+        ''' This variant is ReadOnly, so writes always go through the parameterless property. Its
         ''' only difference from the plain getter is that bolNegative is forwarded to the base
         ''' reader; any sign handling lives there.
         ''' </summary>
@@ -221,7 +221,7 @@ Partial Public Class ds740_235
 
         ''' <summary>
         ''' N3_TotReddDomImp and N3_TotRImpDom are distinct columns despite their similar names.
-        ''' Each pair of accessors reads only bridator own column.
+        ''' Each pair of accessors reads only its own column.
         ''' </summary>
         Public Overloads Property N3_TotReddDomImp As Long
             Get

@@ -283,7 +283,7 @@ Partial Public Class ds740_235
         End Property
 
         ''' <summary>
-        ''' Despite bridator total-like name, this column is read and written as a String, so it has no
+        ''' Despite its total-like name, this column is read and written as a String, so it has no
         ''' bolNegative overload. It is a different column from the Long N6_TotRImpEseIMU further
         ''' down, and the two must not be swapped.
         ''' </summary>

@@ -184,8 +184,8 @@ Partial Public Class ds740_236
         End Property
         
         Public Overrides Function Clone() As DataTable
-            ' The copy has bridator own column objects, so InitVars must run on it before bridator Column
-            ' properties are used. Without it, the copy's Column properties would not refer to bridator
+            ' The copy has its own column objects, so InitVars must run on it before its Column
+            ' properties are used. Without it, the copy's Column properties would not refer to its
             ' own columns.
             Dim cln As _740_236DataTable = CType(MyBase.Clone,_740_236DataTable)
             cln.InitVars
@@ -231,7 +231,7 @@ Partial Public Class ds740_236
         End Function
         
         ''' <summary>
-        ''' Finds a row by bridator full compound key. Sys_ProcessId and Sys_UserNumber are part of the
+        ''' Finds a row by its full compound key. Sys_ProcessId and Sys_UserNumber are part of the
         ''' key, so the same ChiavePadre, ChiaveCustom and ChiaveMov can occur once for each process
         ''' and user pair.
         ''' </summary>

@@ -165,7 +165,7 @@ Partial Public Class ds740_236
 
     ''' <summary>
     ''' N1_SpeseMan and N1_SpeMan are separate columns with near-identical names. Each pair of
-    ''' accessors reads and writes only bridator own column, so setting one never changes the other.
+    ''' accessors reads and writes only its own column, so setting one never changes the other.
     ''' </summary>
     Public Property N1_SpeseMan As Long
       Get

@@ -92,7 +92,7 @@ Partial Public Class ds740_236
         End Property
 
         ''' <summary>
-        ''' N2_SpeMan is a separate column from N2_SpeseMan, with bridator own pair of accessors. Writing
+        ''' N2_SpeMan is a separate column from N2_SpeseMan, with its own pair of accessors. Writing
         ''' one leaves the other unchanged.
         ''' </summary>
         Public Property N2_SpeMan() As Long
@@ -122,7 +122,7 @@ Partial Public Class ds740_236
 
         ''' <summary>
         ''' String fields go through GetFieldString and SetField with no bolNegative flag. This
-        ''' class applies no length or format check of bridator own to the text.
+        ''' class applies no length or format check of its own to the text.
         ''' </summary>
         Public Property N2_QuoReMagQuoCan() As String
             Get

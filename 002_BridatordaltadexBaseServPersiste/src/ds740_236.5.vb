@@ -115,7 +115,7 @@ Partial Public Class ds740_236
 		End Property
 		''' <summary>
 		''' This is kept as a String, not a Boolean. The accessor passes the value through as
-		''' given and adds no check of bridator own on bridator content.
+		''' given and adds no check of its own on its content.
 		''' </summary>
 		Public Property N4_CedoSecca() As String
 			Get
@@ -201,7 +201,7 @@ Partial Public Class ds740_236
 		End Property
 		''' <summary>
 		''' The N5_ fields repeat the N4_ layout on their own columns. Each property reads and
-		''' writes only bridator N5_ column, never the matching N4_ one.
+		''' writes only its N5_ column, never the matching N4_ one.
 		''' </summary>
 		Public Property N5_FabbPrec() As String
 			Get

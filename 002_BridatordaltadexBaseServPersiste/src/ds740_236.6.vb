@@ -32,7 +32,7 @@ Partial Public Class ds740_236
            End Property
 
            ''' <summary>
-           ''' SpeMan is a separate column from SpeseMan above, with bridator own reader and setter.
+           ''' SpeMan is a separate column from SpeseMan above, with its own reader and setter.
            ''' Writing one never changes the other, so code that fills both must assign both.
            ''' </summary>
            Public Property N5_SpeMan() As Long
@@ -51,7 +51,7 @@ Partial Public Class ds740_236
            End Property
 
            ''' <summary>
-           ''' Kept as a String, so any parsing or formatting of bridator contents is the caller's job.
+           ''' Kept as a String, so any parsing or formatting of its contents is the caller's job.
            ''' The setter stores whatever text it is given.
            ''' </summary>
            Public Property N5_QuoReMagQuoCan() As String
@@ -170,7 +170,7 @@ Partial Public Class ds740_236
            End Property
 
            ''' <summary>
-           ''' Decimal so a fractional share keeps bridator digits. A Long or Short type here would drop
+           ''' Decimal so a fractional share keeps its digits. A Long or Short type here would drop
            ''' them.
            ''' </summary>
            Public Property N6_QuotaPos() As Decimal

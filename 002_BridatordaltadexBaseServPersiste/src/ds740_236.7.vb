@@ -56,7 +56,7 @@ Partial Public Class _740_236Row
         End Property
 
         ''' <summary>
-        ''' The row number of the N4 group, and the only Short among bridator fields. GetFieldShort
+        ''' The row number of the N4 group, and the only Short among its fields. GetFieldShort
         ''' converts the cell. The Short type caps the range at -32768 to 32767: CShort(40000)
         ''' throws OverflowException before this setter is ever entered.
         ''' </summary>
@@ -243,7 +243,7 @@ Partial Public Class _740_236Row
 
         ''' <summary>
         ''' The N5 group starts here. It has the same eleven columns as N4 (Rigo through
-        ''' AnnoPresEstr), and each property touches only bridator own N5 column. Copying a line from N4
+        ''' AnnoPresEstr), and each property touches only its own N5 column. Copying a line from N4
         ''' to N5 therefore means assigning each of the eleven properties separately.
         ''' </summary>
         Public Property N5_Rigo() As Short
@@ -561,7 +561,7 @@ Partial Public Class _740_236Row
         End Property
 
         ''' <summary>
-        ''' N7 follows the same pattern. Bridator row number is a Short read through GetFieldShort and
+        ''' N7 follows the same pattern. Its row number is a Short read through GetFieldShort and
         ''' written back through SetField like the others.
         ''' </summary>
         Public Property N7_Rigo() As Short

@@ -90,7 +90,7 @@ Partial Public Class ds740_236
     End Function
 
     ''' <summary>
-    ''' The data set defines no relations of bridator own, so there is nothing to persist.
+    ''' The data set defines no relations of its own, so there is nothing to persist.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False

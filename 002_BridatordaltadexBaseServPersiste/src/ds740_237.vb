@@ -27,7 +27,7 @@ Public Class ds740_237
         If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' The table built from an existing DataTable gets no columns of bridator own. Merge with
+            ' The table built from an existing DataTable gets no columns of its own. Merge with
             ' MissingSchemaAction.Add supplies them from the schema, so InitVars must run after
             ' Merge or every cached column field stays Nothing.
             If Not (ds.Tables("740_237") Is Nothing) Then Me.Tables.Add(New _740_237DataTable(ds.Tables("740_237")))
@@ -409,7 +409,7 @@ Public Class ds740_237
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once at construction, and every accessor reads bridator
+            ' The owning table is cached once at construction, and every accessor reads its
             ' columns through it.
             Me.dt740_237 = CType(Me.Table, _740_237DataTable)
         End Sub

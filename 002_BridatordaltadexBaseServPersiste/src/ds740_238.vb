@@ -160,7 +160,7 @@ Public Class ds740_238
         End Sub
 
         ''' <summary>
-        ''' Uses only the name of the given table. Bridator columns and constraints are not copied, and
+        ''' Uses only the name of the given table. Its columns and constraints are not copied, and
         ''' InitVars must run once they exist.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -206,7 +206,7 @@ Public Class ds740_238
             Columns.Add(dcFLAG)
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcChiavePadre.MaxLength = 4
-            ' "PK" marks the column as a key in bridator extended properties. The constraint at the end
+            ' "PK" marks the column as a key in its extended properties. The constraint at the end
             ' of InitClass also includes Sys_ProcessId and Sys_UserNumber, which carry no "PK"
             ' mark.
             dcChiavePadre.ExtendedProperties.Add("PK", True)
@@ -408,7 +408,7 @@ Public Class ds740_238
 
         ''' <summary>
         ''' Fails if the key columns are null or duplicate an existing key, or if a string exceeds
-        ''' bridator MaxLength.
+        ''' its MaxLength.
         ''' </summary>
         Public Sub Add_740_238Row(ByVal row As _740_238Row)
             Me.Rows.Add(row)
@@ -450,7 +450,7 @@ Public Class ds740_238
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the DataRowBase helpers,
+    ''' Typed row. Each property reads and writes its column through the DataRowBase helpers,
     ''' passing the column name along.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -461,7 +461,7 @@ Public Class ds740_238
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once. Every accessor reaches bridator column through it.
+            ' The owning table is cached once. Every accessor reaches its column through it.
             dt740_238 = CType(Table, _740_238DataTable)
         End Sub
 

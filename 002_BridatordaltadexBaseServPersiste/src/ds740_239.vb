@@ -32,7 +32,7 @@ Public Class ds740_239
             ' When the stored schema has no "740_239" table, no typed table is added. InitVars
             ' then leaves the cached field Nothing, and _740_239 returns Nothing.
             If Not (ds.Tables("740_239") Is Nothing) Then
-                ' This typed table takes only the name here. Bridator columns arrive through the Merge
+                ' This typed table takes only the name here. Its columns arrive through the Merge
                 ' below, which adds any missing schema.
                 Tables.Add(New _740_239DataTable(ds.Tables("740_239")))
             End If
@@ -104,7 +104,7 @@ Public Class ds740_239
     End Property
 
     ''' <summary>
-    ''' The base clone builds bridator own tables. InitVars points the typed property at the copy's table
+    ''' The base clone builds its own tables. InitVars points the typed property at the copy's table
     ''' rather than leaving a reference from construction.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -233,7 +233,7 @@ Public Class ds740_239
             dcSys_Identity.AllowDBNull = False
             ' Numbers are handed out when NewRow is called, starting at 1 and rising by 1: the
             ' first row gets 1, the second 2. A row that is created but never added still uses up
-            ' bridator number.
+            ' its number.
             dcSys_Identity.AutoIncrement = True
             dcSys_Identity.AutoIncrementSeed = 1
             dcSys_Identity.AutoIncrementStep = 1
@@ -242,7 +242,7 @@ Public Class ds740_239
             Columns.Add(dcSys_ProcessId)
             dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType(Int32), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcSys_UserNumber)
-            ' The final True makes this the primary key. Bridator five columns therefore refuse DBNull,
+            ' The final True makes this the primary key. Its five columns therefore refuse DBNull,
             ' and a duplicate combination throws a ConstraintException while EnforceConstraints is
             ' True. Sys_Identity is not part of the key.
             Constraints.Add(New UniqueConstraint("Uqc740_239", New DataColumn() {dcChiavePadre, dcChiaveCustom, dcChiaveMov, dcSys_ProcessId, dcSys_UserNumber}, True))
@@ -422,7 +422,7 @@ Public Class ds740_239
     End Class
 
     ''' <summary>
-    ''' Typed row. Every accessor reads bridator column through the owning table's cached fields, so
+    ''' Typed row. Every accessor reads its column through the owning table's cached fields, so
     ''' those fields must be set before any accessor is used.
     ''' </summary>
     <DebuggerStepThrough()> _

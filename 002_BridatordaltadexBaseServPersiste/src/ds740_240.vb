@@ -3,7 +3,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Serializable so the set can pass through the serialization constructor below.
-''' DebuggerStepThrough makes the debugger step over bridator members instead of into them.
+''' DebuggerStepThrough makes the debugger step over its members instead of into them.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
 Public Class ds740_240
@@ -12,7 +12,7 @@ Public Class ds740_240
   Private dt740_240 As _740_240DataTable
 
   ''' <summary>
-  ''' A new set always gets one empty _740_240 table with bridator columns and key already defined.
+  ''' A new set always gets one empty _740_240 table with its columns and key already defined.
   ''' </summary>
   Public Sub New()
     MyBase.New
@@ -54,7 +54,7 @@ Public Class ds740_240
         InitClass
       End If
       ' Runs on both branches, after the tables are set up, so the serialized rows land in the
-      ' typed table and bridator columns.
+      ' typed table and its columns.
       Me.GetSerializationData(info, context)
     End Sub
 
@@ -71,7 +71,7 @@ Public Class ds740_240
   End Sub
 
   ''' <summary>
-  ''' The table's own constructor builds bridator columns, so no InitVars call is needed on this path.
+  ''' The table's own constructor builds its columns, so no InitVars call is needed on this path.
   ''' </summary>
   Private Sub InitClass()
     Me.DataSetName = "ds740_240"
@@ -231,8 +231,8 @@ Public Class ds740_240
 
     ''' <summary>
     ''' Used when rebuilding from a schema. It takes only the table name and does not call
-    ''' InitClass, so the table starts with no columns and no constraint. Bridator columns arrive from
-    ''' the Merge in the dataset's deserialization constructor, and bridator column fields stay Nothing
+    ''' InitClass, so the table starts with no columns and no constraint. Its columns arrive from
+    ''' the Merge in the dataset's deserialization constructor, and its column fields stay Nothing
     ''' until InitVars runs.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -246,7 +246,7 @@ Public Class ds740_240
 
     ''' <summary>
     ''' Binds every column field by name, so the order of these lines does not matter. A column
-    ''' absent from the table leaves bridator field Nothing. Any row property that uses that column
+    ''' absent from the table leaves its field Nothing. Any row property that uses that column
     ''' then fails when accessed.
     ''' </summary>
     Friend Sub InitVars()
@@ -504,7 +504,7 @@ Public Class ds740_240
       dcTR20_NumMod = New DataColumn("TR20_NumMod", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(dcTR20_NumMod)
       ' TR00_StabOrg is added after the TR20 group, so it sits after them in column order even
-      ' though bridator name sorts first. Code that reads columns by position depends on this order.
+      ' though its name sorts first. Code that reads columns by position depends on this order.
       dcTR00_StabOrg = New DataColumn("TR00_StabOrg", GetType(System.String), Nothing, System.Data.MappingType.Element)
       dcTR00_StabOrg.MaxLength = 1
       MyBase.Columns.Add(dcTR00_StabOrg)

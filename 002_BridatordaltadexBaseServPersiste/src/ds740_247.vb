@@ -401,8 +401,8 @@ Private dt740_247 As _740_247DataTable
 
 Friend Sub New(ByVal rb As DataRowBuilder)
         MyBase.New(rb)
-        ' The table is cached once so each property reaches bridator column through it. A row is always
-        ' built by bridator own table's NewRowFromBuilder.
+        ' The table is cached once so each property reaches its column through it. A row is always
+        ' built by its own table's NewRowFromBuilder.
         Me.dt740_247 = CType(Me.Table, _740_247DataTable)
     End Sub
 
@@ -510,7 +510,7 @@ Public Property FLAG() As String
             Return Me.GetFieldShort(Me(Me.dt740_247.OrdinamColumn), Me.dt740_247.OrdinamColumn.ColumnName)
         End Get
         Set
-            ' The value is a Short, so bridator text never contains a bar and only 0, 1 and 2 pass this
+            ' The value is a Short, so its text never contains a bar and only 0, 1 and 2 pass this
             ' check. Any other number shows a message box and returns, leaving the stored value as
             ' it was. No exception reaches the caller.
             If Not "0|1|2".Contains(Value.ToString) Then

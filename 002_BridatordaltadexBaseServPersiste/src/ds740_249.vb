@@ -81,7 +81,7 @@ Public Class ds740_249
         End Get
     End Property
     ''' <summary>
-    ''' The clone has bridator own Tables collection. InitVars points _740_249 at the clone's table
+    ''' The clone has its own Tables collection. InitVars points _740_249 at the clone's table
     ''' rather than at a table of this instance.
     ''' </summary>
     Overrides Function Clone() As DataSet
@@ -191,7 +191,7 @@ Public Class ds740_249
             Me.dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(Me.dcSys_NumDic)
             ' The last argument True makes this the primary key. It spans five columns in this
-            ' order, and FindByKey passes bridator values in the same order. Because Sys_Identity is
+            ' order, and FindByKey passes its values in the same order. Because Sys_Identity is
             ' auto-numbered, new rows differ on the key even when the other four values repeat.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_249", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
         End Sub
@@ -345,7 +345,7 @@ Public Class ds740_249
         Private dt740_249 As _740_249DataTable
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator owning table so each property can reach the typed column objects.
+            ' The row keeps its owning table so each property can reach the typed column objects.
             ' Rows are therefore only created through the table.
             Me.dt740_249 = CType(MyBase.Table, _740_249DataTable)
         End Sub

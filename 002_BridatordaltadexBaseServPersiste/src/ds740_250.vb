@@ -39,7 +39,7 @@ Imports System.IO
             ' returns Nothing after InitVars.
             If Not ds.Tables("740_250") Is Nothing Then
                 ' This constructor copies only the table name, so the typed table starts with
-                ' no columns. Bridator columns arrive from the Merge below via
+                ' no columns. Its columns arrive from the Merge below via
                 ' MissingSchemaAction.Add.
                 Tables.Add(New _740_250DataTable(ds.Tables("740_250")))
             End If
@@ -205,7 +205,7 @@ Imports System.IO
         ''' <remarks></remarks>
         ''' -----------------------------------------------------------------------------
         Friend Sub InitVars()
-            ' Lookups are by column name. A column absent from the table leaves bridator field
+            ' Lookups are by column name. A column absent from the table leaves its field
             ' Nothing without any error here.
             dcFLAG = Me.Columns("FLAG")
             dcDatVar = Me.Columns("DatVar")
@@ -240,7 +240,7 @@ Imports System.IO
 
             'Tabella 740_250
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
-            ' Every string column rejects a value longer than bridator MaxLength with an
+            ' Every string column rejects a value longer than its MaxLength with an
             ' ArgumentException when it is set, so this one takes at most one character.
             dcFLAG.MaxLength = 1
             Columns.Add(dcFLAG)
@@ -487,7 +487,7 @@ Imports System.IO
         End Function
 
         Public Function New_740_250Row() As _740_250Row
-            ' The new row is detached and gets bridator Sys_Identity value from the auto-increment.
+            ' The new row is detached and gets its Sys_Identity value from the auto-increment.
             ' It is not in the table until Add_740_250Row is called.
             Return CType(NewRow(), _740_250Row)
         End Function
@@ -544,7 +544,7 @@ Imports System.IO
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator owning table. All accessors below go through that table's
+            ' The row caches its owning table. All accessors below go through that table's
             ' column fields, so they must have been bound by InitClass or InitVars.
             dt740_250 = CType(Me.Table, _740_250DataTable)
         End Sub

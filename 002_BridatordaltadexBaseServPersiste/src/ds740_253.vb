@@ -95,7 +95,7 @@ Public Class ds740_253
 
     Public Overloads Overrides Function Clone() As DataSet
         Dim cln As ds740_253 = CType(MyBase.Clone, ds740_253)
-        ' The clone has bridator own tables, so bridator field must be bound to those, not the source's.
+        ' The clone has its own tables, so its field must be bound to those, not the source's.
         cln.InitVars()
         Return cln
     End Function
@@ -195,7 +195,7 @@ Public Class ds740_253
             Me.dcChiaveCustom.MaxLength = 3
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(Me.dcChiaveCustom)
-            ' Calcolo, CodZES, PerImp and Reddito accept DBNull, since AllowDBNull is left at bridator
+            ' Calcolo, CodZES, PerImp and Reddito accept DBNull, since AllowDBNull is left at its
             ' default.
             Me.dcCalcolo = New DataColumn("Calcolo", GetType(Short), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcCalcolo)
@@ -373,7 +373,7 @@ Public Class ds740_253
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table reference is cached once; the row keeps it for all bridator field accessors.
+            ' The table reference is cached once; the row keeps it for all its field accessors.
             Me.dt740_253 = CType(MyBase.Table, _740_253DataTable)
         End Sub
 

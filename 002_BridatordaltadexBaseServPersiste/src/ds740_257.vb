@@ -6,7 +6,7 @@ Imports System.Runtime.Serialization
 
 
 ''' <summary>
-''' Typed data set for table "740_257". The table, bridator columns and bridator row class are bound by name,
+''' Typed data set for table "740_257". The table, its columns and its row class are bound by name,
 ''' so renaming "740_257" or any column breaks lookup in InitVars and in deserialization.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
@@ -46,7 +46,7 @@ Public Class ds740_257
     End Sub
 
     ''' <summary>
-    ''' Rebinds the cached table field and bridator column fields by name. Call this after any step that
+    ''' Rebinds the cached table field and its column fields by name. Call this after any step that
     ''' replaces or fills the table collection. A missing table is tolerated.
     ''' </summary>
     Friend Sub InitVars()
@@ -430,7 +430,7 @@ Public Class ds740_257
         Private dt740_257 As _740_257DataTable
 
         ''' <summary>
-        ''' Caches the owning table; every property below reads bridator column fields, so they must
+        ''' Caches the owning table; every property below reads its column fields, so they must
         ''' already be bound.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

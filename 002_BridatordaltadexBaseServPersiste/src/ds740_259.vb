@@ -5,7 +5,7 @@ Imports System.IO
 Imports System.Xml
 
 ''' <summary>
-''' Typed data set holding the single table "740_259". Bridator field dt740_259 must be rebound by
+''' Typed data set holding the single table "740_259". Its field dt740_259 must be rebound by
 ''' InitVars whenever the table instance changes, as after deserialization or Clone.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> Public Class ds740_259
@@ -310,7 +310,7 @@ Imports System.Xml
         Private Sub InitClass()
       dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
       ' String columns reject values longer than MaxLength with an exception. For example, a
-      ' 7-character DatVar fails against bridator limit of 6.
+      ' 7-character DatVar fails against its limit of 6.
       dcFLAG.MaxLength = 1
 
             MyBase.Columns.Add(dcFLAG)

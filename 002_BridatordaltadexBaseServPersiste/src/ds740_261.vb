@@ -17,14 +17,14 @@ Public Class ds740_261
       Dim ds As New DataSet
       ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(xmlSchema)))
 
-      ' The typed table is created empty, carrying only the schema table's name. Bridator columns
+      ' The typed table is created empty, carrying only the schema table's name. Its columns
       ' arrive through the Merge below.
       If Not ds.Tables("740_261") Is Nothing Then Tables.Add(New _740_261DataTable(ds.Tables("740_261")))
 
       Me.DataSetName = ds.DataSetName
       Me.EnforceConstraints = ds.EnforceConstraints
       ' MissingSchemaAction.Add copies the columns and constraints of the schema table into the
-      ' typed table added above. This is how a deserialized instance gets bridator columns instead of
+      ' typed table added above. This is how a deserialized instance gets its columns instead of
       ' from InitClass.
       MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       ' Column fields can be bound only after the merge has created the columns. Until this call
@@ -161,7 +161,7 @@ Public Class ds740_261
 
     ''' <summary>
     ''' Unlike the parameterless constructor, this one builds no columns; the given table supplies
-    ''' only bridator name. Columns must be added, as the data set's Merge does, and InitVars called
+    ''' only its name. Columns must be added, as the data set's Merge does, and InitVars called
     ''' before any typed accessor is used.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -176,7 +176,7 @@ Public Class ds740_261
 
 
     ''' <summary>
-    ''' Columns are looked up by name. A column absent from the table leaves bridator field Nothing, and
+    ''' Columns are looked up by name. A column absent from the table leaves its field Nothing, and
     ''' the row property for that column then fails.
     ''' </summary>
     Friend Sub InitVars()
@@ -333,7 +333,7 @@ Public Class ds740_261
 
       ' Passing True makes this the table's primary key over these six columns, in this order.
       ' ADO.NET then disallows nulls in all six and requires each combination to be unique.
-      ' FindByKey depends on this key and must pass bridator values in the same order. Sys_Identity is
+      ' FindByKey depends on this key and must pass its values in the same order. Sys_Identity is
       ' not part of the key.
       Constraints.Add(New UniqueConstraint("Uqc740_261", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiavePadreMov, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
     End Sub
@@ -570,7 +570,7 @@ Public Class ds740_261
 
 
     ''' <summary>
-    ''' The row is detached and gets bridator Sys_Identity value now. It joins the table only through
+    ''' The row is detached and gets its Sys_Identity value now. It joins the table only through
     ''' Add_740_261Row.
     ''' </summary>
     Public Function New_740_261Row() As _740_261Row
@@ -759,7 +759,7 @@ Public Class ds740_261
         If "    |2023|2024|2025".Contains(Value.ToString) Then
           MyBase.SetField(Me(Me.dt740_261.LB4_AnnoColumn), Value, Me.dt740_261.LB4_AnnoColumn.ColumnName)
         Else
-          ' A refused value only raises a modal message box. The field keeps bridator previous value
+          ' A refused value only raises a modal message box. The field keeps its previous value
           ' and no exception reaches the caller, so code that sets this property cannot tell from
           ' the call that the value was refused.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna LB4_Anno della tabella 740_261", Value.ToString))

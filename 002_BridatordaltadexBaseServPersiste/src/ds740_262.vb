@@ -26,7 +26,7 @@ Public Class ds740_262
             ' the defaults set in InitClass.
             DataSetName = NewDataSet.DataSetName
             EnforceConstraints = NewDataSet.EnforceConstraints
-            ' Merge with MissingSchemaAction.Add is what gives the empty table built above bridator
+            ' Merge with MissingSchemaAction.Add is what gives the empty table built above its
             ' columns and constraints. InitVars must run after it, or the column fields stay
             ' Nothing.
             MyBase.Merge(NewDataSet, False, System.Data.MissingSchemaAction.Add)
@@ -146,7 +146,7 @@ Public Class ds740_262
 
         ''' <summary>
         ''' Adds no columns. When a dataset is rebuilt from a serialised schema, the columns
-        ''' arrive through the dataset's Merge and are bound by InitVars afterwards. Used on bridator
+        ''' arrive through the dataset's Merge and are bound by InitVars afterwards. Used on its
         ''' own, this table has no column fields and every row accessor fails.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -164,7 +164,7 @@ Public Class ds740_262
 
 #Region " Init "
         Friend Sub InitVars()
-            ' Looks columns up by name. A column missing from the loaded schema leaves bridator
+            ' Looks columns up by name. A column missing from the loaded schema leaves its
             ' field Nothing.
             dcFLAG = Columns("FLAG")
             dcDatVar = Columns("DatVar")
@@ -260,7 +260,7 @@ Public Class ds740_262
             Columns.Add(dcSys_NumDic)
 
             ' The final True makes these six columns the table's primary key, so none of them
-            ' may be null. Codice is not part of the key. FindByKey must pass bridator values in
+            ' may be null. Codice is not part of the key. FindByKey must pass its values in
             ' this same order.
             Constraints.Add(New System.Data.UniqueConstraint("Uqc740_262", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiavePadreMov, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
 
@@ -407,7 +407,7 @@ Public Class ds740_262
 #Region " GetEnumerator "
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
             ' Yields rows as Object. A For Each loop has to cast each one to _740_262Row to
-            ' reach bridator typed properties.
+            ' reach its typed properties.
             GetEnumerator = Rows.GetEnumerator
         End Function
 #End Region
@@ -445,7 +445,7 @@ Public Class ds740_262
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Every property accessor below reads bridator column through this cached table.
+            ' Every property accessor below reads its column through this cached table.
             dt740_262 = CType(Table, _740_262DataTable)
         End Sub
 

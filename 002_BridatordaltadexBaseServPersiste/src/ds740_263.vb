@@ -34,7 +34,7 @@ Public Class ds740_263
         ' Only a stored schema of Nothing falls back to the default layout from InitClass.
         If Not strSchema Is Nothing Then
 
-            'Create a DataSet and populate bridator schema from the retrieved schema        
+            'Create a DataSet and populate its schema from the retrieved schema        
             dsSchema = New DataSet
             ' Reading the schema produces plain DataTables. Only "740_263" is wrapped in the typed
             ' table; any other table reaches this dataset only through the Merge below.
@@ -50,7 +50,7 @@ Public Class ds740_263
             ' serialized dataset.
             EnforceConstraints = dsSchema.EnforceConstraints
 
-            ' The typed table added above has no columns yet, because bridator table constructor does
+            ' The typed table added above has no columns yet, because its table constructor does
             ' not call InitClass. MissingSchemaAction.Add supplies them here, so InitVars must
             ' come after this call or every column lookup returns Nothing.
             Merge(dsSchema, False, Data.MissingSchemaAction.Add)
@@ -168,7 +168,7 @@ Public Class ds740_263
 #Region " Friend method "
 
         ''' <summary>
-        ''' Builds a fresh table with bridator full column set and key. These settings are repeated in
+        ''' Builds a fresh table with its full column set and key. These settings are repeated in
         ''' the other constructor and must be changed in both.
         ''' </summary>
         Friend Sub New()

@@ -17,7 +17,7 @@ Public Class ds740_264
 	End Sub
 
 	''' <summary>
-	''' Deserialization order matters. First the schema builds the typed table. Then Merge adds bridator
+	''' Deserialization order matters. First the schema builds the typed table. Then Merge adds its
 	''' columns and the dataset properties. Then InitVars binds the column fields, and only then is
 	''' the row data read. The table constructor used here creates no columns, so calling InitVars
 	''' before Merge would leave every column field Nothing.
@@ -452,7 +452,7 @@ end Function
 
 		Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
-			' The typed table is cached once when the row is built. Every property reads bridator
+			' The typed table is cached once when the row is built. Every property reads its
 			' column through it.
 			Me.dt740_264 = CType(Me.Table, _740_264DataTable)
 		End Sub

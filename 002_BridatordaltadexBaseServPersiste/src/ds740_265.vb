@@ -11,7 +11,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed data set for table "740_265", serializable and marked DebuggerStepThrough, so the debugger
-''' steps over bridator code. It holds one typed table, reached through _740_265.
+''' steps over its code. It holds one typed table, reached through _740_265.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()>  _
 Public Class ds740_265
@@ -35,7 +35,7 @@ Public Class ds740_265
             Dim ds As DataSet = New DataSet()
             ds.ReadXmlSchema(New XmlTextReader(new System.IO.StringReader(strSchema)))
             If  ds.Tables("740_265") IsNot Nothing Then
-                ' The typed table built from an existing table gets no columns of bridator own. Bridator
+                ' The typed table built from an existing table gets no columns of its own. Its
                 ' columns arrive through the Merge below.
                 Me.Tables.Add(New _740_265DataTable(ds.Tables("740_265")))
             End If
@@ -112,7 +112,7 @@ Public Class ds740_265
 
     ''' <summary>
     ''' The clone's table field must be rebound to the clone's own table, or _740_265 on the copy
-    ''' would not point at bridator table.
+    ''' would not point at its table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_265 = CType(MyBase.Clone, ds740_265)
@@ -149,7 +149,7 @@ Public Class ds740_265
 
 
         ''' <summary>
-        ''' Builds a new table with bridator full column set, then sets the base-class properties read by
+        ''' Builds a new table with its full column set, then sets the base-class properties read by
         ''' the persistence layer.
         ''' </summary>
         Friend Sub New()
@@ -163,7 +163,7 @@ Public Class ds740_265
         End Sub
 
         ''' <summary>
-        ''' Takes only the name of the given table, not bridator columns. Callers must merge a schema
+        ''' Takes only the name of the given table, not its columns. Callers must merge a schema
         ''' into it and then call InitVars.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -176,7 +176,7 @@ Public Class ds740_265
         End Sub
 
         ''' <summary>
-        ''' Binds the column fields by name. A column absent from the table leaves bridator field
+        ''' Binds the column fields by name. A column absent from the table leaves its field
         ''' Nothing, and the matching row property then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -260,7 +260,7 @@ Public Class ds740_265
             ' throws.
             dcSys_NumDic.AllowDBNull = false
             MyBase.Columns.Add(dcSys_NumDic)
-            ' The final True makes this the table's primary key. Bridator six columns can then hold no
+            ' The final True makes this the table's primary key. Its six columns can then hold no
             ' nulls, and a duplicate key combination is refused on add while constraints are
             ' enforced. FindByKey depends on this key.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_265", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiavePadreMov, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, true))
@@ -429,7 +429,7 @@ Public Class ds740_265
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads or writes bridator column through the base-class field helpers.
+    ''' Typed row. Each property reads or writes its column through the base-class field helpers.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>  _
     Public Class _740_265Row

@@ -370,7 +370,7 @@ Public Class ds740_266
       Columns.Add(dcSys_NumArc)
 
       ' The counter belongs to this table instance and advances when NewRow is called. Rows get 1,
-      ' 2, 3 and so on in creation order, and a row created but never added still uses up bridator
+      ' 2, 3 and so on in creation order, and a row created but never added still uses up its
       ' number.
       dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, MappingType.Element)
       dcSys_Identity.AllowDBNull = False
@@ -626,7 +626,7 @@ Public Class ds740_266
     End Function
 
     ''' <summary>
-    ''' The row stays detached until it is passed to Add_740_266Row. Bridator six key columns and
+    ''' The row stays detached until it is passed to Add_740_266Row. Its six key columns and
     ''' Sys_NumDic must be filled first, because none of them accepts null.
     ''' </summary>
     Public Function New_740_266Row() As _740_266Row

@@ -44,7 +44,7 @@ Public Class ds740_267
     Else
       Me.InitClass()
     End If
-    ' Row data is read only after the typed table and bridator columns exist, so it is loaded into the
+    ' Row data is read only after the typed table and its columns exist, so it is loaded into the
     ' typed table.
     MyBase.GetSerializationData(info, context)
   End Sub
@@ -102,7 +102,7 @@ Public Class ds740_267
   End Property
 
   ''' <summary>
-  ''' The clone has bridator own table instance, so InitVars re-points the cached field at it rather than
+  ''' The clone has its own table instance, so InitVars re-points the cached field at it rather than
   ''' at this data set's table.
   ''' </summary>
   Public Overrides Function Clone() As DataSet

@@ -19,7 +19,7 @@ Public Class ds740_269
             Dim ds As DataSet = New DataSet()
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If Not (ds.Tables("740_269") Is Nothing) Then
-                ' The table built here takes only bridator name. Bridator columns and constraints arrive
+                ' The table built here takes only its name. Its columns and constraints arrive
                 ' through the Merge below, so it has to be in Tables first. Otherwise Merge would
                 ' add a plain DataTable in place of the typed one.
                 Me.Tables.Add(New _740_269DataTable(ds.Tables("740_269")))
@@ -36,7 +36,7 @@ Public Class ds740_269
         Else
             InitClass()
         End If
-        ' Rows are read last, once the table and bridator columns exist.
+        ' Rows are read last, once the table and its columns exist.
         Me.GetSerializationData(info, context)
     End Sub
 
@@ -157,7 +157,7 @@ Public Class ds740_269
 
 
         Friend Sub New(ByVal table As DataTable)
-            ' Only the table name is taken from the argument, not bridator columns, constraints or
+            ' Only the table name is taken from the argument, not its columns, constraints or
             ' column fields. Callers must merge the schema in and then call InitVars. The five
             ' settings below must stay the same as in the parameterless constructor.
             MyBase.New(table.TableName)
@@ -536,7 +536,7 @@ Public Class ds740_269
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
 
-            ' The table reference is taken once, and every accessor reaches bridator column through it.
+            ' The table reference is taken once, and every accessor reaches its column through it.
             dt740_269 = CType(Me.Table, _740_269DataTable)
         End Sub
 

@@ -207,7 +207,7 @@ Partial Public Class ds740_280
         End Property
 
         ''' <summary>
-        ''' TotCostiMaterie is stored as bridator own column. It is not recomputed here when the stock or
+        ''' TotCostiMaterie is stored as its own column. It is not recomputed here when the stock or
         ''' service columns change, so it can differ from them until something outside this class
         ''' writes it again.
         ''' </summary>

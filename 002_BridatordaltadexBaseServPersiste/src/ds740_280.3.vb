@@ -13,7 +13,7 @@ Partial Public Class ds740_280
         ''' </summary>
         Public Property Quadratura() As Long
             Get
-                ' The column object picks the cell, and bridator ColumnName is passed alongside for the
+                ' The column object picks the cell, and its ColumnName is passed alongside for the
                 ' same column. Taking both from one column keeps getter and setter on the same
                 ' field if the column is renamed in the table.
                 Return Me.GetFieldlong(Me.Item(Me.dt740_280.QuadraturaColumn), Me.dt740_280.QuadraturaColumn.ColumnName, False)

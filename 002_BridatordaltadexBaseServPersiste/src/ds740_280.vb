@@ -61,7 +61,7 @@ Partial Public Class ds740_280
         End Property
 
         ''' <summary>
-        ''' IMU_IRAP_Ded matches IMU_IRAP_Ded(False). Bridator getter, setter and overload share
+        ''' IMU_IRAP_Ded matches IMU_IRAP_Ded(False). Its getter, setter and overload share
         ''' IMU_IRAP_DedColumn.
         ''' </summary>
         Public Property IMU_IRAP_Ded As Long

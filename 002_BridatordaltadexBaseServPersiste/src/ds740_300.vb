@@ -35,7 +35,7 @@ Public Class ds740_300
             ' with them off.
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, False, Data.MissingSchemaAction.Add)
-            ' InitVars must run after Merge, because it looks the table and bridator columns up by
+            ' InitVars must run after Merge, because it looks the table and its columns up by
             ' name. Before the merge the columns do not exist yet, and the column fields would
             ' stay Nothing.
             InitVars()
@@ -657,7 +657,7 @@ Public Class ds740_300
     End Class
 
     ''' <summary>
-    ''' Typed row of 740_300. Each property reads and writes bridator column through the base class
+    ''' Typed row of 740_300. Each property reads and writes its column through the base class
     ''' helpers, passing the column name along with the value.
     ''' </summary>
     <Global.System.Diagnostics.DebuggerStepThrough()> _
@@ -771,7 +771,7 @@ Public Class ds740_300
             End Get
             Set(ByVal Value As String)
                 ' A rejected value is not stored. The user sees a message box and the setter
-                ' returns without an exception, so the column keeps bridator previous value and the
+                ' returns without an exception, so the column keeps its previous value and the
                 ' caller can only tell by reading it back. The accepted codes sit in one
                 ' pipe-separated string. The entry of four spaces stands for a blank year and fits
                 ' the column's MaxLength of 4.
@@ -904,7 +904,7 @@ Public Class ds740_300
                 Return GetFieldShort(Me(dt740_300.TipoDocColumn), dt740_300.TipoDocColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                ' The Short is turned into bridator decimal text before the check, so 3 is compared as
+                ' The Short is turned into its decimal text before the check, so 3 is compared as
                 ' "3". The accepted codes are 0 to 4. On rejection the old value stays and the
                 ' setter returns after the message box, without an exception.
                 If Not "0|1|2|3|4".Contains(Value.ToString) Then

@@ -124,7 +124,7 @@ Public Class ds740_301
 #End Region
 #Region " Initializer "
         Friend Sub InitVars()
-            ' These names must match InitClass. An unmatched name leaves bridator field Nothing.
+            ' These names must match InitClass. An unmatched name leaves its field Nothing.
             dcFLAG = Columns("FLAG")
             dcCodice = Columns("Codice")
             dcDescr = Columns("Descr")

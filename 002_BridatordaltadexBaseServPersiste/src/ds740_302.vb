@@ -117,7 +117,7 @@ Public Class ds740_302
     
     ''' <summary>
     ''' The base Clone copies the schema into a new ds740_302. InitVars makes the clone's cached
-    ''' field point at bridator own table rather than at this instance's.
+    ''' field point at its own table rather than at this instance's.
     ''' </summary>
     Public Overloads Overrides Function Clone() As DataSet
         Dim cln As ds740_302 = CType(MyBase.Clone,ds740_302)
@@ -180,7 +180,7 @@ Public Class ds740_302
         
         ''' <summary>
         ''' The name "740_302" is what InitVars and the deserialization constructor look up, so it
-        ''' must not change on bridator own.
+        ''' must not change on its own.
         ''' </summary>
         Friend Sub New()
             MyBase.New("740_302")
@@ -463,7 +463,7 @@ Public Class ds740_302
         End Property
         
         ''' <summary>
-        ''' As with the dataset, the clone's cached DataColumn fields must be rebound to bridator own
+        ''' As with the dataset, the clone's cached DataColumn fields must be rebound to its own
         ''' columns. Without that they would still point at this table's columns.
         ''' </summary>
         Public Overloads Overrides Function Clone() As DataTable
@@ -532,7 +532,7 @@ Public Class ds740_302
         Private dt740_302 As _740_302DataTable
         
         ''' <summary>
-        ''' The builder already ties the row to bridator table, so the typed table can be cached once
+        ''' The builder already ties the row to its table, so the typed table can be cached once
         ''' here for all the accessors.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

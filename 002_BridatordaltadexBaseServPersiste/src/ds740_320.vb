@@ -53,13 +53,13 @@ Imports Bridator.Framework.Base.Serv_DefBase
             ' False lets the incoming values win.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' InitVars must run after the Merge, because the cached column fields of the table
-            ' are only filled once bridator columns exist.
+            ' are only filled once its columns exist.
             Me.InitVars()
         Else
             Me.InitClass()
         End If
         ' The base call reads the row data out of the SerializationInfo, so it has to come
-        ' after the typed table and bridator columns exist.
+        ' after the typed table and its columns exist.
         MyBase.GetSerializationData(info, context)
     End Sub
 
@@ -124,7 +124,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Function
 
     ''' <summary>
-    ''' Typed table for 740_320. Bridator primary key is the three Chiave columns plus Sys_NumArc and
+    ''' Typed table for 740_320. Its primary key is the three Chiave columns plus Sys_NumArc and
     ''' Sys_Identity.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _740_320DataTable
@@ -174,7 +174,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         ''' <summary>
         ''' The deserialization path uses this constructor and, unlike the parameterless one,
         ''' does not call InitClass. The table starts with no columns and takes only the name of
-        ''' the table passed in. Bridator columns arrive later through the Merge in the dataset's
+        ''' the table passed in. Its columns arrive later through the Merge in the dataset's
         ''' serialization constructor.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -187,7 +187,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         End Sub
 
         ''' <summary>
-        ''' Column fields are looked up by name. A column missing from the table leaves bridator
+        ''' Column fields are looked up by name. A column missing from the table leaves its
         ''' field Nothing, and the matching row accessor then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -440,7 +440,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Overrides Function Clone() As DataTable
             ' The cached column fields are rebound to the clone's columns, so typed row
-            ' accessors on the clone read bridator own columns.
+            ' accessors on the clone read its own columns.
             Dim cln As _740_320DataTable = CType(MyBase.Clone, _740_320DataTable)
             cln.InitVars()
             Return cln
@@ -505,7 +505,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the base helpers, passing
+    ''' Typed row. Each property reads and writes its column through the base helpers, passing
     ''' the column name along.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _740_320Row

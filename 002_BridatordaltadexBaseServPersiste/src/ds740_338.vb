@@ -105,7 +105,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     Public Overrides Function Clone() As DataSet
 
-        ' The base Clone copies structure only, no rows. The clone's dt740_338 field points to bridator
+        ' The base Clone copies structure only, no rows. The clone's dt740_338 field points to its
         ' own table only after InitVars below.
         Dim cln As ds740_338 = CType(MyBase.Clone, ds740_338)
         cln.InitVars()
@@ -325,7 +325,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         End Function
 
         Public Function New_740_338Row() As _740_338Row
-            ' The new row is detached. It gets bridator Sys_Identity and joins the table only through
+            ' The new row is detached. It gets its Sys_Identity and joins the table only through
             ' Add_740_338Row.
             Return CType(Me.NewRow, _740_338Row)
         End Function

@@ -33,7 +33,7 @@ Public Class ds740_349
             If Not (ds.Tables("740_349") Is Nothing) Then
                 ' The typed table is added before the merge so that Merge fills it rather than
                 ' adding a plain DataTable named "740_349". This constructor overload does not run
-                ' InitClass, so bridator columns come from the schema through the merge.
+                ' InitClass, so its columns come from the schema through the merge.
                 Tables.Add(New _740_349DataTable(ds.Tables("740_349")))
             End If
             ' The name and the constraint setting are copied before the merge so the merge runs
@@ -116,7 +116,7 @@ Public Class ds740_349
     End Property
 
     ''' <summary>
-    ''' The clone holds bridator own table objects, so InitVars rebinds the cached field. Otherwise
+    ''' The clone holds its own table objects, so InitVars rebinds the cached field. Otherwise
     ''' _740_349 would return the source set's table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -183,7 +183,7 @@ Public Class ds740_349
 
         ''' <summary>
         ''' Columns("name") returns Nothing for a missing column, so any column absent from a merged
-        ''' schema leaves bridator field Nothing.
+        ''' schema leaves its field Nothing.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcFLAG = Me.Columns("FLAG")

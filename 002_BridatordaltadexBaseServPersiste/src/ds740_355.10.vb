@@ -28,7 +28,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' This overload is told apart from the property above only by bridator Boolean argument. It is
+        ''' This overload is told apart from the property above only by its Boolean argument. It is
         ''' read-only, so values are always written through the parameterless form, and bolNegative
         ''' affects reads alone. Calling it with False gives the same result as the plain getter,
         ''' because that getter passes False too.
@@ -40,7 +40,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Code half of pair 58. Bridator value is F55_VarDimVal58 below, and the two columns are read
+        ''' Code half of pair 58. Its value is F55_VarDimVal58 below, and the two columns are read
         ''' and written independently, so nothing here keeps them consistent.
         ''' </summary>
         Public Property F55_VarDimCod58() As String
@@ -108,7 +108,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Pair 60. Each accessor names bridator own column explicitly, so a copied block must have
+        ''' Pair 60. Each accessor names its own column explicitly, so a copied block must have
         ''' every column reference changed, including the ColumnName argument.
         ''' </summary>
         Public Property F55_VarDimCod60() As String
@@ -136,7 +136,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Pair 61. The column and bridator ColumnName are written out twice per accessor, so an edit
+        ''' Pair 61. The column and its ColumnName are written out twice per accessor, so an edit
         ''' that changes one without the other leaves the two arguments referring to different
         ''' columns.
         ''' </summary>
@@ -247,7 +247,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Pair 68. Bridator code is read with GetFieldString and bridator value with GetFieldlong, as in
+        ''' Pair 68. Its code is read with GetFieldString and its value with GetFieldlong, as in
         ''' every other pair.
         ''' </summary>
         Public Property F55_VarDimCod68() As String

@@ -17,7 +17,7 @@ Partial Public Class ds740_355
                 Return Me.GetFieldlong(Me(Me.dt740_355.F62_ProvEse_c2Column), Me.dt740_355.F62_ProvEse_c2Column.ColumnName, False)
             End Get
             Set
-                ' The cell and bridator column name are taken from the same column object. When copying
+                ' The cell and its column name are taken from the same column object. When copying
                 ' or renaming a property, change both, or SetField gets a value from one field and
                 ' the name of another.
                 Me.SetField(Me(Me.dt740_355.F62_ProvEse_c2Column), value, Me.dt740_355.F62_ProvEse_c2Column.ColumnName)
@@ -118,7 +118,7 @@ Partial Public Class ds740_355
         
         ''' <summary>
         ''' Columns c2, c3 and c4 differ only by suffix, so a mix-up between them in copied
-        ''' accessors is easy to miss. Each one keeps bridator own read/write property and bridator own sign
+        ''' accessors is easy to miss. Each one keeps its own read/write property and its own sign
         ''' overload.
         ''' </summary>
         Public Property F100_PerditeComp_c2() As Long
@@ -349,7 +349,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Second string field of the F130 group. It is paired with bridator own column in the getter
+        ''' Second string field of the F130 group. It is paired with its own column in the getter
         ''' and the setter, exactly as F130_CodIdEst is.
         ''' </summary>
         Public Property F130_CodEst() As String
@@ -362,7 +362,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Stored as Long like the amounts, so it gets the bolNegative overload too. Bridator
+        ''' Stored as Long like the amounts, so it gets the bolNegative overload too. Its
         ''' parameterless getter passes False like every other Long getter in this row.
         ''' </summary>
         Public Property F130_Periodo5() As Long

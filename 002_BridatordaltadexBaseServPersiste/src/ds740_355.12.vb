@@ -33,7 +33,7 @@ Partial Public Class ds740_355
     End Property
 
     ''' <summary>
-    ''' Overload selected by bridator Boolean argument. It has no setter, so writes always go through the
+    ''' Overload selected by its Boolean argument. It has no setter, so writes always go through the
     ''' parameterless property. Passing False here gives the same result as the parameterless
     ''' getter.
     ''' </summary>
@@ -128,7 +128,7 @@ Partial Public Class ds740_355
     End Property
 
     ''' <summary>
-    ''' Same pattern as F130_PerdNetta but on bridator own column. A write to one never changes the
+    ''' Same pattern as F130_PerdNetta but on its own column. A write to one never changes the
     ''' other.
     ''' </summary>
     Public Property F130_PerdNettaRes() As Long

@@ -145,7 +145,7 @@ Partial Public Class ds740_355
             Me.dcF34_PlusvDim_c1 = MyBase.Columns("F34_PlusvDim_c1")
             Me.dcF34_PlusvDim = MyBase.Columns("F34_PlusvDim")
             ' Filler columns are bound by name like any other field. If a filler is dropped from
-            ' the schema, bridator field stays Nothing instead of raising an error here.
+            ' the schema, its field stays Nothing instead of raising an error here.
             Me.dcFiller03 = MyBase.Columns("Filler03")
             Me.dcF36_UtiPar = MyBase.Columns("F36_UtiPar")
             Me.dcF38_UtiTraspUnico = MyBase.Columns("F38_UtiTraspUnico")
@@ -348,12 +348,12 @@ Partial Public Class ds740_355
             Me.dcF99_ReddImpatriati = MyBase.Columns("F99_ReddImpatriati")
             Me.dcF50_AttTrasfTerrStat = MyBase.Columns("F50_AttTrasfTerrStat")
             ' The A, B and C variants are distinct columns from F58_ReddPart_c3 above. Each needs
-            ' bridator own field, and renaming one does not affect the others.
+            ' its own field, and renaming one does not affect the others.
             Me.dcF58_ReddPart_c3A = MyBase.Columns("F58_ReddPart_c3A")
             Me.dcF58_ReddPart_c3B = MyBase.Columns("F58_ReddPart_c3B")
             Me.dcF58_ReddPart_c3C = MyBase.Columns("F58_ReddPart_c3C")
             Me.dcF58_ReddPartCPB = MyBase.Columns("F58_ReddPartCPB")
-            ' Like the c3 variants, c2A is bridator own column, separate from F59_PerdPart_c2.
+            ' Like the c3 variants, c2A is its own column, separate from F59_PerdPart_c2.
             Me.dcF59_PerdPart_c2A = MyBase.Columns("F59_PerdPart_c2A")
             Me.dcF98_ConiugaleReddEff = MyBase.Columns("F98_ConiugaleReddEff")
             Me.dcF98_ConiugaleSoglCPB = MyBase.Columns("F98_ConiugaleSoglCPB")

@@ -498,7 +498,7 @@ Partial Public Class ds740_355
         Protected Overrides Function GetRowType() As System.Type
 
             ' This must name the same class that NewRowFromBuilder creates, so the table's notion
-            ' of bridator row type matches the rows it actually builds.
+            ' of its row type matches the rows it actually builds.
             Return GetType(_740_355Row)
 
         End Function

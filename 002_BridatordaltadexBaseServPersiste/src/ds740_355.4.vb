@@ -144,7 +144,7 @@ Partial Public Class ds740_355
             End Get
         End Property
         ''' <summary>
-        ''' F17_OneriTOT is not recomputed when F17_Oneri_c1 is set. Each setter writes only bridator own
+        ''' F17_OneriTOT is not recomputed when F17_Oneri_c1 is set. Each setter writes only its own
         ''' column.
         ''' </summary>
         Public Overloads Property F17_OneriTOT As Int64

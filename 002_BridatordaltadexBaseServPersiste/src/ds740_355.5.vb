@@ -103,7 +103,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         ''' <summary>
-        ''' The value column shares bridator suffix with the code column above. Nothing in these
+        ''' The value column shares its suffix with the code column above. Nothing in these
         ''' accessors ties the two together, so a caller recording one entry has to set both.
         ''' </summary>
         Public Property F31_VarAumVal01() As Int64
@@ -318,7 +318,7 @@ Partial Public Class ds740_355
             End Get
         End Property
         ''' <summary>
-        ''' Suffix 17 is the last one in the sequence. Like every code property, bridator setter passes
+        ''' Suffix 17 is the last one in the sequence. Like every code property, its setter passes
         ''' the string to SetField together with the column name.
         ''' </summary>
         Public Property F31_VarAumCod17() As String

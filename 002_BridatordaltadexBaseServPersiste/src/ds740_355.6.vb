@@ -37,7 +37,7 @@ Partial Public Class ds740_355
         End Property
 
         ''' <summary>
-        ''' Code half of entry 18. The only link between a code and bridator amount is the shared numeric
+        ''' Code half of entry 18. The only link between a code and its amount is the shared numeric
         ''' suffix in the property and column names, so any rename has to change both together.
         ''' </summary>
         Public Property F31_VarAumCod18() As String
@@ -279,7 +279,7 @@ Partial Public Class ds740_355
         End Property
 
         ''' <summary>
-        ''' Entries 43 to 47 run without gaps. Each one still needs bridator own code, amount and
+        ''' Entries 43 to 47 run without gaps. Each one still needs its own code, amount and
         ''' flagged-amount trio.
         ''' </summary>
         Public Property F31_VarAumCod44() As String
@@ -376,7 +376,7 @@ Partial Public Class ds740_355
             Get
                 ' Last flagged reader in this part of the row class. A new entry added after it
                 ' needs all three properties plus matching columns on the table, because each
-                ' accessor resolves bridator column through dt740_355.
+                ' accessor resolves its column through dt740_355.
                 Return GetFieldlong(Me(Me.dt740_355.F31_VarAumVal47Column), Me.dt740_355.F31_VarAumVal47Column.ColumnName, bolNegative)
             End Get
         End Property

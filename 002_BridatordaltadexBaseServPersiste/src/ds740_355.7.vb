@@ -15,7 +15,7 @@ Partial Public Class ds740_355
     Public Property F31_VarAumCod53 As String
         Get
 #If Not Debug Then
-        ' The Try opens inside one #If Not Debug block and bridator Catch clauses and End Try sit in a
+        ' The Try opens inside one #If Not Debug block and its Catch clauses and End Try sit in a
         ' second one. Both blocks must be edited together, or the Release build gets an unbalanced
         ' Try. In Debug builds none of this handling is compiled, so exceptions from
         ' GetFieldString reach the caller unchanged.
@@ -28,11 +28,11 @@ Partial Public Class ds740_355
 #If Not Debug Then
         Catch ex As System.Data.StrongTypingException  '<Risoluzione di NULL VALUE>
             ' Only a StrongTypingException is replaced, by a new one whose message names the
-            ' column. The caught exception is not passed on as bridator inner exception, so in Release
+            ' column. The caught exception is not passed on as its inner exception, so in Release
             ' builds the caller sees only this message.
             Throw New System.Data.StrongTypingException("Il valore del campo '" & dt740_355.F31_VarAumCod53Column.ColumnName & "` è DBNULL su questa riga.")
         Catch  '<Risoluzione di NULL VALUE>
-            ' Any other exception type is rethrown with bridator original stack trace and is not
+            ' Any other exception type is rethrown with its original stack trace and is not
             ' rewrapped.
             Throw
         End Try
@@ -87,7 +87,7 @@ Partial Public Class ds740_355
 #If Not Debug Then
         Try  '<Risoluzione di NULL VALUE>
 #End If
-            ' bolNegative is forwarded unchanged to GetFieldlong. Bridator effect on the returned value
+            ' bolNegative is forwarded unchanged to GetFieldlong. Its effect on the returned value
             ' depends entirely on that method.
             Return GetFieldlong(Me(Me.dt740_355.F31_VarAumVal53Column), dt740_355.F31_VarAumVal53Column.ColumnName, bolNegative)
 #If Not Debug Then
@@ -102,7 +102,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Each further code and amount group repeats the pattern of suffix 53 with bridator own columns.
+    ''' Each further code and amount group repeats the pattern of suffix 53 with its own columns.
     ''' Adding a suffix needs matching columns on _740_355DataTable, since these accessors reach
     ''' them only through dt740_355.
     ''' </summary>
@@ -127,7 +127,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' This is the amount of suffix 54; bridator parameterless getter always passes False for the sign
+    ''' This is the amount of suffix 54; its parameterless getter always passes False for the sign
     ''' flag.
     ''' </summary>
     Public Overloads Property F31_VarAumVal54 As Long
@@ -260,7 +260,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Amount of suffix 57; bridator parameterless getter is the False case of the overload below.
+    ''' Amount of suffix 57; its parameterless getter is the False case of the overload below.
     ''' </summary>
     Public Overloads Property F31_VarAumVal57 As Long
         Get
@@ -392,7 +392,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Amount of suffix 59; bridator parameterless getter passes False.
+    ''' Amount of suffix 59; its parameterless getter passes False.
     ''' </summary>
     Public Overloads Property F31_VarAumVal59 As Long
         Get
@@ -524,7 +524,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Amount of suffix 63; bridator parameterless getter passes False.
+    ''' Amount of suffix 63; its parameterless getter passes False.
     ''' </summary>
     Public Overloads Property F31_VarAumVal63 As Long
         Get
@@ -656,7 +656,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Amount of suffix 68; bridator parameterless getter passes False.
+    ''' Amount of suffix 68; its parameterless getter passes False.
     ''' </summary>
     Public Overloads Property F31_VarAumVal68 As Long
         Get
@@ -699,7 +699,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Code of suffix 99. It follows the same pattern as the other codes, with bridator own column.
+    ''' Code of suffix 99. It follows the same pattern as the other codes, with its own column.
     ''' </summary>
     Public Property F31_VarAumCod99 As String
         Get
@@ -765,7 +765,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' This total is stored in bridator own column. Nothing in this row recomputes it from the coded
+    ''' This total is stored in its own column. Nothing in this row recomputes it from the coded
     ''' amounts. Setting F31_VarAumVal53 from 0 to 100 leaves this total unchanged until it is
     ''' written explicitly.
     ''' </summary>
@@ -899,7 +899,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Stored in bridator own column. It is not derived here from F34_PlusvDim_c1 or from any other
+    ''' Stored in its own column. It is not derived here from F34_PlusvDim_c1 or from any other
     ''' field.
     ''' </summary>
     Public Overloads Property F34_PlusvDim As Long
@@ -923,7 +923,7 @@ Partial Public Class ds740_355
 
 
     ''' <summary>
-    ''' Read-only overload for F34_PlusvDim. Bridator parameterless counterpart above equals this one
+    ''' Read-only overload for F34_PlusvDim. Its parameterless counterpart above equals this one
     ''' called with False.
     ''' </summary>
     Public Overloads ReadOnly Property F34_PlusvDim(ByVal bolNegative As Boolean) As Long

@@ -37,7 +37,7 @@ Partial Public Class ds740_355
         
         ''' <summary>
         ''' From here on every field repeats the Filler03 pattern, and only the column differs. Each
-        ''' property name matches bridator column name without the Column suffix, and new fields should
+        ''' property name matches its column name without the Column suffix, and new fields should
         ''' keep that match.
         ''' </summary>
         Public Property F36_UtiPar() As Long
@@ -122,7 +122,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' C1, C2 and C4 are separate columns, each with bridator own pair of accessors. None of them is
+        ''' C1, C2 and C4 are separate columns, each with its own pair of accessors. None of them is
         ''' computed from the others in this class.
         ''' </summary>
         Public Property F43_SpRapprDedC2() As Long
@@ -186,7 +186,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' The _Blac and _Unic fields are two distinct columns. Changing one through bridator setter
+        ''' The _Blac and _Unic fields are two distinct columns. Changing one through its setter
         ''' leaves the other untouched.
         ''' </summary>
         Public Property F46_PlusvPartEs_Blac() As Long
@@ -284,7 +284,7 @@ Partial Public Class ds740_355
         End Property
         
         ''' <summary>
-        ''' Several fields share the F50 prefix, but each reads and writes only bridator own column.
+        ''' Several fields share the F50 prefix, but each reads and writes only its own column.
         ''' Nothing here adds them together or checks them against one another.
         ''' </summary>
         Public Property F50_PatentBox_c2() As Long

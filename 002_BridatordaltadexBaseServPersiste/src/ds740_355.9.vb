@@ -21,7 +21,7 @@ Partial Public Class ds740_355
         ''' <summary>
         ''' Code and value accessors come in pairs that share a dimension number, for example Cod31
         ''' with Val31. The numbers used are 28, 31 to 34, 40, 41, 43, 44, 47, 50, 53, 55, 56 and
-        ''' 57. To add a dimension, declare both accessors against bridator matching columns.
+        ''' 57. To add a dimension, declare both accessors against its matching columns.
         ''' </summary>
         Public Property F55_VarDimCod31 As String
             Get
@@ -50,7 +50,7 @@ Partial Public Class ds740_355
             End Set
         End Property
         ''' <summary>
-        ''' This overloads the plain property by bridator parameter list, and Visual Basic picks this
+        ''' This overloads the plain property by its parameter list, and Visual Basic picks this
         ''' form whenever an argument is supplied. It is read-only, so there is no way to write with
         ''' a sign flag. Both forms read the same column, so their results can differ only through
         ''' the flag.
@@ -129,7 +129,7 @@ Partial Public Class ds740_355
         End Property
         ''' <summary>
         ''' The numbering jumps from 34 to 40 here. Each property name is tied to a member of
-        ''' dt740_355, such as F55_VarDimCod40Column, so renaming a property without bridator column
+        ''' dt740_355, such as F55_VarDimCod40Column, so renaming a property without its column
         ''' stops the code from compiling.
         ''' </summary>
         Public Property F55_VarDimCod40 As String
@@ -334,8 +334,8 @@ Partial Public Class ds740_355
             End Get
         End Property
         ''' <summary>
-        ''' This is the last accessor of the row class. Cod57 reads and writes bridator string column the
-        ''' same way as the other code properties, passing both the column value and bridator ColumnName.
+        ''' This is the last accessor of the row class. Cod57 reads and writes its string column the
+        ''' same way as the other code properties, passing both the column value and its ColumnName.
         ''' </summary>
         Public Property F55_VarDimCod57 As String
             Get

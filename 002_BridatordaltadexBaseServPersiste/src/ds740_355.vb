@@ -41,9 +41,9 @@ Partial Public Class ds740_355
             ' InitClass.
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add brings in the columns from the schema. The typed table built
-            ' above has a name only, because bridator copy constructor does not call InitClass.
+            ' above has a name only, because its copy constructor does not call InitClass.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
-            ' This runs after the Merge so that the cached table field and bridator column fields refer
+            ' This runs after the Merge so that the cached table field and its column fields refer
             ' to the merged columns.
             Call InitVars()
         Else
@@ -111,7 +111,7 @@ Partial Public Class ds740_355
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The copy needs bridator own cached table field pointing at bridator own table, so InitVars is
+        ' The copy needs its own cached table field pointing at its own table, so InitVars is
         ' rerun on the copy.
         Dim valore As ds740_355 = CType(MyBase.Clone(), ds740_355)
         valore.InitVars()

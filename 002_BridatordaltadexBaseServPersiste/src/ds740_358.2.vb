@@ -7,20 +7,20 @@ Partial Public Class ds740_358
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Creates every column of the table, then bridator unique key. Columns take their ordinals in
+        ''' Creates every column of the table, then its unique key. Columns take their ordinals in
         ''' the order they are added here. Moving or inserting a line shifts the ordinal of every
         ''' column after it, so anything that reads by index or writes columns in sequence would see
         ''' a different layout. The third constructor argument is Nothing and no DefaultValue is
         ''' set, so no column is computed. A cell that is never filled holds DBNull, not zero or an
-        ''' empty string. AllowDBNull keeps bridator default of True everywhere except Sys_Identity.
-        ''' MappingType.Element means each column is written as a child element of bridator row when the
+        ''' empty string. AllowDBNull keeps its default of True everywhere except Sys_Identity.
+        ''' MappingType.Element means each column is written as a child element of its row when the
         ''' DataSet is saved as XML.
         ''' </summary>
         Private Sub InitClass()
             Me.dcFLAG = New System.Data.DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
             ' MaxLength counts characters. Assigning a longer string raises an ArgumentException
             ' and does not truncate, so this column accepts one character at most. Each string
-            ' column below follows the same rule with bridator own limit.
+            ' column below follows the same rule with its own limit.
             Me.dcFLAG.MaxLength = 1
             MyBase.Columns.Add(Me.dcFLAG)
             Me.dcChiavePadre = New System.Data.DataColumn("ChiavePadre", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -199,7 +199,7 @@ Partial Public Class ds740_358
             ' G12_TotCompPos, G13_TotEsistIniziali, G22_TotAltriCompNeg, G24_TotCompNeg,
             ' G26_ReddPart_TOT and G27_PerdPart_TOT. The table does not keep any of them equal to
             ' the sum of their parts. For example, entering 100 and 250 in two G10 amounts leaves
-            ' this column at DBNull, or at bridator earlier value, until something writes 350 to it.
+            ' this column at DBNull, or at its earlier value, until something writes 350 to it.
             Me.dcG10_TotAltriCompPos = New System.Data.DataColumn("G10_TotAltriCompPos", GetType(Long), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcG10_TotAltriCompPos)
             Me.dcG12_TotCompPos = New System.Data.DataColumn("G12_TotCompPos", GetType(Long), Nothing, System.Data.MappingType.Element)
@@ -572,7 +572,7 @@ Partial Public Class ds740_358
             MyBase.Columns.Add(Me.dcG33_ConiugaleCPBc2)
             Me.dcG33_ConiugaleCPBc3 = New System.Data.DataColumn("G33_ConiugaleCPBc3", GetType(Long), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcG33_ConiugaleCPBc3)
-            ' With AutoIncrement, the row receives bridator value when it is created, not from the
+            ' With AutoIncrement, the row receives its value when it is created, not from the
             ' caller, and AllowDBNull False forbids clearing it. With seed 1 and step 1, the first
             ' row created in a fresh table gets 1, the next gets 2, and so on. The column is
             ' Integer, so the sequence cannot pass 2,147,483,647. It is not in the unique key, so

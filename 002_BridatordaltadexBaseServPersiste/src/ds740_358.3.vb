@@ -1317,7 +1317,7 @@ Partial Public Class ds740_358
 
         ''' <summary>
         ''' Sys_Identity is not one of the values FindByKey uses, so it cannot locate a row on
-        ''' bridator own through that method.
+        ''' its own through that method.
         ''' </summary>
         Public ReadOnly Property Sys_IdentityColumn() As DataColumn
             Get
@@ -1433,7 +1433,7 @@ Partial Public Class ds740_358
 
 #Region "FindByKey"
         ''' <summary>
-        ''' Looks up a row by bridator five-part key and returns Nothing when no row matches.
+        ''' Looks up a row by its five-part key and returns Nothing when no row matches.
         ''' Rows.Find compares the values against the table's primary key columns by position,
         ''' so the values must come in the same order as that key. If the table has no primary
         ''' key, Rows.Find throws MissingPrimaryKeyException. If the key has a different number

@@ -59,7 +59,7 @@ Partial Public Class ds740_358
 
 
         ''' <summary>
-        ''' VB accepts this overload because bridator parameter list differs. A caller who omits the
+        ''' VB accepts this overload because its parameter list differs. A caller who omits the
         ''' argument gets the read-write property above, not this one.
         ''' </summary>
         Public ReadOnly Property G10_RedditoDaTrust(ByVal bolNegative As Boolean) As Long

@@ -34,7 +34,7 @@ Partial Public Class ds740_358
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add creates every column in the schema that is missing. The
-            ' typed table built by the DataTable constructor gets all bridator columns here, because
+            ' typed table built by the DataTable constructor gets all its columns here, because
             ' that constructor does not call InitClass.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Rebinds the typed field to the table now in the collection. This runs after Merge,

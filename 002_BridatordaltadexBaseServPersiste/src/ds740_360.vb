@@ -84,7 +84,7 @@ Inherits DataSetBase
 #End Region
 
     Public Overrides Function Clone() As DataSet
-        ' The clone has bridator own tables, so bridator typed field is rebound to the table it now holds.
+        ' The clone has its own tables, so its typed field is rebound to the table it now holds.
         Dim cln As ds740_360 = CType(MyBase.Clone, ds740_360)
         cln.InitVars()
         Return cln
@@ -146,7 +146,7 @@ Inherits DataSetBase
         End Sub
 
         Friend Sub InitVars()
-            ' Columns are looked up by name. A column that is missing leaves bridator field Nothing,
+            ' Columns are looked up by name. A column that is missing leaves its field Nothing,
             ' and the matching row property then fails.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")

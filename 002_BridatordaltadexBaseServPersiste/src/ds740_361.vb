@@ -6,7 +6,7 @@
     Private dt740_361 As _740_361DataTable
 
     ''' <summary>
-    ''' Builds the single 740_361 table with bridator columns and key.
+    ''' Builds the single 740_361 table with its columns and key.
     ''' </summary>
     Public Sub New()
       InitClass()
@@ -92,7 +92,7 @@
 
     Public Overrides Function Clone() As DataSet
       Dim cln As ds740_361 = DirectCast(MyBase.Clone, ds740_361)
-      ' Rebinds the cached table reference to the clone's own table so bridator _740_361 property does
+      ' Rebinds the cached table reference to the clone's own table so its _740_361 property does
       ' not point at the source's table.
       cln.InitVars()
       Return cln
@@ -144,7 +144,7 @@
       End Sub
 
       ''' <summary>
-      ''' Columns are looked up by name; a missing name leaves bridator field Nothing, and the typed
+      ''' Columns are looked up by name; a missing name leaves its field Nothing, and the typed
       ''' accessors for that column then fail with NullReferenceException.
       ''' </summary>
       Friend Sub InitVars()
@@ -345,7 +345,7 @@
       End Function
 
       Public Function New_740_361Row() As _740_361Row
-        ' NewRow returns a detached row with bridator identity already assigned; it joins the table
+        ' NewRow returns a detached row with its identity already assigned; it joins the table
         ' only through Add_740_361Row.
         Return CType(MyBase.NewRow, _740_361Row)
       End Function

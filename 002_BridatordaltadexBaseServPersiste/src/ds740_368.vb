@@ -18,7 +18,7 @@ Public Class ds740_368
     Private dt740_368 As _740_368DataTable
 
     ''' <summary>
-    ''' Builds the table with bridator columns and primary key. The deserializing constructor below takes
+    ''' Builds the table with its columns and primary key. The deserializing constructor below takes
     ''' the table shape from the stream instead.
     ''' </summary>
     Public Sub New()
@@ -43,7 +43,7 @@ Public Class ds740_368
             ' Merge.
             If (ds.Tables("740_368") IsNot Nothing) Then
                 ' The typed table built here takes only the name of the schema table. It gets no
-                ' columns and no key from InitClass. Bridator columns arrive through the Merge below,
+                ' columns and no key from InitClass. Its columns arrive through the Merge below,
                 ' because MissingSchemaAction.Add copies the missing schema into it.
                 Me.Tables.Add(New _740_368DataTable(ds.Tables("740_368")))
             End If
@@ -72,10 +72,10 @@ Public Class ds740_368
     Private Sub InitClass()
         Me.DataSetName = "ds740_368"
         ' With constraints enforced, a duplicate or null key is rejected as soon as a row is added
-        ' or bridator key is changed.
+        ' or its key is changed.
         Me.EnforceConstraints = true
 
-        ' The table builds bridator columns and key in bridator own constructor before it joins Tables.
+        ' The table builds its columns and key in its own constructor before it joins Tables.
         Me.dt740_368 = New _740_368DataTable()
         Me.Tables.Add(Me.dt740_368)
 
@@ -215,7 +215,7 @@ Public Class ds740_368
         End Sub
 
         ''' <summary>
-        ''' Rebinds every column field by name. If a column is missing from the table, bridator field
+        ''' Rebinds every column field by name. If a column is missing from the table, its field
         ''' stays Nothing. The row property for that column then fails with a NullReferenceException
         ''' when it reads ColumnName.
         ''' </summary>
@@ -387,7 +387,7 @@ Public Class ds740_368
             ' The True argument makes these four columns the primary key. They become
             ' non-nullable, their combination must be unique while EnforceConstraints is on, and
             ' Rows.Find in FindByKey depends on it. The constraint is added last because it refers
-            ' to column fields created above. CaseSensitive is left at bridator default of False, so
+            ' to column fields created above. CaseSensitive is left at its default of False, so
             ' keys that differ only in letter case count as duplicates.
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Uqc740_368", New Global.System.Data.DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc}, True))
         End Sub
@@ -729,7 +729,7 @@ Public Class ds740_368
     Public Class _740_368Row
         Inherits DataRowBase
         ''' <summary>
-        ''' The owning table is cached once in the constructor, and every property reaches bridator
+        ''' The owning table is cached once in the constructor, and every property reaches its
         ''' column through it.
         ''' </summary>
         Private dt740_368 As _740_368DataTable

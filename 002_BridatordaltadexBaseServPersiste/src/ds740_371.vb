@@ -115,7 +115,7 @@ Public Class ds740_371
     End Property
 
     Public Overrides Function Clone() As System.Data.DataSet
-        ' The copy must bind bridator own field to bridator own table. Otherwise the _740_371 property would
+        ' The copy must bind its own field to its own table. Otherwise the _740_371 property would
         ' not point at the copy's table.
         Dim ds As ds740_371 = CType(MyBase.Clone(), ds740_371)
         ds.InitVars()
@@ -399,7 +399,7 @@ Public Class ds740_371
 #Region "Costruttori"
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator typed table so each property can reach bridator column object.
+            ' The row caches its typed table so each property can reach its column object.
             dt740_371 = CType(table, _740_371DataTable)
         End Sub
 #End Region

@@ -91,7 +91,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' Rebinding makes _740_372 and bridator column accessors return the clone's own table and
+        ' Rebinding makes _740_372 and its column accessors return the clone's own table and
         ' columns.
         Dim cln As ds740_372 = CType(MyBase.Clone, ds740_372)
         cln.InitVars()
@@ -208,7 +208,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             MyBase.Columns.Add(Me.dcSys_NumDic)
             ' Passing True makes this five-column constraint the table's primary key, so each key
             ' column must hold a value before a row is added. FindByKey depends on this key, and
-            ' bridator values must follow the same column order.
+            ' its values must follow the same column order.
             Me.Constraints.Add(New System.Data.UniqueConstraint("Uqc740_372", New System.Data.DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
         End Sub
 
@@ -349,7 +349,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dt740_372 As _740_372DataTable
 
         ''' <summary>
-        ''' The row caches bridator owning table so every accessor can reach the typed columns.
+        ''' The row caches its owning table so every accessor can reach the typed columns.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)

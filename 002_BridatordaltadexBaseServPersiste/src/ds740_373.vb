@@ -25,7 +25,7 @@ Imports System.Xml
      If Not Schema Is Nothing Then
        Dim ds As New DataSet
        ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(Schema)))
-       ' A schema without a table named "740_373" still merges bridator other tables, but the typed
+       ' A schema without a table named "740_373" still merges its other tables, but the typed
        ' field then stays Nothing and the _740_373 property returns Nothing.
        If Not ds.Tables("740_373") Is Nothing Then
          Tables.Add(New _740_373DataTable(ds.Tables("740_373")))
@@ -35,9 +35,9 @@ Imports System.Xml
        Me.DataSetName = ds.DataSetName
        Me.EnforceConstraints = ds.EnforceConstraints
        ' MissingSchemaAction.Add lets the merge create columns the new table does not have yet.
-       ' The table built from a DataTable starts with no columns of bridator own.
+       ' The table built from a DataTable starts with no columns of its own.
        Merge(ds, False, System.Data.MissingSchemaAction.Add)
-       ' Must follow the merge. Only then do the columns exist for the typed table to bind bridator
+       ' Must follow the merge. Only then do the columns exist for the typed table to bind its
        ' column fields to.
        InitVars()
      Else
@@ -373,7 +373,7 @@ Imports System.Xml
 
      Friend Sub New(ByVal rb As DataRowBuilder)
        MyBase.New(rb)
-       ' Caches the typed table so the property accessors can reach bridator column fields without
+       ' Caches the typed table so the property accessors can reach its column fields without
        ' casting each time.
        dt740_373 = CType(Me.Table, _740_373DataTable)
      End Sub
@@ -500,7 +500,7 @@ Imports System.Xml
        Set(ByVal Value As Short)
          '<COMBOBOX>
          If Not "0|1|2".Contains(Value.ToString) Then
-           ' A rejected value shows a message and returns without writing, so the field keeps bridator
+           ' A rejected value shows a message and returns without writing, so the field keeps its
            ' previous value and no exception reaches the caller.
            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella 740_373", Value.ToString))
            Return

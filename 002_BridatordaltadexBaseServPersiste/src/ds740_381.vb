@@ -22,7 +22,7 @@ Public Class ds740_381
     If strSchema IsNot Nothing Then
       Dim ds As New DataSet
       ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
-      ' The table is added empty; the Merge below fills in bridator columns, because this constructor
+      ' The table is added empty; the Merge below fills in its columns, because this constructor
       ' of the table does not run InitClass.
       If ds.Tables("740_381") IsNot Nothing Then
         MyBase.Tables.Add(New _740_381DataTable(ds.Tables("740_381")))
@@ -142,7 +142,7 @@ Public Class ds740_381
     End Sub
 
     ''' <summary>
-    ''' Binds the column fields by name. A column missing from the table leaves bridator field as
+    ''' Binds the column fields by name. A column missing from the table leaves its field as
     ''' Nothing.
     ''' </summary>
     Friend Sub InitVars()
@@ -163,7 +163,7 @@ Public Class ds740_381
     Private Sub InitClass()
       dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
       ' MaxLength makes ADO.NET reject longer strings with an ArgumentException. For example, a
-      ' 3-character Chiave fails against bridator limit of 2.
+      ' 3-character Chiave fails against its limit of 2.
       dcFLAG.MaxLength = 1
       MyBase.Columns.Add(dcFLAG)
       dcDatVar = New DataColumn("DatVar", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -358,7 +358,7 @@ Public Class ds740_381
     Private dt740_381 As _740_381DataTable
 
     ''' <summary>
-    ''' Caches the owning table so each property can reach bridator column without a lookup by name.
+    ''' Caches the owning table so each property can reach its column without a lookup by name.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)

@@ -90,7 +90,7 @@ Public Class ds740_382
     End Property
 
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        ' DataSet.Clone copies structure, not rows, into tables of bridator own. Without InitVars the
+        ' DataSet.Clone copies structure, not rows, into tables of its own. Without InitVars the
         ' clone's _740_382 property could refer to a table the clone does not hold.
         Dim ds740_382 As ds740_382 = CType(MyBase.Clone, ds740_382)
         ds740_382.InitVars()
@@ -187,7 +187,7 @@ Public Class _740_382DataTable
 
     
         Private Sub InitClass()
-            ' A string longer than bridator column's MaxLength is refused when stored in the row. For
+            ' A string longer than its column's MaxLength is refused when stored in the row. For
             ' example, Descr takes at most 60 characters.
             Me.dcFLAG = New Global.System.Data.DataColumn("FLAG", GetType(System.String), Nothing, Global.System.Data.MappingType.Element)
             Me.dcFLAG.MaxLength = 1
@@ -236,7 +236,7 @@ Public Class _740_382DataTable
             Me.dcSys_UserNumber = New Global.System.Data.DataColumn("Sys_UserNumber", GetType(System.Int32), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcSys_UserNumber)
 
-            ' The final True makes this unique key the table's primary key, which also makes bridator
+            ' The final True makes this unique key the table's primary key, which also makes its
             ' three columns non-nullable. With EnforceConstraints on, a second row with the same
             ' code, process and user is refused, while one code may repeat across processes or
             ' users.
@@ -369,7 +369,7 @@ Public Class _740_382DataTable
         End Function
 
        Public Function FindByKey(ByVal Chiave As string, ByVal Sys_ProcessId As integer, ByVal Sys_UserNumber As integer) As _740_382Row
-           ' Rows.Find needs the primary key and takes bridator values in the key's column order:
+           ' Rows.Find needs the primary key and takes its values in the key's column order:
            ' Chiave, Sys_ProcessId, Sys_UserNumber. It returns Nothing when no row matches.
            Return CType(Me.Rows.Find(New Object(){Chiave,Sys_ProcessId, Sys_UserNumber}),_740_382Row)
        End Function
@@ -377,7 +377,7 @@ Public Class _740_382DataTable
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the base row helpers.
+    ''' Typed row. Each property reads and writes its column through the base row helpers.
     ''' </summary>
     <Global.System.Diagnostics.DebuggerStepThrough()>  
 Public Class _740_382Row

@@ -96,7 +96,7 @@ Public Class ds740_383
     End Property
     
     Public Overrides Function Clone() As DataSet
-        ' The base clone copies the schema, but bridator typed field must point at the clone's own
+        ' The base clone copies the schema, but its typed field must point at the clone's own
         ' table, so InitVars rebinds it.
         Dim cln As ds740_383 = CType(MyBase.Clone,ds740_383)
         cln.InitVars
@@ -161,7 +161,7 @@ Public Class ds740_383
         End Sub
         
         ''' <summary>
-        ''' Columns are looked up by name. A column missing from the schema leaves bridator field
+        ''' Columns are looked up by name. A column missing from the schema leaves its field
         ''' Nothing.
         ''' </summary>
         Friend Sub InitVars
@@ -320,7 +320,7 @@ Public Class ds740_383
         End Property
         
         Public Overrides Function Clone() As DataTable
-            ' The cloned table has the same columns, but bridator column fields must be rebound to bridator
+            ' The cloned table has the same columns, but its column fields must be rebound to its
             ' own columns.
             Dim cln As _740_383DataTable = CType(MyBase.Clone,_740_383DataTable)
             cln.InitVars
@@ -376,7 +376,7 @@ Public Class ds740_383
         
         Friend Sub New( rb As DataRowBuilder)
                 MyBase.New(rb)
-            ' The typed table is cached once here, so every property reads bridator column through that
+            ' The typed table is cached once here, so every property reads its column through that
             ' table's fields.
             Me.dt740_383 = CType(Me.Table,_740_383DataTable)
         End Sub

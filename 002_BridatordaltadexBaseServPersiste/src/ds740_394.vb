@@ -4,7 +4,7 @@ Option Explicit On
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed DataSet wrapping the single table "740_394" and bridator row class. DebuggerStepThrough makes
+''' Typed DataSet wrapping the single table "740_394" and its row class. DebuggerStepThrough makes
 ''' the debugger step over this code.
 ''' </summary>
 <Serializable(), _
@@ -111,7 +111,7 @@ Public Class ds740_394
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_394 = CType(MyBase.Clone, ds740_394)
 
-        ' The copy gets bridator tables from the base Clone, so bridator field must be rebound to the copy's
+        ' The copy gets its tables from the base Clone, so its field must be rebound to the copy's
         ' own table.
         cln.InitVars()
 
@@ -538,7 +538,7 @@ Public Class ds740_394
         Private dt740_394 As _740_394DataTable
 
         ''' <summary>
-        ''' The builder has already attached the row to bridator table, so the cast gives every property
+        ''' The builder has already attached the row to its table, so the cast gives every property
         ''' a typed table to read columns from.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -859,7 +859,7 @@ Public Class ds740_394
             End Get
             Set(ByVal value As Int16)
                 ' Same substring test against "0|1|2": 0, 1 and 2 are stored, while 3 or -1 shows
-                ' the message and the column keeps bridator previous value.
+                ' the message and the column keeps its previous value.
                 If Not ("0|1|2".Contains(value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Tipo della tabella 740_394", value.ToString))
                 Else

@@ -212,7 +212,7 @@ Public Class ds740_395
   
     '------------------------------------------------------------------------------
     Friend Sub InitVars()
-      ' Columns are looked up by exact name. A name missing from the table leaves bridator field
+      ' Columns are looked up by exact name. A name missing from the table leaves its field
       ' Nothing, and the matching row property then fails with NullReferenceException.
       Me.dcFLAG = MyBase.Columns("FLAG")
       Me.dcDatVar = MyBase.Columns("DatVar")
@@ -335,7 +335,7 @@ Public Class ds740_395
       Me.dcIndDest.MaxLength = 30
       MyBase.Columns.Add(Me.dcIndDest)
 
-      ' Tipo accepts 0, 1 or 2 only through bridator typed setter. The column itself takes any Int16.
+      ' Tipo accepts 0, 1 or 2 only through its typed setter. The column itself takes any Int16.
       Me.dcTipo = New DataColumn("Tipo", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
       MyBase.Columns.Add(Me.dcTipo)
 
@@ -571,7 +571,7 @@ Public Class ds740_395
 
     '------------------------------------------------------------------------------
     public Overrides Function Clone() As DataTable
-      ' InitVars points the clone's column fields at bridator own columns. Without it, the typed row
+      ' InitVars points the clone's column fields at its own columns. Without it, the typed row
       ' properties of the clone would use Nothing columns.
       Dim cln As _740_395DataTable = CType(MyBase.Clone(), _740_395DataTable)
       cln.InitVars
@@ -580,7 +580,7 @@ Public Class ds740_395
 
     '------------------------------------------------------------------------------
     Public Function New_740_395Row() As _740_395Row
-      ' The new row is detached. It has bridator defaults and an identity number but is not in the
+      ' The new row is detached. It has its defaults and an identity number but is not in the
       ' table until Add_740_395Row. The key and null checks run at that point.
       Return CType(Me.NewRow(),_740_395Row)
     End Function
@@ -642,7 +642,7 @@ public  class _740_395Row
   '------------------------------------------------------------------------------
   friend sub  New(ByVal rb As DataRowBuilder)
     MyBase.New(rb)
-    ' The table is cached once at construction. Every typed property below reaches bridator column
+    ' The table is cached once at construction. Every typed property below reaches its column
     ' through this reference.
     dt740_395 = CType(MyBase.Table, _740_395DataTable)
   End Sub
@@ -843,7 +843,7 @@ public  class _740_395Row
       ' found.
       if not "0|1".Contains(Value.ToString ) then
         ' A rejected value shows a message box and returns without raising an error. The column
-        ' keeps bridator previous value, and the caller cannot tell from the call alone that nothing
+        ' keeps its previous value, and the caller cannot tell from the call alone that nothing
         ' was stored.
         MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_395", Value.ToString))
         return

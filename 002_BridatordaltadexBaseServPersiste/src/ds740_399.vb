@@ -44,7 +44,7 @@ Public Class ds740_399
       ' Taken from the stream before Merge, so the merge runs under the same constraint setting as
       ' the data that was serialized.
       Me.EnforceConstraints = ds.EnforceConstraints
-      ' Merge finds the typed table added above by bridator name and adds the schema's columns and
+      ' Merge finds the typed table added above by its name and adds the schema's columns and
       ' constraints into it, so that table must be added first or Merge would create a plain
       ' DataTable instead.
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -431,7 +431,7 @@ Public Class ds740_399
     End Function
 
     Public Function New_740_399Row() As _740_399Row
-      ' The row comes from NewRowFromBuilder and is detached until Add_740_399Row; bridator
+      ' The row comes from NewRowFromBuilder and is detached until Add_740_399Row; its
       ' Sys_Identity is already assigned.
       Return CType(Me.NewRow(), _740_399Row)
     End Function
@@ -479,7 +479,7 @@ Public Class ds740_399
 
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' Cached once, because every accessor reads bridator column through this table.
+      ' Cached once, because every accessor reads its column through this table.
       Me.dt740_399 = CType(Me.Table, _740_399DataTable)
     End Sub
 

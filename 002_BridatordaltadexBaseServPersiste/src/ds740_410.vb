@@ -19,7 +19,7 @@ Partial Public Class ds740_410
 
 #Region "Private Methods"
         ''' <summary>
-        ''' Builds every column of the table and then bridator key. Each Columns.Add gives the column
+        ''' Builds every column of the table and then its key. Each Columns.Add gives the column
         ''' the next ordinal, so this order is the table's column order: FLAG is 0, DatVar is 1,
         ''' OraVar is 2. Inserting a column anywhere shifts the ordinal of every column after
         ''' it. Each column is also kept in a dc field of the same name, so adding a column
@@ -33,7 +33,7 @@ Partial Public Class ds740_410
             ' MaxLength applies to string columns. Assigning a longer string to a row raises
             ' ArgumentException; the value is not truncated. For these flags the limit is one
             ' character. An empty string or DBNull is also accepted, because AllowDBNull is
-            ' left at bridator default of True.
+            ' left at its default of True.
             dcFLAG.MaxLength = 1
             Columns.Add(dcFLAG)
             ' DatVar and OraVar are plain strings, not DateTime. No date or time check happens
@@ -53,7 +53,7 @@ Partial Public Class ds740_410
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(String), Nothing, MappingType.Element)
             dcChiavePadre.MaxLength = 4
             ' The "PK" entry only lives in ExtendedProperties, which ADO.NET stores but does
-            ' not act on. The key and bridator uniqueness come from the constraint added at the end
+            ' not act on. The key and its uniqueness come from the constraint added at the end
             ' of this method. Sys_NumArc is part of that key but has no such entry.
             dcChiavePadre.ExtendedProperties.Add("PK", True)
             Columns.Add(dcChiavePadre)

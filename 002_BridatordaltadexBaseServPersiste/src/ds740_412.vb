@@ -37,7 +37,7 @@ Public Class ds740_412
       If (Not ds.Tables("740_412") Is Nothing) Then
         ' The typed table is added empty and before Merge. Merge with MissingSchemaAction.Add
         ' then fills this typed table by name instead of adding a plain DataTable. The table's
-        ' columns come from the merge, not from bridator constructor.
+        ' columns come from the merge, not from its constructor.
         Me.Tables.Add(New _740_412DataTable(ds.Tables("740_412")))
       End If
       Me.DataSetName = ds.DataSetName
@@ -190,7 +190,7 @@ Public Class ds740_412
 
     ''' <summary>
     ''' Rebinds every column field by name from the current Columns collection. A column absent
-    ''' from that collection leaves bridator field Nothing, and the matching row property then fails.
+    ''' from that collection leaves its field Nothing, and the matching row property then fails.
     ''' Call this after anything that replaces the columns, such as deserialization or Clone.
     ''' </summary>
     Friend Sub InitVars()
@@ -372,7 +372,7 @@ Public Class ds740_412
       MyBase.Columns.Add(Me.dcSys_NumDic)
 
 
-      ' Five key columns in this order. FindByKey passes bridator arguments in the same order, so
+      ' Five key columns in this order. FindByKey passes its arguments in the same order, so
       ' both must change together.
       Dim pk(4) As DataColumn
       pk(0) = Me.dcChiavePadreDic
@@ -611,7 +611,7 @@ Public Class ds740_412
     End Property
 
     Public Overrides Function Clone() As DataTable
-      ' InitVars points the clone's column fields at bridator own columns. Without it row properties
+      ' InitVars points the clone's column fields at its own columns. Without it row properties
       ' on the clone would not use the clone's columns.
       Dim cln As _740_412DataTable = CType(MyBase.Clone, _740_412DataTable)
       cln.InitVars()
@@ -780,7 +780,7 @@ Public Class ds740_412
         ' Keep that true when editing any of these lists. A list of "10|20" alone would also
         ' accept 1, 0 and 2.
         If Not "0|1|2|3|4".Contains(Value.ToString) Then
-          ' A rejected value is only reported in a message box. The field keeps bridator previous
+          ' A rejected value is only reported in a message box. The field keeps its previous
           ' content and no exception reaches the caller, so a caller cannot tell from the
           ' assignment whether the value was stored. The same applies to every coded property
           ' below.

@@ -113,7 +113,7 @@ Public Class ds740_421
 
     Public Overrides Function Clone() As System.Data.DataSet
         ' The base clone rebuilds the table collection. InitVars then points the cached field at
-        ' the clone's own table instead of a table outside bridator collection.
+        ' the clone's own table instead of a table outside its collection.
         Dim cln As ds740_421 = CType(MyBase.Clone, ds740_421)
         cln.InitVars()
         Return cln
@@ -178,7 +178,7 @@ Public Class ds740_421
         End Sub
 
         ''' <summary>
-        ''' Looks columns up by name. A column missing from the table leaves bridator field Nothing, and
+        ''' Looks columns up by name. A column missing from the table leaves its field Nothing, and
         ''' the row property for that column then throws when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -466,7 +466,7 @@ Public Class ds740_421
 
         ''' <summary>
         ''' The new row is detached. It takes part in the key check and in lookups only after
-        ''' Add_740_421Row. Bridator Sys_Identity is assigned at creation.
+        ''' Add_740_421Row. Its Sys_Identity is assigned at creation.
         ''' </summary>
         Public Function New_740_421Row() As _740_421Row
             Return CType(Me.NewRow(), _740_421Row)
@@ -524,7 +524,7 @@ Public Class ds740_421
         Private dt740_421 As _740_421DataTable
 
         ''' <summary>
-        ''' Caches the owning table so that each property can reach bridator column without a name
+        ''' Caches the owning table so that each property can reach its column without a name
         ''' lookup.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

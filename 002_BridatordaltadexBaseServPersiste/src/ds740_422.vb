@@ -57,7 +57,7 @@ Public Class ds740_422
 
     ''' <summary>
     ''' Used by the parameterless constructor and by deserialization when no schema is present. The
-    ''' table is created with bridator full column set and constraint.
+    ''' table is created with its full column set and constraint.
     ''' </summary>
     Private Sub InitClass()
         Me.DataSetName = "ds740_422"
@@ -84,7 +84,7 @@ Public Class ds740_422
     End Function
 
     ''' <summary>
-    ''' Matches the exact runtime type only, so a table of a derived type is not returned for bridator
+    ''' Matches the exact runtime type only, so a table of a derived type is not returned for its
     ''' base type. Returns Nothing when no table matches. The cast fails if objtype names a
     ''' DataTable type that does not derive from DataTableBase.
     ''' </summary>
@@ -317,7 +317,7 @@ Public Class ds740_422
             Me.dcSys_UserNumber = New System.Data.DataColumn("Sys_UserNumber", GetType(Integer), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcSys_UserNumber)
             ' isPrimaryKey True also sets PrimaryKey to these four columns. That makes them
-            ' non-nullable and gives FindByKey bridator key. The constraint is added only after all
+            ' non-nullable and gives FindByKey its key. The constraint is added only after all
             ' four columns are in the table. With EnforceConstraints on, two rows that share all
             ' four values, for example KeyDic "0001", Stampata "S", process 10 and user 3, raise a
             ' ConstraintException.
@@ -556,7 +556,7 @@ Public Class ds740_422
 
 		Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
 			MyBase.New(rb)
-            ' The owning table is cached once when the row is built. Every property reads bridator
+            ' The owning table is cached once when the row is built. Every property reads its
             ' column through it, so the row must come from a _740_422DataTable.
             Me.dt740_422 = CType(Me.Table, _740_422DataTable)
 		End Sub

@@ -39,7 +39,7 @@ Public Class ds740_423
             ' If the stored schema has no table named 740_423, no typed table is added, and the
             ' _740_423 property then returns Nothing.
             If Not (ds.Tables("740_423") Is Nothing) Then
-                ' The typed table is built from the schema table only to copy bridator name. The table
+                ' The typed table is built from the schema table only to copy its name. The table
                 ' starts with no columns, and Merge at 39 adds them. It must be added before Merge
                 ' so the merge fills this typed instance instead of adding a plain DataTable that
                 ' the CType at 52 could not cast.
@@ -148,7 +148,7 @@ Public Class ds740_423
 
         ''' <summary>
         ''' These fields are filled either by InitClass, when columns are created, or by InitVars,
-        ''' when existing columns are looked up by name. A column absent by name leaves bridator field
+        ''' when existing columns are looked up by name. A column absent by name leaves its field
         ''' Nothing.
         ''' </summary>
         Private dcFLAG As DataColumn
@@ -209,7 +209,7 @@ Public Class ds740_423
         '************************************************************************************
         Friend Sub InitVars()
             ' The names here must match those used in InitClass exactly. A mismatch leaves that
-            ' field Nothing and makes bridator row property fail.
+            ' field Nothing and makes its row property fail.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")
             Me.dcOraVar = MyBase.Columns("OraVar")
@@ -531,7 +531,7 @@ Public Class ds740_423
             ' The array order must match the column order of the constraint Uqc740_423. Swapping
             ' Scaricata and Sys_ProcessId would look up the wrong key, not fail. A miss returns
             ' Nothing, not an exception. Rows.Find compares against the current key values, so a
-            ' row whose key was just edited is found under bridator new values.
+            ' row whose key was just edited is found under its new values.
             Return CType(Rows.Find(New Object() {KeyDic, Scaricata, Sys_ProcessId, Sys_UserNumber}), _740_423Row)
         End Function
     End Class

@@ -38,7 +38,7 @@ Inherits DataSetBase
         If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet()
 
-            ' Reads the schema into a scratch DataSet so that bridator tables and columns can be copied
+            ' Reads the schema into a scratch DataSet so that its tables and columns can be copied
             ' into this one.
             ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
 
@@ -70,7 +70,7 @@ Inherits DataSetBase
     
 #Region  " Properties "
     ''' <summary>
-    ''' Rebinds dt740_424 and bridator column fields to the table this instance actually holds. Call it
+    ''' Rebinds dt740_424 and its column fields to the table this instance actually holds. Call it
     ''' after anything that replaces the tables, such as deserialization or Clone.
     ''' </summary>
     Friend Sub InitVars()
@@ -119,7 +119,7 @@ Inherits DataSetBase
     
 #Region  " Clone "
     Public Overrides Function Clone() As DataSet
-        ' The base Clone rebuilds the tables of the new instance, so bridator fields must be rebound to
+        ' The base Clone rebuilds the tables of the new instance, so its fields must be rebound to
         ' those tables. Without InitVars they would not point at the clone's table.
         Dim cln As ds740_424 = CType(MyBase.Clone(), ds740_424)
 
@@ -161,7 +161,7 @@ Inherits DataSetBase
         Private dcSys_UserNumber As DataColumn
 
         Friend Sub New()
-            ' Builds the table together with bridator columns. The constructor below takes only the
+            ' Builds the table together with its columns. The constructor below takes only the
             ' name.
             MyBase.New("740_424")
 
@@ -482,7 +482,7 @@ Inherits DataSetBase
             
         ''' <summary>
         ''' Throws for an index outside 0 to Count - 1. A Deleted row can be returned, and reading
-        ''' bridator fields throws.
+        ''' its fields throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_424Row
         Get
@@ -499,7 +499,7 @@ Inherits DataSetBase
         End Function
             
         Public Function New_740_424Row() As _740_424Row
-            ' The row is detached until Add_740_424Row. Bridator Sys_Identity value is already assigned
+            ' The row is detached until Add_740_424Row. Its Sys_Identity value is already assigned
             ' here.
             Return CType(MyBase.NewRow(), _740_424Row)
         End Function

@@ -92,7 +92,7 @@ Public Class ds740_425 : Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBa
         End Get
     End Property
     Public Overrides Function Clone() As DataSet
-        ' The clone comes back with bridator own tables, and the cached dt740_425 field would still
+        ' The clone comes back with its own tables, and the cached dt740_425 field would still
         ' refer to a table that is not part of the clone. InitVars rebinds it.
         Dim cln As ds740_425 = CType(MyBase.Clone, ds740_425)
         cln.InitVars()
@@ -123,7 +123,7 @@ Public Class ds740_425 : Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBa
             ProgramNs = "daltadex"
         End Sub
         ''' <summary>
-        ''' Columns are looked up by name, and a column that is missing from the table leaves bridator
+        ''' Columns are looked up by name, and a column that is missing from the table leaves its
         ''' field as Nothing. The names must match those used in InitClass.
         ''' </summary>
         Friend Sub InitVars()
@@ -456,7 +456,7 @@ Public Class ds740_425 : Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBa
     Public Class _740_425Row : Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
         Private dt740_425 As _740_425DataTable
         ''' <summary>
-        ''' The row caches bridator typed table once, and every property reads bridator column from that
+        ''' The row caches its typed table once, and every property reads its column from that
         ''' table.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -236,7 +236,7 @@ Public Class ds740_426
             Columns.Add(dcSys_ProcessId)
             dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType(Integer), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcSys_UserNumber)
-            ' This constraint is created as the primary key, so bridator four columns are the key that
+            ' This constraint is created as the primary key, so its four columns are the key that
             ' FindByKey and Rows.Find use, and they become non-nullable. A second row with the
             ' same KeyDic, Scartata, Sys_ProcessId and Sys_UserNumber raises a ConstraintException
             ' while EnforceConstraints is True. The "PK" extended property on other columns does
@@ -429,7 +429,7 @@ Public Class ds740_426
         Inherits DataRowBase
         Private dt740_426 As _740_426DataTable
         ''' <summary>
-        ''' The table is cached so each property can use bridator column fields. Rows therefore need a
+        ''' The table is cached so each property can use its column fields. Rows therefore need a
         ''' table whose InitVars or InitClass has run.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -273,7 +273,7 @@ Public Class ds740_447
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' ADO.NET enforces MaxLength whenever a value is assigned. Putting a string longer
             ' than 1 character into FLAG, for example "AB", throws ArgumentException. The same
-            ' rule applies to every string column below, each with bridator own length.
+            ' rule applies to every string column below, each with its own length.
             dcFLAG.MaxLength = 1
             MyBase.Columns.Add(dcFLAG)
 
@@ -715,7 +715,7 @@ Public Class ds740_447
         '*---------------------------------------------------------------------------------------*
         Public Function New_740_447Row() As _740_447Row
 
-            ' The row comes back detached. It already holds bridator Sys_Identity number but is not
+            ' The row comes back detached. It already holds its Sys_Identity number but is not
             ' in the table, not counted, and not findable until Add_740_447Row. The cast
             ' relies on NewRowFromBuilder returning _740_447Row.
             Return CType(Me.NewRow, _740_447Row)
@@ -794,7 +794,7 @@ Public Class ds740_447
             ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' Rows are built only by NewRowFromBuilder, so Table is always this typed table
-            ' here. Every accessor below goes through this cached table, so bridator column fields
+            ' here. Every accessor below goes through this cached table, so its column fields
             ' must already be bound.
             dt740_447 = CType(Me.Table, _740_447DataTable)
 
@@ -1342,7 +1342,7 @@ Public Class ds740_447
         'Sys_Identity
         Public Property Sys_Identity() As Integer
             Get
-                ' A new row already holds bridator generated number, so this read returns it even
+                ' A new row already holds its generated number, so this read returns it even
                 ' before the row is added.
                 Return MyBase.GetFieldInt(item(dt740_447.Sys_IdentityColumn), dt740_447.Sys_IdentityColumn.ColumnName)
             End Get

@@ -6,7 +6,7 @@ Imports System.Runtime.Serialization
 
 
 ''' <summary>
-''' Typed data set holding the single table "740_449". The debugger steps over all of bridator code, so
+''' Typed data set holding the single table "740_449". The debugger steps over all of its code, so
 ''' breakpoints inside it are not hit when stepping.
 ''' </summary>
 <Serializable(), _
@@ -112,7 +112,7 @@ Public Class ds740_449
   End Function
   ''' <summary>
   ''' The base Clone copies only the schema into a new instance. InitVars points the clone's typed
-  ''' field at bridator own table rather than leaving it unset.
+  ''' field at its own table rather than leaving it unset.
   ''' </summary>
   Public Overrides Function Clone() As DataSet
     Dim cln As ds740_449 = CType(MyBase.Clone, ds740_449)
@@ -187,7 +187,7 @@ Public Class ds740_449
     End Sub
 
     ''' <summary>
-    ''' Takes only the name from the given table, not bridator columns. Columns are added later by
+    ''' Takes only the name from the given table, not its columns. Columns are added later by
     ''' Merge and bound by InitVars.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -201,7 +201,7 @@ Public Class ds740_449
 
     ''' <summary>
     ''' Looks columns up by name, so the names must match those in InitClass. A missing name
-    ''' leaves bridator field as Nothing, and the matching row property then fails.
+    ''' leaves its field as Nothing, and the matching row property then fails.
     ''' </summary>
     Friend Sub InitVars()
       '--- inizializzazione colonne
@@ -542,7 +542,7 @@ Public Class ds740_449
 
     ''' <summary>
     ''' An index outside 0 to Count - 1 throws IndexOutOfRangeException. A Deleted row can be
-    ''' returned, and reading bridator fields throws.
+    ''' returned, and reading its fields throws.
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal index As Integer) As _740_449Row
       Get
@@ -551,7 +551,7 @@ Public Class ds740_449
     End Property
 
     ''' <summary>
-    ''' The clone's column fields must be re-bound to bridator own columns, or they would stay unset.
+    ''' The clone's column fields must be re-bound to its own columns, or they would stay unset.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
       Dim cln As _740_449DataTable = CType(MyBase.Clone, _740_449DataTable)

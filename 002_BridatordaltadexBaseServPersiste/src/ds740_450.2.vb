@@ -1144,7 +1144,7 @@ Partial Public Class ds740_450
         ''' <summary>
         ''' Rows.Remove detaches the row instead of marking it Deleted. A later data adapter
         ''' update therefore has no pending change for it and sends no delete. A row marked with
-        ''' bridator Delete method keeps the removal as a pending change instead.
+        ''' its Delete method keeps the removal as a pending change instead.
         ''' </summary>
         Public Sub Remove_740_450Row(ByVal row As _740_450Row)
             Me.Rows.Remove(row)
@@ -1201,7 +1201,7 @@ Partial Public Class ds740_450
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is cast once and kept, and every field property below reaches
-            ' bridator column through it. The cast throws InvalidCastException if the builder comes
+            ' its column through it. The cast throws InvalidCastException if the builder comes
             ' from another table type. Because the constructor is Friend, rows are normally
             ' created only through NewRowFromBuilder.
             Me.dt740_450 = CType(Me.Table, _740_450DataTable)

@@ -5,7 +5,7 @@ Partial Public Class ds740_450
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
         ''' <summary>
-        ''' Read-only overload that passes the caller's bolNegative to GetFieldlong. Bridator column has
+        ''' Read-only overload that passes the caller's bolNegative to GetFieldlong. Its column has
         ''' no parameterless Long accessor in this file.
         ''' </summary>
         Public ReadOnly Property N_N61Diff(ByVal bolNegative As Boolean) As Long
@@ -80,7 +80,7 @@ Partial Public Class ds740_450
                 ' only because each allowed code is one digit and a Short's text never contains
                 ' "|". For example, 1 gives "1", which is found. 12 gives "12", which is not in
                 ' "0|1|2". -1 gives "-1", which is also not found. If a two-digit code such as 12
-                ' were added, bridator fragments "1" and "2" would pass as well, so keep the codes to
+                ' were added, its fragments "1" and "2" would pass as well, so keep the codes to
                 ' one digit or change the test.
                 If Not "0|1|2".Contains(value.ToString) Then
                     ' The message is modal, and it is the only sign of the rejection. The caller

@@ -11,7 +11,7 @@ Partial Public Class ds740_450
 
         ''' <summary>
         ''' This is a calculation-mode code stored as a Short. Unlike the amount properties, it has
-        ''' no bolNegative overload, and bridator getter reads the field with GetFieldShort, which takes
+        ''' no bolNegative overload, and its getter reads the field with GetFieldShort, which takes
         ''' no sign flag.
         ''' </summary>
         Public Property Q_CalcAcconti() As Short
@@ -214,7 +214,7 @@ Partial Public Class ds740_450
         End Property
 
         ''' <summary>
-        ''' This has the same 0 to 4 range as Q_CalcAcconti. Each setter holds bridator own literal list,
+        ''' This has the same 0 to 4 range as Q_CalcAcconti. Each setter holds its own literal list,
         ''' so a change to the allowed codes must be made in both.
         ''' </summary>
         Public Property M_Calc_Acc() As Short
@@ -374,7 +374,7 @@ Partial Public Class ds740_450
         End Property
 
         ''' <summary>
-        ''' Like M_CreDimAcc, this is a Long amount with no range check on write. Bridator bolNegative
+        ''' Like M_CreDimAcc, this is a Long amount with no range check on write. Its bolNegative
         ''' overload follows below.
         ''' </summary>
         Public Property M2_CreDimAcc() As Long

@@ -81,7 +81,7 @@ Partial Public Class ds740_450
 
             ' The X_ block continues here. The later blocks repeat the stems CreIRESDaRX,
             ' CalcCredIRES, CreDimAcc, AccTot, IAcc, IAccDaVers, IIAcc, IIAccDaVers and IrpCre
-            ' with their own prefix or suffix, each as a separate column with bridator own value
+            ' with their own prefix or suffix, each as a separate column with its own value
             ' and the same type as here.
             dcX_CreIRESDaRX = New DataColumn("X_CreIRESDaRX", GetType(Long), Nothing, MappingType.Element)
             Me.Columns.Add(dcX_CreIRESDaRX)

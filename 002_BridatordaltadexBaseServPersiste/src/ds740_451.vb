@@ -105,7 +105,7 @@ Public Class ds740_451
     End Property
 
     ''' <summary>
-    ''' Binds the clone's field to bridator own table instead of leaving it unset.
+    ''' Binds the clone's field to its own table instead of leaving it unset.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim res As ds740_451 = CType(MyBase.Clone, ds740_451)
@@ -358,14 +358,14 @@ Public Class ds740_451
 
         ''' <summary>
         ''' Returns a detached row that is not yet in the table. AutoIncrement gives Sys_Identity
-        ''' bridator next value here, even if the row is never added.
+        ''' its next value here, even if the row is never added.
         ''' </summary>
         Public Function New_740_451Row() As _740_451Row
             Return CType(Me.NewRow, _740_451Row)
         End Function
 
         ''' <summary>
-        ''' Rows.Remove drops the row at once instead of marking it Deleted, so bridator removal is not
+        ''' Rows.Remove drops the row at once instead of marking it Deleted, so its removal is not
         ''' left as a pending change.
         ''' </summary>
         Public Sub Remove_740_451Row(ByVal row As _740_451Row)

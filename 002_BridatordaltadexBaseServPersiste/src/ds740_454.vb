@@ -24,7 +24,7 @@ Public Class ds740_454
             ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             ' The typed table is added before Merge so that the merged columns and rows land in it
             ' rather than in a plain DataTable. This constructor overload only takes the table
-            ' name, so bridator columns come from the Merge.
+            ' name, so its columns come from the Merge.
             If (Not (ds.Tables("740_454")) Is Nothing) Then Tables.Add(New _740_454DataTable(ds.Tables("740_454")))
 
             DataSetName = ds.DataSetName
@@ -428,7 +428,7 @@ Public Class ds740_454
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps the table it was created for and reads all of bridator columns through that
+            ' The row keeps the table it was created for and reads all of its columns through that
             ' table.
             dt740_454 = CType(Table, _740_454DataTable)
         End Sub

@@ -27,7 +27,7 @@ Public Class ds740_455
       ds = New DataSet()
       ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(schema)))
       ' The typed table is added before the merge so that Merge fills it instead of creating a
-      ' plain DataTable. Bridator constructor adds no columns; the merge supplies them.
+      ' plain DataTable. Its constructor adds no columns; the merge supplies them.
       If Not (ds.Tables("740_455") Is Nothing) Then
         Me.Tables.Add(New _740_455DataTable(ds.Tables("740_455")))
       End If
@@ -121,7 +121,7 @@ Public Class ds740_455
       MyBase.ProgramNs = "daltadex"
     End Sub
     ''' <summary>
-    ''' A column missing from the table leaves bridator field Nothing, and the row property using it then
+    ''' A column missing from the table leaves its field Nothing, and the row property using it then
     ''' fails.
     ''' </summary>
     Friend Sub InitVars()
@@ -171,7 +171,7 @@ Public Class ds740_455
       Me.dcSys_NumArc = New DataColumn("Sys_NumArc", GetType(System.String), Nothing, System.Data.MappingType.Element)
       Me.dcSys_NumArc.MaxLength = 3
       MyBase.Columns.Add(Me.dcSys_NumArc)
-      ' Each row gets bridator number when it is created, unique within this table. For example, the
+      ' Each row gets its number when it is created, unique within this table. For example, the
       ' first new row gets 1 and the next gets 2.
       Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
       Me.dcSys_Identity.AllowDBNull = False

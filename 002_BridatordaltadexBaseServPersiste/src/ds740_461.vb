@@ -38,7 +38,7 @@ Public Class ds740_461
             If Not _ds.Tables("740_461") Is Nothing Then Me.Tables.Add(New _740_461DataTable(_ds.Tables("740_461")))
             Me.DataSetName = _ds.DataSetName
             Me.EnforceConstraints = _ds.EnforceConstraints
-            ' The typed table built from a DataTable has no columns of bridator own;
+            ' The typed table built from a DataTable has no columns of its own;
             ' MissingSchemaAction.Add is what gives it the columns and constraints from the
             ' schema.
             Me.Merge(_ds, False, System.Data.MissingSchemaAction.Add)
@@ -155,7 +155,7 @@ Public Class ds740_461
         End Sub
 
         Friend Sub InitVars()
-            ' Columns(name) gives Nothing for a missing column, so an absent column leaves bridator
+            ' Columns(name) gives Nothing for a missing column, so an absent column leaves its
             ' field Nothing and the matching row accessor fails only when used.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")
@@ -440,7 +440,7 @@ dcChiaveMov.ExtendedProperties.Add("PK", True)
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-                ' The table is cached once here; every accessor goes through it to reach bridator
+                ' The table is cached once here; every accessor goes through it to reach its
                 ' column. CType throws if the builder belongs to another table type.
                 Me.dt740_461 = CType(Me.Table, _740_461DataTable)
 

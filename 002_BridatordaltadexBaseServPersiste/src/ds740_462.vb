@@ -36,7 +36,7 @@ Public Class ds740_462
             End If
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' Merge with MissingSchemaAction.Add is what gives the typed table added above bridator
+            ' Merge with MissingSchemaAction.Add is what gives the typed table added above its
             ' columns and rows, because that constructor adds none.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' Must run after Merge. Column fields are looked up by name, and before the merge the
@@ -164,7 +164,7 @@ Public Class ds740_462
         End Sub
         
         ''' <summary>
-        ''' Copies only the table name, not bridator columns or rows. The deserializing constructor
+        ''' Copies only the table name, not its columns or rows. The deserializing constructor
         ''' relies on the Merge that follows to add the columns, and on InitVars to bind the column
         ''' fields after that.
         ''' </summary>
@@ -382,7 +382,7 @@ Public Class ds740_462
         
         ''' <summary>
         ''' Rows.Count includes rows marked deleted until changes are accepted. Item may return such
-        ''' a row, and reading bridator properties then throws.
+        ''' a row, and reading its properties then throws.
         ''' </summary>
         Public ReadOnly Property Count() As Integer
             Get
@@ -405,7 +405,7 @@ Public Class ds740_462
         
         ''' <summary>
         ''' The new row uses this table's schema but is not in Rows until Add_740_462Row is called.
-        ''' Bridator auto-increment Sys_Identity value is assigned now, whether or not the row is ever
+        ''' Its auto-increment Sys_Identity value is assigned now, whether or not the row is ever
         ''' added.
         ''' </summary>
         Public Function New_740_462Row() As _740_462Row
@@ -461,7 +461,7 @@ Public Class ds740_462
         Private dt740_462 As _740_462DataTable
         
         ''' <summary>
-        ''' The row keeps bridator typed table so that each property reaches bridator column without a cast.
+        ''' The row keeps its typed table so that each property reaches its column without a cast.
         ''' Table is already set by the builder before this line runs.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

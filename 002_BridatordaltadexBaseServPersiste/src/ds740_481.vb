@@ -15,7 +15,7 @@ Public Class ds740_481
 #Region " Costruttori "
 
     ''' <summary>
-    ''' This builds the schema in code: one table with bridator columns and key.
+    ''' This builds the schema in code: one table with its columns and key.
     ''' </summary>
     Public Sub New()
         InitClass()
@@ -113,7 +113,7 @@ Public Class ds740_481
 #End Region
 
     Public Overrides Function Clone() As System.Data.DataSet
-        ' The clone must point bridator cached field at bridator own table, so it is looked up again by
+        ' The clone must point its cached field at its own table, so it is looked up again by
         ' name.
         Dim cln As ds740_481 = CType(MyBase.Clone, ds740_481)
         cln.InitVars()
@@ -164,7 +164,7 @@ Public Class ds740_481
         End Sub
 
         ''' <summary>
-        ''' Only the name of the passed table is taken. Bridator columns are not copied and InitClass is
+        ''' Only the name of the passed table is taken. Its columns are not copied and InitClass is
         ''' not called, so this table starts with no columns. It gets them from the Merge in the
         ''' data set's deserialization constructor.
         ''' </summary>
@@ -178,7 +178,7 @@ Public Class ds740_481
         End Sub
 
         Friend Sub InitVars()
-            ' Columns are bound by name. A name absent from the schema leaves bridator field Nothing,
+            ' Columns are bound by name. A name absent from the schema leaves its field Nothing,
             ' and the accessors for that column will then fail.
             dcFLAG = Me.Columns("FLAG")
             dcDatVar = Me.Columns("DatVar")
@@ -428,7 +428,7 @@ Public Class ds740_481
         End Function
 
         Public Function New_740_481Row() As _740_481Row
-            ' The row is detached: it already holds bridator Sys_Identity but is not in the table until
+            ' The row is detached: it already holds its Sys_Identity but is not in the table until
             ' Add_740_481Row is called.
             Return CType(NewRow, _740_481Row)
         End Function
@@ -481,7 +481,7 @@ Public Class ds740_481
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once, and every typed accessor below reaches bridator column
+            ' The owning table is cached once, and every typed accessor below reaches its column
             ' through it.
             Me.dt740_481 = CType(Me.Table, _740_481DataTable)
         End Sub

@@ -47,7 +47,7 @@ Imports System.Runtime.Serialization
       Me.DataSetName = ds.DataSetName
       Me.EnforceConstraints = ds.EnforceConstraints
       ' Columns and rows arrive only through this merge, because the typed table built from the
-      ' schema copies just bridator name. InitVars must therefore run after it, or every column field
+      ' schema copies just its name. InitVars must therefore run after it, or every column field
       ' stays Nothing.
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
@@ -134,7 +134,7 @@ Imports System.Runtime.Serialization
 #Region " Clone "
 
   ''' <summary>
-  ''' MyBase.Clone copies only the schema. InitVars points the clone's fields at bridator own table and
+  ''' MyBase.Clone copies only the schema. InitVars points the clone's fields at its own table and
   ''' columns.
   ''' </summary>
   Public Overrides Function Clone() As DataSet
@@ -555,7 +555,7 @@ Imports System.Runtime.Serialization
 
     ''' <summary>
     ''' InitVars points the clone's column fields at the clone's own columns, so row properties on
-    ''' the clone read bridator data.
+    ''' the clone read its data.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
       Dim clone740_491 As _740_491DataTable = CType(MyBase.Clone, _740_491DataTable)
@@ -655,7 +655,7 @@ Imports System.Runtime.Serialization
 #Region " Costruttori "
 
 		''' <summary>
-		''' The row keeps bridator typed table so bridator properties can reach the column fields. Those
+		''' The row keeps its typed table so its properties can reach the column fields. Those
 		''' fields must already be bound by InitClass or InitVars.
 		''' </summary>
 		Friend Sub New(ByVal rb As DataRowBuilder)

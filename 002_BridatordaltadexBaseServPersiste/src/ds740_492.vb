@@ -30,7 +30,7 @@ Imports System.ComponentModel
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New XmlTextReader(New IO.StringReader(xds)))
             ' The empty typed table is added before Merge so that Merge fills this instance by
-            ' name, rather than adding a plain DataTable. Bridator columns and key only appear once
+            ' name, rather than adding a plain DataTable. Its columns and key only appear once
             ' Merge has run.
             If Not (ds.Tables("740_492") Is Nothing) Then Tables.Add(New _740_492DataTable(ds.Tables("740_492")))
             Me.DataSetName = ds.DataSetName
@@ -148,7 +148,7 @@ Imports System.ComponentModel
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by name. A name missing from the schema leaves bridator field Nothing,
+        ''' Columns are looked up by name. A name missing from the schema leaves its field Nothing,
         ''' and the row property for that column then fails when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -386,7 +386,7 @@ Imports System.ComponentModel
         Private dt740_492 As _740_492DataTable
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached once. Every property below reads bridator column through the table's
+            ' The table is cached once. Every property below reads its column through the table's
             ' fields, so those fields must already be set by InitClass or InitVars.
             Me.dt740_492 = CType(Me.Table, _740_492DataTable)
         End Sub

@@ -167,7 +167,7 @@ Public Class _740_508DataTable
     End Sub
 
     ''' <summary>
-    ''' Binds the column fields by name. A column missing from the schema leaves bridator field
+    ''' Binds the column fields by name. A column missing from the schema leaves its field
     ''' Nothing.
     ''' </summary>
     Friend Sub initVars()
@@ -406,7 +406,7 @@ Public Class _740_508DataTable
     End Sub
 
     ''' <summary>
-    ''' Yields every row, whatever bridator RowState.
+    ''' Yields every row, whatever its RowState.
     ''' </summary>
     Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
         Return MyBase.Rows.GetEnumerator
@@ -443,7 +443,7 @@ Public Class _740_508Row
 
     Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
         MyBase.New(rb)
-        ' The typed table is cached once, when the row is built, and every property reads bridator
+        ' The typed table is cached once, when the row is built, and every property reads its
         ' columns through it.
         Me.dt740_508 = CType(Me.Table, _740_508DataTable)
     End Sub

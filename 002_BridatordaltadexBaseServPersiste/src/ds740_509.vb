@@ -224,7 +224,7 @@ Public Class ds740_509
         	MyBase.Columns.Add(dcSys_NumDic)
 
             ' The True argument makes this the primary key, which disallows nulls in all five
-            ' columns. FindByKey must pass bridator values in this same column order.
+            ' columns. FindByKey must pass its values in this same column order.
             Me.Constraints.Add(New UniqueConstraint("Uqc740_509", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
         End Sub
 		
@@ -328,7 +328,7 @@ Public Class ds740_509
 		End Function
 		
 		''' <summary>
-		''' The row is detached until Add_740_509Row is called, but it already carries bridator
+		''' The row is detached until Add_740_509Row is called, but it already carries its
 		''' Sys_Identity value.
 		''' </summary>
 		Public Function New_740_509Row() As _740_509Row
@@ -344,7 +344,7 @@ Public Class ds740_509
 		End Sub
 		
 		''' <summary>
-		''' Throws if the row belongs to another table or if bridator key duplicates an existing row.
+		''' Throws if the row belongs to another table or if its key duplicates an existing row.
 		''' </summary>
 		Public Sub Add_740_509Row(ByVal row As _740_509Row)
 			Me.Rows.Add(row)

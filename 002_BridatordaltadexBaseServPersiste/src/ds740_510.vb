@@ -39,7 +39,7 @@ Public Class ds740_510
             Merge(ds, False, System.Data.MissingSchemaAction.Add)
             InitVars()
         Else
-            ' No schema in the stream, so the table and bridator columns are built from scratch, as in
+            ' No schema in the stream, so the table and its columns are built from scratch, as in
             ' the public constructor.
             Call InitClass()
         End If
@@ -102,7 +102,7 @@ Public Class ds740_510
 
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_510 = CType(MyBase.Clone, ds740_510)
-        ' Rebinds the cached table and column fields to the clone's own objects, so bridator typed
+        ' Rebinds the cached table and column fields to the clone's own objects, so its typed
         ' accessors do not address the source's columns.
         cln.InitVars()
         Return cln
@@ -183,7 +183,7 @@ Public Class ds740_510
         Private Sub InitClass()
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' Each MaxLength is enforced on assignment: a string longer than the limit, such as a
-            ' 17-character CodFis against bridator 16, throws ArgumentException.
+            ' 17-character CodFis against its 16, throws ArgumentException.
             dcFLAG.MaxLength = 1
             MyBase.Columns.Add(dcFLAG)
             dcDatVar = New DataColumn("DatVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -233,7 +233,7 @@ Public Class ds740_510
             ' Add_740_510Row, or the add throws NoNullAllowedException.
             dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(dcSys_NumDic)
-            ' The primary key is these five columns in this order, and FindByKey passes bridator values
+            ' The primary key is these five columns in this order, and FindByKey passes its values
             ' in the same order, so a change to this list needs the same change there. CodFis
             ' carries the "PK" marker but is not part of this key.
             MyBase.Constraints.Add(New UniqueConstraint("Uqc740_510", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
@@ -404,7 +404,7 @@ Public Class ds740_510
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Cached so that every property reads bridator column through the typed table.
+            ' Cached so that every property reads its column through the typed table.
             dt740_510 = CType(Table, _740_510DataTable)
         End Sub
 

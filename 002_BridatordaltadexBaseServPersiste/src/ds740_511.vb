@@ -14,7 +14,7 @@ Public Class ds740_511
 #Region " Constructors "
 
     Public Sub New()
-        ' This builds the single table with bridator columns and key. Without it, _740_511 would be
+        ' This builds the single table with its columns and key. Without it, _740_511 would be
         ' Nothing.
         Call InitClass()
     End Sub
@@ -45,7 +45,7 @@ Public Class ds740_511
             End If
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' Merge with MissingSchemaAction.Add is what gives the table bridator columns. The table
+            ' Merge with MissingSchemaAction.Add is what gives the table its columns. The table
             ' added above came from the one-argument constructor, which takes only the name and
             ' leaves Columns empty.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -120,7 +120,7 @@ Public Class ds740_511
 
     Public Overrides Function Clone() As DataSet
         Dim cln As ds740_511 = CType(MyBase.Clone, ds740_511)
-        ' MyBase.Clone gives the copy bridator own table objects. The cached field must be rebound, or
+        ' MyBase.Clone gives the copy its own table objects. The cached field must be rebound, or
         ' the copy's _740_511 would not refer to the copy's own table.
         cln.InitVars()
         Return cln
@@ -178,8 +178,8 @@ Public Class ds740_511
         End Sub
 
         ''' <summary>
-        ''' Fields are bound by column name. A column absent from the table leaves both bridator field
-        ''' and bridator Column property Nothing.
+        ''' Fields are bound by column name. A column absent from the table leaves both its field
+        ''' and its Column property Nothing.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcFLAG = MyBase.Columns("FLAG")
@@ -369,7 +369,7 @@ Public Class ds740_511
 
         Public Overrides Function Clone() As DataTable
             Dim cln As _740_511DataTable = CType(MyBase.Clone(), _740_511DataTable)
-            ' The clone has bridator own column objects, so the cached column fields are rebound to
+            ' The clone has its own column objects, so the cached column fields are rebound to
             ' them here.
             cln.InitVars()
             Return cln

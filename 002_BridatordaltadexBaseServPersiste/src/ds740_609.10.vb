@@ -54,7 +54,7 @@ Partial Public Class ds740_609
         End Property
         
         ''' <summary>
-        ''' This form differs from the property above only by bridator parameter and has no setter, so
+        ''' This form differs from the property above only by its parameter and has no setter, so
         ''' writes always go through the plain P56_ImportoRata.
         ''' </summary>
         Public ReadOnly Property P56_ImportoRata(ByVal bolNegative As Boolean) As Long

@@ -181,7 +181,7 @@ Partial Public Class ds740_609
 
         ''' <summary>
         ''' Like the instalment count, this Short field has no negative-flag overload. Unlike the
-        ''' count, bridator setter stores any value without checking it.
+        ''' count, its setter stores any value without checking it.
         ''' </summary>
         Public Overloads Property P57_Calc As Short
             Get
@@ -234,7 +234,7 @@ Partial Public Class ds740_609
                 ' This check uses the same 0 to 10 rule as the first instalment count. The two
                 ' lists are separate literals and must be kept equal by hand.
                 If "0|1|2|3|4|5|6|7|8|9|10".Contains(value.ToString) = False Then
-                    ' The message names this column, so a copied check must have bridator column name
+                    ' The message names this column, so a copied check must have its column name
                     ' changed too.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P57_NRata_2 della tabella 740_609", value.ToString))
                 Else

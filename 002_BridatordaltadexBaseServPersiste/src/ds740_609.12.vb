@@ -242,7 +242,7 @@ Partial Public Class ds740_609
                 ' string.
                 If "0|1|2|4".Contains(value.ToString) = False Then
                     ' A rejected value only shows a modal message box and returns. The column
-                    ' keeps bridator old value and no exception is raised, so a caller can tell only by
+                    ' keeps its old value and no exception is raised, so a caller can tell only by
                     ' reading the property back. The setter does not return until the user closes
                     ' the box.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P71Tipologia della tabella 740_609", value.ToString))
@@ -344,7 +344,7 @@ Partial Public Class ds740_609
         End Property
         ''' <summary>
         ''' The second lease block repeats the first one column for column, including the code check
-        ''' on bridator type.
+        ''' on its type.
         ''' </summary>
         Public Property P71Tipologia2() As Short
             Get

@@ -59,8 +59,8 @@ Partial Public Class ds740_609
                 Return Me.GetFieldShort(Me(dt740_609.P83Cod_1Column), dt740_609.P83Cod_1Column.ColumnName)
             End Get
             Set(ByVal Value As System.Int16)
-                ' A code is accepted only when bridator decimal text occurs in "0|1|2". A negative
-                ' value fails because of bridator minus sign. A rejected value leaves the column
+                ' A code is accepted only when its decimal text occurs in "0|1|2". A negative
+                ' value fails because of its minus sign. A rejected value leaves the column
                 ' unchanged.
                 If Not ("0|1|2").Contains(Value.ToString) Then
                     ' Rejection is reported only through this message box. No exception is thrown,

@@ -8,7 +8,7 @@ Partial Public Class ds740_609
         Inherits Global.Bridator.Framework.Base.Serv_DefBase.DataRowBase
         
         ''' <summary>
-        ''' Every property follows one pattern: the column object and bridator ColumnName come from the
+        ''' Every property follows one pattern: the column object and its ColumnName come from the
         ''' same accessor. When copying a property to add a field, change both. Otherwise the base
         ''' helpers get one column's value paired with another column's name.
         ''' </summary>
@@ -74,7 +74,7 @@ Partial Public Class ds740_609
         End Property
         
         ''' <summary>
-        ''' This is the only numeric field in the row; all others are String. Bridator values are limited
+        ''' This is the only numeric field in the row; all others are String. Its values are limited
         ''' to the Short range, -32768 to 32767, so a number such as 40000 cannot be held by it. Any
         ''' conversion from a wider type happens before this setter runs.
         ''' </summary>
@@ -236,7 +236,7 @@ Partial Public Class ds740_609
         
         ''' <summary>
         ''' This is the first of fifteen parallel properties, P61Tipo1 to P61Tipo15. Each is bound
-        ''' to bridator own numbered column, with no shared index or collection. Code that walks them in
+        ''' to its own numbered column, with no shared index or collection. Code that walks them in
         ''' order has to name each one. Adding a sixteenth needs a new column accessor on the table
         ''' as well as a new property here.
         ''' </summary>

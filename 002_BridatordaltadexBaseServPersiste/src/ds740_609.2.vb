@@ -9,19 +9,19 @@ Partial Public Class ds740_609
 
 		''' <summary>
 		''' Builds the whole column set in a fixed order. Each Columns.Add gives the next ordinal,
-		''' so a column's position is bridator place in this list. Any code that reads by index, or fills
+		''' so a column's position is its place in this list. Any code that reads by index, or fills
 		''' values by position, sees every later column shift when a column is inserted, removed or
 		''' moved above it. Appending new columns at the end leaves every existing ordinal
 		''' unchanged. The method must run only once per table instance: a second call adds a column
 		''' name already present and throws DuplicateNameException at the first Add.
 		''' </summary>
 		Private Sub InitClass()
-			' Every column passes Nothing as bridator expression, so no column is computed by the
+			' Every column passes Nothing as its expression, so no column is computed by the
 			' table. Totals such as TotAltriOneri19, P66TotDetrazione or P80TotDetr are plain
 			' stored values and do not follow their inputs. No column sets a DefaultValue, so
 			' every field of a new row starts as DBNull, not 0 and not an empty string. CLng,
 			' CShort or CStr on such a field before it is set throws InvalidCastException.
-			' MappingType.Element writes each column as bridator own child element in WriteXml.
+			' MappingType.Element writes each column as its own child element in WriteXml.
 			Me.dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
 			' MaxLength is checked when a value is assigned. A longer string is refused with an
 			' ArgumentException and is never cut down: with a limit of 1, "A" is stored and "AB"
@@ -45,7 +45,7 @@ Partial Public Class ds740_609
 			Me.dcFlagEdit.MaxLength = 1
 			Me.Columns.Add(dcFlagEdit)
 			
-			' At most four characters. As a key column, bridator value is compared exactly, so the
+			' At most four characters. As a key column, its value is compared exactly, so the
 			' constraint treats "A" and "A " as different keys.
 			Me.dcChiavePadre = New DataColumn("ChiavePadre", GetType(String), Nothing, System.Data.MappingType.Element)
 			Me.dcChiavePadre.MaxLength = 4
@@ -114,7 +114,7 @@ Partial Public Class ds740_609
 			Me.dcP4Dic = New DataColumn("P4Dic", GetType(Long), Nothing, System.Data.MappingType.Element)
 			Me.Columns.Add(dcP4Dic)
 			
-			' Unlike the Long amounts around it, this value is Decimal and keeps bridator fractional
+			' Unlike the Long amounts around it, this value is Decimal and keeps its fractional
 			' digits. Copying it into a neighbouring Long column rounds halves to even, for
 			' example 12.5 becomes 12. Copying a Long in here is exact.
 			Me.dcP4Ali = New DataColumn("P4Ali", GetType(Decimal), Nothing, System.Data.MappingType.Element)
@@ -237,7 +237,7 @@ Partial Public Class ds740_609
 			
 			' In this mortgage block, P7CostoAcqImmo through P7Ali are Decimal, while P7Dic,
 			' P7Spe, P7Dic2, P7Spe2, P7ImpCalc and P7Detr_r1 are Long. Moving an amount from the
-			' first set into the second drops bridator fraction by rounding to even.
+			' first set into the second drops its fraction by rounding to even.
 			Me.dcP7CalcTotInt = New DataColumn("P7CalcTotInt", GetType(Short), Nothing, System.Data.MappingType.Element)
 			Me.Columns.Add(dcP7CalcTotInt)
 			
@@ -294,7 +294,7 @@ Partial Public Class ds740_609
 			Me.Columns.Add(dcP7NoAbPrinc)
 			
 			' The second mortgage block parallels the P7 one but has no counterparts of P7Dic,
-			' P7Spe, P7Dic2 or P7Spe2. Bridator result goes into P7Detr_r2 rather than a P7B-named
+			' P7Spe, P7Dic2 or P7Spe2. Its result goes into P7Detr_r2 rather than a P7B-named
 			' column. Mapping P7 names to P7B names by inserting a "B" therefore misses these
 			' columns.
 			Me.dcP7BCalcTotInt = New DataColumn("P7BCalcTotInt", GetType(Short), Nothing, System.Data.MappingType.Element)
@@ -1833,7 +1833,7 @@ Partial Public Class ds740_609
 			
 			' AutoIncrement gives each row created with NewRow the next value, starting at 1 and
 			' rising by 1: the first new row gets 1 and the third gets 3. A row that is created
-			' but never added still uses up bridator number, so gaps can appear. The counter lives in
+			' but never added still uses up its number, so gaps can appear. The counter lives in
 			' this table instance only. The column is not in the unique constraint, and
 			' AutoIncrement does not stop a caller from storing a duplicate value by hand. As an
 			' Integer it cannot go above 2147483647.
@@ -1858,7 +1858,7 @@ Partial Public Class ds740_609
 			' added after ChiavePadre, ChiaveCustom and Sys_NumArc are already in Columns, and
 			' only once, because a table that already has a primary key refuses a second one.
 			' While constraints are enforced, a row whose three key values match an existing row
-			' is refused with a ConstraintException, whatever bridator other columns hold, including
+			' is refused with a ConstraintException, whatever its other columns hold, including
 			' Sys_NumDic and Sys_Identity. Rows.Find takes the key values in this same order, for
 			' example Find(New Object() {padre, custom, numArc}); putting them in another order
 			' searches the wrong columns.

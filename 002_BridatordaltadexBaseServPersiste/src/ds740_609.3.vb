@@ -65,7 +65,7 @@ Partial Public Class ds740_609
                 ' not occur either.
                 If Not "0|1|2|3|4".Contains(Value.ToString()) Then
                     ' A rejected value only shows a message box. No exception is raised and the
-                    ' row keeps bridator previous value, so code that sets this property cannot tell
+                    ' row keeps its previous value, so code that sets this property cannot tell
                     ' from the setter whether the write happened.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P4Rata_3 della tabella 740_609", Value.ToString()))
                 Else

@@ -33,7 +33,7 @@ Partial Public Class ds740_609
     Public Property P6Dic_3() As Long
       Get
         ' The parameterless getter always passes False as the sign flag. To read the value with
-        ' bridator negative sign kept, use the read-only overload that takes bolNegative.
+        ' its negative sign kept, use the read-only overload that takes bolNegative.
         Return GetFieldLong(Item(dt740_609.P6Dic_3Column), dt740_609.P6Dic_3Column.ColumnName, False)
       End Get
       Set(ByVal value As Long)
@@ -306,7 +306,7 @@ Partial Public Class ds740_609
 
     ''' <summary>
     ''' The P7B properties follow the same pattern as the P7 ones of the same name but use their
-    ''' own columns. Writing one never changes bridator P7 counterpart, and none of them is validated.
+    ''' own columns. Writing one never changes its P7 counterpart, and none of them is validated.
     ''' </summary>
     Public Property P7BCalcTotInt() As Short
       Get

@@ -407,7 +407,7 @@ Partial Public Class ds740_609
             End Set
         End Property
         ''' <summary>
-        ''' The only setter in this row that validates bridator input.
+        ''' The only setter in this row that validates its input.
         ''' </summary>
         Public Property P14Anni() As Short
             Get
@@ -426,7 +426,7 @@ Partial Public Class ds740_609
                 ' different test, or values such as "0|5" would start to matter.
                 If Not "0|5|6|7|8|9".Contains(value.ToString()) Then
                     ' A rejected value shows a modal message and returns normally without
-                    ' throwing. The column keeps bridator previous value, including DBNull. A
+                    ' throwing. The column keeps its previous value, including DBNull. A
                     ' caller that must know whether the write took effect has to read P14Anni
                     ' back. Reaching this line in a process without a user interface still
                     ' tries to show the dialog.
@@ -489,7 +489,7 @@ Partial Public Class ds740_609
             End Get
         End Property
         ''' <summary>
-        ''' Same for P14PrezzoMan and P14Prezzo: each setter writes only bridator own column.
+        ''' Same for P14PrezzoMan and P14Prezzo: each setter writes only its own column.
         ''' </summary>
         Public Property P14PrezzoMan() As Long
             Get

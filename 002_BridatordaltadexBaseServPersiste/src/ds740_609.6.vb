@@ -16,7 +16,7 @@ Partial Public Class ds740_609
             End Get
             Set(ByVal Value As Short)
                 ' Setters take no bolNegative flag. The value is passed to SetField exactly as
-                ' given, whatever bridator sign.
+                ' given, whatever its sign.
                 SetField(Me(Me.dt740_609.NumIns_P14Column), Value, Me.dt740_609.NumIns_P14Column.ColumnName)
             End Set
         End Property
@@ -255,7 +255,7 @@ Partial Public Class ds740_609
         ''' <summary>
         ''' P22, P22B and P22C repeat one layout: a string column followed by two Long amounts, the
         ''' second named with a _3 suffix. A change to one block's column set must be made in the
-        ''' matching DataTable columns, because each accessor looks bridator column up by property on
+        ''' matching DataTable columns, because each accessor looks its column up by property on
         ''' dt740_609.
         ''' </summary>
         Public Property P22CodFis() As String

@@ -199,7 +199,7 @@ Partial Public Class ds740_609
         ' digits appear inside 12 and 21. A negative value becomes "|-6|" and is rejected. Zero is
         ' in the list, so it is accepted.
         If Not "|0|6|7|8|9|12|13|21|".Contains("|" & Value.ToString() & "|") Then
-          ' A rejected value only shows this message. The column keeps bridator previous value and the
+          ' A rejected value only shows this message. The column keeps its previous value and the
           ' setter returns normally, so the caller gets no exception and cannot tell from the call
           ' that nothing was stored.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P26Cod_1 della tabella 740_609", Value.ToString()))

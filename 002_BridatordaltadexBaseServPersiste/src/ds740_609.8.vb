@@ -21,7 +21,7 @@ Partial Public Class ds740_609
                 ' rejected, although "1" appears inside "12" and "21". The accepted codes are 0,
                 ' 6, 7, 8, 9, 12, 13 and 21.
                 If Not "|0|6|7|8|9|12|13|21|".Contains("|" & Value.ToString() & "|") Then
-                    ' A rejected value is never written, so the row keeps bridator previous code. No
+                    ' A rejected value is never written, so the row keeps its previous code. No
                     ' exception is raised, so a caller can only tell that the value was refused by
                     ' reading the property again. MsgBox blocks until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P26Cod_4 della tabella 740_609", Value.ToString()))

@@ -28,7 +28,7 @@ Partial Public Class ds740_609
 		End Property
 		
         ''' <summary>
-        ''' This overload differs from the property above only in bridator argument list. It is
+        ''' This overload differs from the property above only in its argument list. It is
         ''' read-only, so writes always go through the parameterless setter. bolNegative is passed
         ''' to GetFieldlong as given, and True asks for negative values to be allowed.
         ''' </summary>

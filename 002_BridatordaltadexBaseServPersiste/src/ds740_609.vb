@@ -19,7 +19,7 @@ Partial Public Class ds740_609
 
         ''' <summary>
         ''' Each field holds one column of this table. They are private, so only members of this
-        ''' class or bridator other partial parts reach them. Repeated form slots are kept as
+        ''' class or its other partial parts reach them. Repeated form slots are kept as
         ''' numbered copies of the same column set inside a single row, not as separate rows.
         ''' Adding a slot therefore means adding every column of the set.
         ''' </summary>
@@ -574,7 +574,7 @@ Partial Public Class ds740_609
 
 
         ''' <summary>
-        ''' Creates the table under the fixed name "740_609" and sets bridator database binding.
+        ''' Creates the table under the fixed name "740_609" and sets its database binding.
         ''' Being Friend, it can only be called from inside the same assembly.
         ''' </summary>
         Friend Sub New()
@@ -595,7 +595,7 @@ Partial Public Class ds740_609
         End Sub
 
         ''' <summary>
-        ''' Reads only the name of the given table; bridator columns, rows and constraints are not
+        ''' Reads only the name of the given table; its columns, rows and constraints are not
         ''' touched here. A Nothing argument raises NullReferenceException when TableName is
         ''' read, before the base constructor runs.
         ''' </summary>

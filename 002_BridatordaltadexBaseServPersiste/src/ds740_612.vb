@@ -38,7 +38,7 @@ Public Class ds740_612
 			' the serialized set.
 			Me.EnforceConstraints = ds.EnforceConstraints
 			' Merge has to run after the typed table is added. The typed table built from a
-			' DataTable starts with no columns, so Merge fills in bridator columns and rows by name
+			' DataTable starts with no columns, so Merge fills in its columns and rows by name
 			' through MissingSchemaAction.Add.
 			Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 			' The column fields can only be bound once Merge has created the columns. If this ran
@@ -388,7 +388,7 @@ Public Class ds740_612
 #Region " Costruzione "
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' Caches the typed table so each property can reach bridator column without casting again.
+      ' Caches the typed table so each property can reach its column without casting again.
       Me.dt740_612 = CType(Me.Table,_740_612DataTable)
     End Sub
 #End Region

@@ -130,7 +130,7 @@ Partial Public Class ds740_620
                 If ("0|1|5".Contains(value.ToString())) Then
                     Me.SetField(Of Short)(Me.Item(dt740_620.C8_AltriDatiColumn), value, dt740_620.C8_AltriDatiColumn.ColumnName)
                 Else
-                    ' A rejected value is not stored: the column keeps bridator previous content and no
+                    ' A rejected value is not stored: the column keeps its previous content and no
                     ' exception reaches the caller. The modal message box blocks until the user
                     ' closes it, so setting this property from code that has no user interface
                     ' will stall there.

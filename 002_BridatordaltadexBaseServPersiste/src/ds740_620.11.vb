@@ -313,7 +313,7 @@ Inherits DataSetBase
 				' "3", "12" and "-1" do not appear in that string.
 				If "0|1|2".Contains(Value.ToString) = False Then
 					' A rejected value only shows a message box that blocks until the user
-					' dismisses it. The column keeps bridator previous content and no exception reaches
+					' dismisses it. The column keeps its previous content and no exception reaches
 					' the caller, so code that assigns this property cannot tell from the call
 					' alone whether the write happened.
 					MsgBox($"Il valore {Value.ToString} non e' un valore ammesso nel combo associato alla colonna C14_CodTra390 della tabella 740_620", MsgBoxStyle.OkOnly, Nothing)

@@ -94,10 +94,10 @@ Partial Public Class ds740_620
             Set
                 ' The allowed codes sit in one pipe-separated string and are tested with
                 ' String.Contains, which is a substring test. Int16.ToString never yields a pipe,
-                ' so a value passes only when bridator decimal text appears as a run of characters in
+                ' so a value passes only when its decimal text appears as a run of characters in
                 ' the list. With single digits that means exact matches: 4 passes, 5 fails, and
-                ' 10, 34 and -1 fail too. If a multi-digit code is ever added, each of bridator digits
-                ' also becomes acceptable on bridator own: a list of "0|12" would let 1 and 2 through.
+                ' 10, 34 and -1 fail too. If a multi-digit code is ever added, each of its digits
+                ' also becomes acceptable on its own: a list of "0|12" would let 1 and 2 through.
                 If Not "0|1|2|3|4|7|8|9".Contains(value.ToString()) Then
                     ' A rejected value is never written. The column keeps what it held before, no
                     ' exception is raised, and the caller gets no return value to test. MsgBox is

@@ -178,7 +178,7 @@ Partial Public Class ds740_620
 
         ''' <summary>
         ''' Day count stored as a Short, so values beyond 32767 cannot be assigned. This setter adds
-        ''' no range check of bridator own.
+        ''' no range check of its own.
         ''' </summary>
         Public Overloads Property R16_GGBonus726() As Short
             Get
@@ -190,7 +190,7 @@ Partial Public Class ds740_620
         End Property
 
         ''' <summary>
-        ''' Stored as text, and this setter adds no check of bridator own.
+        ''' Stored as text, and this setter adds no check of its own.
         ''' </summary>
         Public Overloads Property R16_DaCU() As String
             Get
@@ -218,7 +218,7 @@ Partial Public Class ds740_620
                     ' raises no exception. Callers cannot detect the rejection except by reading
                     ' the field back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R17_CodPen della tabella 740_620", Value.ToString))
-                    ' Leaving here skips SetField, so the column keeps bridator previous value after a
+                    ' Leaving here skips SetField, so the column keeps its previous value after a
                     ' rejected assignment.
                     Exit Property
                 End If
@@ -247,7 +247,7 @@ Partial Public Class ds740_620
         End Property
 
         ''' <summary>
-        ''' Stored as text with no check on bridator content.
+        ''' Stored as text with no check on its content.
         ''' </summary>
         Public Overloads Property R17_AzzGG() As String
             Get
@@ -298,7 +298,7 @@ Partial Public Class ds740_620
                 ' and anything else is refused before it reaches the row.
                 If Not "0|1|2|3|5|6".Contains(Value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R17_ReddEsteri della tabella 740_620", Value.ToString))
-                    ' The row keeps bridator old value. Code that assigns several fields in a row
+                    ' The row keeps its old value. Code that assigns several fields in a row
                     ' carries on with the rest after this message is dismissed.
                     Exit Property
                 End If

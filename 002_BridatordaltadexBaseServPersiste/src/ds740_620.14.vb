@@ -324,7 +324,7 @@ Partial Public Class ds740_620
         End Property
         
         ''' <summary>
-        ''' The R18 properties from here on repeat the R17 names, but each one is bound to bridator own
+        ''' The R18 properties from here on repeat the R17 names, but each one is bound to its own
         ''' R18 column. A change made to one group does not carry over to the other.
         ''' </summary>
         <System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _

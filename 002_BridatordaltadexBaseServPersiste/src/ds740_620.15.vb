@@ -21,7 +21,7 @@ Partial Public Class ds740_620
         End Property
         ''' <summary>
         ''' Passes bolNegative to GetFieldlong unchanged. The caller chooses the flag, and the row
-        ''' applies no rule of bridator own to the result.
+        ''' applies no rule of its own to the result.
         ''' </summary>
         Public ReadOnly Property R18_RedLav721(ByVal bolNegative As Boolean) As Long
             Get
@@ -54,7 +54,7 @@ Partial Public Class ds740_620
             End Set
         End Property
         ''' <summary>
-        ''' Text field read through GetFieldString and written through SetField with no check on bridator
+        ''' Text field read through GetFieldString and written through SetField with no check on its
         ''' content.
         ''' </summary>
         Public Property R18_DaCU() As String

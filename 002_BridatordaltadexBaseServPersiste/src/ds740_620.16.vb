@@ -18,7 +18,7 @@ Partial Public Class ds740_620
             ' substring match even if they were not listed.
             If Not "0|1|2".Contains(value.ToString) Then
                 ' A rejected value does not throw. The setter shows a modal message and returns
-                ' without writing, so the column keeps bridator previous value and the caller carries
+                ' without writing, so the column keeps its previous value and the caller carries
                 ' on unaware. Because this is a modal box, the setter should only run where a UI
                 ' thread can show it.
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R20_TfrAssente della tabella 740_620", value.ToString))

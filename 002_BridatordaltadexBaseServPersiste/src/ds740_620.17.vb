@@ -225,7 +225,7 @@ Partial Public Class ds740_620
                 If "0|1|2|3|4|7|8|9".Contains(value.ToString) Then
                     SetField(Me(dt740_620.R22_CodPenColumn), value, dt740_620.R22_CodPenColumn.ColumnName)
                 Else
-                    ' A rejected value is not written, so the column keeps bridator previous
+                    ' A rejected value is not written, so the column keeps its previous
                     ' content. The caller gets no exception and no return flag. The only
                     ' signal is this modal message box, which blocks until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R22_CodPen della tabella 740_620", value.ToString))

@@ -183,7 +183,7 @@ Partial Public Class ds740_620
                 ' 10 and -1 find no match and are refused, while 0 to 4 and 7 to 9 pass.
                 If Not "0|1|2|3|4|7|8|9".Contains(value.ToString) Then
                     ' A refused value only shows a message box. The setter returns normally,
-                    ' throws nothing and leaves the column holding bridator previous value, so a caller
+                    ' throws nothing and leaves the column holding its previous value, so a caller
                     ' cannot tell from the call alone that the write was skipped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R23_CodPen della tabella 740_620", _
                         value.ToString))
@@ -283,7 +283,7 @@ Partial Public Class ds740_620
             Set(ByVal value As System.Int16)
                 ' This uses the same substring rule: 0, 1, 2, 3, 5 and 6 are stored. 4, 7,
                 ' multi-digit and negative values are refused with the message and the column
-                ' keeps bridator old value.
+                ' keeps its old value.
                 If Not "0|1|2|3|5|6".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R23_ReddEsteri della tabella 740_620", _
                         value.ToString))

@@ -115,10 +115,10 @@ Partial Public Class ds740_620
                 ' This matches exact codes only because every listed code is a single digit. For
                 ' example, 5 becomes "5", which is not in the list, so it is rejected, and -1
                 ' becomes "-1", which is also rejected. If a multi-digit code is ever added to the
-                ' list, bridator individual digits would also match as substrings.
+                ' list, its individual digits would also match as substrings.
                 If "0|1|2|3|4|7|8|9".Contains(value.ToString) = False Then
                     ' A rejected code shows a modal message with the value and writes nothing. The
-                    ' field keeps bridator previous value and no exception is raised, so the caller
+                    ' field keeps its previous value and no exception is raised, so the caller
                     ' cannot tell from the setter that the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R24_CodPen della tabella 740_620", value.ToString))
                 Else

@@ -19,7 +19,7 @@ Partial Public Class ds740_620
                 Return Me.GetFieldShort(Me(Me.dt740_620.C2_CodPenColumn), Me.dt740_620.C2_CodPenColumn.ColumnName)
             End Get
             Set(ByVal value As Int16)
-                ' The allowed list is tested with String.Contains, so a value passes when bridator
+                ' The allowed list is tested with String.Contains, so a value passes when its
                 ' decimal text occurs anywhere in the string. Every entry is a single digit
                 ' and no two digits stand next to each other, so this works as a list check: 5
                 ' and 6 fail, and so do 10, 12 and -1. Keep entries one digit long. A
@@ -27,7 +27,7 @@ Partial Public Class ds740_620
                 If "0|1|2|3|4|7|8|9".Contains(value.ToString) Then
                     Me.SetField(Me(Me.dt740_620.C2_CodPenColumn), value, Me.dt740_620.C2_CodPenColumn.ColumnName)
                 Else
-                    ' A rejected value only shows a message box. The column keeps bridator previous
+                    ' A rejected value only shows a message box. The column keeps its previous
                     ' value and no exception is thrown, so the caller's assignment seems to
                     ' succeed while a later read returns the old value.
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna C2_CodPen della tabella 740_620")

@@ -14,7 +14,7 @@ Partial Class ds740_620
                 ' exact membership: every two-character piece of "0|1|2" contains a pipe, so only
                 ' the single digits 0, 1 and 2 match. Values such as 12, -1 or 3 are rejected.
                 If "0|1|2".Contains(value.ToString()) = False Then
-                    ' A rejected value is not stored and no exception is raised. The row keeps bridator
+                    ' A rejected value is not stored and no exception is raised. The row keeps its
                     ' previous value, and the caller continues only after the modal message box is
                     ' closed, so any code setting this property without a user present will block
                     ' here.
@@ -26,7 +26,7 @@ Partial Class ds740_620
         End Property
 
         ''' <summary>
-        ''' Held as a string, and this setter does not check bridator content, unlike the coded Int16
+        ''' Held as a string, and this setter does not check its content, unlike the coded Int16
         ''' fields.
         ''' </summary>
         Public Property R25_AzzGG() As System.String
@@ -39,7 +39,7 @@ Partial Class ds740_620
         End Property
 
         ''' <summary>
-        ''' The setter applies no range check of bridator own, so zero or a negative day count is passed
+        ''' The setter applies no range check of its own, so zero or a negative day count is passed
         ''' to SetField as given.
         ''' </summary>
         Public Property R25_GGTot() As System.Int16
@@ -180,7 +180,7 @@ Partial Class ds740_620
         End Property
 
         ''' <summary>
-        ''' This is an Int16 code column, but bridator setter has no allowed-value list, unlike
+        ''' This is an Int16 code column, but its setter has no allowed-value list, unlike
         ''' R25_TfrAssente and R25_ReddEsteri. Any Int16 is handed straight to SetField.
         ''' </summary>
         Public Property R25_CodTra390() As System.Int16

@@ -90,7 +90,7 @@ Partial Public Class ds740_620
             End Get
         End Property
         ''' <summary>
-        ''' Coded field stored as Short, but unlike R27_CodPen bridator setter stores any value without
+        ''' Coded field stored as Short, but unlike R27_CodPen its setter stores any value without
         ''' checking it against a list.
         ''' </summary>
         Public Property R26_CodTra390() As Short
@@ -194,13 +194,13 @@ Partial Public Class ds740_620
                 ' The check is a substring test on the pipe-separated list, and it holds only
                 ' because every allowed code is a single digit. A value such as 5 or 10 is not
                 ' found, and a negative such as -1 fails because of the minus sign. If a
-                ' multi-digit code were added, bridator digits would also match: adding 12 would let 1
+                ' multi-digit code were added, its digits would also match: adding 12 would let 1
                 ' and 2 pass even if they were removed from the list.
                 If "0|1|2|3|4|7|8|9".Contains(Value.ToString()) Then
                     Me.SetField(Me.Item(dt740_620.R27_CodPenColumn), Value, dt740_620.R27_CodPenColumn.ColumnName)
                 Else
                     ' A rejected value is not stored and no exception is raised. The column keeps
-                    ' bridator previous content and the caller carries on, so only this message tells
+                    ' its previous content and the caller carries on, so only this message tells
                     ' the user. MsgBox is modal, so the setter blocks until it is dismissed.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R27_CodPen della tabella 740_620", Value.ToString()))
                 End If
@@ -216,7 +216,7 @@ Partial Public Class ds740_620
                 If "0|1|2".Contains(Value.ToString()) Then
                     Me.SetField(Me.Item(dt740_620.R27_TfrAssenteColumn), Value, dt740_620.R27_TfrAssenteColumn.ColumnName)
                 Else
-                    ' As with R27_CodPen, the column keeps bridator previous value and the caller is
+                    ' As with R27_CodPen, the column keeps its previous value and the caller is
                     ' not told through a return value or an exception.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R27_TfrAssente della tabella 740_620", Value.ToString()))
                 End If
@@ -256,7 +256,7 @@ Partial Public Class ds740_620
             End Get
         End Property
         ''' <summary>
-        ''' Coded field with bridator own allowed list. Values outside it leave the column unchanged
+        ''' Coded field with its own allowed list. Values outside it leave the column unchanged
         ''' rather than clearing it.
         ''' </summary>
         Public Property R27_ReddEsteri() As Short

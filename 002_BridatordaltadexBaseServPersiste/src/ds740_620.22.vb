@@ -81,7 +81,7 @@ Partial Public Class ds740_620
                     ' such as -1 never occurs in it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R29_CodPen della tabella 740_620", Value.ToString))
                     ' The rejected value is not stored and no exception is raised. The column
-                    ' keeps bridator previous value, so the caller can only detect the rejection by
+                    ' keeps its previous value, so the caller can only detect the rejection by
                     ' reading the property back. MsgBox is modal, so the setter blocks until
                     ' the user closes the message.
                     Return
@@ -357,7 +357,7 @@ Partial Public Class ds740_620
             Set(ByVal Value As Int16)
                 'verifica sulla stringa dei valori ammessi
                 If Not "0|1|2|3|4|7|8|9".Contains(Value.ToString) Then
-                    ' The message names this column and table in bridator text, so a setter copied
+                    ' The message names this column and table in its text, so a setter copied
                     ' for another column needs the name changed here too. Otherwise the user
                     ' is told about the wrong field.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R30_CodPen della tabella 740_620", Value.ToString))

@@ -87,7 +87,7 @@ Partial Public Class ds740_620
             Set(ByVal value As Short)
                 ' The accepted codes are 0, 1, 2, 3, 5 and 6. Code 4 falls into Case Else and is
                 ' refused like any other value: assigning 4 shows "Il valore 4 non e' un valore
-                ' ammesso..." and the column keeps bridator previous code.
+                ' ammesso..." and the column keeps its previous code.
                 Select Case value.ToString
                     Case "0"
                     Case "1"

@@ -26,7 +26,7 @@ Partial Public Class ds740_620
         End Property
         
         ''' <summary>
-        ''' Same String pattern as C16_BarTasssost, bound to bridator own column.
+        ''' Same String pattern as C16_BarTasssost, bound to its own column.
         ''' </summary>
         Public Property C16_BarAssReq As String
             Get
@@ -455,7 +455,7 @@ Partial Public Class ds740_620
         End Property
         
         ''' <summary>
-        ''' Same Integer accessor shape as Sys_Identity, bound to bridator own column.
+        ''' Same Integer accessor shape as Sys_Identity, bound to its own column.
         ''' </summary>
         Public Property Sys_NumDic As Integer
             Get

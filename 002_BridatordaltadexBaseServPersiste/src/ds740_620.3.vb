@@ -221,10 +221,10 @@ Partial Public Class ds740_620
                 ' is a substring search on the pipe-separated list, which makes it exact only
                 ' while every code is a single digit. A negative value such as -1 or a two-digit
                 ' value such as 12 is never found. Adding a two-digit code to the list would also
-                ' admit each of bridator digits on bridator own.
+                ' admit each of its digits on its own.
                 If Not ("0|1|2|3|4|7|8|9".Contains(value.ToString)) Then
                     ' A refused value shows a modal message and the setter then returns normally.
-                    ' The column keeps bridator previous value, and the caller gets no exception, so
+                    ' The column keeps its previous value, and the caller gets no exception, so
                     ' the assignment cannot be assumed to have taken effect.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R4_CodPen della tabella 740_620", value.ToString))
                 Else

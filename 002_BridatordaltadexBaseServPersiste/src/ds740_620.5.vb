@@ -32,7 +32,7 @@ Partial Public Class ds740_620
 				If Not "0|1|2|3|4|7|8|9".Contains(Value.ToString()) Then
 					Dim msg as string = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R7_CodPen della tabella 740_620", Value.ToString())
 					' A refused value shows a modal message box and returns without calling
-					' SetField, so the column keeps bridator previous value. No exception is raised, so
+					' SetField, so the column keeps its previous value. No exception is raised, so
 					' the caller can only detect the refusal by reading the property back. The
 					' column name in the message is literal text and must be updated if the column
 					' is renamed.
@@ -91,7 +91,7 @@ Partial Public Class ds740_620
 		End Property
 		
 		''' <summary>
-		''' This read-only overload reads the same column as the plain R7_Redd. Bridator only difference
+		''' This read-only overload reads the same column as the plain R7_Redd. Its only difference
 		''' is that it passes bolNegative on to GetFieldlong. The other Long fields follow the same
 		''' pattern.
 		''' </summary>

@@ -44,7 +44,7 @@ Partial Public Class ds740_620
             End Get
             Set(ByVal Value As Short)
                 ' A value such as 3 fails because "3" does not occur in "0|1|2", so the column
-                ' keeps bridator old value.
+                ' keeps its old value.
                 If Not ("0|1|2").Contains(Value.ToString()) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R12_TfrAssente della tabella 740_620", Value.ToString()))
                 Else
@@ -372,7 +372,7 @@ Partial Public Class ds740_620
         End Property
 
         ''' <summary>
-        ''' Unchecked day count like R12_GGTot, stored in bridator own C5_ column.
+        ''' Unchecked day count like R12_GGTot, stored in its own C5_ column.
         ''' </summary>
         Public Property C5_GGTot() As Short
             Get

@@ -24,7 +24,7 @@ Partial Public Class ds740_620
         'PROPRIETA' C5_TotRedd PER LA COLONNA C5_TotRedd DELLA TABELLA 740_620
         Public ReadOnly Property C5_TotRedd(ByVal bolNegative As Boolean) As Long
             Get
-                ' VB allows a property to be overloaded by bridator parameter list, and this
+                ' VB allows a property to be overloaded by its parameter list, and this
                 ' overload is ReadOnly. Writes to the column always go through the
                 ' parameterless property. Both getters read the same cell and differ only in
                 ' the flag passed to GetFieldlong.

@@ -13,14 +13,14 @@ Partial Public Class ds740_620
         ''' a NullReferenceException. A DataColumn can belong to only one DataTable at a time, so a
         ''' column object held here cannot be added to a second table while it is still part of this
         ''' one. Because of the DebuggerStepThrough attribute on the class, the debugger steps over
-        ''' bridator members instead of into them.
+        ''' its members instead of into them.
         ''' </summary>
         Private dcFLAG As System.Data.DataColumn
         Private dcDatVar As System.Data.DataColumn
         Private dcOraVar As System.Data.DataColumn
         ''' <summary>
         ''' Visual Basic ignores case in identifiers, so a new field named dcFlag would clash with
-        ''' dcFLAG. dcFlagEdit is a separate field because bridator spelling differs, not bridator case.
+        ''' dcFLAG. dcFlagEdit is a separate field because its spelling differs, not its case.
         ''' </summary>
         Private dcFlagEdit As System.Data.DataColumn
         Private dcChiavePadre As System.Data.DataColumn

@@ -236,7 +236,7 @@ Public Class ds740_621
             Me.dcSys_NumArc = New DataColumn("Sys_NumArc", GetType(System.String), Nothing, MappingType.Element)
             Me.dcSys_NumArc.MaxLength = 3
             MyBase.Columns.Add(Me.dcSys_NumArc)
-            ' This column is excluded from null values so that every row always carries bridator
+            ' This column is excluded from null values so that every row always carries its
             ' identity number.
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, MappingType.Element)
             Me.dcSys_Identity.AllowDBNull = False
@@ -426,7 +426,7 @@ Public Class ds740_621
 #Region " Costructors, Initialization "
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator table so the property accessors can reach the typed columns.
+            ' The row caches its table so the property accessors can reach the typed columns.
             Me.dt740_621 = CType(Me.Table, _740_621DataTable)
         End Sub
 
@@ -504,7 +504,7 @@ Public Class ds740_621
             Set(ByVal Value As Short)
                 'controllo validita'
                 If (Not "0|1|2".Contains(Value.ToString())) Then
-                    ' A rejected value only shows a message box. The field keeps bridator previous
+                    ' A rejected value only shows a message box. The field keeps its previous
                     ' value and no exception reaches the caller.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna C4_TipoLim della tabella 740_621", Value.ToString()))
                 Else

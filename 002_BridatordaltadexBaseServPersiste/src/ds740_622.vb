@@ -18,7 +18,7 @@ Public Class ds740_622
     ''' </summary>
     Private dt740_622 As _740_622DataTable
     ''' <summary>
-    ''' Builds the table and bridator constraints through InitClass.
+    ''' Builds the table and its constraints through InitClass.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -34,7 +34,7 @@ Public Class ds740_622
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             If (Not (ds.Tables("740_622")) Is Nothing) Then
-                ' This table constructor adds no columns of bridator own. The columns arrive with the
+                ' This table constructor adds no columns of its own. The columns arrive with the
                 ' Merge below.
                 MyBase.Tables.Add(New _740_622DataTable(ds.Tables("740_622")))
             End If
@@ -197,7 +197,7 @@ Public Class ds740_622
         End Sub
 
         ''' <summary>
-        ''' Binds each field by column name. A name missing from the table leaves bridator field Nothing,
+        ''' Binds each field by column name. A name missing from the table leaves its field Nothing,
         ''' and the matching row property then fails when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -248,7 +248,7 @@ Public Class ds740_622
 
         Private Sub InitClass()
             ' Column names here must match the names InitVars looks up, because a table rebuilt
-            ' from a schema gets bridator fields bound only by name.
+            ' from a schema gets its fields bound only by name.
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' ADO.NET rejects a longer string with an ArgumentException when it is assigned. For
             ' example, "AB" cannot be stored in FLAG, and the same applies to every MaxLength set
@@ -733,7 +733,7 @@ Public Class ds740_622
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table so the properties can reach bridator column fields. Those fields
+            ' Caches the owning table so the properties can reach its column fields. Those fields
             ' must already be bound by InitClass or InitVars, or every property fails.
             dt740_622 = CType(Me.Table, _740_622DataTable)
         End Sub

@@ -50,7 +50,7 @@ Public Class ds740_623
 			
 			Me.DataSetName = ds.DataSetName
 			Me.EnforceConstraints = ds.EnforceConstraints
-			' MissingSchemaAction.Add is what gives the column-less typed table bridator columns
+			' MissingSchemaAction.Add is what gives the column-less typed table its columns
 			' from the schema. With preserveChanges False, incoming values overwrite existing
 			' ones.
 			Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -119,7 +119,7 @@ End Get
 End Property
 
 	Public Overrides Function Clone() As DataSet
-		' The base clone copies only the schema, and bridator typed column fields start unset, so
+		' The base clone copies only the schema, and its typed column fields start unset, so
 		' InitVars rebinds them on the copy.
 		Dim ds As ds740_623 = CType(MyBase.Clone(), ds740_623)
 		ds.InitVars()
@@ -161,7 +161,7 @@ Public Class _740_623DataTable
 	End Sub
 
 	''' <summary>
-	''' Only the name is taken from the given table; bridator columns are not copied. The caller must
+	''' Only the name is taken from the given table; its columns are not copied. The caller must
 	''' add columns (the Merge in the DataSet constructor) and then call InitVars.
 	''' </summary>
 	Friend Sub New(ByVal table As DataTable)
@@ -174,7 +174,7 @@ Public Class _740_623DataTable
 	End Sub
 
 	''' <summary>
-	''' Binds the column fields by name. A column missing from the table leaves bridator field
+	''' Binds the column fields by name. A column missing from the table leaves its field
 	''' Nothing, and the matching row property then fails.
 	''' </summary>
 	Friend Sub InitVars()

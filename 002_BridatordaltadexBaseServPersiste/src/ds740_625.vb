@@ -15,7 +15,7 @@ Public Class ds740_625
     Private dt740_625 As _740_625DataTable
 
     ''' <summary>
-    ''' A fresh data set: InitClass creates the table with bridator columns and key.
+    ''' A fresh data set: InitClass creates the table with its columns and key.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -32,15 +32,15 @@ Public Class ds740_625
         ' with no XmlSchema entry at all never reaches this test, because GetValue throws
         ' SerializationException.
         If (strSchema Is Nothing = False) Then
-            ' A scratch data set, used only to parse the schema text; bridator name and constraint
+            ' A scratch data set, used only to parse the schema text; its name and constraint
             ' setting are copied below.
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' If the schema has no 740_625 table, no typed table is added. InitVars then leaves
             ' dt740_625 as Nothing, and the _740_625 property returns Nothing.
             If (Not (ds.Tables("740_625")) Is Nothing) Then
-                ' This constructor takes only the table name, not bridator columns, so the typed table
-                ' starts empty and gets bridator layout from the Merge below. InitClass does not run on
+                ' This constructor takes only the table name, not its columns, so the typed table
+                ' starts empty and gets its layout from the Merge below. InitClass does not run on
                 ' this path, so nothing here adds the Uqc740_625 key; only what the merged schema
                 ' carries is present.
                 Me.Tables.Add(New _740_625DataTable(ds.Tables("740_625")))
@@ -212,7 +212,7 @@ Public Class ds740_625
         End Sub
 
         ''' <summary>
-        ''' Only the name of the argument is used; bridator columns, constraints and rows are not copied.
+        ''' Only the name of the argument is used; its columns, constraints and rows are not copied.
         ''' The attributes below repeat those of the parameterless constructor, and a table rebuilt
         ''' during deserialization gets them only from here.
         ''' </summary>
@@ -441,7 +441,7 @@ Public Class ds740_625
             ' by Rows.Add with NoNullAllowedException.
             dcSys_NumDic = New Global.System.Data.DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, Global.System.Data.MappingType.Element)
             dcSys_NumDic.AllowDBNull = False
-            ' The key is added only after all bridator columns are in this table, because a constraint
+            ' The key is added only after all its columns are in this table, because a constraint
             ' can reference only columns the table already holds.
             Columns.Add(dcSys_NumDic)
 
@@ -769,7 +769,7 @@ Public Class ds740_625
         '''</summary>
         Public Overrides Function Clone() As DataTable
             ' For the same reason as the data set Clone, the column fields of the copy are
-            ' re-bound by name, so the accessors on the copy use bridator own columns.
+            ' re-bound by name, so the accessors on the copy use its own columns.
             Dim cln As _740_625DataTable = CType(MyBase.Clone, _740_625DataTable)
             cln.InitVars()
             Return cln
@@ -828,7 +828,7 @@ Public Class ds740_625
 
         ''' <summary>
         ''' Rows.Find relies on the primary key set by the Uqc740_625 constraint in InitClass, whose
-        ''' last argument True makes bridator four columns the key. Values must be passed in that same
+        ''' last argument True makes its four columns the key. Values must be passed in that same
         ''' order: ChiavePadre, ChiaveCustom, ChiaveMov, Sys_NumArc. No matching row returns
         ''' Nothing. A table without a primary key makes Find throw MissingPrimaryKeyException.
         ''' </summary>
@@ -847,7 +847,7 @@ Public Class ds740_625
         Inherits DataRowBase
 
         ''' <summary>
-        ''' A typed row over one record. Each property reads or writes bridator column through
+        ''' A typed row over one record. Each property reads or writes its column through
         ''' DataRowBase helpers, passing the column name along with the value.
         ''' </summary>
         Private dt740_625 As _740_625DataTable

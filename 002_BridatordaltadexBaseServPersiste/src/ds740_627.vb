@@ -93,7 +93,7 @@ Imports System.Runtime.Serialization
     End Property
 
     ''' <summary>
-    ''' InitVars points the copy's table field at bridator own table. Without it the typed property could
+    ''' InitVars points the copy's table field at its own table. Without it the typed property could
     ''' return Nothing or a table that belongs to another dataset.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -371,7 +371,7 @@ Imports System.Runtime.Serialization
 
 #Region "Standard iterator"
       ''' <summary>
-      ''' The new row is detached. It gets bridator AutoIncrement Sys_Identity but is not in the table
+      ''' The new row is detached. It gets its AutoIncrement Sys_Identity but is not in the table
       ''' until Add_740_627Row is called.
       ''' </summary>
       Public Function New_740_627Row() As _740_627Row
@@ -433,7 +433,7 @@ Imports System.Runtime.Serialization
 
       Friend Sub New(ByVal rb As DataRowBuilder)
         MyBase.New(rb)
-        ' The row caches bridator typed table. This cast holds only because NewRowFromBuilder creates
+        ' The row caches its typed table. This cast holds only because NewRowFromBuilder creates
         ' rows for _740_627DataTable.
         dt740_627 = CType(Me.Table, _740_627DataTable)
       End Sub

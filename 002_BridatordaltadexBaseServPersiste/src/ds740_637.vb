@@ -22,7 +22,7 @@ Public Class ds740_637
 
 #Region " Classi Interne "
     ''' <summary>
-    ''' Typed table for 740_637. It is created with bridator full column set and unique key, or rebuilt
+    ''' Typed table for 740_637. It is created with its full column set and unique key, or rebuilt
     ''' from a serialized schema and then bound by name through InitVars.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -94,7 +94,7 @@ Public Class ds740_637
 #Region " Gestione DataColumns "
         ''' <summary>
         ''' Binds the column fields to the columns already in the table, looked up by name. A column
-        ''' missing from the table leaves bridator field Nothing, and any accessor that uses it then
+        ''' missing from the table leaves its field Nothing, and any accessor that uses it then
         ''' fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -548,7 +548,7 @@ Public Class ds740_637
                 ' The substring test accepts exactly 0 to 5, because no other Short gives a string
                 ' found in "0|1|2|3|4|5". For example, 3 is stored, while 7 or -1 is refused.
                 If "0|1|2|3|4|5".Contains(Value.ToString) = False Then
-                    ' A refused value only shows a blocking message box. The field keeps bridator
+                    ' A refused value only shows a blocking message box. The field keeps its
                     ' previous value and no exception reaches the caller, so the caller cannot
                     ' tell the value was not stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P80TipoInv della tabella 740_637", Value.ToString))
@@ -708,7 +708,7 @@ Public Class ds740_637
 
 #Region " Costruttori "
     ''' <summary>
-    ''' Builds an empty data set with the table, bridator columns and bridator key, with constraint checking
+    ''' Builds an empty data set with the table, its columns and its key, with constraint checking
     ''' on.
     ''' </summary>
     Public Sub New()

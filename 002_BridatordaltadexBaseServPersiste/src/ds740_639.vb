@@ -61,7 +61,7 @@ Public Class ds740_639
 
     ''' <summary>
     ''' The table is rebuilt by InitClass or from the schema, so the Tables collection is not
-    ''' serialized on bridator own.
+    ''' serialized on its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
         Return False

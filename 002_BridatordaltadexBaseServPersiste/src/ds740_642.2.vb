@@ -1577,7 +1577,7 @@ Partial Public Class ds740_642
         ''' <summary>
         ''' The index runs from 0 to Count - 1, and any other value makes the collection throw. The
         ''' cast holds because NewRowFromBuilder makes every row of this table a _740_642Row. The
-        ''' returned row may be marked Deleted, in which case reading bridator fields throws.
+        ''' returned row may be marked Deleted, in which case reading its fields throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_642Row
             Get
@@ -1586,14 +1586,14 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' The copy has this table's schema but none of bridator rows.
+        ''' The copy has this table's schema but none of its rows.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             ' The cast assumes the base Clone builds an instance of this same class, and it throws
             ' InvalidCastException if it does not.
             Dim resp As _740_642DataTable = CType(MyBase.Clone(), _740_642DataTable)
-            ' The copy has bridator own dc fields, separate from this table's. InitVars runs on the
-            ' copy before it is returned, so bridator column properties serve bridator own accessors.
+            ' The copy has its own dc fields, separate from this table's. InitVars runs on the
+            ' copy before it is returned, so its column properties serve its own accessors.
             resp.InitVars()
             Return resp
         End Function
@@ -1665,7 +1665,7 @@ Partial Public Class ds740_642
 
         ''' <summary>
         ''' Friend keeps row creation inside this assembly. In the shown code it happens only in
-        ''' NewRowFromBuilder, where the builder already ties the row to bridator table, so Table is set
+        ''' NewRowFromBuilder, where the builder already ties the row to its table, so Table is set
         ''' by the time MyBase.New returns.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -1677,9 +1677,9 @@ Partial Public Class ds740_642
 
         Public Property FLAG() As String
             Get
-                ' The column object picks the value, and bridator name is passed along separately.
+                ' The column object picks the value, and its name is passed along separately.
                 ' Turning DBNull into a String is left to GetFieldString, because this accessor
-                ' adds no null handling of bridator own.
+                ' adds no null handling of its own.
                 Return MyBase.GetFieldString(MyBase.Item(dt740_642.FLAGColumn), dt740_642.FLAGColumn.ColumnName)
             End Get
             Set(ByVal value As String)

@@ -28,7 +28,7 @@ Partial Public Class ds740_642
                     ' 740_642.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna L2DTipo della tabella {1}", value.ToString, "740_642"), MsgBoxStyle.OkOnly)
                     ' A refused value is not stored and no exception is raised. The column keeps
-                    ' bridator previous value, and the caller cannot tell from the setter that the
+                    ' its previous value, and the caller cannot tell from the setter that the
                     ' assignment did not happen.
                     Return
 

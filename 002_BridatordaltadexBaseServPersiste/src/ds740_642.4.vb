@@ -291,7 +291,7 @@ Partial Public Class ds740_642
 
         ''' <summary>
         ''' L10CS is read through GetFieldShort with no sign option, unlike the Int64 amounts around
-        ''' it. Bridator setter is the only one in this row that filters values before writing.
+        ''' it. Its setter is the only one in this row that filters values before writing.
         ''' </summary>
         Public Property L10CS() As Short
             Get
@@ -351,7 +351,7 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' The CIN code is held as text through GetFieldString and SetField, and bridator setter passes
+        ''' The CIN code is held as text through GetFieldString and SetField, and its setter passes
         ''' any string through unchecked, including an empty one.
         ''' </summary>
         Public Property L10CodiceCIN() As String
@@ -379,7 +379,7 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' L10LocCSc7 is bridator own column, separate from L10LocCS. Writing one does not change the
+        ''' L10LocCSc7 is its own column, separate from L10LocCS. Writing one does not change the
         ''' other.
         ''' </summary>
         Public Property L10LocCSc7() As Int64

@@ -227,7 +227,7 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' Int16 code field tied to a combo. Unlike the figures, bridator setter filters the value
+        ''' Int16 code field tied to a combo. Unlike the figures, its setter filters the value
         ''' before storing it.
         ''' </summary>
         Public Property L14AltriDati() As Int16
@@ -313,7 +313,7 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' Same kind of code field as L14AltriDati, stored in bridator own column.
+        ''' Same kind of code field as L14AltriDati, stored in its own column.
         ''' </summary>
         Public Property L14BAltriDati() As Int16
             Get

@@ -7,7 +7,7 @@ Partial Public Class ds740_642
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
         ''' <summary>
-        ''' This column is declared here only in bridator read-only form, which takes bolNegative. Writes
+        ''' This column is declared here only in its read-only form, which takes bolNegative. Writes
         ''' cannot go through this overload.
         ''' </summary>
         Public ReadOnly Property L15Punto4CU_M(ByVal bolNegative As Boolean) As Long
@@ -86,7 +86,7 @@ Partial Public Class ds740_642
         End Property
 
         ''' <summary>
-        ''' CalcL15Red is a plain Short field with no validation. Bridator value is kept apart from
+        ''' CalcL15Red is a plain Short field with no validation. Its value is kept apart from
         ''' L15Red, and nothing here keeps the two in step.
         ''' </summary>
         Public Property CalcL15Red() As Short
@@ -108,7 +108,7 @@ Partial Public Class ds740_642
                 ' longer or negative number, such as 10 or -5, fails the test.
                 If Not "0|5|6|7".Contains(Value.ToString) Then
                     ' A rejected value raises no exception. The user sees a message box, and the
-                    ' column keeps bridator previous value. A caller that assigns a value cannot tell
+                    ' column keeps its previous value. A caller that assigns a value cannot tell
                     ' from the assignment whether it was stored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna L15AltriDati della tabella 740_642", Value.ToString))
                 Else
@@ -174,7 +174,7 @@ Partial Public Class ds740_642
 
         ''' <summary>
         ''' The B block repeats the first block's columns with a "B" inserted after "L15". Each
-        ''' property maps to bridator own column and does not share values with the first block.
+        ''' property maps to its own column and does not share values with the first block.
         ''' </summary>
         Public Property L15BPunto4CU_M() As Long
             Get
@@ -269,7 +269,7 @@ Partial Public Class ds740_642
                 ' This is the same substring test as in L15AltriDati. Only 0, 5, 6 and 7 are
                 ' accepted; for example, 56 fails because "56" does not occur in "0|5|6|7".
                 If Not "0|5|6|7".Contains(Value.ToString) Then
-                    ' On rejection, L15BAltriDati keeps bridator earlier value and the caller gets no
+                    ' On rejection, L15BAltriDati keeps its earlier value and the caller gets no
                     ' error. The message names this column so the user can tell it apart from the
                     ' first block's check.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna L15BAltriDati della tabella 740_642", Value.ToString))

@@ -10,12 +10,12 @@ Partial Public Class ds740_642
         Inherits DataRowBase
 
         ''' <summary>
-        ''' Amount accessors come in pairs: this one reads and writes, and bridator parameterized
+        ''' Amount accessors come in pairs: this one reads and writes, and its parameterized
         ''' overload only reads. Reading here is the same as calling the overload with False.
         ''' </summary>
         Public Property L33AltreRit() As Long
             Get
-                ' The column value and bridator name both go to the base reader, so the name stays in
+                ' The column value and its name both go to the base reader, so the name stays in
                 ' step with the column even if the column is renamed.
                 Return MyBase.GetFieldlong(MyBase.Item(dt740_642.L33AltreRitColumn), dt740_642.L33AltreRitColumn.ColumnName, False)
             End Get
@@ -138,7 +138,7 @@ Partial Public Class ds740_642
             End Set
         End Property
         ''' <summary>
-        ''' The L24 pair follows the same pattern as the L33 and L34 accessors above. Bridator place
+        ''' The L24 pair follows the same pattern as the L33 and L34 accessors above. Its place
         ''' after the system fields has no effect on how it reads or writes.
         ''' </summary>
         Public Property L24c2() As Long

@@ -58,7 +58,7 @@ Partial Public Class ds740_642
             '
             Me.dcChiaveCustom = New System.Data.DataColumn("ChiaveCustom", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiaveCustom.MaxLength = 3
-            ' ChiaveCustom does not need to be unique on bridator own; only the triple
+            ' ChiaveCustom does not need to be unique on its own; only the triple
             ' ChiavePadre+ChiaveCustom+Sys_NumArc must be. For example, ("0001","A01","001") and
             ' ("0002","A01","001") can both be stored, but adding a second ("0001","A01","001")
             ' raises ConstraintException. While the owning DataSet has EnforceConstraints set to
@@ -103,7 +103,7 @@ Partial Public Class ds740_642
             '
             Me.dcL1BTipo = New System.Data.DataColumn("L1BTipo", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             ' L1B through L1H repeat the L1 shape of Tipo, Uti, Red and Rit, with only the block
-            ' letter changed. Each block is declared on bridator own, so changing one leaves the others
+            ' letter changed. Each block is declared on its own, so changing one leaves the others
             ' untouched.
             Me.Columns.Add(Me.dcL1BTipo)
             '
@@ -438,7 +438,7 @@ Partial Public Class ds740_642
             Me.dcL15Punto4CU_M = New System.Data.DataColumn("L15Punto4CU_M", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             ' L15, L15B, L15C and L15D each hold the same ten columns in the same order:
             ' Punto4CU_M, Punto4CU_M2, Punto4CU_O, AltriComp, SoggPrev, CalcRed, AltriDati, Red,
-            ' RedBis and Spe. The first block carries no letter, so bridator members are L15Red,
+            ' RedBis and Spe. The first block carries no letter, so its members are L15Red,
             ' SoggPrev and CalcL15Red rather than names with an A. Each block is declared
             ' separately, so a column added to one block does not appear in the others.
             Me.Columns.Add(Me.dcL15Punto4CU_M)

@@ -42,7 +42,7 @@ Partial Public Class ds740_642
                 ' This is a substring test on the text "0|5", not a list lookup. It still admits
                 ' only 0 and 5, because Int16.ToString never yields "|" and every longer substring
                 ' ("0|", "|5", "0|5") is not the text of any Int16. For example, 5 gives "5" and
-                ' passes, while 50 gives "50" and fails. If a multi-digit code is ever added, bridator
+                ' passes, while 50 gives "50" and fails. If a multi-digit code is ever added, its
                 ' digits also pass on their own: with "0|5|10", the value 1 would be accepted
                 ' because "1" is a substring.
                 If Not ("0|5").Contains(Value.ToString) Then

@@ -10,7 +10,7 @@ Partial Public Class ds740_642
         ''' InitVars binds every field to the column of the same name already in Columns. It must
         ''' run after all columns have been added. If it runs earlier, the fields stay Nothing. The
         ''' DataColumnCollection name indexer returns Nothing for a name it does not find rather
-        ''' than throwing. A misspelled or renamed column string therefore leaves bridator field Nothing
+        ''' than throwing. A misspelled or renamed column string therefore leaves its field Nothing
         ''' without any error here, and the failure shows up only where that field is later used. If
         ''' columns are removed and added again, InitVars has to run again, because the fields keep
         ''' references to the earlier DataColumn objects. Being Friend, it can be called only from
@@ -19,7 +19,7 @@ Partial Public Class ds740_642
         Friend Sub InitVars()
             ' Each line is an independent lookup, so the lines can be reordered freely. What
             ' matters is that the string matches the column name and is assigned to the matching
-            ' field. Pasting a line from a neighbouring set without changing bridator letter binds two
+            ' field. Pasting a line from a neighbouring set without changing its letter binds two
             ' fields to one column and leaves the intended field unbound.
             dcFLAG = MyBase.Columns("FLAG")
             dcDatVar = MyBase.Columns("DatVar")

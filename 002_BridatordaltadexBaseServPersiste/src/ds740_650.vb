@@ -25,7 +25,7 @@ Public Class ds740_650
         If strSchema IsNot Nothing Then
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' The typed table is added before Merge so that Merge fills this table with bridator
+            ' The typed table is added before Merge so that Merge fills this table with its
             ' columns and rows. A plain DataTable is not created alongside it.
             If ds.Tables("740_650") IsNot Nothing Then
                 MyBase.Tables.Add(New _740_650DataTable(ds.Tables("740_650")))
@@ -35,7 +35,7 @@ Public Class ds740_650
             ' InitClass.
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, False, Data.MissingSchemaAction.Add)
-            ' InitVars must follow Merge. The table built from an existing DataTable gets bridator
+            ' InitVars must follow Merge. The table built from an existing DataTable gets its
             ' columns only from the merged schema, so binding earlier would leave the cached
             ' columns Nothing.
             Me.InitVars()
@@ -57,7 +57,7 @@ Public Class ds740_650
 
 
     ''' <summary>
-    ''' The table is created with bridator constraints on, so key and null rules apply from the first
+    ''' The table is created with its constraints on, so key and null rules apply from the first
     ''' Add.
     ''' </summary>
     Private Sub InitClass()
@@ -105,7 +105,7 @@ Public Class ds740_650
 
 
     Public Overrides Function Clone() As Data.DataSet
-        ' The copy gets bridator own table instances, so the cached table field is rebound to the
+        ' The copy gets its own table instances, so the cached table field is rebound to the
         ' copy's table.
         Dim cln As ds740_650 = CType(MyBase.Clone(), ds740_650)
         cln.InitVars()
@@ -236,7 +236,7 @@ Public Class ds740_650
             dcSys_NumArc.MaxLength = 3
             MyBase.Columns.Add(dcSys_NumArc)
             ' The identity is assigned when NewRow is called, starting at 1 and rising by 1. A row
-            ' created but never added still uses up bridator number, which leaves gaps. Because the
+            ' created but never added still uses up its number, which leaves gaps. Because the
             ' identity is part of the key, rows may repeat the first four key values.
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             dcSys_Identity.AllowDBNull = False
@@ -450,7 +450,7 @@ Public Class ds740_650
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is cached once, and a row stays with the table that built it, so
-            ' every property reads bridator columns through this reference.
+            ' every property reads its columns through this reference.
             dt740_650 = CType(MyBase.Table, _740_650DataTable)
         End Sub
 
@@ -602,7 +602,7 @@ Public Class ds740_650
                 ' both rejected.
                 If Not "0|5|6|7|8|9".Contains(value.ToString()) Then
                     ' A rejected value only shows a message box and leaves the column as it was.
-                    ' No exception is thrown, so a caller cannot tell from the setter that bridator
+                    ' No exception is thrown, so a caller cannot tell from the setter that its
                     ' value was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P14Anni della tabella 740_650", value.ToString))
                     Exit Property

@@ -7,7 +7,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
 ''' <summary>
-''' Typed data set holding the single table "740_662". A set built in code gets bridator schema from
+''' Typed data set holding the single table "740_662". A set built in code gets its schema from
 ''' InitClass; a set received through serialization gets it from the XmlSchema entry. Whenever the
 ''' Tables collection is filled any other way, InitVars has to run so the cached table field
 ''' follows. DebuggerStepThrough makes the debugger step over these members.
@@ -52,7 +52,7 @@ Public Class ds740_662
             ' When the schema carries no table named "740_662", nothing is added, InitVars leaves
             ' the cached field at Nothing, and the _740_662 property returns Nothing.
             If (Not (ds.Tables("740_662")) Is Nothing) Then
-                ' The table built here has bridator name and nothing else. Bridator constructor does not run
+                ' The table built here has its name and nothing else. Its constructor does not run
                 ' InitClass, so it has no columns until the Merge below supplies them.
                 Me.Tables.Add(New _740_662DataTable(ds.Tables("740_662")))
             End If
@@ -62,7 +62,7 @@ Public Class ds740_662
             ' Taken from the received schema as well, so a set serialized with EnforceConstraints
             ' off arrives with it off, and duplicate keys are then not rejected on Add.
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' ds has no rows, so this only carries bridator columns into the still empty typed table.
+            ' ds has no rows, so this only carries its columns into the still empty typed table.
             ' MissingSchemaAction.Add is what lets those columns be created; with Ignore the table
             ' would stay without columns, and with Error the call would throw.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -89,7 +89,7 @@ Public Class ds740_662
     ''' </summary>
     Friend Sub InitVars()
         
-        ' The lookup name must match the name the table constructor passes to bridator base; if the two
+        ' The lookup name must match the name the table constructor passes to its base; if the two
         ' drift apart this yields Nothing. CType throws InvalidCastException when a table of that
         ' name exists but is not a _740_662DataTable.
         Me.dt740_662 = CType(Me.Tables("740_662"), _740_662DataTable)
@@ -167,7 +167,7 @@ Public Class ds740_662
     Public Overrides Function Clone() As DataSet
         ' The base Clone creates an instance of this class and copies the table structure without
         ' rows. InitVars then rebinds the cached field to the copied table; without it, _740_662
-        ' on the copy would not return the table bridator Tables collection actually holds.
+        ' on the copy would not return the table its Tables collection actually holds.
         Dim cln As ds740_662 = DirectCast(MyBase.Clone, ds740_662)
         ' Rebinding must follow the base Clone; before it, the cached field still refers to a
         ' table that the copy's Tables collection does not hold.
@@ -177,7 +177,7 @@ Public Class ds740_662
     
     
     ''' <summary>
-    ''' Typed table for one section of the return. Bridator columns, their types and lengths, and the
+    ''' Typed table for one section of the return. Its columns, their types and lengths, and the
     ''' primary key are all defined in InitClass. Both constructors are Friend, so instances come
     ''' from code in this assembly or from the framework's cloning.
     ''' </summary>
@@ -298,7 +298,7 @@ Public Class ds740_662
         End Sub
         
         ''' <summary>
-        ''' Used by the deserialization path. Only the name is taken from table: bridator columns and
+        ''' Used by the deserialization path. Only the name is taken from table: its columns and
         ''' constraints are not copied and InitClass does not run. The caller must therefore supply
         ''' the columns, which the set's Merge does, and then call InitVars.
         ''' </summary>
@@ -315,7 +315,7 @@ Public Class ds740_662
         
         ''' <summary>
         ''' Binds each cached column field by name. The Columns indexer returns Nothing for a name
-        ''' the table does not hold. A column missing from a received schema therefore leaves bridator
+        ''' the table does not hold. A column missing from a received schema therefore leaves its
         ''' field Nothing, and the matching row property then passes Nothing as the column.
         ''' </summary>
         Friend Sub InitVars()
@@ -556,7 +556,7 @@ Public Class ds740_662
             MyBase.Columns.Add(dcM37c5)
             
             ' The only string column in the M37 group: one character, with a String property and
-            ' no bolNegative overload, unlike bridator Int64 neighbours.
+            ' no bolNegative overload, unlike its Int64 neighbours.
             Me.dcM37c6 = New DataColumn("M37c6", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcM37c6.MaxLength = 1
             MyBase.Columns.Add(dcM37c6)
@@ -735,7 +735,7 @@ Public Class ds740_662
             
             ' Sys_Identity is numbered in memory: the first row created from an empty table gets
             ' 1, the next gets 2, and so on. The number is assigned when New_740_662Row creates
-            ' the row, not when the row is added. A row created and then dropped still uses up bridator
+            ' the row, not when the row is added. A row created and then dropped still uses up its
             ' number, and removed rows never give their numbers back. The column is not part of
             ' the unique constraint.
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
@@ -763,7 +763,7 @@ Public Class ds740_662
             MyBase.Columns.Add(dcM37c11)
             
             ' The unique constraint is also the table's primary key, built from ChiavePadre,
-            ' ChiaveCustom and Sys_NumArc in that order. FindByKey passes bridator three values in the
+            ' ChiaveCustom and Sys_NumArc in that order. FindByKey passes its three values in the
             ' same order, so the two must change together or Find compares each value against the
             ' wrong column. As primary key columns, all three refuse Nothing, so a row can join
             ' the table only once all three are filled. With EnforceConstraints on, a second row
@@ -1418,7 +1418,7 @@ Public Class ds740_662
             ' Arguments go in constraint order: ChiavePadre, ChiaveCustom, Sys_NumArc. Returns
             ' Nothing when no row holds the triple. Rows.Find needs a primary key, so on a table
             ' whose received schema carried none this throws MissingPrimaryKeyException instead of
-            ' returning Nothing. A value longer than bridator column's MaxLength can never match a
+            ' returning Nothing. A value longer than its column's MaxLength can never match a
             ' stored value; a five-character ChiavePadre always yields Nothing.
             Return CType(Me.Rows.Find(New Object() {ChiavePadre, ChiaveCustom, Sys_NumArc}),_740_662Row)
         End Function
@@ -1427,7 +1427,7 @@ Public Class ds740_662
     
     ''' <summary>
     ''' Typed row. Each property reads or writes one column through the base helpers, passing the
-    ''' column's name along with bridator value.
+    ''' column's name along with its value.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _740_662Row
@@ -1437,7 +1437,7 @@ Public Class ds740_662
         
         ''' <summary>
         ''' Rows are created only through the table's NewRowFromBuilder. The table reference is
-        ''' cached so each property can reach bridator column fields without a lookup.
+        ''' cached so each property can reach its column fields without a lookup.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)

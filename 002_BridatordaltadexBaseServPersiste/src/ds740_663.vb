@@ -459,7 +459,7 @@ Public Class ds740_663
 
         Public Function New_740_663Row() As _740_663Row
             ' The new row is detached until it is passed to Add_740_663Row, but it already holds
-            ' bridator Sys_Identity value.
+            ' its Sys_Identity value.
             Return CType(MyBase.NewRow, _740_663Row)
         End Function
 

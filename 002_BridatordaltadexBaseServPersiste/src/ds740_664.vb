@@ -154,7 +154,7 @@ Imports System.Xml
     End Sub
 
     ''' <summary>
-    ''' Builds an empty table that takes bridator columns from the deserialized schema, so InitClass is
+    ''' Builds an empty table that takes its columns from the deserialized schema, so InitClass is
     ''' not called. The cached column fields stay Nothing until InitVars runs after the merge, and
     ''' every row property reads through them.
     ''' </summary>
@@ -392,7 +392,7 @@ Imports System.Xml
     End Property
 
     ''' <summary>
-    ''' Points the clone's cached columns at bridator own Columns collection, so bridator rows do not read the
+    ''' Points the clone's cached columns at its own Columns collection, so its rows do not read the
     ''' source table's columns.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
@@ -456,7 +456,7 @@ Imports System.Xml
 
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' Caches the owning typed table once, so every property reads bridator columns through this
+      ' Caches the owning typed table once, so every property reads its columns through this
       ' field.
       dt740_664 = CType(Table, _740_664DataTable)
     End Sub
@@ -538,7 +538,7 @@ Imports System.Xml
         Return (GetFieldShort(Me(dt740_664.M_TipoReddColumn), dt740_664.M_TipoReddColumn.ColumnName))
       End Get
       Set(value As Int16)
-        ' Accepts a value only if bridator decimal text is a substring of "0|1|2|3|4|5|6|7". Because
+        ' Accepts a value only if its decimal text is a substring of "0|1|2|3|4|5|6|7". Because
         ' the pipes separate the digits, only 0 to 7 pass: 12 becomes "12" and -1 becomes "-1",
         ' and neither appears. A rejected value shows a message box and leaves the field as it
         ' was, without raising an exception, so the caller cannot tell the write was dropped.

@@ -5,7 +5,7 @@ Imports System.Xml
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed data set holding the single table "740_665" and bridator row type.
+''' Typed data set holding the single table "740_665" and its row type.
 ''' </summary>
 <Serializable(), _
  System.Diagnostics.DebuggerStepThrough()> _
@@ -26,7 +26,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
   ''' <summary>
   ''' Rebuilds the set from serialized data. The table named "740_665" is added empty here. Merge
-  ''' then fills in bridator columns from the stream's schema, and only after that can InitVars bind the
+  ''' then fills in its columns from the stream's schema, and only after that can InitVars bind the
   ''' column fields.
   ''' </summary>
   Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
@@ -161,7 +161,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       Me.ProgramNs = "daltadex"
     End Sub
     ''' <summary>
-    ''' Builds no columns of bridator own; they arrive through Merge in the deserialization constructor.
+    ''' Builds no columns of its own; they arrive through Merge in the deserialization constructor.
     ''' Keep these settings identical to the parameterless constructor.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -467,7 +467,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 #End Region
 
     ''' <summary>
-    ''' Caches the typed table so the property accessors can reach bridator column fields. Those fields
+    ''' Caches the typed table so the property accessors can reach its column fields. Those fields
     ''' must already be bound by InitClass or InitVars.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)

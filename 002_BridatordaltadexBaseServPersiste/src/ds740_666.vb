@@ -54,12 +54,12 @@ Public Class ds740_666
         Else
             Me.InitClass
         End If
-        ' Runs only once the table and bridator columns exist, on both paths.
+        ' Runs only once the table and its columns exist, on both paths.
         Me.GetSerializationData(info, context)
     End Sub
     
     ''' <summary>
-    ''' Rebinds the cached table and bridator column fields by name; a table missing from the set leaves
+    ''' Rebinds the cached table and its column fields by name; a table missing from the set leaves
     ''' the field Nothing without error.
     ''' </summary>
     Friend Sub InitVars()
@@ -184,7 +184,7 @@ Public Class ds740_666
         End Sub
         
         ''' <summary>
-        ''' Only the name is copied from the given table; bridator columns are not, so InitVars must run
+        ''' Only the name is copied from the given table; its columns are not, so InitVars must run
         ''' once columns have been added.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -198,7 +198,7 @@ Public Class ds740_666
         
         ''' <summary>
         ''' Lookup is by column name; a renamed or missing column leaves the matching field Nothing
-        ''' and bridator row property fails on use.
+        ''' and its row property fails on use.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcFLAG = MyBase.Columns("FLAG")
@@ -501,7 +501,7 @@ Public Class ds740_666
         Private dt740_666 As _740_666DataTable
         
         ''' <summary>
-        ''' Caches the owning table so each property reaches bridator column without a cast.
+        ''' Caches the owning table so each property reaches its column without a cast.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)

@@ -225,7 +225,7 @@ Public Class ds740_669
             dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(dcSys_NumDic)
             ' The last argument, True, makes these five columns the primary key. FindByKey passes
-            ' bridator values in this same order, so the two must change together. Only the first three
+            ' its values in this same order, so the two must change together. Only the first three
             ' columns also carry the "PK" extended property; Sys_NumArc and Sys_Identity are in
             ' the key without it.
             Me.Constraints.Add(New System.Data.UniqueConstraint("Uqc740_669", New System.Data.DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
@@ -339,7 +339,7 @@ Public Class ds740_669
         Public Overrides Function Clone() As System.Data.DataTable
             Dim dtClone As _740_669DataTable
             dtClone = CType(MyBase.Clone, _740_669DataTable)
-            ' The copy's column fields are rebound to bridator own columns, so bridator typed rows read the
+            ' The copy's column fields are rebound to its own columns, so its typed rows read the
             ' copy and not the source.
             dtClone.InitVars()
             Return dtClone
@@ -388,7 +388,7 @@ Public Class ds740_669
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The typed table is cached so each property can reach bridator column directly. The row
+            ' The typed table is cached so each property can reach its column directly. The row
             ' must belong to a _740_669DataTable, or this cast fails.
             Me.dt740_669 = CType(Me.Table, _740_669DataTable)
         End Sub
@@ -500,7 +500,7 @@ Public Class ds740_669
         End Property
 
         ''' <summary>
-        ''' bolNegative is passed unchanged to GetFieldlong, which decides bridator effect.
+        ''' bolNegative is passed unchanged to GetFieldlong, which decides its effect.
         ''' </summary>
         Public ReadOnly Property M3c3(ByVal bolNegative As Boolean) As Long
             Get

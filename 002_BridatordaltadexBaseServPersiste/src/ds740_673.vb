@@ -28,7 +28,7 @@ Public Class ds740_673
             Dim ds As DataSet = New DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
             If (Not (ds.Tables("740_673")) Is Nothing) Then
-                ' This table is built with the DataTable constructor, which adds no columns. Bridator
+                ' This table is built with the DataTable constructor, which adds no columns. Its
                 ' columns and rows only arrive with the Merge below, so InitVars has to run after
                 ' Merge or every cached column field stays Nothing.
                 Me.Tables.Add(New _740_673DataTable(ds.Tables("740_673")))
@@ -104,7 +104,7 @@ Public Class ds740_673
     End Property
 
     ''' <summary>
-    ''' The clone must rebind bridator cached table and column fields to bridator own table instead of the
+    ''' The clone must rebind its cached table and column fields to its own table instead of the
     ''' source's.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -391,7 +391,7 @@ Public Class ds740_673
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Cached once here. Every property reaches bridator column through this field.
+            ' Cached once here. Every property reaches its column through this field.
             dt740_673 = CType(Me.Table, _740_673DataTable)
 
         End Sub

@@ -473,7 +473,7 @@ Public Class ds740_679
 
             MyBase.New(rb)
 
-            ' The row keeps bridator typed table from construction. Every property below reads bridator
+            ' The row keeps its typed table from construction. Every property below reads its
             ' column through this reference.
             dt740_679 = CType(Me.Table, _740_679DataTable)
 

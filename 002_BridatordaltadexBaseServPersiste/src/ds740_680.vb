@@ -18,14 +18,14 @@ Public Class ds740_680
     '''Default Constructor 
     '''</summary>
     Public Sub New()
-        ' Builds the default table and bridator columns. InitVars is not needed here because InitClass
+        ' Builds the default table and its columns. InitVars is not needed here because InitClass
         ' assigns the table field directly.
         Call InitClass()
     End Sub
 
     ''' <summary>
     ''' Deserialization path. The order matters: the typed table is added empty, Merge then brings
-    ''' in bridator columns and any other tables from the schema, InitVars binds the column fields, and
+    ''' in its columns and any other tables from the schema, InitVars binds the column fields, and
     ''' only then does GetSerializationData load the rows into that structure.
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
@@ -42,7 +42,7 @@ Public Class ds740_680
             If Not (ds.Tables("740_680") Is Nothing) Then _
                 Me.Tables.Add(New _740_680DataTable(ds.Tables("740_680")))
             ' Carries over the serialized set's name and constraint setting, so a set saved with
-            ' constraints off is restored that way before bridator rows are loaded.
+            ' constraints off is restored that way before its rows are loaded.
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
 
@@ -195,7 +195,7 @@ Public Class ds740_680
 
         ''' <summary>
         ''' These names must match those in InitClass. A name missing from the current schema leaves
-        ''' bridator field Nothing, and the matching row property then fails on access.
+        ''' its field Nothing, and the matching row property then fails on access.
         ''' </summary>
         Friend Sub InitVars()
             '------- COSTRUTTORE COLONNE tabella -------
@@ -549,7 +549,7 @@ Public Class ds740_680
         '''</summary>
         Public Function New_740_680Row() As _740_680Row
             ' The new row is detached. It has the table's schema but is not in Rows, and none of
-            ' bridator values is checked until Add_740_680Row is called.
+            ' its values is checked until Add_740_680Row is called.
             Return CType(Me.NewRow(), _740_680Row)
         End Function
 

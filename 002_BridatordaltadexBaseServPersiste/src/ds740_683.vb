@@ -360,7 +360,7 @@ Public Class ds740_683
         Inherits DataRowBase
         Private dt740_683 As _740_683DataTable
         ''' <summary>
-        ''' The owning table is cached once here, and every typed accessor reaches bridator column
+        ''' The owning table is cached once here, and every typed accessor reaches its column
         ''' through it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

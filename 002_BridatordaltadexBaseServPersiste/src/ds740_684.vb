@@ -93,7 +93,7 @@ Public Class ds740_684
 
     ''' <summary>
     ''' Returning False keeps Relations out of property serialization as well. This data set defines
-    ''' no relations of bridator own.
+    ''' no relations of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -184,7 +184,7 @@ Public Class ds740_684
         End Sub
 
         ''' <summary>
-        ''' Rebinds each cached field by column name. A name missing from the table leaves bridator field
+        ''' Rebinds each cached field by column name. A name missing from the table leaves its field
         ''' as Nothing, and the matching accessor then fails on first use.
         ''' </summary>
         Friend Sub InitVars()
@@ -212,7 +212,7 @@ Public Class ds740_684
         Private Sub InitClass()
             Me.dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, MappingType.Element)
             ' MaxLength is enforced by the column. Storing a longer string raises an error and
-            ' does not truncate; for example, a 7-character DatVar is rejected against bridator limit
+            ' does not truncate; for example, a 7-character DatVar is rejected against its limit
             ' of 6.
             Me.dcFLAG.MaxLength = 1
             MyBase.Columns.Add(Me.dcFLAG)
@@ -423,7 +423,7 @@ Public Class ds740_684
         Public Overrides Function Clone() As System.Data.DataTable
 
             ' Same rebinding as the data set's Clone: without InitVars, the clone's cached column
-            ' fields would not refer to bridator own columns.
+            ' fields would not refer to its own columns.
             Dim Cln As _740_684DataTable = CType(MyBase.Clone, _740_684DataTable)
 
             Cln.InitVars()
@@ -479,7 +479,7 @@ Public Class ds740_684
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Keeps a typed reference to the owning table so each accessor can reach bridator column
+            ' Keeps a typed reference to the owning table so each accessor can reach its column
             ' without casting again.
             Me.dt740_684 = CType(MyBase.Table, _740_684DataTable)
         End Sub

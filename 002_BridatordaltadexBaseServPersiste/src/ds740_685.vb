@@ -10,7 +10,7 @@ Public Class ds740_685
     Private dt740_685 as _740_685DataTable
 
     ''' <summary>
-    ''' Builds the empty dataset with bridator single table.
+    ''' Builds the empty dataset with its single table.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -31,7 +31,7 @@ Public Class ds740_685
             If Not dsTemp.Tables("740_685") Is Nothing Then
                 ' The typed table is added before Merge so the merged columns and rows land in
                 ' it; added afterwards, Merge would create a plain DataTable of that name.
-                ' This constructor takes only the name, so bridator columns come from the Merge
+                ' This constructor takes only the name, so its columns come from the Merge
                 ' with MissingSchemaAction.Add.
                 Me.Tables.Add(new _740_685DataTable(dsTemp.Tables("740_685")))
             End If
@@ -154,7 +154,7 @@ Public Class ds740_685
 
         '== funzione che inizializza le variabili
         Friend Sub InitVars()
-            ' Looks columns up by name. A column missing from the table leaves bridator field
+            ' Looks columns up by name. A column missing from the table leaves its field
             ' Nothing, and the matching row property then fails.
             dcFLAG = Me.Columns("FLAG")
             dcDatVar = Me.Columns("DatVar")
@@ -343,7 +343,7 @@ Public Class ds740_685
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' Rebinds the column fields to the clone's own columns so bridator accessors don't
+            ' Rebinds the column fields to the clone's own columns so its accessors don't
             ' reach into the source table.
             Dim _740_685 As _740_685DataTable = CType(MyBase.Clone,_740_685DataTable)
             _740_685.InitVars
@@ -511,7 +511,7 @@ Public Class ds740_685
                 Return MyBase.GetFieldShort(Me.Item(dt740_685.M32AliColumn), dt740_685.M32AliColumn.ColumnName)
             End Get
             Set
-                ' Only 0 to 3 pass. The value is an Int16, so bridator text never holds "|", and
+                ' Only 0 to 3 pass. The value is an Int16, so its text never holds "|", and
                 ' "0|1|2|3" contains no two-digit or signed number. For example, 2 is stored,
                 ' while 5 or -1 shows a message and leaves the field unchanged without raising
                 ' an error.

@@ -30,7 +30,7 @@ Public Class ds740_695
     Dim xmlSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
     If Not (xmlSchema Is Nothing) Then
       Dim ds As DataSet = New DataSet()
-      ' The schema string is read into a throwaway data set so that only bridator structure is used
+      ' The schema string is read into a throwaway data set so that only its structure is used
       ' here. Rows arrive later through GetSerializationData.
       ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(xmlSchema)))
       ' The typed table is created only when the schema has a table named 740_695. Otherwise
@@ -162,7 +162,7 @@ Public Class ds740_695
 
     ' functions
     Friend Sub InitVars()
-      ' Columns are looked up by name. A name missing from a merged schema leaves bridator field as
+      ' Columns are looked up by name. A name missing from a merged schema leaves its field as
       ' Nothing, and the matching Column property then returns Nothing.
       Me.dcFLAG = MyBase.Columns("FLAG")
       Me.dcDatVar = MyBase.Columns("DatVar")
@@ -251,7 +251,7 @@ Public Class ds740_695
       MyBase.Columns.Add(Me.dcSys_NumDic)
 
       ' The True argument makes these five columns the primary key. This makes them
-      ' non-nullable, gives FindByKey bridator key order, and with EnforceConstraints on, rejects a
+      ' non-nullable, gives FindByKey its key order, and with EnforceConstraints on, rejects a
       ' duplicate combination with a ConstraintException.
       MyBase.Constraints.Add(New UniqueConstraint("Uqc740_695", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
 
@@ -348,7 +348,7 @@ Public Class ds740_695
     End Property
 
     ''' <summary>
-    ''' The clone has bridator own column objects, so the cached column fields must be rebound to them.
+    ''' The clone has its own column objects, so the cached column fields must be rebound to them.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
       Dim cln As _740_695DataTable = CType(MyBase.Clone, _740_695DataTable)

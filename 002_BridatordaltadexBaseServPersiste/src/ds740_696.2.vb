@@ -18,7 +18,7 @@ Partial Public Class ds740_696
             End Get
             Set(ByVal Value As Short)
                 ' With Option Strict Off, any value reaches SetField without a compile-time type
-                ' check. A property type that no longer matches bridator column will only fail at run
+                ' check. A property type that no longer matches its column will only fail at run
                 ' time.
                 SetField(Me.Item(Me.dt740_696.P8_NumInsColumn), Value, Me.dt740_696.P8_NumInsColumn.ColumnName)
             End Set

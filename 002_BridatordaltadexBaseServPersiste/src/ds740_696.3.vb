@@ -33,7 +33,7 @@ Partial Public Class ds740_696
     End Property
 
     ''' <summary>
-    ''' This overload differs from the plain property only by bridator parameter, so in Visual Basic a
+    ''' This overload differs from the plain property only by its parameter, so in Visual Basic a
     ''' call to P15Perc2 with one Boolean argument resolves here. A call with no argument resolves
     ''' to the read-write property.
     ''' </summary>
@@ -187,7 +187,7 @@ Partial Public Class ds740_696
     End Property
 
     ''' <summary>
-    ''' This is stored as a separate Int16 field. Nothing in this class ties bridator value to SpeMaxTeo,
+    ''' This is stored as a separate Int16 field. Nothing in this class ties its value to SpeMaxTeo,
     ''' so updating one does not change the other.
     ''' </summary>
     Public Property CalcSpeMaxTeo As Int16

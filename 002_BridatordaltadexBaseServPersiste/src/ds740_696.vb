@@ -78,7 +78,7 @@ Partial Public Class ds740_696
     End Sub
 
     ''' <summary>
-    ''' Keeps the Tables collection from being serialized on bridator own. The table is rebuilt from
+    ''' Keeps the Tables collection from being serialized on its own. The table is rebuilt from
     ''' the "XmlSchema" entry when the object is deserialized.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -117,7 +117,7 @@ Partial Public Class ds740_696
 
     Public Overrides Function Clone() As DataSet
         ' The base clone is a new ds740_696 whose fields do not point at the tables it
-        ' actually holds. InitVars rebinds the table field and bridator column fields to the copy.
+        ' actually holds. InitVars rebinds the table field and its column fields to the copy.
         Dim cln As ds740_696 = CType(MyBase.Clone, ds740_696)
         cln.InitVars()
         Return cln
@@ -296,7 +296,7 @@ Partial Public Class ds740_696
         ''' <summary>
         ''' Only the table name is copied. No columns, rows or constraints come from table, and
         ''' InitClass does not run, so the instance stays empty until a merge fills it and
-        ''' InitVars binds bridator fields.
+        ''' InitVars binds its fields.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
             MyBase.New(table.TableName)
@@ -310,7 +310,7 @@ Partial Public Class ds740_696
 #Region "inizializzazione delle variabili"
         ''' <summary>
         ''' Columns(name) returns Nothing for a name the table lacks, so each field is Nothing
-        ''' when bridator column is absent. Call this again whenever the column set changes.
+        ''' when its column is absent. Call this again whenever the column set changes.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcFLAG = MyBase.Columns("FLAG")

@@ -5,7 +5,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed DataSet holding the single "740_697" table. DebuggerStepThrough makes the debugger step
-''' over bridator members.
+''' over its members.
 ''' </summary>
 <System.Serializable(), System.Diagnostics.DebuggerStepThrough()> Public Class ds740_697
   Inherits Bridator.Framework.Base.Serv_DefBase.DataSetBase
@@ -76,7 +76,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
   End Sub
 
   ''' <summary>
-  ''' Returning False keeps the Tables collection from being persisted as a property of bridator own.
+  ''' Returning False keeps the Tables collection from being persisted as a property of its own.
   ''' The table is recreated by InitClass or from the stored schema.
   ''' </summary>
   Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -111,7 +111,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
   ''' <summary>
   ''' MyBase.Clone builds a new ds740_697 and copies the structure without rows. InitVars then
-  ''' points the clone's dt740_697 field, and so bridator _740_697 property, at the table the clone
+  ''' points the clone's dt740_697 field, and so its _740_697 property, at the table the clone
   ''' actually holds.
   ''' </summary>
   Public Overrides Function Clone() As System.Data.DataSet
@@ -204,7 +204,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     ''' <summary>
     ''' Binds each column field by name, and the names must match those created in InitClass
-    ''' exactly. A name that is not found leaves bridator field Nothing, and the row property for that
+    ''' exactly. A name that is not found leaves its field Nothing, and the row property for that
     ''' column then fails.
     ''' </summary>
     Friend Sub InitVars()
@@ -348,7 +348,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       dcSys_NumArc.MaxLength = 3
       MyBase.Columns.Add(dcSys_NumArc)
       ' Each new row gets the next value, counting 1, 2, 3 within this table. The column is not
-      ' part of the key and has no unique constraint of bridator own.
+      ' part of the key and has no unique constraint of its own.
       dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
       dcSys_Identity.AllowDBNull = False
       dcSys_Identity.AutoIncrement = True
@@ -605,7 +605,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
     ''' <summary>
-    ''' InitVars rebinds the column fields by name to the columns the copy holds, so bridator accessors
+    ''' InitVars rebinds the column fields by name to the columns the copy holds, so its accessors
     ''' do not use the source table's columns.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataTable

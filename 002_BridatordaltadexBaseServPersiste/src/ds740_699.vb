@@ -10,7 +10,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed DataSet holding the single table "740_699". The table is reached through the _740_699
-''' property, or through GetTabellaByType by bridator exact class.
+''' property, or through GetTabellaByType by its exact class.
 ''' </summary>
 <DebuggerStepThrough(), Serializable()> _
 Public Class ds740_699
@@ -135,7 +135,7 @@ Public Class ds740_699
     End Property
 
     ''' <summary>
-    ''' The copy must point at bridator own table, not at the one built in bridator constructor. InitVars
+    ''' The copy must point at its own table, not at the one built in its constructor. InitVars
     ''' re-binds it after the base clone.
     ''' </summary>
     <DebuggerNonUserCode()> _
@@ -592,7 +592,7 @@ Public Class ds740_699
 
         Friend Sub New(rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator typed table. Every accessor goes through that table's column
+            ' The row caches its typed table. Every accessor goes through that table's column
             ' fields, so the table's InitVars must have run first.
             Me.dt740_699 = CType(Table, _740_699DataTable)
         End Sub

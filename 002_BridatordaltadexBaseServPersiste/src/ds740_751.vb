@@ -15,7 +15,7 @@ Public Class ds740_751
     Private dt740_751 As _740_751DataTable
 
     ''' <summary>
-    ''' Builds the schema in code. The table gets bridator columns, key and constraint from InitClass.
+    ''' Builds the schema in code. The table gets its columns, key and constraint from InitClass.
     ''' </summary>
     Public Sub New()
         MyBase.New()

@@ -46,7 +46,7 @@ Public Class ds740_752
 #End Region
 
     Friend Sub InitVars()
-        ' The data set keeps bridator own typed reference to the table. It is refreshed here after
+        ' The data set keeps its own typed reference to the table. It is refreshed here after
         ' deserialization and Clone, when the table instance changes.
         Me.dt740_752 = CType(Me.Tables("740_752"), _740_752DataTable)
         If Not Me.dt740_752 Is Nothing Then
@@ -99,7 +99,7 @@ Public Class ds740_752
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The clone is a separate instance. InitVars rebinds bridator fields to the clone's own
+        ' The clone is a separate instance. InitVars rebinds its fields to the clone's own
         ' table and columns, not the source's.
         Dim cln As ds740_752 = CType(MyBase.Clone, ds740_752)
         cln.InitVars()
@@ -369,7 +369,7 @@ Public Class ds740_752
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' Rebinds the cached column fields to the clone's own columns, so bridator rows do not
+            ' Rebinds the cached column fields to the clone's own columns, so its rows do not
             ' read through the source table's columns.
             Dim cln As _740_752DataTable = CType(MyBase.Clone, _740_752DataTable)
             cln.InitVars()

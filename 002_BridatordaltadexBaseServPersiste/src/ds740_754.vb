@@ -101,7 +101,7 @@ Public Class ds740_754
     End Property
 
     ''' <summary>
-    ''' The clone has bridator own table instance, so InitVars rebinds the cached field and _740_754
+    ''' The clone has its own table instance, so InitVars rebinds the cached field and _740_754
     ''' returns the clone's table.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -160,7 +160,7 @@ Public Class ds740_754
             ProgramNs = "daltadex"
         End Sub
         ''' <summary>
-        ''' Columns are looked up by name. A name missing from the schema leaves bridator field as
+        ''' Columns are looked up by name. A name missing from the schema leaves its field as
         ''' Nothing, and the matching row property then fails when it indexes the row with it.
         ''' </summary>
         Friend Sub InitVars()
@@ -246,7 +246,7 @@ Public Class ds740_754
             Me.dcSys_NumArc.MaxLength = 3
             MyBase.Columns.Add(dcSys_NumArc)
 
-            ' Each row gets bridator number when it is created, starting at 1 and rising by 1. Three
+            ' Each row gets its number when it is created, starting at 1 and rising by 1. Three
             ' new rows get 1, 2 and 3, even if one of them is never added.
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             Me.dcSys_Identity.AllowDBNull = False
@@ -379,7 +379,7 @@ Public Class ds740_754
         End Function
 
         ''' <summary>
-        ''' The row returned is detached. It must have bridator key columns and Sys_NumDic filled in
+        ''' The row returned is detached. It must have its key columns and Sys_NumDic filled in
         ''' before Add_740_754Row.
         ''' </summary>
         Public Function New_740_754Row() As _740_754Row
@@ -444,7 +444,7 @@ Public Class ds740_754
         Private dt740_754 As _740_754DataTable
 
         ''' <summary>
-        ''' The table is cached once, because every property reads bridator column objects. The cast
+        ''' The table is cached once, because every property reads its column objects. The cast
         ''' fails if this row is built for a table of another type.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -156,7 +156,7 @@ Public Class ds740_755
 
         'Costruttore
         Friend Sub New(ByVal table As DataTable)
-            ' Copies only the name of the given table, not bridator columns. The columns arrive through
+            ' Copies only the name of the given table, not its columns. The columns arrive through
             ' the data set merge and are bound by InitVars.
             MyBase.New(table.TableName)
             Me.NomeDatabase = "TELROTRO-2025"
@@ -441,7 +441,7 @@ Public Class ds740_755
     End Class
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the table cached at
+    ''' Typed row. Each property reads and writes its column through the table cached at
     ''' construction.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>

@@ -98,7 +98,7 @@ Public Class ds740_758
     End Property
 
     ''' <summary>
-    ''' The clone's typed field is rebound to the table found by name in the clone, so bridator accessor
+    ''' The clone's typed field is rebound to the table found by name in the clone, so its accessor
     ''' returns the clone's own table.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
@@ -181,7 +181,7 @@ Public Class ds740_758
         End Sub
 
         ''' <summary>
-        ''' Binds each column field by name. A column missing from the schema leaves bridator field
+        ''' Binds each column field by name. A column missing from the schema leaves its field
         ''' Nothing, and the matching row property then fails when it reads ColumnName.
         ''' </summary>
         <Diagnostics.DebuggerStepThrough()> Friend Sub InitVars()
@@ -300,7 +300,7 @@ Public Class ds740_758
 
             ' True makes these five columns the table's primary key, which is what Rows.Find in
             ' FindByKey needs. It also makes all five non-null. A duplicate key throws
-            ' ConstraintException while EnforceConstraints is True. FindByKey passes bridator arguments
+            ' ConstraintException while EnforceConstraints is True. FindByKey passes its arguments
             ' in this same column order.
             Constraints.Add(New UniqueConstraint("Uqc740_758", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcChiaveMov, dcSys_NumArc}, True))
         End Sub

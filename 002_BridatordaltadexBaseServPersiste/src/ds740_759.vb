@@ -96,7 +96,7 @@ Public Class ds740_759
     End Property
 
     ''' <summary>
-    ''' The copy has bridator own table and column objects, so bridator cached fields are rebound. Otherwise
+    ''' The copy has its own table and column objects, so its cached fields are rebound. Otherwise
     ''' they would not refer to the copy's own table.
     ''' </summary>
     Public Overrides Function Clone() As Data.DataSet
@@ -158,7 +158,7 @@ Public Class ds740_759
         End Sub
 
         ''' <summary>
-        ''' A missing column leaves bridator field Nothing, and the matching row property then fails on
+        ''' A missing column leaves its field Nothing, and the matching row property then fails on
         ''' ColumnName.
         ''' </summary>
         Friend Sub InitVars()
@@ -421,7 +421,7 @@ Public Class ds740_759
 
 
         ''' <summary>
-        ''' The new row is detached and already has bridator Sys_Identity value. It is not in the table
+        ''' The new row is detached and already has its Sys_Identity value. It is not in the table
         ''' until Add_740_759Row is called.
         ''' </summary>
         Public Function New_740_759Row() As _740_759Row

@@ -51,7 +51,7 @@ Public Class ds740_760
     End Sub
 
     Friend Sub InitVars()
-        ' The table is looked up by bridator name, "740_760". If it is absent, the field stays Nothing
+        ' The table is looked up by its name, "740_760". If it is absent, the field stays Nothing
         ' and no column binding happens.
         dt740_760 = CType(MyBase.Tables("740_760"), _740_760DataTable)
         If Not (dt740_760 Is Nothing) Then dt740_760.InitVars()
@@ -98,7 +98,7 @@ Public Class ds740_760
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' The copy is a ds740_760, but bridator dt740_760 field has to be bound to the copy's own
+        ' The copy is a ds740_760, but its dt740_760 field has to be bound to the copy's own
         ' table. InitVars does that on the next line.
         Dim ds As ds740_760 = CType(MyBase.Clone, ds740_760)
         ds.InitVars()
@@ -370,13 +370,13 @@ Public Class ds740_760
         Public Default ReadOnly Property Item(ByVal index As Integer) As _740_760Row
             Get
                 ' An index outside 0 to Count - 1 throws IndexOutOfRangeException. A deleted row
-                ' is still returned, and reading bridator fields throws.
+                ' is still returned, and reading its fields throws.
                 Return CType(MyBase.Rows(index), _740_760Row)
             End Get
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' Column fields of the copy are rebound to the copy's own columns so bridator accessors do
+            ' Column fields of the copy are rebound to the copy's own columns so its accessors do
             ' not point back at this table.
             Dim dt As _740_760DataTable = CType(MyBase.Clone, _740_760DataTable)
             dt.InitVars()
@@ -384,7 +384,7 @@ Public Class ds740_760
         End Function
 
         Public Function New_740_760Row() As _740_760Row
-            ' The new row is detached and gets bridator Sys_Identity value now. It joins the table only
+            ' The new row is detached and gets its Sys_Identity value now. It joins the table only
             ' through Add_740_760Row.
             Return CType(Me.NewRow, _740_760Row)
         End Function
@@ -433,7 +433,7 @@ Public Class ds740_760
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Keeps the owning table so the property accessors can reach bridator column objects.
+            ' Keeps the owning table so the property accessors can reach its column objects.
             dt740_760 = CType(Me.Table, _740_760DataTable)
         End Sub
 

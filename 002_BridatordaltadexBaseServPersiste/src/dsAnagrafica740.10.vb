@@ -54,7 +54,7 @@ Partial Public Class dsAnagrafica740
 
         ''' <summary>
         ''' The operator code is stored independently of the date and time; each setter writes only
-        ''' bridator own column.
+        ''' its own column.
         ''' </summary>
         Public Property Var_SiglaOp_Red() As String
             Get
@@ -254,7 +254,7 @@ Partial Public Class dsAnagrafica740
 
         ''' <summary>
         ''' RichAC, RichA and RichC are distinct columns despite the shared letters; each property
-        ''' maps only to bridator own column.
+        ''' maps only to its own column.
         ''' </summary>
         Public Property RichAC() As String
             Get

@@ -24,14 +24,14 @@ Partial Public Class dsAnagrafica740
                 ' The setter reads the current value before writing. On a deleted row, Me.Item(dc)
                 ' throws DeletedRowInaccessibleException here, before SetField is reached.
                 Dim dc As DataColumn = Me.dt740_088.RichDIColumn
-                ' This property does no checking of bridator own. SetField gets the stored value, the
+                ' This property does no checking of its own. SetField gets the stored value, the
                 ' new value and the column name, and any rule on the value belongs to it.
                 Me.SetField(Me.Item(dc), value, dc.ColumnName)
             End Set
         End Property
 
         ''' <summary>
-        ''' Each property below has the same shape. Bridator Get and Set must name the same ...Column
+        ''' Each property below has the same shape. Its Get and Set must name the same ...Column
         ''' member, or reads and writes will land on different fields. A new column needs both a
         ''' ...Column member on _740_088DataTable and a property written this way.
         ''' </summary>

@@ -9,7 +9,7 @@ Partial Public Class dsAnagrafica740
         
         ''' <summary>
         ''' Every String property follows one pattern. The getter passes the raw cell value and the
-        ''' column name to GetFieldString and adds nothing of bridator own, so how a DBNull or a
+        ''' column name to GetFieldString and adds nothing of its own, so how a DBNull or a
         ''' non-string cell turns into a String is decided there. A new property of the same kind
         ''' should copy this shape, so all columns share that one rule.
         ''' </summary>
@@ -227,7 +227,7 @@ Partial Public Class dsAnagrafica740
         End Property
         
         ''' <summary>
-        ''' This property puts no check of bridator own on the value. Any allowed set of print type codes
+        ''' This property puts no check of its own on the value. Any allowed set of print type codes
         ''' is enforced by the helper, the table or the caller, not here.
         ''' </summary>
         Public Property TipoStampa() As String

@@ -21,7 +21,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldShort(Me(dt740_088.NumCR_VColumn), dt740_088.NumCR_VColumn.ColumnName)
             End Get
             Set
-                ' Each setter writes only bridator own column, so no other count in this row
+                ' Each setter writes only its own column, so no other count in this row
                 ' changes as a side effect.
                 Me.SetField(Me(dt740_088.NumCR_VColumn), value, dt740_088.NumCR_VColumn.ColumnName)
             End Set
@@ -277,7 +277,7 @@ Partial Public Class dsAnagrafica740
         End Property
         
         ''' <summary>
-        ''' NumQSezIII is held in bridator own column beside NumQ. Writing one never updates the
+        ''' NumQSezIII is held in its own column beside NumQ. Writing one never updates the
         ''' other.
         ''' </summary>
         Public Property NumQSezIII As Short

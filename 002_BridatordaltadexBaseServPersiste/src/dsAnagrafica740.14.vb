@@ -16,7 +16,7 @@ Partial Public Class dsAnagrafica740
         ''' </summary>
         Public Property NumTSezIII() As Short
             Get
-                ' Item is indexed by the DataColumn object, not by bridator name, so the lookup stays
+                ' Item is indexed by the DataColumn object, not by its name, so the lookup stays
                 ' tied to the column itself. The name goes to the helper as a separate argument.
                 Return Me.GetFieldShort(Me.Item(Me.dt740_088.NumTSezIIIColumn), Me.dt740_088.NumTSezIIIColumn.ColumnName)
             End Get
@@ -249,7 +249,7 @@ Partial Public Class dsAnagrafica740
         End Property
 
         ''' <summary>
-        ''' VB lets a property be overloaded by bridator parameter list. This read-only variant passes
+        ''' VB lets a property be overloaded by its parameter list. This read-only variant passes
         ''' bolNegative straight through. It has no setter, so writes must go through the
         ''' parameterless NumIns_Fam.
         ''' </summary>
@@ -296,7 +296,7 @@ Partial Public Class dsAnagrafica740
 
         ''' <summary>
         ''' These two row counters go back to Short and GetFieldShort, which takes no negative flag.
-        ''' Changing one of them to Long would change both bridator range and the helper that reads it.
+        ''' Changing one of them to Long would change both its range and the helper that reads it.
         ''' </summary>
         Public Property NumRighiRACont() As Short
             Get

@@ -10,7 +10,7 @@ Partial Public Class dsAnagrafica740
         ''' </summary>
         Public Property NumIns_RP32 As Long
             Get
-                ' The column is named twice, once as the column object and once by bridator ColumnName.
+                ' The column is named twice, once as the column object and once by its ColumnName.
                 ' Both must point at the same column, or the value comes from one column while the
                 ' other column's name goes to GetFieldlong.
                 Return Me.GetFieldlong(Me(Me.dt740_088.NumIns_RP32Column), Me.dt740_088.NumIns_RP32Column.ColumnName, False)

@@ -319,7 +319,7 @@ Partial Public Class dsAnagrafica740
         End Property
         
         ''' <summary>
-        ''' TipoPres is the only property in this row whose setter filters bridator value. The getter
+        ''' TipoPres is the only property in this row whose setter filters its value. The getter
         ''' applies no filter, so a value loaded straight into the column from outside still
         ''' comes back unchanged.
         ''' </summary>
@@ -332,7 +332,7 @@ Partial Public Class dsAnagrafica740
                 ' It accepts exactly 0, 1, 2, 3 and 5 only because every allowed code is one
                 ' digit. Multi-digit values such as 12 or -1 never appear as substrings, and
                 ' no number's text contains the "|" separator. Adding a two-digit code would
-                ' also let bridator digits through. For example, adding "45" would make 4 pass the
+                ' also let its digits through. For example, adding "45" would make 4 pass the
                 ' check.
                 If "0|1|2|3|5".Contains(value.ToString) Then
                     ' The value is written only after the check passes, so the column never
@@ -373,8 +373,8 @@ Partial Public Class dsAnagrafica740
         End Property
         
         ''' <summary>
-        ''' CalcCompRedditi is a Short like TipoPres, but bridator setter stores any value without a
-        ''' range check. Only TipoPres limits which codes reach bridator column.
+        ''' CalcCompRedditi is a Short like TipoPres, but its setter stores any value without a
+        ''' range check. Only TipoPres limits which codes reach its column.
         ''' </summary>
         Public Property CalcCompRedditi() As Short
             Get 

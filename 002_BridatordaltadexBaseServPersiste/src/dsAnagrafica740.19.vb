@@ -5,8 +5,8 @@ Partial Public Class dsAnagrafica740
 		Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
 		''' <summary>
-		''' Each check stores bridator answer in three separate text columns: Yes, No and UnNec. Each
-		''' setter writes only bridator own column, so setting ChkLst_QuaVerYes leaves ChkLst_QuaVerNo
+		''' Each check stores its answer in three separate text columns: Yes, No and UnNec. Each
+		''' setter writes only its own column, so setting ChkLst_QuaVerYes leaves ChkLst_QuaVerNo
 		''' and ChkLst_QuaVerUnNec unchanged. Keeping one answer per check is up to the caller, and
 		''' the same holds for every triplet below.
 		''' </summary>
@@ -168,7 +168,7 @@ Partial Public Class dsAnagrafica740
 		End Property
 
 		''' <summary>
-		''' Kept apart from DatVarFornTmp. A time written without bridator date, or the reverse, is
+		''' Kept apart from DatVarFornTmp. A time written without its date, or the reverse, is
 		''' stored as given.
 		''' </summary>
 		Public Property OraVarFornTmp As String
@@ -212,7 +212,7 @@ Partial Public Class dsAnagrafica740
 		End Property
 
 		''' <summary>
-		''' The Forn triplet has bridator own columns. It is set independently of the FornTemp answers
+		''' The Forn triplet has its own columns. It is set independently of the FornTemp answers
 		''' above.
 		''' </summary>
 		Public Property ChkLst_FornYes As String
@@ -243,7 +243,7 @@ Partial Public Class dsAnagrafica740
 		End Property
 
 		''' <summary>
-		''' Each extra check pairs a code (Cod) and a description (Dex) with bridator answer columns.
+		''' Each extra check pairs a code (Cod) and a description (Dex) with its answer columns.
 		''' Only the shared number in the property names ties them together, so Altro01Yes and
 		''' Altro01No belong to Altro01Cod. Writing a code does not reset the answers already stored
 		''' for that slot.
@@ -285,7 +285,7 @@ Partial Public Class dsAnagrafica740
 		End Property
 
 		''' <summary>
-		''' Second extra check. It uses the same Cod, Dex and answer layout as the first, with bridator
+		''' Second extra check. It uses the same Cod, Dex and answer layout as the first, with its
 		''' own columns.
 		''' </summary>
 		Public Property ChkLst_Altro02Cod As String

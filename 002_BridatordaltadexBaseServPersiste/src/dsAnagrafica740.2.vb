@@ -598,7 +598,7 @@ Partial Public Class dsAnagrafica740
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As _740_001Row
             Get
-                ' The cast holds because this table builds every one of bridator rows through
+                ' The cast holds because this table builds every one of its rows through
                 ' NewRowFromBuilder.
                 Return CType(Me.Rows(index), _740_001Row)
 
@@ -611,7 +611,7 @@ Partial Public Class dsAnagrafica740
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
             Dim cln As _740_001DataTable = CType(MyBase.Clone(), _740_001DataTable)
-            ' MyBase.Clone produces a new table with bridator own columns. InitVars runs on the copy
+            ' MyBase.Clone produces a new table with its own columns. InitVars runs on the copy
             ' before it is returned, so the copy's column accessors are set up for the copy's own
             ' columns.
             cln.InitVars()
@@ -700,7 +700,7 @@ Partial Public Class dsAnagrafica740
         Public Property FLAG() As String
             Get
                 ' Each property indexes the row by the column object and also passes the column
-                ' name to the helper. A column added to the table therefore needs both bridator
+                ' name to the helper. A column added to the table therefore needs both its
                 ' accessor on the table and a property here.
                 Return GetFieldString(Me(Me.dt740_001.FLAGColumn), Me.dt740_001.FLAGColumn.ColumnName)
             End Get

@@ -5,7 +5,7 @@ Partial Public Class dsAnagrafica740
 
     ''' <summary>
     ''' Calcolo_FRedditi is a coded field. Only 0 and 1 are accepted, matching the values offered by
-    ''' bridator combo box.
+    ''' its combo box.
     ''' </summary>
     Public Property Calcolo_FRedditi() As Short
       Get
@@ -221,7 +221,7 @@ Partial Public Class dsAnagrafica740
 
     ''' <summary>
     ''' Change date and time are kept as two separate text columns and are never parsed here. Their
-    ''' format and their pairing, date with bridator time, are up to the caller.
+    ''' format and their pairing, date with its time, are up to the caller.
     ''' </summary>
     Public Property DatVarTraIva() As String
       Get

@@ -14,7 +14,7 @@ Partial Public Class dsAnagrafica740
 
         ''' <summary>
         ''' The checklist answers come in Yes/No pairs, one text column per answer. Each accessor
-        ''' passes only bridator own column to the base helpers, so nothing here ties the two halves of a
+        ''' passes only its own column to the base helpers, so nothing here ties the two halves of a
         ''' pair together. Callers that need a single answer must keep both columns consistent
         ''' themselves.
         ''' </summary>
@@ -115,7 +115,7 @@ Partial Public Class dsAnagrafica740
 
         ''' <summary>
         ''' The RettFiscF and RettFiscG pairs differ by a single letter. When editing, check that
-        ''' the column and bridator ColumnName refer to the same letter in both the getter and the
+        ''' the column and its ColumnName refer to the same letter in both the getter and the
         ''' setter.
         ''' </summary>
         Public Property ChkLst_RettFiscFYes() As String
@@ -322,7 +322,7 @@ Partial Public Class dsAnagrafica740
         End Property
 
         ''' <summary>
-        ''' Adding a new answer needs bridator column property on _740_088DataTable first. Without it, an
+        ''' Adding a new answer needs its column property on _740_088DataTable first. Without it, an
         ''' accessor here cannot refer to the column and will not compile.
         ''' </summary>
         Public Property ChkLst_PerdPregYes() As String

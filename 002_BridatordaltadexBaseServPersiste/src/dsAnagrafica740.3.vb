@@ -16,7 +16,7 @@ Partial Public Class dsAnagrafica740
             Set(Value As String)
                 ' Each setter passes the current cell content, the new value and the column name
                 ' to SetField. Apart from EveNat and TipoApp, none of the setters in this row
-                ' checks bridator value, so any string or Short is written as given.
+                ' checks its value, so any string or Short is written as given.
                 Me.SetField(Me(Me.dt740_001.DatVarCivColumn),value,Me.dt740_001.DatVarCivColumn.ColumnName)
             End Set
         End Property
@@ -80,7 +80,7 @@ Partial Public Class dsAnagrafica740
                     ' string rather than comparing numbers.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna EveNat della tabella 740_001", value.ToString))
                     ' A refused value is never written and no exception reaches the caller. The
-                    ' field keeps bridator previous content and only the message box tells the user, so
+                    ' field keeps its previous content and only the message box tells the user, so
                     ' calling code cannot tell from the assignment that it was refused. MsgBox is
                     ' modal, so the assignment does not return until the box is dismissed.
                     Exit Property
@@ -277,7 +277,7 @@ Partial Public Class dsAnagrafica740
                     ' bound to this column. The check is made against the " |1|2|3" text.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001", value.ToString))
                     ' As for EveNat, a refused value is dropped with only a message box. The
-                    ' column keeps bridator old content and the caller gets no error.
+                    ' column keeps its old content and the caller gets no error.
                     Exit Property
                 End If
                 ' Reached only after the list check has passed.
@@ -310,7 +310,7 @@ Partial Public Class dsAnagrafica740
                 Return GetFieldString(Me(Me.dt740_001.NonInviareMailColumn),Me.dt740_001.NonInviareMailColumn.ColumnName)
             End Get
             Set(Value As String)
-                ' The e-mail flags are plain strings with no allowed list. Each flag has bridator own
+                ' The e-mail flags are plain strings with no allowed list. Each flag has its own
                 ' column, so setting one never changes the others.
                 Me.SetField(Me(Me.dt740_001.NonInviareMailColumn),value,Me.dt740_001.NonInviareMailColumn.ColumnName)
             End Set

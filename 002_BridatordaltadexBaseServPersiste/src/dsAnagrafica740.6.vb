@@ -20,12 +20,12 @@ Partial Public Class dsAnagrafica740
         ''' </summary>
         Friend Sub InitVars()
             ' A name that DataColumnCollection does not find returns Nothing rather than throwing.
-            ' If a string here no longer matches the schema, bridator field is left Nothing without any
+            ' If a string here no longer matches the schema, its field is left Nothing without any
             ' error, and the failure shows up only where that field is first used. When a column
             ' is renamed, change the schema name, this string and the field together.
             Me.dcFLAG = MyBase.Columns("FLAG")
             ' DatVar and OraVar are two separate columns, as are the other Dat.../Ora... pairs
-            ' below. Each is bound on bridator own, so renaming a pair means changing both strings.
+            ' below. Each is bound on its own, so renaming a pair means changing both strings.
             Me.dcDatVar = MyBase.Columns("DatVar")
             Me.dcOraVar = MyBase.Columns("OraVar")
             Me.dcFlagEdit = MyBase.Columns("FlagEdit")
@@ -46,7 +46,7 @@ Partial Public Class dsAnagrafica740
             Me.dcDaCalcolare = MyBase.Columns("DaCalcolare")
             Me.dcSituazPart = MyBase.Columns("SituazPart")
             ' The Var_Data / Var_Ora / Var_SiglaOp triple appears again with the Pre, _Studi and
-            ' _Red suffixes. Each name is a line of bridator own, so adding a new suffix group means
+            ' _Red suffixes. Each name is a line of its own, so adding a new suffix group means
             ' adding all three.
             Me.dcVar_Data = MyBase.Columns("Var_Data")
             Me.dcVar_Ora = MyBase.Columns("Var_Ora")
@@ -168,16 +168,16 @@ Partial Public Class dsAnagrafica740
             Me.dcCompAcconti = MyBase.Columns("CompAcconti")
             Me.dcCompAutocerti = MyBase.Columns("CompAutocerti")
             ' Comp_VO, with an underscore, is not the CompVO bound near the top. Both are bound,
-            ' and each field reads only bridator own column.
+            ' and each field reads only its own column.
             Me.dcComp_VO = MyBase.Columns("Comp_VO")
             Me.dcCompxMille = MyBase.Columns("CompxMille")
             Me.dcCompLC = MyBase.Columns("CompLC")
             Me.dcCompNR = MyBase.Columns("CompNR")
             Me.dcCompDel = MyBase.Columns("CompDel")
             Me.dcCompDirCam = MyBase.Columns("CompDirCam")
-            ' The ..._F block uses bridator own set of letters. It includes CompCP_F and CompFam_F,
+            ' The ..._F block uses its own set of letters. It includes CompCP_F and CompFam_F,
             ' while the plain Comp block has no CompCP. It has no _F form of CompVers, CompEre or
-            ' several others. Check each _F name on bridator own instead of deriving it from the plain
+            ' several others. Check each _F name on its own instead of deriving it from the plain
             ' Comp block.
             Me.dcCompA_F = MyBase.Columns("CompA_F")
             Me.dcCompB_F = MyBase.Columns("CompB_F")
@@ -477,9 +477,9 @@ Partial Public Class dsAnagrafica740
             Me.dcSostVol5 = MyBase.Columns("SostVol5")
             Me.dcRicScienti5 = MyBase.Columns("RicScienti5")
             Me.dcRicSani5 = MyBase.Columns("RicSani5")
-            ' sostAttBeni begins with a lower-case letter, unlike bridator neighbours, and bridator field
+            ' sostAttBeni begins with a lower-case letter, unlike its neighbours, and its field
             ' dcsostAttBeni matches that spelling. Keep the string as the schema spells it rather
-            ' than changing bridator case to match the rest.
+            ' than changing its case to match the rest.
             Me.dcsostAttBeni = MyBase.Columns("sostAttBeni")
             Me.dcIndicazioneCF = MyBase.Columns("IndicazioneCF")
             Me.dcSostSport5 = MyBase.Columns("SostSport5")
@@ -937,7 +937,7 @@ Partial Public Class dsAnagrafica740
             Me.dcLasDelegaSucc = MyBase.Columns("LasDelegaSucc")
             Me.dcLasRifiutoSucc = MyBase.Columns("LasRifiutoSucc")
             ' The Sys_ columns are bound through the same name lookup as the rest. If the schema
-            ' lacks one of them, bridator field is left Nothing in the same way, without any error
+            ' lacks one of them, its field is left Nothing in the same way, without any error
             ' here.
             Me.dcSys_NumArc = MyBase.Columns("Sys_NumArc")
             Me.dcSys_Identity = MyBase.Columns("Sys_Identity")

@@ -13,12 +13,12 @@ Partial Public Class dsAnagrafica740
 #End Region
 
         ''' <summary>
-        ''' Builds the whole schema of this table: creates every column, fixes bridator type and width,
+        ''' Builds the whole schema of this table: creates every column, fixes its type and width,
         ''' adds it to Columns, and then adds the composite primary-key constraint.
         ''' </summary>
         Private Sub InitClass()
 
-            ' Each column is built with Nothing as bridator expression, so it holds stored values
+            ' Each column is built with Nothing as its expression, so it holds stored values
             ' rather than computed ones. MappingType.Element makes WriteXml and the generated
             ' schema write the column as a child element named after the column name.
             dcFLAG = New DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -41,13 +41,13 @@ Partial Public Class dsAnagrafica740
             dcOraVar.MaxLength = 4
             Columns.Add(dcOraVar)
             ' FlagEdit, like FLAG, is a one-character string. It accepts DBNull, because
-            ' AllowDBNull is left at bridator default of True.
+            ' AllowDBNull is left at its default of True.
             dcFlagEdit = New DataColumn("FlagEdit", GetType(String), Nothing, System.Data.MappingType.Element)
             dcFlagEdit.MaxLength = 1
             Columns.Add(dcFlagEdit)
 
             ' ChiavePadre is the first column of the primary key built at the end of InitClass.
-            ' Bridator limit of 4 characters applies to every key value stored. When the key constraint
+            ' Its limit of 4 characters applies to every key value stored. When the key constraint
             ' is added, this column also stops accepting DBNull.
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(String), Nothing, System.Data.MappingType.Element)
             dcChiavePadre.MaxLength = 4
@@ -59,7 +59,7 @@ Partial Public Class dsAnagrafica740
             Columns.Add(dcChiavePadre)
 
             ' ChiaveCustom is the second key column and carries the same "PK" tag as ChiavePadre.
-            ' Bridator width of 3 limits every key value in this position.
+            ' Its width of 3 limits every key value in this position.
             dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(String), Nothing, System.Data.MappingType.Element)
             dcChiaveCustom.MaxLength = 3
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
@@ -154,7 +154,7 @@ Partial Public Class dsAnagrafica740
             dcVar_SiglaOp_Red = New DataColumn("Var_SiglaOp_Red", GetType(String), Nothing, System.Data.MappingType.Element)
             dcVar_SiglaOp_Red.MaxLength = 10
             Columns.Add(dcVar_SiglaOp_Red)
-            ' The Ctrl triple keeps the 8/6/10 widths of the Var_* triples even though bridator names
+            ' The Ctrl triple keeps the 8/6/10 widths of the Var_* triples even though its names
             ' follow a different pattern.
             dcDatCtrl = New DataColumn("DatCtrl", GetType(String), Nothing, System.Data.MappingType.Element)
             dcDatCtrl.MaxLength = 8
@@ -470,7 +470,7 @@ Partial Public Class dsAnagrafica740
             dcCompDirCam = New DataColumn("CompDirCam", GetType(String), Nothing, System.Data.MappingType.Element)
             dcCompDirCam.MaxLength = 1
             Columns.Add(dcCompDirCam)
-            ' The *_F block repeats many Comp suffixes with an "_F" ending, in bridator own order (CR_F
+            ' The *_F block repeats many Comp suffixes with an "_F" ending, in its own order (CR_F
             ' after C_F, LC_F after L_F). Index these columns by name, not by their offset from
             ' the Comp* block.
             dcCompA_F = New DataColumn("CompA_F", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -587,7 +587,7 @@ Partial Public Class dsAnagrafica740
             Columns.Add(dcNumFab)
             dcNumC = New DataColumn("NumC", GetType(Int16), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumC)
-            ' NumeroRighiC4 breaks the short NumX naming of bridator neighbours but has the same Int16
+            ' NumeroRighiC4 breaks the short NumX naming of its neighbours but has the same Int16
             ' type and the same null rules.
             dcNumeroRighiC4 = New DataColumn("NumeroRighiC4", GetType(Int16), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumeroRighiC4)
@@ -889,12 +889,12 @@ Partial Public Class dsAnagrafica740
             Columns.Add(dcNumModNRSezIII)
             ' NumIns_RP4 and NumIns_RP6 are Int16, while NumIns_Oneri just after them is Int64.
             ' The NumIns_ prefix does not fix the type; each column's type has to be checked on
-            ' bridator own.
+            ' its own.
             dcNumIns_RP4 = New DataColumn("NumIns_RP4", GetType(Int16), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumIns_RP4)
             dcNumIns_RP6 = New DataColumn("NumIns_RP6", GetType(Int16), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumIns_RP6)
-            ' NumIns_Oneri is Int64. Bridator neighbours NumIns_RP14, RP22 and RP26 are Int16, so
+            ' NumIns_Oneri is Int64. Its neighbours NumIns_RP14, RP22 and RP26 are Int16, so
             ' values moved between them are limited to the Int16 range.
             dcNumIns_Oneri = New DataColumn("NumIns_Oneri", GetType(Int64), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcNumIns_Oneri)
@@ -1169,7 +1169,7 @@ Partial Public Class dsAnagrafica740
             Columns.Add(dcSceltaAnomalie8)
             dcSceltaStato = New DataColumn("SceltaStato", GetType(Int16), Nothing, System.Data.MappingType.Element)
             Columns.Add(dcSceltaStato)
-            ' Each column from StatoTel to Inghilterra is bridator own one-character flag. This table
+            ' Each column from StatoTel to Inghilterra is its own one-character flag. This table
             ' does not limit how many of them may be set at once. Any rule of that kind must be
             ' kept by the code that writes them.
             dcStatoTel = New DataColumn("StatoTel", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -2081,7 +2081,7 @@ Partial Public Class dsAnagrafica740
             dcOraVarTraColl = New DataColumn("OraVarTraColl", GetType(String), Nothing, System.Data.MappingType.Element)
             dcOraVarTraColl.MaxLength = 6
             Columns.Add(dcOraVarTraColl)
-            ' CodFisBenErrato is a one-character flag, not a code: bridator MaxLength is 1, unlike the
+            ' CodFisBenErrato is a one-character flag, not a code: its MaxLength is 1, unlike the
             ' 11- and 16-character CodFis* columns.
             dcCodFisBenErrato = New DataColumn("CodFisBenErrato", GetType(String), Nothing, System.Data.MappingType.Element)
             dcCodFisBenErrato.MaxLength = 1

@@ -13,7 +13,7 @@ Partial Public Class dsAnagrafica740
         ''' value and not a copy. Read a value with row(table.FLAGColumn). Names follow one rule
         ''' throughout: drop the "dc" prefix from the field and append "Column", so FLAGColumn
         ''' returns dcFLAG. A getter that returns the wrong field still compiles, so keep each name
-        ''' matched to bridator field by hand.
+        ''' matched to its field by hand.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
@@ -113,7 +113,7 @@ Partial Public Class dsAnagrafica740
         
         ''' <summary>
         ''' CompIva is not CompIvs, and CompVO is not Comp_VO. The other two appear further down,
-        ''' and each of the four returns bridator own field.
+        ''' and each of the four returns its own field.
         ''' </summary>
         Public ReadOnly Property CompIvaColumn() As DataColumn
             Get
@@ -499,7 +499,7 @@ Partial Public Class dsAnagrafica740
         
         ''' <summary>
         ''' Because names are case-insensitive, RichIvs is the same identifier as RichIVS.
-        ''' NumIVSCollab further down is a different column, even though bridator letters overlap.
+        ''' NumIVSCollab further down is a different column, even though its letters overlap.
         ''' </summary>
         Public ReadOnly Property RichIvsColumn() As DataColumn
             Get

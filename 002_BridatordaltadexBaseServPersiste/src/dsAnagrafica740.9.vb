@@ -334,7 +334,7 @@ Partial Public Class dsAnagrafica740
     Public Default ReadOnly Property Item(ByVal index As Integer) As _740_088Row
       Get
         ' A bad index throws from the Rows indexer. A deleted row is still returned, and reading
-        ' bridator fields throws.
+        ' its fields throws.
         Return CType(Me.Rows(index), _740_088Row)
       End Get
     End Property
@@ -373,7 +373,7 @@ Partial Public Class dsAnagrafica740
     End Function
 
     Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-      ' DataTable.NewRow builds bridator rows through this override. That is why the cast in
+      ' DataTable.NewRow builds its rows through this override. That is why the cast in
       ' New_740_088Row and in the row indexer always succeeds for rows this table creates.
       Return New _740_088Row(builder)
     End Function

@@ -19,7 +19,7 @@ Public Class dsAnagrafica740Prec
 #Region " Costructors "
 
     ''' <summary>
-    ''' Normal construction path: the table and bridator columns are built in code, not read from a
+    ''' Normal construction path: the table and its columns are built in code, not read from a
     ''' schema.
     ''' </summary>
     Sub New()
@@ -43,7 +43,7 @@ Public Class dsAnagrafica740Prec
         ' When a schema string is present, the columns come from it. When it is not, InitClass
         ' recreates the layout defined in code.
         If Not (strSchema Is Nothing) Then
-            ' Scratch dataset used only to parse the schema. Bridator tables are merged into this
+            ' Scratch dataset used only to parse the schema. Its tables are merged into this
             ' instance below and then it is no longer used.
             Dim ds As DataSet = New DataSet()
             Dim xmlReader As New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema))
@@ -161,9 +161,9 @@ Public Class dsAnagrafica740Prec
 #Region " Cloning "
 
     ''' <summary>
-    ''' DataSet.Clone creates a new instance of the runtime type and rebuilds bridator tables from this
+    ''' DataSet.Clone creates a new instance of the runtime type and rebuilds its tables from this
     ''' dataset's schema. The clone's cached field would therefore point at a table that is not in
-    ''' bridator Tables collection until InitVars re-reads it. No rows are copied.
+    ''' its Tables collection until InitVars re-reads it. No rows are copied.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim varObj As dsAnagrafica740Prec
@@ -349,7 +349,7 @@ Public Class dsAnagrafica740Prec
 
         ''' <summary>
         ''' Binds each field to the column with the same name. Names here must match InitClass
-        ''' exactly. A name that is absent from the table leaves bridator field Nothing, and the matching
+        ''' exactly. A name that is absent from the table leaves its field Nothing, and the matching
         ''' row property then fails as soon as it is used.
         ''' </summary>
         Friend Overloads Sub InitVars()
@@ -862,7 +862,7 @@ Public Class dsAnagrafica740Prec
             Me.dcAER_DatScaricamento = New DataColumn("AER_DatScaricamento", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcAER_DatScaricamento.MaxLength = 8
             MyBase.Columns.Add(Me.dcAER_DatScaricamento)
-            ' AER_TotRuoli is the only Decimal column. Bridator row property has an extra read-only
+            ' AER_TotRuoli is the only Decimal column. Its row property has an extra read-only
             ' overload that takes a flag.
             Me.dcAER_TotRuoli = New DataColumn("AER_TotRuoli", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcAER_TotRuoli)
@@ -1625,7 +1625,7 @@ Public Class dsAnagrafica740Prec
 
         ''' <summary>
         ''' DataTable.Clone resets the columns of the new instance and rebuilds them from this
-        ''' table. The fields created by bridator own constructor are then stale, so they are bound again
+        ''' table. The fields created by its own constructor are then stale, so they are bound again
         ''' here. No rows are copied.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -1709,7 +1709,7 @@ Public Class dsAnagrafica740Prec
         Inherits DataRowBase
 
         ''' <summary>
-        ''' Cached typed table, so each property reaches bridator column through a field instead of a
+        ''' Cached typed table, so each property reaches its column through a field instead of a
         ''' lookup by name.
         ''' </summary>
         Private dt740_001 As _740_001DataTable
@@ -1882,7 +1882,7 @@ Public Class dsAnagrafica740Prec
                     ' Shows a modal message box naming the value, the column and the table. Code
                     ' that calls this setter waits until the box is closed.
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna TipoDich della tabella 740_001")
-                    ' Leaves without writing anything. The field keeps bridator previous value, and the
+                    ' Leaves without writing anything. The field keeps its previous value, and the
                     ' caller gets no exception or return value saying the assignment was refused.
                     ' Every coded setter in this class behaves the same way.
                     Exit Property

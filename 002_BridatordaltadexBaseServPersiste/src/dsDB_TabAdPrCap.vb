@@ -182,7 +182,7 @@ Public Class dsDB_TabAdPrCap
         Private Sub InitClass()
 
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
-            ' Giving any of these string columns a value longer than bridator MaxLength throws. A
+            ' Giving any of these string columns a value longer than its MaxLength throws. A
             ' six-character Cap is rejected, for example.
             dcFLAG.MaxLength = 1
             MyBase.Columns.Add(dcFLAG)
@@ -334,7 +334,7 @@ Public Class dsDB_TabAdPrCap
         End Sub
 
         Public Sub Add_DB_TabAdPrCapRow(ByVal row As _DB_TabAdPrCapRow)
-            ' Throws if the row already belongs to a table or if bridator CodCatAgg is already used.
+            ' Throws if the row already belongs to a table or if its CodCatAgg is already used.
             Me.Rows.Add(row)
         End Sub
 

@@ -33,7 +33,7 @@ Public Class dsDB_TabAddComIrpef
         If Not (strSchema Is Nothing) Then
 
             ' The schema is read into a separate DataSet. The typed table is then created under
-            ' bridator own class and gets bridator columns through the Merge.
+            ' its own class and gets its columns through the Merge.
             Dim ds As New DataSet
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
 
@@ -86,7 +86,7 @@ Public Class dsDB_TabAddComIrpef
 
     ''' <summary>
     ''' Tables are rebuilt by InitClass or from the stream schema, so the Tables property is not
-    ''' serialized on bridator own.
+    ''' serialized on its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
         Return False
@@ -119,7 +119,7 @@ Public Class dsDB_TabAddComIrpef
     End Property
     Public Overrides Function Clone() As System.Data.DataSet
 
-        ' The base clone builds a new instance with bridator own table. InitVars rebinds the typed
+        ' The base clone builds a new instance with its own table. InitVars rebinds the typed
         ' field to that table, otherwise it would still point at the source's table.
         Dim cln As dsDB_TabAddComIrpef = CType(MyBase.Clone, dsDB_TabAddComIrpef)
         cln.InitVars()
@@ -355,7 +355,7 @@ Public Class dsDB_TabAddComIrpef
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The typed table is cached so each property can reach bridator column. The row only works
+            ' The typed table is cached so each property can reach its column. The row only works
             ' inside a _DB_TabAddComIrpefDataTable.
             dtDB_TabAddComIrpef = CType(MyBase.Table, _DB_TabAddComIrpefDataTable)
         End Sub

@@ -22,7 +22,7 @@ Public Class dsDB_TabAddReg
     Private dtDB_TabAddReg As _DB_TabAddRegDataTable
 
     ''' <summary>
-    ''' A new instance always gets an empty DB_TabAddReg table with bridator columns and bridator unique
+    ''' A new instance always gets an empty DB_TabAddReg table with its columns and its unique
     ''' key on CodReg.
     ''' </summary>
     Sub New()
@@ -104,7 +104,7 @@ Public Class dsDB_TabAddReg
 
     ''' <summary>
     ''' Matches only the exact runtime type, so a table of a derived type is not returned for
-    ''' bridator base type. Returns Nothing when no table matches. A matching table that does not
+    ''' its base type. Returns Nothing when no table matches. A matching table that does not
     ''' derive from DataTableBase makes the CType throw.
     ''' </summary>
     Public Overloads Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
@@ -238,7 +238,7 @@ Public Class dsDB_TabAddReg
 
         ''' <summary>
         ''' Rebinds every column field by name after the columns were created elsewhere, as by a
-        ''' merge or Clone. A name not found leaves bridator field Nothing, and the matching row
+        ''' merge or Clone. A name not found leaves its field Nothing, and the matching row
         ''' property then fails. Names here must match InitClass exactly.
         ''' </summary>
         Friend Sub InitVars()
@@ -807,7 +807,7 @@ Public Class dsDB_TabAddReg
 
         ''' <summary>
         ''' An index outside 0 to Count - 1 throws. A row marked Deleted is still returned here,
-        ''' but reading bridator fields throws.
+        ''' but reading its fields throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _DB_TabAddRegRow
             Get
@@ -817,7 +817,7 @@ Public Class dsDB_TabAddReg
 
         ''' <summary>
         ''' Same reason as the data set Clone: the copy's column fields are re-read by name from
-        ''' the copy, so bridator rows do not use columns of this table.
+        ''' the copy, so its rows do not use columns of this table.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As _DB_TabAddRegDataTable = CType(MyBase.Clone, _DB_TabAddRegDataTable)
@@ -877,7 +877,7 @@ Public Class dsDB_TabAddReg
         End Function
 
         ''' <summary>
-        ''' Looks up the row by bridator two-character code through the primary key set in InitClass.
+        ''' Looks up the row by its two-character code through the primary key set in InitClass.
         ''' Returns Nothing when no row has that code.
         ''' </summary>
         Public Function FindByKey(ByVal CodReg As System.String) As _DB_TabAddRegRow

@@ -38,7 +38,7 @@ Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingCon
         Me.DataSetName = ds.DataSetName
         Me.EnforceConstraints = ds.EnforceConstraints
         ' The merge with MissingSchemaAction.Add copies the schema's columns and constraints into
-        ' the typed table added above. That table's constructor builds no columns of bridator own.
+        ' the typed table added above. That table's constructor builds no columns of its own.
         Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
         ' Must run after the merge. Before it, the cached table and column fields would be Nothing
         ' or point at nothing.
@@ -145,7 +145,7 @@ Friend Sub New(ByVal table As DataTable)
 End Sub
   
 ''' <summary>
-''' Looks columns up by name. A column missing from a loaded schema leaves bridator field Nothing, and
+''' Looks columns up by name. A column missing from a loaded schema leaves its field Nothing, and
 ''' the row properties that use it then fail.
 ''' </summary>
 Friend Sub InitVars()
@@ -330,7 +330,7 @@ Public Class _DB_TabCodAiutiRow
     Private dtDB_TabCodAiuti As _DB_TabCodAiutiDataTable
 
 ''' <summary>
-''' Caches the owning table. Every property below reads bridator column through this reference.
+''' Caches the owning table. Every property below reads its column through this reference.
 ''' </summary>
 Friend Sub New(ByVal rb As DataRowBuilder)
     MyBase.New(rb)

@@ -15,7 +15,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
     ''' <summary>
     ''' Rebuilds the data set from a serialized stream. The typed table is added before Merge, so
-    ''' Merge fills that table and bridator typed rows instead of creating a plain DataTable under the
+    ''' Merge fills that table and its typed rows instead of creating a plain DataTable under the
     ''' same name. InitVars must run after Merge, because only then do the columns exist for the
     ''' fields to bind to.
     ''' </summary>
@@ -191,7 +191,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             dcDataVar = New DataColumn("DataVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcDataVar.MaxLength = 8
             MyBase.Columns.Add(dcDataVar)
-            ' TipoISA is Int16 and has no MaxLength. Bridator range is -32768 to 32767.
+            ' TipoISA is Int16 and has no MaxLength. Its range is -32768 to 32767.
             dcTipoISA = New DataColumn("TipoISA", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcTipoISA)
             dcBarAttEscl = New DataColumn("BarAttEscl", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -364,7 +364,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dtDB_TabCodAttSoggISA As _DB_TabCodAttSoggISADataTable
 
         ''' <summary>
-        ''' The row keeps a reference to bridator owning table at creation so that bridator accessors can find
+        ''' The row keeps a reference to its owning table at creation so that its accessors can find
         ''' their columns. The row is only ever used against that table.
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)

@@ -141,7 +141,7 @@ Public Class dsDB_TabCodCreImp
 #End Region
 #Region " Initializer "
         Friend Sub InitVars()
-            ' These names must match InitClass exactly. An unmatched name leaves bridator field
+            ' These names must match InitClass exactly. An unmatched name leaves its field
             ' Nothing.
             dcFLAG = Columns("FLAG")
             dcDatVar = Columns("DatVar")
@@ -302,7 +302,7 @@ Public Class dsDB_TabCodCreImp
 #End Region
 #Region " Definizione delle DataRow class "
     ''' <summary>
-    ''' Row class. It caches bridator table so each property reaches the columns bound by the table's
+    ''' Row class. It caches its table so each property reaches the columns bound by the table's
     ''' InitVars.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -54,7 +54,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Sub
 
     Private Sub InitClass()
-        ' EnforceConstraints is set to True here, but the deserialized path takes bridator value from
+        ' EnforceConstraints is set to True here, but the deserialized path takes its value from
         ' the schema instead.
         DataSetName = "dsDB_TabCodDisp" : EnforceConstraints = True
         dtDB_TabCodDisp = New _DB_TabCodDispDataTable()
@@ -324,7 +324,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
   End Property
 
   Public Overrides Function Clone() As DataTable
-    ' The clone's column fields are re-bound to bridator own columns. Otherwise the typed row accessors
+    ' The clone's column fields are re-bound to its own columns. Otherwise the typed row accessors
     ' would look up this table's columns.
     Dim cln As _DB_TabCodDispDataTable = CType(MyBase.Clone(), _DB_TabCodDispDataTable)
     cln.InitVars()
@@ -387,7 +387,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
   Friend Sub New(ByVal rb As DataRowBuilder)
    MyBase.New(rb)
-   ' The row keeps bridator typed table for the column lookups in every accessor. Each accessor assumes
+   ' The row keeps its typed table for the column lookups in every accessor. Each accessor assumes
    ' that table is a _DB_TabCodDispDataTable.
    dtDB_TabCodDisp = CType(MyBase.Table, _DB_TabCodDispDataTable)
   End Sub

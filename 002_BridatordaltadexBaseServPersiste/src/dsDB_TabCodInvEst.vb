@@ -65,7 +65,7 @@ Public Class dsDB_TabCodInvEst
     End Sub
 
     ''' <summary>
-    ''' Rebinds the table field and bridator column fields by name. If the table is absent, the field
+    ''' Rebinds the table field and its column fields by name. If the table is absent, the field
     ''' stays Nothing.
     ''' </summary>
     Friend Sub InitVars()
@@ -314,7 +314,7 @@ Public Class dsDB_TabCodInvEst
 #Region " Methods "
 
         ''' <summary>
-        ''' The row is detached until Add_DB_TabCodInvEstRow adds it. Sys_Identity gets bridator value
+        ''' The row is detached until Add_DB_TabCodInvEstRow adds it. Sys_Identity gets its value
         ''' when the row is created.
         ''' </summary>
         Public Function New_DB_TabCodInvEstRow() As _DB_TabCodInvEstRow
@@ -362,7 +362,7 @@ Public Class dsDB_TabCodInvEst
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The table is cached once per row. Every accessor below reads bridator column through it,
+            ' The table is cached once per row. Every accessor below reads its column through it,
             ' so the table's column fields must already be bound.
             Me.dtDB_TabCodInvEst = CType(Table, _DB_TabCodInvEstDataTable)
         End Sub

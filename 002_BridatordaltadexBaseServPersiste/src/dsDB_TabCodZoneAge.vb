@@ -33,7 +33,7 @@ Public Class dsDB_TabCodZoneAge
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
 
             If (Not ds.Tables("DB_TabCodZoneAge") Is Nothing) Then
-                ' This table constructor copies only the name. Bridator columns arrive through the
+                ' This table constructor copies only the name. Its columns arrive through the
                 ' Merge below.
                 Tables.Add(New _DB_TabCodZoneAgeDataTable(ds.Tables("DB_TabCodZoneAge")))
             End If
@@ -309,7 +309,7 @@ Public Class dsDB_TabCodZoneAge
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table so the properties below can reach bridator columns.
+            ' Caches the owning table so the properties below can reach its columns.
             dtDB_TabCodZoneAge = CType(MyBase.Table, _DB_TabCodZoneAgeDataTable)
         End Sub
 

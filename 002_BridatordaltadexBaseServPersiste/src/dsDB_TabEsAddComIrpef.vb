@@ -72,7 +72,7 @@ Public Class dsDB_TabEsAddComIrpef
     End Sub
 
     ''' <summary>
-    ''' This builds the table with all bridator columns and the key in one place. Used by the
+    ''' This builds the table with all its columns and the key in one place. Used by the
     ''' parameterless constructor and by deserialization when no schema was saved.
     ''' </summary>
     Private Sub InitClass()
@@ -128,7 +128,7 @@ Public Class dsDB_TabEsAddComIrpef
         dsCloned = _
             DirectCast(MyBase.Clone(), dsDB_TabEsAddComIrpef)
 
-        ' MyBase.Clone builds a new dataset with bridator own tables. The cached table field must
+        ' MyBase.Clone builds a new dataset with its own tables. The cached table field must
         ' be rebound to the copy's table, or it would not refer to the table that the copy
         ' actually holds.
         dsCloned.InitVars()
@@ -372,7 +372,7 @@ Public Class dsDB_TabEsAddComIrpef
 
 
             ' The last argument True makes CodCat plus FlagLoc the primary key. This makes both
-            ' columns non-nullable and gives FindByKey bridator key. While EnforceConstraints is
+            ' columns non-nullable and gives FindByKey its key. While EnforceConstraints is
             ' True, adding a second row with the same pair throws ConstraintException.
             ' Sys_Identity is not part of any unique constraint.
             MyBase.Constraints.Add(New UniqueConstraint("UqcDB_TabEsAddComIrpef", _
@@ -693,7 +693,7 @@ Public Class dsDB_TabEsAddComIrpef
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row caches bridator table as the typed class. It is therefore only valid for
+            ' The row caches its table as the typed class. It is therefore only valid for
             ' rows created by _DB_TabEsAddComIrpefDataTable, and every property goes through these
             ' typed column fields.
             Me.dtDB_TabEsAddComIrpef = DirectCast(Me.Table, _DB_TabEsAddComIrpefDataTable)

@@ -268,7 +268,7 @@ Public Class dsDB_TabFormaGiu
     End Property
 
     Public Overrides Function Clone() As DataTable
-      ' The clone's columns are new objects; without InitVars bridator column fields would stay unset.
+      ' The clone's columns are new objects; without InitVars its column fields would stay unset.
       Dim cln As _DB_TabFormaGiuDataTable = CType(MyBase.Clone(), _DB_TabFormaGiuDataTable)
       cln.InitVars()
       Return cln

@@ -98,7 +98,7 @@ Public Class dsDB_TabPartPol
     End Property
 
     ''' <summary>
-    ''' The clone gets bridator own table. InitVars points the cached field at that table and not at
+    ''' The clone gets its own table. InitVars points the cached field at that table and not at
     ''' the one in this set.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -156,7 +156,7 @@ Public Class dsDB_TabPartPol
         End Sub
 
         ''' <summary>
-        ''' Re-reads every column by name. Any column missing from the table leaves bridator field,
+        ''' Re-reads every column by name. Any column missing from the table leaves its field,
         ''' and the matching property, as Nothing.
         ''' </summary>
         Friend Sub InitVars()
@@ -314,7 +314,7 @@ Public Class dsDB_TabPartPol
         Private dtDB_TabPartPol As _DB_TabPartPolDataTable
 
         ''' <summary>
-        ''' Caches the typed table so the properties below can reach bridator column references.
+        ''' Caches the typed table so the properties below can reach its column references.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)

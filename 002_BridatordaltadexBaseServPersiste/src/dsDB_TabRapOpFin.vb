@@ -15,7 +15,7 @@ Public Class dsDB_TabRapOpFin
 
     ''' <summary>
     ''' InitClass builds the columns and the key, and this is the only place where a new dataset
-    ''' gets bridator table.
+    ''' gets its table.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -302,7 +302,7 @@ Public Class dsDB_TabRapOpFin
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once, so every property reads bridator columns from this
+            ' The owning table is cached once, so every property reads its columns from this
             ' table.
             Me.dtDB_TabRapOpFin = CType(Me.Table, _DB_TabRapOpFinDataTable)
         End Sub

@@ -197,7 +197,7 @@ Partial Public Class dsTraIMP_Anagrafica
         
         ''' <summary>
         ''' Filler01 to Filler03 are Short and read through GetFieldShort, while Filler04 onwards
-        ''' are String. Changing one of these property types means changing bridator helper as well.
+        ''' are String. Changing one of these property types means changing its helper as well.
         ''' Under Option Strict Off an Integer assigned here narrows implicitly, so 40000 raises
         ''' OverflowException at runtime, because Short holds only -32768 to 32767.
         ''' </summary>

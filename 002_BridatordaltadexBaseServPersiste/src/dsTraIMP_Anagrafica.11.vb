@@ -263,7 +263,7 @@ Partial Public Class dsTraIMP_Anagrafica
 		End Property
 		
 		''' <summary>
-		''' The execution flag is a free string with no check on bridator value, unlike the
+		''' The execution flag is a free string with no check on its value, unlike the
 		''' ConsideraVersato option.
 		''' </summary>
 		Public Property ImpCasFiscEseguito() As String
@@ -288,7 +288,7 @@ Partial Public Class dsTraIMP_Anagrafica
 		End Property
 		
 		''' <summary>
-		''' This is the only property in the row whose setter checks bridator value. Only 0 and 1 are
+		''' This is the only property in the row whose setter checks its value. Only 0 and 1 are
 		''' accepted.
 		''' </summary>
 		Public Property ConsideraVersato() As Int16

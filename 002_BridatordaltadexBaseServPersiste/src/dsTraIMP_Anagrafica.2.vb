@@ -862,7 +862,7 @@ Partial Public Class dsTraIMP_Anagrafica
             MyBase.New(rb)
             ' Every row is built by NewRowFromBuilder of this table, so Me.Table is always an
             ' _IMP_001DataTable. The reference is cached once, so each property below can reach
-            ' bridator column without casting again.
+            ' its column without casting again.
             Me.dtIMP_001 = DirectCast(Me.Table, _IMP_001DataTable)
         End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class dsTraIMP_Anagrafica
 
         ''' <summary>
         ''' Each property follows one pattern: a typed getter plus SetField, both keyed by the
-        ''' table's column and bridator name. A new field needs a matching column on the table, and the
+        ''' table's column and its name. A new field needs a matching column on the table, and the
         ''' String or Short type here must agree with it.
         ''' </summary>
         Public Property IniPer() As String
@@ -263,7 +263,7 @@ Partial Public Class dsTraIMP_Anagrafica
 
         ''' <summary>
         ''' The Fis and For fields form two parallel address groups: municipality code, name,
-        ''' province, street and postal code. Each setter writes only bridator own column, so copying one
+        ''' province, street and postal code. Each setter writes only its own column, so copying one
         ''' address into the other must be done field by field.
         ''' </summary>
         Public Property CodComFis() As String

@@ -26,12 +26,12 @@ Partial Public Class dsTraIMP_Anagrafica
             Set(value As Decimal)
                 ' Any Decimal, negative included, is handed to SetField as is, with no range or
                 ' sign check here. The column object and the column name must come from the same
-                ' column, or the value and bridator name would refer to different fields.
+                ' column, or the value and its name would refer to different fields.
                 SetField(Me(dtIMP_001.IRES_2_1Column), value, dtIMP_001.IRES_2_1Column.ColumnName)
             End Set
         End Property
       ''' <summary>
-      ''' This overload shares bridator name with the property above and differs only by the Boolean
+      ''' This overload shares its name with the property above and differs only by the Boolean
       ''' argument, which Visual Basic uses to pick it. It is read-only because the flag only
       ''' affects reading, so writes always go through the plain property.
       ''' </summary>

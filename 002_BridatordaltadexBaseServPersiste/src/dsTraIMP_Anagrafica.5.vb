@@ -243,7 +243,7 @@ Partial Public Class dsTraIMP_Anagrafica
       ' Short columns get no MaxLength. Setting MaxLength on a column that is not a string type
       ' throws, so MaxLength must not be copied onto the numeric columns. Values must fit in
       ' Int16 (-32768 to 32767), and a larger number fails to convert on assignment. AllowDBNull
-      ' keeps bridator default of True, so DBNull is allowed here.
+      ' keeps its default of True, so DBNull is allowed here.
       dcMessaggi = New DataColumn("Messaggi", GetType(Short), Nothing, MappingType.Element)
       Columns.Add(dcMessaggi)
       dcEseguiMes = New DataColumn("EseguiMes", GetType(String), Nothing, MappingType.Element)
@@ -626,7 +626,7 @@ Partial Public Class dsTraIMP_Anagrafica
       dcSoloUnico = New DataColumn("SoloUnico", GetType(String), Nothing, MappingType.Element)
       dcSoloUnico.MaxLength = 1
       Columns.Add(dcSoloUnico)
-      ' The C_Old group does not list bridator names in the same order as the C_ and R_ groups.
+      ' The C_Old group does not list its names in the same order as the C_ and R_ groups.
       ' For example, LeaseBack comes second under R_ and C_ but later under C_Old. C_Old also
       ' includes names absent from R_ and C_, such as Impostazioni, Anagrafica and IntPass, and
       ' lacks ACE. A mapping by position between these groups would pair the wrong columns.

@@ -517,7 +517,7 @@ Partial Public Class dsTraIMP_Anagrafica
         End Property
         ''' <summary>
         ''' The index is a position in Rows, not a key; a value outside 0 to Count - 1 throws. A row
-        ''' returned here may be in the Deleted state, and reading bridator current values then throws.
+        ''' returned here may be in the Deleted state, and reading its current values then throws.
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As _IMP_088Row
             Get
@@ -557,7 +557,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Me.Rows.Add(row)
         End Sub
         ''' <summary>
-        ''' The enumeration walks Rows directly, so bridator items come back typed as Object. Callers
+        ''' The enumeration walks Rows directly, so its items come back typed as Object. Callers
         ''' cast each one to _IMP_088Row, which the NewRowFromBuilder override makes hold for every
         ''' row created through this table.
         ''' </summary>
@@ -595,7 +595,7 @@ Partial Public Class dsTraIMP_Anagrafica
     Partial Public Class _IMP_088Row
         Inherits DataRowBase
         ''' <summary>
-        ''' A row keeps the table it was created for for bridator whole life, so the typed table is cast
+        ''' A row keeps the table it was created for for its whole life, so the typed table is cast
         ''' once here. Every accessor below reuses it instead of casting Me.Table on each call.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -15,7 +15,7 @@ Partial Public Class dsTraIMP_Anagrafica
         ''' </summary>
         Public Property ChkLst_DebCreVYes() As String
             Get
-                ' Passing the DataColumn itself rather than bridator name means the column must belong
+                ' Passing the DataColumn itself rather than its name means the column must belong
                 ' to this row's table; the DataRow indexer throws ArgumentException for a column
                 ' from another table. The name is passed as well, for the base class to use.
                 Return Me.GetFieldString(Me.Item(Me.dtIMP_088.ChkLst_DebCreVYesColumn), Me.dtIMP_088.ChkLst_DebCreVYesColumn.ColumnName)
@@ -245,7 +245,7 @@ Partial Public Class dsTraIMP_Anagrafica
             End Set
         End Property
         ''' <summary>
-        ''' Changing a TraCont flag leaves this date and bridator time column as they were, unless the
+        ''' Changing a TraCont flag leaves this date and its time column as they were, unless the
         ''' caller sets them too.
         ''' </summary>
         Public Property Var_DataContab() As String
@@ -293,7 +293,7 @@ Partial Public Class dsTraIMP_Anagrafica
         End Property
         ''' <summary>
         ''' The payroll change date follows the same rule as the other dates: a string, unchecked
-        ''' here, written only by bridator own setter.
+        ''' here, written only by its own setter.
         ''' </summary>
         Public Property Var_DataPaghe() As String
             Get
@@ -312,7 +312,7 @@ Partial Public Class dsTraIMP_Anagrafica
             End Set
         End Property
         ''' <summary>
-        ''' This last step has flags but no date or time column of bridator own in this row, so a change
+        ''' This last step has flags but no date or time column of its own in this row, so a change
         ''' to it leaves no timestamp here.
         ''' </summary>
         Public Property ChkLst_TraUniYes() As String

@@ -147,7 +147,7 @@ Partial Public Class dsTraIMP_Anagrafica
         End Property
 
         ''' <summary>
-        ''' Each TRAS_ flag maps to a single column and is exposed on bridator own. No combined rule
+        ''' Each TRAS_ flag maps to a single column and is exposed on its own. No combined rule
         ''' is applied across the set, so any dependency between them belongs to the callers.
         ''' </summary>
         Public Property TRAS_CONV() As String

@@ -155,7 +155,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
 		''' <summary>
 		''' The VarDimCod and VarDimVal columns with matching numbers follow the same rule as the
-		''' VarAum pairs: nothing in these accessors links them, and each is read and written on bridator
+		''' VarAum pairs: nothing in these accessors links them, and each is read and written on its
 		''' own.
 		''' </summary>
 		Public ReadOnly Property VarDimCod79Column() As DataColumn

@@ -243,14 +243,14 @@ Partial Public Class dsTraIMP_Dichiarazione
         Public Overrides Function Clone() As DataTable
             Dim cln As _IMP_072DataTable = CType(MyBase.Clone(), _IMP_072DataTable)
             ' The base copy holds only the schema, with no rows. InitVars is called on the copy so
-            ' bridator column fields point at the copy's own columns. Without it, the typed properties
-            ' of the cloned table would not refer to bridator columns.
+            ' its column fields point at the copy's own columns. Without it, the typed properties
+            ' of the cloned table would not refer to its columns.
             cln.InitVars()
             Return cln
         End Function
 
         Public Function New_IMP_072Row() As _IMP_072Row
-            ' The new row is detached and bridator fields hold the column defaults. It belongs to the
+            ' The new row is detached and its fields hold the column defaults. It belongs to the
             ' table only after it is passed to Add_IMP_072Row.
             Return CType(Me.NewRow(), _IMP_072Row)
         End Function
@@ -455,7 +455,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 #Region "Calc_F"
 
         ''' <summary>
-        ''' Stored as Short. Bridator setter accepts only the values of the associated combo.
+        ''' Stored as Short. Its setter accepts only the values of the associated combo.
         ''' </summary>
         Public Property Calc_F() As Short
             Get
@@ -530,7 +530,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 ' such as 38 would also let 3 and 8 through.
                 If Not "0|1|2|3|4|5|6|7|14".Contains(value.ToString()) Then
                     ' A rejected code shows a modal message box and raises no exception. The field
-                    ' keeps bridator previous value, so a caller that does not read the field back
+                    ' keeps its previous value, so a caller that does not read the field back
                     ' cannot tell the assignment was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CausaEsclStudi della tabella IMP_072", value.ToString()), MsgBoxStyle.OkOnly)
                 Else

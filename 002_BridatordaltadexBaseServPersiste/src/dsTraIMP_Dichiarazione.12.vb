@@ -25,7 +25,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This is a property overload that differs only by bridator parameter, and it is ReadOnly.
+        ''' This is a property overload that differs only by its parameter, and it is ReadOnly.
         ''' Assignments always resolve to the parameterless form. The flag is forwarded unchanged to
         ''' GetFieldlong, which decides the sign of the result.
         ''' </summary>
@@ -103,7 +103,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' Like every other amount here, this value is set on bridator own. No check in this class
+        ''' Like every other amount here, this value is set on its own. No check in this class
         ''' compares it with another column.
         ''' </summary>
         Public Property DiCuiLeasing() As Long
@@ -353,7 +353,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This is a Short flag read through GetFieldShort, so it has no signed read form. Bridator
+        ''' This is a Short flag read through GetFieldShort, so it has no signed read form. Its
         ''' value is stored apart from the VariazExArt amount columns, and this class does not tie
         ''' them together.
         ''' </summary>

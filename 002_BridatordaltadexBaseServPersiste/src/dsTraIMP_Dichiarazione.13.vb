@@ -402,7 +402,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
 #Region "P_SedeMan"
         ''' <summary>
-        ''' The P_ fields follow the same pattern as the others. Each property keeps bridator own column,
+        ''' The P_ fields follow the same pattern as the others. Each property keeps its own column,
         ''' and the getter and setter must name the same one.
         ''' </summary>
         Public Overloads Property P_SedeMan() As Long

@@ -213,7 +213,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Return GetFieldString(Me(dtIMP_072.VarAumCod01Column), dtIMP_072.VarAumCod01Column.ColumnName)
       End Get
       Set(ByVal Value As String)
-        ' Only this column is written, so a code can be changed without touching bridator amount, and
+        ' Only this column is written, so a code can be changed without touching its amount, and
         ' an amount can be left without a code.
         SetField(Me(dtIMP_072.VarAumCod01Column), Value, dtIMP_072.VarAumCod01Column.ColumnName)
       End Set
@@ -387,7 +387,7 @@ Partial Public Class dsTraIMP_Dichiarazione
     '</summary>
     Public Overloads Property VarAumVal08() As Long
       Get
-        ' VarAumVal08 exposes only this parameterless pair, so bridator read always passes False, and
+        ' VarAumVal08 exposes only this parameterless pair, so its read always passes False, and
         ' no overload takes a sign flag for this column.
         Return GetFieldlong(Me(dtIMP_072.VarAumVal08Column), dtIMP_072.VarAumVal08Column.ColumnName, False)
       End Get

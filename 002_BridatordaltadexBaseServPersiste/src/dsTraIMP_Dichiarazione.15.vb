@@ -14,7 +14,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' This is a read-only view of the VarAumVal08 column. The flag is passed unchanged to
-        ''' GetFieldlong as bridator third argument, so GetFieldlong alone decides how the flag changes
+        ''' GetFieldlong as its third argument, so GetFieldlong alone decides how the flag changes
         ''' the result.
         ''' </summary>
         Public Overloads ReadOnly Property VarAumVal08(ByVal bolNegative As Boolean) As Long
@@ -80,7 +80,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' Pairs 11 to 17 follow the pattern of pair 10. Each member reads and writes only the
-        ''' column whose suffix matches bridator own name, so copying a block to add a pair means
+        ''' column whose suffix matches its own name, so copying a block to add a pair means
         ''' changing the suffix in every column reference, not just the property name.
         ''' </summary>
         Public Property VarAumCod11() As String

@@ -304,7 +304,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' Flag for the second IR-Q.18 pair. It is a Short column of bridator own, read through
+        ''' Flag for the second IR-Q.18 pair. It is a Short column of its own, read through
         ''' GetFieldShort with no negative variant, and kept apart from the amount VarAumVal45 that
         ''' follows.
         ''' </summary>

@@ -41,7 +41,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' Filler03 follows the same Long read/write and sign-option pattern as the amounts
-        ''' around it. Bridator getter with no argument likewise passes False.
+        ''' around it. Its getter with no argument likewise passes False.
         ''' </summary>
         Public Property Filler03() As Long
             Get
@@ -157,7 +157,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each Comp95c5 variant is a separate column. Writing one through bridator setter touches
+        ''' Each Comp95c5 variant is a separate column. Writing one through its setter touches
         ''' only that column and leaves the other variants and UtiCompTOT unchanged.
         ''' </summary>
         Public ReadOnly Property Comp95c5(ByVal bolNegative As Boolean) As Long
@@ -311,7 +311,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' RisSinistriTOT is read and written as bridator own column. No property here derives it
+        ''' RisSinistriTOT is read and written as its own column. No property here derives it
         ''' from RisSinistriAltro, RisSinistriC3 or RisSinistriPerPrec, and writing any of those
         ''' leaves this value as it was.
         ''' </summary>
@@ -361,7 +361,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Only the read/write property exists for this column. Bridator getter always passes False
+        ''' Only the read/write property exists for this column. Its getter always passes False
         ''' for the sign option, and there is no Boolean overload to request the other handling.
         ''' </summary>
         Public Property AltreSpeseDim() As Long

@@ -255,12 +255,12 @@ Partial Public Class dsTraIMP_Dichiarazione
                 Return Me.GetFieldString(Me(dtIMP_001.SessoColumn), dtIMP_001.SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                ' This is the only setter in the row that checks bridator value. The check is a
+                ' This is the only setter in the row that checks its value. The check is a
                 ' substring search in " |M|F", so a blank " ", "M" or "F" passes and reaches
                 ' SetField.
                 If " |M|F".Contains(value.ToString) = False Then
                     ' On rejection the user sees a modal box and the setter returns without an
-                    ' exception. The column keeps bridator previous value, so a caller can tell the
+                    ' exception. The column keeps its previous value, so a caller can tell the
                     ' write was refused only by reading Sesso back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella IMP_001", value.ToString))
                 Else

@@ -138,7 +138,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' The total is read from bridator own column and is not summed here from the exempt-income
+        ''' The total is read from its own column and is not summed here from the exempt-income
         ''' amounts above. It holds whatever was last written to it, so changing a component does
         ''' not change this value.
         ''' </summary>

@@ -6,7 +6,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The amount properties share one pattern. Get reads the cell with the negative flag fixed
-        ''' at False, and Set writes the value back through SetField. The cell and bridator column name
+        ''' at False, and Set writes the value back through SetField. The cell and its column name
         ''' both come from the same column object, so renaming a column keeps them matched.
         ''' </summary>
         Public Overloads Property NoROLFiscDim() As Long
@@ -23,7 +23,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' This is the same read as the NoROLFiscDim getter, but the caller picks bolNegative.
         ''' get_NoROLFiscDim(False) returns exactly what the property returns. Assigning to the
-        ''' function name is how this VB form returns bridator result.
+        ''' function name is how this VB form returns its result.
         ''' </summary>
         Public Overloads ReadOnly Property NoROLFiscDim(ByVal bolNegative As Boolean) As Long
             Get
@@ -113,7 +113,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' VarDimVal01 shares bridator number with VarDimCod01, but the two are separate columns.
+        ''' VarDimVal01 shares its number with VarDimCod01, but the two are separate columns.
         ''' Writing one leaves the other unchanged, so callers that treat them as a pair must set
         ''' both.
         ''' </summary>
@@ -173,8 +173,8 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Declaring this after FlagCod03 has no effect on storage. Each property is bound to bridator
-        ''' own column object, not to bridator position in the class.
+        ''' Declaring this after FlagCod03 has no effect on storage. Each property is bound to its
+        ''' own column object, not to its position in the class.
         ''' </summary>
         Public Overloads Property VarDimVal03() As Long
             Get

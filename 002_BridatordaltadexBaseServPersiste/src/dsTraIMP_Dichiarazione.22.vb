@@ -35,7 +35,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This overload shares bridator name with the read-write property above and differs only by the
+        ''' This overload shares its name with the read-write property above and differs only by the
         ''' Boolean argument. It is read-only, so writes always go through the parameterless form.
         ''' Passing False gives the same result as the parameterless getter, which fixes that
         ''' argument at False.
@@ -50,7 +50,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' A code and an amount with the same number form a pair, but nothing in this class keeps
-        ''' them in step. Each setter passes only bridator own column to SetField.
+        ''' them in step. Each setter passes only its own column to SetField.
         ''' </summary>
         Public Property VarDimCod13() As String
             Get

@@ -31,7 +31,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' Visual Basic allows this second property with the same name because bridator parameter list
+        ''' Visual Basic allows this second property with the same name because its parameter list
         ''' differs. Callers pick the negative-value reading by passing the flag, and the value of
         ''' bolNegative is handed to GetFieldlong unchanged.
         ''' </summary>

@@ -9,8 +9,8 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' Each code column pairs by suffix with an amount column: Cod64 with Val64, Cod65 with
-        ''' Val65, and so on. Nothing in this row keeps the two in step. Writing a code leaves bridator
-        ''' amount as it was, and writing an amount leaves bridator code as it was. Callers that clear or
+        ''' Val65, and so on. Nothing in this row keeps the two in step. Writing a code leaves its
+        ''' amount as it was, and writing an amount leaves its code as it was. Callers that clear or
         ''' replace one must handle the other too.
         ''' </summary>
         Public Property VarDimCod64() As String
@@ -325,7 +325,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' S100_c2 is declared before S100_c1. The order has no effect, because each accessor finds
-        ''' bridator value by column object and never by position in the row.
+        ''' its value by column object and never by position in the row.
         ''' </summary>
         Public Property S100_c2() As Long
             Get
@@ -358,7 +358,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' ReddPartAltro follows the same pattern as the amounts above. Bridator getter defaults to
+        ''' ReddPartAltro follows the same pattern as the amounts above. Its getter defaults to
         ''' False, and the read-only overload passes the caller's flag through.
         ''' </summary>
         Public Property ReddPartAltro() As Long

@@ -279,7 +279,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' TotRitenuteC1 is Long, although the withholding amounts above it are Decimal. A Decimal
-        ''' value assigned here loses bridator fraction. For example, 100.40 + 50.30 = 150.70 is stored
+        ''' value assigned here loses its fraction. For example, 100.40 + 50.30 = 150.70 is stored
         ''' as 151, because Visual Basic's conversion to Long rounds to the nearest whole number.
         ''' </summary>
         Public Property TotRitenuteC1() As Long
@@ -360,7 +360,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 ' text of a rejected value does not appear inside the string by chance.
                 If Not sel.Contains(Value.ToString) Then
                     ' A rejected value shows a modal message box and stops the setter there. No
-                    ' exception is thrown, and the column keeps bridator previous value. Callers cannot
+                    ' exception is thrown, and the column keeps its previous value. Callers cannot
                     ' tell from the assignment that the write was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Situazione della tabella IMP_072", Value.ToString()))
                 Else

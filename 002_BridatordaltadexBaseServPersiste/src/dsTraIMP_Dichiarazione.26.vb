@@ -31,7 +31,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' </summary>
         Public Property F98_c1 As Long
             Get
-                ' The column object and bridator name both come from the same dtIMP_072 member, so
+                ' The column object and its name both come from the same dtIMP_072 member, so
                 ' the two arguments always refer to one field. When adding or copying an
                 ' accessor, keep both references on the same column.
                 Return MyBase.GetFieldlong(Me.Item(Me.dtIMP_072.F98_c1Column), Me.dtIMP_072.F98_c1Column.ColumnName)
@@ -114,7 +114,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' F99CodA pairs with F99ImpA, and likewise for B, C and D. Each code and amount sits
-        ''' in bridator own column and is written on bridator own, so setting one never changes the other.
+        ''' in its own column and is written on its own, so setting one never changes the other.
         ''' </summary>
         Public Property F99ImpA As Long
             Get
@@ -204,7 +204,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' F99 has bridator own column. Nothing in this class sums F99ImpA to F99ImpD into it or
+        ''' F99 has its own column. Nothing in this class sums F99ImpA to F99ImpD into it or
         ''' checks it against them, so the total matches the parts only if callers keep them in
         ''' step.
         ''' </summary>
@@ -324,7 +324,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' F100 stands apart from F100ImpA to F100ImpD in the same way as F99 does from bridator
+        ''' F100 stands apart from F100ImpA to F100ImpD in the same way as F99 does from its
         ''' parts. No value here is derived from another column.
         ''' </summary>
         Public Property F100 As Long

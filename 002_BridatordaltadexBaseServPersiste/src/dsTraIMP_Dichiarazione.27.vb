@@ -14,7 +14,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 ' Me.Item reads the row's current value. In ADO.NET that throws on a row that has
                 ' been deleted, so none of these getters can be used on a row after Delete until
-                ' bridator changes are rejected.
+                ' its changes are rejected.
                 Return Me.GetFieldlong(Me.Item(Me.dtIMP_072.F119_c7Column), Me.dtIMP_072.F119_c7Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
@@ -72,7 +72,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' F121Att, F121_NoTras and F121 are three separate columns. Each setter writes only bridator
+        ''' F121Att, F121_NoTras and F121 are three separate columns. Each setter writes only its
         ''' own column, and nothing in this class keeps them in step.
         ''' </summary>
         Public Property F121Att() As Long
@@ -158,7 +158,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         ''' <summary>
         ''' Flag columns are Short and, like NumModECred, have only a read/write accessor with no
-        ''' sign option. Each is a column of bridator own beside the amount of the same name, so writing
+        ''' sign option. Each is a column of its own beside the amount of the same name, so writing
         ''' the flag does not change the amount and writing the amount does not change the flag.
         ''' </summary>
         Public Property CR_PerditeC1_Flag() As Short
@@ -249,7 +249,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' The flag name uses a lower-case suffix (_flag) while others use _Flag. The column handle
         ''' is named to match, so both spellings must be kept as they stand when referring to this
-        ''' property or bridator column.
+        ''' property or its column.
         ''' </summary>
         Public Property CR_SvalC2_flag() As Short
             Get

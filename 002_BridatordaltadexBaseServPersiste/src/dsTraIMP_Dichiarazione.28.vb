@@ -194,7 +194,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' SvalCred_Diff is stored as bridator own column, like PerditaDed_Diff. Setting SvalCred_Bil or
+        ''' SvalCred_Diff is stored as its own column, like PerditaDed_Diff. Setting SvalCred_Bil or
         ''' SvalCred_Fis through this class does not compute it.
         ''' </summary>
         Public Property SvalCred_Diff() As Int64

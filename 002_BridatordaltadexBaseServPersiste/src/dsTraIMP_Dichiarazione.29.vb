@@ -14,7 +14,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 ' The parameterless getter always passes False as the last argument to
                 ' GetFieldlong. Callers that need the other reading must use the overload that
-                ' takes bolNegative. The column and bridator ColumnName come from the same column
+                ' takes bolNegative. The column and its ColumnName come from the same column
                 ' object, so renaming a column in the table changes the name handed to the base
                 ' class without any edit here.
                 Return Me.GetFieldlong(Me(Me.dtIMP_072.QuotaPlusv_c3Column), Me.dtIMP_072.QuotaPlusv_c3Column.ColumnName, False)
@@ -283,7 +283,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The code and the amount of an adjustment line are stored in separate columns, and each
-        ''' setter writes only bridator own column. Setting VarAumCod65 leaves VarAumVal65 untouched, and
+        ''' setter writes only its own column. Setting VarAumCod65 leaves VarAumVal65 untouched, and
         ''' the reverse, so callers must write both when a line changes.
         ''' </summary>
         Public Property VarAumCod65 As String

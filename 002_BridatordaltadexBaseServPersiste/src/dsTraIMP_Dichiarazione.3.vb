@@ -27,7 +27,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This read-only overload shares bridator name with the read/write Ali_1_4 property, which is
+        ''' This read-only overload shares its name with the read/write Ali_1_4 property, which is
         ''' why both carry Overloads. It hands the caller's bolNegative to GetFieldDec, so
         ''' Ali_1_4(False) returns the same value as the plain getter. Writes go only through the
         ''' parameterless property.
@@ -119,7 +119,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Public Overloads Property DesAt() As String
             Get
                 ' DesAt and DesAtt, further down, are separate columns with nearly identical
-                ' names. Each property reads and writes only bridator own column, so take care not to
+                ' names. Each property reads and writes only its own column, so take care not to
                 ' swap them.
                 Return MyBase.GetFieldString(MyBase.Item(dtIMP_001.DesAtColumn), dtIMP_001.DesAtColumn.ColumnName)
             End Get

@@ -20,7 +20,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Set(ByVal Value As Long)
                 ' The Value argument's type picks the SetField overload (Long here, String, Short
                 ' or Decimal elsewhere). Changing a property's type therefore changes which
-                ' overload stores it. Keep each property's type matched to bridator column.
+                ' overload stores it. Keep each property's type matched to its column.
                 MyBase.SetField(Me(dtIMP_072.VarDimVal80Column), Value, dtIMP_072.VarDimVal80Column.ColumnName)
             End Set
         End Property
@@ -28,7 +28,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' This read-only overload passes the caller's flag to GetFieldlong unchanged. It shares
-        ''' bridator name with the writable property above, so writes go only through the form without
+        ''' its name with the writable property above, so writes go only through the form without
         ''' arguments. Every Long field in this row has the same pair.
         ''' </summary>
         Public ReadOnly Property VarDimVal80(ByVal bolNegative As Boolean) As Long
@@ -412,7 +412,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
 
         ''' <summary>
-        ''' Despite bridator name, Filler13 is read like the amounts. The plain getter fixes False, and
+        ''' Despite its name, Filler13 is read like the amounts. The plain getter fixes False, and
         ''' the overload below passes the caller's flag.
         ''' </summary>
         Public Property Filler13 As Long
@@ -463,7 +463,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
 
         ''' <summary>
-        ''' This is the only Decimal field in the row. Bridator getter always passes False, and no
+        ''' This is the only Decimal field in the row. Its getter always passes False, and no
         ''' overload takes a flag, so callers cannot ask for True on this field through this class.
         ''' </summary>
         Public Property IntPassFin As Decimal

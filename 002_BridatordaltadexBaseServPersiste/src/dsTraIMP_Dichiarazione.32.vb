@@ -95,7 +95,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each block names bridator column four times: in both getters and in the setter, once for
+        ''' Each block names its column four times: in both getters and in the setter, once for
         ''' the cell and once for the name. When copying a block for a new field, change all of
         ''' them, or the property will read or write another column.
         ''' </summary>

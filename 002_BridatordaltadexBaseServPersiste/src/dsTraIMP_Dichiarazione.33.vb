@@ -27,7 +27,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Visual Basic allows a property to be overloaded by bridator parameter list. This overload has
+        ''' Visual Basic allows a property to be overloaded by its parameter list. This overload has
         ''' no setter, so all writes go through the parameterless form.
         ''' </summary>
         Public ReadOnly Property AltriProvNoCompRedd(ByVal bolNegative As Boolean) As Int64

@@ -13,7 +13,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         Public Overloads Property EccCreIres() As Decimal
             Get
-                ' The column object selects the cell, and bridator ColumnName is passed alongside it.
+                ' The column object selects the cell, and its ColumnName is passed alongside it.
                 ' Both must name the same column. When adding a property, change all three
                 ' references together, or the value read and the name passed will disagree. Under
                 ' Option Strict Off, implicit narrowing conversions compile, so a mismatch between
@@ -29,7 +29,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This read-only overload shares bridator name with the property above, and Overloads is what
+        ''' This read-only overload shares its name with the property above, and Overloads is what
         ''' lets the two coexist. It reads the same column but lets the caller choose the sign flag,
         ''' while the parameterless getter always passes False. There is no setter here, so writes
         ''' go only through the parameterless form.
@@ -297,7 +297,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This amount is stored in bridator own column, separate from Int17062016_FlagCorr. Setting
+        ''' This amount is stored in its own column, separate from Int17062016_FlagCorr. Setting
         ''' either property here leaves the other unchanged, and the row does not check that the two
         ''' agree.
         ''' </summary>
@@ -318,7 +318,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' The F122_ amounts follow the same read/write plus read-only-flag pattern. Each maps to
-        ''' bridator own column, and none is computed from the others within this row.
+        ''' its own column, and none is computed from the others within this row.
         ''' </summary>
         Public Overloads Property F122_ROLRes() As Decimal
             Get

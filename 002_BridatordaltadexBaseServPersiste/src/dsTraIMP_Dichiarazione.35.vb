@@ -13,7 +13,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' </summary>
         Public Property F122_IntPassDed_Flag() As Int16
             Get
-                ' The column and bridator ColumnName both come from the same column object, so the name
+                ' The column and its ColumnName both come from the same column object, so the name
                 ' handed to the helper always matches the column being read.
                 Return Me.GetFieldShort(Me(dtIMP_072.F122_IntPassDed_FlagColumn), dtIMP_072.F122_IntPassDed_FlagColumn.ColumnName)
             End Get
@@ -35,7 +35,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' Codes and amounts come in pairs that share a number, such as VarAumCod67 with
         ''' VarAumVal67. The code is a String and the amount a Long. Each half is read and written
-        ''' on bridator own, so nothing here keeps a pair consistent.
+        ''' on its own, so nothing here keeps a pair consistent.
         ''' </summary>
         Public Property VarAumCod67() As String
             Get
@@ -57,7 +57,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' This read-only overload shares bridator name with the read-write property above, and VB picks
+        ''' This read-only overload shares its name with the read-write property above, and VB picks
         ''' between them by the argument. VarAumVal67 with no argument and VarAumVal67(False) pass
         ''' the same False flag and return the same value, so only a call with True reads the amount
         ''' with the other sign handling.
@@ -170,7 +170,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' SvalCredPrec_Diff is stored in bridator own column. Nothing in this class derives it from
+        ''' SvalCredPrec_Diff is stored in its own column. Nothing in this class derives it from
         ''' SvalCredPrec_Bil and SvalCredPrec_Fisc, so changing either of those does not update it.
         ''' </summary>
         Public Property SvalCredPrec_Diff() As Long

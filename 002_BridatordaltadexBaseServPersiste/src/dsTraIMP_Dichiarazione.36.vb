@@ -119,7 +119,7 @@ Partial Public Class dsTraIMP_Dichiarazione
     ''' <summary>
     ''' ROL_c3 to ROL_c7 and their ROL_RV69_ counterparts follow one pattern. Each has a read/write
     ''' Decimal property that reads with the flag False and a read-only overload that forwards the
-    ''' flag. A new column here needs both members, each naming the same column object in bridator
+    ''' flag. A new column here needs both members, each naming the same column object in its
     ''' getter, setter and overload.
     ''' </summary>
     Public Property ROL_c4() As Decimal

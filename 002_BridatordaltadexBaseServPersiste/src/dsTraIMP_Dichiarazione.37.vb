@@ -337,11 +337,11 @@ Public Property CP1_Aliquota_Flag() As Short
 			If Not "0|1|2|3|4|5".Contains(Value.ToString)  Then
 				' The check above compares text, so the value's ToString must appear inside
 				' "0|1|2|3|4|5". For example, 3 passes, while 7 or 10 are refused, and so is
-				' 3.0D because bridator text is "3.0". On refusal a modal message box names the
+				' 3.0D because its text is "3.0". On refusal a modal message box names the
 				' value and no exception is raised, so the caller cannot tell the write was
 				' skipped.
 				MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CP1_Aliquota della tabella IMP_072", Value.ToString))
-				' Leaving here means the column keeps bridator previous value.
+				' Leaving here means the column keeps its previous value.
 				Exit Property
 			End If
 			' Only values that passed the list check reach the row.

@@ -25,7 +25,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each Long amount that follows hands bridator value to SetField unchecked; only
+        ''' Each Long amount that follows hands its value to SetField unchecked; only
         ''' CP11_Cessazione filters what is written.
         ''' </summary>
         Public Property CP6_Plusvalenze() As Long
@@ -38,7 +38,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This read-only overload shares the name of the read-write property and is chosen by bridator
+        ''' This read-only overload shares the name of the read-write property and is chosen by its
         ''' argument. A call with bolNegative goes to GetFieldlong with the flag passed through, so
         ''' any write has to use the parameterless form.
         ''' </summary>
@@ -331,7 +331,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' CP11_Cessazione is a Short with no bolNegative overload. Bridator getter does no range check,
+        ''' CP11_Cessazione is a Short with no bolNegative overload. Its getter does no range check,
         ''' so a value written to the column by another path is returned as it stands.
         ''' </summary>
         Public Property CP11_Cessazione() As Short
@@ -349,7 +349,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                     ' substring by accident.
                     MsgBox( _
                      String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CP11_Cessazione della tabella IMP_072", Value.ToString))
-                    ' Leaving here skips SetField, so the column keeps bridator previous value. The
+                    ' Leaving here skips SetField, so the column keeps its previous value. The
                     ' caller gets no exception and no return flag, so a caller that needs to know
                     ' must read the property back after writing.
                     Exit Property

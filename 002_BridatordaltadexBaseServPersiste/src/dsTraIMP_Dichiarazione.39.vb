@@ -445,7 +445,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' Short code column. Unlike bridator getter, the setter accepts only 0, 1 or 2.
+        ''' Short code column. Unlike its getter, the setter accepts only 0, 1 or 2.
         ''' </summary>
         Public Property CP_TassReddConc() As Short
             Get

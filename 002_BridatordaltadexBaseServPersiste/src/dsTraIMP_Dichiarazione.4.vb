@@ -98,7 +98,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcChiaveCustom.MaxLength = 3
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", true)
             MyBase.Columns.Add(Me.dcChiaveCustom)
-            ' Int64 holds whole numbers only. AllowDBNull keeps bridator default of true here, so a row
+            ' Int64 holds whole numbers only. AllowDBNull keeps its default of true here, so a row
             ' can leave any of these amounts unset.
             Me.dcPlusvAut_daAltA_c1 = New System.Data.DataColumn("PlusvAut_daAltA_c1", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcPlusvAut_daAltA_c1)
@@ -201,7 +201,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             MyBase.Columns.Add(Me.dcSys_NumDic)
             ' The third argument makes this constraint the table's primary key, which also stops
             ' the three key columns from accepting null. FindByKey relies on that key through
-            ' Rows.Find and passes bridator values in this same column order, so reordering the array
+            ' Rows.Find and passes its values in this same column order, so reordering the array
             ' here breaks lookups. Adding or editing a row so that it repeats an existing
             ' ChiavePadre, ChiaveCustom and Sys_NumArc combination throws ConstraintException.
             ' While the table's CaseSensitive is false, keys that differ only in letter case also
@@ -503,7 +503,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' The index is zero-based, and a value outside the collection throws
-        ''' IndexOutOfRangeException. The row returned may be in the Deleted state, and reading bridator
+        ''' IndexOutOfRangeException. The row returned may be in the Deleted state, and reading its
         ''' fields then throws.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _IMP_044Row
@@ -554,7 +554,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Function
         
         ''' <summary>
-        ''' DataTable creates every one of bridator rows through this hook, so all rows of this table are
+        ''' DataTable creates every one of its rows through this hook, so all rows of this table are
         ''' _IMP_044Row instances and the casts elsewhere in this class depend on it.
         ''' </summary>
         Protected Overrides Function NewRowFromBuilder(ByVal builder As System.Data.DataRowBuilder) As System.Data.DataRow

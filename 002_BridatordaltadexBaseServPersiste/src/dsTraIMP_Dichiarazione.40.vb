@@ -164,7 +164,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Private dcVar_DataUnico As DataColumn
         Private dcVar_OraUnico As DataColumn
         ''' <summary>
-        ''' The Irap stamp has no checklist triplet of bridator own next to it, unlike the Unico, Paghe
+        ''' The Irap stamp has no checklist triplet of its own next to it, unlike the Unico, Paghe
         ''' and Contab stamps above it.
         ''' </summary>
         Private dcVar_DataIrap As DataColumn
@@ -333,7 +333,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Private dcChkLst_PartNo As DataColumn
         Private dcChkLst_PartUnNec As DataColumn
         ''' <summary>
-        ''' The Redd message state is declared on bridator own, before the per-section StatoMessaggi run
+        ''' The Redd message state is declared on its own, before the per-section StatoMessaggi run
         ''' further down.
         ''' </summary>
         Private dcStatoMessaggiRedd As DataColumn
@@ -394,7 +394,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Private dcStatoMessaggiRT As DataColumn
         Private dcStatoMessaggiACE As DataColumn
         ''' <summary>
-        ''' The ImpCaFi checklist has bridator date and time declared before bridator Yes, No and UnNec
+        ''' The ImpCaFi checklist has its date and time declared before its Yes, No and UnNec
         ''' columns, the reverse of the other items.
         ''' </summary>
         Private dcDatVarImpCaFi As DataColumn
@@ -427,7 +427,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.NomeDatabase = "TELROTRO-2025"
             Me.YearForDbUnico = "2025"
             Me.Schema = ""
-            ' This table is saved third. Changing the value changes when bridator rows are written
+            ' This table is saved third. Changing the value changes when its rows are written
             ' relative to the dataset's other tables.
             Me.OrdineAggiornamento = 3
             ' Matches the daltadex segment of the enclosing namespace. Keep the two in step if either

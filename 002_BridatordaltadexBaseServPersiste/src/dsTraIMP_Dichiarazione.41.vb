@@ -13,7 +13,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             ' assignments has no effect and a column may sit anywhere in the loaded schema. Each
             ' string must match the stored column name. With the ADO.NET DataColumnCollection, a
             ' name that matches no column returns Nothing instead of raising an error. A renamed
-            ' or missing column therefore leaves bridator field Nothing, and the failure only shows up
+            ' or missing column therefore leaves its field Nothing, and the failure only shows up
             ' later as a null reference where that field is used.
             Me.dcFLAG = MyBase.Columns("FLAG")
             ' Date and time of a change are stored as two separate columns. Every Dat/Ora and
@@ -35,7 +35,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             ' The R_ group here and the C_ group that follows use the same 24 suffixes in the same
             ' order, from PlusPatr to AltroRS. R_Terreni, R_Fabbricati and the R_Qua columns
             ' further down are paired with C_ columns in the same way. A new item in one group
-            ' needs bridator counterpart bound in the other.
+            ' needs its counterpart bound in the other.
             Me.dcR_PlusPatr = MyBase.Columns("R_PlusPatr")
             Me.dcR_LeaseBack = MyBase.Columns("R_LeaseBack")
             Me.dcR_SoprAtt = MyBase.Columns("R_SoprAtt")
@@ -96,7 +96,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcChkLst_ExpSc1NYes = MyBase.Columns("ChkLst_ExpSc1NYes")
             Me.dcChkLst_ExpSc1NNo = MyBase.Columns("ChkLst_ExpSc1NNo")
             Me.dcChkLst_ExpSc1NUnNec = MyBase.Columns("ChkLst_ExpSc1NUnNec")
-            ' The timestamp columns that follow a checklist item do not share bridator name. ExpSc1N
+            ' The timestamp columns that follow a checklist item do not share its name. ExpSc1N
             ' matches, but Conv is followed by DatVarConv, Anag by DatVarOmn, TraVer by
             ' Var_DataF24 and TraCont by Var_DataContab. The timestamp column name cannot be
             ' derived from the checklist name.
@@ -224,7 +224,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcSoloUnico = MyBase.Columns("SoloUnico")
             ' The C_Old group does not mirror the C_ group. It has C_OldImpostazioni,
             ' C_OldAnagrafica and C_OldIntPass, which have no C_ counterpart. It has no C_OldACE,
-            ' although C_ACE exists. Bridator order also differs: LeaseBack comes after CompNeg here.
+            ' although C_ACE exists. Its order also differs: LeaseBack comes after CompNeg here.
             ' Do not map C_Old names from C_ names by position.
             Me.dcC_OldImpostazioni = MyBase.Columns("C_OldImpostazioni")
             Me.dcC_OldAnagrafica = MyBase.Columns("C_OldAnagrafica")
@@ -315,7 +315,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcChkLst_PartYes = MyBase.Columns("ChkLst_PartYes")
             Me.dcChkLst_PartNo = MyBase.Columns("ChkLst_PartNo")
             Me.dcChkLst_PartUnNec = MyBase.Columns("ChkLst_PartUnNec")
-            ' StatoMessaggiRedd is bound on bridator own, apart from the per-section StatoMessaggi
+            ' StatoMessaggiRedd is bound on its own, apart from the per-section StatoMessaggi
             ' columns further down.
             Me.dcStatoMessaggiRedd = MyBase.Columns("StatoMessaggiRedd")
             Me.dcChkLst_BilChiusYes = MyBase.Columns("ChkLst_BilChiusYes")
@@ -338,7 +338,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcC_OldQuaRT = MyBase.Columns("C_OldQuaRT")
             Me.dcC_OldQuaRJ = MyBase.Columns("C_OldQuaRJ")
             ' There is one message-state column per section suffix. Each suffix must match the
-            ' stored column name exactly, since a misspelt one silently leaves bridator field Nothing.
+            ' stored column name exactly, since a misspelt one silently leaves its field Nothing.
             Me.dcStatoMessaggiIMP = MyBase.Columns("StatoMessaggiIMP")
             Me.dcStatoMessaggiANA = MyBase.Columns("StatoMessaggiANA")
             Me.dcStatoMessaggiTER = MyBase.Columns("StatoMessaggiTER")

@@ -9,7 +9,7 @@ Partial Public Class dsTraIMP_Dichiarazione
            Implements System.Collections.IEnumerable
 		
 		''' <summary>
-		''' Each property returns the DataColumn held in bridator dc field, not a copy. DataColumn is
+		''' Each property returns the DataColumn held in its dc field, not a copy. DataColumn is
 		''' a class, so setting Caption, DefaultValue, AllowDBNull or ReadOnly on the result
 		''' changes the column inside this table for every caller that shares it.
 		''' </summary>
@@ -856,7 +856,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 		''' <summary>
 		''' Ten numbered spare checklist slots, 01 to 10, each with four columns: Cod, Dex, Yes
 		''' and No. Unlike the named triples they have no UnNec column. An eleventh slot would
-		''' need bridator own dc fields and accessors, since there is no indexed form.
+		''' need its own dc fields and accessors, since there is no indexed form.
 		''' </summary>
 		Public ReadOnly Property ChkLst_Altro01CodColumn() As DataColumn
 			Get
@@ -1115,7 +1115,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 		End Property
 		
 		''' <summary>
-		''' One TRAS_ marker per target, twelve in all from CONV to IMM. Each is bridator own column,
+		''' One TRAS_ marker per target, twelve in all from CONV to IMM. Each is its own column,
 		''' so adding a target means a new dc field and accessor here.
 		''' </summary>
 		Public ReadOnly Property TRAS_CONVColumn() As DataColumn

@@ -6,7 +6,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' The R_ properties from here to R_RivCiv have the same twelve suffixes, in the same
         ''' order, as the C_ properties from C_CompAmmCorr to C_RivCiv. A new suffix added to one
-        ''' group needs bridator twin added to the other only where both sides carry it, because the two
+        ''' group needs its twin added to the other only where both sides carry it, because the two
         ''' groups are not identical overall.
         ''' </summary>
         Public Property R_CompAmmCorr() As String
@@ -228,7 +228,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ''' <summary>
         ''' This is the start of the C_ block that mirrors the R_ block from R_CompAmmCorr. The
         ''' names match suffix for suffix, for example R_PerdFis and C_PerdFis, but each reads and
-        ''' writes bridator own column.
+        ''' writes its own column.
         ''' </summary>
         Public Property C_CompAmmCorr() As String
             Get

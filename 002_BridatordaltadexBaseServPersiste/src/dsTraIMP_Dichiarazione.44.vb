@@ -127,7 +127,7 @@ Partial Public Class dsTraIMP_Dichiarazione
       End Property
       ''' <summary>
       ''' Checklist answers come as three columns per question: Yes, No and UnNec. Each column is
-      ''' written on bridator own, and setting one does not clear or change the other two. If only one
+      ''' written on its own, and setting one does not clear or change the other two. If only one
       ''' answer may be set per question, the caller must enforce that. The same holds for every
       ''' group below.
       ''' </summary>

@@ -41,7 +41,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' UnNec is a column of bridator own and is not derived from Yes and No. A row can hold values
+        ''' UnNec is a column of its own and is not derived from Yes and No. A row can hold values
         ''' in all three at the same time.
         ''' </summary>
         Public Property ChkLst_DebCreVUnNec() As String
@@ -174,7 +174,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' DatVarOmn and OraVarOmn work the same way as the Conv pair. Each text column is written
-        ''' on bridator own and neither is checked against the other.
+        ''' on its own and neither is checked against the other.
         ''' </summary>
         Public Property DatVarOmn() As String
             Get
@@ -248,7 +248,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' TraCont follows the same three-column pattern. None of bridator setters touch Var_DataContab
+        ''' TraCont follows the same three-column pattern. None of its setters touch Var_DataContab
         ''' or Var_OraContab.
         ''' </summary>
         Public Property ChkLst_TraContYes() As String
@@ -301,7 +301,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' TraPaghe follows the same three-column pattern. None of bridator setters write Var_DataPaghe
+        ''' TraPaghe follows the same three-column pattern. None of its setters write Var_DataPaghe
         ''' or Var_OraPaghe.
         ''' </summary>
         Public Property ChkLst_TraPagheYes() As String

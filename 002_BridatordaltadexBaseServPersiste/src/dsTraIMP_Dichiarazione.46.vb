@@ -28,7 +28,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' The time of the combined return is kept in bridator own text column, separate from the date.
+        ''' The time of the combined return is kept in its own text column, separate from the date.
         ''' Nothing here keeps the date and the time consistent with each other. Clearing one leaves
         ''' the other as it was.
         ''' </summary>

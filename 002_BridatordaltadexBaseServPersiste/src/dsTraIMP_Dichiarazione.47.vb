@@ -129,7 +129,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         ''' <summary>
         ''' There is one flag column per source that can be transferred. Each flag is read and
-        ''' written on bridator own, so setting one never changes another.
+        ''' written on its own, so setting one never changes another.
         ''' </summary>
         Public Property TRAS_CONV() As String
             Get
@@ -269,7 +269,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Each C_Old column flags one legacy section on bridator own. They share no column and nothing
+        ''' Each C_Old column flags one legacy section on its own. They share no column and nothing
         ''' here resets them together.
         ''' </summary>
         Public Property C_OldImpostazioni() As String
@@ -321,7 +321,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' A new setting needs a matching ...Column member on the table before bridator property here
+        ''' A new setting needs a matching ...Column member on the table before its property here
         ''' can compile.
         ''' </summary>
         Public Property C_OldManut() As String

@@ -334,7 +334,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The order in which properties are declared here has no effect on the column order.
-        ''' Column order and ordinals belong to the table, so moving a property does not move bridator
+        ''' Column order and ordinals belong to the table, so moving a property does not move its
         ''' column.
         ''' </summary>
         Public Property Filler13() As String

@@ -33,7 +33,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' C_OldTerreni and C_OldFabbricati are separate columns from C_Terreni and C_Fabbricati.
-        ''' Writing a current value never updates bridator Old counterpart, and the reverse is also true.
+        ''' Writing a current value never updates its Old counterpart, and the reverse is also true.
         ''' </summary>
         Public Property C_OldTerreni() As String
             Get
@@ -110,7 +110,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' Filler16 and Filler17 switch to string columns right after two Short ones, so a filler's
-        ''' number says nothing about bridator type. Check which getter it uses before assigning a value.
+        ''' number says nothing about its type. Check which getter it uses before assigning a value.
         ''' </summary>
         Public Property Filler16() As String
             Get

@@ -152,7 +152,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This text field is stored as given, with no check on bridator content.
+        ''' This text field is stored as given, with no check on its content.
         ''' </summary>
         Public Property RegForfSucc() As String
             Get

@@ -121,7 +121,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The correction stamp is split the same way across DatImpCorr, OraImpCorr and
-        ''' SiglaOpImpCorr. Each has bridator own setter and nothing ties them together, so a partial
+        ''' SiglaOpImpCorr. Each has its own setter and nothing ties them together, so a partial
         ''' update leaves a mixed stamp.
         ''' </summary>
         Public Property DatImpCorr() As String
@@ -152,7 +152,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each C_OldQua property maps to bridator own String column. Setting one leaves the others
+        ''' Each C_OldQua property maps to its own String column. Setting one leaves the others
         ''' unchanged.
         ''' </summary>
         Public Property C_OldQuaTR() As String
@@ -229,7 +229,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The Short range noted for StatoMessaggiRedd applies to every StatoMessaggi property
-        ''' in this class. Each one writes only bridator own column.
+        ''' in this class. Each one writes only its own column.
         ''' </summary>
         Public Property StatoMessaggiIMP() As Short
             Get

@@ -12,7 +12,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         
         ''' <summary>
         ''' Builds the table schema once. Columns are added in a fixed order, so each column's
-        ''' ordinal is bridator position in this sequence, and code or data that reads by ordinal depends
+        ''' ordinal is its position in this sequence, and code or data that reads by ordinal depends
         ''' on that order being kept. The unique constraint is added last because every column it
         ''' lists must already belong to this table.
         ''' </summary>
@@ -23,7 +23,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcFLAG = New System.Data.DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' Assigning a string longer than MaxLength throws instead of truncating. For example,
             ' "AB" in this column raises ArgumentException. The same rule applies to every string
-            ' column below with bridator own limit.
+            ' column below with its own limit.
             Me.dcFLAG.MaxLength = 1
             MyBase.Columns.Add(Me.dcFLAG)
             Me.dcDatVar = New System.Data.DataColumn("DatVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -39,7 +39,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcFlagEdit = New System.Data.DataColumn("FlagEdit", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcFlagEdit.MaxLength = 1
             MyBase.Columns.Add(Me.dcFlagEdit)
-            ' This column is the first of the five primary key columns. Bridator six-character limit
+            ' This column is the first of the five primary key columns. Its six-character limit
             ' also caps the key value, because a longer key is rejected on assignment.
             Me.dcChiavePadreDic = New System.Data.DataColumn("ChiavePadreDic", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChiavePadreDic.MaxLength = 6
@@ -244,7 +244,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             MyBase.Columns.Add(Me.dcTerFabbImpo_Flag)
             Me.dcPerdCreditiDed = New System.Data.DataColumn("PerdCreditiDed", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcPerdCreditiDed)
-            ' This is an Int16 flag, like TerFabbImpo_Flag. Bridator value is independent of
+            ' This is an Int16 flag, like TerFabbImpo_Flag. Its value is independent of
             ' PerdCreditiDed, and nothing here keeps the two in step.
             Me.dcPerdCredDed_Flag = New System.Data.DataColumn("PerdCredDed_Flag", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcPerdCredDed_Flag)
@@ -311,11 +311,11 @@ Partial Public Class dsTraIMP_Dichiarazione
             MyBase.Columns.Add(Me.dcTotCompPosNeg)
             ' Sys_NumArc is part of the primary key, although it has no "PK" extended property.
             ' Because the key constraint is created as primary, this column cannot hold DBNull,
-            ' and bridator value is limited to five characters.
+            ' and its value is limited to five characters.
             Me.dcSys_NumArc = New System.Data.DataColumn("Sys_NumArc", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumArc.MaxLength = 5
             MyBase.Columns.Add(Me.dcSys_NumArc)
-            ' Sys_Identity is the last column of the primary key. Bridator value makes rows unique even
+            ' Sys_Identity is the last column of the primary key. Its value makes rows unique even
             ' when the other four key values repeat.
             Me.dcSys_Identity = New System.Data.DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             ' This setting rejects DBNull explicitly. The primary key would also require it.
@@ -379,7 +379,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This accessor exposes one of the five primary key columns. Changing bridator value on an
+        ''' This accessor exposes one of the five primary key columns. Changing its value on an
         ''' existing row is checked against the unique constraint, and it throws if another row
         ''' already holds the same full key.
         ''' </summary>
@@ -390,7 +390,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This is a primary key column. Bridator values are limited to three characters.
+        ''' This is a primary key column. Its values are limited to three characters.
         ''' </summary>
         Public ReadOnly Property ChiavePadreCustomColumn() As System.Data.DataColumn
             Get

@@ -147,7 +147,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim dcColumn As DataColumn = Me.dtIMP_280.CostiEsCorrColumn
                 ' The bolNegative value is passed through unchanged. This class adds no check or
-                ' conversion of bridator own on the flagged path.
+                ' conversion of its own on the flagged path.
                 Return Me.GetFieldlong(Me(dcColumn), dcColumn.ColumnName, bolNegative)
             End Get
         End Property

@@ -31,7 +31,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         ' from what the row holds now.
         Dim objValue As Object = Me(Me.dtIMP_280.CostiMatPrimeColumn)
         ' The row only receives what SetField leaves in objValue; Value is never assigned to the
-        ' cell directly. If SetField leaves objValue as it was, the cell keeps bridator old content.
+        ' cell directly. If SetField leaves objValue as it was, the cell keeps its old content.
         SetField(objValue, Value, Me.dtIMP_280.CostiMatPrimeColumn.ColumnName) : Me(Me.dtIMP_280.CostiMatPrimeColumn) = objValue
       End Set
     End Property

@@ -160,7 +160,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' AltriProvPosTot has bridator own column apart from AltriProv. Writing one leaves the other as
+        ''' AltriProvPosTot has its own column apart from AltriProv. Writing one leaves the other as
         ''' it was, so any total kept in this column is not derived from AltriProv by this property.
         ''' </summary>
         Public Property AltriProvPosTot() As Int64
@@ -180,7 +180,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' The opening (EsIni) and closing (RimFin) amounts are separate columns, one per pair.
-        ''' Each setter writes only bridator own column.
+        ''' Each setter writes only its own column.
         ''' </summary>
         Public Property EsIniOpere() As Int64
             Get

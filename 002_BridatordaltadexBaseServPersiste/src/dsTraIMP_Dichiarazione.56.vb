@@ -130,7 +130,7 @@ Partial Public Class dsTraIMP_Dichiarazione
 
         ''' <summary>
         ''' TerFabbImpo and TerFabbImpo_Flag are separate columns too, and each setter writes only
-        ''' bridator own.
+        ''' its own.
         ''' </summary>
         Public Property TerFabbImpo() As Long
             Get
@@ -164,7 +164,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' PerdCreditiDed keeps bridator own flag, PerdCredDed_Flag, in a separate column. Writing one
+        ''' PerdCreditiDed keeps its own flag, PerdCredDed_Flag, in a separate column. Writing one
         ''' does not touch the other, so callers keep the pair consistent themselves.
         ''' </summary>
         Public Property PerdCreditiDed() As Long

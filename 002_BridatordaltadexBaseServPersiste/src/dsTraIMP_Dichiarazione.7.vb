@@ -176,7 +176,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Me.dcVarAumVal40 = Me.Columns("VarAumVal40")
             Me.dcVarAumCod41 = Me.Columns("VarAumCod41")
             ' Art106_c2_Flag sits between VarAumCod41 and VarAumVal41, and other flags are mixed
-            ' into the numbered pairs further down. Each line binds by name alone, so bridator place in
+            ' into the numbered pairs further down. Each line binds by name alone, so its place in
             ' this list changes nothing. Lines can be moved or regrouped without changing
             ' behaviour.
             Me.dcArt106_c2_Flag = Me.Columns("Art106_c2_Flag")

@@ -13,14 +13,14 @@ Partial Public Class dsTraIMP_Dichiarazione
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Each accessor in this class hands back the DataColumn object held in bridator backing field,
+        ''' Each accessor in this class hands back the DataColumn object held in its backing field,
         ''' not a copy. A change made through it, such as Caption, DefaultValue, AllowDBNull or
         ''' MaxLength, is therefore seen by every caller and applies to every row of this table.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As DataColumn
             Get
                 ' The field is returned as it stands. If it has not been assigned, the caller gets
-                ' Nothing and fails at bridator own use of the column, for example as a row index,
+                ' Nothing and fails at its own use of the column, for example as a row index,
                 ' rather than here.
                 Return Me.dcFLAG
             End Get
@@ -223,7 +223,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' If Expression is set on this column, ADO.NET computes bridator value from other columns and
+        ''' If Expression is set on this column, ADO.NET computes its value from other columns and
         ''' marks the column read-only, and a direct write then throws.
         ''' </summary>
         Public ReadOnly Property CompPos_TotUnicoColumn() As DataColumn
@@ -1035,7 +1035,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' VarAumCod41 is followed here by Art106_c2_Flag, not by bridator value column. Match Cod and
+        ''' VarAumCod41 is followed here by Art106_c2_Flag, not by its value column. Match Cod and
         ''' Val columns by suffix, never by their position in this list.
         ''' </summary>
         Public ReadOnly Property VarAumCod41Column() As DataColumn
@@ -1104,7 +1104,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' FlagVarAumVal45 is a column of bridator own between VarAumCod45 and VarAumVal45. Writing it
+        ''' FlagVarAumVal45 is a column of its own between VarAumCod45 and VarAumVal45. Writing it
         ''' leaves the Cod/Val pair untouched, and writing the pair leaves it untouched.
         ''' </summary>
         Public ReadOnly Property FlagVarAumVal45Column() As DataColumn

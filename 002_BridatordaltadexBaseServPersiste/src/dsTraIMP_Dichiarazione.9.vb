@@ -15,7 +15,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         Implements IEnumerable
 
         ''' <summary>
-        ''' This class exposes bridator columns through read-only properties. Each one returns the
+        ''' This class exposes its columns through read-only properties. Each one returns the
         ''' DataColumn held in the matching dc field, so callers can index rows by column object
         ''' instead of by a name string. Indexing by object keeps working if a ColumnName changes,
         ''' which a string lookup would not survive.
@@ -24,7 +24,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 ' Returns whatever the field holds, including Nothing, because the getter makes no
                 ' check. DataColumn is a reference type, so every caller gets the same live
-                ' column. Changing bridator DataType, AllowDBNull or Expression changes the table for
+                ' column. Changing its DataType, AllowDBNull or Expression changes the table for
                 ' everyone.
                 Return Me.dcImpIndirEsPrec
             End Get
@@ -50,7 +50,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         End Property
         ''' <summary>
         ''' Assigning a row value through a column converts it to that column's DataType. If the
-        ''' value cannot be converted, an exception is thrown and the row keeps bridator old value.
+        ''' value cannot be converted, an exception is thrown and the row keeps its old value.
         ''' </summary>
         Public ReadOnly Property SterilCoopDimColumn() As DataColumn
             Get
@@ -168,7 +168,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' Bridator suffix 10 does not match the 12 pair it is listed between. Nothing in this accessor
+        ''' Its suffix 10 does not match the 12 pair it is listed between. Nothing in this accessor
         ''' ties it to either pair, so treat the neighbouring properties as unrelated.
         ''' </summary>
         Public ReadOnly Property FlagIrapVirtuale10Column() As DataColumn
@@ -282,7 +282,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' VarDimCod24 is listed on bridator own, followed directly by the 25 pair.
+        ''' VarDimCod24 is listed on its own, followed directly by the 25 pair.
         ''' </summary>
         Public ReadOnly Property VarDimCod24Column() As DataColumn
             Get
@@ -365,7 +365,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' FlagIrapCod33 is listed between VarDimCod33 and VarDimVal33. Bridator place in the listing
+        ''' FlagIrapCod33 is listed between VarDimCod33 and VarDimVal33. Its place in the listing
         ''' carries no link to the pair.
         ''' </summary>
         Public ReadOnly Property FlagIrapCod33Column() As DataColumn
@@ -414,7 +414,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' FlagVarDimVal41 is listed between VarDimCod41 and VarDimVal41. Bridator place in the listing
+        ''' FlagVarDimVal41 is listed between VarDimCod41 and VarDimVal41. Its place in the listing
         ''' carries no link to the pair.
         ''' </summary>
         Public ReadOnly Property FlagVarDimVal41Column() As DataColumn

@@ -34,7 +34,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         If (strSchema IsNot Nothing) Then
             Dim dsTemp As DataSet = New DataSet()
             dsTemp.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' A table missing from the stored schema is skipped. Bridator field and accessor then stay
+            ' A table missing from the stored schema is skipped. Its field and accessor then stay
             ' Nothing after InitVars.
             If (Not (dsTemp.Tables("IMP_001")) Is Nothing) Then
                 ' The table-copy constructor takes only the name and no columns. The columns
@@ -124,12 +124,12 @@ Partial Public Class dsTraIMP_Dichiarazione
         fkc = New ForeignKeyConstraint("IMP_001IMP_044", New DataColumn() {dtIMP_001.KeyDicColumn, dtIMP_001.Sys_NumArcColumn}, New DataColumn() {dtIMP_044.ChiavePadreColumn, dtIMP_044.Sys_NumArcColumn})
         Me.dtIMP_044.Constraints.Add(fkc)
         ' With AcceptRejectRule.None, AcceptChanges or RejectChanges on an IMP_001 row is not
-        ' pushed down to bridator children.
+        ' pushed down to its children.
         fkc.AcceptRejectRule = System.Data.AcceptRejectRule.None
-        ' Deleting an IMP_001 row deletes bridator IMP_044, IMP_072 and IMP_088 rows. Through IMP_072,
+        ' Deleting an IMP_001 row deletes its IMP_044, IMP_072 and IMP_088 rows. Through IMP_072,
         ' it also deletes their IMP_280 rows.
         fkc.DeleteRule = System.Data.Rule.Cascade
-        ' Changing KeyDic or Sys_NumArc on a parent rewrites ChiavePadre or Sys_NumArc in bridator
+        ' Changing KeyDic or Sys_NumArc on a parent rewrites ChiavePadre or Sys_NumArc in its
         ' children instead of failing.
         fkc.UpdateRule = System.Data.Rule.Cascade
         ' The relation has the same name and columns as the constraint above. Adding it reuses
@@ -150,7 +150,7 @@ Partial Public Class dsTraIMP_Dichiarazione
         fkc.UpdateRule = System.Data.Rule.Cascade
         Me.drlIMP_001IMP_088 = New DataRelation("IMP_001IMP_088", New DataColumn() {dtIMP_001.KeyDicColumn, dtIMP_001.Sys_NumArcColumn}, New DataColumn() {dtIMP_088.ChiavePadreColumn, dtIMP_088.Sys_NumArcColumn})
         MyBase.Relations.Add(Me.drlIMP_001IMP_088)
-        ' IMP_280 hangs off IMP_072, not off IMP_001. Bridator key has three parts: ChiavePadreDic
+        ' IMP_280 hangs off IMP_072, not off IMP_001. Its key has three parts: ChiavePadreDic
         ' matches ChiavePadre, ChiavePadreCustom matches ChiaveCustom, and Sys_NumArc must match.
         ' So ChiavePadre, ChiaveCustom and Sys_NumArc become unique together in IMP_072.
         fkc = New ForeignKeyConstraint("IMP_072IMP_280", New DataColumn() {dtIMP_072.ChiavePadreColumn, dtIMP_072.ChiaveCustomColumn, dtIMP_072.Sys_NumArcColumn}, New DataColumn() {dtIMP_280.ChiavePadreDicColumn, dtIMP_280.ChiavePadreCustomColumn, dtIMP_280.Sys_NumArcColumn})

@@ -383,7 +383,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The owning table is cached once here from Me.Table. Every property below reads bridator
+            ' The owning table is cached once here from Me.Table. Every property below reads its
             ' column through this field, so the row always uses the column objects of the table
             ' that built it.
             Me.dtIVA_011 = CType(Me.Table, _IVA_011DataTable)
@@ -526,7 +526,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' This is a read-only overload keyed by bridator argument. It reads the same column as A1Cred
+        ''' This is a read-only overload keyed by its argument. It reads the same column as A1Cred
         ''' and only forwards bolNegative to GetFieldlong, so it has no setter.
         ''' </summary>
         Public ReadOnly Property A1Cred(ByVal bolNegative As Boolean) As Long

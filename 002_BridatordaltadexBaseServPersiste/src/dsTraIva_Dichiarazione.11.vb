@@ -68,7 +68,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Visual Basic tells this overload apart from the settable one by bridator Boolean argument.
+        ''' Visual Basic tells this overload apart from the settable one by its Boolean argument.
         ''' Because it is ReadOnly, an assignment such as A12Imp(True) = x does not compile, and
         ''' values are always written through the parameterless property.
         ''' </summary>
@@ -331,7 +331,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' Ac1_ImmA10 reads bridator own column, not A10. A10 is a Short with no flagged read, while
+        ''' Ac1_ImmA10 reads its own column, not A10. A10 is a Short with no flagged read, while
         ''' this is a Long with a flagged overload.
         ''' </summary>
         Public Property Ac1_ImmA10() As Long

@@ -284,7 +284,7 @@ Partial Public Class dsTraIva_Dichiarazione
         Private dcChkLst_VINec As System.Data.DataColumn
         ''' <summary>
         ''' DatVarFornTmp and OraVarFornTmp sit just before the FornTemp triple. The Forn triple
-        ''' that follows has bridator own DatVarForn/OraVarForn pair, declared further down.
+        ''' that follows has its own DatVarForn/OraVarForn pair, declared further down.
         ''' </summary>
         Private dcDatVarFornTmp As System.Data.DataColumn
         Private dcOraVarFornTmp As System.Data.DataColumn
@@ -472,7 +472,7 @@ Partial Public Class dsTraIva_Dichiarazione
         Private dcDatVarRic26PR As System.Data.DataColumn
         Private dcOraVarRic26PR As System.Data.DataColumn
         ''' <summary>
-        ''' Ric26PR and Perd follow the usual Yes/No/UnNec layout, each paired with bridator own
+        ''' Ric26PR and Perd follow the usual Yes/No/UnNec layout, each paired with its own
         ''' DatVar/OraVar columns.
         ''' </summary>
         Private dcChkLst_Ric26PRYes As System.Data.DataColumn
@@ -561,7 +561,7 @@ Partial Public Class dsTraIva_Dichiarazione
         Private dcChkLst_SpecOleoUnNec As System.Data.DataColumn
         Private dcConsideraVersato As System.Data.DataColumn
         ''' <summary>
-        ''' Archive state is kept twice, once for ModIva and once for ModIva26PR. Each copy has bridator
+        ''' Archive state is kept twice, once for ModIva and once for ModIva26PR. Each copy has its
         ''' own DatVar/OraVar/SiglaOp set, and the Pubblica/Notifica flags are split the same way.
         ''' An update to one copy does not touch the other.
         ''' </summary>
@@ -611,7 +611,7 @@ Partial Public Class dsTraIva_Dichiarazione
         ''' This constructor takes only TableName from the given table, so the new table gets that
         ''' name, not necessarily IVA_088. It does not call InitClass, so none of the dc fields are
         ''' assigned here, and this code copies no columns or rows from the argument. The argument
-        ''' must not be Nothing, because bridator TableName is read first.
+        ''' must not be Nothing, because its TableName is read first.
         ''' </summary>
         Friend Sub New(ByVal table As System.Data.DataTable)
             MyBase.New(table.TableName)

@@ -101,7 +101,7 @@ Partial Public Class dsTraIva_Dichiarazione
             
             ' The Rich, Comp and Stp series use the same section suffixes: A, A_S3A, C, D, E,
             ' F, F_S1, F_S2, F_S6 and so on. Corresponding columns differ only in their
-            ' prefix. RichQ sits much later in the table, so Q is not next to bridator neighbours
+            ' prefix. RichQ sits much later in the table, so Q is not next to its neighbours
             ' by ordinal.
             Me.dcRichA = New System.Data.DataColumn("RichA", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcRichA.MaxLength = 1 
@@ -183,7 +183,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcRichW.MaxLength = 1 
             Me.Columns.Add(Me.dcRichW)
             
-            ' RichComp is one character like bridator neighbours. Bridator suffix, Comp, matches the
+            ' RichComp is one character like its neighbours. Its suffix, Comp, matches the
             ' Comp series prefix, which gives the name CompComp at the matching place in that
             ' series.
             Me.dcRichComp = New System.Data.DataColumn("RichComp", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -489,7 +489,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcDisplaySt.MaxLength = 18 
             Me.Columns.Add(Me.dcDisplaySt)
             
-            ' DatVarOmn takes 8 characters. Bridator partner OraVarOmn is added much later, so the
+            ' DatVarOmn takes 8 characters. Its partner OraVarOmn is added much later, so the
             ' pair is not adjacent by ordinal.
             Me.dcDatVarOmn = New System.Data.DataColumn("DatVarOmn", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatVarOmn.MaxLength = 8 
@@ -992,7 +992,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcChkLst_TrasfUnNec.MaxLength = 1 
             Me.Columns.Add(Me.dcChkLst_TrasfUnNec)
             
-            ' ChkLst_RicTrasfYes has bridator own date and time columns, DatVarRicTrasfYes and
+            ' ChkLst_RicTrasfYes has its own date and time columns, DatVarRicTrasfYes and
             ' OraVarRicTrasfYes, added much later. Setting the answer does not update them.
             Me.dcChkLst_RicTrasfYes = New System.Data.DataColumn("ChkLst_RicTrasfYes", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLst_RicTrasfYes.MaxLength = 1 
@@ -1374,7 +1374,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.Columns.Add(Me.dcChkLstA_CredIvaNo)
             
             ' This name ends in "Ye", not "Yes", and is 20 characters long. Name lookups must
-            ' use this exact spelling. Bridator partner is ChkLst_SoleFattureNo.
+            ' use this exact spelling. Its partner is ChkLst_SoleFattureNo.
             Me.dcChkLst_SoleFattureYe = New System.Data.DataColumn("ChkLst_SoleFattureYe", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLst_SoleFattureYe.MaxLength = 1 
             Me.Columns.Add(Me.dcChkLst_SoleFattureYe)
@@ -1462,7 +1462,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcChkLstB_ImponVENo.MaxLength = 1 
             Me.Columns.Add(Me.dcChkLstB_ImponVENo)
             
-            ' This name ends in "Y" and bridator partner ends in "N", not "Yes" and "No". Code that
+            ' This name ends in "Y" and its partner ends in "N", not "Yes" and "No". Code that
             ' appends the usual suffixes misses both columns.
             Me.dcChkLstB_ImpCorrettiY = New System.Data.DataColumn("ChkLstB_ImpCorrettiY", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLstB_ImpCorrettiY.MaxLength = 1 
@@ -1480,7 +1480,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcChkLstB_ImponVFNo.MaxLength = 1 
             Me.Columns.Add(Me.dcChkLstB_ImponVFNo)
             
-            ' This name ends in "Ye" and bridator partner in "No". Name lookups must use these
+            ' This name ends in "Ye" and its partner in "No". Name lookups must use these
             ' exact spellings.
             Me.dcChkLstB_IvaCorrispYe = New System.Data.DataColumn("ChkLstB_IvaCorrispYe", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcChkLstB_IvaCorrispYe.MaxLength = 1 
@@ -1997,7 +1997,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.Columns.Add(Me.dcOraVarISA)
             
             ' RichQ, CompQ, Comp_VQ, NumVQ, StpQ and StatoMessaggiVQ sit together here, away
-            ' from their series. Each still follows bridator series' type and width.
+            ' from their series. Each still follows its series' type and width.
             Me.dcRichQ = New System.Data.DataColumn("RichQ", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcRichQ.MaxLength = 1 
             Me.Columns.Add(Me.dcRichQ)
@@ -2153,7 +2153,7 @@ Partial Public Class dsTraIva_Dichiarazione
             ' accepted.
             Me.dcSys_Identity.AllowDBNull = false 
             Me.dcSys_Identity.AutoIncrement = true 
-            ' With seed 1 and step 1, each table instance counts on bridator own. Two separate
+            ' With seed 1 and step 1, each table instance counts on its own. Two separate
             ' instances both hand out 1 to their first new row.
             Me.dcSys_Identity.AutoIncrementSeed = 1 
             Me.dcSys_Identity.AutoIncrementStep = 1 

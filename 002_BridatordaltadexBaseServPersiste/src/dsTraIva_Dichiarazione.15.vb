@@ -9,7 +9,7 @@ Partial Public Class dsTraIva_Dichiarazione
         ''' Each property returns the matching dc field, so callers can index rows by column object
         ''' rather than by name string. The property names follow the field names exactly, including
         ''' shortened forms such as ChkLst_SoleFattureYe and ChkLstB_ImpCorrettiY. Renaming a field
-        ''' without renaming bridator property breaks callers that index by these properties.
+        ''' without renaming its property breaks callers that index by these properties.
         ''' </summary>
         Public ReadOnly Property ChkLst_Altro03NoColumn() As DataColumn
             Get
@@ -163,8 +163,8 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         ''' <summary>
         ''' The date and time of a change are stored in separate columns, here DatVarF24 and
-        ''' OraVarF24. Nothing in this table keeps a date and bridator time in step, so code that stamps
-        ''' one column should stamp bridator partner in the same step.
+        ''' OraVarF24. Nothing in this table keeps a date and its time in step, so code that stamps
+        ''' one column should stamp its partner in the same step.
         ''' </summary>
         Public ReadOnly Property DatVarF24Column() As DataColumn
             Get
@@ -585,7 +585,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         ''' <summary>
         ''' Control, print and archiving stamps each come as a date, a time and a SiglaOp column.
-        ''' For archiving, the 26PR variant has bridator own trio, separate from the plain one.
+        ''' For archiving, the 26PR variant has its own trio, separate from the plain one.
         ''' </summary>
         Public ReadOnly Property DatCtrlColumn() As DataColumn
             Get
@@ -1129,7 +1129,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         ''' <summary>
         ''' The archive and publication states come as two parallel sets, one plain and one with the
-        ''' 26PR suffix. Each set has bridator own state, notification and date, time and SiglaOp
+        ''' 26PR suffix. Each set has its own state, notification and date, time and SiglaOp
         ''' columns, and they are not tied to each other here.
         ''' </summary>
         Public ReadOnly Property StatoArchModIvaColumn() As DataColumn
@@ -1224,7 +1224,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' DataRowCollection.Count includes rows marked Deleted until AcceptChanges runs. A row
-        ''' deleted with Delete is still counted, and reading bridator fields through Item throws
+        ''' deleted with Delete is still counted, and reading its fields through Item throws
         ''' DeletedRowInaccessibleException.
         ''' </summary>
         Public ReadOnly Property Count() As Integer

@@ -5,7 +5,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' All properties share one shape. The getter and the setter each name the same column
-        ''' twice: once for the indexer and once for bridator ColumnName. When adding or copying a
+        ''' twice: once for the indexer and once for its ColumnName. When adding or copying a
         ''' property, change all four references together. A mismatch would let the getter read one
         ''' column while the setter writes another. Nothing would fail to compile, since every
         ''' column is a DataColumn and every value is a String.
@@ -14,7 +14,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 ' The current cell value is passed as an Object, so it can be DBNull when the box
                 ' has never been filled. Turning it into a String is left entirely to
-                ' GetFieldString; the property adds no handling of bridator own.
+                ' GetFieldString; the property adds no handling of its own.
                 Return GetFieldString(Me(dtIVA_088.CompAColumn), dtIVA_088.CompAColumn.ColumnName)
             End Get
             Set(value As String)
@@ -114,7 +114,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         ''' <summary>
         ''' CompVM and Comp_VM further down use different column properties of the table. They are
-        ''' separate boxes, not aliases, so map each one on bridator own when loading or exporting.
+        ''' separate boxes, not aliases, so map each one on its own when loading or exporting.
         ''' </summary>
         Public Property CompVM As String
             Get
@@ -293,7 +293,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Property order has no effect on storage. Each accessor finds bridator column through the
+        ''' Property order has no effect on storage. Each accessor finds its column through the
         ''' table's column property, not by position, so Comp_VL after Comp_VN is harmless.
         ''' Inserting or reordering properties does not shift any stored value.
         ''' </summary>

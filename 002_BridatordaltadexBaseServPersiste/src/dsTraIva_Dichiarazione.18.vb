@@ -16,12 +16,12 @@ Partial Public Class dsTraIva_Dichiarazione
         ''' <summary>
         ''' All properties follow one shape. The getter hands the raw cell value and the column name
         ''' to a base-class converter. The setter hands the current cell value, the new value and
-        ''' the column name to SetField. A new field needs the same shape with bridator matching column
+        ''' the column name to SetField. A new field needs the same shape with its matching column
         ''' from the table.
         ''' </summary>
         Public Property Comp_VS() As String
             Get
-                ' Indexing the row by column reads bridator current version, so on a row already marked
+                ' Indexing the row by column reads its current version, so on a row already marked
                 ' Deleted this raises DeletedRowInaccessibleException before the converter runs.
                 Return Me.GetFieldString(Me(Me.dtIVA_088.Comp_VSColumn), Me.dtIVA_088.Comp_VSColumn.ColumnName)
             End Get
@@ -178,7 +178,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' NumATot is stored in bridator own column; nothing in this class derives it from the other
+        ''' NumATot is stored in its own column; nothing in this class derives it from the other
         ''' counts.
         ''' </summary>
         Public Property NumATot() As Short

@@ -64,7 +64,7 @@ Partial Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each checklist document keeps bridator answers in separate columns: Yes, No and UnNec.
+        ''' Each checklist document keeps its answers in separate columns: Yes, No and UnNec.
         ''' Setting one of them never clears the others, so the row itself allows more than one
         ''' answer per document at the same time. Any rule that only one answer holds must be kept
         ''' by the callers.

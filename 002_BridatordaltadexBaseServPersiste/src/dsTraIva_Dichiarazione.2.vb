@@ -78,7 +78,7 @@ Inherits DataSetBase
         End Property
     
         ''' <summary>
-        ''' TipoDich is the only Short column here whose setter filters bridator input. The Get side
+        ''' TipoDich is the only Short column here whose setter filters its input. The Get side
         ''' applies no such check, so a value outside 0 to 5 already in the row is returned as is.
         ''' </summary>
         Public Property TipoDich() As Short
@@ -90,7 +90,7 @@ Inherits DataSetBase
                 ' list. A Short renders only as digits with an optional leading minus, so 0
                 ' through 5 match, while 6, 10 or -1 never occur in the list and are refused.
                 If ("0|1|2|3|4|5".Contains(value.tostring) = False) Then
-                ' A refused value is not written and no exception is raised. The row keeps bridator
+                ' A refused value is not written and no exception is raised. The row keeps its
                 ' previous TipoDich, and the caller regains control only after the modal message
                 ' box naming the value and the column is dismissed.
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoDich della tabella IVA_001", value.ToString))

@@ -8,19 +8,19 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' The supplier checks come in two groups, FornTemp and Forn. Each group has three separate
-        ''' answer columns: Yes, No and UnNec. Each answer is bridator own string column, so setting one
+        ''' answer columns: Yes, No and UnNec. Each answer is its own string column, so setting one
         ''' never clears the other two. Keeping a single answer marked per group is left to the
         ''' caller.
         ''' </summary>
         Public Property ChkLst_FornTempYes() As String
             Get
-                ' The column object picks the cell, and bridator ColumnName goes to the helper as a
+                ' The column object picks the cell, and its ColumnName goes to the helper as a
                 ' separate argument. Both arguments must name the same column, and so must the
                 ' matching setter, or reads and writes will land on different fields.
                 Return GetFieldString(Me(dtIVA_088.ChkLst_FornTempYesColumn), dtIVA_088.ChkLst_FornTempYesColumn.ColumnName)
             End Get
             Set(value As String)
-                ' The setter also passes both the column and bridator name. When a property block is
+                ' The setter also passes both the column and its name. When a property block is
                 ' copied to add a field, all four column references in it have to be changed
                 ' together.
                 SetField(Me(dtIVA_088.ChkLst_FornTempYesColumn), value, dtIVA_088.ChkLst_FornTempYesColumn.ColumnName)
@@ -78,7 +78,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Custom items are numbered 01 to 07 in the column names. Cod holds the item code, Dex
-        ''' holds bridator description, and the answer columns follow. Each property dereferences a
+        ''' holds its description, and the answer columns follow. Each property dereferences a
         ''' matching ...Column member of _IVA_088DataTable. Adding an item therefore needs those
         ''' columns on the table as well as the properties here.
         ''' </summary>

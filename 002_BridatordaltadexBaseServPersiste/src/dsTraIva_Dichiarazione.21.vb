@@ -8,7 +8,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Each answer is held as two separate string columns, one for yes and one for no. Each
-        ''' setter writes only bridator own column, so setting one side leaves bridator partner unchanged, and
+        ''' setter writes only its own column, so setting one side leaves its partner unchanged, and
         ''' nothing in this row stops both sides holding a value.
         ''' </summary>
         Public Property ChkLst_SoleFattureYe() As String
@@ -31,7 +31,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn)
                 SetField(Of String)(obj, value, Me.dtIVA_088.ChkLst_SoleFattureYeColumn.ColumnName)
                 ' This indexer write is what stores the answer. If SetField throws, this line is
-                ' never reached and the column keeps bridator previous value.
+                ' never reached and the column keeps its previous value.
                 Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn) = obj
             End Set
         End Property
@@ -132,7 +132,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Set(ByVal value As Long)
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_IvaDovColumn)
                 ' There is no setter that takes bolNegative. This one write path serves both
-                ' getter overloads, and SetField is called with Long as bridator type argument.
+                ' getter overloads, and SetField is called with Long as its type argument.
                 SetField(Of Long)(obj, value, Me.dtIVA_088.ChkLstB_IvaDovColumn.ColumnName)
                 Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
             End Set

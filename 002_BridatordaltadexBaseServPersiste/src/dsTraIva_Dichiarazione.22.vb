@@ -38,7 +38,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' after this call.
                 Me.SetField(o, value, column.ColumnName)
                 ' This is the only line that changes the row. If SetField throws, it is never
-                ' reached and the cell keeps bridator previous content. Any MaxLength on the column is
+                ' reached and the cell keeps its previous content. Any MaxLength on the column is
                 ' enforced by ADO.NET here, and an over-long string throws.
                 Me(column) = o
             End Set
@@ -147,7 +147,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Each of the Stp properties maps to bridator own column. Setting one never changes another in
+        ''' Each of the Stp properties maps to its own column. Setting one never changes another in
         ''' this class.
         ''' </summary>
         Public Property StpA() As String
@@ -451,7 +451,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Date and time sit in separate properties, each set on bridator own. Nothing here keeps the
+        ''' Date and time sit in separate properties, each set on its own. Nothing here keeps the
         ''' pair in step, so a caller that updates one must update the other itself.
         ''' </summary>
         Public Property DatVarForn() As String

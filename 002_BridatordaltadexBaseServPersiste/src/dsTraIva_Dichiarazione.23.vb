@@ -12,7 +12,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Messaggi26 and TipoCont are the only Short properties here and go through GetFieldShort;
-        ''' every other property uses GetFieldString. Keep a property's declared type and bridator helper
+        ''' every other property uses GetFieldString. Keep a property's declared type and its helper
         ''' in step. Under Option Strict Off a mismatch still compiles and only fails as a
         ''' conversion error at run time.
         ''' </summary>
@@ -38,7 +38,7 @@ Partial Public Class dsTraIva_Dichiarazione
         ''' <summary>
         ''' Change dates and times are kept as separate String columns, not as one Date. Nothing in
         ''' this class parses or validates them, so their format is whatever the caller writes. The
-        ''' date and bridator time can also be updated independently.
+        ''' date and its time can also be updated independently.
         ''' </summary>
         Public Property DatVarRicTrasfYes() As String
             Get
@@ -323,7 +323,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Same date and time pair layout as DatVarRicTrasfYes and OraVarRicTrasfYes, with each
-        ''' half written on bridator own.
+        ''' half written on its own.
         ''' </summary>
         Public Property DatVarRic26PR() As String
             Get
@@ -505,7 +505,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The surname is stored on bridator own, and nothing here ties it to CodFisInt. Changing one
+        ''' The surname is stored on its own, and nothing here ties it to CodFisInt. Changing one
         ''' does not update or clear the other.
         ''' </summary>
         Public Property CognomeInt() As String

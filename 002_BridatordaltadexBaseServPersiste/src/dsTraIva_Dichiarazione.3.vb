@@ -6,7 +6,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Each property maps to exactly one column of the table and adds no logic beyond the
-        ''' helper calls. A new column needs both bridator Column member on the table and a property here
+        ''' helper calls. A new column needs both its Column member on the table and a property here
         ''' built from the same two calls.
         ''' </summary>
         Public Property ProNas() As String
@@ -22,7 +22,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Set(ByVal Value As String)
                 ' The setter passes the cell's current value along with the new one. The write
                 ' itself, and any handling of Nothing, happens only inside SetField, so this row
-                ' adds no check of bridator own on what is stored.
+                ' adds no check of its own on what is stored.
                 MyBase.SetField(Me(Me.dtIVA_001.ProNasColumn), Value, Me.dtIVA_001.ProNasColumn.ColumnName)
             End Set
         End Property

@@ -239,7 +239,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' This is a plain String, so neither bridator length nor bridator content is checked at this layer.
+        ''' This is a plain String, so neither its length nor its content is checked at this layer.
         ''' </summary>
         Public Property CodFisInc() As String
             Get

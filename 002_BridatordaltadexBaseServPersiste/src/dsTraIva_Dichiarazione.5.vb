@@ -20,7 +20,7 @@ Partial Public Class dsTraIva_Dichiarazione
 #Region "Properties"
 
         ''' <summary>
-        ''' Each accessor names bridator column twice: once as the Item index and once through
+        ''' Each accessor names its column twice: once as the Item index and once through
         ''' ColumnName. Both must refer to the same column. If a copy-and-paste edit changes only
         ''' one of them, the accessor reads or writes one cell while handing the helper another
         ''' column's name.
@@ -228,7 +228,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The postal code is kept as text, so a value like "00100" keeps bridator leading zeros; stored
+        ''' The postal code is kept as text, so a value like "00100" keeps its leading zeros; stored
         ''' as a number it would become 100.
         ''' </summary>
         Public Property CapResInc2() As String

@@ -104,7 +104,7 @@ Partial Public Class dsTraIva_Dichiarazione
 #Region "Inc4"
 
         ''' <summary>
-        ''' Each group repeats the same columns with bridator own suffix, and each property names bridator
+        ''' Each group repeats the same columns with its own suffix, and each property names its
         ''' column four times. When copying a block for another group, every reference must change
         ''' along with the property name. A leftover reference from another group compiles and
         ''' silently reads or writes that group's field.
@@ -141,7 +141,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The time of change is kept in a separate String column from bridator date. Callers that need
+        ''' The time of change is kept in a separate String column from its date. Callers that need
         ''' a point in time have to combine the two themselves.
         ''' </summary>
         Public Property OraVarCarInc4() As String

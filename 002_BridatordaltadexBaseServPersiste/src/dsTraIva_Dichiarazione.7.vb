@@ -162,7 +162,7 @@ Partial Public Class dsTraIva_Dichiarazione
         End Property
         ''' <summary>
         ''' The three StatoTelDichIva properties are separate Short columns: the plain one, the 26
-        ''' one and the 74 one. Each reads and writes only bridator own column.
+        ''' one and the 74 one. Each reads and writes only its own column.
         ''' </summary>
         Public Property StatoTelDichIva() As Short
             Get
@@ -229,7 +229,7 @@ Partial Public Class dsTraIva_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' The only Integer field in this row type, read through GetFieldInt. Bridator column type must
+        ''' The only Integer field in this row type, read through GetFieldInt. Its column type must
         ''' stay an integer type to match.
         ''' </summary>
         Public Property Sys_Identity() As Integer

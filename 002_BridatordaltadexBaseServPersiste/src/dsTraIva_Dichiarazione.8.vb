@@ -71,7 +71,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcCasiPart = MyBase.Columns("CasiPart")
             ' Ac1, Ac2 and Ac3 are bound with the same suffix set: GG, Beni, ImmA10, ImmAb, Imm,
             ' Altre, Ricavi, IncRim, Prov, Comuni and, further down, Art8bis. A column added to
-            ' one group needs bridator own field and lookup here for every other group that should
+            ' one group needs its own field and lookup here for every other group that should
             ' carry it.
             Me.dcAc1_GG = MyBase.Columns("Ac1_GG")
             Me.dcAc1_Beni = MyBase.Columns("Ac1_Beni")
@@ -127,14 +127,14 @@ Partial Public Class dsTraIva_Dichiarazione
             Me.dcNoAdeg = MyBase.Columns("NoAdeg")
             Me.dcNoAdegIPerPrec = MyBase.Columns("NoAdegIPerPrec")
             ' The NoAdeg, VolAff and RicPres names use the same IPerPrec and IIPerPrec endings.
-            ' Each is a separate column and needs bridator own lookup; nothing here derives one from
+            ' Each is a separate column and needs its own lookup; nothing here derives one from
             ' another.
             Me.dcNoAdegIIPerPrec = MyBase.Columns("NoAdegIIPerPrec")
             Me.dcVolAffPerCorr = MyBase.Columns("VolAffPerCorr")
             Me.dcVolAffIPerPrec = MyBase.Columns("VolAffIPerPrec")
             Me.dcVolAffIIPerPrec = MyBase.Columns("VolAffIIPerPrec")
             Me.dcRipSezVer = MyBase.Columns("RipSezVer")
-            ' Flag_VolAffPerCorr and VolAffPerCorr are distinct columns, each bound by bridator own
+            ' Flag_VolAffPerCorr and VolAffPerCorr are distinct columns, each bound by its own
             ' name.
             Me.dcFlag_VolAffPerCorr = MyBase.Columns("Flag_VolAffPerCorr")
             Me.dcF24_Studi = MyBase.Columns("F24_Studi")

@@ -18,7 +18,7 @@ Partial Public Class dsTraIva_Dichiarazione
             dcFLAG = New System.Data.DataColumn("FLAG", GetType(String), Nothing, System.Data.MappingType.Element)
             ' MaxLength limits only string columns. Assigning a longer string raises an
             ' ArgumentException instead of truncating it. Element mapping writes the column as
-            ' bridator own child element of the row in XML.
+            ' its own child element of the row in XML.
             dcFLAG.MaxLength = 1
             MyBase.Columns.Add(dcFLAG)
             dcDatVar = New System.Data.DataColumn("DatVar", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -335,7 +335,7 @@ Partial Public Class dsTraIva_Dichiarazione
             dcMed_Art8bis = New System.Data.DataColumn("Med_Art8bis", GetType(Long), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcMed_Art8bis)
             ' Passing True makes these three columns the table's primary key, so Rows.Find
-            ' takes bridator values in this order: ChiavePadre, ChiaveCustom, Sys_NumArc. A primary
+            ' takes its values in this order: ChiavePadre, ChiaveCustom, Sys_NumArc. A primary
             ' key also sets AllowDBNull to False on all three columns, so every part must be
             ' filled before a row is added. While constraints are enforced, adding a row or
             ' editing a row into a combination that already exists raises ConstraintException.
@@ -349,7 +349,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Each Column property returns the same DataColumn instance that sits in Columns.
-        ''' Changing bridator MaxLength, AllowDBNull or other settings therefore changes the table's
+        ''' Changing its MaxLength, AllowDBNull or other settings therefore changes the table's
         ''' schema, not a copy.
         ''' </summary>
         Public ReadOnly Property FLAGColumn() As System.Data.DataColumn

@@ -31,7 +31,7 @@ Public Partial Class dsTraIva_Dichiarazione
             Dim ds As New DataSet
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' Typed tables are added before Merge so the merge fills these same instances by name.
-            ' A table absent from the schema is skipped and bridator field stays Nothing.
+            ' A table absent from the schema is skipped and its field stays Nothing.
             If Not (ds.Tables("IVA_001") Is Nothing) Then Me.Tables.Add(New _IVA_001DataTable(ds.Tables("IVA_001")))
             If Not (ds.Tables("IVA_011") Is Nothing) Then Me.Tables.Add(New _IVA_011DataTable(ds.Tables("IVA_011")))
             If Not (ds.Tables("IVA_088") Is Nothing) Then Me.Tables.Add(New _IVA_088DataTable(ds.Tables("IVA_088")))
@@ -92,10 +92,10 @@ Public Partial Class dsTraIva_Dichiarazione
         fkc = New ForeignKeyConstraint("IVA_001IVA_011", New DataColumn() {_IVA_001.KeyDicColumn, _IVA_001.Sys_NumArcColumn}, New DataColumn() {_IVA_011.ChiavePadreColumn, _IVA_011.Sys_NumArcColumn})
         ' The constraint is added to the child table's collection.
         dtIVA_011.Constraints.Add(fkc)
-        ' AcceptChanges or RejectChanges on a parent row does not carry over to bridator child rows.
+        ' AcceptChanges or RejectChanges on a parent row does not carry over to its child rows.
         fkc.AcceptRejectRule = AcceptRejectRule.None
-        ' Deleting a parent row also deletes bridator matching child rows. Changing KeyDic or
-        ' Sys_NumArc on a parent rewrites the key in bridator child rows.
+        ' Deleting a parent row also deletes its matching child rows. Changing KeyDic or
+        ' Sys_NumArc on a parent rewrites the key in its child rows.
         fkc.DeleteRule = Rule.Cascade
         fkc.UpdateRule = Rule.Cascade
         ' The relation reuses the constraint's name and columns, and InitVars finds it by that
@@ -155,7 +155,7 @@ Public Partial Class dsTraIva_Dichiarazione
 
     ''' <summary>
     ''' The copy's fields are re-pointed at the copy's own tables and relations. Without InitVars,
-    ''' the typed properties of the clone would not return bridator tables.
+    ''' the typed properties of the clone would not return its tables.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim cln As dsTraIva_Dichiarazione = CType(MyBase.Clone(), dsTraIva_Dichiarazione)

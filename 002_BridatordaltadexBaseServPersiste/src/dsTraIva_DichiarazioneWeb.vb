@@ -33,7 +33,7 @@ Partial Public Class dsTraIva_Dichiarazione
 
         ''' <summary>
         ''' Each checklist item is stored as a triple of separate text columns, Yes, No and UnNec.
-        ''' Each setter writes only bridator own column, so nothing in this row keeps the three answers
+        ''' Each setter writes only its own column, so nothing in this row keeps the three answers
         ''' of one item exclusive. A caller that sets Yes must clear No and UnNec itself if only one
         ''' of them may hold.
         ''' </summary>

@@ -27,7 +27,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 ' False is hard-coded here rather than forwarded. Changing it alters every
                 ' caller of the parameterless form, while the indexed overload keeps honouring
-                ' bridator argument.
+                ' its argument.
                 Return Me.GetFieldlong(Me(Me.dtF24_003.Filler004Column), Me.dtF24_003.Filler004Column.ColumnName, False)
             End Get
             Set(ByVal value As Long)
@@ -383,7 +383,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' E_CreDisUni follows the same Decimal pair as E_CreTot. Bridator setter writes only
+        ''' E_CreDisUni follows the same Decimal pair as E_CreTot. Its setter writes only
         ''' through the parameterless form.
         ''' </summary>
         Public Property E_CreDisUni As Decimal

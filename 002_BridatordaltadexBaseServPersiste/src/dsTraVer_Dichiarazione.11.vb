@@ -22,7 +22,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Visual Basic lets a property be overloaded by bridator parameter list. This read-only form
+        ''' Visual Basic lets a property be overloaded by its parameter list. This read-only form
         ''' only adds the choice of bolNegative, and values are still written through the
         ''' parameterless setter.
         ''' </summary>

@@ -13,7 +13,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public ReadOnly Property E_AltCont(bolNegative As Boolean) As Decimal
             Get
-                ' The column object supplies both the cell and bridator name, so the name passed along
+                ' The column object supplies both the cell and its name, so the name passed along
                 ' always matches the cell being read.
                 Return GetFieldDec(Me.Item(Me.dtF24_003.E_AltContColumn), Me.dtF24_003.E_AltContColumn.ColumnName, bolNegative)
             End Get

@@ -11,7 +11,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property NumVerImpTel() As String
             Get
-                ' The DataColumn object selects the cell, and bridator ColumnName goes to the base
+                ' The DataColumn object selects the cell, and its ColumnName goes to the base
                 ' helper as a separate argument. Both come from the same column, so renaming a
                 ' column changes them together.
                 Return Me.GetFieldString(Me(Me.dtF24_003.NumVerImpTelColumn), Me.dtF24_003.NumVerImpTelColumn.ColumnName)

@@ -126,7 +126,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcTipoRavv = MyBase.Columns("TipoRavv")
             Me.dcFiller012 = MyBase.Columns("Filler012")
             ' Unlike the other filler columns, this name is lower-case. The string follows the
-            ' name the column was created with, not the spelling of bridator neighbours, so keep it as
+            ' name the column was created with, not the spelling of its neighbours, so keep it as
             ' it stands.
             Me.dcfiller013 = MyBase.Columns("filler013")
             Me.dcImpComDiv = MyBase.Columns("ImpComDiv")

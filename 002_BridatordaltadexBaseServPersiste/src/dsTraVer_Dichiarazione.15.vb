@@ -23,7 +23,7 @@ Partial Public Class dsTraVer_Dichiarazione
             ' MaxLength on a string column is enforced by ADO.NET when a value is stored: a longer
             ' string raises an ArgumentException rather than being truncated. With MaxLength 1,
             ' "S" is accepted and "SI" is rejected. The same rule applies to every string column
-            ' below, each with bridator own limit.
+            ' below, each with its own limit.
             Me.dcFLAG.MaxLength = 1
             ' Column ordinals follow the order of these Add calls. Inserting, removing or moving a
             ' block shifts the index of every later column, so any access by position changes with
@@ -67,7 +67,7 @@ Partial Public Class dsTraVer_Dichiarazione
             ' KeyAuto
             '
             Me.dcKeyAuto = New System.Data.DataColumn("KeyAuto", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            ' KeyAuto is flagged "PK" but has no AutoIncrement, so the table never generates bridator
+            ' KeyAuto is flagged "PK" but has no AutoIncrement, so the table never generates its
             ' value. A new row holds DBNull here until the caller sets it.
             Me.dcKeyAuto.ExtendedProperties.Add("PK", True)
             Me.Columns.Add(Me.dcKeyAuto)
@@ -1406,7 +1406,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcSys_NumArc = New System.Data.DataColumn("Sys_NumArc", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumArc.MaxLength = 3
             ' Sys_NumArc is one of the four columns in the unique constraint, even though it is
-            ' not flagged "PK". Bridator three-character limit applies to every row.
+            ' not flagged "PK". Its three-character limit applies to every row.
             Me.Columns.Add(Me.dcSys_NumArc)
 
             '
@@ -1565,7 +1565,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcCodIdCood = New System.Data.DataColumn("CodIdCood", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             ' This is the last column, and the constraint that follows must come after it. The
             ' constraint makes ChiavePadre, Sys_NumArc, Sys_Storico and Sys_Identity unique
-            ' together, and bridator True argument marks it as the table's primary key, so a second
+            ' together, and its True argument marks it as the table's primary key, so a second
             ' primary-key constraint would be rejected. Rows are compared on all four values at
             ' once: two rows with the same ChiavePadre, Sys_NumArc and Sys_Storico are allowed
             ' only if their Sys_Identity differs.

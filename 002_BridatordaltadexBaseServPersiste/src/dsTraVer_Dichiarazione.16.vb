@@ -1346,7 +1346,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 ' The row collection throws IndexOutOfRangeException for any index outside 0 to
                 ' Count - 1. The returned row may be in the Deleted state, in which case reading
-                ' bridator fields throws.
+                ' its fields throws.
                 Return CType(Me.Rows(index),_F24_005Row)
             End Get
         End Property
@@ -1365,13 +1365,13 @@ Partial Public Class dsTraVer_Dichiarazione
         
         Public Function New_F24_005Row() As _F24_005Row
             ' NewRow returns a detached row with column defaults filled in. Until Add_F24_005Row
-            ' is called it is not in Rows, not counted and not found by FindByKey. Bridator key fields
+            ' is called it is not in Rows, not counted and not found by FindByKey. Its key fields
             ' must be set before adding, or the constraint checks in Add fail.
             Return CType(Me.NewRow,_F24_005Row)
         End Function
         
         Public Sub Remove_F24_005Row(ByVal row As _F24_005Row)
-            ' Rows.Remove drops the row and bridator change state at once, the same as Delete followed
+            ' Rows.Remove drops the row and its change state at once, the same as Delete followed
             ' by AcceptChanges. A later adapter update therefore sees no deletion for it. Calling
             ' Delete on the row keeps the removal as a pending change instead.
             Me.Rows.Remove(row)
@@ -1425,7 +1425,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The builder has already attached the row to bridator table when the base constructor
+            ' The builder has already attached the row to its table when the base constructor
             ' returns, so Me.Table is set here. A DataRow never changes table, so this cached
             ' reference stays valid for the row's whole life. The constructor is Friend, so rows
             ' reach callers through NewRowFromBuilder rather than New.

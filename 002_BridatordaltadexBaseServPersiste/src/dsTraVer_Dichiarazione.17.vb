@@ -11,7 +11,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property KeyAuto() As Integer
             Get
-                ' The item and bridator column name are taken from the same column object, and the
+                ' The item and its column name are taken from the same column object, and the
                 ' helper receives both. When editing an accessor, change them together so they
                 ' never refer to different columns.
                 Return Me.GetFieldInt(Me.Item(dtF24_005.KeyAutoColumn), dtF24_005.KeyAutoColumn.ColumnName)
@@ -130,7 +130,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property PerIns() As String
             Get
-                ' PerIns is plain text. Bridator format is not checked here.
+                ' PerIns is plain text. Its format is not checked here.
                 Return Me.GetFieldString(Me.Item(dtF24_005.PerInsColumn), dtF24_005.PerInsColumn.ColumnName)
             End Get
             Set(ByVal Value As String)

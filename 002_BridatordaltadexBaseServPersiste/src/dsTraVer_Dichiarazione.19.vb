@@ -137,7 +137,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' Same getter, indexed getter and setter arrangement as IntDiv2015. The suffix is part
-        ''' of the column name, so each such column needs bridator own matching Column member on the
+        ''' of the column name, so each such column needs its own matching Column member on the
         ''' table.
         ''' </summary>
         Public Property [IntDiv2016]() As Decimal
@@ -298,7 +298,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Plain String column, not a Boolean. Whatever values mark bridator states are set by
+        ''' Plain String column, not a Boolean. Whatever values mark its states are set by
         ''' callers and are not checked here.
         ''' </summary>
         Public Property Frozen() As String

@@ -1167,10 +1167,10 @@ Partial Public Class dsTraVer_Dichiarazione
             ' FindByKey and Add_F24_001Row depend on, but copies no rows. The cast holds only
             ' as long as the clone is created as a _F24_001DataTable.
             Dim cln As _F24_001DataTable = CType(MyBase.Clone,_F24_001DataTable)
-            ' InitVars runs on the clone so that bridator cached column fields are bound to the
+            ' InitVars runs on the clone so that its cached column fields are bound to the
             ' clone's own Columns before it is returned. Every ...Column property, and every
             ' typed property of the clone's rows, reads through those fields. Skipping this
-            ' call would leave the clone's accessors out of step with bridator schema.
+            ' call would leave the clone's accessors out of step with its schema.
             cln.InitVars
             Return cln
         End Function
@@ -1236,7 +1236,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' different length, it throws ArgumentException. When no row matches it returns
         ''' Nothing, so callers must test the result before reading any property from it.
         ''' Whether case matters in the comparison follows the table's CaseSensitive property. A
-        ''' row marked Deleted can still be returned, and reading bridator fields then throws.
+        ''' row marked Deleted can still be returned, and reading its fields then throws.
         ''' </summary>
         Public Function FindByKey(ByVal KeyDic As String, ByVal Sys_NumArc As String, ByVal Sys_Storico As String) As _F24_001Row
             Return CType(Me.Rows.Find(New Object() {KeyDic, Sys_NumArc, Sys_Storico}),_F24_001Row)
@@ -1256,12 +1256,12 @@ Partial Public Class dsTraVer_Dichiarazione
         Private dtF24_001 As _F24_001DataTable
         
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
-            ' The base constructor attaches the row to bridator table through the builder. Me.Table
+            ' The base constructor attaches the row to its table through the builder. Me.Table
             ' is set only after this call, so the caching on the next line must follow it.
             MyBase.New(rb)
-            ' This caches the typed table once, so each property below reaches bridator column
+            ' This caches the typed table once, so each property below reaches its column
             ' without casting Me.Table on every access. The row reads and writes through this
-            ' table's column fields for bridator whole life.
+            ' table's column fields for its whole life.
             Me.dtF24_001 = CType(Me.Table,_F24_001DataTable)
         End Sub
         

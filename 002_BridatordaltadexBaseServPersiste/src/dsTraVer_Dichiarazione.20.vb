@@ -224,7 +224,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' IntDiv2020 follows the IntDiv2019 pattern on bridator own column. The plain getter passes
+        ''' IntDiv2020 follows the IntDiv2019 pattern on its own column. The plain getter passes
         ''' False to GetFieldDec.
         ''' </summary>
         Public Property IntDiv2020 As Decimal
@@ -258,7 +258,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' GiorniDiv2020 pairs by name with IntDiv2020, but each has bridator own column, and neither
+        ''' GiorniDiv2020 pairs by name with IntDiv2020, but each has its own column, and neither
         ''' property reads the other.
         ''' </summary>
         Public Property GiorniDiv2020 As Short
@@ -591,7 +591,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         
         ''' <summary>
-        ''' IntDiv2022 follows the IntDiv2019 pattern on bridator own column, with False passed by the
+        ''' IntDiv2022 follows the IntDiv2019 pattern on its own column, with False passed by the
         ''' plain getter.
         ''' </summary>
         Public Property IntDiv2022 As Decimal

@@ -375,7 +375,7 @@ Partial Public Class dsTraVer_Dichiarazione
       ProgramNs = "daltadex"
     End Sub
     ''' <summary>
-    ''' This constructor does not call InitClass and uses the argument only for bridator name. Columns
+    ''' This constructor does not call InitClass and uses the argument only for its name. Columns
     ''' must therefore come from elsewhere, and InitVars must run after they are added.
     ''' </summary>
     Friend Sub New(ByVal table As DataTable)
@@ -391,7 +391,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
     ''' <summary>
     ''' DataColumnCollection's name indexer returns Nothing for an unknown name. A misspelled or
-    ''' absent column therefore fails only later, when bridator field is first used. Run this once the
+    ''' absent column therefore fails only later, when its field is first used. Run this once the
     ''' columns exist, and again if the column set is rebuilt.
     ''' </summary>
     Friend Sub InitVars()

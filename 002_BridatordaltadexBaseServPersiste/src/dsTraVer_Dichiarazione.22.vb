@@ -104,7 +104,7 @@ Partial Public Class dsTraVer_Dichiarazione
             dcSys_Identity.AllowDBNull = False
             ' Sys_Identity is the part of the key that keeps rows apart when the other three
             ' key values repeat. New rows in this table instance get 1, 2, 3 and so on. A row
-            ' loaded with bridator own Sys_Identity keeps that value.
+            ' loaded with its own Sys_Identity keeps that value.
             dcSys_Identity.AutoIncrement = True
             dcSys_Identity.AutoIncrementSeed = 1
             dcSys_Identity.AutoIncrementStep = 1
@@ -114,7 +114,7 @@ Partial Public Class dsTraVer_Dichiarazione
             ' here before Add_F24_009Row, or the add raises NoNullAllowedException.
             dcSys_NumDic.AllowDBNull = False
             Me.Columns.Add(dcSys_NumDic)
-            ' This constraint is also the table's primary key, because bridator last argument is
+            ' This constraint is also the table's primary key, because its last argument is
             ' True. The enforced key is ChiavePadre, Sys_NumArc, Sys_Storico and Sys_Identity,
             ' in that order. FindByKey needs this key, and Rows.Add raises ConstraintException
             ' when another row already has the same four values.
@@ -316,7 +316,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Function
 
         Public Function New_F24_009Row() As _F24_009Row
-            ' The new row is detached and gets bridator Sys_Identity value at this point. Key and
+            ' The new row is detached and gets its Sys_Identity value at this point. Key and
             ' not-null rules are checked only when it is added.
             Return CType(NewRow(), _F24_009Row)
         End Function

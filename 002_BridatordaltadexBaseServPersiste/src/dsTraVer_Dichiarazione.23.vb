@@ -222,7 +222,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Private dcSegnoIL As System.Data.DataColumn
         Private dcSaldoIL As System.Data.DataColumn
         ''' <summary>
-        ''' EnteENP is declared once for the section, while each of the two ENP slots below has bridator
+        ''' EnteENP is declared once for the section, while each of the two ENP slots below has its
         ''' own seven columns.
         ''' </summary>
         Private dcEnteENP As System.Data.DataColumn
@@ -536,7 +536,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' values the base class uses when the records are saved.
         ''' </summary>
         Friend Sub New()
-            ' The name is a literal here. The constructor below takes bridator name from the table it
+            ' The name is a literal here. The constructor below takes its name from the table it
             ' is given, so tables built the two ways can carry different names.
             MyBase.New("F24_014")
             Me.InitClass()
@@ -555,7 +555,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Sub
 
         ''' <summary>
-        ''' Builds the table around an existing DataTable and takes bridator name from table.TableName.
+        ''' Builds the table around an existing DataTable and takes its name from table.TableName.
         ''' Passing Nothing raises NullReferenceException while the base constructor argument is
         ''' evaluated, before any setting is applied. This constructor does not call InitClass.
         ''' </summary>

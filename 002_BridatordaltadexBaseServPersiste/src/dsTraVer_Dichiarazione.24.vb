@@ -12,15 +12,15 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' Caches a DataColumn reference for every column of the table, so the rest of the class
-        ''' can reach a column through bridator field instead of looking it up by name each time. This
-        ''' has to run after the columns have been added to the collection. A field bound before bridator
+        ''' can reach a column through its field instead of looking it up by name each time. This
+        ''' has to run after the columns have been added to the collection. A field bound before its
         ''' column exists stays Nothing.
         ''' </summary>
         Friend Sub InitVars()
             ' Each name is looked up exactly as written. DataColumnCollection's string indexer
             ' returns Nothing for an unknown name rather than throwing. A misspelled or renamed
-            ' column therefore leaves bridator field Nothing here, and the error only surfaces later,
-            ' where that field is used. Renaming a column means changing the string on bridator line as
+            ' column therefore leaves its field Nothing here, and the error only surfaces later,
+            ' where that field is used. Renaming a column means changing the string on its line as
             ' well.
             Me.dcFLAG = MyBase.Columns("FLAG")
             ' Binding is by name, not by position. The order of these lines need not follow the

@@ -53,7 +53,7 @@ Partial Public Class dsTraVer_Dichiarazione
             MyBase.Columns.Add(dcFlagEdit)
 
             ' ChiavePadre is the first column of the unique constraint and the first value
-            ' Rows.Find expects. Unless CaseSensitive is set True on the table or bridator data set,
+            ' Rows.Find expects. Unless CaseSensitive is set True on the table or its data set,
             ' string values in the constraint are compared without regard to case. Values that
             ' differ only in letter case then collide.
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -482,7 +482,7 @@ Partial Public Class dsTraVer_Dichiarazione
             dcSaldoEF = New DataColumn("SaldoEF", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcSaldoEF)
 
-            ' Slots 5 to 8 continue the SZ numbering but not bridator layout. Each starts with EnteSZ
+            ' Slots 5 to 8 continue the SZ numbering but not its layout. Each starts with EnteSZ
             ' of 4 characters where slots 1 to 4 have RegSZ of 2. Each also adds four
             ' one-character flags and an Int16 NumImmSZ, for eleven columns per slot. Looking up
             ' RegSZ5 or EnteSZ1 by name returns Nothing, because neither column exists.
@@ -1250,7 +1250,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
             ' RateazACC1 to RateazACC7 go with the seven ACC slots but are added here, after
             ' VerChiuso and far from their slots. A slot's columns are therefore not contiguous by
-            ' ordinal. Reading a slot as a run of ordinals starting at EnteACC never reaches bridator
+            ' ordinal. Reading a slot as a run of ordinals starting at EnteACC never reaches its
             ' RateazACC.
             dcRateazACC1 = New DataColumn("RateazACC1", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcRateazACC1.MaxLength = 4
@@ -1337,7 +1337,7 @@ Partial Public Class dsTraVer_Dichiarazione
             dcRateazSemp01.MaxLength = 4
             MyBase.Columns.Add(dcRateazSemp01)
 
-            ' AnnoRifSemp01 is a 4-character string, so bridator values are stored and sorted as text.
+            ' AnnoRifSemp01 is a 4-character string, so its values are stored and sorted as text.
             dcAnnoRifSemp01 = New DataColumn("AnnoRifSemp01", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcAnnoRifSemp01.MaxLength = 4
             MyBase.Columns.Add(dcAnnoRifSemp01)
@@ -1739,7 +1739,7 @@ Partial Public Class dsTraVer_Dichiarazione
             dcCreditoSemp09 = New DataColumn("CreditoSemp09", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcCreditoSemp09)
 
-            ' Slot 10 is the last, and bridator suffix "10" has the same width as "01" to "09".
+            ' Slot 10 is the last, and its suffix "10" has the same width as "01" to "09".
             dcSezioneSemp10 = New DataColumn("SezioneSemp10", GetType(System.String), Nothing, System.Data.MappingType.Element)
             dcSezioneSemp10.MaxLength = 2
             MyBase.Columns.Add(dcSezioneSemp10)

@@ -9,9 +9,9 @@ Partial Public Class dsTraVer_Dichiarazione
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Every accessor in this class returns the column object held in bridator backing field. It
+        ''' Every accessor in this class returns the column object held in its backing field. It
         ''' returns the same instance on every call, so callers may cache it or compare it by
-        ''' reference. The property is ReadOnly, so the column cannot be replaced through it. Bridator
+        ''' reference. The property is ReadOnly, so the column cannot be replaced through it. Its
         ''' settings, such as ColumnName, DefaultValue or AllowDBNull, can still be changed by a
         ''' caller, and such a change affects every row of the table.
         ''' </summary>
@@ -759,7 +759,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' RavvSZ5, ImmVarSZ5, AccSZ5, SalSZ5 and NumImmSZ5 belong to this slot only. Each of SZ6
-        ''' to SZ8 has bridator own copy of the same five.
+        ''' to SZ8 has its own copy of the same five.
         ''' </summary>
         Public ReadOnly Property RavvSZ5Column() As System.Data.DataColumn
             Get
@@ -1167,7 +1167,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' EnteENP has no slot number and is shared by ENP1 and ENP2. Each ENP slot has bridator own
+        ''' EnteENP has no slot number and is shared by ENP1 and ENP2. Each ENP slot has its own
         ''' Sede, Caus, Pos, PerIni, PerFin, Deb and Cre.
         ''' </summary>
         Public ReadOnly Property EnteENPColumn() As System.Data.DataColumn
@@ -1289,7 +1289,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' Filler01 is placed apart from Filler02 to Filler19, which are grouped further down. It
-        ''' is still a column of bridator own like the others.
+        ''' is still a column of its own like the others.
         ''' </summary>
         Public ReadOnly Property Filler01Column() As System.Data.DataColumn
             Get
@@ -1767,7 +1767,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' PaeseIBAN is kept in bridator own column, apart from CodCIN and Cc.
+        ''' PaeseIBAN is kept in its own column, apart from CodCIN and Cc.
         ''' </summary>
         Public ReadOnly Property PaeseIBANColumn() As System.Data.DataColumn
             Get
@@ -1932,7 +1932,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' VerChiuso is an ordinary column like the rest. Nothing in these accessors stops a caller
-        ''' from writing other columns of a row whatever bridator value.
+        ''' from writing other columns of a row whatever its value.
         ''' </summary>
         Public ReadOnly Property VerChiusoColumn() As System.Data.DataColumn
             Get

@@ -1083,7 +1083,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 ' Valid indexes run from 0 to Count - 1; outside that range Rows throws
                 ' IndexOutOfRangeException. A row returned here may be in the Deleted state, and
-                ' reading bridator fields then throws DeletedRowInaccessibleException.
+                ' reading its fields then throws DeletedRowInaccessibleException.
                 Return CType(Me.Rows(index),_F24_014Row)
             End Get
         End Property
@@ -1094,7 +1094,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Dim cln As _F24_014DataTable = CType(MyBase.Clone,_F24_014DataTable)
             ' The copy is reinitialized before it is returned. The ...Column properties above only
             ' hand back the dc fields, so the copy needs those fields in place before any caller
-            ' uses bridator column properties.
+            ' uses its column properties.
             cln.InitVars
             Return cln
         End Function
@@ -1174,7 +1174,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table as bridator typed class so each property can reach bridator column
+            ' Caches the owning table as its typed class so each property can reach its column
             ' without a cast. Me.Table is only available once MyBase.New has run, so this line
             ' must stay after it. The cast assumes the builder came from an _F24_014DataTable.
             Me.dtF24_014 = CType(Me.Table,_F24_014DataTable)

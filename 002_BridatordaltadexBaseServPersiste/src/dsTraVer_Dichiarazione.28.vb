@@ -66,7 +66,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Visual Basic overloads the property by bridator parameter list. DebERA1 with no argument is
+        ''' Visual Basic overloads the property by its parameter list. DebERA1 with no argument is
         ''' the read-write value, while DebERA1(flag) is a read-only view of the same column. The
         ''' plain getter is this call with False. Both reads go through GetFieldDec with the same
         ''' column, so the sign handling lives in one place. Changing the column here but not in the

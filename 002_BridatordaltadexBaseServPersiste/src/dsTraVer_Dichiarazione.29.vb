@@ -135,7 +135,7 @@ Partial Public Class _F24_014Row
 		
 		''' <summary>
 		''' Payment lines are flat numbered column groups (Sede, Causale, Matri, PerIni, PerFin,
-		''' Deb, Cre), not a collection. Each suffix maps to bridator own columns. Adding a line means
+		''' Deb, Cre), not a collection. Each suffix maps to its own columns. Adding a line means
 		''' adding a matching column set to the table and a property group here.
 		''' </summary>
 		Public Property Sede1 As String

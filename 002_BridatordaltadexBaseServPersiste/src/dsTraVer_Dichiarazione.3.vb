@@ -7,8 +7,8 @@ Partial Public Class dsTraVer_Dichiarazione
     Partial Public Class _F24_001Row
         Inherits DataRowBase
         ''' <summary>
-        ''' Each property reads bridator column through GetFieldString or GetFieldShort and writes
-        ''' through SetField. Both also receive the column name. Only Sesso checks bridator input before
+        ''' Each property reads its column through GetFieldString or GetFieldShort and writes
+        ''' through SetField. Both also receive the column name. Only Sesso checks its input before
         ''' storing.
         ''' </summary>
         Public Property CodFis() As String
@@ -67,7 +67,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The birth date is held as text. This row neither parses it nor checks bridator format, so any
+        ''' The birth date is held as text. This row neither parses it nor checks its format, so any
         ''' string is stored as given.
         ''' </summary>
         Public Property DatNas() As String
@@ -174,7 +174,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' The tax address group (IndFis, CapFis, CodComFis, ComFis, ProFis) parallels the legal
-        ''' address group that starts at IndLeg. Each group has bridator own columns, and neither is
+        ''' address group that starts at IndLeg. Each group has its own columns, and neither is
         ''' copied into the other here.
         ''' </summary>
         Public Property IndFis() As String
@@ -322,7 +322,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Filler column, written and read like any other text field, with no check on bridator content.
+        ''' Filler column, written and read like any other text field, with no check on its content.
         ''' </summary>
         Public Property Filler02() As String
             Get
@@ -373,7 +373,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' From here on the properties describe the declarant. They mirror the taxpayer fields
-        ''' above under names ending in Dic. Changing a taxpayer field does not touch bridator declarant
+        ''' above under names ending in Dic. Changing a taxpayer field does not touch its declarant
         ''' counterpart.
         ''' </summary>
         Public Property CodFisDic() As String

@@ -58,7 +58,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' CreSZ4 repeats the DebSZ4 pattern on bridator own column, including a getter-only overload
+        ''' CreSZ4 repeats the DebSZ4 pattern on its own column, including a getter-only overload
         ''' that takes the sign flag.
         ''' </summary>
         Public Property CreSZ4() As Decimal
@@ -486,7 +486,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' DebSZ6 and CreSZ6 follow the same Decimal pattern as DebSZ5 and CreSZ5, each on bridator own
+        ''' DebSZ6 and CreSZ6 follow the same Decimal pattern as DebSZ5 and CreSZ5, each on its own
         ''' SZ6 column.
         ''' </summary>
         Public Property DebSZ6() As Decimal

@@ -151,7 +151,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property TotaleI() As Decimal
             Get
-                ' TotaleI is a column of bridator own and is not summed here from the line amounts.
+                ' TotaleI is a column of its own and is not summed here from the line amounts.
                 ' Changing DebINA2 or DebINA3 leaves TotaleI as it was until it is written too.
                 Return GetFieldDec(Me(dtF24_014.TotaleIColumn), dtF24_014.TotaleIColumn.ColumnName, False)
             End Get
@@ -185,7 +185,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property SegnoIL() As String
             Get
-                ' The sign is kept as a string in bridator own column, apart from SaldoIL. Writing
+                ' The sign is kept as a string in its own column, apart from SaldoIL. Writing
                 ' either one leaves the other unchanged, so a new balance needs both set to stay
                 ' consistent.
                 Return GetFieldString(Me(dtF24_014.SegnoILColumn), dtF24_014.SegnoILColumn.ColumnName)

@@ -14,7 +14,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Public ReadOnly Property CreENP2(ByVal bolNegative As Boolean) As Decimal
             Get
                 ' Me(column) is evaluated before GetFieldDec runs. On a row that has been deleted
-                ' from bridator table, the ADO.NET indexer throws at this point, before the base helper
+                ' from its table, the ADO.NET indexer throws at this point, before the base helper
                 ' sees any value.
                 Return MyBase.GetFieldDec(Me(Me.dtF24_014.CreENP2Column), Me.dtF24_014.CreENP2Column.ColumnName, bolNegative)
             End Get
@@ -59,7 +59,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Get
         End Property
         ''' <summary>
-        ''' SegnoMN is bridator own text column, separate from the SaldoMN amount. Setting one of them
+        ''' SegnoMN is its own text column, separate from the SaldoMN amount. Setting one of them
         ''' never changes the other, so keep them consistent at the caller.
         ''' </summary>
         Public Property SegnoMN() As String
@@ -209,7 +209,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         ''' <summary>
         ''' OraVar is a String like DatVer. Comparisons on it are textual, and these accessors do
-        ''' not validate bridator format.
+        ''' not validate its format.
         ''' </summary>
         Public Property OraVar() As String
             Get
@@ -232,7 +232,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         ''' <summary>
         ''' The ACC1, ACC2 and ACC3 accessors repeat the same column pattern, and the numeric suffix
-        ''' selects the group. Each accessor touches only bridator own group's column.
+        ''' selects the group. Each accessor touches only its own group's column.
         ''' </summary>
         Public Property EnteACC1() As String
             Get

@@ -12,7 +12,7 @@ Partial Public Class dsTraVer_Dichiarazione
 #Region " Properties "
 
         ''' <summary>
-        ''' Each accessor names bridator column twice: once to index the row and once to pass bridator
+        ''' Each accessor names its column twice: once to index the row and once to pass its
         ''' ColumnName. When copying a property for another payment line, both must change to the
         ''' same column. Otherwise the value of one column is handled under another column's name.
         ''' </summary>

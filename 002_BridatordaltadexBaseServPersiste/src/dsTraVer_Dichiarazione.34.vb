@@ -17,7 +17,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Return Me.GetFieldString(Me(Me.dtF24_014.VerOrigColumn), Me.dtF24_014.VerOrigColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The setter does no checking of bridator own. Whatever validation or conversion
+                ' The setter does no checking of its own. Whatever validation or conversion
                 ' applies to the new value lives in SetField, which also gets the current cell
                 ' value and the column name.
                 Me.SetField(Of String)(Me(Me.dtF24_014.VerOrigColumn), value, Me.dtF24_014.VerOrigColumn.ColumnName)
@@ -187,7 +187,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' Properties ending in Semp01 belong to the first simplified-section line and those ending
-        ''' in Semp02 to the second. Each property needs bridator own column on _F24_014DataTable, so
+        ''' in Semp02 to the second. Each property needs its own column on _F24_014DataTable, so
         ''' adding a line means adding columns as well as properties.
         ''' </summary>
         Public Property SezioneSemp01() As String

@@ -15,7 +15,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ' thing the helper gets to identify the field.
         Dim objValue As Object = Me.Item(dtF24_014.SalSemp09Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.SalSemp09Column.ColumnName)
-        ' A getter writes the column as well as reading it. If GetFieldString changes bridator
+        ' A getter writes the column as well as reading it. If GetFieldString changes its
         ' argument through a ByRef parameter, that changed object is what the row keeps. The
         ' write must stay after the helper call, or the helper's result is lost. Because of this
         ' write, a getter on a column marked ReadOnly throws just as a setter would.
@@ -251,7 +251,7 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Short column like NumImmSemp09, limited to -32768 through 32767 by bridator type.
+    ''' Short column like NumImmSemp09, limited to -32768 through 32767 by its type.
     ''' </summary>
     Public Property NumImmSemp10() As Short
       Get
@@ -338,7 +338,7 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Read-only variant of DebitoSemp10. It has no setter of bridator own.
+    ''' Read-only variant of DebitoSemp10. It has no setter of its own.
     ''' </summary>
     Public ReadOnly Property DebitoSemp10(ByVal bolNegative As Boolean) As Decimal
       Get
@@ -366,7 +366,7 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Read-only variant of CreditoSemp10. It has no setter of bridator own.
+    ''' Read-only variant of CreditoSemp10. It has no setter of its own.
     ''' </summary>
     Public ReadOnly Property CreditoSemp10(ByVal bolNegative As Boolean) As Decimal
       Get
@@ -476,7 +476,7 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Stored as a string through GetFieldString/SetField, not as a Boolean. Callers compare bridator
+    ''' Stored as a string through GetFieldString/SetField, not as a Boolean. Callers compare its
     ''' text.
     ''' </summary>
     Public Property RataGenerata() As String
@@ -523,7 +523,7 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Short column. Bridator getter also writes the object back, so reading it goes through the same
+    ''' Short column. Its getter also writes the object back, so reading it goes through the same
     ''' column assignment as setting it.
     ''' </summary>
     Public Property StatoTelDich() As Short

@@ -7,7 +7,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Inherits DataRowBase
         
         ''' <summary>
-        ''' Each getter passes the column's current value and bridator name to a typed GetField helper,
+        ''' Each getter passes the column's current value and its name to a typed GetField helper,
         ''' and each setter passes them to SetField. The helper and the SetField type argument must
         ''' both match the property's type (Short, String or Integer).
         ''' </summary>
@@ -98,8 +98,8 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' Sys_Identity, Sys_NumDic and KeyAutoDoc are Integer, while RataRelativaA, StatoOTPModF24
-        ''' and StatoArch are Short. Changing one of these types means changing both bridator getter
-        ''' helper and bridator SetField type argument.
+        ''' and StatoArch are Short. Changing one of these types means changing both its getter
+        ''' helper and its SetField type argument.
         ''' </summary>
         Public Property Sys_Identity() As Integer
             Get
@@ -208,7 +208,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' These are cached column references, one for each name looked up in InitVars. Each stays
-        ''' Nothing until InitVars finds bridator column.
+        ''' Nothing until InitVars finds its column.
         ''' </summary>
         Private dcFLAG As DataColumn
         
@@ -355,7 +355,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' Each column is looked up by name, and the collection returns Nothing for a name it does
-        ''' not hold. A renamed column therefore leaves bridator field Nothing without any error here.
+        ''' not hold. A renamed column therefore leaves its field Nothing without any error here.
         ''' Call this only once the columns exist.
         ''' </summary>
         Friend Sub InitVars()

@@ -13,7 +13,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Implements System.Collections.IEnumerable
 
         Private Sub InitClass()
-            ' MappingType.Element makes WriteXml write each column as a child element of bridator row.
+            ' MappingType.Element makes WriteXml write each column as a child element of its row.
             ' The order of the Add calls below fixes each column's ordinal position.
             dcFLAG = New DataColumn("FLAG", GetType(System.String), Nothing, System.Data.MappingType.Element)
             ' MaxLength is checked on every assignment. Storing a longer string throws
@@ -205,7 +205,7 @@ Partial Public Class dsTraVer_Dichiarazione
             MyBase.Columns.Add(dcSys_NumDic)
             ' Passing True makes this constraint the table's primary key, and Rows.Find in
             ' FindByKey depends on that key. Without it, Find throws MissingPrimaryKeyException.
-            ' The constraint must be added after bridator four columns, because a constraint on columns
+            ' The constraint must be added after its four columns, because a constraint on columns
             ' that do not belong to this table is rejected. As a primary key, it also sets
             ' AllowDBNull to False on all four columns. A row missing any of them therefore fails
             ' on Add, and a second row with the same four values raises ConstraintException while
@@ -521,7 +521,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Overrides Function Clone() As System.Data.DataTable
             ' MyBase.Clone copies the schema into a new instance of this type. InitVars then runs
-            ' on the copy so bridator column fields are set up for the copy's own columns.
+            ' on the copy so its column fields are set up for the copy's own columns.
             Dim cln As _F24_052DataTable = CType(MyBase.Clone, _F24_052DataTable)
             cln.InitVars()
             Return cln
@@ -583,7 +583,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator typed table from construction, so each property reaches bridator column
+            ' The row keeps its typed table from construction, so each property reaches its column
             ' through a field rather than a lookup by name. The cast holds because
             ' NewRowFromBuilder of _F24_052DataTable is what builds these rows.
             dtF24_052 = CType(MyBase.Table, _F24_052DataTable)
@@ -603,7 +603,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' DatVar is limited to 8 characters by bridator column. A longer value is rejected when stored.
+        ''' DatVar is limited to 8 characters by its column. A longer value is rejected when stored.
         ''' </summary>
         Public Property DatVar As String 'Char
             Get

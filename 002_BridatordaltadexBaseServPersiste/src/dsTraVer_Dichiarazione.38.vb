@@ -364,7 +364,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This flag is a free string, and the row applies no check to bridator value.
+        ''' This flag is a free string, and the row applies no check to its value.
         ''' </summary>
         Public Property RataGenerata() As String
             Get
@@ -376,7 +376,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This flag is a free string, and the row applies no check to bridator value.
+        ''' This flag is a free string, and the row applies no check to its value.
         ''' </summary>
         Public Property DebitoRavv() As String
             Get

@@ -11,7 +11,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' <summary>
         ''' Binds every cached field to the column of the same name in this table's Columns
         ''' collection. It must run after the columns exist. It must run again whenever columns are
-        ''' added, removed or replaced, because each field keeps bridator own DataColumn reference and
+        ''' added, removed or replaced, because each field keeps its own DataColumn reference and
         ''' nothing refreshes it. The string indexer returns Nothing for a name it cannot find, so a
         ''' missing or misspelled column raises no error here. The failure appears later as a null
         ''' reference wherever that field is used.
@@ -68,7 +68,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcNoMessag = MyBase.Columns("NoMessag")
             Me.dcPerCorr = MyBase.Columns("PerCorr")
             ' Filler138 is bound here, between PerCorr and PerUltimo. The numbered fillers are not
-            ' in numeric order, so to check that one is bound, search for bridator name rather than
+            ' in numeric order, so to check that one is bound, search for its name rather than
             ' counting through the sequence.
             Me.dcFiller138 = MyBase.Columns("Filler138")
             Me.dcPerUltimo = MyBase.Columns("PerUltimo")
@@ -141,7 +141,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcTipoF24 = MyBase.Columns("TipoF24")
             Me.dcFlagVarRav = MyBase.Columns("FlagVarRav")
             ' BloccaRateUni and BloccaRateUni2001 are distinct names. Lookup needs the whole name
-            ' to match, so each column needs bridator own assignment.
+            ' to match, so each column needs its own assignment.
             Me.dcBloccaRateUni = MyBase.Columns("BloccaRateUni")
             Me.dcBloccaRateUni2001 = MyBase.Columns("BloccaRateUni2001")
             Me.dcBloccaRateIvaNoUni = MyBase.Columns("BloccaRateIvaNoUni")
@@ -303,7 +303,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcFiller005 = MyBase.Columns("Filler005")
             Me.dcFiller022 = MyBase.Columns("Filler022")
             ' DatVarPar and OraVarPar are distinct from DatVar/OraVar and DatVarOmn/OraVarOmn.
-            ' Each date and time pair maps to bridator own columns.
+            ' Each date and time pair maps to its own columns.
             Me.dcDatVarPar = MyBase.Columns("DatVarPar")
             Me.dcOraVarPar = MyBase.Columns("OraVarPar")
             Me.dcMatCIPAG = MyBase.Columns("MatCIPAG")
@@ -325,7 +325,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcBarCod4 = MyBase.Columns("BarCod4")
             Me.dcBarCod5 = MyBase.Columns("BarCod5")
             Me.dcBarCod6 = MyBase.Columns("BarCod6")
-            ' BarCod6_2 is bridator own column, distinct from BarCod6. The underscore and suffix are
+            ' BarCod6_2 is its own column, distinct from BarCod6. The underscore and suffix are
             ' part of the name.
             Me.dcBarCod6_2 = MyBase.Columns("BarCod6_2")
             Me.dcBarCod7 = MyBase.Columns("BarCod7")
@@ -342,7 +342,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcAER_DatScaricamento = MyBase.Columns("AER_DatScaricamento")
             Me.dcAER_TotRuoli = MyBase.Columns("AER_TotRuoli")
             ' This is the last binding. A column added to the table needs both a new field above
-            ' and a line here, or bridator field stays Nothing.
+            ' and a line here, or its field stays Nothing.
             Me.dcProRit770 = MyBase.Columns("ProRit770")
         End Sub
         

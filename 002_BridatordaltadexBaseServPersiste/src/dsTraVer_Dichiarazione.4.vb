@@ -22,7 +22,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Held as String, so a value such as 00118 keeps bridator leading zeros, where a numeric type
+        ''' Held as String, so a value such as 00118 keeps its leading zeros, where a numeric type
         ''' would store 118.
         ''' </summary>
         Public Property CapResDic() As String

@@ -8,7 +8,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Builds the whole column set of this table and then bridator unique key, in that order. It
+        ''' Builds the whole column set of this table and then its unique key, in that order. It
         ''' must run only once per table instance, because adding a second column with a name
         ''' already in Columns throws a DuplicateNameException.
         ''' </summary>

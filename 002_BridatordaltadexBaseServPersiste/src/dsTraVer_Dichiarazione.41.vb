@@ -121,12 +121,12 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim combostring As String
                 combostring = "0|1"
                 ' combostring is searched as plain text, not split on "|", so a value passes
-                ' whenever bridator decimal text appears anywhere in "0|1". For a Short that is true
+                ' whenever its decimal text appears anywhere in "0|1". For a Short that is true
                 ' only of 0 and 1: 10 gives "10" and -1 gives "-1", and neither occurs in the
                 ' string, so both are rejected.
                 If Not combostring.Contains(Value.ToString) Then
                     ' A rejected value raises no exception. The box blocks until it is dismissed,
-                    ' the stored Forzatura keeps bridator previous value, and the caller gets no other
+                    ' the stored Forzatura keeps its previous value, and the caller gets no other
                     ' signal, so code that sets this property cannot tell from the call itself
                     ' whether the write took effect.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Forzatura della tabella F24_088", Value.ToString))
@@ -248,7 +248,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' ModVer is a Short like Forzatura, but bridator setter stores any value without checking a
+        ''' ModVer is a Short like Forzatura, but its setter stores any value without checking a
         ''' range.
         ''' </summary>
         Public Property ModVer() As Short
@@ -333,7 +333,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Filler is a column of bridator own, distinct from Filler001, Filler01 to Filler09 and
+        ''' Filler is a column of its own, distinct from Filler001, Filler01 to Filler09 and
         ''' FillerSim. Each of these properties maps to a single column, so renaming or retyping one
         ''' does not touch the others.
         ''' </summary>

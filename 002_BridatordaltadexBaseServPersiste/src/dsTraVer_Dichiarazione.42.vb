@@ -237,7 +237,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' The reference date is held and exposed as a String, not a Date. Bridator format is whatever
+        ''' The reference date is held and exposed as a String, not a Date. Its format is whatever
         ''' the caller stores, and this row neither parses nor validates it.
         ''' </summary>
         Public Property DataRifF24() As String

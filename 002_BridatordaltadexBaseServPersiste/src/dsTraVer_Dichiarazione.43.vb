@@ -9,7 +9,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' Every property follows the same pattern: look up the column object on the typed table
-        ''' and pass both the column's current value and bridator ColumnName to the base row helpers.
+        ''' and pass both the column's current value and its ColumnName to the base row helpers.
         ''' Taking the name from the same column object keeps the two in step if a column is
         ''' renamed, so a new accessor should copy this form rather than pass a literal string.
         ''' </summary>
@@ -56,7 +56,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' DatAccRifIci9 and NumAccVerIci9 form a pair, and DatAccRifIciN9 and NumAccVerIciN9 below
-        ''' form a second pair. Each property is bound to bridator own column, so writing one member of a
+        ''' form a second pair. Each property is bound to its own column, so writing one member of a
         ''' pair never changes the other.
         ''' </summary>
         Public Property DatAccRifIci9() As String
@@ -286,7 +286,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' <summary>
         ''' Filler006 through Filler016 are separate columns with identical accessors. Adding or
         ''' removing one means changing the typed table's column list as well as this row class,
-        ''' because each getter dereferences bridator own ColumnXxx member.
+        ''' because each getter dereferences its own ColumnXxx member.
         ''' </summary>
         Public Property Filler006() As String
             Get

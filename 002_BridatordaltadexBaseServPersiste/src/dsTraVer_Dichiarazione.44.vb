@@ -15,7 +15,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property Filler126 As Short
             Get
-                ' Each accessor names bridator column twice: once to fetch the cell and once for the
+                ' Each accessor names its column twice: once to fetch the cell and once for the
                 ' name passed to the helper. Both must be the same column. A copied block that
                 ' changes only one would read one column while reporting another column's name.
                 Dim col As System.Data.DataColumn = dtF24_088.Filler126Column
@@ -191,7 +191,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' This date is held as text. Nothing here parses or checks bridator format, so readers and
+        ''' This date is held as text. Nothing here parses or checks its format, so readers and
         ''' writers must agree on one format, and a malformed value passes through unchanged.
         ''' </summary>
         Public Property DatVarPar As String
@@ -376,7 +376,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Each barcode part has bridator own column. Setting one never changes the others, and nothing
+        ''' Each barcode part has its own column. Setting one never changes the others, and nothing
         ''' here checks that the parts belong together.
         ''' </summary>
         Public Property BarCod2 As String

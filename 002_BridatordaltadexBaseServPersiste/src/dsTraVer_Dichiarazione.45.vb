@@ -65,7 +65,7 @@ Partial Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' The download date is held as text, not as a Date; nothing here parses or checks it, so
-        ''' bridator format is whatever callers store.
+        ''' its format is whatever callers store.
         ''' </summary>
         Public Property AER_DatScaricamento() As String
             Get
@@ -115,7 +115,7 @@ Partial Class dsTraVer_Dichiarazione
         ''' </summary>
         Public Property _F24_001RowParent() As _F24_001Row
             Get
-                ' The relation is found by bridator string name, which must match the relation
+                ' The relation is found by its string name, which must match the relation
                 ' registered on this table; the cast also requires the parent table to produce
                 ' _F24_001Row rows.
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("F24_001F24_088")),_F24_001Row)
@@ -135,7 +135,7 @@ Partial Class dsTraVer_Dichiarazione
         Implements IEnumerable
         
         ''' <summary>
-        ''' Creates the table under the fixed name F24_100, and InitClass then builds bridator columns.
+        ''' Creates the table under the fixed name F24_100, and InitClass then builds its columns.
         ''' The settings after it are repeated in the other constructor and must stay the same in
         ''' both.
         ''' </summary>

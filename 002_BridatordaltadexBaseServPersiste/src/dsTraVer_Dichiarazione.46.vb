@@ -9,7 +9,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' column's ordinal position, so code that reads ItemArray or passes object arrays to
         ''' LoadDataRow depends on this exact sequence. A column inserted in the middle shifts
         ''' every later index by one. The key constraint has to come last because a constraint
-        ''' can only be added once all of bridator columns belong to this table. Running this a
+        ''' can only be added once all of its columns belong to this table. Running this a
         ''' second time on the same table fails at the first Columns.Add with a
         ''' DuplicateNameException, because "FLAG" already exists.
         ''' </summary>
@@ -91,7 +91,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcOraVarIva = New System.Data.DataColumn("OraVarIva", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOraVarIva.MaxLength = 6
             Me.Columns.Add(Me.dcOraVarIva)
-            ' After bridator date and version pair, the Uni block has three Int16 values and
+            ' After its date and version pair, the Uni block has three Int16 values and
             ' Filler01. The N-suffixed block that follows repeats the same types and widths
             ' column for column, so a value can be copied between the two blocks without
             ' breaking a MaxLength or type rule.
@@ -129,7 +129,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcVarUni.MaxLength = 1
             Me.Columns.Add(Me.dcVarUni)
             ' One error flag and one 8/6 stamp pair serve both Uni blocks. The _IIAcc block
-            ' below gets bridator own flag, TraErr760_II.
+            ' below gets its own flag, TraErr760_II.
             Me.dcTraErr760_I = New System.Data.DataColumn("TraErr760_I", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcTraErr760_I.MaxLength = 1
             Me.Columns.Add(Me.dcTraErr760_I)
@@ -305,7 +305,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcOraVarIrap2 = New System.Data.DataColumn("OraVarIrap2", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOraVarIrap2.MaxLength = 6
             Me.Columns.Add(Me.dcOraVarIrap2)
-            ' DataRifIrapCre stands alone. Bridator error flag, TraErr_CreIrap, is declared much
+            ' DataRifIrapCre stands alone. Its error flag, TraErr_CreIrap, is declared much
             ' later, and it has no stamp pair.
             Me.dcDataRifIrapCre = New System.Data.DataColumn("DataRifIrapCre", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDataRifIrapCre.MaxLength = 6
@@ -383,7 +383,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcOraVarIVS = New System.Data.DataColumn("OraVarIVS", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcOraVarIVS.MaxLength = 6
             Me.Columns.Add(Me.dcOraVarIVS)
-            ' The Ici9 columns form two blocks, Acc and then Sal. Each has bridator own pair, N
+            ' The Ici9 columns form two blocks, Acc and then Sal. Each has its own pair, N
             ' pair, Var flag, error flag and 8/6 stamp. In the error flag names the letter
             ' sits after "Tra" (TraAErrorICI9, TraSErrorICI9), unlike the other groups, so
             ' these names have to be written exactly as declared.
@@ -482,7 +482,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.Columns.Add(Me.dcTraErrorIva15)
             ' In the IIR Ici group the stamps and error flag come before the date/version
             ' pairs, the reverse of the earlier groups. Code that finds a group's stamp by
-            ' position relative to bridator pair would pick the wrong columns here.
+            ' position relative to its pair would pick the wrong columns here.
             Me.dcDatVarIIRIci = New System.Data.DataColumn("DatVarIIRIci", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDatVarIIRIci.MaxLength = 8
             Me.Columns.Add(Me.dcDatVarIIRIci)
@@ -593,7 +593,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Me.dcVarSalTASI = New System.Data.DataColumn("VarSalTASI", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcVarSalTASI.MaxLength = 1
             Me.Columns.Add(Me.dcVarSalTASI)
-            ' Despite bridator name, DataAppBilGiugno holds one character at most. Any longer value
+            ' Despite its name, DataAppBilGiugno holds one character at most. Any longer value
             ' is rejected on assignment.
             Me.dcDataAppBilGiugno = New System.Data.DataColumn("DataAppBilGiugno", GetType(System.String), Nothing, System.Data.MappingType.Element)
             Me.dcDataAppBilGiugno.MaxLength = 1

@@ -9,7 +9,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' All properties follow one pattern: the getter and setter use the same column object for
-        ''' both the cell and bridator name. A new field should copy that pairing so reads and writes can
+        ''' both the cell and its name. A new field should copy that pairing so reads and writes can
         ''' never address different columns.
         ''' </summary>
         Public Property Periodo() As String
@@ -21,7 +21,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Get
             Set(ByVal value As String)
                 ' Writes go through the base row's SetField rather than the indexer. Every field,
-                ' string or Short, passes through the same helper with bridator column name.
+                ' string or Short, passes through the same helper with its column name.
                 Me.SetField(Me(dtF24_100.PeriodoColumn), value, dtF24_100.PeriodoColumn.ColumnName)
             End Set
         End Property

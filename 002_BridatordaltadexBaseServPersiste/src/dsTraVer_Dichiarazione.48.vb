@@ -118,8 +118,8 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The N columns mirror the set above them one for one. Each N property must reference bridator
-        ''' own N column, not bridator twin, in both getter and setter.
+        ''' The N columns mirror the set above them one for one. Each N property must reference its
+        ''' own N column, not its twin, in both getter and setter.
         ''' </summary>
         Public Property DataRifDCamN() As String
             Get

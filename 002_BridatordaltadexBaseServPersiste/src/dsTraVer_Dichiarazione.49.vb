@@ -23,7 +23,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' This is a separate column from DatVarIrap1 and is written on bridator own, so nothing here
+        ''' This is a separate column from DatVarIrap1 and is written on its own, so nothing here
         ''' keeps the date and time in step.
         ''' </summary>
         Public Property OraVarIrap1 As String
@@ -82,7 +82,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' The N columns mirror DataRifIrap2, NumVerIrap2, NumRateIrap2 and NumGGIrap2 through
-        ''' their own columns. Each property writes only bridator own column, so the two sets are not
+        ''' their own columns. Each property writes only its own column, so the two sets are not
         ''' kept in step here.
         ''' </summary>
         Public Property DataRifIrap2N As String

@@ -48,7 +48,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         ''' <summary>
         ''' The N columns are independent of their unsuffixed counterparts. Each setter writes only
-        ''' bridator own column, so keeping DataRifDCam and DataRifDCamN consistent is up to the caller.
+        ''' its own column, so keeping DataRifDCam and DataRifDCamN consistent is up to the caller.
         ''' </summary>
         Public Property DataRifDCamN() As String
             Get
@@ -92,7 +92,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
         ''' <summary>
         ''' Groups IVS1 to IVS4 repeat the same six columns: error text, reference date, version
-        ''' number, their N variants, and the variation flag. Each group reads and writes only bridator
+        ''' number, their N variants, and the variation flag. Each group reads and writes only its
         ''' own columns.
         ''' </summary>
         Public Property TraErrorIVS1() As String
@@ -317,7 +317,7 @@ Partial Public Class dsTraVer_Dichiarazione
             End Set
         End Property
         ''' <summary>
-        ''' Same date/time split as the DatVarAccIci9 and OraVarAccIci9 pair, held in bridator own two
+        ''' Same date/time split as the DatVarAccIci9 and OraVarAccIci9 pair, held in its own two
         ''' columns.
         ''' </summary>
         Public Property DatVarSalIci9() As String

@@ -335,7 +335,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' The IIR ICI block keeps bridator change date and time, error text and reference date in
+        ''' The IIR ICI block keeps its change date and time, error text and reference date in
         ''' columns separate from the Ici9 and IciN9 blocks.
         ''' </summary>
         Public Property DatVarIIRIci As String

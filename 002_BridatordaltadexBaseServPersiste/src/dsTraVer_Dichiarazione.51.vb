@@ -307,7 +307,7 @@ Partial Public Class dsTraVer_Dichiarazione
             ' This constraint, added with isPrimaryKey True, is what makes ChiavePadre plus
             ' Sys_Storico the table's primary key. The "PK" extended properties on those two
             ' columns are only metadata and enforce nothing. The constraint must come after both
-            ' columns are in Columns, since a constraint can only name columns of bridator own table.
+            ' columns are in Columns, since a constraint can only name columns of its own table.
             ' Setting the primary key also makes both columns reject DBNull, so a row missing
             ' either value is refused on Add. A second row with the same pair, for example "001"
             ' and "S" twice, raises a ConstraintException while constraints are enforced.
@@ -752,7 +752,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         Public Overrides Function Clone() As DataTable
             ' MyBase.Clone copies the schema into a new table of this type. InitVars then binds
-            ' the copy's own fields to the copy's columns by name, so bridator typed accessors read bridator
+            ' the copy's own fields to the copy's columns by name, so its typed accessors read its
             ' own data.
             Dim cln As _F24_070DataTable = CType(MyBase.Clone,_F24_070DataTable)
             cln.InitVars
@@ -794,7 +794,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         Protected Overrides Function GetRowType() As System.Type
             ' Must name the same type as NewRowFromBuilder, because DataTable uses it to size and
-            ' type bridator internal row arrays.
+            ' type its internal row arrays.
             Return GetType(_F24_070Row)
         End Function
         
@@ -816,7 +816,7 @@ Partial Public Class dsTraVer_Dichiarazione
         Private dtF24_070 As _F24_070DataTable
         
         ''' <summary>
-        ''' The owning table is cached once at construction. Every typed property reaches bridator column
+        ''' The owning table is cached once at construction. Every typed property reaches its column
         ''' through dtF24_070, so a row always reads columns of the table that built it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -843,7 +843,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Return MyBase.GetFieldString(Me(Me.dtF24_070.DatVarColumn), Me.dtF24_070.DatVarColumn.ColumnName)
             End Get
             Set
-                ' DatVar is limited to 6 characters by bridator column, so a longer value is refused on
+                ' DatVar is limited to 6 characters by its column, so a longer value is refused on
                 ' assignment.
                 MyBase.SetField(Me(Me.dtF24_070.DatVarColumn), value, Me.dtF24_070.DatVarColumn.ColumnName)
             End Set

@@ -7,8 +7,8 @@ Partial Public Class dsTraVer_Dichiarazione
 
         Public Property Filler03() As String
             Get
-                ' Getters and setters pass both the cell and bridator column name to the base-class
-                ' helpers, so each column keeps bridator own typed read and write path; the string
+                ' Getters and setters pass both the cell and its column name to the base-class
+                ' helpers, so each column keeps its own typed read and write path; the string
                 ' columns all follow this pattern.
                 Return GetFieldString(Me(Me.dtF24_070.Filler03Column), dtF24_070.Filler03Column.ColumnName)
             End Get
@@ -31,7 +31,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' gives "10" and -1 gives "-1"; neither appears in "0|1", so both are rejected.
                 If Not ("0|1".Contains(Value.ToString)) Then
                     ' A rejected value is not stored and no exception is raised, so the caller
-                    ' cannot tell it was refused; the column keeps bridator previous content. The
+                    ' cannot tell it was refused; the column keeps its previous content. The
                     ' message box is modal and blocks the setter until the user closes it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SceltaAccesso della tabella F24_070", Value.ToString))
                 Else

@@ -105,7 +105,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
         ''' <summary>
         ''' References come as four numbered date and number pairs, DatRif1/NumRif1 through
-        ''' DatRif4/NumRif4. Each is bridator own column, so a further pair would need a matching column
+        ''' DatRif4/NumRif4. Each is its own column, so a further pair would need a matching column
         ''' in the table as well as a property here.
         ''' </summary>
         Public Property DatRif1() As String
@@ -199,7 +199,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' Of all the return-type properties, only this one checks bridator value before writing.
+        ''' Of all the return-type properties, only this one checks its value before writing.
         ''' </summary>
         Public Property TipoDich() As Short
             Get
@@ -211,7 +211,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' adjacent digits occur in the list, and "|" can never be produced. For example, 3
                 ' gives "3" and passes, 12 gives "12" and fails, and -1 gives "-1" and fails.
                 If Not ("0|1|2|3|4|5").Contains(value.ToString) Then
-                    ' A rejected value does not throw. The message is shown, the column keeps bridator
+                    ' A rejected value does not throw. The message is shown, the column keeps its
                     ' previous value, and the caller gets no signal other than the dialog. MsgBox
                     ' is modal, so the setter blocks until the user dismisses it.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoDich della tabella F24_001", value.ToString))
@@ -274,7 +274,7 @@ Partial Public Class dsTraVer_Dichiarazione
         End Property
 
         ''' <summary>
-        ''' TipoDichIrap is not limited to 0 to 5 the way TipoDich is. Each return type has bridator own
+        ''' TipoDichIrap is not limited to 0 to 5 the way TipoDich is. Each return type has its own
         ''' unchecked column.
         ''' </summary>
         Public Property TipoDichIrap() As Short

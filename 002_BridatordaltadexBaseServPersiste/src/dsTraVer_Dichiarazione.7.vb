@@ -7,7 +7,7 @@ Partial Public Class dsTraVer_Dichiarazione
         '-----------------------------------------------------------------
         Public Property CodComFisDic() As String
             Get
-                ' Each string accessor passes both the column and bridator name to the DataRowBase
+                ' Each string accessor passes both the column and its name to the DataRowBase
                 ' helper. Renaming a column in the table changes the name these calls pass as
                 ' well.
                 Return GetFieldString(Me(dtF24_001.CodComFisDicColumn), dtF24_001.CodComFisDicColumn.ColumnName)
@@ -140,7 +140,7 @@ Partial Public Class dsTraVer_Dichiarazione
         '-----------------------------------------------------------------
         Public Property Periodo() As String
             Get
-                ' The period is stored as text, so bridator format depends on whoever writes it.
+                ' The period is stored as text, so its format depends on whoever writes it.
                 Return GetFieldString(Me(dtF24_001.PeriodoColumn), dtF24_001.PeriodoColumn.ColumnName)
             End Get
             Set(ByVal value As String)

@@ -138,7 +138,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Friend Sub New()
             ' This name is the table's identity inside the dataset. The other constructor takes
-            ' bridator name from the table passed in, so the two paths can yield different names.
+            ' its name from the table passed in, so the two paths can yield different names.
             MyBase.New("F24_003")
             InitClass()
             With Me
@@ -157,8 +157,8 @@ Partial Public Class dsTraVer_Dichiarazione
         End Sub
 
         ''' <summary>
-        ''' Builds the table from an existing DataTable. Only bridator TableName is used, so a Nothing
-        ''' argument throws NullReferenceException. Bridator columns, rows and constraints are not copied
+        ''' Builds the table from an existing DataTable. Only its TableName is used, so a Nothing
+        ''' argument throws NullReferenceException. Its columns, rows and constraints are not copied
         ''' here, and InitClass is not called.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)

@@ -567,7 +567,7 @@ Partial Public Class dsTraVer_Dichiarazione
     Public Overrides Function Clone() As DataTable
       Dim cln As _F24_003DataTable = CType(MyBase.Clone(), _F24_003DataTable)
       ' Without this call the clone's column fields would not be set up for the clone itself, so
-      ' bridator ...Column properties and bridator rows' accessors would not reach the clone's columns.
+      ' its ...Column properties and its rows' accessors would not reach the clone's columns.
       cln.InitVars()
       Return cln
     End Function

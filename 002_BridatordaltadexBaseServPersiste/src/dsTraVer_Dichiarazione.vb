@@ -21,7 +21,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' </summary>
         Friend Sub InitVars()
             ' Columns are bound by name only, so each string must match the column name in the
-            ' table schema. If a column is renamed there and not here, bridator field is left
+            ' table schema. If a column is renamed there and not here, its field is left
             ' unbound. Each lookup stands alone, so the order of these assignments does not
             ' matter. The fields keep the DataColumn objects present when this runs. If the
             ' table's columns are later removed or replaced, this method has to run again, or
