@@ -45,7 +45,7 @@ namespace Tra740.Tests
             unlink(Path.Combine(Cartella, @"C:\DATI\"));
             if (Directory.Exists(Cartella))
                 Directory.Delete(Cartella, true);
-            string strInstall = Path.Combine(Progetto, "003_RALNELIAdaltadexBaseDoapTra740", "install");
+            string strInstall = Path.Combine(Progetto, "RALNELIA.daltadex.Base.Doap_Tra740", "install");
             Directory.CreateDirectory(Locale(Programma));
             Directory.CreateDirectory(Locale(@"C:\DATI"));
             Environment.CurrentDirectory = Cartella;
