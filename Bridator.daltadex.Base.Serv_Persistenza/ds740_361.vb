@@ -405,131 +405,131 @@
       Public Property FLAG() As String
         Get
           Dim column As DataColumn = Me.dt740_361.FLAGColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.FLAGColumn.ColumnName)
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.FLAGColumn.ColumnName)
           ' The getter assigns the value back into the row, so even a read goes through the row's
           ' assignment path and raises ColumnChanging and ColumnChanged. Every getter below does
           ' the same.
-          MyBase.Item(column) = ___v
-          Return ___value
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.FLAGColumn, _
-          ___v As Object = MyBase.Item(column)
-          ' The column receives ___v as it stands after SetField, never Value directly, so
-          ' SetField has to update ___v for the new value to be stored. Every setter below has the
+          objCampo As Object = MyBase.Item(column)
+          ' The column receives objCampo as it stands after SetField, never Value directly, so
+          ' SetField has to update objCampo for the new value to be stored. Every setter below has the
           ' same shape.
-          MyBase.SetField(___v, Value, Me.dt740_361.FLAGColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          MyBase.SetField(objCampo, Value, Me.dt740_361.FLAGColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property DatVar() As String
         Get
           Dim column As DataColumn = Me.dt740_361.DatVarColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.DatVarColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.DatVarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.DatVarColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.DatVarColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.DatVarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Property OraVar() As String
         Get
           Dim column As DataColumn = Me.dt740_361.OraVarColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.OraVarColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.OraVarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.OraVarColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.OraVarColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.OraVarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Property FlagEdit() As String
         Get
           Dim column As DataColumn = Me.dt740_361.FlagEditColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.FlagEditColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.FlagEditColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.FlagEditColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.FlagEditColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.FlagEditColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property ChiavePadreDic() As String
         Get
           Dim column As DataColumn = Me.dt740_361.ChiavePadreDicColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.ChiavePadreDicColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiavePadreDicColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.ChiavePadreDicColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.ChiavePadreDicColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.ChiavePadreDicColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property ChiavePadreCustom() As String
         Get
           Dim column As DataColumn = Me.dt740_361.ChiavePadreCustomColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.ChiavePadreCustomColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiavePadreCustomColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.ChiavePadreCustomColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.ChiavePadreCustomColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.ChiavePadreCustomColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property ChiaveCustom() As String
         Get
           Dim column As DataColumn = Me.dt740_361.ChiaveCustomColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.ChiaveCustomColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiaveCustomColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.ChiaveCustomColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.ChiaveCustomColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.ChiaveCustomColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Property Calc_T() As Int16
         Get
           Dim column As DataColumn = Me.dt740_361.Calc_TColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As Int16 = GetFieldShort(___v, Me.dt740_361.Calc_TColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As Int16 = GetFieldShort(objCampo, Me.dt740_361.Calc_TColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Int16)
           Dim column As DataColumn = Me.dt740_361.Calc_TColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.Calc_TColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.Calc_TColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       ''' <summary>
@@ -539,10 +539,10 @@
       Public Property T12CostoAff() As Int16
         Get
           Dim column As DataColumn = Me.dt740_361.T12CostoAffColumn
-          Dim ___v As Object = MyBase.Item(column)
-          Dim ___value As Int16 = GetFieldShort(___v, Me.dt740_361.T12CostoAffColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          Dim objCampo As Object = MyBase.Item(column)
+          Dim retVal As Int16 = GetFieldShort(objCampo, Me.dt740_361.T12CostoAffColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Int16)
           ' The check is a substring search on "0|1|2|3", so only the strings 0, 1, 2 and 3 match;
@@ -554,40 +554,40 @@
             Exit Property
           End If
           Dim column As DataColumn = Me.dt740_361.T12CostoAffColumn
-          Dim ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.T12CostoAffColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          Dim objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.T12CostoAffColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property T12Bar() As String
         Get
           Dim column As DataColumn = Me.dt740_361.T12BarColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.T12BarColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.T12BarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.T12BarColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.T12BarColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.T12BarColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Overloads Property T12c3() As Int64
         Get
           Dim column As DataColumn = Me.dt740_361.T12c3Column, _
-           ___v As Object = MyBase.Item(column), _
-           ___value As Int64 = GetFieldlong(___v, Me.dt740_361.T12c3Column.ColumnName, False)
-          MyBase.Item(column) = ___v
-          Return ___value
+           objCampo As Object = MyBase.Item(column), _
+           retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c3Column.ColumnName, False)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Int64)
           Dim column As DataColumn = Me.dt740_361.T12c3Column, _
-           ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.T12c3Column.ColumnName)
-          MyBase.Item(column) = ___v
+           objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.T12c3Column.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
@@ -598,10 +598,10 @@
       Public ReadOnly Overloads Property T12c3(ByVal bolNegative As Boolean) As Int64
         Get
           Dim column As DataColumn = Me.dt740_361.T12c3Column, _
-           ___v As Object = MyBase.Item(column), _
-           ___value As Int64 = GetFieldlong(___v, Me.dt740_361.T12c3Column.ColumnName, bolNegative)
-          MyBase.Item(column) = ___v
-          Return ___value
+           objCampo As Object = MyBase.Item(column), _
+           retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c3Column.ColumnName, bolNegative)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
       End Property
 
@@ -612,10 +612,10 @@
       Public ReadOnly Property T12c4(ByVal bolNegative As Boolean) As Int64
         Get
           Dim column As DataColumn = Me.dt740_361.T12c4Column, _
-           ___v As Object = MyBase.Item(column), _
-           ___value As Int64 = GetFieldlong(___v, Me.dt740_361.T12c4Column.ColumnName, bolNegative)
-          MyBase.Item(column) = ___v
-          Return ___value
+           objCampo As Object = MyBase.Item(column), _
+           retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c4Column.ColumnName, bolNegative)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
       End Property
 
@@ -623,62 +623,62 @@
       Public Property T12c4() As Int64
         Get
           Dim column As DataColumn = Me.dt740_361.T12c4Column, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As Int64 = GetFieldlong(___v, Me.dt740_361.T12c4Column.ColumnName, False)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c4Column.ColumnName, False)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Int64)
           Dim column As DataColumn = Me.dt740_361.T12c4Column, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.T12c4Column.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.T12c4Column.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Property Sys_NumArc() As String
         Get
           Dim column As DataColumn = Me.dt740_361.Sys_NumArcColumn, _
-          ___v As Object = MyBase.Item(column), _
-          ___value As String = GetFieldString(___v, Me.dt740_361.Sys_NumArcColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+          objCampo As Object = MyBase.Item(column), _
+          retVal As String = GetFieldString(objCampo, Me.dt740_361.Sys_NumArcColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As String)
           Dim column As DataColumn = Me.dt740_361.Sys_NumArcColumn, _
-          ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.Sys_NumArcColumn.ColumnName)
-          MyBase.Item(column) = ___v
+          objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.Sys_NumArcColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
 
       Public Property Sys_Identity() As Integer
         Get
           Dim column As DataColumn = Me.dt740_361.Sys_IdentityColumn, _
-           ___v As Object = MyBase.Item(column), _
-           ___value As Integer = GetFieldint(___v, Me.dt740_361.Sys_IdentityColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+           objCampo As Object = MyBase.Item(column), _
+           retVal As Integer = GetFieldint(objCampo, Me.dt740_361.Sys_IdentityColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Integer)
           Dim column As DataColumn = Me.dt740_361.Sys_IdentityColumn, _
-           ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.Sys_IdentityColumn.ColumnName)
-          MyBase.Item(column) = ___v
+           objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.Sys_IdentityColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
       Public Property Sys_NumDic() As Integer
         Get
           Dim column As DataColumn = Me.dt740_361.Sys_NumDicColumn, _
-           ___v As Object = MyBase.Item(column), _
-           ___value As Integer = GetFieldint(___v, Me.dt740_361.Sys_NumDicColumn.ColumnName)
-          MyBase.Item(column) = ___v
-          Return ___value
+           objCampo As Object = MyBase.Item(column), _
+           retVal As Integer = GetFieldint(objCampo, Me.dt740_361.Sys_NumDicColumn.ColumnName)
+          MyBase.Item(column) = objCampo
+          Return retVal
         End Get
         Set(ByVal Value As Integer)
           Dim column As DataColumn = Me.dt740_361.Sys_NumDicColumn, _
-           ___v As Object = MyBase.Item(column)
-          MyBase.SetField(___v, Value, Me.dt740_361.Sys_NumDicColumn.ColumnName)
-          MyBase.Item(column) = ___v
+           objCampo As Object = MyBase.Item(column)
+          MyBase.SetField(objCampo, Value, Me.dt740_361.Sys_NumDicColumn.ColumnName)
+          MyBase.Item(column) = objCampo
         End Set
       End Property
     End Class
