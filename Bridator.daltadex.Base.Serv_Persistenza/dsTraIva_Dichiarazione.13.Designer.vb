@@ -6,155 +6,155 @@ Partial Public Class dsTraIva_Dichiarazione
         
         Public Property DatVarArch26PR() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.DatVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.DatVarArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.DatVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.DatVarArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.DatVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.DatVarArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
+                Me.SetField(objValue, value, dtIVA_088.DatVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.DatVarArch26PRColumn) = objValue
             End Set
         End Property
         
         Public Property OraVarArch26PR() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.OraVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.OraVarArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.OraVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.OraVarArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.OraVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.OraVarArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
+                Me.SetField(objValue, value, dtIVA_088.OraVarArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.OraVarArch26PRColumn) = objValue
             End Set
         End Property
         
         Public Property SiglaOpArch26PR() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
+                Me.SetField(objValue, value, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = objValue
             End Set
         End Property
         
         Public Property PubblicaModIva() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.PubblicaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIvaColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.PubblicaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIvaColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.PubblicaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIvaColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
+                Me.SetField(objValue, value, dtIVA_088.PubblicaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIvaColumn) = objValue
             End Set
         End Property
         
         Public Property NotificaModIva() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.NotificaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIvaColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.NotificaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIvaColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.NotificaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIvaColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
+                Me.SetField(objValue, value, dtIVA_088.NotificaModIvaColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIvaColumn) = objValue
             End Set
         End Property
         
         Public Property PubblicaModIva26PR() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
+                Me.SetField(objValue, value, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = objValue
             End Set
         End Property
         
         Public Property NotificaModIva26PR() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
+                Me.SetField(objValue, value, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
+                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = objValue
             End Set
         End Property
         
         Public Property AccettProp() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.AccettPropColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.AccettPropColumn.ColumnName)
-                Me(Me.dtIVA_088.AccettPropColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.AccettPropColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.AccettPropColumn.ColumnName)
+                Me(Me.dtIVA_088.AccettPropColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.AccettPropColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.AccettPropColumn.ColumnName)
-                Me(Me.dtIVA_088.AccettPropColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.AccettPropColumn)
+                Me.SetField(objValue, value, dtIVA_088.AccettPropColumn.ColumnName)
+                Me(Me.dtIVA_088.AccettPropColumn) = objValue
             End Set
         End Property
         
         Public Property Sys_NumArc() As String
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
-                Dim result As Object = Me.GetFieldString(anonymousObject, dtIVA_088.Sys_NumArcColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumArcColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
+                Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.Sys_NumArcColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumArcColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.Sys_NumArcColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumArcColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
+                Me.SetField(objValue, value, dtIVA_088.Sys_NumArcColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumArcColumn) = objValue
             End Set
         End Property
         
         Public Property Sys_Identity() As Integer
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
-                Dim result As Object = Me.GetFieldInt(anonymousObject, dtIVA_088.Sys_IdentityColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_IdentityColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
+                Dim result As Object = Me.GetFieldInt(objValue, dtIVA_088.Sys_IdentityColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_IdentityColumn) = objValue
                 Return CType(result,Integer)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.Sys_IdentityColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_IdentityColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
+                Me.SetField(objValue, value, dtIVA_088.Sys_IdentityColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_IdentityColumn) = objValue
             End Set
         End Property
         
         Public Property Sys_NumDic() As Integer
             Get
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
-                Dim result As Object = Me.GetFieldInt(anonymousObject, dtIVA_088.Sys_NumDicColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumDicColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
+                Dim result As Object = Me.GetFieldInt(objValue, dtIVA_088.Sys_NumDicColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumDicColumn) = objValue
                 Return CType(result,Integer)
             End Get
             Set
-                Dim anonymousObject As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
-                Me.SetField(anonymousObject, value, dtIVA_088.Sys_NumDicColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumDicColumn) = anonymousObject
+                Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
+                Me.SetField(objValue, value, dtIVA_088.Sys_NumDicColumn.ColumnName)
+                Me(Me.dtIVA_088.Sys_NumDicColumn) = objValue
             End Set
         End Property
         
