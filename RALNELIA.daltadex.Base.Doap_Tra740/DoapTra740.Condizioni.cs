@@ -180,8 +180,7 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
 
         private Task _RunTraImpMini_Async(string strPathDll, string[] aCommandLine)
         {
-            Task task = null;
-            task = Task.Run(() =>
+            return Task.Run(() =>
             {
                 dynamic objDoapTraImpMini = _IstanceOf(strPathDll, "DoapTraImpMini", new object[] { _objDbConfig }); // Carica dll a runtime
                 if (objDoapTraImpMini != null)
@@ -190,7 +189,6 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
                     objDoapTraImpMini.TraImpMini(argsDLL, Marshal.GetHINSTANCE(typeof(DoapTra740).Module));
                 }
             });
-            return task;
         }
 
     }
