@@ -857,8 +857,8 @@ Public Class ds740_005
         Return GetFieldString(Me(dt740_005.SessoEColumn), dt740_005.SessoEColumn.ColumnName)
       End Get
       Set(ByVal Value As String)
-        ' Allowed values are blank, M and F, listed with | as separator.
-        If (" |M|F").Contains(Value.ToString) Then
+        ' Allowed values are blank, M and F. An empty value or Nothing clears the field.
+        If String.IsNullOrEmpty(Value) OrElse Array.IndexOf(New String() {" ", "M", "F"}, Value) >= 0 Then
           ' Only a value that passes the check is stored.
           SetField(Me(Me.dt740_005.SessoEColumn), Value, Me.dt740_005.SessoEColumn.ColumnName)
         Else
@@ -976,7 +976,7 @@ Public Class ds740_005
       Set(ByVal Value As String)
         ' Codes are two characters wide. Single-digit codes carry a leading space, as in " 5", and
         ' a blank code is two spaces. The list has no 4 and no 9.
-        If ("  | 1| 2| 3| 5| 6| 7| 8|10|11|12|13").Contains(Value.ToString) Then
+        If Value = "" OrElse Array.IndexOf(New String() {"  ", " 1", " 2", " 3", " 5", " 6", " 7", " 8", "10", "11", "12", "13"}, Value) >= 0 Then
           SetField(Me(Me.dt740_005.CodCarEColumn), Value, Me.dt740_005.CodCarEColumn.ColumnName)
         Else
           ' As with SessoE, a rejected code is not stored and only a modal message is shown.
