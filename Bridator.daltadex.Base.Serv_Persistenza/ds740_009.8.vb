@@ -303,14 +303,14 @@ Partial Public Class ds740_009
                 Return Me.GetFieldString(Me(Me.dt740_009.P56_AnnoColumn), Me.dt740_009.P56_AnnoColumn.ColumnName)
             End Get
             Set
-                ' Same substring test against the allowed years. The first entry, four spaces, is
+                ' Empty, or an exact match against the allowed years. The first entry, four spaces, is
                 ' the blank choice of the combo next to 2019 to 2024.
-                If ("    |2019|2020|2021|2022|2023|2024".Contains(value.ToString)) Then
+                If (value = "" OrElse Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value) >= 0) Then
                     Me.SetField(Me(Me.dt740_009.P56_AnnoColumn), value, Me.dt740_009.P56_AnnoColumn.ColumnName)
                 Else
                     ' As with P56_Codice, a rejected year leaves the column unchanged and the
                     ' setter returns normally.
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_009", value.ToString))
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_009", value))
                 End If
             End Set
         End Property
