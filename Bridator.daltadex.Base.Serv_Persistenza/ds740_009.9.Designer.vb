@@ -153,8 +153,8 @@ Partial Public Class ds740_009
 				Return Me.GetFieldString(Me(Me.dt740_009.P56_Anno2Column),Me.dt740_009.P56_Anno2Column.ColumnName)
 			End Get
             Set
-				If "    |2019|2020|2021|2022|2023|2024".Contains(value.ToString()) = False Then
-					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno2 della tabella 740_009", value.ToString()))
+				If value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0 Then
+					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno2 della tabella 740_009", value))
 					return
 				End If             			    
 				Dim myobj AS Object= Me(Me.dt740_009.P56_Anno2Column)
