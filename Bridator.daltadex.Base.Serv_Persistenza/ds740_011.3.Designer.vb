@@ -47,7 +47,7 @@ Partial Public Class ds740_011
                 Return MyBase.GetFieldShort(MyBase.Item(Me.dt740_011.P26Cod_1Column), Me.dt740_011.P26Cod_1Column.ColumnName)
             End Get
             Set(value As Short)
-                If Not "0|6|7|8|9|12|13|21".Contains(value.ToString()) Then
+                If Array.IndexOf("0|6|7|8|9|12|13|21".Split("|"c), value.ToString()) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P26Cod_1 della tabella 740_011", value.ToString()))
                 Else
                     MyBase.SetField(MyBase.Item(Me.dt740_011.P26Cod_1Column), value, Me.dt740_011.P26Cod_1Column.ColumnName)
@@ -127,8 +127,8 @@ Partial Public Class ds740_011
                 Return MyBase.GetFieldString(MyBase.Item(Me.dt740_011.P_AnnoColumn), Me.dt740_011.P_AnnoColumn.ColumnName)
             End Get
             Set(value As String)
-                If Not "    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Contains(value.ToString()) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P_Anno della tabella 740_011", value.ToString()))
+                If value <> "" AndAlso Array.IndexOf("    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0 Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P_Anno della tabella 740_011", value))
                 Else
                     MyBase.SetField(MyBase.Item(Me.dt740_011.P_AnnoColumn), value, Me.dt740_011.P_AnnoColumn.ColumnName)
                 End If
@@ -139,7 +139,7 @@ Partial Public Class ds740_011
                 Return MyBase.GetFieldShort(MyBase.Item(Me.dt740_011.P_PeriodoColumn), Me.dt740_011.P_PeriodoColumn.ColumnName)
             End Get
             Set(value As Short)
-                If Not "0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Contains(value.ToString()) Then
+                If Array.IndexOf("0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Split("|"c), value.ToString()) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P_Periodo della tabella 740_011", value.ToString()))
                 Else
                     MyBase.SetField(MyBase.Item(Me.dt740_011.P_PeriodoColumn), value, Me.dt740_011.P_PeriodoColumn.ColumnName)
