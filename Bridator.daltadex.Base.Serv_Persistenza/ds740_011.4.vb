@@ -354,7 +354,7 @@ Partial Public Class ds740_011
                 ' blank year written as four spaces is accepted. Years between 2008 and 2015, such
                 ' as 2010, are not in the list and are rejected with the message, leaving the
                 ' stored year unchanged.
-                If Not "    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Contains(value.ToString()) Then MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P_AnnoSez4 della tabella 740_011", value.ToString())) : Return
+                If value <> "" AndAlso Not "|    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024|".Contains("|" & value & "|") Then MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P_AnnoSez4 della tabella 740_011", value)) : Return
                 Dim col As DataColumn = Me.dt740_011.P_AnnoSez4Column
                 Dim objValue As Object = Me.Item(col)
                 Me.SetField(objValue, value, Me.dt740_011.P_AnnoSez4Column.ColumnName)
@@ -390,7 +390,7 @@ Partial Public Class ds740_011
             Set(value As Short)
                 ' The list holds 0, 8, 9 and 10. For example, 2 to 7 and 11 are rejected and the
                 ' stored value is kept.
-                If Not "0|8|9|10".Contains(value.ToString()) Then MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna PRidRate della tabella 740_011", value.ToString())) : Return
+                If Not "|0|8|9|10|".Contains("|" & value.ToString() & "|") Then MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna PRidRate della tabella 740_011", value.ToString())) : Return
                 Dim col As DataColumn = Me.dt740_011.PRidRateColumn
                 Dim objValue As Object = Me.Item(col)
                 Me.SetField(objValue, value, Me.dt740_011.PRidRateColumn.ColumnName)
