@@ -125,8 +125,8 @@ Partial Public Class ds740_011
                 ' The first entry is four spaces, so a blank year padded to four characters counts
                 ' as an allowed combo value alongside the listed years. Adding a year to the combo
                 ' means extending this list as well.
-                If "    |2019|2020|2021|2022|2023|2024".Contains(Value.ToString) = False Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_011", Value.ToString))
+                If Value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), Value) < 0 Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_011", Value))
                 Else
                     Me.SetField(Me(dt740_011.P56_AnnoColumn), Value, dt740_011.P56_AnnoColumn.ColumnName)
                 End If
