@@ -1396,17 +1396,16 @@ Partial Public Class ds740_011
             Get
                 Dim c As System.Data.DataColumn = dt740_011.FLAGColumn
                 ' Each getter reads the cell into a local, passes it to GetFieldString with the
-                ' column name, and then writes the local back into the same cell. A plain read
-                ' therefore goes through the DataRow indexer setter. ColumnChanging and
-                ' ColumnChanged fire on every read, and any handler or constraint on this column
-                ' runs as it would for a real assignment.
+                ' column name, and writes the local back into the same cell only when it no
+                ' longer matches the cell. A plain read therefore leaves the row state alone and
+                ' raises no ColumnChanging or ColumnChanged events.
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.FLAGColumn.ColumnName)
-                ' This write-back stores whatever value holds after GetFieldString, not
-                ' necessarily what was read. If it is removed, the getter no longer writes to the
+                ' This write-back stores whatever value holds after GetFieldString, when it
+                ' differs from what was read. If it is removed, the getter no longer writes to the
                 ' row at all. Keep it in step with the other accessors so they all behave the
                 ' same.
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1429,7 +1428,7 @@ Partial Public Class ds740_011
                 Dim c As System.Data.DataColumn = dt740_011.DatVarColumn
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.DatVarColumn.ColumnName)
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1447,7 +1446,7 @@ Partial Public Class ds740_011
                 Dim c As System.Data.DataColumn = dt740_011.OraVarColumn
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.OraVarColumn.ColumnName)
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1463,7 +1462,7 @@ Partial Public Class ds740_011
                 Dim c As System.Data.DataColumn = dt740_011.FlagEditColumn
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.FlagEditColumn.ColumnName)
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1482,7 +1481,7 @@ Partial Public Class ds740_011
                 Dim c As System.Data.DataColumn = dt740_011.ChiavePadreColumn
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.ChiavePadreColumn.ColumnName)
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1500,7 +1499,7 @@ Partial Public Class ds740_011
                 Dim c As System.Data.DataColumn = dt740_011.ChiaveCustomColumn
                 Dim value As Object = Me(c)
                 Dim result As String = Me.GetFieldString(value, dt740_011.ChiaveCustomColumn.ColumnName)
-                Me(c) = value
+                If Not Object.Equals(Me(c), value) Then Me(c) = value
                 Return result
             End Get
             Set(ByVal value As String)
