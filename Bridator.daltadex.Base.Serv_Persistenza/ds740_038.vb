@@ -1144,8 +1144,8 @@ Imports Bridator.Framework.Base.Serv_DefBase
       Set(ByVal Value As String)
         ' Allowed entries: a four-space blank, matching the 4-character column, and the years 2015
         ' to 2024. A rejected value leaves Anno unchanged and only shows a message.
-        If (Not "    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Contains(Value.ToString)) Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_038", Value.ToString))
+        If (Value <> "" AndAlso Array.IndexOf("    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Split("|"c), Value) < 0) Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_038", Value))
         Else
           SetField(MyBase.Item(dt740_038.AnnoColumn), Value, dt740_038.AnnoColumn.ColumnName)
         End If
@@ -1159,7 +1159,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
       Set(ByVal Value As Short)
         ' Allowed codes: 0, 4 to 13 and 15 to 22. A rejected value leaves Periodo unchanged and
         ' only shows a message.
-        If (Not "0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Contains(Value.ToString)) Then
+        If (Array.IndexOf("0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Split("|"c), Value.ToString) < 0) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Periodo della tabella 740_038", Value.ToString))
         Else
           SetField(MyBase.Item(dt740_038.PeriodoColumn), Value, dt740_038.PeriodoColumn.ColumnName)
