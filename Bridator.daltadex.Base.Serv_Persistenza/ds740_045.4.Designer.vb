@@ -234,8 +234,8 @@ Partial Public Class ds740_045
                 Return Me.GetFieldString(Me(Me.dt740_045.N1_SessoColumn), Me.dt740_045.N1_SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                If (" |M|F".Contains(value.ToString) = False) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N1_Sesso della tabella 740_045", value.ToString))
+                If (value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0) Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N1_Sesso della tabella 740_045", value))
                     Return
                 End If
                 Me.SetField(Of String)(Me(Me.dt740_045.N1_SessoColumn), value, Me.dt740_045.N1_SessoColumn.ColumnName)
