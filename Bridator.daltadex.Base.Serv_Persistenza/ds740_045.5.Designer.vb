@@ -231,7 +231,7 @@ Partial Public Class ds740_045
                 Return MyBase.GetFieldString(Me(Me.dt740_045.N4_SessoColumn), Me.dt740_045.N4_SessoColumn.ColumnName)
             End Get
             Set
-                If Not ((" |M|F").Contains(value.ToString)) Then
+                If value <> "" AndAlso Array.IndexOf(New String() {" ", "M", "F"}, value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N4_Sesso della tabella 740_045", value.ToString))
                 Else
                     MyBase.SetField(Me(Me.dt740_045.N4_SessoColumn), value, Me.dt740_045.N4_SessoColumn.ColumnName)
