@@ -149,9 +149,9 @@ Partial Public Class ds740_045
                 Return MyBase.GetFieldString(Me(dt740_045.N2_SessoColumn), dt740_045.N2_SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The check is a substring test on the literal " |M|F", so blank, M and F pass,
-                ' and so does an empty string, because Contains of an empty string is always true.
-                If Not (" |M|F".Contains(value.ToString())) Then
+                ' The check looks for the value among the codes of the literal " |M|F", so blank,
+                ' M and F pass, and so do an empty string and Nothing.
+                If Not String.IsNullOrEmpty(value) AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' A rejected value opens a modal message box from inside the data row, so any
                     ' code that assigns this property can block on user input.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N2_Sesso della tabella 740_045", value.ToString()))
