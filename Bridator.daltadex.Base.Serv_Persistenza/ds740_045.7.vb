@@ -51,9 +51,9 @@ Partial Public Class ds740_045
             End Get
             Set(ByVal Value As String)
                 ' The allowed entries are a single space (blank), M and F, separated by '|'. The
-                ' test is String.Contains against that whole list, not a match against each entry.
+                ' test matches Value against each entry of that list as a whole string.
                 ' Value is read before the test, so passing Nothing throws here.
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                If Value.ToString <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value.ToString) < 0 Then
                     ' A refused value only shows a modal message box and leaves the column as it
                     ' was. No exception is thrown, so a caller can only detect the refusal by
                     ' reading the property again. The box also blocks the calling thread until it
