@@ -325,10 +325,10 @@ Partial Public Class ds740_059
                 Return Me.GetFieldString(Me(Me.dt740_059.N1_SessoColumn), Me.dt740_059.N1_SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The check is String.Contains on the literal " |M|F", so an empty string
-                ' passes along with " ", "M" and "F". value.ToString runs before the check, so
+                ' The check accepts an empty string and the exact codes " ", "M" and "F" of
+                ' " |M|F". value.ToString runs before the check, so
                 ' assigning Nothing throws NullReferenceException and nothing is written.
-                If " |M|F".Contains(value.ToString) Then
+                If value.ToString = "" OrElse Array.IndexOf(" |M|F".Split("|"c), value.ToString) >= 0 Then
                     Me.SetField(Me(Me.dt740_059.N1_SessoColumn), value, Me.dt740_059.N1_SessoColumn.ColumnName)
                 Else
                     ' A rejected value is never written. The column keeps its previous content
