@@ -200,7 +200,7 @@ Partial Public Class ds740_059
                 Return Me.GetFieldString(Me(dt740_059.N3_SessoColumn), dt740_059.N3_SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                If Not " |M|F".Contains(value.ToString()) Then
+                If Not (String.IsNullOrEmpty(value) OrElse Array.IndexOf(" |M|F".Split("|"c), value) >= 0) Then
                     [MsgBox](String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N3_Sesso della tabella 740_059", value.ToString()))
                 Else
                     Me.SetField(Me(dt740_059.N3_SessoColumn), value, dt740_059.N3_SessoColumn.ColumnName)
