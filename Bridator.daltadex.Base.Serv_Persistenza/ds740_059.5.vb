@@ -296,11 +296,11 @@ Partial Public Class ds740_059
                 Return Me.GetFieldString(Me(Me.dt740_059.N6_SessoColumn), Me.dt740_059.N6_SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The test is a substring search on the literal " |M|F", not a comparison against
-                ' a list, so an empty string passes and is written. Note the separator itself is
-                ' part of that literal. When value is Nothing, value.ToString() throws
+                ' The test compares value against each entry of the literal " |M|F" split on the
+                ' separator, and an empty string also passes and is written. When value is Nothing,
+                ' value.ToString() throws
                 ' NullReferenceException before any check is made.
-                If Not (" |M|F").Contains(value.ToString()) Then
+                If value.ToString() <> "" AndAlso Array.IndexOf((" |M|F").Split("|"c), value.ToString()) < 0 Then
                     ' MsgBox blocks the calling thread until the user closes it, so this setter
                     ' needs an interactive session. The message names the column and table so the
                     ' user can find the field in the form.
