@@ -137,7 +137,7 @@ Partial Public Class ds740_059
                 Return Me.GetFieldString(Me(Me.dt740_059.N5_SessoColumn),Me.dt740_059.N5_SessoColumn.ColumnName)
             End Get
             Set
-                If Not " |M|F".Contains(value.ToString()) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N5_Sesso della tabella 740_059", value.ToString()))
                 Else
                     Me.SetField(Of String)(Me(Me.dt740_059.N5_SessoColumn), Value, Me.dt740_059.N5_SessoColumn.ColumnName)
