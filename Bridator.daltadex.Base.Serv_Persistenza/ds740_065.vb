@@ -561,12 +561,12 @@ Public Class ds740_065
 
     Public Property FLAG() As String
       Get
-        ' Each getter writes theObject back to the column after the base call. Reading a property
-        ' is therefore also a column assignment, and whatever the base call leaves in theObject is
-        ' what the row holds afterwards.
+        ' Each getter writes theObject back to the column after the base call, but only when the
+        ' base call changed it. Reading a property is then a column assignment only in that case,
+        ' and whatever the base call leaves in theObject is what the row holds afterwards.
         Dim theObject As Object = Me(Me.dt740_065.FLAGColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.FLAGColumn.ColumnName)
-        Me(Me.dt740_065.FLAGColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.FLAGColumn)) Then Me(Me.dt740_065.FLAGColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -580,7 +580,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.DatVarColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.DatVarColumn.ColumnName)
-        Me(Me.dt740_065.DatVarColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.DatVarColumn)) Then Me(Me.dt740_065.DatVarColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -594,7 +594,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.OraVarColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.OraVarColumn.ColumnName)
-        Me(Me.dt740_065.OraVarColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.OraVarColumn)) Then Me(Me.dt740_065.OraVarColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -608,7 +608,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.FlagEditColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.FlagEditColumn.ColumnName)
-        Me(Me.dt740_065.FlagEditColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.FlagEditColumn)) Then Me(Me.dt740_065.FlagEditColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -622,7 +622,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.ChiavePadreDicColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.ChiavePadreDicColumn.ColumnName)
-        Me(Me.dt740_065.ChiavePadreDicColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.ChiavePadreDicColumn)) Then Me(Me.dt740_065.ChiavePadreDicColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -636,7 +636,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.ChiavePadreCustomColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.ChiavePadreCustomColumn.ColumnName)
-        Me(Me.dt740_065.ChiavePadreCustomColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.ChiavePadreCustomColumn)) Then Me(Me.dt740_065.ChiavePadreCustomColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -650,7 +650,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.ChiaveCustomColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.ChiaveCustomColumn.ColumnName)
-        Me(Me.dt740_065.ChiaveCustomColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.ChiaveCustomColumn)) Then Me(Me.dt740_065.ChiaveCustomColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -664,7 +664,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.KeyCodFisColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.KeyCodFisColumn.ColumnName)
-        Me(Me.dt740_065.KeyCodFisColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.KeyCodFisColumn)) Then Me(Me.dt740_065.KeyCodFisColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -678,7 +678,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.Calc_MColumn)
         Dim theResult As Short = MyBase.GetFieldShort(theObject, Me.dt740_065.Calc_MColumn.ColumnName)
-        Me(Me.dt740_065.Calc_MColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.Calc_MColumn)) Then Me(Me.dt740_065.Calc_MColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Short)
@@ -698,7 +698,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c1Column)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.M61c1Column.ColumnName)
-        Me(Me.dt740_065.M61c1Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c1Column)) Then Me(Me.dt740_065.M61c1Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -712,7 +712,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c2Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c2Column.ColumnName)
-        Me(Me.dt740_065.M61c2Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c2Column)) Then Me(Me.dt740_065.M61c2Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Long)
@@ -730,7 +730,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c2Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c2Column.ColumnName, bolNegative)
-        Me(Me.dt740_065.M61c2Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c2Column)) Then Me(Me.dt740_065.M61c2Column) = theObject
         Return theResult
       End Get
     End Property
@@ -739,7 +739,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c3Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c3Column.ColumnName)
-        Me(Me.dt740_065.M61c3Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c3Column)) Then Me(Me.dt740_065.M61c3Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Long)
@@ -753,7 +753,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c3Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c3Column.ColumnName, bolNegative)
-        Me(Me.dt740_065.M61c3Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c3Column)) Then Me(Me.dt740_065.M61c3Column) = theObject
         Return theResult
       End Get
     End Property
@@ -762,7 +762,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c5Column)
         Dim theResult As Decimal = MyBase.GetFieldDec(theObject, Me.dt740_065.M61c5Column.ColumnName)
-        Me(Me.dt740_065.M61c5Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c5Column)) Then Me(Me.dt740_065.M61c5Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Decimal)
@@ -776,7 +776,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c5Column)
         Dim theResult As Decimal = MyBase.GetFieldDec(theObject, Me.dt740_065.M61c5Column.ColumnName, bolNegative)
-        Me(Me.dt740_065.M61c5Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c5Column)) Then Me(Me.dt740_065.M61c5Column) = theObject
         Return theResult
       End Get
     End Property
@@ -785,7 +785,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c6Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c6Column.ColumnName)
-        Me(Me.dt740_065.M61c6Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c6Column)) Then Me(Me.dt740_065.M61c6Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Long)
@@ -799,7 +799,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c6Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c6Column.ColumnName, bolNegative)
-        Me(Me.dt740_065.M61c6Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c6Column)) Then Me(Me.dt740_065.M61c6Column) = theObject
         Return theResult
       End Get
     End Property
@@ -808,7 +808,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c7Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c7Column.ColumnName)
-        Me(Me.dt740_065.M61c7Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c7Column)) Then Me(Me.dt740_065.M61c7Column) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Long)
@@ -822,7 +822,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.M61c7Column)
         Dim theResult As Long = MyBase.GetFieldlong(theObject, Me.dt740_065.M61c7Column.ColumnName, bolNegative)
-        Me(Me.dt740_065.M61c7Column) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.M61c7Column)) Then Me(Me.dt740_065.M61c7Column) = theObject
         Return theResult
       End Get
     End Property
@@ -831,7 +831,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.StabileOrganizColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.StabileOrganizColumn.ColumnName)
-        Me(Me.dt740_065.StabileOrganizColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.StabileOrganizColumn)) Then Me(Me.dt740_065.StabileOrganizColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -845,7 +845,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.Sys_NumArcColumn)
         Dim theResult As String = MyBase.GetFieldString(theObject, Me.dt740_065.Sys_NumArcColumn.ColumnName)
-        Me(Me.dt740_065.Sys_NumArcColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.Sys_NumArcColumn)) Then Me(Me.dt740_065.Sys_NumArcColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As String)
@@ -859,7 +859,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.Sys_IdentityColumn)
         Dim theResult As Integer = MyBase.GetFieldInt(theObject, Me.dt740_065.Sys_IdentityColumn.ColumnName)
-        Me(Me.dt740_065.Sys_IdentityColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.Sys_IdentityColumn)) Then Me(Me.dt740_065.Sys_IdentityColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Integer)
@@ -873,7 +873,7 @@ Public Class ds740_065
       Get
         Dim theObject As Object = Me(Me.dt740_065.Sys_NumDicColumn)
         Dim theResult As Integer = MyBase.GetFieldInt(theObject, Me.dt740_065.Sys_NumDicColumn.ColumnName)
-        Me(Me.dt740_065.Sys_NumDicColumn) = theObject
+        If Not System.Object.Equals(theObject, Me(Me.dt740_065.Sys_NumDicColumn)) Then Me(Me.dt740_065.Sys_NumDicColumn) = theObject
         Return theResult
       End Get
       Set(ByVal Value As Integer)
