@@ -1269,7 +1269,7 @@ Public Class ds740_066
       Set(ByVal value As String)
         ' The listed values are a space, "1" and "2". A refused value shows a message box,
         ' raises no exception and leaves the field unchanged.
-        If Not " |1|2".Contains(value.ToString) Then
+        If value <> "" AndAlso Array.IndexOf(" |1|2".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CredIndir della tabella 740_066", value.ToString))
 
         Else
