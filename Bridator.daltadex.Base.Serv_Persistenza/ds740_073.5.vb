@@ -32,7 +32,7 @@ Partial Public Class ds740_073
                 ' The check is a substring test against the whole list text, not a match on
                 ' one item, so any value that appears inside that text passes, which covers a
                 ' blank, M and F.
-                If Not (" |M|F".Contains(value.ToString())) Then
+                If value IsNot Nothing AndAlso Not (" |M|F".Contains(value.ToString())) Then
                     ' A rejected value is reported only through a modal message box, which
                     ' holds the calling thread until it is closed; no exception reaches the
                     ' caller.
