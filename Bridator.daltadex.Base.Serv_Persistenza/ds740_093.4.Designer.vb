@@ -175,7 +175,7 @@ Partial Public Class ds740_093
             End Get
             Set
                 ' verifica valori ammessi nel combo
-                If (" |A|B|C|D|E|F|G").Contains(value.ToString ) = False Then
+                If value <> "" AndAlso Array.IndexOf((" |A|B|C|D|E|F|G").Split("|"c), value) < 0 Then
                   MsgBox ( String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna U101c23 della tabella 740_093" , value.ToString))
                 Else
                 Me.SetField(Of String)(Me(Me.dt740_093.U101c23Column), value, Me.dt740_093.U101c23Column.ColumnName)
