@@ -235,7 +235,7 @@ Partial Public Class ds740_111
                 Return GetFieldString(Me(Me.dt740_111.N6_SessoColumn), dt740_111.N6_SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                If Not " |M|F".Contains(value.ToString) Then
+                If Not String.IsNullOrEmpty(value) AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N6_Sesso della tabella 740_111", value.ToString))
                 Else
                     SetField(Me(Me.dt740_111.N6_SessoColumn), value, dt740_111.N6_SessoColumn.ColumnName)
