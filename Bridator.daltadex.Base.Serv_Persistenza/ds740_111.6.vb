@@ -234,12 +234,12 @@ Partial Public Class ds740_111
                 Return GetFieldString(Me(dt740_111.N3_SessoColumn), dt740_111.N3_SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Contains tests for a substring of " |M|F", so a blank, M and F are accepted. A
-                ' Nothing value raises an exception at ToString before the test is reached.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' The value must be empty or equal one of the entries of " |M|F", so only an empty
+                ' value (or Nothing), a blank, M and F are accepted.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     ' A rejected value is reported in a modal message box that blocks until the
                     ' user closes it. The caller gets no exception and no return code.
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N3_Sesso della tabella 740_111", Value.ToString))
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N3_Sesso della tabella 740_111", Value))
                     ' Leaving here keeps the previously stored value. A caller that needs to know
                     ' whether the write took effect has to read N3_Sesso back.
                     Exit Property
