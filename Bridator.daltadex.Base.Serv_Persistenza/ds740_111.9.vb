@@ -197,11 +197,11 @@ Partial Public Class ds740_111
             ' Only writes through this setter are checked against the allowed list of blank, M or
             ' F. A rejected value throws nothing and returns no result, so callers cannot tell
             ' that the write was skipped.
-            If (Not " |M|F".Contains(value.ToString)) Then
+            If (value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0) Then
                ' This opens a modal message box from the data layer and leaves the stored value
                ' unchanged. It blocks the calling thread until the user closes it, so it is
                ' unsuited to unattended or batch use.
-               MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N5_Sesso della tabella 740_111", value.ToString))
+               MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N5_Sesso della tabella 740_111", value))
             Else
                ' Only values that passed the check above reach the row.
                SetField(Of String)(MyBase.Item(dt740_111.N5_SessoColumn), value, Me.dt740_111.N5_SessoColumn.ColumnName)
