@@ -1347,7 +1347,7 @@ Public Class ds740_148
       Set(ByVal Value As Short)
         ' The allowed TipoSog values are kept in this pipe-separated text. The Short is turned
         ' into its decimal text (13 becomes "13") and that text is searched for inside the list.
-        If "10|11|12|13".Contains(Value.ToString) = False Then
+        If "|10|11|12|13|".Contains("|" & Value.ToString & "|") = False Then
           ' A rejected value only shows a modal MsgBox and leaves the stored value as it was. No
           ' error reaches the caller, so the calling code carries on as if the assignment had
           ' worked and must read the property back to detect a rejection. The box blocks until the
@@ -1452,8 +1452,8 @@ Public Class ds740_148
       Set(ByVal Value As String)
         ' The allowed values are a single space (the blank entry), "0" and "1". Any other value is
         ' not written.
-        If " |0|1".Contains(Value.ToString) = False Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoFor della tabella 740_148", Value.ToString))
+        If Value <> "" AndAlso Array.IndexOf(New String() {" ", "0", "1"}, Value) < 0 Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoFor della tabella 740_148", Value))
         Else
           Me.SetField(MyBase.Item(dt740_148.SessoForColumn), Value, dt740_148.SessoForColumn.ColumnName)
         End If
@@ -1709,8 +1709,8 @@ Public Class ds740_148
       End Get
       Set(ByVal Value As String)
         ' Same allowed values as SessoFor: a single space, "0" or "1".
-        If " |0|1".Contains(Value.ToString) = False Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoDir della tabella 740_148", Value.ToString))
+        If Value <> "" AndAlso Array.IndexOf(New String() {" ", "0", "1"}, Value) < 0 Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoDir della tabella 740_148", Value))
         Else
           Me.SetField(MyBase.Item(dt740_148.SessoDirColumn), Value, dt740_148.SessoDirColumn.ColumnName)
         End If
@@ -1809,8 +1809,8 @@ Public Class ds740_148
       End Get
       Set(ByVal Value As String)
         ' Same allowed values as SessoFor: a single space, "0" or "1".
-        If " |0|1".Contains(Value.ToString) = False Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoAss della tabella 740_148", Value.ToString))
+        If Value <> "" AndAlso Array.IndexOf(New String() {" ", "0", "1"}, Value) < 0 Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoAss della tabella 740_148", Value))
         Else
           Me.SetField(MyBase.Item(dt740_148.SessoAssColumn), Value, dt740_148.SessoAssColumn.ColumnName)
         End If
@@ -1918,8 +1918,8 @@ Public Class ds740_148
       End Get
       Set(ByVal Value As String)
         ' Same allowed values as SessoFor: a single space, "0" or "1".
-        If " |0|1".Contains(Value.ToString) = False Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoTrib della tabella 740_148", Value.ToString))
+        If Value <> "" AndAlso Array.IndexOf(New String() {" ", "0", "1"}, Value) < 0 Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoTrib della tabella 740_148", Value))
         Else
           Me.SetField(MyBase.Item(dt740_148.SessoTribColumn), Value, dt740_148.SessoTribColumn.ColumnName)
         End If
