@@ -524,10 +524,10 @@ Partial Public Class ds740_151
                 ' A single space is one of the accepted codes, next to A, B, C and D. Because the
                 ' test is a substring match on the list text, the list's own spacing and
                 ' separators decide what passes.
-                If Not " |A|B|C|D".Contains (Value.ToString) Then
-                   ' Value.ToString runs before any null check, both here and in the condition
-                   ' above.
-                   MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R2Tipo della tabella 740_151", Value.ToString))
+                If Value <> "" AndAlso Not " |A|B|C|D".Contains (Value) Then
+                   ' Nothing and the empty string skip the list test and are stored, and the
+                   ' message formats Value directly.
+                   MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R2Tipo della tabella 740_151", Value))
                 Else
                        Me.SetField(Me(Me.dt740_151.R2TipoColumn), Value, Me.dt740_151.R2TipoColumn.ColumnName)
                 End If
