@@ -304,10 +304,10 @@ Partial Public Class ds740_151
 
 		Set(value As String)
 			'' Controllo che il valore previsto dal tabellato esista altrimenti visualizzo il messaggio di errore
-			If Not " |A|B|C".Contains(value.ToString()) Then
+			If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
 				' Rejection is only reported through a message box; the previous value stays in
 				' the column.
-				MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5BCodice della tabella 740_151", value.ToString))
+				MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5BCodice della tabella 740_151", value))
 			Else
 				SetField(Me(dt740_151.R5BCodiceColumn), value, dt740_151.R5BCodiceColumn.ColumnName)
 			End If
