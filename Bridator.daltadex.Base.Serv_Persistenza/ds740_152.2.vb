@@ -940,11 +940,10 @@ Partial Public Class _740_152Row
                 ' behaviour.
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                ' The getter writes the value back into the column after reading it. A read is
-                ' therefore also an assignment: it raises the table's ColumnChanging and
-                ' ColumnChanged events, and any handler on those events runs on every read. The
-                ' same pattern repeats in every getter below.
-                Me.Item(col) = val
+                ' The getter writes the value back into the column only when the helper changed
+                ' it. A plain read is therefore not an assignment and raises no ColumnChanging or
+                ' ColumnChanged events. The same pattern repeats in every getter below.
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -964,7 +963,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.DatVarColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -979,7 +978,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.OraVarColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -994,7 +993,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.FlagEditColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -1014,7 +1013,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.ChiavePadreColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -1029,7 +1028,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.ChiaveCustomColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -1044,7 +1043,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.ChiaveMovColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
@@ -1062,7 +1061,7 @@ Partial Public Class _740_152Row
                 ' the Short back through SetField, so both directions go through the base class
                 ' helpers and not through direct casts.
                 Dim returnValue As Short = GetFieldShort(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As Short)
@@ -1077,7 +1076,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.Calc_IvsColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As Short = GetFieldShort(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As Short)
@@ -1108,7 +1107,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.CategColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As Short = GetFieldShort(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As Short)
@@ -1137,7 +1136,7 @@ Partial Public Class _740_152Row
                 Dim col As Global.System.Data.DataColumn = dt740_152.TitoNonAttiColumn
                 Dim val As Object = Me.Item(col)
                 Dim returnValue As String = GetFieldString(val, col.ColumnName)
-                Me.Item(col) = val
+                If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
                 Return returnValue
             End Get
             Set(ByVal value As String)
