@@ -289,8 +289,8 @@ Partial Public Class ds740_153
                 Return MyBase.GetFieldString(Me(Me.dt740_153.R1_CodiceColumn), Me.dt740_153.R1_CodiceColumn.ColumnName)
             End Get
             Set
-                If Not (" |A|B|C".Contains(value.ToString)) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R1_Codice della tabella 740_153", value.ToString))
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R1_Codice della tabella 740_153", value))
                     Exit Property
                 End If
                 MyBase.SetField(Me(Me.dt740_153.R1_CodiceColumn), value, Me.dt740_153.R1_CodiceColumn.ColumnName)
