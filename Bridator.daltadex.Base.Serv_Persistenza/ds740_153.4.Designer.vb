@@ -39,7 +39,7 @@ Partial Public Class ds740_153
                 Return Me.GetFieldString(Me(dt740_153.R1C_CodiceColumn), dt740_153.R1C_CodiceColumn.ColumnName)
             End Get
             Set
-                    If (" |A|B|C".Contains(value.ToString) = False) Then
+                    If (value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0) Then
                         MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R1C_Codice della tabella 740_153", value.ToString))
                     Else
                         MyBase.SetField(Of String)(Me(dt740_153.R1C_CodiceColumn), value, dt740_153.R1C_CodiceColumn.ColumnName)
