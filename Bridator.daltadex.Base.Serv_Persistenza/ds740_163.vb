@@ -1657,8 +1657,8 @@ Public Class ds740_163
 				' The accepted Tipo codes are a single space and the capitals A, B, C and D. The
 				' comparison is case-sensitive, so "a" is rejected. A rejected code shows the
 				' message and leaves the old value in place.
-				If Not " |A|B|C|D".Contains(Value.ToString()) Then
-					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Tipo della tabella 740_163", Value.ToString()))
+				If Value <> "" AndAlso Array.IndexOf(" |A|B|C|D".Split("|"c), Value) < 0 Then
+					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Tipo della tabella 740_163", Value))
 					Exit Property
 				End If
 				Me.SetField(Me.Item(dt740_163.TipoColumn), Value, dt740_163.TipoColumn.ColumnName)
