@@ -526,8 +526,8 @@ Public Class ds740_166
             Set(value As String)
                 Dim arrList As String = "    |2019|2020|2021|2022|2023|2024"
 
-                If Not arrList.Contains(value.ToString()) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_166", value.ToString()))
+                If value <> "" AndAlso Array.IndexOf(arrList.Split("|"c), value) < 0 Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_166", value))
                 Else
                     SetField(Me(dt740_166.P56_AnnoColumn), value, dt740_166.P56_AnnoColumn.ColumnName)
                 End If
