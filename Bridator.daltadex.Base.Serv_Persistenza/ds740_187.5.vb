@@ -203,10 +203,9 @@ Partial Public Class ds740_187
                 ' Calling ToString on Nothing throws a NullReferenceException, so a null value
                 ' never reaches the check or SetField.
                 Dim tmpValue As String = Value.ToString()
-                ' String.Contains looks for a substring, so the test passes for any run of
-                ' characters found inside the literal " |M|F", not only for the three single codes
-                ' separated by the bars.
-                If Not " |M|F".Contains(tmpValue) Then
+                ' The literal " |M|F" is split on the bars, and the value must be empty or equal one
+                ' of the three single codes it lists.
+                If tmpValue <> "" AndAlso System.Array.IndexOf(" |M|F".Split("|"c), tmpValue) < 0 Then
                     ' A refusal opens a modal message box and returns normally, without an
                     ' exception. The calling code cannot tell that the write was skipped, and the
                     ' thread waits until the user closes the box.
