@@ -775,7 +775,7 @@ Partial Public Class ds740_196
         ' is not found, a message box is shown and the stored CodOnere stays as it was. No
         ' exception reaches the caller, so a caller cannot tell from the call alone whether the
         ' value was stored.
-        If Not "0|8|9|10|11|12|13|14|15|16|17|18|20|21|22|24|25|26|27|28|29|30|31|32|33|35|36|38|39|40|43|44|45|46|47|61|62|71|76|81|99".Contains(value.ToString) Then
+        If Not "|0|8|9|10|11|12|13|14|15|16|17|18|20|21|22|24|25|26|27|28|29|30|31|32|33|35|36|38|39|40|43|44|45|46|47|61|62|71|76|81|99|".Contains("|" & value.ToString & "|") Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CodOnere della tabella 740_196", value.ToString))
         Else
           Me.SetField(Of Short)(Me(Me.dt740_196.CodOnereColumn), value, Me.dt740_196.CodOnereColumn.ColumnName)
