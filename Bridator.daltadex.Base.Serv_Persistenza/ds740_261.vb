@@ -756,7 +756,7 @@ Public Class ds740_261
         ' four-space blank entry that fills the column's full width of 4. Adding a year means
         ' extending this string. A Nothing value throws NullReferenceException on ToString before
         ' the test runs.
-        If "    |2023|2024|2025".Contains(Value.ToString) Then
+        If Value.ToString = "" OrElse Array.IndexOf("    |2023|2024|2025".Split("|"c), Value.ToString) >= 0 Then
           MyBase.SetField(Me(Me.dt740_261.LB4_AnnoColumn), Value, Me.dt740_261.LB4_AnnoColumn.ColumnName)
         Else
           ' A refused value only raises a modal message box. The field keeps its previous value
