@@ -380,10 +380,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.FLAGColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.FLAGColumn.ColumnName)
-                ' Writing o back to the column means a read is also an assignment to the row. It
-                ' raises the column change events and is subject to the column's rules like any
-                ' set.
-                Me.Item(dc) = o
+                ' o is written back only when the read changed it. Such a write is an assignment
+                ' to the row: it raises the column change events and is subject to the column's
+                ' rules like any set.
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -399,7 +399,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.DatVarColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.DatVarColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -415,7 +415,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.OraVarColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.OraVarColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -431,7 +431,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.FlagEditColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.FlagEditColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -447,7 +447,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.ChiavePadreDicColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.ChiavePadreDicColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -463,7 +463,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.ChiavePadreCustomColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -479,7 +479,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.ChiaveCustomColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.ChiaveCustomColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -495,7 +495,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.TipoColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As Short = Me.GetFieldShort(o, dt740_338.TipoColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.Int16)
@@ -521,7 +521,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 ' The plain getter always passes False for the negative flag. Use the
                 ' Importo(bolNegative) overload to pass True.
                 Dim rc As Long = Me.GetFieldlong(o, dt740_338.ImportoColumn.ColumnName, False)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.Int64)
@@ -540,7 +540,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.ImportoColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As Long = Me.GetFieldlong(o, dt740_338.ImportoColumn.ColumnName, bolNegative)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
         End Property
@@ -550,7 +550,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.Sys_NumArcColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As String = Me.GetFieldString(o, dt740_338.Sys_NumArcColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.String)
@@ -566,7 +566,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.Sys_IdentityColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As Integer = Me.GetFieldInt(o, dt740_338.Sys_IdentityColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.Int32)
@@ -582,7 +582,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim dc As DataColumn = dt740_338.Sys_NumDicColumn
                 Dim o As Object = Me.Item(dc)
                 Dim rc As Integer = Me.GetFieldInt(o, dt740_338.Sys_NumDicColumn.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return rc
             End Get
             Set(ByVal value As System.Int32)
