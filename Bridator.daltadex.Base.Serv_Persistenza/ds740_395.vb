@@ -657,10 +657,10 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.FLAGColumn
       Dim var As Object = Me(col)
       Dim valueFLAG As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.FLAGColumn.ColumnName)
-      ' The getter stores var back into the row, so even a read raises the table's
-      ' ColumnChanging and ColumnChanged events and passes the column checks again. Every
-      ' property below follows this pattern.
-      Me(col) = var
+      ' The getter stores var back into the row only when it differs from the stored value, so a
+      ' plain read raises no ColumnChanging or ColumnChanged events and leaves the row state as
+      ' it was. Every property below follows this pattern.
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueFLAG
     End Get
 
@@ -683,7 +683,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.DatVarColumn
       Dim var As Object = Me(col)
       Dim valueDatVar As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.DatVarColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueDatVar
     End Get
 
@@ -704,7 +704,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.OraVarColumn
       Dim var As Object = Me(col)
       Dim valueOraVar As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.OraVarColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueOraVar
     End Get
 
@@ -725,7 +725,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.FlagEditColumn
       Dim var As Object = Me(col)
       Dim valueFlagEdit As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.FlagEditColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueFlagEdit
     End Get
 
@@ -743,7 +743,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ChiavePadreDicColumn
       Dim var As Object = Me(col)
       Dim valueChiavePadreDic As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ChiavePadreDicColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueChiavePadreDic
     End Get
 
@@ -761,7 +761,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ChiavePadreCustomColumn
       Dim var As Object = Me(col)
       Dim valueChiavePadreCustom As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ChiavePadreCustomColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueChiavePadreCustom
     End Get
 
@@ -779,7 +779,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ChiavePadreMovColumn
       Dim var As Object = Me(col)
       Dim valueChiavePadreMov As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ChiavePadreMovColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueChiavePadreMov
     End Get
 
@@ -797,7 +797,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ChiaveCustomColumn
       Dim var As Object = Me(col)
       Dim valueChiaveCustom As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ChiaveCustomColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueChiaveCustom
     End Get
 
@@ -815,7 +815,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ChiaveMovColumn
       Dim var As Object = Me(col)
       Dim valueChiaveMov As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ChiaveMovColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueChiaveMov
     End Get
 
@@ -833,7 +833,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.CalcoloColumn
       Dim var As Object = Me(col)
       Dim valueCalcolo As System.Int16 = MyBase.GetFieldShort(Of Object)(var, dt740_395.CalcoloColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueCalcolo
     End Get
 
@@ -861,7 +861,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.DenomDipColumn
       Dim var As Object = Me(col)
       Dim valueDenomDip As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.DenomDipColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueDenomDip
     End Get
 
@@ -882,7 +882,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.DatPartColumn
       Dim var As Object = Me(col)
       Dim valueDatPart As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.DatPartColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueDatPart
     End Get
 
@@ -904,7 +904,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.DatArrColumn
       Dim var As Object = Me(col)
       Dim valueDatArr As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.DatArrColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueDatArr
     End Get
 
@@ -922,7 +922,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.NumGGColumn
       Dim var As Object = Me(col)
       Dim valueNumGG As System.Int16 = MyBase.GetFieldShort(Of Object)(var, dt740_395.NumGGColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueNumGG
     End Get
 
@@ -944,7 +944,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.EstremiDocColumn
       Dim var As Object = Me(col)
       Dim valueEstremiDoc As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.EstremiDocColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueEstremiDoc
     End Get
 
@@ -965,7 +965,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.CodComDestColumn
       Dim var As Object = Me(col)
       Dim valueCodComDest As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.CodComDestColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueCodComDest
     End Get
 
@@ -986,7 +986,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ComDestColumn
       Dim var As Object = Me(col)
       Dim valueComDest As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ComDestColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueComDest
     End Get
 
@@ -1007,7 +1007,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ProDestColumn
       Dim var As Object = Me(col)
       Dim valueProDest As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.ProDestColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueProDest
     End Get
 
@@ -1028,7 +1028,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.CapDestColumn
       Dim var As Object = Me(col)
       Dim valueCapDest As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.CapDestColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueCapDest
     End Get
 
@@ -1049,7 +1049,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.IndDestColumn
       Dim var As Object = Me(col)
       Dim valueIndDest As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.IndDestColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueIndDest
     End Get
 
@@ -1067,7 +1067,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.TipoColumn
       Dim var As Object = Me(col)
       Dim valueTipo As System.Int16 = MyBase.GetFieldShort(Of Object)(var, dt740_395.TipoColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueTipo
     End Get
 
@@ -1091,7 +1091,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.ProvenienzaColumn
       Dim var As Object = Me(col)
       Dim valueProvenienza As System.Int16 = MyBase.GetFieldShort(Of Object)(var, dt740_395.ProvenienzaColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueProvenienza
     End Get
 
@@ -1112,7 +1112,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.Sys_NumArcColumn
       Dim var As Object = Me(col)
       Dim valueSys_NumArc As System.String = MyBase.GetFieldString(Of Object)(var, dt740_395.Sys_NumArcColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueSys_NumArc
     End Get
 
@@ -1133,7 +1133,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.Sys_IdentityColumn
       Dim var As Object = Me(col)
       Dim valueSys_Identity As System.Int32 = MyBase.GetFieldInt(Of Object)(var, dt740_395.Sys_IdentityColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueSys_Identity
     End Get
 
@@ -1153,7 +1153,7 @@ public  class _740_395Row
       Dim col As DataColumn = dt740_395.Sys_NumDicColumn
       Dim var As Object = Me(col)
       Dim valueSys_NumDic As System.Int32 = MyBase.GetFieldInt(Of Object)(var, dt740_395.Sys_NumDicColumn.ColumnName)
-      Me(col) = var
+      If Not Object.Equals(Me(col), var) Then Me(col) = var
       return valueSys_NumDic
     End Get
 
