@@ -142,8 +142,8 @@ Partial Public Class ds740_609
             Set
                 ' The list holds a four-space entry next to the years 2019 to 2024, so a blank
                 ' year written as four spaces is accepted and stored.
-                If Not ("    |2019|2020|2021|2022|2023|2024".Contains(value.ToString)) Then                    
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno2 della tabella 740_609", value.ToString))
+                If value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0 Then                    
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno2 della tabella 740_609", value))
                     Exit Property
                 End If
 
