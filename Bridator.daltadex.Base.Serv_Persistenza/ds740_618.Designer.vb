@@ -645,8 +645,8 @@ Public Class ds740_618
 
             End Get
             Set(ByVal Value As System.String)
-                If Not "    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Contains(Value.ToString) Then
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_618", Value.ToString))
+                If Value <> "" AndAlso Not "|    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024|".Contains("|" & Value & "|") Then
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_618", Value))
                 Else
                     SetField(Of System.String)(Me(dt740_618.AnnoColumn), Value, dt740_618.AnnoColumn.ColumnName)
                 End If
@@ -675,7 +675,7 @@ Public Class ds740_618
 
             End Get
             Set(ByVal Value As System.Int16)
-                If Not "0|8|9|10".Contains(Value.ToString) Then
+                If Not "|0|8|9|10|".Contains("|" & Value.ToString & "|") Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna RidRateMan della tabella 740_618", Value.ToString))
                 Else
                     SetField(Of System.Int16)(Me(dt740_618.RidRateManColumn), Value, dt740_618.RidRateManColumn.ColumnName)
