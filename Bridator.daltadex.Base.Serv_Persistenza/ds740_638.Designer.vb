@@ -1014,8 +1014,8 @@ Public Class ds740_638
         Return Me.GetFieldString(Me(dt740_638.AnnoColumn), dt740_638.AnnoColumn.ColumnName)
       End Get
       Set(ByVal value As String)
-        If Not ("    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Contains(value.ToString)) Then
-          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_638", value.ToString))
+        If value <> "" AndAlso Global.System.Array.IndexOf("    |2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0 Then
+          MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_638", value))
           Exit Property
         End If
         Me.SetField(Me(dt740_638.AnnoColumn), value, dt740_638.AnnoColumn.ColumnName)
@@ -1027,7 +1027,7 @@ Public Class ds740_638
         Return Me.GetFieldShort(Me(dt740_638.PeriodoColumn), dt740_638.PeriodoColumn.ColumnName)
       End Get
       Set(ByVal value As Global.System.Int16)
-        If Not ("0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Contains(value.ToString)) Then
+        If Global.System.Array.IndexOf("0|4|5|6|7|8|9|10|11|12|13|15|16|17|18|19|20|21|22".Split("|"c), value.ToString) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Periodo della tabella 740_638", value.ToString))
           Exit Property
         End If
