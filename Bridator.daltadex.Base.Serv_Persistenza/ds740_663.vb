@@ -595,10 +595,10 @@ Public Class ds740_663
                 Return MyBase.GetFieldString(Me(dt740_663.M1c1Column), dt740_663.M1c1Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The list test is a substring check on " |A|B|C", so blank, A, B and C pass, and
-                ' so does an empty string. A Nothing value throws here, because ToString is called
-                ' on it before the test.
-                If Not " |A|B|C".Contains(Value.ToString) Then
+                ' The list test compares the value with each entry of " |A|B|C", so only an empty
+                ' value, blank, A, B and C pass. A Nothing value throws here, because ToString is called on it
+                ' before the test.
+                If Value.ToString <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), Value.ToString) < 0 Then
                     ' A rejected value only shows a message box and leaves the field as it was. No
                     ' exception reaches the caller, so code that sets M1c1 cannot tell that the
                     ' write was dropped.
