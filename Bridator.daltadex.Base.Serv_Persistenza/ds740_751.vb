@@ -579,10 +579,10 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.FLAGColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.FLAGColumn.ColumnName)
-                ' Every getter writes objValue back to the column after reading it. A property
-                ' read is therefore also an assignment and raises the table's column-change
-                ' events.
-                MyBase.Item(objCol) = objValue
+                ' Every getter writes objValue back to the column only when reading changed it. A
+                ' read that leaves the stored value as it is makes no assignment and raises no
+                ' column-change events.
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -606,7 +606,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.DatVarColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.DatVarColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -627,7 +627,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.OraVarColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.OraVarColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -648,7 +648,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.FlagEditColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.FlagEditColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -669,7 +669,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ChiavePadreDicColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ChiavePadreDicColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -690,7 +690,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ChiavePadreCustomColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ChiavePadreCustomColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -711,7 +711,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ChiaveCustomColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ChiaveCustomColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -732,7 +732,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ChiaveMovColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ChiaveMovColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -753,7 +753,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.CheckRigoColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.CheckRigoColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -774,7 +774,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.DescrizioneColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.DescrizioneColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -795,7 +795,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ImportoColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim decValue As Decimal = MyBase.GetFieldDec(objValue, dt740_751.ImportoColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return decValue
 
             End Get
@@ -818,7 +818,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ImportoColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim decValue As Decimal = MyBase.GetFieldDec(objValue, dt740_751.ImportoColumn.ColumnName, bolNegative)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return decValue
 
             End Get
@@ -831,7 +831,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ProvenienzaColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ProvenienzaColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -852,7 +852,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.ContoColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.ContoColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -873,7 +873,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.Sys_NumArcColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim strValue As String = MyBase.GetFieldString(objValue, dt740_751.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return strValue
 
             End Get
@@ -894,7 +894,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.Sys_IdentityColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim intValue As Integer = MyBase.GetFieldInt(objValue, dt740_751.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return intValue
 
             End Get
@@ -917,7 +917,7 @@ Public Class ds740_751
                 Dim objCol As DataColumn = dt740_751.Sys_NumDicColumn
                 Dim objValue As Object = MyBase.Item(objCol)
                 Dim intValue As Integer = MyBase.GetFieldInt(objValue, dt740_751.Sys_NumDicColumn.ColumnName)
-                MyBase.Item(objCol) = objValue
+                If Not System.Object.Equals(objValue, MyBase.Item(objCol)) Then MyBase.Item(objCol) = objValue
                 Return intValue
 
             End Get
