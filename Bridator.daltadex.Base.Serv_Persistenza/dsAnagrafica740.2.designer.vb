@@ -184,7 +184,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldString(Me(Me.dt740_001.SessoColumn), Me.dt740_001.SessoColumn.ColumnName)
             End Get
             Set
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                If Value IsNot Nothing AndAlso Not (" |M|F".Contains(Value.ToString)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_001", Value.ToString))
                     Exit Property
                 End If
