@@ -74,7 +74,7 @@ Partial Public Class dsAnagrafica740
             End Get
             Set(Value As Short)
                 'controlla che il valore inserito sia compreso nell'elenco
-                If "0|1|99".Contains(value.ToString) = False Then
+                If Array.IndexOf("0|1|99".Split("|"c), value.ToString) < 0 Then
                     ' Only 0, 1 and 99 are allowed for EveNat, the entries of the combo bound to
                     ' this column. The check compares the number's text form against the "0|1|99"
                     ' string rather than comparing numbers.
@@ -272,10 +272,10 @@ Partial Public Class dsAnagrafica740
             End Get
             Set(Value As String)
                 'controlla che il valore inserito sia compreso nell'elenco
-                If " |1|2|3".Contains(value.ToString) = False Then
+                If value <> "" AndAlso Array.IndexOf(" |1|2|3".Split("|"c), value) < 0 Then
                     ' Allowed TipoApp entries are a blank, 1, 2 and 3, the options of the combo
                     ' bound to this column. The check is made against the " |1|2|3" text.
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001", value.ToString))
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001", value))
                     ' As for EveNat, a refused value is dropped with only a message box. The
                     ' column keeps its old content and the caller gets no error.
                     Exit Property
