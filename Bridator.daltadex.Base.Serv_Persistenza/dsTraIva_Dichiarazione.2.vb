@@ -337,9 +337,9 @@ Inherits DataSetBase
                 Return GetFieldString(Me(Me.dtIVA_001.SessoColumn), Me.dtIVA_001.SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-            ' Only a blank, M or F is meant to pass. String.Contains compares ordinally, so
+            ' Only a blank, M or F is meant to pass. Each code is compared ordinally, so
             ' lowercase m or f is refused.
-            If (" |M|F".Contains(value.tostring) = False) Then
+            If (Not String.IsNullOrEmpty(Value) AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0) Then
                 ' As with TipoDich, a refused value leaves the column unchanged and only shows a
                 ' modal message. The caller receives no return value or exception to tell it the
                 ' set was ignored.
