@@ -92,16 +92,15 @@ Partial Public Class dsTraVer_Dichiarazione
             End Get
             Set(ByVal value As String)
 
-                ' This is a substring test against " |M|F", not a match on single codes. Besides "
-                ' ", "M" and "F", any other piece of that string also passes, including the empty
-                ' string. A Nothing value throws on ToString before the test runs.
-                If (Not " |M|F".Contains(value.ToString)) Then
+                ' The value must be empty (or Nothing) or match one of the single codes in " |M|F"
+                ' exactly: " ", "M" or "F". Any other value is rejected.
+                If (value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0) Then
 
                     ' A rejected value only shows a message box naming the value and the column.
                     ' The setter then returns normally and the stored value stays unchanged. A
                     ' caller therefore cannot tell from the call alone whether the write took
                     ' place. The box needs an interactive session to be seen.
-                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella F24_001", value.ToString))
+                    MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella F24_001", value))
 
                 Else
 
