@@ -59,13 +59,13 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(dt740_003.Parent10Column), dt740_003.Parent10Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The permitted relationship codes sit in one pipe-separated string tested
-                ' with String.Contains, so every code is laid out as two characters. The blank
+                ' The permitted relationship codes sit in one pipe-separated string, matched
+                ' code by code, so every code is laid out as two characters. The blank
                 ' entry is two spaces, and the one-letter codes F and A carry a trailing
                 ' space. A new code must follow the same two-character layout and be appended
                 ' after a pipe. Parent11 holds the identical list, so both strings have to
                 ' change together.
-                If "  |F |A |FD|F1|1D".Contains(Value.ToString) Then
+                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
                     Me.SetField(Me(dt740_003.Parent10Column), Value, dt740_003.Parent10Column.ColumnName)
                 Else
                     ' A rejected value leaves the column as it was and raises no exception.
@@ -274,7 +274,7 @@ Partial Public Class ds740_003
             End Get
             Set(ByVal Value As String)
                 ' Same two-character list as Parent10; keep the two literals identical.
-                If "  |F |A |FD|F1|1D".Contains(Value.ToString) Then
+                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
                     Me.SetField(Me(dt740_003.Parent11Column), Value, dt740_003.Parent11Column.ColumnName)
                 Else
                     ' A rejected value keeps the previous column value; the dialog is the only

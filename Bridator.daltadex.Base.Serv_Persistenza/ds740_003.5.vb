@@ -81,10 +81,10 @@ Partial Public Class ds740_003
             End Get
             Set(ByVal Value As String)
                 ' Codes in this list are padded to two characters, so single-letter codes carry a
-                ' trailing space and the blank code is two spaces. Because the test is a substring
-                ' search, "F", "F |A" or an empty string also pass and are stored exactly as
+                ' trailing space and the blank code is two spaces. Each code is matched whole, so
+                ' "F" or "F |A" is refused, while an empty string passes and is stored exactly as
                 ' given.
-                If "  |F |A |FD|F1|1D".Contains(Value.ToString) = False Then
+                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent14 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent14Column), Value, Me.dt740_003.Parent14Column.ColumnName)
@@ -260,9 +260,9 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me.Item(Me.dt740_003.Parent15Column), Me.dt740_003.Parent15Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Same list and substring rule as Parent14. A rejected value is reported in a
+                ' Same list and rule as Parent14. A rejected value is reported in a
                 ' message box and not stored.
-                If "  |F |A |FD|F1|1D".Contains(Value.ToString) = False Then
+                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) = False Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent15 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent15Column), Value, Me.dt740_003.Parent15Column.ColumnName)

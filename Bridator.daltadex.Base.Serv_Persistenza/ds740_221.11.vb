@@ -140,11 +140,11 @@ Partial Public Class ds740_221
                 Return str
             End Get
             Set
-                ' The test is String.Contains against the whole list, so any substring of it
-                ' passes, the separator included, not only a complete two-character code.
+                ' The value is matched against each code of the list, so only a complete
+                ' two-character code or an empty string passes, not a piece such as the separator.
                 ' Assigning Nothing throws NullReferenceException at ToString before the check
                 ' runs.
-                If "  |F1|1D".Contains(value.ToString) = False Then
+                If (value.ToString = "" OrElse Array.IndexOf("  |F1|1D".Split("|"c), value.ToString) >= 0) = False Then
 		            ' A rejected value only raises a modal message box. No exception reaches the
 		            ' caller and the column keeps its previous content, so the assignment has no
 		            ' effect on the row.
@@ -290,9 +290,9 @@ Partial Public Class ds740_221
             End Get
             Set
                 ' Single-letter codes are padded to two characters with a trailing space, matching
-                ' the blank pair at the start of the list. Because the test is a substring match,
-                ' a letter without its padding space passes as well.
-                If "  |F |A |FD|F1|1D".Contains(value.ToString) = False Then
+                ' the blank pair at the start of the list. Because each code is matched whole, a
+                ' letter without its padding space is refused.
+                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
 		            ' As in F_Parent1, a rejected value is only reported in a message box. The
 		            ' column is left as it was and the caller gets no exception.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent2 della tabella 740_221", value.ToString))
@@ -432,9 +432,9 @@ Partial Public Class ds740_221
                 Return str
             End Get
             Set
-                ' Nothing assigned here throws NullReferenceException at ToString. Any substring
-                ' of the list passes, not only a full code.
-                If "  |F |A |FD|F1|1D".Contains(value.ToString) = False Then
+                ' Nothing assigned here throws NullReferenceException at ToString. Only a full
+                ' code of the list, or an empty string, passes.
+                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent3 della tabella 740_221", value.ToString))
 		        Else
@@ -573,9 +573,9 @@ Partial Public Class ds740_221
                 Return str
             End Get
             Set
-                ' Nothing assigned here throws NullReferenceException at ToString. Any substring
-                ' of the list passes, not only a full code.
-                If "  |F |A |FD|F1|1D".Contains(value.ToString) = False Then
+                ' Nothing assigned here throws NullReferenceException at ToString. Only a full
+                ' code of the list, or an empty string, passes.
+                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent4 della tabella 740_221", value.ToString))
 		        Else

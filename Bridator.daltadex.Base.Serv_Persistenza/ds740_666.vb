@@ -600,11 +600,10 @@ Public Class ds740_666
                 Return Me.GetFieldString(Me.Item(Me.dt740_666.P56_AnnoColumn), Me.dt740_666.P56_AnnoColumn.ColumnName)
             End Get
             Set
-                ' Contains matches any piece of the list text, not only whole entries: "2024" and
-                ' the four spaces pass, and so do partial texts such as "202" or "" as long as
-                ' they fit within MaxLength 4. A Nothing value throws NullReferenceException at
+                ' Only whole entries of the list pass, such as "2024" and the four spaces, and the
+                ' empty string; partial texts such as "202" are refused. A Nothing value throws NullReferenceException at
                 ' ToString before any message appears.
-                If (Not ("    |2019|2020|2021|2022|2023|2024".Contains(value.ToString))) Then
+                If (Not (value.ToString = "" OrElse Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value.ToString) >= 0)) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_666", value.ToString))
                 Else
                     Me.SetField(Of String)(Me.Item(Me.dt740_666.P56_AnnoColumn), value, Me.dt740_666.P56_AnnoColumn.ColumnName)

@@ -2321,10 +2321,10 @@ Public Class dsAnagrafica740Prec
                 Return Me.GetFieldShort(Me(Me.dt740_001.EveNatColumn), Me.dt740_001.EveNatColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
-                ' The listed codes are 0, 1 and 99. The test is the same substring check on the
-                ' value's text as in the other coded setters.
+                ' The listed codes are 0, 1 and 99. The value's text is matched against each code
+                ' of the list, so 9 is refused.
                 Dim ssT As String = "0|1|99"
-                If Not ssT.Contains(value.ToString) Then
+                If Array.IndexOf(ssT.Split("|"c), value.ToString) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna EveNat della tabella 740_001")
                     Exit Property
                 End If
