@@ -29,7 +29,7 @@ Partial Public Class ds740_236
                 ' raises the table's ColumnChanging and ColumnChanged events for this column. Keep
                 ' it after the helper call, since the stored value is whatever tmpObj holds at
                 ' this point.
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 ' The value returned is the helper's result, taken before the write-back, not a
                 ' fresh read of the cell.
                 Return rvalTemp
@@ -57,7 +57,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_SerieColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SerieColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -75,7 +75,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_NumEstrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_NumEstrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -93,7 +93,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_SottNumColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SottNumColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -111,7 +111,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_CodComUffRegColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_CodComUffRegColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -129,7 +129,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_SubCodColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_SubCodColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -147,7 +147,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_ComUffRegColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_ComUffRegColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -165,7 +165,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_CodIdContrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_CodIdContrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -185,7 +185,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_No30GGColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_No30GGColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -205,7 +205,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N7_AnnoPresEstrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_AnnoPresEstrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -228,7 +228,7 @@ Partial Public Class ds740_236
                 ' Short uses GetFieldShort, which takes no sign flag, unlike the Long amounts
                 ' further down.
                 Dim rvalTemp As Short = Me.GetFieldShort(tmpObj, dt740_236.N8_RigoColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Short)
@@ -250,7 +250,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_DataEstrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_DataEstrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -268,7 +268,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_SerieColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SerieColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -286,7 +286,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_NumEstrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_NumEstrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -304,7 +304,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_SottNumColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SottNumColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -322,7 +322,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_CodComUffRegColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_CodComUffRegColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -340,7 +340,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_SubCodColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_SubCodColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -358,7 +358,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_ComUffRegColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_ComUffRegColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -376,7 +376,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_CodIdContrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_CodIdContrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -395,7 +395,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_No30GGColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_No30GGColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -413,7 +413,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.N8_AnnoPresEstrColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N8_AnnoPresEstrColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As String)
@@ -438,7 +438,7 @@ Partial Public Class ds740_236
                 ' The third argument is the only difference from the overload below. If it is
                 ' changed here or there, RendRiv and RendRiv(False) stop agreeing.
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RendRivColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -465,7 +465,7 @@ Partial Public Class ds740_236
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RendRivColumn.ColumnName, bolNegative)
                 ' As in every getter, the cell is assigned back from tmpObj, not from rvalTemp.
                 ' Whatever bolNegative produces only reaches the caller.
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -481,7 +481,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.SpeManColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.SpeManColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -504,7 +504,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.SpeManColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.SpeManColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -520,7 +520,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.RedEffColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RedEffColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -541,7 +541,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.RedEffColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.RedEffColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -557,7 +557,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.ImponColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImponColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -578,7 +578,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.ImponColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImponColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -594,7 +594,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.CedoSecca21Column
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca21Column.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -615,7 +615,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.CedoSecca21Column
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca21Column.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -631,7 +631,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.CedoSecca19Column
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca19Column.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -652,7 +652,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.CedoSecca19Column
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.CedoSecca19Column.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -668,7 +668,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.AbPrincColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -689,7 +689,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.AbPrincColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -705,7 +705,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.ImmNoLocColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImmNoLocColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -726,7 +726,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.ImmNoLocColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.ImmNoLocColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -742,7 +742,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincNoIMUColumn.ColumnName, False)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Long)
@@ -764,7 +764,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.AbPrincNoIMUColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Long = Me.GetFieldlong(tmpObj, dt740_236.AbPrincNoIMUColumn.ColumnName, bolNegative)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
         End Property
@@ -780,7 +780,7 @@ Partial Public Class ds740_236
                 Dim colTemp As DataColumn = dt740_236.TerUrbColumn
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As Short = Me.GetFieldShort(tmpObj, dt740_236.TerUrbColumn.ColumnName)
-                Me(colTemp) = tmpObj
+                If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
                 Return rvalTemp
             End Get
             Set(ByVal Value As Short)

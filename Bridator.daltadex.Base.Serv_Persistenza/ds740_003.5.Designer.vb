@@ -15,7 +15,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMesManMarMax5Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMesManMarMax5Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -33,7 +33,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMesMarMax5Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMesMarMax5Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -51,7 +51,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Parent6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Parent6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -73,7 +73,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Cognome6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Cognome6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -91,7 +91,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Nome6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Nome6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -109,7 +109,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Stampa6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Stampa6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -127,7 +127,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazD6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazD6Column.ColumnName, False)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -145,7 +145,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazD6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazD6Column.ColumnName, bolNegative)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
         End Property
@@ -158,7 +158,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.FlagDetr6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.FlagDetr6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -176,7 +176,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazC6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazC6Column.ColumnName, False)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -194,7 +194,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazC6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazC6Column.ColumnName, bolNegative)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
         End Property
@@ -207,7 +207,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DatNas6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.DatNas6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -225,7 +225,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMes6ManColumn
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMes6ManColumn.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -243,7 +243,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMes6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMes6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -261,7 +261,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.CodFis6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.CodFis6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -279,7 +279,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.CodCom6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.CodCom6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -297,7 +297,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Sesso6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Sesso6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -319,7 +319,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Affidamento6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Affidamento6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -337,7 +337,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.AffidoPre6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.AffidoPre6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -355,7 +355,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMesManMarMax6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMesManMarMax6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -373,7 +373,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMesMarMax6Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMesMarMax6Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -391,7 +391,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Parent7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Parent7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -413,7 +413,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Cognome7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Cognome7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -431,7 +431,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Nome7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Nome7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -449,7 +449,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Stampa7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Stampa7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -467,7 +467,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazD7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazD7Column.ColumnName, False)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -485,7 +485,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazD7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazD7Column.ColumnName, bolNegative)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
         End Property
@@ -498,7 +498,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.FlagDetr7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.FlagDetr7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -516,7 +516,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazC7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazC7Column.ColumnName, False)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -534,7 +534,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DetrazC7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Decimal = Me.GetFieldDec(outVal, dt740_003.DetrazC7Column.ColumnName, bolNegative)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
         End Property
@@ -547,7 +547,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.DatNas7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.DatNas7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -565,7 +565,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMes7ManColumn
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMes7ManColumn.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -583,7 +583,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.NumMes7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As Short = Me.GetFieldShort(outVal, dt740_003.NumMes7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -601,7 +601,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.CodFis7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.CodFis7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -619,7 +619,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.CodCom7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.CodCom7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -637,7 +637,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Sesso7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Sesso7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set
@@ -659,7 +659,7 @@ Partial Public Class ds740_003
                 Dim dc As DataColumn = dt740_003.Affidamento7Column
                 Dim outVal As Object = Me(dc)
                 Dim val As String = Me.GetFieldString(outVal, dt740_003.Affidamento7Column.ColumnName)
-                Me(dc) = outVal
+                If Not Object.Equals(Me(dc), outVal) Then Me(dc) = outVal
                 Return val
             End Get
             Set

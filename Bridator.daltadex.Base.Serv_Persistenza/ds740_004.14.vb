@@ -20,7 +20,7 @@ Partial Public Class ds740_004
                 ' row, so a getter is not free of side effects.
                 Dim obj As Object = Me(Me.dt740_004.ReddEstero_IresColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddEstero_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_004.ReddEstero_IresColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ReddEstero_IresColumn), obj) Then Me(Me.dt740_004.ReddEstero_IresColumn) = obj
                 Return ret
             End Get
         End Property
@@ -33,7 +33,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.ReddEsodatiColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddEsodatiColumn.ColumnName, False)
-                Me(Me.dt740_004.ReddEsodatiColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ReddEsodatiColumn), obj) Then Me(Me.dt740_004.ReddEsodatiColumn) = obj
                 Return ret
             End Get
             Set (value As Long)
@@ -49,7 +49,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.ReddEsodatiColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddEsodatiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_004.ReddEsodatiColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ReddEsodatiColumn), obj) Then Me(Me.dt740_004.ReddEsodatiColumn) = obj
                 Return ret
             End Get
         End Property
@@ -58,7 +58,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.NaviCrocieraColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.NaviCrocieraColumn.ColumnName, False)
-                Me(Me.dt740_004.NaviCrocieraColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.NaviCrocieraColumn), obj) Then Me(Me.dt740_004.NaviCrocieraColumn) = obj
                 Return ret
             End Get
             Set (value As Long)
@@ -72,7 +72,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.NaviCrocieraColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.NaviCrocieraColumn.ColumnName, bolNegative)
-                Me(Me.dt740_004.NaviCrocieraColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.NaviCrocieraColumn), obj) Then Me(Me.dt740_004.NaviCrocieraColumn) = obj
                 Return ret
             End Get
         End Property
@@ -81,7 +81,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.ReddAttTrasfColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddAttTrasfColumn.ColumnName, False)
-                Me(Me.dt740_004.ReddAttTrasfColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ReddAttTrasfColumn), obj) Then Me(Me.dt740_004.ReddAttTrasfColumn) = obj
                 Return ret
             End Get
             Set (value As Long)
@@ -95,7 +95,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.ReddAttTrasfColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddAttTrasfColumn.ColumnName, bolNegative)
-                Me(Me.dt740_004.ReddAttTrasfColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ReddAttTrasfColumn), obj) Then Me(Me.dt740_004.ReddAttTrasfColumn) = obj
                 Return ret
             End Get
         End Property
@@ -108,7 +108,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.ErogLib_c2_FlagColumn)
                 Dim ret As Short=Me.GetFieldShort(obj, Me.dt740_004.ErogLib_c2_FlagColumn.ColumnName)
-                Me(Me.dt740_004.ErogLib_c2_FlagColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.ErogLib_c2_FlagColumn), obj) Then Me(Me.dt740_004.ErogLib_c2_FlagColumn) = obj
                 Return ret
             End Get
             Set (value As Short)
@@ -126,7 +126,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.Sys_NumArcColumn)
                 Dim ret As String=Me.GetFieldString(obj, Me.dt740_004.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_004.Sys_NumArcColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.Sys_NumArcColumn), obj) Then Me(Me.dt740_004.Sys_NumArcColumn) = obj
                 Return ret
             End Get
             Set (value As String)
@@ -140,7 +140,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.Sys_IdentityColumn)
                 Dim ret As Integer=Me.GetFieldInt(obj, Me.dt740_004.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_004.Sys_IdentityColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.Sys_IdentityColumn), obj) Then Me(Me.dt740_004.Sys_IdentityColumn) = obj
                 Return ret
             End Get
             Set (value As Integer)
@@ -154,7 +154,7 @@ Partial Public Class ds740_004
             Get
                 Dim obj As Object = Me(Me.dt740_004.Sys_NumDicColumn)
                 Dim ret As Integer=Me.GetFieldInt(obj, Me.dt740_004.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_004.Sys_NumDicColumn)=obj
+                If Not Object.Equals(Me(Me.dt740_004.Sys_NumDicColumn), obj) Then Me(Me.dt740_004.Sys_NumDicColumn) = obj
                 Return ret
             End Get
             Set (value As Integer)

@@ -804,7 +804,7 @@ Partial Public Class ds740_004
                 ' Writing back here keeps the row and the returned text based on the same object.
                 ' Removing this line changes what the row holds after a read whenever the helper
                 ' alters ob.
-                Me(dt740_004.FLAGColumn) = ob
+                If Not Object.Equals(Me(dt740_004.FLAGColumn), ob) Then Me(dt740_004.FLAGColumn) = ob
                 Return ret
             End Get
             Set
@@ -821,7 +821,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.DatVarColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.DatVarColumn.ColumnName)
-                Me(dt740_004.DatVarColumn) = ob
+                If Not Object.Equals(Me(dt740_004.DatVarColumn), ob) Then Me(dt740_004.DatVarColumn) = ob
                 Return ret
             End Get
             Set
@@ -835,7 +835,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.OraVarColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.OraVarColumn.ColumnName)
-                Me(dt740_004.OraVarColumn) = ob
+                If Not Object.Equals(Me(dt740_004.OraVarColumn), ob) Then Me(dt740_004.OraVarColumn) = ob
                 Return ret
             End Get
             Set
@@ -849,7 +849,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.FlagEditColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.FlagEditColumn.ColumnName)
-                Me(dt740_004.FlagEditColumn) = ob
+                If Not Object.Equals(Me(dt740_004.FlagEditColumn), ob) Then Me(dt740_004.FlagEditColumn) = ob
                 Return ret
             End Get
             Set
@@ -868,7 +868,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.ChiavePadreColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.ChiavePadreColumn.ColumnName)
-                Me(dt740_004.ChiavePadreColumn) = ob
+                If Not Object.Equals(Me(dt740_004.ChiavePadreColumn), ob) Then Me(dt740_004.ChiavePadreColumn) = ob
                 Return ret
             End Get
             Set
@@ -882,7 +882,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.ChiaveCustomColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.ChiaveCustomColumn.ColumnName)
-                Me(dt740_004.ChiaveCustomColumn) = ob
+                If Not Object.Equals(Me(dt740_004.ChiaveCustomColumn), ob) Then Me(dt740_004.ChiaveCustomColumn) = ob
                 Return ret
             End Get
             Set
@@ -896,7 +896,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.ChiaveMovColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.ChiaveMovColumn.ColumnName)
-                Me(dt740_004.ChiaveMovColumn) = ob
+                If Not Object.Equals(Me(dt740_004.ChiaveMovColumn), ob) Then Me(dt740_004.ChiaveMovColumn) = ob
                 Return ret
             End Get
             Set
@@ -913,7 +913,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.ProvenienzaColumn)
                 Dim ret As Short = GetFieldShort(ob, dt740_004.ProvenienzaColumn.ColumnName)
-                Me(dt740_004.ProvenienzaColumn) = ob
+                If Not Object.Equals(Me(dt740_004.ProvenienzaColumn), ob) Then Me(dt740_004.ProvenienzaColumn) = ob
                 Return ret
             End Get
             Set
@@ -927,7 +927,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.UnicoStpColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.UnicoStpColumn.ColumnName)
-                Me(dt740_004.UnicoStpColumn) = ob
+                If Not Object.Equals(Me(dt740_004.UnicoStpColumn), ob) Then Me(dt740_004.UnicoStpColumn) = ob
                 Return ret
             End Get
             Set
@@ -941,7 +941,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.Calc_GColumn)
                 Dim ret As Short = GetFieldShort(ob, dt740_004.Calc_GColumn.ColumnName)
-                Me(dt740_004.Calc_GColumn) = ob
+                If Not Object.Equals(Me(dt740_004.Calc_GColumn), ob) Then Me(dt740_004.Calc_GColumn) = ob
                 Return ret
             End Get
             Set
@@ -966,7 +966,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.CodifOldColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.CodifOldColumn.ColumnName)
-                Me(dt740_004.CodifOldColumn) = ob
+                If Not Object.Equals(Me(dt740_004.CodifOldColumn), ob) Then Me(dt740_004.CodifOldColumn) = ob
                 Return ret
             End Get
             Set
@@ -983,7 +983,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.CausaEsclParColumn)
                 Dim ret As Short = GetFieldShort(ob, dt740_004.CausaEsclParColumn.ColumnName)
-                Me(dt740_004.CausaEsclParColumn) = ob
+                If Not Object.Equals(Me(dt740_004.CausaEsclParColumn), ob) Then Me(dt740_004.CausaEsclParColumn) = ob
                 Return ret
             End Get
             Set
@@ -997,7 +997,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.DatCessAttColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.DatCessAttColumn.ColumnName)
-                Me(dt740_004.DatCessAttColumn) = ob
+                If Not Object.Equals(Me(dt740_004.DatCessAttColumn), ob) Then Me(dt740_004.DatCessAttColumn) = ob
                 Return ret
             End Get
             Set
@@ -1011,7 +1011,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.BarArtColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.BarArtColumn.ColumnName)
-                Me(dt740_004.BarArtColumn) = ob
+                If Not Object.Equals(Me(dt740_004.BarArtColumn), ob) Then Me(dt740_004.BarArtColumn) = ob
                 Return ret
             End Get
             Set
@@ -1025,7 +1025,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.SocAgricolaColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.SocAgricolaColumn.ColumnName)
-                Me(dt740_004.SocAgricolaColumn) = ob
+                If Not Object.Equals(Me(dt740_004.SocAgricolaColumn), ob) Then Me(dt740_004.SocAgricolaColumn) = ob
                 Return ret
             End Get
             Set
@@ -1039,7 +1039,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.Att1094Column)
                 Dim ret As String = GetFieldString(ob, dt740_004.Att1094Column.ColumnName)
-                Me(dt740_004.Att1094Column) = ob
+                If Not Object.Equals(Me(dt740_004.Att1094Column), ob) Then Me(dt740_004.Att1094Column) = ob
                 Return ret
             End Get
             Set
@@ -1053,7 +1053,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.AzCongColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.AzCongColumn.ColumnName)
-                Me(dt740_004.AzCongColumn) = ob
+                If Not Object.Equals(Me(dt740_004.AzCongColumn), ob) Then Me(dt740_004.AzCongColumn) = ob
                 Return ret
             End Get
             Set
@@ -1067,7 +1067,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.ImpFamColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.ImpFamColumn.ColumnName)
-                Me(dt740_004.ImpFamColumn) = ob
+                If Not Object.Equals(Me(dt740_004.ImpFamColumn), ob) Then Me(dt740_004.ImpFamColumn) = ob
                 Return ret
             End Get
             Set
@@ -1083,7 +1083,7 @@ Partial Public Class ds740_004
                 ' The plain getter always passes False to GetFieldDec. Callers that need the other
                 ' behaviour use the overload that takes bolNegative.
                 Dim ret As Decimal = GetFieldDec(ob, dt740_004.QuotaImpresaColumn.ColumnName, False)
-                Me(dt740_004.QuotaImpresaColumn) = ob
+                If Not Object.Equals(Me(dt740_004.QuotaImpresaColumn), ob) Then Me(dt740_004.QuotaImpresaColumn) = ob
                 Return ret
 			End Get
 			Set
@@ -1105,7 +1105,7 @@ Partial Public Class ds740_004
             Get
                 Dim ob As Object = Me(dt740_004.QuotaImpresaColumn)
                 Dim ret As Decimal = GetFieldDec(ob, dt740_004.QuotaImpresaColumn.ColumnName, bolNegative)
-                Me(dt740_004.QuotaImpresaColumn) = ob
+                If Not Object.Equals(Me(dt740_004.QuotaImpresaColumn), ob) Then Me(dt740_004.QuotaImpresaColumn) = ob
                 Return ret
 			End Get
 		End Property

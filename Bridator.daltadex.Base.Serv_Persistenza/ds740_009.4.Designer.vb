@@ -16,7 +16,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_2Column.ColumnName)
-                Me(Me.dt740_009.P4Diff_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_2Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_2Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -31,7 +31,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Diff_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_2Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_2Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -41,7 +41,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_2Column.ColumnName)
-                Me(Me.dt740_009.P4Spe_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_2Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_2Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -56,7 +56,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Spe_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_2Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_2Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -66,7 +66,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rata_3Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P4Rata_3Column.ColumnName)
-                Me(Me.dt740_009.P4Rata_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rata_3Column), ColumnObj) Then Me(Me.dt740_009.P4Rata_3Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -85,7 +85,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rim_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Rim_3Column.ColumnName)
-                Me(Me.dt740_009.P4Rim_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rim_3Column), ColumnObj) Then Me(Me.dt740_009.P4Rim_3Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -100,7 +100,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rim_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Rim_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Rim_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rim_3Column), ColumnObj) Then Me(Me.dt740_009.P4Rim_3Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -110,7 +110,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Dic_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Dic_3Column.ColumnName)
-                Me(Me.dt740_009.P4Dic_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Dic_3Column), ColumnObj) Then Me(Me.dt740_009.P4Dic_3Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -125,7 +125,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Dic_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Dic_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Dic_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Dic_3Column), ColumnObj) Then Me(Me.dt740_009.P4Dic_3Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -135,7 +135,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Ali_3Column)
                 Dim DecimalVal As Decimal = MyBase.GetFieldDec(ColumnObj, Me.dt740_009.P4Ali_3Column.ColumnName)
-                Me(Me.dt740_009.P4Ali_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Ali_3Column), ColumnObj) Then Me(Me.dt740_009.P4Ali_3Column) = ColumnObj
                 Return DecimalVal
             End Get
             Set(ByVal value As Decimal)
@@ -150,7 +150,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Ali_3Column)
                 Dim DecimalVal As Decimal = MyBase.GetFieldDec(ColumnObj, Me.dt740_009.P4Ali_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Ali_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Ali_3Column), ColumnObj) Then Me(Me.dt740_009.P4Ali_3Column) = ColumnObj
                 Return DecimalVal
             End Get
         End Property
@@ -160,7 +160,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4DiffFlag_3Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P4DiffFlag_3Column.ColumnName)
-                Me(Me.dt740_009.P4DiffFlag_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4DiffFlag_3Column), ColumnObj) Then Me(Me.dt740_009.P4DiffFlag_3Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -175,7 +175,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_3Column.ColumnName)
-                Me(Me.dt740_009.P4Diff_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_3Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_3Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -190,7 +190,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Diff_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_3Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_3Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -200,7 +200,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_3Column.ColumnName)
-                Me(Me.dt740_009.P4Spe_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_3Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_3Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -215,7 +215,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_3Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Spe_3Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_3Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_3Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -225,7 +225,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rata_4Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P4Rata_4Column.ColumnName)
-                Me(Me.dt740_009.P4Rata_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rata_4Column), ColumnObj) Then Me(Me.dt740_009.P4Rata_4Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -244,7 +244,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rim_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Rim_4Column.ColumnName)
-                Me(Me.dt740_009.P4Rim_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rim_4Column), ColumnObj) Then Me(Me.dt740_009.P4Rim_4Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -259,7 +259,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Rim_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Rim_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Rim_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Rim_4Column), ColumnObj) Then Me(Me.dt740_009.P4Rim_4Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -269,7 +269,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Dic_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Dic_4Column.ColumnName)
-                Me(Me.dt740_009.P4Dic_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Dic_4Column), ColumnObj) Then Me(Me.dt740_009.P4Dic_4Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -284,7 +284,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Dic_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Dic_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Dic_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Dic_4Column), ColumnObj) Then Me(Me.dt740_009.P4Dic_4Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -294,7 +294,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Ali_4Column)
                 Dim DecimalVal As Decimal = MyBase.GetFieldDec(ColumnObj, Me.dt740_009.P4Ali_4Column.ColumnName)
-                Me(Me.dt740_009.P4Ali_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Ali_4Column), ColumnObj) Then Me(Me.dt740_009.P4Ali_4Column) = ColumnObj
                 Return DecimalVal
             End Get
             Set(ByVal value As Decimal)
@@ -309,7 +309,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Ali_4Column)
                 Dim DecimalVal As Decimal = MyBase.GetFieldDec(ColumnObj, Me.dt740_009.P4Ali_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Ali_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Ali_4Column), ColumnObj) Then Me(Me.dt740_009.P4Ali_4Column) = ColumnObj
                 Return DecimalVal
             End Get
         End Property
@@ -319,7 +319,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4DiffFlag_4Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P4DiffFlag_4Column.ColumnName)
-                Me(Me.dt740_009.P4DiffFlag_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4DiffFlag_4Column), ColumnObj) Then Me(Me.dt740_009.P4DiffFlag_4Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -334,7 +334,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_4Column.ColumnName)
-                Me(Me.dt740_009.P4Diff_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_4Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_4Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -349,7 +349,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Diff_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Diff_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Diff_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Diff_4Column), ColumnObj) Then Me(Me.dt740_009.P4Diff_4Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -359,7 +359,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_4Column.ColumnName)
-                Me(Me.dt740_009.P4Spe_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_4Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_4Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -374,7 +374,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P4Spe_4Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P4Spe_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P4Spe_4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P4Spe_4Column), ColumnObj) Then Me(Me.dt740_009.P4Spe_4Column) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -383,7 +383,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.NumIns_P4Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.NumIns_P4Column.ColumnName)
-                Me(Me.dt740_009.NumIns_P4Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.NumIns_P4Column), ColumnObj) Then Me(Me.dt740_009.NumIns_P4Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -398,7 +398,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P5RataColumn)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P5RataColumn.ColumnName)
-                Me(Me.dt740_009.P5RataColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P5RataColumn), ColumnObj) Then Me(Me.dt740_009.P5RataColumn) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -417,7 +417,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P5DicColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P5DicColumn.ColumnName)
-                Me(Me.dt740_009.P5DicColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P5DicColumn), ColumnObj) Then Me(Me.dt740_009.P5DicColumn) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -432,7 +432,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P5DicColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P5DicColumn.ColumnName, bolNegative)
-                Me(Me.dt740_009.P5DicColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P5DicColumn), ColumnObj) Then Me(Me.dt740_009.P5DicColumn) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -442,7 +442,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P5SpeColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P5SpeColumn.ColumnName)
-                Me(Me.dt740_009.P5SpeColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P5SpeColumn), ColumnObj) Then Me(Me.dt740_009.P5SpeColumn) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -457,7 +457,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P5SpeColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P5SpeColumn.ColumnName, bolNegative)
-                Me(Me.dt740_009.P5SpeColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P5SpeColumn), ColumnObj) Then Me(Me.dt740_009.P5SpeColumn) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -466,7 +466,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6RataColumn)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P6RataColumn.ColumnName)
-                Me(Me.dt740_009.P6RataColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6RataColumn), ColumnObj) Then Me(Me.dt740_009.P6RataColumn) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -484,7 +484,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6DicColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P6DicColumn.ColumnName)
-                Me(Me.dt740_009.P6DicColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6DicColumn), ColumnObj) Then Me(Me.dt740_009.P6DicColumn) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -498,7 +498,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6DicColumn)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P6DicColumn.ColumnName, bolNegative)
-                Me(Me.dt740_009.P6DicColumn) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6DicColumn), ColumnObj) Then Me(Me.dt740_009.P6DicColumn) = ColumnObj
                 Return LongVal
             End Get
         End Property
@@ -507,7 +507,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.NumIns_RP6Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.NumIns_RP6Column.ColumnName)
-                Me(Me.dt740_009.NumIns_RP6Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.NumIns_RP6Column), ColumnObj) Then Me(Me.dt740_009.NumIns_RP6Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -521,7 +521,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6Rata_2Column)
                 Dim ShortVal As Short = MyBase.GetFieldShort(ColumnObj, Me.dt740_009.P6Rata_2Column.ColumnName)
-                Me(Me.dt740_009.P6Rata_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6Rata_2Column), ColumnObj) Then Me(Me.dt740_009.P6Rata_2Column) = ColumnObj
                 Return ShortVal
             End Get
             Set(ByVal value As Short)
@@ -539,7 +539,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6Dic_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P6Dic_2Column.ColumnName)
-                Me(Me.dt740_009.P6Dic_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6Dic_2Column), ColumnObj) Then Me(Me.dt740_009.P6Dic_2Column) = ColumnObj
                 Return LongVal
             End Get
             Set(ByVal value As Long)
@@ -553,7 +553,7 @@ Partial Public Class ds740_009
             Get
                 Dim ColumnObj = Me(Me.dt740_009.P6Dic_2Column)
                 Dim LongVal As Long = MyBase.GetFieldlong(ColumnObj, Me.dt740_009.P6Dic_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_009.P6Dic_2Column) = ColumnObj
+                If Not Object.Equals(Me(Me.dt740_009.P6Dic_2Column), ColumnObj) Then Me(Me.dt740_009.P6Dic_2Column) = ColumnObj
                 Return LongVal
             End Get
         End Property

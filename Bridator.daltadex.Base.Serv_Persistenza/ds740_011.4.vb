@@ -21,7 +21,7 @@ Partial Public Class ds740_011
                 ' assignment to the row. Whatever objValue holds after the helper call is what gets
                 ' stored. Every getter in this class follows the same order: read, helper,
                 ' write-back.
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -38,7 +38,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_PartC1Column
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_PartC1Column.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -53,7 +53,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_PartC2Column
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_PartC2Column.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -68,7 +68,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_SubAltColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_SubAltColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -83,7 +83,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AltriCondominioColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AltriCondominioColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -98,7 +98,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_ConDataColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_ConDataColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -116,7 +116,7 @@ Partial Public Class ds740_011
                 ' but the getter returns whatever the column holds, including values written
                 ' outside this property.
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.PIII_ConSerieColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -140,7 +140,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_ConNumColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_ConNumColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -155,7 +155,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_ConSottoNumColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_ConSottoNumColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -170,7 +170,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_ConCodComUffColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_ConCodComUffColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -185,7 +185,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_ConDesUffColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_ConDesUffColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -200,7 +200,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AccDataColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AccDataColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -215,7 +215,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AccNumColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AccNumColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -230,7 +230,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AccCodProColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AccCodProColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -245,7 +245,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AccDesProColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AccDesProColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -260,7 +260,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIII_AccCodIdContrColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_AccCodIdContrColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -277,7 +277,7 @@ Partial Public Class ds740_011
                 ' The getter does not apply the list check. A value stored by other means is
                 ' returned as it is.
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.PIIIC_NRataColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -295,7 +295,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P58_Meno35Column
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.P58_Meno35Column.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -310,7 +310,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P59_RataColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P59_RataColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -328,7 +328,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P_CodiceColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P_CodiceColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -346,7 +346,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P_AnnoSez4Column
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.P_AnnoSez4Column.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -366,7 +366,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PCasiParColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.PCasiParColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -384,7 +384,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PRidRateColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.PRidRateColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -402,7 +402,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P_NumRataColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P_NumRataColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -420,7 +420,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.PIV_MaggSismaColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIV_MaggSismaColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As String)
@@ -435,7 +435,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P71TipologiaColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P71TipologiaColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -453,7 +453,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P71GiorniColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P71GiorniColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -476,7 +476,7 @@ Partial Public Class ds740_011
                 ' The plain getter always passes False, so P71Perc gives the same result as
                 ' P71Perc(False).
                 Dim RetVal As Decimal = Me.GetFieldDec(objValue, Me.dt740_011.P71PercColumn.ColumnName, False)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Decimal)
@@ -497,7 +497,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P71PercColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Decimal = Me.GetFieldDec(objValue, Me.dt740_011.P71PercColumn.ColumnName, bolNegative)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
         End Property
@@ -508,7 +508,7 @@ Partial Public Class ds740_011
                 ' The plain getter always passes False, so P71Canone gives the same result as
                 ' P71Canone(False). The amount is a whole-number Long, with no decimal part.
                 Dim RetVal As Long = Me.GetFieldlong(objValue, Me.dt740_011.P71CanoneColumn.ColumnName, False)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Long)
@@ -529,7 +529,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P71CanoneColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Long = Me.GetFieldlong(objValue, Me.dt740_011.P71CanoneColumn.ColumnName, bolNegative)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
         End Property
@@ -538,7 +538,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P72_GGColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Short = Me.GetFieldShort(objValue, Me.dt740_011.P72_GGColumn.ColumnName)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Short)
@@ -555,7 +555,7 @@ Partial Public Class ds740_011
                 Dim col As DataColumn = Me.dt740_011.P72_AliColumn
                 Dim objValue As Object = Me.Item(col)
                 Dim RetVal As Decimal = Me.GetFieldDec(objValue, Me.dt740_011.P72_AliColumn.ColumnName, False)
-                Me.Item(col) = objValue
+                If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get
             Set(value As Decimal)

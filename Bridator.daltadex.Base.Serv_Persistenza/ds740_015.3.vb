@@ -26,7 +26,7 @@ Partial Public Class ds740_015
                 ' becomes the stored value. A read is therefore also an assignment to the row.
                 ' Anything that rejects or reacts to a write on this column applies to every read
                 ' as well.
-                Me(Me.dt740_015.E11MaggPersColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11MaggPersColumn), myValue) Then Me(Me.dt740_015.E11MaggPersColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 ' Keep the order: read the stored object, pass it to SetField with the new amount,
@@ -47,7 +47,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E11MaggPersColumn)
                 E11MaggPers = Me.GetFieldLong(myValue, Me.dt740_015.E11MaggPersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E11MaggPersColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11MaggPersColumn), myValue) Then Me(Me.dt740_015.E11MaggPersColumn) = myValue
             End Get
         End Property
 
@@ -60,7 +60,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E11SpeseDipColumn)
                 E11SpeseDip = Me.GetFieldLong(myValue, Me.dt740_015.E11SpeseDipColumn.ColumnName, False)
-                Me(Me.dt740_015.E11SpeseDipColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11SpeseDipColumn), myValue) Then Me(Me.dt740_015.E11SpeseDipColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E11SpeseDipColumn)
@@ -77,7 +77,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E11SpeseDipColumn)
                 E11SpeseDip = Me.GetFieldLong(myValue, Me.dt740_015.E11SpeseDipColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E11SpeseDipColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11SpeseDipColumn), myValue) Then Me(Me.dt740_015.E11SpeseDipColumn) = myValue
             End Get
         End Property
 
@@ -89,7 +89,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E11Column)
                 E11 = Me.GetFieldLong(myValue, Me.dt740_015.E11Column.ColumnName, False)
-                Me(Me.dt740_015.E11Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11Column), myValue) Then Me(Me.dt740_015.E11Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E11Column)
@@ -102,7 +102,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E11Column)
                 E11 = Me.GetFieldLong(myValue, Me.dt740_015.E11Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E11Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E11Column), myValue) Then Me(Me.dt740_015.E11Column) = myValue
             End Get
         End Property
 
@@ -114,7 +114,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E12Column)
                 E12 = Me.GetFieldLong(myValue, Me.dt740_015.E12Column.ColumnName, False)
-                Me(Me.dt740_015.E12Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E12Column), myValue) Then Me(Me.dt740_015.E12Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E12Column)
@@ -127,7 +127,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E12Column)
                 E12 = Me.GetFieldLong(myValue, Me.dt740_015.E12Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E12Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E12Column), myValue) Then Me(Me.dt740_015.E12Column) = myValue
             End Get
         End Property
 
@@ -139,7 +139,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E13Column)
                 E13 = Me.GetFieldLong(myValue, Me.dt740_015.E13Column.ColumnName, False)
-                Me(Me.dt740_015.E13Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E13Column), myValue) Then Me(Me.dt740_015.E13Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E13Column)
@@ -152,7 +152,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E13Column)
                 E13 = Me.GetFieldLong(myValue, Me.dt740_015.E13Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E13Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E13Column), myValue) Then Me(Me.dt740_015.E13Column) = myValue
             End Get
         End Property
 
@@ -164,7 +164,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E14Column)
                 E14 = Me.GetFieldLong(myValue, Me.dt740_015.E14Column.ColumnName, False)
-                Me(Me.dt740_015.E14Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E14Column), myValue) Then Me(Me.dt740_015.E14Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E14Column)
@@ -177,7 +177,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E14Column)
                 E14 = Me.GetFieldLong(myValue, Me.dt740_015.E14Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E14Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E14Column), myValue) Then Me(Me.dt740_015.E14Column) = myValue
             End Get
         End Property
 
@@ -189,7 +189,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreColumn)
                 E15Altre = Me.GetFieldLong(myValue, Me.dt740_015.E15AltreColumn.ColumnName, False)
-                Me(Me.dt740_015.E15AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15AltreColumn), myValue) Then Me(Me.dt740_015.E15AltreColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreColumn)
@@ -202,7 +202,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreColumn)
                 E15Altre = Me.GetFieldLong(myValue, Me.dt740_015.E15AltreColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E15AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15AltreColumn), myValue) Then Me(Me.dt740_015.E15AltreColumn) = myValue
             End Get
         End Property
 
@@ -213,7 +213,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15Altre75Column)
                 E15Altre75 = Me.GetFieldLong(myValue, Me.dt740_015.E15Altre75Column.ColumnName, False)
-                Me(Me.dt740_015.E15Altre75Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15Altre75Column), myValue) Then Me(Me.dt740_015.E15Altre75Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E15Altre75Column)
@@ -226,7 +226,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15Altre75Column)
                 E15Altre75 = Me.GetFieldLong(myValue, Me.dt740_015.E15Altre75Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E15Altre75Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15Altre75Column), myValue) Then Me(Me.dt740_015.E15Altre75Column) = myValue
             End Get
         End Property
 
@@ -238,7 +238,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreCalcColumn)
                 E15AltreCalc = Me.GetFieldLong(myValue, Me.dt740_015.E15AltreCalcColumn.ColumnName, False)
-                Me(Me.dt740_015.E15AltreCalcColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15AltreCalcColumn), myValue) Then Me(Me.dt740_015.E15AltreCalcColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreCalcColumn)
@@ -251,7 +251,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15AltreCalcColumn)
                 E15AltreCalc = Me.GetFieldLong(myValue, Me.dt740_015.E15AltreCalcColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E15AltreCalcColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15AltreCalcColumn), myValue) Then Me(Me.dt740_015.E15AltreCalcColumn) = myValue
             End Get
         End Property
 
@@ -262,7 +262,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15SpeseAddColumn)
                 E15SpeseAdd = Me.GetFieldLong(myValue, Me.dt740_015.E15SpeseAddColumn.ColumnName, False)
-                Me(Me.dt740_015.E15SpeseAddColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15SpeseAddColumn), myValue) Then Me(Me.dt740_015.E15SpeseAddColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E15SpeseAddColumn)
@@ -275,7 +275,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15SpeseAddColumn)
                 E15SpeseAdd = Me.GetFieldLong(myValue, Me.dt740_015.E15SpeseAddColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E15SpeseAddColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15SpeseAddColumn), myValue) Then Me(Me.dt740_015.E15SpeseAddColumn) = myValue
             End Get
         End Property
 
@@ -287,7 +287,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15Column)
                 E15 = Me.GetFieldLong(myValue, Me.dt740_015.E15Column.ColumnName, False)
-                Me(Me.dt740_015.E15Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15Column), myValue) Then Me(Me.dt740_015.E15Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E15Column)
@@ -300,7 +300,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E15Column)
                 E15 = Me.GetFieldLong(myValue, Me.dt740_015.E15Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E15Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E15Column), myValue) Then Me(Me.dt740_015.E15Column) = myValue
             End Get
         End Property
 
@@ -311,7 +311,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16ManColumn)
                 E16Man = Me.GetFieldLong(myValue, Me.dt740_015.E16ManColumn.ColumnName, False)
-                Me(Me.dt740_015.E16ManColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16ManColumn), myValue) Then Me(Me.dt740_015.E16ManColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E16ManColumn)
@@ -324,7 +324,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16ManColumn)
                 E16Man = Me.GetFieldLong(myValue, Me.dt740_015.E16ManColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E16ManColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16ManColumn), myValue) Then Me(Me.dt740_015.E16ManColumn) = myValue
             End Get
         End Property
 
@@ -336,7 +336,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16DiCuiColumn)
                 E16DiCui = Me.GetFieldLong(myValue, Me.dt740_015.E16DiCuiColumn.ColumnName, False)
-                Me(Me.dt740_015.E16DiCuiColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16DiCuiColumn), myValue) Then Me(Me.dt740_015.E16DiCuiColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E16DiCuiColumn)
@@ -349,7 +349,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16DiCuiColumn)
                 E16DiCui = Me.GetFieldLong(myValue, Me.dt740_015.E16DiCuiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E16DiCuiColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16DiCuiColumn), myValue) Then Me(Me.dt740_015.E16DiCuiColumn) = myValue
             End Get
         End Property
 
@@ -360,7 +360,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16AltreColumn)
                 E16Altre = Me.GetFieldLong(myValue, Me.dt740_015.E16AltreColumn.ColumnName, False)
-                Me(Me.dt740_015.E16AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16AltreColumn), myValue) Then Me(Me.dt740_015.E16AltreColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E16AltreColumn)
@@ -373,7 +373,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16AltreColumn)
                 E16Altre = Me.GetFieldLong(myValue, Me.dt740_015.E16AltreColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E16AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16AltreColumn), myValue) Then Me(Me.dt740_015.E16AltreColumn) = myValue
             End Get
         End Property
 
@@ -385,7 +385,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16_DedColumn)
                 E16_Ded = Me.GetFieldLong(myValue, Me.dt740_015.E16_DedColumn.ColumnName, False)
-                Me(Me.dt740_015.E16_DedColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16_DedColumn), myValue) Then Me(Me.dt740_015.E16_DedColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E16_DedColumn)
@@ -398,7 +398,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E16_DedColumn)
                 E16_Ded = Me.GetFieldLong(myValue, Me.dt740_015.E16_DedColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E16_DedColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E16_DedColumn), myValue) Then Me(Me.dt740_015.E16_DedColumn) = myValue
             End Get
         End Property
 
@@ -409,7 +409,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17DiCuiColumn)
                 E17DiCui = Me.GetFieldLong(myValue, Me.dt740_015.E17DiCuiColumn.ColumnName, False)
-                Me(Me.dt740_015.E17DiCuiColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17DiCuiColumn), myValue) Then Me(Me.dt740_015.E17DiCuiColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17DiCuiColumn)
@@ -422,7 +422,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17DiCuiColumn)
                 E17DiCui = Me.GetFieldLong(myValue, Me.dt740_015.E17DiCuiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17DiCuiColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17DiCuiColumn), myValue) Then Me(Me.dt740_015.E17DiCuiColumn) = myValue
             End Get
         End Property
 
@@ -433,7 +433,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreSpeFormColumn)
                 E17AltreSpeForm = Me.GetFieldLong(myValue, Me.dt740_015.E17AltreSpeFormColumn.ColumnName, False)
-                Me(Me.dt740_015.E17AltreSpeFormColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17AltreSpeFormColumn), myValue) Then Me(Me.dt740_015.E17AltreSpeFormColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreSpeFormColumn)
@@ -446,7 +446,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreSpeFormColumn)
                 E17AltreSpeForm = Me.GetFieldLong(myValue, Me.dt740_015.E17AltreSpeFormColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17AltreSpeFormColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17AltreSpeFormColumn), myValue) Then Me(Me.dt740_015.E17AltreSpeFormColumn) = myValue
             End Get
         End Property
 
@@ -457,7 +457,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreColumn)
                 E17Altre = Me.GetFieldLong(myValue, Me.dt740_015.E17AltreColumn.ColumnName, False)
-                Me(Me.dt740_015.E17AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17AltreColumn), myValue) Then Me(Me.dt740_015.E17AltreColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreColumn)
@@ -470,7 +470,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17AltreColumn)
                 E17Altre = Me.GetFieldLong(myValue, Me.dt740_015.E17AltreColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17AltreColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17AltreColumn), myValue) Then Me(Me.dt740_015.E17AltreColumn) = myValue
             End Get
         End Property
 
@@ -481,7 +481,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17ManColumn)
                 E17Man = Me.GetFieldLong(myValue, Me.dt740_015.E17ManColumn.ColumnName, False)
-                Me(Me.dt740_015.E17ManColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17ManColumn), myValue) Then Me(Me.dt740_015.E17ManColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17ManColumn)
@@ -494,7 +494,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17ManColumn)
                 E17Man = Me.GetFieldLong(myValue, Me.dt740_015.E17ManColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17ManColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17ManColumn), myValue) Then Me(Me.dt740_015.E17ManColumn) = myValue
             End Get
         End Property
 
@@ -505,7 +505,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17SpFormazioneColumn)
                 E17SpFormazione = Me.GetFieldLong(myValue, Me.dt740_015.E17SpFormazioneColumn.ColumnName, False)
-                Me(Me.dt740_015.E17SpFormazioneColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17SpFormazioneColumn), myValue) Then Me(Me.dt740_015.E17SpFormazioneColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17SpFormazioneColumn)
@@ -518,7 +518,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17SpFormazioneColumn)
                 E17SpFormazione = Me.GetFieldLong(myValue, Me.dt740_015.E17SpFormazioneColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17SpFormazioneColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17SpFormazioneColumn), myValue) Then Me(Me.dt740_015.E17SpFormazioneColumn) = myValue
             End Get
         End Property
 
@@ -529,7 +529,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17CertCompColumn)
                 E17CertComp = Me.GetFieldLong(myValue, Me.dt740_015.E17CertCompColumn.ColumnName, False)
-                Me(Me.dt740_015.E17CertCompColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17CertCompColumn), myValue) Then Me(Me.dt740_015.E17CertCompColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17CertCompColumn)
@@ -542,7 +542,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17CertCompColumn)
                 E17CertComp = Me.GetFieldLong(myValue, Me.dt740_015.E17CertCompColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17CertCompColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17CertCompColumn), myValue) Then Me(Me.dt740_015.E17CertCompColumn) = myValue
             End Get
         End Property
 
@@ -554,7 +554,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17_DedColumn)
                 E17_Ded = Me.GetFieldLong(myValue, Me.dt740_015.E17_DedColumn.ColumnName, False)
-                Me(Me.dt740_015.E17_DedColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17_DedColumn), myValue) Then Me(Me.dt740_015.E17_DedColumn) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E17_DedColumn)
@@ -567,7 +567,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E17_DedColumn)
                 E17_Ded = Me.GetFieldLong(myValue, Me.dt740_015.E17_DedColumn.ColumnName, bolNegative)
-                Me(Me.dt740_015.E17_DedColumn) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E17_DedColumn), myValue) Then Me(Me.dt740_015.E17_DedColumn) = myValue
             End Get
         End Property
 
@@ -579,7 +579,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E18Column)
                 E18 = Me.GetFieldLong(myValue, Me.dt740_015.E18Column.ColumnName, False)
-                Me(Me.dt740_015.E18Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E18Column), myValue) Then Me(Me.dt740_015.E18Column) = myValue
             End Get
             Set(ByVal Value As Long)
                 Dim myValue As Object = Me(Me.dt740_015.E18Column)
@@ -592,7 +592,7 @@ Partial Public Class ds740_015
             Get
                 Dim myValue As Object = Me(Me.dt740_015.E18Column)
                 E18 = Me.GetFieldLong(myValue, Me.dt740_015.E18Column.ColumnName, bolNegative)
-                Me(Me.dt740_015.E18Column) = myValue
+                If Not Object.Equals(Me(Me.dt740_015.E18Column), myValue) Then Me(Me.dt740_015.E18Column) = myValue
             End Get
         End Property
 

@@ -651,7 +651,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.FLAGColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.FLAGColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.FLAGColumn), objResult) Then MyBase.Item(Me.dt740_018.FLAGColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -674,7 +674,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.DatVarColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.DatVarColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.DatVarColumn), objResult) Then MyBase.Item(Me.dt740_018.DatVarColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -694,7 +694,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.OraVarColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.OraVarColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.OraVarColumn), objResult) Then MyBase.Item(Me.dt740_018.OraVarColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -714,7 +714,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.FlagEditColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.FlagEditColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.FlagEditColumn), objResult) Then MyBase.Item(Me.dt740_018.FlagEditColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -734,7 +734,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.ChiavePadreDicColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ChiavePadreDicColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ChiavePadreDicColumn), objResult) Then MyBase.Item(Me.dt740_018.ChiavePadreDicColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -754,7 +754,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.ChiavePadreCustomColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ChiavePadreCustomColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ChiavePadreCustomColumn), objResult) Then MyBase.Item(Me.dt740_018.ChiavePadreCustomColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -774,7 +774,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.ChiaveCustomColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ChiaveCustomColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ChiaveCustomColumn), objResult) Then MyBase.Item(Me.dt740_018.ChiaveCustomColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -794,7 +794,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.ProvenienzaColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ProvenienzaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ProvenienzaColumn), objResult) Then MyBase.Item(Me.dt740_018.ProvenienzaColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -821,7 +821,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.CalcoloColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.CalcoloColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.CalcoloColumn), objResult) Then MyBase.Item(Me.dt740_018.CalcoloColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -846,7 +846,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.CodiceColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.CodiceColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.CodiceColumn), objResult) Then MyBase.Item(Me.dt740_018.CodiceColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -872,7 +872,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.AnnoColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.AnnoColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.AnnoColumn), objResult) Then MyBase.Item(Me.dt740_018.AnnoColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -898,7 +898,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.CasiParColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.CasiParColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.CasiParColumn), objResult) Then MyBase.Item(Me.dt740_018.CasiParColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -923,7 +923,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.RidRateManColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.RidRateManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.RidRateManColumn), objResult) Then MyBase.Item(Me.dt740_018.RidRateManColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -948,7 +948,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.Bar110Column.ColumnName)
 
-                MyBase.Item(Me.dt740_018.Bar110Column) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.Bar110Column), objResult) Then MyBase.Item(Me.dt740_018.Bar110Column) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -973,7 +973,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.OpzioneColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.OpzioneColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.OpzioneColumn), objResult) Then MyBase.Item(Me.dt740_018.OpzioneColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -993,7 +993,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.NumRataManColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.NumRataManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.NumRataManColumn), objResult) Then MyBase.Item(Me.dt740_018.NumRataManColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -1020,7 +1020,7 @@ Public Class ds740_018
                 ' choose that flag.
                 ReturnValue = MyBase.GetFieldDec(objResult, Me.dt740_018.TotaleSpesaColumn.ColumnName, False)
 
-                MyBase.Item(Me.dt740_018.TotaleSpesaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.TotaleSpesaColumn), objResult) Then MyBase.Item(Me.dt740_018.TotaleSpesaColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Decimal)
@@ -1044,7 +1044,7 @@ Public Class ds740_018
                 Dim ReturnValue As Decimal
                 ReturnValue = MyBase.GetFieldDec(objResult, Me.dt740_018.TotaleSpesaColumn.ColumnName, bolNegative)
 
-                MyBase.Item(Me.dt740_018.TotaleSpesaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.TotaleSpesaColumn), objResult) Then MyBase.Item(Me.dt740_018.TotaleSpesaColumn) = objResult
                 Return ReturnValue
             End Get
         End Property
@@ -1056,7 +1056,7 @@ Public Class ds740_018
                 Dim ReturnValue As Decimal
                 ReturnValue = MyBase.GetFieldDec(objResult, Me.dt740_018.AliquotaColumn.ColumnName, False)
 
-                MyBase.Item(Me.dt740_018.AliquotaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.AliquotaColumn), objResult) Then MyBase.Item(Me.dt740_018.AliquotaColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Decimal)
@@ -1079,7 +1079,7 @@ Public Class ds740_018
                 Dim ReturnValue As Decimal
                 ReturnValue = MyBase.GetFieldDec(objResult, Me.dt740_018.AliquotaColumn.ColumnName, bolNegative)
 
-                MyBase.Item(Me.dt740_018.AliquotaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.AliquotaColumn), objResult) Then MyBase.Item(Me.dt740_018.AliquotaColumn) = objResult
                 Return ReturnValue
             End Get
         End Property
@@ -1093,7 +1093,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.ImportoManColumn.ColumnName, False)
 
-                MyBase.Item(Me.dt740_018.ImportoManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ImportoManColumn), objResult) Then MyBase.Item(Me.dt740_018.ImportoManColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Long)
@@ -1116,7 +1116,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.ImportoManColumn.ColumnName, bolNegative)
 
-                MyBase.Item(Me.dt740_018.ImportoManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ImportoManColumn), objResult) Then MyBase.Item(Me.dt740_018.ImportoManColumn) = objResult
                 Return ReturnValue
             End Get
         End Property
@@ -1128,7 +1128,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.ImportoCalcColumn.ColumnName, False)
 
-                MyBase.Item(Me.dt740_018.ImportoCalcColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ImportoCalcColumn), objResult) Then MyBase.Item(Me.dt740_018.ImportoCalcColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Long)
@@ -1151,7 +1151,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.ImportoCalcColumn.ColumnName, bolNegative)
 
-                MyBase.Item(Me.dt740_018.ImportoCalcColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ImportoCalcColumn), objResult) Then MyBase.Item(Me.dt740_018.ImportoCalcColumn) = objResult
                 Return ReturnValue
             End Get
         End Property
@@ -1163,7 +1163,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.MaggSismaColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.MaggSismaColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.MaggSismaColumn), objResult) Then MyBase.Item(Me.dt740_018.MaggSismaColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -1183,7 +1183,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.RataManColumn.ColumnName, False)
 
-                MyBase.Item(Me.dt740_018.RataManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.RataManColumn), objResult) Then MyBase.Item(Me.dt740_018.RataManColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Long)
@@ -1206,7 +1206,7 @@ Public Class ds740_018
                 Dim ReturnValue As Long
                 ReturnValue = MyBase.GetFieldlong(objResult, Me.dt740_018.RataManColumn.ColumnName, bolNegative)
 
-                MyBase.Item(Me.dt740_018.RataManColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.RataManColumn), objResult) Then MyBase.Item(Me.dt740_018.RataManColumn) = objResult
                 Return ReturnValue
             End Get
         End Property
@@ -1218,7 +1218,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.CopyTipoColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.CopyTipoColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.CopyTipoColumn), objResult) Then MyBase.Item(Me.dt740_018.CopyTipoColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -1238,7 +1238,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.ProCodFisColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ProCodFisColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ProCodFisColumn), objResult) Then MyBase.Item(Me.dt740_018.ProCodFisColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -1258,7 +1258,7 @@ Public Class ds740_018
                 Dim ReturnValue As Short
                 ReturnValue = MyBase.GetFieldShort(objResult, Me.dt740_018.ProStatoColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.ProStatoColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.ProStatoColumn), objResult) Then MyBase.Item(Me.dt740_018.ProStatoColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Short)
@@ -1278,7 +1278,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.PIV_NonRiportareColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.PIV_NonRiportareColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.PIV_NonRiportareColumn), objResult) Then MyBase.Item(Me.dt740_018.PIV_NonRiportareColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -1302,7 +1302,7 @@ Public Class ds740_018
                 Dim ReturnValue As String
                 ReturnValue = MyBase.GetFieldString(objResult, Me.dt740_018.Sys_NumArcColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.Sys_NumArcColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.Sys_NumArcColumn), objResult) Then MyBase.Item(Me.dt740_018.Sys_NumArcColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As String)
@@ -1326,7 +1326,7 @@ Public Class ds740_018
                 Dim ReturnValue As Integer
                 ReturnValue = MyBase.GetFieldInt(objResult, Me.dt740_018.Sys_IdentityColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.Sys_IdentityColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.Sys_IdentityColumn), objResult) Then MyBase.Item(Me.dt740_018.Sys_IdentityColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Integer)
@@ -1349,7 +1349,7 @@ Public Class ds740_018
                 Dim ReturnValue As Integer
                 ReturnValue = MyBase.GetFieldInt(objResult, Me.dt740_018.Sys_NumDicColumn.ColumnName)
 
-                MyBase.Item(Me.dt740_018.Sys_NumDicColumn) = objResult
+                If Not Object.Equals(MyBase.Item(Me.dt740_018.Sys_NumDicColumn), objResult) Then MyBase.Item(Me.dt740_018.Sys_NumDicColumn) = objResult
                 Return ReturnValue
             End Get
             Set(Value As Integer)

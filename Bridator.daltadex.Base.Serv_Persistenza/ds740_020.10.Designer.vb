@@ -10,7 +10,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_Ese463Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R14_Ese463Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -20,7 +20,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_RedLav721Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R14_RedLav721Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -38,7 +38,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_RedLav721Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R14_RedLav721Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -48,7 +48,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_Bonus723Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R14_Bonus723Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -66,7 +66,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_Bonus723Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R14_Bonus723Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -76,7 +76,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_GGBonus726Column
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R14_GGBonus726Column.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -94,7 +94,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R14_DaCUColumn
                 objRetVal = Me(dcCol)
                 Dim strRetVal As String = MyBase.GetFieldString(objRetVal, dt740_020.R14_DaCUColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return strRetVal
             End Get
             Set(ByVal Value As String)
@@ -112,7 +112,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_CodPenColumn
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_CodPenColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -134,7 +134,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_TfrAssenteColumn
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_TfrAssenteColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -156,7 +156,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AzzGGColumn
                 objRetVal = Me(dcCol)
                 Dim strRetVal As String = MyBase.GetFieldString(objRetVal, dt740_020.R15_AzzGGColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return strRetVal
             End Get
             Set(ByVal Value As String)
@@ -174,7 +174,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_GGTotColumn
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_GGTotColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -192,7 +192,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_ReddColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_ReddColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -210,7 +210,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_ReddColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_ReddColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -220,7 +220,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_ReddEsteriColumn
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_ReddEsteriColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -242,7 +242,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RitenColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RitenColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -260,7 +260,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RitenColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RitenColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -270,7 +270,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RITAColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RITAColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -288,7 +288,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RITAColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RITAColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -298,7 +298,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AddRegColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AddRegColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -316,7 +316,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AddRegColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AddRegColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -326,7 +326,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AccColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AccColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -344,7 +344,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AccColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AccColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -354,7 +354,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_SaldoAddComColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_SaldoAddComColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -372,7 +372,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_SaldoAddComColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_SaldoAddComColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -382,7 +382,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AccCorColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AccCorColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -400,7 +400,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_AccCorColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_AccCorColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -410,7 +410,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_CodTra390Column
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_CodTra390Column.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -432,7 +432,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Tra391Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Tra391Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -450,7 +450,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Tra391Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Tra391Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -460,7 +460,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_QuoReddEseColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_QuoReddEseColumn.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -478,7 +478,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_QuoReddEseColumn
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_QuoReddEseColumn.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -488,7 +488,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Ese463Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Ese463Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -506,7 +506,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Ese463Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Ese463Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -516,7 +516,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RedLav721Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RedLav721Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -534,7 +534,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_RedLav721Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_RedLav721Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -544,7 +544,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Bonus723Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Bonus723Column.ColumnName, False)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
             Set(ByVal Value As Long)
@@ -562,7 +562,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_Bonus723Column
                 objRetVal = Me(dcCol)
                 Dim lngRetVal As Long = MyBase.GetFieldlong(objRetVal, dt740_020.R15_Bonus723Column.ColumnName, bolNegative)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return lngRetVal
             End Get
         End Property
@@ -572,7 +572,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_GGBonus726Column
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R15_GGBonus726Column.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)
@@ -590,7 +590,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R15_DaCUColumn
                 objRetVal = Me(dcCol)
                 Dim strRetVal As String = MyBase.GetFieldString(objRetVal, dt740_020.R15_DaCUColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return strRetVal
             End Get
             Set(ByVal Value As String)
@@ -608,7 +608,7 @@ Partial Public Class ds740_020
                 Dim dcCol As DataColumn = dt740_020.R16_CodPenColumn
                 objRetVal = Me(dcCol)
                 Dim srtRetVal As Short = MyBase.GetFieldShort(objRetVal, dt740_020.R16_CodPenColumn.ColumnName)
-                Me(dcCol) = objRetVal
+                If Not Object.Equals(Me(dcCol), objRetVal) Then Me(dcCol) = objRetVal
                 Return srtRetVal
             End Get
             Set(ByVal Value As Short)

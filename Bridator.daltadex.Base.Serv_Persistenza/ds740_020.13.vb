@@ -19,7 +19,7 @@ Partial Public Class ds740_020
                 ' ColumnChanging and ColumnChanged for this column even when a caller only reads
                 ' the property. Whatever objField holds after GetFieldShort is what ends up
                 ' stored.
-                Me(dt740_020.DatiModCU_IIColumn) = objField
+                If Not Object.Equals(Me(dt740_020.DatiModCU_IIColumn), objField) Then Me(dt740_020.DatiModCU_IIColumn) = objField
                 Return shtValue
             End Get
             Set(ByVal Value As Int16)
@@ -53,7 +53,7 @@ Partial Public Class ds740_020
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_020.C7_AssConColumn.ColumnName)
                 ' This write-back raises the column-change events on a plain read, as in the other
                 ' getters.
-                Me(dt740_020.C7_AssConColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AssConColumn), objField) Then Me(dt740_020.C7_AssConColumn) = objField
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -74,7 +74,7 @@ Partial Public Class ds740_020
                 ' The parameterless form always passes False as the last argument of GetFieldlong.
                 ' Callers that need True must use the indexed overload of the same name.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_ReddColumn.ColumnName, False)
-                Me(dt740_020.C7_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_ReddColumn), objField) Then Me(dt740_020.C7_ReddColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -97,7 +97,7 @@ Partial Public Class ds740_020
                 ' bolNegative is forwarded unchanged to GetFieldlong. This overload is read-only,
                 ' so writes always go through the parameterless property.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_ReddColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_ReddColumn), objField) Then Me(dt740_020.C7_ReddColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -111,7 +111,7 @@ Partial Public Class ds740_020
                 ' column-change events for this column.
                 Dim objField As Object = Me(dt740_020.C7_AltriDatiColumn)
                 Dim shtValue As Int16 = Me.GetFieldShort(objField, Me.dt740_020.C7_AltriDatiColumn.ColumnName)
-                Me(dt740_020.C7_AltriDatiColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AltriDatiColumn), objField) Then Me(dt740_020.C7_AltriDatiColumn) = objField
                 Return shtValue
             End Get
             Set(ByVal Value As Int16)
@@ -138,7 +138,7 @@ Partial Public Class ds740_020
                 ' Same flag rule as C7_Redd: False is always passed here, and only the indexed
                 ' overload can pass True.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_RitenColumn.ColumnName, False)
-                Me(dt740_020.C7_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_RitenColumn), objField) Then Me(dt740_020.C7_RitenColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -157,7 +157,7 @@ Partial Public Class ds740_020
                 ' The caller's flag goes straight to GetFieldlong. There is no setter on this
                 ' overload.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_RitenColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_RitenColumn), objField) Then Me(dt740_020.C7_RitenColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -170,7 +170,7 @@ Partial Public Class ds740_020
                 Dim objField As Object = Me(dt740_020.C7_AddRegColumn)
                 ' Same flag rule as C7_Redd: False is always passed here.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AddRegColumn.ColumnName, False)
-                Me(dt740_020.C7_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AddRegColumn), objField) Then Me(dt740_020.C7_AddRegColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -187,7 +187,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C7_AddRegColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AddRegColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AddRegColumn), objField) Then Me(dt740_020.C7_AddRegColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -200,7 +200,7 @@ Partial Public Class ds740_020
                 Dim objField As Object = Me(dt740_020.C7_AccontoColumn)
                 ' Same flag rule as C7_Redd: False is always passed here.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AccontoColumn.ColumnName, False)
-                Me(dt740_020.C7_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AccontoColumn), objField) Then Me(dt740_020.C7_AccontoColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -217,7 +217,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C7_AccontoColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AccontoColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AccontoColumn), objField) Then Me(dt740_020.C7_AccontoColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -230,7 +230,7 @@ Partial Public Class ds740_020
                 Dim objField As Object = Me(dt740_020.C7_SaldoAddComColumn)
                 ' Same flag rule as C7_Redd: False is always passed here.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_SaldoAddComColumn.ColumnName, False)
-                Me(dt740_020.C7_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_SaldoAddComColumn), objField) Then Me(dt740_020.C7_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -247,7 +247,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C7_SaldoAddComColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_SaldoAddComColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_SaldoAddComColumn), objField) Then Me(dt740_020.C7_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -260,7 +260,7 @@ Partial Public Class ds740_020
                 Dim objField As Object = Me(dt740_020.C7_AccontoCorColumn)
                 ' Same flag rule as C7_Redd: False is always passed here.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AccontoCorColumn.ColumnName, False)
-                Me(dt740_020.C7_AccontoCorColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AccontoCorColumn), objField) Then Me(dt740_020.C7_AccontoCorColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -277,7 +277,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C7_AccontoCorColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C7_AccontoCorColumn.ColumnName, bolNegative)
-                Me(dt740_020.C7_AccontoCorColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C7_AccontoCorColumn), objField) Then Me(dt740_020.C7_AccontoCorColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -289,7 +289,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AssConColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_020.C8_AssConColumn.ColumnName)
-                Me(dt740_020.C8_AssConColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AssConColumn), objField) Then Me(dt740_020.C8_AssConColumn) = objField
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -309,7 +309,7 @@ Partial Public Class ds740_020
                 ' The C8 group repeats the C7 pattern column for column. The parameterless getter
                 ' always passes False to GetFieldlong.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_ReddColumn.ColumnName, False)
-                Me(dt740_020.C8_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_ReddColumn), objField) Then Me(dt740_020.C8_ReddColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -326,7 +326,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_ReddColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_ReddColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_ReddColumn), objField) Then Me(dt740_020.C8_ReddColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -338,7 +338,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AltriDatiColumn)
                 Dim shtValue As Int16 = Me.GetFieldShort(objField, Me.dt740_020.C8_AltriDatiColumn.ColumnName)
-                Me(dt740_020.C8_AltriDatiColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AltriDatiColumn), objField) Then Me(dt740_020.C8_AltriDatiColumn) = objField
                 Return shtValue
             End Get
             Set(ByVal Value As Int16)
@@ -364,7 +364,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_RitenColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_RitenColumn.ColumnName, False)
-                Me(dt740_020.C8_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_RitenColumn), objField) Then Me(dt740_020.C8_RitenColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -382,7 +382,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_RitenColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_RitenColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_RitenColumn), objField) Then Me(dt740_020.C8_RitenColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -394,7 +394,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AddRegColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AddRegColumn.ColumnName, False)
-                Me(dt740_020.C8_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AddRegColumn), objField) Then Me(dt740_020.C8_AddRegColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -411,7 +411,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AddRegColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AddRegColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AddRegColumn), objField) Then Me(dt740_020.C8_AddRegColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -423,7 +423,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AccontoColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AccontoColumn.ColumnName, False)
-                Me(dt740_020.C8_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AccontoColumn), objField) Then Me(dt740_020.C8_AccontoColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -440,7 +440,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AccontoColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AccontoColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AccontoColumn), objField) Then Me(dt740_020.C8_AccontoColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -452,7 +452,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_SaldoAddComColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_SaldoAddComColumn.ColumnName, False)
-                Me(dt740_020.C8_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_SaldoAddComColumn), objField) Then Me(dt740_020.C8_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -469,7 +469,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_SaldoAddComColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_SaldoAddComColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_SaldoAddComColumn), objField) Then Me(dt740_020.C8_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -481,7 +481,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AccontoCorColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AccontoCorColumn.ColumnName, False)
-                Me(dt740_020.C8_AccontoCorColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AccontoCorColumn), objField) Then Me(dt740_020.C8_AccontoCorColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -498,7 +498,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8_AccontoCorColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8_AccontoCorColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8_AccontoCorColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8_AccontoCorColumn), objField) Then Me(dt740_020.C8_AccontoCorColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -510,7 +510,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AssConColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_020.C8B_AssConColumn.ColumnName)
-                Me(dt740_020.C8B_AssConColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AssConColumn), objField) Then Me(dt740_020.C8B_AssConColumn) = objField
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -530,7 +530,7 @@ Partial Public Class ds740_020
                 ' The C8B group repeats the C7 pattern. The parameterless getter always passes
                 ' False to GetFieldlong.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_ReddColumn.ColumnName, False)
-                Me(dt740_020.C8B_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_ReddColumn), objField) Then Me(dt740_020.C8B_ReddColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -547,7 +547,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_ReddColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_ReddColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8B_ReddColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_ReddColumn), objField) Then Me(dt740_020.C8B_ReddColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -559,7 +559,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AltriDatiColumn)
                 Dim shtValue As Int16 = Me.GetFieldShort(objField, Me.dt740_020.C8B_AltriDatiColumn.ColumnName)
-                Me(dt740_020.C8B_AltriDatiColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AltriDatiColumn), objField) Then Me(dt740_020.C8B_AltriDatiColumn) = objField
                 Return shtValue
             End Get
             Set(ByVal Value As Int16)
@@ -584,7 +584,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_RitenColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_RitenColumn.ColumnName, False)
-                Me(dt740_020.C8B_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_RitenColumn), objField) Then Me(dt740_020.C8B_RitenColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -602,7 +602,7 @@ Partial Public Class ds740_020
                 Dim objField As Object = Me(dt740_020.C8B_RitenColumn)
                 ' The caller's flag goes straight to GetFieldlong. This overload has no setter.
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_RitenColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8B_RitenColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_RitenColumn), objField) Then Me(dt740_020.C8B_RitenColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -614,7 +614,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AddRegColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_AddRegColumn.ColumnName, False)
-                Me(dt740_020.C8B_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AddRegColumn), objField) Then Me(dt740_020.C8B_AddRegColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -631,7 +631,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AddRegColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_AddRegColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8B_AddRegColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AddRegColumn), objField) Then Me(dt740_020.C8B_AddRegColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -643,7 +643,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AccontoColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_AccontoColumn.ColumnName, False)
-                Me(dt740_020.C8B_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AccontoColumn), objField) Then Me(dt740_020.C8B_AccontoColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -661,7 +661,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_AccontoColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_AccontoColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8B_AccontoColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_AccontoColumn), objField) Then Me(dt740_020.C8B_AccontoColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -673,7 +673,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_SaldoAddComColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_SaldoAddComColumn.ColumnName, False)
-                Me(dt740_020.C8B_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_SaldoAddComColumn), objField) Then Me(dt740_020.C8B_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
             Set(ByVal Value As Int64)
@@ -690,7 +690,7 @@ Partial Public Class ds740_020
             Get
                 Dim objField As Object = Me(dt740_020.C8B_SaldoAddComColumn)
                 Dim lngValue As Int64 = Me.GetFieldlong(objField, Me.dt740_020.C8B_SaldoAddComColumn.ColumnName, bolNegative)
-                Me(dt740_020.C8B_SaldoAddComColumn) = objField
+                If Not Object.Equals(Me(dt740_020.C8B_SaldoAddComColumn), objField) Then Me(dt740_020.C8B_SaldoAddComColumn) = objField
                 Return lngValue
             End Get
         End Property

@@ -25,7 +25,7 @@ Partial Public Class ds740_020
                 ' The write-back has to stay after the helper call. If the helper alters the
                 ' Object it was given, that altered content is what gets stored, and moving
                 ' this line above the call would lose it.
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -49,7 +49,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_ReddColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_ReddColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -66,7 +66,7 @@ Partial Public Class ds740_020
                 ' written straight through the row indexer is returned as it is, even if the
                 ' setter would refuse it.
                 Dim retVal As Int16 = Me.GetFieldShort(value, dt740_020.C3_ReddEsteriColumn.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int16)
@@ -101,7 +101,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RitenColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RitenColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -116,7 +116,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RitenColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RitenColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -129,7 +129,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RITAColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RITAColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -144,7 +144,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RITAColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RITAColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -158,7 +158,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AddRegColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AddRegColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -173,7 +173,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AddRegColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AddRegColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -186,7 +186,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AccColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AccColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -201,7 +201,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AccColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AccColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -214,7 +214,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_SaldoAddComColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_SaldoAddComColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -229,7 +229,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_SaldoAddComColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_SaldoAddComColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -242,7 +242,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AccCorColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AccCorColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -257,7 +257,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_AccCorColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_AccCorColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -272,7 +272,7 @@ Partial Public Class ds740_020
                 ' Like C3_ReddEsteri, the getter returns whatever is stored without checking
                 ' it against the allowed codes.
                 Dim retVal As Int16 = Me.GetFieldShort(value, dt740_020.C3_CodTra390Column.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int16)
@@ -299,7 +299,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Tra391Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Tra391Column.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -314,7 +314,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Tra391Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Tra391Column.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -327,7 +327,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_QuoReddEseColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_QuoReddEseColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -342,7 +342,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_QuoReddEseColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_QuoReddEseColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -355,7 +355,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Ese463Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Ese463Column.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -370,7 +370,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Ese463Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Ese463Column.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -383,7 +383,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RedLav721Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RedLav721Column.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -398,7 +398,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_RedLav721Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_RedLav721Column.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -411,7 +411,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Bonus723Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Bonus723Column.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -426,7 +426,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_Bonus723Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_Bonus723Column.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -441,7 +441,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_GGBonus726Column
                 Dim value As Object = Me(column)
                 Dim retVal As Int16 = Me.GetFieldShort(value, dt740_020.C3_GGBonus726Column.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int16)
@@ -462,7 +462,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C3_DaCUColumn
                 Dim value As Object = Me(column)
                 Dim retVal As String = Me.GetFieldString(value, dt740_020.C3_DaCUColumn.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As String)
@@ -481,7 +481,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.NumInsUltRighiSezIColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int16 = Me.GetFieldShort(value, dt740_020.NumInsUltRighiSezIColumn.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int16)
@@ -502,7 +502,7 @@ Partial Public Class ds740_020
                 ' Reading never validates, so an out-of-list code already in the row comes
                 ' back unchanged.
                 Dim retVal As Int16 = Me.GetFieldShort(value, dt740_020.C4_CodPremioColumn.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int16)
@@ -529,7 +529,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_TassazOrdColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_TassazOrdColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -544,7 +544,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_TassazOrdColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_TassazOrdColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -557,7 +557,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_ImpostaSostColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_ImpostaSostColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -572,7 +572,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_ImpostaSostColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_ImpostaSostColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -585,7 +585,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_RitenuteColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_RitenuteColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -600,7 +600,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_RitenuteColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_RitenuteColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -613,7 +613,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_BenefitColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_BenefitColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -628,7 +628,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_BenefitColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_BenefitColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -641,7 +641,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_BenefitTassOrdColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_BenefitTassOrdColumn.ColumnName, False)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As Int64)
@@ -656,7 +656,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_BenefitTassOrdColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C4_BenefitTassOrdColumn.ColumnName, bolNegative)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
         End Property
@@ -670,7 +670,7 @@ Partial Public Class ds740_020
                 Dim column As DataColumn = dt740_020.C4_BarTassordColumn
                 Dim value As Object = Me(column)
                 Dim retVal As String = Me.GetFieldString(value, dt740_020.C4_BarTassordColumn.ColumnName)
-                Me(column) = value
+                If Not Object.Equals(Me(column), value) Then Me(column) = value
                 Return retVal
             End Get
             Set(value As String)

@@ -365,7 +365,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.FLAGColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -392,7 +392,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.DatVarColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -419,7 +419,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.OraVarColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -446,7 +446,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.FlagEditColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -473,7 +473,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.ChiavePadreDicColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -500,7 +500,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.ChiavePadreCustomColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -527,7 +527,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.ChiaveCustomColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -554,7 +554,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16ReddSettTurColumn.ColumnName, False)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -581,7 +581,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16ReddSettTurColumn.ColumnName, bolNegative)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -597,7 +597,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16TassOrdColumn.ColumnName, False)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -624,7 +624,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16TassOrdColumn.ColumnName, bolNegative)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -640,7 +640,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16ImpSostColumn.ColumnName, False)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -667,7 +667,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16ImpSostColumn.ColumnName, bolNegative)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -683,7 +683,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16RitImpSostColumn.ColumnName, False)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -710,7 +710,7 @@ End Sub
 
                 Dim ret As Int64 = GetFieldlong(objData, dt740_028.C16RitImpSostColumn.ColumnName, bolNegative)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -726,7 +726,7 @@ End Sub
 
                 Dim ret As String = GetFieldString(objData, dt740_028.Sys_NumArcColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -753,7 +753,7 @@ End Sub
 
                 Dim ret As Integer = GetFieldInt(objData, dt740_028.Sys_IdentityColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get
@@ -780,7 +780,7 @@ End Sub
 
                 Dim ret As Integer = GetFieldInt(objData, dt740_028.Sys_NumDicColumn.ColumnName)
 
-                Me(objCol) = objData
+                If Not Object.Equals(Me(objCol), objData) Then Me(objCol) = objData
 
                 Return ret
             End Get

@@ -11,7 +11,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_EccPregColumn.ColumnName)
-                Me(Me.dt740_031.EC8_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_EccPregColumn), oField) Then Me(Me.dt740_031.EC8_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -26,7 +26,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_EccPregColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC8_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_EccPregColumn), oField) Then Me(Me.dt740_031.EC8_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -36,7 +36,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_DecColumn.ColumnName)
-                Me(Me.dt740_031.EC8_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_DecColumn), oField) Then Me(Me.dt740_031.EC8_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -51,7 +51,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_DecColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC8_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_DecColumn), oField) Then Me(Me.dt740_031.EC8_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -61,7 +61,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_ValCivColumn.ColumnName)
-                Me(Me.dt740_031.EC8_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_ValCivColumn), oField) Then Me(Me.dt740_031.EC8_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -76,7 +76,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_ValCivColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC8_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_ValCivColumn), oField) Then Me(Me.dt740_031.EC8_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -86,7 +86,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_ValFisColumn.ColumnName)
-                Me(Me.dt740_031.EC8_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_ValFisColumn), oField) Then Me(Me.dt740_031.EC8_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -101,7 +101,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_ValFisColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC8_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_ValFisColumn), oField) Then Me(Me.dt740_031.EC8_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -111,7 +111,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_EccResiduaColumn.ColumnName)
-                Me(Me.dt740_031.EC8_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC8_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -126,7 +126,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC8_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC8_EccResiduaColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC8_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC8_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC8_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -136,7 +136,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_EccPregColumn.ColumnName)
-                Me(Me.dt740_031.EC9_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_EccPregColumn), oField) Then Me(Me.dt740_031.EC9_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -151,7 +151,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_EccPregColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC9_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_EccPregColumn), oField) Then Me(Me.dt740_031.EC9_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -161,7 +161,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_DecColumn.ColumnName)
-                Me(Me.dt740_031.EC9_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_DecColumn), oField) Then Me(Me.dt740_031.EC9_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -176,7 +176,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_DecColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC9_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_DecColumn), oField) Then Me(Me.dt740_031.EC9_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -186,7 +186,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_ValCivColumn.ColumnName)
-                Me(Me.dt740_031.EC9_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_ValCivColumn), oField) Then Me(Me.dt740_031.EC9_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -201,7 +201,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_ValCivColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC9_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_ValCivColumn), oField) Then Me(Me.dt740_031.EC9_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -211,7 +211,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_ValFisColumn.ColumnName)
-                Me(Me.dt740_031.EC9_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_ValFisColumn), oField) Then Me(Me.dt740_031.EC9_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -226,7 +226,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_ValFisColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC9_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_ValFisColumn), oField) Then Me(Me.dt740_031.EC9_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -236,7 +236,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_EccResiduaColumn.ColumnName)
-                Me(Me.dt740_031.EC9_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC9_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -251,7 +251,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC9_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC9_EccResiduaColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC9_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC9_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC9_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -261,7 +261,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_EccPregColumn.ColumnName)
-                Me(Me.dt740_031.EC10_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_EccPregColumn), oField) Then Me(Me.dt740_031.EC10_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -276,7 +276,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_EccPregColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC10_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_EccPregColumn), oField) Then Me(Me.dt740_031.EC10_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -286,7 +286,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_DecColumn.ColumnName)
-                Me(Me.dt740_031.EC10_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_DecColumn), oField) Then Me(Me.dt740_031.EC10_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -301,7 +301,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_DecColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC10_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_DecColumn), oField) Then Me(Me.dt740_031.EC10_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -311,7 +311,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_ValCivColumn.ColumnName)
-                Me(Me.dt740_031.EC10_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_ValCivColumn), oField) Then Me(Me.dt740_031.EC10_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -326,7 +326,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_ValCivColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC10_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_ValCivColumn), oField) Then Me(Me.dt740_031.EC10_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -336,7 +336,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_ValFisColumn.ColumnName)
-                Me(Me.dt740_031.EC10_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_ValFisColumn), oField) Then Me(Me.dt740_031.EC10_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -351,7 +351,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_ValFisColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC10_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_ValFisColumn), oField) Then Me(Me.dt740_031.EC10_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -361,7 +361,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_EccResiduaColumn.ColumnName)
-                Me(Me.dt740_031.EC10_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC10_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -376,7 +376,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC10_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC10_EccResiduaColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC10_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC10_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC10_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -386,7 +386,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_EccPregColumn.ColumnName)
-                Me(Me.dt740_031.EC11_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_EccPregColumn), oField) Then Me(Me.dt740_031.EC11_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -401,7 +401,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_EccPregColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC11_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_EccPregColumn), oField) Then Me(Me.dt740_031.EC11_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -411,7 +411,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_DecColumn.ColumnName)
-                Me(Me.dt740_031.EC11_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_DecColumn), oField) Then Me(Me.dt740_031.EC11_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -426,7 +426,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_DecColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC11_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_DecColumn), oField) Then Me(Me.dt740_031.EC11_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -436,7 +436,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_ValCivColumn.ColumnName)
-                Me(Me.dt740_031.EC11_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_ValCivColumn), oField) Then Me(Me.dt740_031.EC11_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -451,7 +451,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_ValCivColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_ValCivColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC11_ValCivColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_ValCivColumn), oField) Then Me(Me.dt740_031.EC11_ValCivColumn) = oField
 
                 Return lngValue
             End Get
@@ -461,7 +461,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_ValFisColumn.ColumnName)
-                Me(Me.dt740_031.EC11_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_ValFisColumn), oField) Then Me(Me.dt740_031.EC11_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -476,7 +476,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_ValFisColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_ValFisColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC11_ValFisColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_ValFisColumn), oField) Then Me(Me.dt740_031.EC11_ValFisColumn) = oField
 
                 Return lngValue
             End Get
@@ -486,7 +486,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_EccResiduaColumn.ColumnName)
-                Me(Me.dt740_031.EC11_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC11_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -501,7 +501,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC11_EccResiduaColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC11_EccResiduaColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC11_EccResiduaColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC11_EccResiduaColumn), oField) Then Me(Me.dt740_031.EC11_EccResiduaColumn) = oField
 
                 Return lngValue
             End Get
@@ -511,7 +511,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC12_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC12_EccPregColumn.ColumnName)
-                Me(Me.dt740_031.EC12_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC12_EccPregColumn), oField) Then Me(Me.dt740_031.EC12_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -526,7 +526,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC12_EccPregColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC12_EccPregColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC12_EccPregColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC12_EccPregColumn), oField) Then Me(Me.dt740_031.EC12_EccPregColumn) = oField
 
                 Return lngValue
             End Get
@@ -536,7 +536,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC12_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC12_DecColumn.ColumnName)
-                Me(Me.dt740_031.EC12_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC12_DecColumn), oField) Then Me(Me.dt740_031.EC12_DecColumn) = oField
 
                 Return lngValue
             End Get
@@ -551,7 +551,7 @@ Partial Public Class ds740_031
             Get 
                 Dim oField As Object = Me(Me.dt740_031.EC12_DecColumn)
                 Dim lngValue As Long = Me.GetFieldlong(oField, Me.dt740_031.EC12_DecColumn.ColumnName,bolNegative)
-                Me(Me.dt740_031.EC12_DecColumn) = oField
+                If Not Object.Equals(Me(Me.dt740_031.EC12_DecColumn), oField) Then Me(Me.dt740_031.EC12_DecColumn) = oField
 
                 Return lngValue
             End Get

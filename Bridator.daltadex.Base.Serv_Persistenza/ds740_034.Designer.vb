@@ -665,7 +665,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.FLAGColumn)
                 FLAG = Me.GetFieldString(objValue, Me.dt740_034.FLAGColumn.ColumnName)
-                Me(Me.dt740_034.FLAGColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.FLAGColumn), objValue) Then Me(Me.dt740_034.FLAGColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.FLAGColumn)
@@ -678,7 +678,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.DatVarColumn)
                 DatVar = Me.GetFieldString(objValue, Me.dt740_034.DatVarColumn.ColumnName)
-                Me(Me.dt740_034.DatVarColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.DatVarColumn), objValue) Then Me(Me.dt740_034.DatVarColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.DatVarColumn)
@@ -691,7 +691,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.OraVarColumn)
                 OraVar = Me.GetFieldString(objValue, Me.dt740_034.OraVarColumn.ColumnName)
-                Me(Me.dt740_034.OraVarColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.OraVarColumn), objValue) Then Me(Me.dt740_034.OraVarColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.OraVarColumn)
@@ -704,7 +704,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.FlagEditColumn)
                 FlagEdit = Me.GetFieldString(objValue, Me.dt740_034.FlagEditColumn.ColumnName)
-                Me(Me.dt740_034.FlagEditColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.FlagEditColumn), objValue) Then Me(Me.dt740_034.FlagEditColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.FlagEditColumn)
@@ -717,7 +717,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.ChiavePadreDicColumn)
                 ChiavePadreDic = Me.GetFieldString(objValue, Me.dt740_034.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreDicColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.ChiavePadreDicColumn), objValue) Then Me(Me.dt740_034.ChiavePadreDicColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.ChiavePadreDicColumn)
@@ -730,7 +730,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.ChiavePadreCustomColumn)
                 ChiavePadreCustom = Me.GetFieldString(objValue, Me.dt740_034.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiavePadreCustomColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.ChiavePadreCustomColumn), objValue) Then Me(Me.dt740_034.ChiavePadreCustomColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.ChiavePadreCustomColumn)
@@ -743,7 +743,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.ChiaveCustomColumn)
                 ChiaveCustom = Me.GetFieldString(objValue, Me.dt740_034.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_034.ChiaveCustomColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.ChiaveCustomColumn), objValue) Then Me(Me.dt740_034.ChiaveCustomColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.ChiaveCustomColumn)
@@ -756,7 +756,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
                 LII_ReddCompl_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ReddCompl_PColumn), objValue) Then Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
@@ -769,7 +769,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ReddCompl_PColumn)
                 LII_ReddCompl_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddCompl_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ReddCompl_PColumn), objValue) Then Me(Me.dt740_034.LII_ReddCompl_PColumn) = objValue
             End Get
         End Property
 
@@ -777,7 +777,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
                 LII_DedAbPrinc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_DedAbPrinc_PColumn), objValue) Then Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
@@ -790,7 +790,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_DedAbPrinc_PColumn)
                 LII_DedAbPrinc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_DedAbPrinc_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_DedAbPrinc_PColumn), objValue) Then Me(Me.dt740_034.LII_DedAbPrinc_PColumn) = objValue
             End Get
         End Property
 
@@ -798,7 +798,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
                 LII_OneriDed_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_OneriDed_PColumn), objValue) Then Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
@@ -811,7 +811,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_OneriDed_PColumn)
                 LII_OneriDed_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_OneriDed_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_OneriDed_PColumn), objValue) Then Me(Me.dt740_034.LII_OneriDed_PColumn) = objValue
             End Get
         End Property
 
@@ -819,7 +819,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
                 LII_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ReddImpon_PColumn), objValue) Then Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
@@ -832,7 +832,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ReddImpon_PColumn)
                 LII_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ReddImpon_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ReddImpon_PColumn), objValue) Then Me(Me.dt740_034.LII_ReddImpon_PColumn) = objValue
             End Get
         End Property
 
@@ -840,7 +840,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
                 LII_ImpLorda_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpLorda_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
@@ -853,7 +853,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpLorda_PColumn)
                 LII_ImpLorda_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpLorda_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpLorda_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpLorda_PColumn) = objValue
             End Get
         End Property
 
@@ -861,7 +861,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
                 LII_TotDetrCrImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_TotDetrCrImp_PColumn), objValue) Then Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
@@ -874,7 +874,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_TotDetrCrImp_PColumn)
                 LII_TotDetrCrImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_TotDetrCrImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_TotDetrCrImp_PColumn), objValue) Then Me(Me.dt740_034.LII_TotDetrCrImp_PColumn) = objValue
             End Get
         End Property
 
@@ -882,7 +882,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
                 LII_ImpNetta_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpNetta_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
@@ -895,7 +895,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpNetta_PColumn)
                 LII_ImpNetta_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpNetta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpNetta_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpNetta_PColumn) = objValue
             End Get
         End Property
 
@@ -903,7 +903,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
                 LII_CredImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CredImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_CredImp_PColumn), objValue) Then Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
@@ -916,7 +916,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_CredImp_PColumn)
                 LII_CredImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CredImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_CredImp_PColumn), objValue) Then Me(Me.dt740_034.LII_CredImp_PColumn) = objValue
             End Get
         End Property
 
@@ -924,7 +924,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
                 LII_RitTot_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_RitTot_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_RitTot_PColumn), objValue) Then Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
@@ -937,7 +937,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_RitTot_PColumn)
                 LII_RitTot_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_RitTot_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_RitTot_PColumn), objValue) Then Me(Me.dt740_034.LII_RitTot_PColumn) = objValue
             End Get
         End Property
 
@@ -945,7 +945,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
                 LII_Diff_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Diff_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_Diff_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_Diff_PColumn), objValue) Then Me(Me.dt740_034.LII_Diff_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
@@ -958,7 +958,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_Diff_PColumn)
                 LII_Diff_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Diff_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_Diff_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_Diff_PColumn), objValue) Then Me(Me.dt740_034.LII_Diff_PColumn) = objValue
             End Get
         End Property
 
@@ -966,7 +966,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
                 LII_CrImprLavAut_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_CrImprLavAut_PColumn), objValue) Then Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
@@ -979,7 +979,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_CrImprLavAut_PColumn)
                 LII_CrImprLavAut_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_CrImprLavAut_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_CrImprLavAut_PColumn), objValue) Then Me(Me.dt740_034.LII_CrImprLavAut_PColumn) = objValue
             End Get
         End Property
 
@@ -987,7 +987,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
                 LII_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
@@ -1000,7 +1000,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_EccImp_PColumn)
                 LII_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LII_EccImp_PColumn) = objValue
             End Get
         End Property
 
@@ -1008,7 +1008,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
                 LII_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
@@ -1021,7 +1021,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_EccImpF24_PColumn)
                 LII_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LII_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
@@ -1029,7 +1029,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
                 LII_Acc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Acc_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_Acc_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_Acc_PColumn), objValue) Then Me(Me.dt740_034.LII_Acc_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
@@ -1042,7 +1042,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_Acc_PColumn)
                 LII_Acc_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_Acc_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_Acc_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_Acc_PColumn), objValue) Then Me(Me.dt740_034.LII_Acc_PColumn) = objValue
             End Get
         End Property
 
@@ -1050,7 +1050,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
                 LII_ImpRimbBonus_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpRimbBonus_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
@@ -1063,7 +1063,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpRimbBonus_PColumn)
                 LII_ImpRimbBonus_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpRimbBonus_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpRimbBonus_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpRimbBonus_PColumn) = objValue
             End Get
         End Property
 
@@ -1071,7 +1071,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
                 LII_ImpDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpDeb_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
@@ -1084,7 +1084,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpDeb_PColumn)
                 LII_ImpDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpDeb_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpDeb_PColumn) = objValue
             End Get
         End Property
 
@@ -1092,7 +1092,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
                 LII_ImpCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpCre_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
@@ -1105,7 +1105,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LII_ImpCre_PColumn)
                 LII_ImpCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LII_ImpCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LII_ImpCre_PColumn), objValue) Then Me(Me.dt740_034.LII_ImpCre_PColumn) = objValue
             End Get
         End Property
 
@@ -1113,7 +1113,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
                 LAR_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_ReddImpon_PColumn), objValue) Then Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
@@ -1126,7 +1126,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_ReddImpon_PColumn)
                 LAR_ReddImpon_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_ReddImpon_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_ReddImpon_PColumn), objValue) Then Me(Me.dt740_034.LAR_ReddImpon_PColumn) = objValue
             End Get
         End Property
 
@@ -1134,7 +1134,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
                 LAR_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddDovuta_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
@@ -1147,7 +1147,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddDovuta_PColumn)
                 LAR_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDovuta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddDovuta_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddDovuta_PColumn) = objValue
             End Get
         End Property
 
@@ -1155,7 +1155,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
                 LAR_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddTrattVers_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
@@ -1168,7 +1168,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattVers_PColumn)
                 LAR_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattVers_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddTrattVers_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddTrattVers_PColumn) = objValue
             End Get
         End Property
 
@@ -1176,7 +1176,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
                 LAR_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
@@ -1189,7 +1189,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_EccImp_PColumn)
                 LAR_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LAR_EccImp_PColumn) = objValue
             End Get
         End Property
 
@@ -1197,7 +1197,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
                 LAR_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
@@ -1210,7 +1210,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_EccImpF24_PColumn)
                 LAR_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LAR_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
@@ -1218,7 +1218,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
                 LAR_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddTrattRimb_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
@@ -1231,7 +1231,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddTrattRimb_PColumn)
                 LAR_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddTrattRimb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddTrattRimb_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddTrattRimb_PColumn) = objValue
             End Get
         End Property
 
@@ -1239,7 +1239,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
                 LAR_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddDeb_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
@@ -1252,7 +1252,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddDeb_PColumn)
                 LAR_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddDeb_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddDeb_PColumn) = objValue
             End Get
         End Property
 
@@ -1260,7 +1260,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
                 LAR_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddCre_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
@@ -1273,7 +1273,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAR_AddCre_PColumn)
                 LAR_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAR_AddCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAR_AddCre_PColumn), objValue) Then Me(Me.dt740_034.LAR_AddCre_PColumn) = objValue
             End Get
         End Property
 
@@ -1281,7 +1281,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
                 LAC_AliqComune_P = Me.GetFieldDec(objValue, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AliqComune_PColumn), objValue) Then Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
@@ -1294,7 +1294,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AliqComune_PColumn)
                 LAC_AliqComune_P = Me.GetFieldDec(objValue, Me.dt740_034.LAC_AliqComune_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AliqComune_PColumn), objValue) Then Me(Me.dt740_034.LAC_AliqComune_PColumn) = objValue
             End Get
         End Property
 
@@ -1302,7 +1302,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
                 LAC_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddDovuta_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
@@ -1315,7 +1315,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddDovuta_PColumn)
                 LAC_AddDovuta_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDovuta_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddDovuta_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddDovuta_PColumn) = objValue
             End Get
         End Property
 
@@ -1323,7 +1323,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
                 LAC_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddTrattVers_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
@@ -1336,7 +1336,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattVers_PColumn)
                 LAC_AddTrattVers_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattVers_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddTrattVers_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddTrattVers_PColumn) = objValue
             End Get
         End Property
 
@@ -1344,7 +1344,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
                 LAC_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
@@ -1357,7 +1357,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_EccImp_PColumn)
                 LAC_EccImp_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImp_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_EccImp_PColumn), objValue) Then Me(Me.dt740_034.LAC_EccImp_PColumn) = objValue
             End Get
         End Property
 
@@ -1365,7 +1365,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
                 LAC_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
@@ -1378,7 +1378,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_EccImpF24_PColumn)
                 LAC_EccImpF24_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_EccImpF24_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_EccImpF24_PColumn), objValue) Then Me(Me.dt740_034.LAC_EccImpF24_PColumn) = objValue
             End Get
         End Property
 
@@ -1386,7 +1386,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
                 LAC_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddTrattRimb_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
@@ -1399,7 +1399,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddTrattRimb_PColumn)
                 LAC_AddTrattRimb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddTrattRimb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddTrattRimb_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddTrattRimb_PColumn) = objValue
             End Get
         End Property
 
@@ -1407,7 +1407,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
                 LAC_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddDeb_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
@@ -1420,7 +1420,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddDeb_PColumn)
                 LAC_AddDeb_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddDeb_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddDeb_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddDeb_PColumn) = objValue
             End Get
         End Property
 
@@ -1428,7 +1428,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
                 LAC_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, False)
-                Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddCre_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
@@ -1441,7 +1441,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.LAC_AddCre_PColumn)
                 LAC_AddCre_P = Me.GetFieldlong(objValue, Me.dt740_034.LAC_AddCre_PColumn.ColumnName, bolNegative)
-                Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.LAC_AddCre_PColumn), objValue) Then Me(Me.dt740_034.LAC_AddCre_PColumn) = objValue
             End Get
         End Property
 
@@ -1449,7 +1449,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.Sys_NumArcColumn)
                 Sys_NumArc = Me.GetFieldString(objValue, Me.dt740_034.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumArcColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.Sys_NumArcColumn), objValue) Then Me(Me.dt740_034.Sys_NumArcColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.Sys_NumArcColumn)
@@ -1462,7 +1462,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.Sys_IdentityColumn)
                 Sys_Identity = Me.GetFieldInt(objValue, Me.dt740_034.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_034.Sys_IdentityColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.Sys_IdentityColumn), objValue) Then Me(Me.dt740_034.Sys_IdentityColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.Sys_IdentityColumn)
@@ -1475,7 +1475,7 @@ Public Class ds740_034
             Get
                 Dim objValue = Me(Me.dt740_034.Sys_NumDicColumn)
                 Sys_NumDic = Me.GetFieldInt(objValue, Me.dt740_034.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_034.Sys_NumDicColumn) = objValue
+                If Not Object.Equals(Me(Me.dt740_034.Sys_NumDicColumn), objValue) Then Me(Me.dt740_034.Sys_NumDicColumn) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_034.Sys_NumDicColumn)

@@ -13,7 +13,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.Misura80_1Column)
                 Misura80_1 = GetFieldlong(objValue, Me.dt740_035.Misura80_1Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.Misura80_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.Misura80_1Column), objValue) Then Me(Me.dt740_035.Misura80_1Column) = objValue
             End Get
         End Property
         
@@ -21,7 +21,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_1Column)
                 S9_1 = GetFieldlong(objValue, Me.dt740_035.S9_1Column.ColumnName, False)
-                Me(Me.dt740_035.S9_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_1Column), objValue) Then Me(Me.dt740_035.S9_1Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9_1Column)
@@ -34,7 +34,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_1Column)
                 S9_1 = GetFieldlong(objValue, Me.dt740_035.S9_1Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_1Column), objValue) Then Me(Me.dt740_035.S9_1Column) = objValue
             End Get
         End Property
         
@@ -42,7 +42,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_1Column)
                 PerdIll_1 = GetFieldlong(objValue, Me.dt740_035.PerdIll_1Column.ColumnName, False)
-                Me(Me.dt740_035.PerdIll_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_1Column), objValue) Then Me(Me.dt740_035.PerdIll_1Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.PerdIll_1Column)
@@ -55,7 +55,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_1Column)
                 PerdIll_1 = GetFieldlong(objValue, Me.dt740_035.PerdIll_1Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.PerdIll_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_1Column), objValue) Then Me(Me.dt740_035.PerdIll_1Column) = objValue
             End Get
         End Property
         
@@ -63,7 +63,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_1Column)
                 S9Ill_1 = GetFieldlong(objValue, Me.dt740_035.S9Ill_1Column.ColumnName, False)
-                Me(Me.dt740_035.S9Ill_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_1Column), objValue) Then Me(Me.dt740_035.S9Ill_1Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9Ill_1Column)
@@ -76,7 +76,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_1Column)
                 S9Ill_1 = GetFieldlong(objValue, Me.dt740_035.S9Ill_1Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9Ill_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_1Column), objValue) Then Me(Me.dt740_035.S9Ill_1Column) = objValue
             End Get
         End Property
         
@@ -84,7 +84,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_1Column)
                 TotPerdite_1 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_1Column.ColumnName, False)
-                Me(Me.dt740_035.TotPerdite_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_1Column), objValue) Then Me(Me.dt740_035.TotPerdite_1Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.TotPerdite_1Column)
@@ -97,7 +97,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_1Column)
                 TotPerdite_1 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_1Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.TotPerdite_1Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_1Column), objValue) Then Me(Me.dt740_035.TotPerdite_1Column) = objValue
             End Get
         End Property
         
@@ -105,7 +105,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.HContOrd_2Column)
                 HContOrd_2 = GetFieldlong(objValue, Me.dt740_035.HContOrd_2Column.ColumnName, False)
-                Me(Me.dt740_035.HContOrd_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.HContOrd_2Column), objValue) Then Me(Me.dt740_035.HContOrd_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.HContOrd_2Column)
@@ -118,7 +118,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.HContOrd_2Column)
                 HContOrd_2 = GetFieldlong(objValue, Me.dt740_035.HContOrd_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.HContOrd_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.HContOrd_2Column), objValue) Then Me(Me.dt740_035.HContOrd_2Column) = objValue
             End Get
         End Property
         
@@ -126,7 +126,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S284c11_2Column)
                 S284c11_2 = GetFieldlong(objValue, Me.dt740_035.S284c11_2Column.ColumnName, False)
-                Me(Me.dt740_035.S284c11_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S284c11_2Column), objValue) Then Me(Me.dt740_035.S284c11_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S284c11_2Column)
@@ -139,7 +139,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S284c11_2Column)
                 S284c11_2 = GetFieldlong(objValue, Me.dt740_035.S284c11_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S284c11_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S284c11_2Column), objValue) Then Me(Me.dt740_035.S284c11_2Column) = objValue
             End Get
         End Property
         
@@ -147,7 +147,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.LM_2Column)
                 LM_2 = GetFieldlong(objValue, Me.dt740_035.LM_2Column.ColumnName, False)
-                Me(Me.dt740_035.LM_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.LM_2Column), objValue) Then Me(Me.dt740_035.LM_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.LM_2Column)
@@ -160,7 +160,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.LM_2Column)
                 LM_2 = GetFieldlong(objValue, Me.dt740_035.LM_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.LM_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.LM_2Column), objValue) Then Me(Me.dt740_035.LM_2Column) = objValue
             End Get
         End Property
         
@@ -168,7 +168,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.Misura80_2Column)
                 Misura80_2 = GetFieldlong(objValue, Me.dt740_035.Misura80_2Column.ColumnName, False)
-                Me(Me.dt740_035.Misura80_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.Misura80_2Column), objValue) Then Me(Me.dt740_035.Misura80_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.Misura80_2Column)
@@ -181,7 +181,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.Misura80_2Column)
                 Misura80_2 = GetFieldlong(objValue, Me.dt740_035.Misura80_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.Misura80_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.Misura80_2Column), objValue) Then Me(Me.dt740_035.Misura80_2Column) = objValue
             End Get
         End Property
         
@@ -189,7 +189,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_2Column)
                 S9_2 = GetFieldlong(objValue, Me.dt740_035.S9_2Column.ColumnName, False)
-                Me(Me.dt740_035.S9_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_2Column), objValue) Then Me(Me.dt740_035.S9_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9_2Column)
@@ -202,7 +202,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_2Column)
                 S9_2 = GetFieldlong(objValue, Me.dt740_035.S9_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_2Column), objValue) Then Me(Me.dt740_035.S9_2Column) = objValue
             End Get
         End Property
         
@@ -210,7 +210,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_2Column)
                 PerdIll_2 = GetFieldlong(objValue, Me.dt740_035.PerdIll_2Column.ColumnName, False)
-                Me(Me.dt740_035.PerdIll_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_2Column), objValue) Then Me(Me.dt740_035.PerdIll_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.PerdIll_2Column)
@@ -223,7 +223,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_2Column)
                 PerdIll_2 = GetFieldlong(objValue, Me.dt740_035.PerdIll_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.PerdIll_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_2Column), objValue) Then Me(Me.dt740_035.PerdIll_2Column) = objValue
             End Get
         End Property
         
@@ -231,7 +231,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_2Column)
                 S9Ill_2 = GetFieldlong(objValue, Me.dt740_035.S9Ill_2Column.ColumnName, False)
-                Me(Me.dt740_035.S9Ill_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_2Column), objValue) Then Me(Me.dt740_035.S9Ill_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9Ill_2Column)
@@ -244,7 +244,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_2Column)
                 S9Ill_2 = GetFieldlong(objValue, Me.dt740_035.S9Ill_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9Ill_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_2Column), objValue) Then Me(Me.dt740_035.S9Ill_2Column) = objValue
             End Get
         End Property
         
@@ -252,7 +252,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_2Column)
                 TotPerdite_2 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_2Column.ColumnName, False)
-                Me(Me.dt740_035.TotPerdite_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_2Column), objValue) Then Me(Me.dt740_035.TotPerdite_2Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.TotPerdite_2Column)
@@ -265,7 +265,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_2Column)
                 TotPerdite_2 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_2Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.TotPerdite_2Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_2Column), objValue) Then Me(Me.dt740_035.TotPerdite_2Column) = objValue
             End Get
         End Property
         
@@ -273,7 +273,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.HContOrd_3Column)
                 HContOrd_3 = GetFieldlong(objValue, Me.dt740_035.HContOrd_3Column.ColumnName, False)
-                Me(Me.dt740_035.HContOrd_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.HContOrd_3Column), objValue) Then Me(Me.dt740_035.HContOrd_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.HContOrd_3Column)
@@ -286,7 +286,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.HContOrd_3Column)
                 HContOrd_3 = GetFieldlong(objValue, Me.dt740_035.HContOrd_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.HContOrd_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.HContOrd_3Column), objValue) Then Me(Me.dt740_035.HContOrd_3Column) = objValue
             End Get
         End Property
         
@@ -294,7 +294,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S284c11_3Column)
                 S284c11_3 = GetFieldlong(objValue, Me.dt740_035.S284c11_3Column.ColumnName, False)
-                Me(Me.dt740_035.S284c11_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S284c11_3Column), objValue) Then Me(Me.dt740_035.S284c11_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S284c11_3Column)
@@ -307,7 +307,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S284c11_3Column)
                 S284c11_3 = GetFieldlong(objValue, Me.dt740_035.S284c11_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S284c11_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S284c11_3Column), objValue) Then Me(Me.dt740_035.S284c11_3Column) = objValue
             End Get
         End Property
         
@@ -315,7 +315,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.LM_3Column)
                 LM_3 = GetFieldlong(objValue, Me.dt740_035.LM_3Column.ColumnName, False)
-                Me(Me.dt740_035.LM_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.LM_3Column), objValue) Then Me(Me.dt740_035.LM_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.LM_3Column)
@@ -328,7 +328,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.LM_3Column)
                 LM_3 = GetFieldlong(objValue, Me.dt740_035.LM_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.LM_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.LM_3Column), objValue) Then Me(Me.dt740_035.LM_3Column) = objValue
             End Get
         End Property
         
@@ -336,7 +336,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.Misura80_3Column)
                 Misura80_3 = GetFieldlong(objValue, Me.dt740_035.Misura80_3Column.ColumnName, False)
-                Me(Me.dt740_035.Misura80_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.Misura80_3Column), objValue) Then Me(Me.dt740_035.Misura80_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.Misura80_3Column)
@@ -349,7 +349,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.Misura80_3Column)
                 Misura80_3 = GetFieldlong(objValue, Me.dt740_035.Misura80_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.Misura80_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.Misura80_3Column), objValue) Then Me(Me.dt740_035.Misura80_3Column) = objValue
             End Get
         End Property
         
@@ -357,7 +357,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_3Column)
                 S9_3 = GetFieldlong(objValue, Me.dt740_035.S9_3Column.ColumnName, False)
-                Me(Me.dt740_035.S9_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_3Column), objValue) Then Me(Me.dt740_035.S9_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9_3Column)
@@ -370,7 +370,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9_3Column)
                 S9_3 = GetFieldlong(objValue, Me.dt740_035.S9_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9_3Column), objValue) Then Me(Me.dt740_035.S9_3Column) = objValue
             End Get
         End Property
         
@@ -378,7 +378,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_3Column)
                 PerdIll_3 = GetFieldlong(objValue, Me.dt740_035.PerdIll_3Column.ColumnName, False)
-                Me(Me.dt740_035.PerdIll_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_3Column), objValue) Then Me(Me.dt740_035.PerdIll_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.PerdIll_3Column)
@@ -391,7 +391,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.PerdIll_3Column)
                 PerdIll_3 = GetFieldlong(objValue, Me.dt740_035.PerdIll_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.PerdIll_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.PerdIll_3Column), objValue) Then Me(Me.dt740_035.PerdIll_3Column) = objValue
             End Get
         End Property
         
@@ -399,7 +399,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_3Column)
                 S9Ill_3 = GetFieldlong(objValue, Me.dt740_035.S9Ill_3Column.ColumnName, False)
-                Me(Me.dt740_035.S9Ill_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_3Column), objValue) Then Me(Me.dt740_035.S9Ill_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S9Ill_3Column)
@@ -412,7 +412,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S9Ill_3Column)
                 S9Ill_3 = GetFieldlong(objValue, Me.dt740_035.S9Ill_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.S9Ill_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S9Ill_3Column), objValue) Then Me(Me.dt740_035.S9Ill_3Column) = objValue
             End Get
         End Property
         
@@ -420,7 +420,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_3Column)
                 TotPerdite_3 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_3Column.ColumnName, False)
-                Me(Me.dt740_035.TotPerdite_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_3Column), objValue) Then Me(Me.dt740_035.TotPerdite_3Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.TotPerdite_3Column)
@@ -433,7 +433,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.TotPerdite_3Column)
                 TotPerdite_3 = GetFieldlong(objValue, Me.dt740_035.TotPerdite_3Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.TotPerdite_3Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.TotPerdite_3Column), objValue) Then Me(Me.dt740_035.TotPerdite_3Column) = objValue
             End Get
         End Property
         
@@ -441,7 +441,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.F_4Column)
                 F_4 = GetFieldlong(objValue, Me.dt740_035.F_4Column.ColumnName, False)
-                Me(Me.dt740_035.F_4Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.F_4Column), objValue) Then Me(Me.dt740_035.F_4Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.F_4Column)
@@ -454,7 +454,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.F_4Column)
                 F_4 = GetFieldlong(objValue, Me.dt740_035.F_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.F_4Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.F_4Column), objValue) Then Me(Me.dt740_035.F_4Column) = objValue
             End Get
         End Property
         
@@ -462,7 +462,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.G_4Column)
                 G_4 = GetFieldlong(objValue, Me.dt740_035.G_4Column.ColumnName, False)
-                Me(Me.dt740_035.G_4Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.G_4Column), objValue) Then Me(Me.dt740_035.G_4Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.G_4Column)
@@ -475,7 +475,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.G_4Column)
                 G_4 = GetFieldlong(objValue, Me.dt740_035.G_4Column.ColumnName, bolNegative)
-                Me(Me.dt740_035.G_4Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.G_4Column), objValue) Then Me(Me.dt740_035.G_4Column) = objValue
             End Get
         End Property
         
@@ -483,7 +483,7 @@ Partial Public Class ds740_035
             Get
                 Dim objValue = Me(Me.dt740_035.S284c8_4Column)
                 S284c8_4 = GetFieldlong(objValue, Me.dt740_035.S284c8_4Column.ColumnName, False)
-                Me(Me.dt740_035.S284c8_4Column) = objValue
+                If Not Object.Equals(Me(Me.dt740_035.S284c8_4Column), objValue) Then Me(Me.dt740_035.S284c8_4Column) = objValue
             End Get
             Set
                 Dim objValue = Me(Me.dt740_035.S284c8_4Column)

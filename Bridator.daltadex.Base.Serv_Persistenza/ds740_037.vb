@@ -400,7 +400,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.FLAGColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.FLAGColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -415,7 +415,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.DatVarColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.DatVarColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -430,7 +430,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.OraVarColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.OraVarColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -445,7 +445,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.FlagEditColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.FlagEditColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -460,7 +460,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.ChiavePadreDicColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.ChiavePadreDicColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -475,7 +475,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.ChiavePadreCustomColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.ChiavePadreCustomColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -490,7 +490,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.ChiaveCustomColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.ChiaveCustomColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -505,7 +505,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.ChiaveMovColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.ChiaveMovColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -520,7 +520,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.CodFisColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.CodFisColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -537,7 +537,7 @@ End Function
           ' This overload passes False as the third argument. Plusv(bolNegative) passes the
           ' caller's flag instead.
           Dim result as Int64 =  MyBase.GetFieldlong(objValue, Me.dt740_037.PlusvColumn.ColumnName, false)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -555,7 +555,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.PlusvColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as Int64 =  MyBase.GetFieldlong(objValue, Me.dt740_037.PlusvColumn.ColumnName, bolNegative)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 	End Property
@@ -564,7 +564,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.Sys_NumArcColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.Sys_NumArcColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -579,7 +579,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.Sys_IdentityColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as Int32 =  MyBase.GetFieldInt(objValue, Me.dt740_037.Sys_IdentityColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set
@@ -596,7 +596,7 @@ End Function
           Dim fieldIndex As DataColumn = Me.dt740_037.Sys_NumDicColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as Int32 =  MyBase.GetFieldInt(objValue, Me.dt740_037.Sys_NumDicColumn.ColumnName)
-          MyBase.Item(fieldIndex) = objValue
+          If Not Object.Equals(MyBase.Item(fieldIndex), objValue) Then MyBase.Item(fieldIndex) = objValue
           Return result
 		End Get
 		Set

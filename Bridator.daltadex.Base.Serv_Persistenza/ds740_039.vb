@@ -414,7 +414,7 @@ Public Class ds740_039
                 ' same read, change, write-back sequence.
                 Dim obj As Object = Me.Item(dt740_039.FLAGColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.FLAGColumn.ColumnName)
-                Me.Item(dt740_039.FLAGColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.FLAGColumn), obj) Then Me.Item(dt740_039.FLAGColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -428,7 +428,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.DatVarColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.DatVarColumn.ColumnName)
-                Me.Item(dt740_039.DatVarColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.DatVarColumn), obj) Then Me.Item(dt740_039.DatVarColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -442,7 +442,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.OraVarColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.OraVarColumn.ColumnName)
-                Me.Item(dt740_039.OraVarColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.OraVarColumn), obj) Then Me.Item(dt740_039.OraVarColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -456,7 +456,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.FlagEditColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.FlagEditColumn.ColumnName)
-                Me.Item(dt740_039.FlagEditColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.FlagEditColumn), obj) Then Me.Item(dt740_039.FlagEditColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -470,7 +470,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.ChiavePadreDicColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.ChiavePadreDicColumn.ColumnName)
-                Me.Item(dt740_039.ChiavePadreDicColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.ChiavePadreDicColumn), obj) Then Me.Item(dt740_039.ChiavePadreDicColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -484,7 +484,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.ChiavePadreCustomColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(dt740_039.ChiavePadreCustomColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.ChiavePadreCustomColumn), obj) Then Me.Item(dt740_039.ChiavePadreCustomColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -498,7 +498,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.ChiaveCustomColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.ChiaveCustomColumn.ColumnName)
-                Me.Item(dt740_039.ChiaveCustomColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.ChiaveCustomColumn), obj) Then Me.Item(dt740_039.ChiaveCustomColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -512,7 +512,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.C17BenefitBaseColumn)
                 Dim result As System.Int64 = MyBase.GetFieldLong(obj, dt740_039.C17BenefitBaseColumn.ColumnName, False)
-                Me.Item(dt740_039.C17BenefitBaseColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.C17BenefitBaseColumn), obj) Then Me.Item(dt740_039.C17BenefitBaseColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.Int64)
@@ -529,7 +529,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.C17BenefitBaseColumn)
                 Dim result As System.Int64 = MyBase.GetFieldLong(obj, dt740_039.C17BenefitBaseColumn.ColumnName, bolNegative)
-                Me.Item(dt740_039.C17BenefitBaseColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.C17BenefitBaseColumn), obj) Then Me.Item(dt740_039.C17BenefitBaseColumn) = obj
                 Return result
             End Get
         End Property
@@ -538,7 +538,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.C17FiglFiscCaricoColumn)
                 Dim result As System.Int64 = MyBase.GetFieldLong(obj, dt740_039.C17FiglFiscCaricoColumn.ColumnName, False)
-                Me.Item(dt740_039.C17FiglFiscCaricoColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.C17FiglFiscCaricoColumn), obj) Then Me.Item(dt740_039.C17FiglFiscCaricoColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.Int64)
@@ -555,7 +555,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.C17FiglFiscCaricoColumn)
                 Dim result As System.Int64 = MyBase.GetFieldLong(obj, dt740_039.C17FiglFiscCaricoColumn.ColumnName, bolNegative)
-                Me.Item(dt740_039.C17FiglFiscCaricoColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.C17FiglFiscCaricoColumn), obj) Then Me.Item(dt740_039.C17FiglFiscCaricoColumn) = obj
                 Return result
             End Get
         End Property
@@ -564,7 +564,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.Sys_NumArcColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.Sys_NumArcColumn.ColumnName)
-                Me.Item(dt740_039.Sys_NumArcColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.Sys_NumArcColumn), obj) Then Me.Item(dt740_039.Sys_NumArcColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.String)
@@ -578,7 +578,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.Sys_IdentityColumn)
                 Dim result As System.Int32 = MyBase.GetFieldInt(obj, dt740_039.Sys_IdentityColumn.ColumnName)
-                Me.Item(dt740_039.Sys_IdentityColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.Sys_IdentityColumn), obj) Then Me.Item(dt740_039.Sys_IdentityColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.Int32)
@@ -592,7 +592,7 @@ Public Class ds740_039
             Get
                 Dim obj As Object = Me.Item(dt740_039.Sys_NumDicColumn)
                 Dim result As System.Int32 = MyBase.GetFieldInt(obj, dt740_039.Sys_NumDicColumn.ColumnName)
-                Me.Item(dt740_039.Sys_NumDicColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_039.Sys_NumDicColumn), obj) Then Me.Item(dt740_039.Sys_NumDicColumn) = obj
                 Return result
             End Get
             Set(ByVal value As System.Int32)

@@ -2191,7 +2191,7 @@ Partial Public Class ds740_042
                 ' on each read of FLAG, so a ColumnChanged handler that reads FLAG re-enters
                 ' itself on every read. On a row that belongs to a table, the assignment also
                 ' fails if FLAG's column is ReadOnly.
-                Me(Col) = otemp
+                If Not Object.Equals(Me(Col), otemp) Then Me(Col) = otemp
                 Return sValue
             End Get
             Set(ByVal Value As String)

@@ -25,7 +25,7 @@ Partial Public Class ds740_045
                 ' here fires those events too. A handler on those events that reads a property of
                 ' this row would start another assignment and so another event, calling itself
                 ' without end.
-                Me(Me.dt740_045.N2_UtiCreLimColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_UtiCreLimColumn), objField) Then Me(Me.dt740_045.N2_UtiCreLimColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -39,7 +39,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_EccImpColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_EccImpColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_EccImpColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_EccImpColumn), objField) Then Me(Me.dt740_045.N2_EccImpColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -62,7 +62,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_EccImpColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_EccImpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_EccImpColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_EccImpColumn), objField) Then Me(Me.dt740_045.N2_EccImpColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -71,7 +71,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_AccVersColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_AccVersColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_AccVersColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_AccVersColumn), objField) Then Me(Me.dt740_045.N2_AccVersColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -85,7 +85,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_AccVersColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_AccVersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_AccVersColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_AccVersColumn), objField) Then Me(Me.dt740_045.N2_AccVersColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -94,7 +94,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoImp_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoImp_IresColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoImp_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoImp_IresColumn), objField) Then Me(Me.dt740_045.N2_QuoImp_IresColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -108,7 +108,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoImp_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoImp_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoImp_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoImp_IresColumn), objField) Then Me(Me.dt740_045.N2_QuoImp_IresColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -117,7 +117,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMinColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoMinColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoMinColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMinColumn), objField) Then Me(Me.dt740_045.N2_QuoMinColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -131,7 +131,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMinColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoMinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoMinColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMinColumn), objField) Then Me(Me.dt740_045.N2_QuoMinColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -140,7 +140,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMin_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoMin_IresColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoMin_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMin_IresColumn), objField) Then Me(Me.dt740_045.N2_QuoMin_IresColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -154,7 +154,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMin_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoMin_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoMin_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMin_IresColumn), objField) Then Me(Me.dt740_045.N2_QuoMin_IresColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -163,7 +163,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_DiCuiNoUtiColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_DiCuiNoUtiColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_DiCuiNoUtiColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_DiCuiNoUtiColumn), objField) Then Me(Me.dt740_045.N2_DiCuiNoUtiColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -177,7 +177,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_DiCuiNoUtiColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_DiCuiNoUtiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_DiCuiNoUtiColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_DiCuiNoUtiColumn), objField) Then Me(Me.dt740_045.N2_DiCuiNoUtiColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -189,7 +189,7 @@ Partial Public Class ds740_045
                 ' same way. Only the flag passed to the helper differs, so one column may give two
                 ' different results depending on which property is used.
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_ACEColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_ACEColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_ACEColumn), objField) Then Me(Me.dt740_045.N2_ACEColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -203,7 +203,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_ACEColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_ACEColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_ACEColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_ACEColumn), objField) Then Me(Me.dt740_045.N2_ACEColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -212,7 +212,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_ImpContrEstColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_ImpContrEstColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_ImpContrEstColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_ImpContrEstColumn), objField) Then Me(Me.dt740_045.N2_ImpContrEstColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -226,7 +226,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_ImpContrEstColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_ImpContrEstColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_ImpContrEstColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_ImpContrEstColumn), objField) Then Me(Me.dt740_045.N2_ImpContrEstColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -235,7 +235,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoRedImpSostCPBColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -249,7 +249,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoRedImpSostCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoRedImpSostCPBColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -258,7 +258,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoImpSostCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoImpSostCPBColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoImpSostCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoImpSostCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoImpSostCPBColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -272,7 +272,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoImpSostCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoImpSostCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoImpSostCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoImpSostCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoImpSostCPBColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -281,7 +281,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoRedEffettCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoRedEffettCPBColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoRedEffettCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoRedEffettCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoRedEffettCPBColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -295,7 +295,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoRedEffettCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoRedEffettCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoRedEffettCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoRedEffettCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoRedEffettCPBColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -304,7 +304,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoSogliaCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoSogliaCPBColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoSogliaCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoSogliaCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoSogliaCPBColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -318,7 +318,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoSogliaCPBColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_QuoSogliaCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoSogliaCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoSogliaCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoSogliaCPBColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -332,7 +332,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMaggAccCPBColumn)
                 Dim decValue As Decimal = Me.GetFieldDec(objField, Me.dt740_045.N2_QuoMaggAccCPBColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_QuoMaggAccCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMaggAccCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoMaggAccCPBColumn) = objField
                 Return decValue
 			End Get 
 			Set
@@ -352,7 +352,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_QuoMaggAccCPBColumn)
                 Dim decValue As Decimal = Me.GetFieldDec(objField, Me.dt740_045.N2_QuoMaggAccCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_QuoMaggAccCPBColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_QuoMaggAccCPBColumn), objField) Then Me(Me.dt740_045.N2_QuoMaggAccCPBColumn) = objField
                 Return decValue
             End Get
         End Property
@@ -361,7 +361,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N2_RedEffettCPB_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_RedEffettCPB_IresColumn.ColumnName, False)
-                Me(Me.dt740_045.N2_RedEffettCPB_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_RedEffettCPB_IresColumn), objField) Then Me(Me.dt740_045.N2_RedEffettCPB_IresColumn) = objField
                 Return lngValue
 			End Get 
 			Set
@@ -375,7 +375,7 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_RedEffettCPB_IresColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_RedEffettCPB_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N2_RedEffettCPB_IresColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N2_RedEffettCPB_IresColumn), objField) Then Me(Me.dt740_045.N2_RedEffettCPB_IresColumn) = objField
                 Return lngValue
             End Get
         End Property
@@ -388,7 +388,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_CodAnaColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_CodAnaColumn.ColumnName)
-                Me(Me.dt740_045.N3_CodAnaColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_CodAnaColumn), objField) Then Me(Me.dt740_045.N3_CodAnaColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -408,7 +408,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_DatVarAnaColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_DatVarAnaColumn.ColumnName)
-                Me(Me.dt740_045.N3_DatVarAnaColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_DatVarAnaColumn), objField) Then Me(Me.dt740_045.N3_DatVarAnaColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -426,7 +426,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_OraVarAnaColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_OraVarAnaColumn.ColumnName)
-                Me(Me.dt740_045.N3_OraVarAnaColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_OraVarAnaColumn), objField) Then Me(Me.dt740_045.N3_OraVarAnaColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -440,7 +440,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_DatVarCarColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_DatVarCarColumn.ColumnName)
-                Me(Me.dt740_045.N3_DatVarCarColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_DatVarCarColumn), objField) Then Me(Me.dt740_045.N3_DatVarCarColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -454,7 +454,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_OraVarCarColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_OraVarCarColumn.ColumnName)
-                Me(Me.dt740_045.N3_OraVarCarColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_OraVarCarColumn), objField) Then Me(Me.dt740_045.N3_OraVarCarColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -468,7 +468,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_CodFisColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_CodFisColumn.ColumnName)
-                Me(Me.dt740_045.N3_CodFisColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_CodFisColumn), objField) Then Me(Me.dt740_045.N3_CodFisColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -484,7 +484,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_CognomeColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_CognomeColumn.ColumnName)
-                Me(Me.dt740_045.N3_CognomeColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_CognomeColumn), objField) Then Me(Me.dt740_045.N3_CognomeColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -498,7 +498,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_NomeColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_NomeColumn.ColumnName)
-                Me(Me.dt740_045.N3_NomeColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_NomeColumn), objField) Then Me(Me.dt740_045.N3_NomeColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -516,7 +516,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_TelefonoColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_TelefonoColumn.ColumnName)
-                Me(Me.dt740_045.N3_TelefonoColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_TelefonoColumn), objField) Then Me(Me.dt740_045.N3_TelefonoColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -530,7 +530,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_CodComNColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_CodComNColumn.ColumnName)
-                Me(Me.dt740_045.N3_CodComNColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_CodComNColumn), objField) Then Me(Me.dt740_045.N3_CodComNColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -547,7 +547,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_ComNasColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_ComNasColumn.ColumnName)
-                Me(Me.dt740_045.N3_ComNasColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_ComNasColumn), objField) Then Me(Me.dt740_045.N3_ComNasColumn) = objField
                 Return strValue
 			End Get 
 			Set
@@ -561,7 +561,7 @@ Partial Public Class ds740_045
 			Get
                 Dim objField As Object = Me(Me.dt740_045.N3_ProNasColumn)
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_045.N3_ProNasColumn.ColumnName)
-                Me(Me.dt740_045.N3_ProNasColumn) = objField
+                If Not Object.Equals(Me(Me.dt740_045.N3_ProNasColumn), objField) Then Me(Me.dt740_045.N3_ProNasColumn) = objField
                 Return strValue
 			End Get 
 			Set

@@ -24,7 +24,7 @@ Partial Public Class ds740_045
                 ' raises ColumnChanging and ColumnChanged, so handlers of those events see reads
                 ' as well as writes. A handler that reads one of these properties re-enters
                 ' itself. Every getter below follows the same read, convert, write-back order.
-                Me(Me.dt740_045.N3_DatNasColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_DatNasColumn), ColVal) Then Me(Me.dt740_045.N3_DatNasColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -46,7 +46,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_SessoColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_SessoColumn.ColumnName)
-                Me(Me.dt740_045.N3_SessoColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_SessoColumn), ColVal) Then Me(Me.dt740_045.N3_SessoColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -74,7 +74,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_CodComRColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_CodComRColumn.ColumnName)
-                Me(Me.dt740_045.N3_CodComRColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_CodComRColumn), ColVal) Then Me(Me.dt740_045.N3_CodComRColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -89,7 +89,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ComResColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_ComResColumn.ColumnName)
-                Me(Me.dt740_045.N3_ComResColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ComResColumn), ColVal) Then Me(Me.dt740_045.N3_ComResColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -104,7 +104,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ProResColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_ProResColumn.ColumnName)
-                Me(Me.dt740_045.N3_ProResColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ProResColumn), ColVal) Then Me(Me.dt740_045.N3_ProResColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -119,7 +119,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_IndResColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_IndResColumn.ColumnName)
-                Me(Me.dt740_045.N3_IndResColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_IndResColumn), ColVal) Then Me(Me.dt740_045.N3_IndResColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -134,7 +134,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_CapResColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_CapResColumn.ColumnName)
-                Me(Me.dt740_045.N3_CapResColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_CapResColumn), ColVal) Then Me(Me.dt740_045.N3_CapResColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -149,7 +149,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_CodComDColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_CodComDColumn.ColumnName)
-                Me(Me.dt740_045.N3_CodComDColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_CodComDColumn), ColVal) Then Me(Me.dt740_045.N3_CodComDColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -164,7 +164,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ComDomColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_ComDomColumn.ColumnName)
-                Me(Me.dt740_045.N3_ComDomColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ComDomColumn), ColVal) Then Me(Me.dt740_045.N3_ComDomColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -179,7 +179,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ProDomColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_ProDomColumn.ColumnName)
-                Me(Me.dt740_045.N3_ProDomColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ProDomColumn), ColVal) Then Me(Me.dt740_045.N3_ProDomColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -194,7 +194,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_IndDomColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_IndDomColumn.ColumnName)
-                Me(Me.dt740_045.N3_IndDomColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_IndDomColumn), ColVal) Then Me(Me.dt740_045.N3_IndDomColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -209,7 +209,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_CapDomColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_CapDomColumn.ColumnName)
-                Me(Me.dt740_045.N3_CapDomColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_CapDomColumn), ColVal) Then Me(Me.dt740_045.N3_CapDomColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As String)
@@ -229,7 +229,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuotaColumn)
                 Dim fieldVal As Decimal = Me.GetFieldDec(ColVal, Me.dt740_045.N3_QuotaColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuotaColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuotaColumn), ColVal) Then Me(Me.dt740_045.N3_QuotaColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Decimal)
@@ -247,7 +247,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuotaColumn)
                 Dim fieldVal As Decimal = Me.GetFieldDec(ColVal, Me.dt740_045.N3_QuotaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuotaColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuotaColumn), ColVal) Then Me(Me.dt740_045.N3_QuotaColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -260,7 +260,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuotaPerColumn)
                 Dim fieldVal As Decimal = Me.GetFieldDec(ColVal, Me.dt740_045.N3_QuotaPerColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuotaPerColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuotaPerColumn), ColVal) Then Me(Me.dt740_045.N3_QuotaPerColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Decimal)
@@ -276,7 +276,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuotaPerColumn)
                 Dim fieldVal As Decimal = Me.GetFieldDec(ColVal, Me.dt740_045.N3_QuotaPerColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuotaPerColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuotaPerColumn), ColVal) Then Me(Me.dt740_045.N3_QuotaPerColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -291,7 +291,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_GGPerColumn)
                 Dim fieldVal As Short = Me.GetFieldShort(ColVal, Me.dt740_045.N3_GGPerColumn.ColumnName)
-                Me(Me.dt740_045.N3_GGPerColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_GGPerColumn), ColVal) Then Me(Me.dt740_045.N3_GGPerColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Short)
@@ -312,7 +312,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoImpColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoImpColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoImpColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoImpColumn), ColVal) Then Me(Me.dt740_045.N3_QuoImpColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -329,7 +329,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoImpColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoImpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoImpColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoImpColumn), ColVal) Then Me(Me.dt740_045.N3_QuoImpColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -342,7 +342,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ReddEseZFUColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_ReddEseZFUColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_ReddEseZFUColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ReddEseZFUColumn), ColVal) Then Me(Me.dt740_045.N3_ReddEseZFUColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -355,7 +355,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ReddEseZFUColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_ReddEseZFUColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_ReddEseZFUColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ReddEseZFUColumn), ColVal) Then Me(Me.dt740_045.N3_ReddEseZFUColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -368,7 +368,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoRitColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoRitColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoRitColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoRitColumn), ColVal) Then Me(Me.dt740_045.N3_QuoRitColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -381,7 +381,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoRitColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoRitColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoRitColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoRitColumn), ColVal) Then Me(Me.dt740_045.N3_QuoRitColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -394,7 +394,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoCreColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoCreColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoCreColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoCreColumn), ColVal) Then Me(Me.dt740_045.N3_QuoCreColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -407,7 +407,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoCreColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoCreColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoCreColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoCreColumn), ColVal) Then Me(Me.dt740_045.N3_QuoCreColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -420,7 +420,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_UtiCreLimColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_UtiCreLimColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_UtiCreLimColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_UtiCreLimColumn), ColVal) Then Me(Me.dt740_045.N3_UtiCreLimColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -433,7 +433,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_UtiCreLimColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_UtiCreLimColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_UtiCreLimColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_UtiCreLimColumn), ColVal) Then Me(Me.dt740_045.N3_UtiCreLimColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -446,7 +446,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_EccImpColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_EccImpColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_EccImpColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_EccImpColumn), ColVal) Then Me(Me.dt740_045.N3_EccImpColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -459,7 +459,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_EccImpColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_EccImpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_EccImpColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_EccImpColumn), ColVal) Then Me(Me.dt740_045.N3_EccImpColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -472,7 +472,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_AccVersColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_AccVersColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_AccVersColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_AccVersColumn), ColVal) Then Me(Me.dt740_045.N3_AccVersColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -485,7 +485,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_AccVersColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_AccVersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_AccVersColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_AccVersColumn), ColVal) Then Me(Me.dt740_045.N3_AccVersColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -499,7 +499,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoImp_IresColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoImp_IresColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoImp_IresColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoImp_IresColumn), ColVal) Then Me(Me.dt740_045.N3_QuoImp_IresColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -512,7 +512,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoImp_IresColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoImp_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoImp_IresColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoImp_IresColumn), ColVal) Then Me(Me.dt740_045.N3_QuoImp_IresColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -525,7 +525,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoMinColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoMinColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoMinColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoMinColumn), ColVal) Then Me(Me.dt740_045.N3_QuoMinColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -538,7 +538,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoMinColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoMinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoMinColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoMinColumn), ColVal) Then Me(Me.dt740_045.N3_QuoMinColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -552,7 +552,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoMin_IresColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoMin_IresColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_QuoMin_IresColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoMin_IresColumn), ColVal) Then Me(Me.dt740_045.N3_QuoMin_IresColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -565,7 +565,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_QuoMin_IresColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_QuoMin_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_QuoMin_IresColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_QuoMin_IresColumn), ColVal) Then Me(Me.dt740_045.N3_QuoMin_IresColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -578,7 +578,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_DiCuiNoUtiColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_DiCuiNoUtiColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_DiCuiNoUtiColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_DiCuiNoUtiColumn), ColVal) Then Me(Me.dt740_045.N3_DiCuiNoUtiColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -591,7 +591,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_DiCuiNoUtiColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_DiCuiNoUtiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_DiCuiNoUtiColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_DiCuiNoUtiColumn), ColVal) Then Me(Me.dt740_045.N3_DiCuiNoUtiColumn) = ColVal
                 Return fieldVal
             End Get
         End Property
@@ -605,7 +605,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ACEColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_ACEColumn.ColumnName, False)
-                Me(Me.dt740_045.N3_ACEColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ACEColumn), ColVal) Then Me(Me.dt740_045.N3_ACEColumn) = ColVal
                 Return fieldVal
             End Get
             Set(ByVal Value As Long)
@@ -618,7 +618,7 @@ Partial Public Class ds740_045
             Get
                 Dim ColVal As Object = Me(Me.dt740_045.N3_ACEColumn)
                 Dim fieldVal As Long = Me.GetFieldlong(ColVal, Me.dt740_045.N3_ACEColumn.ColumnName, bolNegative)
-                Me(Me.dt740_045.N3_ACEColumn) = ColVal
+                If Not Object.Equals(Me(Me.dt740_045.N3_ACEColumn), ColVal) Then Me(Me.dt740_045.N3_ACEColumn) = ColVal
                 Return fieldVal
             End Get
         End Property

@@ -9,7 +9,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N2_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N2_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N2_CredACEInnColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -18,7 +18,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N3_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N3_CredACEInnColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_CredACEInnColumn
@@ -33,7 +33,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N3_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N3_CredACEInnColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -42,7 +42,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N4_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N4_CredACEInnColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_CredACEInnColumn
@@ -57,7 +57,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N4_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N4_CredACEInnColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -66,7 +66,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N5_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N5_CredACEInnColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_CredACEInnColumn
@@ -81,7 +81,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N5_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N5_CredACEInnColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -90,7 +90,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N6_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N6_CredACEInnColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_CredACEInnColumn
@@ -105,7 +105,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_CredACEInnColumn
                 Dim objValue As Object = Me.Item(dc)
                 N6_CredACEInn = MyBase.GetFieldlong(objValue, Me.dt740_045.N6_CredACEInnColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -114,7 +114,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.RecAgeZESColumn
@@ -129,7 +129,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -138,7 +138,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.TotRecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 TotRecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.TotRecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.TotRecAgeZESColumn
@@ -153,7 +153,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.TotRecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 TotRecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.TotRecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -162,7 +162,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N1_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N1_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N1_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N1_RecAgeZESColumn
@@ -177,7 +177,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N1_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N1_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N1_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -186,7 +186,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N2_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N2_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N2_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N2_RecAgeZESColumn
@@ -201,7 +201,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N2_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N2_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N2_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -210,7 +210,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N3_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N3_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_RecAgeZESColumn
@@ -225,7 +225,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N3_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N3_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N3_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -234,7 +234,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N4_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N4_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_RecAgeZESColumn
@@ -249,7 +249,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N4_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N4_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N4_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -258,7 +258,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N5_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N5_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_RecAgeZESColumn
@@ -273,7 +273,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N5_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N5_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N5_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -282,7 +282,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N6_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N6_RecAgeZESColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_RecAgeZESColumn
@@ -297,7 +297,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.N6_RecAgeZESColumn
                 Dim objValue As Object = Me.Item(dc)
                 N6_RecAgeZES = MyBase.GetFieldlong(objValue, Me.dt740_045.N6_RecAgeZESColumn.ColumnName, bolNegative)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
         End Property
         
@@ -306,7 +306,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_NumArcColumn
                 Dim objValue As Object = Me.Item(dc)
                 Sys_NumArc = MyBase.GetFieldString(objValue, Me.dt740_045.Sys_NumArcColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_NumArcColumn
@@ -321,7 +321,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_IdentityColumn
                 Dim objValue As Object = Me.Item(dc)
                 Sys_Identity = MyBase.GetFieldInt(objValue, Me.dt740_045.Sys_IdentityColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Integer)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_IdentityColumn
@@ -336,7 +336,7 @@ Partial Public Class ds740_045
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_NumDicColumn
                 Dim objValue As Object = Me.Item(dc)
                 Sys_NumDic = MyBase.GetFieldInt(objValue, Me.dt740_045.Sys_NumDicColumn.ColumnName)
-                Me.Item(dc) = objValue
+                If Not Object.Equals(Me.Item(dc), objValue) Then Me.Item(dc) = objValue
             End Get
             Set(ByVal Value As Integer)
                 Dim dc As System.Data.DataColumn = Me.dt740_045.Sys_NumDicColumn

@@ -26,7 +26,7 @@ Partial Public Class ds740_072
                 ' get, and if the column is read-only this getter throws. The cell keeps
                 ' whatever objV holds after the helper call. Every getter and setter below
                 ' ends with the same write-back, so these rules apply to all of them.
-                Me(Me.dt740_072.VarAumVal41Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal41Column), objV) Then Me(Me.dt740_072.VarAumVal41Column) = objV
                 Return lng
             End Get
             Set
@@ -58,7 +58,7 @@ Partial Public Class ds740_072
                 ' GetFieldlong alone.
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal41Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal41Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal41Column), objV) Then Me(Me.dt740_072.VarAumVal41Column) = objV
                 Return lng
             End Get
         End Property
@@ -76,7 +76,7 @@ Partial Public Class ds740_072
 
                 ' Reading a code also writes it back, so the event and read-only rules of the
                 ' value getters apply to code columns as well.
-                Me(Me.dt740_072.VarAumCod43Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod43Column), objV) Then Me(Me.dt740_072.VarAumCod43Column) = objV
                 Return _string
             End Get
             Set
@@ -102,7 +102,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal43Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal43Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal43Column), objV) Then Me(Me.dt740_072.VarAumVal43Column) = objV
                 Return lng
             End Get
             Set
@@ -120,7 +120,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal43Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal43Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal43Column), objV) Then Me(Me.dt740_072.VarAumVal43Column) = objV
                 Return lng
             End Get
         End Property
@@ -136,7 +136,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod44Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod44Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod44Column), objV) Then Me(Me.dt740_072.VarAumCod44Column) = objV
                 Return _string
             End Get
             Set
@@ -154,7 +154,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal44Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal44Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal44Column), objV) Then Me(Me.dt740_072.VarAumVal44Column) = objV
                 Return lng
             End Get
             Set
@@ -172,7 +172,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal44Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal44Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal44Column), objV) Then Me(Me.dt740_072.VarAumVal44Column) = objV
                 Return lng
             End Get
         End Property
@@ -183,7 +183,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod45Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod45Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod45Column), objV) Then Me(Me.dt740_072.VarAumCod45Column) = objV
                 Return _string
             End Get
             Set
@@ -207,7 +207,7 @@ Partial Public Class ds740_072
                 ' GetFieldShort takes no sign argument, so the flag has no signed overload.
                 Dim _short As Short = MyBase.GetFieldShort(objV, Me.dt740_072.FlagVarAumVal45Column.ColumnName)
 
-                Me(Me.dt740_072.FlagVarAumVal45Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.FlagVarAumVal45Column), objV) Then Me(Me.dt740_072.FlagVarAumVal45Column) = objV
                 Return _short
             End Get
             Set
@@ -231,7 +231,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal45Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal45Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal45Column), objV) Then Me(Me.dt740_072.VarAumVal45Column) = objV
                 Return lng
             End Get
             Set
@@ -253,7 +253,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal45Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal45Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal45Column), objV) Then Me(Me.dt740_072.VarAumVal45Column) = objV
                 Return lng
             End Get
         End Property
@@ -264,7 +264,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod46Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod46Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod46Column), objV) Then Me(Me.dt740_072.VarAumCod46Column) = objV
                 Return _string
             End Get
             Set
@@ -282,7 +282,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal46Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal46Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal46Column), objV) Then Me(Me.dt740_072.VarAumVal46Column) = objV
                 Return lng
             End Get
             Set
@@ -300,7 +300,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal46Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal46Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal46Column), objV) Then Me(Me.dt740_072.VarAumVal46Column) = objV
                 Return lng
             End Get
         End Property
@@ -311,7 +311,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod47Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod47Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod47Column), objV) Then Me(Me.dt740_072.VarAumCod47Column) = objV
                 Return _string
             End Get
             Set
@@ -329,7 +329,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal47Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal47Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal47Column), objV) Then Me(Me.dt740_072.VarAumVal47Column) = objV
                 Return lng
             End Get
             Set
@@ -347,7 +347,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal47Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal47Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal47Column), objV) Then Me(Me.dt740_072.VarAumVal47Column) = objV
                 Return lng
             End Get
         End Property
@@ -362,7 +362,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod53Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod53Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod53Column), objV) Then Me(Me.dt740_072.VarAumCod53Column) = objV
                 Return _string
             End Get
             Set
@@ -380,7 +380,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal53Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal53Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal53Column), objV) Then Me(Me.dt740_072.VarAumVal53Column) = objV
                 Return lng
             End Get
             Set
@@ -398,7 +398,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal53Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal53Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal53Column), objV) Then Me(Me.dt740_072.VarAumVal53Column) = objV
                 Return lng
             End Get
         End Property
@@ -409,7 +409,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod54Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod54Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod54Column), objV) Then Me(Me.dt740_072.VarAumCod54Column) = objV
                 Return _string
             End Get
             Set
@@ -427,7 +427,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal54Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal54Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal54Column), objV) Then Me(Me.dt740_072.VarAumVal54Column) = objV
                 Return lng
             End Get
             Set
@@ -445,7 +445,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal54Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal54Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal54Column), objV) Then Me(Me.dt740_072.VarAumVal54Column) = objV
                 Return lng
             End Get
         End Property
@@ -456,7 +456,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod56Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod56Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod56Column), objV) Then Me(Me.dt740_072.VarAumCod56Column) = objV
                 Return _string
             End Get
             Set
@@ -474,7 +474,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal56Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal56Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal56Column), objV) Then Me(Me.dt740_072.VarAumVal56Column) = objV
                 Return lng
             End Get
             Set
@@ -492,7 +492,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal56Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal56Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal56Column), objV) Then Me(Me.dt740_072.VarAumVal56Column) = objV
                 Return lng
             End Get
         End Property
@@ -503,7 +503,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod57Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod57Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod57Column), objV) Then Me(Me.dt740_072.VarAumCod57Column) = objV
                 Return _string
             End Get
             Set
@@ -521,7 +521,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal57Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal57Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal57Column), objV) Then Me(Me.dt740_072.VarAumVal57Column) = objV
                 Return lng
             End Get
             Set
@@ -539,7 +539,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal57Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal57Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal57Column), objV) Then Me(Me.dt740_072.VarAumVal57Column) = objV
                 Return lng
             End Get
         End Property
@@ -550,7 +550,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod58Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod58Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod58Column), objV) Then Me(Me.dt740_072.VarAumCod58Column) = objV
                 Return _string
             End Get
             Set
@@ -568,7 +568,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal58Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal58Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal58Column), objV) Then Me(Me.dt740_072.VarAumVal58Column) = objV
                 Return lng
             End Get
             Set
@@ -586,7 +586,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal58Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal58Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal58Column), objV) Then Me(Me.dt740_072.VarAumVal58Column) = objV
                 Return lng
             End Get
         End Property
@@ -597,7 +597,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod59Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod59Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod59Column), objV) Then Me(Me.dt740_072.VarAumCod59Column) = objV
                 Return _string
             End Get
             Set
@@ -615,7 +615,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal59Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal59Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal59Column), objV) Then Me(Me.dt740_072.VarAumVal59Column) = objV
                 Return lng
             End Get
             Set
@@ -633,7 +633,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal59Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal59Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal59Column), objV) Then Me(Me.dt740_072.VarAumVal59Column) = objV
                 Return lng
             End Get
         End Property
@@ -644,7 +644,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod62Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod62Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod62Column), objV) Then Me(Me.dt740_072.VarAumCod62Column) = objV
                 Return _string
             End Get
             Set
@@ -662,7 +662,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal62Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal62Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal62Column), objV) Then Me(Me.dt740_072.VarAumVal62Column) = objV
                 Return lng
             End Get
             Set
@@ -680,7 +680,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal62Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal62Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal62Column), objV) Then Me(Me.dt740_072.VarAumVal62Column) = objV
                 Return lng
             End Get
         End Property
@@ -691,7 +691,7 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod63Column.ColumnName)
 
-                Me(Me.dt740_072.VarAumCod63Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumCod63Column), objV) Then Me(Me.dt740_072.VarAumCod63Column) = objV
                 Return _string
             End Get
             Set
@@ -709,7 +709,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal63Column.ColumnName, False)
 
-                Me(Me.dt740_072.VarAumVal63Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal63Column), objV) Then Me(Me.dt740_072.VarAumVal63Column) = objV
                 Return lng
             End Get
             Set
@@ -727,7 +727,7 @@ Partial Public Class ds740_072
 
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal63Column.ColumnName, bolNegative)
 
-                Me(Me.dt740_072.VarAumVal63Column) = objV
+                If Not Object.Equals(Me(Me.dt740_072.VarAumVal63Column), objV) Then Me(Me.dt740_072.VarAumVal63Column) = objV
                 Return lng
             End Get
         End Property

@@ -26,7 +26,7 @@ Partial Public Class ds740_072
                 ' even a plain read behaves like an assignment. The cell receives val as it stands
                 ' after GetFieldlong returns, not ret, so the stored object and the returned
                 ' number are kept separately.
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -56,7 +56,7 @@ Partial Public Class ds740_072
                 ' this read-only overload still assigns to the row and raises the column-change
                 ' events.
                 Dim ret As Long = GetFieldlong(val, dt740_072.ConiugalePFIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -71,7 +71,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImprReddMinIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImprReddMinIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -87,7 +87,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImprReddMinIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImprReddMinIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -101,7 +101,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImpPerdNoCompIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImpPerdNoCompIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -117,7 +117,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImpPerdNoCompIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImpPerdNoCompIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -131,7 +131,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerdNoCompIlliImprColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerdNoCompIlliImprColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -147,7 +147,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerdNoCompIlliImprColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerdNoCompIlliImprColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -157,7 +157,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImpPNoCom_I_IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImpPNoCom_I_IresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -173,7 +173,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ImpPNoCom_I_IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ImpPNoCom_I_IresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -188,7 +188,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddEstero_IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddEstero_IresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -204,7 +204,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddEstero_IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddEstero_IresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -214,7 +214,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddImpatriatiIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddImpatriatiIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -230,7 +230,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddImpatriatiIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddImpatriatiIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -244,7 +244,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddImprPFIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddImprPFIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -260,7 +260,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.ReddImprPFIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ReddImprPFIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -275,7 +275,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeAnnoIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeAnnoIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -291,7 +291,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeAnnoIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeAnnoIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -305,7 +305,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c2IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c2IresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -321,7 +321,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c2IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c2IresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -331,7 +331,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c3IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c3IresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -347,7 +347,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c3IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c3IresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -357,7 +357,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c4IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c4IresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -373,7 +373,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PerditeComp_c4IresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PerditeComp_c4IresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -388,7 +388,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.Reddito_ENC_PFIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.Reddito_ENC_PFIresColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -404,7 +404,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.Reddito_ENC_PFIresColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.Reddito_ENC_PFIresColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -418,7 +418,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PlusvRat_c1Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PlusvRat_c1Column.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -434,7 +434,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PlusvRat_c1Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PlusvRat_c1Column.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -444,7 +444,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PlusvRat_c2Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PlusvRat_c2Column.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -460,7 +460,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.PlusvRat_c2Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.PlusvRat_c2Column.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -474,7 +474,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.QuotaPlusv_c1Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.QuotaPlusv_c1Column.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -490,7 +490,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.QuotaPlusv_c1Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.QuotaPlusv_c1Column.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -500,7 +500,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.QuotaPlusv_c2Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.QuotaPlusv_c2Column.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -516,7 +516,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.QuotaPlusv_c2Column
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.QuotaPlusv_c2Column.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -534,7 +534,7 @@ Partial Public Class ds740_072
                 ' As with the Long getters, the cell is rewritten with val after the read, not
                 ' with ret.
                 Dim ret As Short = GetFieldShort(val, dt740_072.NumModUtiliEstColumn.ColumnName)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Short)
@@ -555,7 +555,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotUtiliDistribuitiColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotUtiliDistribuitiColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -571,7 +571,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotUtiliDistribuitiColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotUtiliDistribuitiColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -581,7 +581,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotCredRedditiColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotCredRedditiColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -597,7 +597,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotCredRedditiColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotCredRedditiColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -607,7 +607,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotCredUtiliDistColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotCredUtiliDistColumn.ColumnName, False)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Long)
@@ -623,7 +623,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.TotCredUtiliDistColumn
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.TotCredUtiliDistColumn.ColumnName, bolNegative)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
         End Property
@@ -637,7 +637,7 @@ Partial Public Class ds740_072
                 Dim col As DataColumn = dt740_072.NumModAccCedutoColumn
                 Dim val As Object = Me(col)
                 Dim ret As Short = GetFieldShort(val, dt740_072.NumModAccCedutoColumn.ColumnName)
-                Me(col) = val
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
             End Get
             Set(ByVal Value As Short)

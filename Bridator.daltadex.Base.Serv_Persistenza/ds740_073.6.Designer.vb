@@ -11,7 +11,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuotaColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuotaColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuotaColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuotaColumn), objA) Then Me(Me.dt740_073.N1_QuotaColumn) = objA
                 Return aV
             End Get
             Set
@@ -25,7 +25,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuotaColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuotaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuotaColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuotaColumn), objA) Then Me(Me.dt740_073.N1_QuotaColumn) = objA
                 Return aV
             End Get
         End Property
@@ -34,7 +34,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuotaPerColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuotaPerColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuotaPerColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuotaPerColumn), objA) Then Me(Me.dt740_073.N1_QuotaPerColumn) = objA
                 Return aV
             End Get
             Set
@@ -48,7 +48,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuotaPerColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuotaPerColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuotaPerColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuotaPerColumn), objA) Then Me(Me.dt740_073.N1_QuotaPerColumn) = objA
                 Return aV
             End Get
         End Property
@@ -57,7 +57,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_GGPerColumn)
                 Dim aV as Int16 = GetFieldShort(objA, Me.dt740_073.N1_GGPerColumn.ColumnName)
-                Me(Me.dt740_073.N1_GGPerColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_GGPerColumn), objA) Then Me(Me.dt740_073.N1_GGPerColumn) = objA
                 Return aV
             End Get
             Set
@@ -71,7 +71,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImpColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImpColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoImpColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImpColumn), objA) Then Me(Me.dt740_073.N1_QuoImpColumn) = objA
                 Return aV
             End Get
             Set
@@ -85,7 +85,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImpColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoImpColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImpColumn), objA) Then Me(Me.dt740_073.N1_QuoImpColumn) = objA
                 Return aV
             End Get
         End Property
@@ -94,7 +94,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ReddEseZFUColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ReddEseZFUColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_ReddEseZFUColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ReddEseZFUColumn), objA) Then Me(Me.dt740_073.N1_ReddEseZFUColumn) = objA
                 Return aV
             End Get
             Set
@@ -108,7 +108,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ReddEseZFUColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ReddEseZFUColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_ReddEseZFUColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ReddEseZFUColumn), objA) Then Me(Me.dt740_073.N1_ReddEseZFUColumn) = objA
                 Return aV
             End Get
         End Property
@@ -117,7 +117,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRitColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRitColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoRitColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRitColumn), objA) Then Me(Me.dt740_073.N1_QuoRitColumn) = objA
                 Return aV
             End Get
             Set
@@ -131,7 +131,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRitColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRitColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoRitColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRitColumn), objA) Then Me(Me.dt740_073.N1_QuoRitColumn) = objA
                 Return aV
             End Get
         End Property
@@ -140,7 +140,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoCreColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoCreColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoCreColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoCreColumn), objA) Then Me(Me.dt740_073.N1_QuoCreColumn) = objA
                 Return aV
             End Get
             Set
@@ -154,7 +154,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoCreColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoCreColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoCreColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoCreColumn), objA) Then Me(Me.dt740_073.N1_QuoCreColumn) = objA
                 Return aV
             End Get
         End Property
@@ -163,7 +163,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_UtiCreLimColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_UtiCreLimColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_UtiCreLimColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_UtiCreLimColumn), objA) Then Me(Me.dt740_073.N1_UtiCreLimColumn) = objA
                 Return aV
             End Get
             Set
@@ -177,7 +177,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_UtiCreLimColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_UtiCreLimColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_UtiCreLimColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_UtiCreLimColumn), objA) Then Me(Me.dt740_073.N1_UtiCreLimColumn) = objA
                 Return aV
             End Get
         End Property
@@ -186,7 +186,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_EccImpColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_EccImpColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_EccImpColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_EccImpColumn), objA) Then Me(Me.dt740_073.N1_EccImpColumn) = objA
                 Return aV
             End Get
             Set
@@ -200,7 +200,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_EccImpColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_EccImpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_EccImpColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_EccImpColumn), objA) Then Me(Me.dt740_073.N1_EccImpColumn) = objA
                 Return aV
             End Get
         End Property
@@ -209,7 +209,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_AccVersColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_AccVersColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_AccVersColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_AccVersColumn), objA) Then Me(Me.dt740_073.N1_AccVersColumn) = objA
                 Return aV
             End Get
             Set
@@ -223,7 +223,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_AccVersColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_AccVersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_AccVersColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_AccVersColumn), objA) Then Me(Me.dt740_073.N1_AccVersColumn) = objA
                 Return aV
             End Get
         End Property
@@ -232,7 +232,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImp_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImp_IresColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoImp_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImp_IresColumn), objA) Then Me(Me.dt740_073.N1_QuoImp_IresColumn) = objA
                 Return aV
             End Get
             Set
@@ -246,7 +246,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImp_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImp_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoImp_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImp_IresColumn), objA) Then Me(Me.dt740_073.N1_QuoImp_IresColumn) = objA
                 Return aV
             End Get
         End Property
@@ -255,7 +255,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMinColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoMinColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoMinColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMinColumn), objA) Then Me(Me.dt740_073.N1_QuoMinColumn) = objA
                 Return aV
             End Get
             Set
@@ -269,7 +269,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMinColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoMinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoMinColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMinColumn), objA) Then Me(Me.dt740_073.N1_QuoMinColumn) = objA
                 Return aV
             End Get
         End Property
@@ -278,7 +278,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMin_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoMin_IresColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoMin_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMin_IresColumn), objA) Then Me(Me.dt740_073.N1_QuoMin_IresColumn) = objA
                 Return aV
             End Get
             Set
@@ -292,7 +292,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMin_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoMin_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoMin_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMin_IresColumn), objA) Then Me(Me.dt740_073.N1_QuoMin_IresColumn) = objA
                 Return aV
             End Get
         End Property
@@ -301,7 +301,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_DiCuiNoUtiColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_DiCuiNoUtiColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_DiCuiNoUtiColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_DiCuiNoUtiColumn), objA) Then Me(Me.dt740_073.N1_DiCuiNoUtiColumn) = objA
                 Return aV
             End Get
             Set
@@ -315,7 +315,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_DiCuiNoUtiColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_DiCuiNoUtiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_DiCuiNoUtiColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_DiCuiNoUtiColumn), objA) Then Me(Me.dt740_073.N1_DiCuiNoUtiColumn) = objA
                 Return aV
             End Get
         End Property
@@ -324,7 +324,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ACEColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ACEColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_ACEColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ACEColumn), objA) Then Me(Me.dt740_073.N1_ACEColumn) = objA
                 Return aV
             End Get
             Set
@@ -338,7 +338,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ACEColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ACEColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_ACEColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ACEColumn), objA) Then Me(Me.dt740_073.N1_ACEColumn) = objA
                 Return aV
             End Get
         End Property
@@ -347,7 +347,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ImpContrEstColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ImpContrEstColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_ImpContrEstColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ImpContrEstColumn), objA) Then Me(Me.dt740_073.N1_ImpContrEstColumn) = objA
                 Return aV
             End Get
             Set
@@ -361,7 +361,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_ImpContrEstColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_ImpContrEstColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_ImpContrEstColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_ImpContrEstColumn), objA) Then Me(Me.dt740_073.N1_ImpContrEstColumn) = objA
                 Return aV
             End Get
         End Property
@@ -370,7 +370,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRedImpSostCPBColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn) = objA
                 Return aV
             End Get
             Set
@@ -384,7 +384,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRedImpSostCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoRedImpSostCPBColumn) = objA
                 Return aV
             End Get
         End Property
@@ -393,7 +393,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImpSostCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImpSostCPBColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoImpSostCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImpSostCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoImpSostCPBColumn) = objA
                 Return aV
             End Get
             Set
@@ -407,7 +407,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoImpSostCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoImpSostCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoImpSostCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoImpSostCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoImpSostCPBColumn) = objA
                 Return aV
             End Get
         End Property
@@ -416,7 +416,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRedEffettCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRedEffettCPBColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoRedEffettCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRedEffettCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoRedEffettCPBColumn) = objA
                 Return aV
             End Get
             Set
@@ -430,7 +430,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoRedEffettCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoRedEffettCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoRedEffettCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoRedEffettCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoRedEffettCPBColumn) = objA
                 Return aV
             End Get
         End Property
@@ -439,7 +439,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoSogliaCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoSogliaCPBColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoSogliaCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoSogliaCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoSogliaCPBColumn) = objA
                 Return aV
             End Get
             Set
@@ -453,7 +453,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoSogliaCPBColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_QuoSogliaCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoSogliaCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoSogliaCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoSogliaCPBColumn) = objA
                 Return aV
             End Get
         End Property
@@ -462,7 +462,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMaggAccCPBColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuoMaggAccCPBColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_QuoMaggAccCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMaggAccCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoMaggAccCPBColumn) = objA
                 Return aV
             End Get
             Set
@@ -476,7 +476,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_QuoMaggAccCPBColumn)
                 Dim aV as Decimal = GetFieldDec(objA, Me.dt740_073.N1_QuoMaggAccCPBColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_QuoMaggAccCPBColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_QuoMaggAccCPBColumn), objA) Then Me(Me.dt740_073.N1_QuoMaggAccCPBColumn) = objA
                 Return aV
             End Get
         End Property
@@ -485,7 +485,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_RedEffettCPB_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_RedEffettCPB_IresColumn.ColumnName, False)
-                Me(Me.dt740_073.N1_RedEffettCPB_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_RedEffettCPB_IresColumn), objA) Then Me(Me.dt740_073.N1_RedEffettCPB_IresColumn) = objA
                 Return aV
             End Get
             Set
@@ -499,7 +499,7 @@ Partial Public Class ds740_073
             Get
                 Dim obja as Object = Me(Me.dt740_073.N1_RedEffettCPB_IresColumn)
                 Dim aV as Int64 = GetFieldlong(objA, Me.dt740_073.N1_RedEffettCPB_IresColumn.ColumnName, bolNegative)
-                Me(Me.dt740_073.N1_RedEffettCPB_IresColumn) = objA
+                If Not Object.Equals(Me(Me.dt740_073.N1_RedEffettCPB_IresColumn), objA) Then Me(Me.dt740_073.N1_RedEffettCPB_IresColumn) = objA
                 Return aV
             End Get
         End Property

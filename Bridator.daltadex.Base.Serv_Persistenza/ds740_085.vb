@@ -556,7 +556,7 @@ Public Class ds740_085
                 ' the same read-then-write shape.
                 Dim objValue As Object = Me(dt740_085.FLAGColumn)
                 FLAG = MyBase.GetFieldString(objValue, dt740_085.FLAGColumn.ColumnName)
-                Me(dt740_085.FLAGColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.FLAGColumn), objValue) Then Me(dt740_085.FLAGColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.FLAGColumn)
@@ -569,7 +569,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.DatVarColumn)
                 DatVar = MyBase.GetFieldString(objValue, dt740_085.DatVarColumn.ColumnName)
-                Me(dt740_085.DatVarColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.DatVarColumn), objValue) Then Me(dt740_085.DatVarColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.DatVarColumn)
@@ -582,7 +582,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.OraVarColumn)
                 OraVar = MyBase.GetFieldString(objValue, dt740_085.OraVarColumn.ColumnName)
-                Me(dt740_085.OraVarColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.OraVarColumn), objValue) Then Me(dt740_085.OraVarColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.OraVarColumn)
@@ -595,7 +595,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.FlagEditColumn)
                 FlagEdit = MyBase.GetFieldString(objValue, dt740_085.FlagEditColumn.ColumnName)
-                Me(dt740_085.FlagEditColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.FlagEditColumn), objValue) Then Me(dt740_085.FlagEditColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.FlagEditColumn)
@@ -608,7 +608,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.ChiavePadreDicColumn)
                 ChiavePadreDic = MyBase.GetFieldString(objValue, dt740_085.ChiavePadreDicColumn.ColumnName)
-                Me(dt740_085.ChiavePadreDicColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.ChiavePadreDicColumn), objValue) Then Me(dt740_085.ChiavePadreDicColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.ChiavePadreDicColumn)
@@ -621,7 +621,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.ChiavePadreCustomColumn)
                 ChiavePadreCustom = MyBase.GetFieldString(objValue, dt740_085.ChiavePadreCustomColumn.ColumnName)
-                Me(dt740_085.ChiavePadreCustomColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.ChiavePadreCustomColumn), objValue) Then Me(dt740_085.ChiavePadreCustomColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.ChiavePadreCustomColumn)
@@ -634,7 +634,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.ChiaveCustomColumn)
                 ChiaveCustom = MyBase.GetFieldString(objValue, dt740_085.ChiaveCustomColumn.ColumnName)
-                Me(dt740_085.ChiaveCustomColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.ChiaveCustomColumn), objValue) Then Me(dt740_085.ChiaveCustomColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.ChiaveCustomColumn)
@@ -647,7 +647,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.KeyCodFisColumn)
                 KeyCodFis = MyBase.GetFieldString(objValue, dt740_085.KeyCodFisColumn.ColumnName)
-                Me(dt740_085.KeyCodFisColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.KeyCodFisColumn), objValue) Then Me(dt740_085.KeyCodFisColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.KeyCodFisColumn)
@@ -660,7 +660,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.CalcoloColumn)
                 Calcolo = MyBase.GetFieldShort(objValue, dt740_085.CalcoloColumn.ColumnName)
-                Me(dt740_085.CalcoloColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.CalcoloColumn), objValue) Then Me(dt740_085.CalcoloColumn) = objValue
             End Get
             Set(ByVal Value As Short)
                 ' The check is a substring match against the text "0|1". For a Short this admits
@@ -682,7 +682,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.Rip_MColumn)
                 Rip_M = MyBase.GetFieldShort(objValue, dt740_085.Rip_MColumn.ColumnName)
-                Me(dt740_085.Rip_MColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.Rip_MColumn), objValue) Then Me(dt740_085.Rip_MColumn) = objValue
             End Get
             Set(ByVal Value As Short)
                 ' Same rule as Calcolo: only 0 and 1 are stored, and other values only show the
@@ -701,7 +701,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.CodFisContColumn)
                 CodFisCont = MyBase.GetFieldString(objValue, dt740_085.CodFisContColumn.ColumnName)
-                Me(dt740_085.CodFisContColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.CodFisContColumn), objValue) Then Me(dt740_085.CodFisContColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.CodFisContColumn)
@@ -714,7 +714,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.TrasparenzaColumn)
                 Trasparenza = MyBase.GetFieldShort(objValue, dt740_085.TrasparenzaColumn.ColumnName)
-                Me(dt740_085.TrasparenzaColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.TrasparenzaColumn), objValue) Then Me(dt740_085.TrasparenzaColumn) = objValue
             End Get
             Set(ByVal Value As Short)
                 ' Same substring test as Calcolo, against "0|1|2", so only 0, 1 and 2 are stored.
@@ -733,7 +733,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.Denom1Column)
                 Denom1 = MyBase.GetFieldString(objValue, dt740_085.Denom1Column.ColumnName)
-                Me(dt740_085.Denom1Column) = objValue
+                If Not Object.Equals(Me(dt740_085.Denom1Column), objValue) Then Me(dt740_085.Denom1Column) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.Denom1Column)
@@ -746,7 +746,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.SoggNoResColumn)
                 SoggNoRes = MyBase.GetFieldString(objValue, dt740_085.SoggNoResColumn.ColumnName)
-                Me(dt740_085.SoggNoResColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.SoggNoResColumn), objValue) Then Me(dt740_085.SoggNoResColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.SoggNoResColumn)
@@ -759,7 +759,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R1_UtDistrColumn)
                 R1_UtDistr = MyBase.GetFieldlong(objValue, dt740_085.R1_UtDistrColumn.ColumnName, False)
-                Me(dt740_085.R1_UtDistrColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R1_UtDistrColumn), objValue) Then Me(dt740_085.R1_UtDistrColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R1_UtDistrColumn)
@@ -776,7 +776,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R1_UtDistrColumn)
                 R1_UtDistr = MyBase.GetFieldlong(objValue, dt740_085.R1_UtDistrColumn.ColumnName, bolNegative)
-                Me(dt740_085.R1_UtDistrColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R1_UtDistrColumn), objValue) Then Me(dt740_085.R1_UtDistrColumn) = objValue
             End Get
         End Property
 
@@ -784,7 +784,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_SalIniColumn)
                 R2_SalIni = MyBase.GetFieldlong(objValue, dt740_085.R2_SalIniColumn.ColumnName, False)
-                Me(dt740_085.R2_SalIniColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_SalIniColumn), objValue) Then Me(dt740_085.R2_SalIniColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_SalIniColumn)
@@ -797,7 +797,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_SalIniColumn)
                 R2_SalIni = MyBase.GetFieldlong(objValue, dt740_085.R2_SalIniColumn.ColumnName, bolNegative)
-                Me(dt740_085.R2_SalIniColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_SalIniColumn), objValue) Then Me(dt740_085.R2_SalIniColumn) = objValue
             End Get
         End Property
 
@@ -805,7 +805,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_ImpApplColumn)
                 R2_ImpAppl = MyBase.GetFieldlong(objValue, dt740_085.R2_ImpApplColumn.ColumnName, False)
-                Me(dt740_085.R2_ImpApplColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_ImpApplColumn), objValue) Then Me(dt740_085.R2_ImpApplColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_ImpApplColumn)
@@ -818,7 +818,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_ImpApplColumn)
                 R2_ImpAppl = MyBase.GetFieldlong(objValue, dt740_085.R2_ImpApplColumn.ColumnName, bolNegative)
-                Me(dt740_085.R2_ImpApplColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_ImpApplColumn), objValue) Then Me(dt740_085.R2_ImpApplColumn) = objValue
             End Get
         End Property
 
@@ -826,7 +826,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com6ManColumn)
                 R2_Com6Man = MyBase.GetFieldlong(objValue, dt740_085.R2_Com6ManColumn.ColumnName, False)
-                Me(dt740_085.R2_Com6ManColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com6ManColumn), objValue) Then Me(dt740_085.R2_Com6ManColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_Com6ManColumn)
@@ -839,7 +839,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com6ManColumn)
                 R2_Com6Man = MyBase.GetFieldlong(objValue, dt740_085.R2_Com6ManColumn.ColumnName, bolNegative)
-                Me(dt740_085.R2_Com6ManColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com6ManColumn), objValue) Then Me(dt740_085.R2_Com6ManColumn) = objValue
             End Get
         End Property
 
@@ -847,7 +847,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com6Column)
                 R2_Com6 = MyBase.GetFieldlong(objValue, dt740_085.R2_Com6Column.ColumnName, False)
-                Me(dt740_085.R2_Com6Column) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com6Column), objValue) Then Me(dt740_085.R2_Com6Column) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_Com6Column)
@@ -860,7 +860,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com6Column)
                 R2_Com6 = MyBase.GetFieldlong(objValue, dt740_085.R2_Com6Column.ColumnName, bolNegative)
-                Me(dt740_085.R2_Com6Column) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com6Column), objValue) Then Me(dt740_085.R2_Com6Column) = objValue
             End Get
         End Property
 
@@ -868,7 +868,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com7ManColumn)
                 R2_Com7Man = MyBase.GetFieldlong(objValue, dt740_085.R2_Com7ManColumn.ColumnName, False)
-                Me(dt740_085.R2_Com7ManColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com7ManColumn), objValue) Then Me(dt740_085.R2_Com7ManColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_Com7ManColumn)
@@ -881,7 +881,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com7ManColumn)
                 R2_Com7Man = MyBase.GetFieldlong(objValue, dt740_085.R2_Com7ManColumn.ColumnName, bolNegative)
-                Me(dt740_085.R2_Com7ManColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com7ManColumn), objValue) Then Me(dt740_085.R2_Com7ManColumn) = objValue
             End Get
         End Property
 
@@ -889,7 +889,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com7Column)
                 R2_Com7 = MyBase.GetFieldlong(objValue, dt740_085.R2_Com7Column.ColumnName, False)
-                Me(dt740_085.R2_Com7Column) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com7Column), objValue) Then Me(dt740_085.R2_Com7Column) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_Com7Column)
@@ -902,7 +902,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_Com7Column)
                 R2_Com7 = MyBase.GetFieldlong(objValue, dt740_085.R2_Com7Column.ColumnName, bolNegative)
-                Me(dt740_085.R2_Com7Column) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_Com7Column), objValue) Then Me(dt740_085.R2_Com7Column) = objValue
             End Get
         End Property
 
@@ -910,7 +910,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_SalFinColumn)
                 R2_SalFin = MyBase.GetFieldlong(objValue, dt740_085.R2_SalFinColumn.ColumnName, False)
-                Me(dt740_085.R2_SalFinColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_SalFinColumn), objValue) Then Me(dt740_085.R2_SalFinColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R2_SalFinColumn)
@@ -923,7 +923,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R2_SalFinColumn)
                 R2_SalFin = MyBase.GetFieldlong(objValue, dt740_085.R2_SalFinColumn.ColumnName, bolNegative)
-                Me(dt740_085.R2_SalFinColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R2_SalFinColumn), objValue) Then Me(dt740_085.R2_SalFinColumn) = objValue
             End Get
         End Property
 
@@ -931,7 +931,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R1_ReddImpColumn)
                 R1_ReddImp = MyBase.GetFieldlong(objValue, dt740_085.R1_ReddImpColumn.ColumnName, False)
-                Me(dt740_085.R1_ReddImpColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R1_ReddImpColumn), objValue) Then Me(dt740_085.R1_ReddImpColumn) = objValue
             End Get
             Set(ByVal Value As Long)
                 Dim objValue As Object = Me(dt740_085.R1_ReddImpColumn)
@@ -944,7 +944,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.R1_ReddImpColumn)
                 R1_ReddImp = MyBase.GetFieldlong(objValue, dt740_085.R1_ReddImpColumn.ColumnName, bolNegative)
-                Me(dt740_085.R1_ReddImpColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.R1_ReddImpColumn), objValue) Then Me(dt740_085.R1_ReddImpColumn) = objValue
             End Get
         End Property
 
@@ -952,7 +952,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.Sys_NumArcColumn)
                 Sys_NumArc = MyBase.GetFieldString(objValue, dt740_085.Sys_NumArcColumn.ColumnName)
-                Me(dt740_085.Sys_NumArcColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.Sys_NumArcColumn), objValue) Then Me(dt740_085.Sys_NumArcColumn) = objValue
             End Get
             Set(ByVal Value As String)
                 Dim objValue As Object = Me(dt740_085.Sys_NumArcColumn)
@@ -965,7 +965,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.Sys_IdentityColumn)
                 Sys_Identity = MyBase.GetFieldInt(objValue, dt740_085.Sys_IdentityColumn.ColumnName)
-                Me(dt740_085.Sys_IdentityColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.Sys_IdentityColumn), objValue) Then Me(dt740_085.Sys_IdentityColumn) = objValue
             End Get
             Set(ByVal Value As Integer)
                 Dim objValue As Object = Me(dt740_085.Sys_IdentityColumn)
@@ -978,7 +978,7 @@ Public Class ds740_085
             Get
                 Dim objValue As Object = Me(dt740_085.Sys_NumDicColumn)
                 Sys_NumDic = MyBase.GetFieldInt(objValue, dt740_085.Sys_NumDicColumn.ColumnName)
-                Me(dt740_085.Sys_NumDicColumn) = objValue
+                If Not Object.Equals(Me(dt740_085.Sys_NumDicColumn), objValue) Then Me(dt740_085.Sys_NumDicColumn) = objValue
             End Get
             Set(ByVal Value As Integer)
                 Dim objValue As Object = Me(dt740_085.Sys_NumDicColumn)

@@ -394,7 +394,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.FLAGColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -414,7 +414,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.DatVarColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -434,7 +434,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.OraVarColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -454,7 +454,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.FlagEditColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -474,7 +474,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.ChiavePadreColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -494,7 +494,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.ChiaveCustomColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -514,7 +514,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.PronStaColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -541,7 +541,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As Int16 = Me.GetFieldShort(c2, dt740_088.ForzaturaColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -561,7 +561,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.PronScarColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -581,7 +581,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.GiaScarColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -601,7 +601,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.DatVarOmnColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -621,7 +621,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.OraVarOmnColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -641,7 +641,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.CompIvaColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -661,7 +661,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.CompVOColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -681,7 +681,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As Int16 = Me.GetFieldShort(c2, dt740_088.CalcISAColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -701,7 +701,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.ISAColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -721,7 +721,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.DaCalcolareColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -741,7 +741,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.SituazPartColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -762,7 +762,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_DataColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -782,7 +782,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_OraColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -802,7 +802,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_SiglaOpColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -822,7 +822,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_DataPreColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -842,7 +842,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_OraPreColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -862,7 +862,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_SiglaOpPreColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -882,7 +882,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_Data_StudiColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -902,7 +902,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_Ora_StudiColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get
@@ -922,7 +922,7 @@ Partial Public Class ds740_088
 
                 Dim c2 = Me(c1)
                 Dim res As String = Me.GetFieldString(c2, dt740_088.Var_SiglaOp_StudiColumn.ColumnName)
-                Me(c1) = c2
+                If Not Object.Equals(Me(c1), c2) Then Me(c1) = c2
                 Return res
 
             End Get

@@ -343,7 +343,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.FLAGColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.FLAGColumn.ColumnName)
-                Me(dt740_089.FLAGColumn) = val
+                If Not Object.Equals(Me(dt740_089.FLAGColumn), val) Then Me(dt740_089.FLAGColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -357,7 +357,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.DatVarColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.DatVarColumn.ColumnName)
-                Me(dt740_089.DatVarColumn) = val
+                If Not Object.Equals(Me(dt740_089.DatVarColumn), val) Then Me(dt740_089.DatVarColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -371,7 +371,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.OraVarColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.OraVarColumn.ColumnName)
-                Me(dt740_089.OraVarColumn) = val
+                If Not Object.Equals(Me(dt740_089.OraVarColumn), val) Then Me(dt740_089.OraVarColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -385,7 +385,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.FlagEditColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.FlagEditColumn.ColumnName)
-                Me(dt740_089.FlagEditColumn) = val
+                If Not Object.Equals(Me(dt740_089.FlagEditColumn), val) Then Me(dt740_089.FlagEditColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -399,7 +399,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.ChiavePadreDicColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.ChiavePadreDicColumn.ColumnName)
-                Me(dt740_089.ChiavePadreDicColumn) = val
+                If Not Object.Equals(Me(dt740_089.ChiavePadreDicColumn), val) Then Me(dt740_089.ChiavePadreDicColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -413,7 +413,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.ChiavePadreCustomColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.ChiavePadreCustomColumn.ColumnName)
-                Me(dt740_089.ChiavePadreCustomColumn) = val
+                If Not Object.Equals(Me(dt740_089.ChiavePadreCustomColumn), val) Then Me(dt740_089.ChiavePadreCustomColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -427,7 +427,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.ChiaveCustomColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.ChiaveCustomColumn.ColumnName)
-                Me(dt740_089.ChiaveCustomColumn) = val
+                If Not Object.Equals(Me(dt740_089.ChiaveCustomColumn), val) Then Me(dt740_089.ChiaveCustomColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -441,7 +441,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.Calc_MColumn)
                 Dim ret As Int16 = GetFieldShort(val, dt740_089.Calc_MColumn.ColumnName)
-                Me(dt740_089.Calc_MColumn) = val
+                If Not Object.Equals(Me(dt740_089.Calc_MColumn), val) Then Me(dt740_089.Calc_MColumn) = val
                 Return ret
             End Get
             Set(value As Int16)
@@ -459,7 +459,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.M3c1CodColumn)
                 Dim ret As Int16 = GetFieldShort(val, dt740_089.M3c1CodColumn.ColumnName)
-                Me(dt740_089.M3c1CodColumn) = val
+                If Not Object.Equals(Me(dt740_089.M3c1CodColumn), val) Then Me(dt740_089.M3c1CodColumn) = val
                 Return ret
             End Get
             Set(value As Int16)
@@ -477,7 +477,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.M3c2Column)
                 Dim ret As Int16 = GetFieldShort(val, dt740_089.M3c2Column.ColumnName)
-                Me(dt740_089.M3c2Column) = val
+                If Not Object.Equals(Me(dt740_089.M3c2Column), val) Then Me(dt740_089.M3c2Column) = val
                 Return ret
             End Get
             Set(value As Int16)
@@ -491,7 +491,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.M3c3Column)
                 Dim ret As Int64 = GetFieldlong(val, dt740_089.M3c3Column.ColumnName, False)
-                Me(dt740_089.M3c3Column) = val
+                If Not Object.Equals(Me(dt740_089.M3c3Column), val) Then Me(dt740_089.M3c3Column) = val
                 Return ret
             End Get
             Set(value As Int64)
@@ -505,7 +505,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.M3c3Column)
                 Dim ret As Int64 = GetFieldlong(val, dt740_089.M3c3Column.ColumnName, bolNegative)
-                Me(dt740_089.M3c3Column) = val
+                If Not Object.Equals(Me(dt740_089.M3c3Column), val) Then Me(dt740_089.M3c3Column) = val
                 Return ret
             End Get
         End Property
@@ -514,7 +514,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.M3c4Column)
                 Dim ret As String = GetFieldString(val, dt740_089.M3c4Column.ColumnName)
-                Me(dt740_089.M3c4Column) = val
+                If Not Object.Equals(Me(dt740_089.M3c4Column), val) Then Me(dt740_089.M3c4Column) = val
                 Return ret
             End Get
             Set(value As String)
@@ -528,7 +528,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.Sys_NumArcColumn)
                 Dim ret As String = GetFieldString(val, dt740_089.Sys_NumArcColumn.ColumnName)
-                Me(dt740_089.Sys_NumArcColumn) = val
+                If Not Object.Equals(Me(dt740_089.Sys_NumArcColumn), val) Then Me(dt740_089.Sys_NumArcColumn) = val
                 Return ret
             End Get
             Set(value As String)
@@ -542,7 +542,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.Sys_IdentityColumn)
                 Dim ret As Int32 = GetFieldInt(val, dt740_089.Sys_IdentityColumn.ColumnName)
-                Me(dt740_089.Sys_IdentityColumn) = val
+                If Not Object.Equals(Me(dt740_089.Sys_IdentityColumn), val) Then Me(dt740_089.Sys_IdentityColumn) = val
                 Return ret
             End Get
             Set(value As Int32)
@@ -556,7 +556,7 @@ Public Partial Class ds740_089
             Get
                 Dim val As Object = Me(dt740_089.Sys_NumDicColumn)
                 Dim ret As Int32 = GetFieldInt(val, dt740_089.Sys_NumDicColumn.ColumnName)
-                Me(dt740_089.Sys_NumDicColumn) = val
+                If Not Object.Equals(Me(dt740_089.Sys_NumDicColumn), val) Then Me(dt740_089.Sys_NumDicColumn) = val
                 Return ret
             End Get
             Set(value As Int32)

@@ -360,7 +360,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.FLAGColumn
                 Dim pFLAG As Object = Me(columnIndex)
                 FLAG = Me.GetFieldString(Of Object)(pFLAG, Me.dt740_090.FLAGColumn.ColumnName)
-                Me(columnIndex) = pFLAG
+                If Not Object.Equals(Me(columnIndex), pFLAG) Then Me(columnIndex) = pFLAG
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.FLAGColumn
@@ -375,7 +375,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.DatVarColumn
                 Dim pDatVar As Object = Me(columnIndex)
                 DatVar = Me.GetFieldString(Of Object)(pDatVar, Me.dt740_090.DatVarColumn.ColumnName)
-                Me(columnIndex) = pDatVar
+                If Not Object.Equals(Me(columnIndex), pDatVar) Then Me(columnIndex) = pDatVar
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.DatVarColumn
@@ -390,7 +390,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.OraVarColumn
                 Dim pOraVar As Object = Me(columnIndex)
                 OraVar = Me.GetFieldString(Of Object)(pOraVar, Me.dt740_090.OraVarColumn.ColumnName)
-                Me(columnIndex) = pOraVar
+                If Not Object.Equals(Me(columnIndex), pOraVar) Then Me(columnIndex) = pOraVar
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.OraVarColumn
@@ -405,7 +405,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.FlagEditColumn
                 Dim pFlagEdit As Object = Me(columnIndex)
                 FlagEdit = Me.GetFieldString(Of Object)(pFlagEdit, Me.dt740_090.FlagEditColumn.ColumnName)
-                Me(columnIndex) = pFlagEdit
+                If Not Object.Equals(Me(columnIndex), pFlagEdit) Then Me(columnIndex) = pFlagEdit
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.FlagEditColumn
@@ -420,7 +420,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiavePadreDicColumn
                 Dim pChiavePadreDic As Object = Me(columnIndex)
                 ChiavePadreDic = Me.GetFieldString(Of Object)(pChiavePadreDic, Me.dt740_090.ChiavePadreDicColumn.ColumnName)
-                Me(columnIndex) = pChiavePadreDic
+                If Not Object.Equals(Me(columnIndex), pChiavePadreDic) Then Me(columnIndex) = pChiavePadreDic
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiavePadreDicColumn
@@ -435,7 +435,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiavePadreCustomColumn
                 Dim pChiavePadreCustom As Object = Me(columnIndex)
                 ChiavePadreCustom = Me.GetFieldString(Of Object)(pChiavePadreCustom, Me.dt740_090.ChiavePadreCustomColumn.ColumnName)
-                Me(columnIndex) = pChiavePadreCustom
+                If Not Object.Equals(Me(columnIndex), pChiavePadreCustom) Then Me(columnIndex) = pChiavePadreCustom
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiavePadreCustomColumn
@@ -450,7 +450,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiaveCustomColumn
                 Dim pChiaveCustom As Object = Me(columnIndex)
                 ChiaveCustom = Me.GetFieldString(Of Object)(pChiaveCustom, Me.dt740_090.ChiaveCustomColumn.ColumnName)
-                Me(columnIndex) = pChiaveCustom
+                If Not Object.Equals(Me(columnIndex), pChiaveCustom) Then Me(columnIndex) = pChiaveCustom
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.ChiaveCustomColumn
@@ -465,7 +465,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81QuadroColumn
                 Dim pM81Quadro As Object = Me(columnIndex)
                 M81Quadro = Me.GetFieldString(Of Object)(pM81Quadro, Me.dt740_090.M81QuadroColumn.ColumnName)
-                Me(columnIndex) = pM81Quadro
+                If Not Object.Equals(Me(columnIndex), pM81Quadro) Then Me(columnIndex) = pM81Quadro
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81QuadroColumn
@@ -480,7 +480,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81RigoColumn
                 Dim pM81Rigo As Object = Me(columnIndex)
                 M81Rigo = Me.GetFieldShort(Of Object)(pM81Rigo, Me.dt740_090.M81RigoColumn.ColumnName)
-                Me(columnIndex) = pM81Rigo
+                If Not Object.Equals(Me(columnIndex), pM81Rigo) Then Me(columnIndex) = pM81Rigo
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81RigoColumn
@@ -495,7 +495,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81NumModColumn
                 Dim pM81NumMod As Object = Me(columnIndex)
                 M81NumMod = Me.GetFieldShort(Of Object)(pM81NumMod, Me.dt740_090.M81NumModColumn.ColumnName)
-                Me(columnIndex) = pM81NumMod
+                If Not Object.Equals(Me(columnIndex), pM81NumMod) Then Me(columnIndex) = pM81NumMod
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81NumModColumn
@@ -510,7 +510,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81RitOrdColumn
                 Dim pM81RitOrd As Object = Me(columnIndex)
                 M81RitOrd = Me.GetFieldlong(Of Object)(pM81RitOrd, Me.dt740_090.M81RitOrdColumn.ColumnName, false)
-                Me(columnIndex) = pM81RitOrd
+                If Not Object.Equals(Me(columnIndex), pM81RitOrd) Then Me(columnIndex) = pM81RitOrd
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81RitOrdColumn
@@ -525,7 +525,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81RitOrdColumn
                 Dim pM81RitOrd As Object = Me(columnIndex)
                 M81RitOrd = Me.GetFieldlong(Of Object)(pM81RitOrd, Me.dt740_090.M81RitOrdColumn.ColumnName, bolNegative)
-                Me(columnIndex) = pM81RitOrd
+                If Not Object.Equals(Me(columnIndex), pM81RitOrd) Then Me(columnIndex) = pM81RitOrd
             End Get
         End Property
         
@@ -534,7 +534,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81AltroColumn
                 Dim pM81Altro As Object = Me(columnIndex)
                 M81Altro = Me.GetFieldlong(Of Object)(pM81Altro, Me.dt740_090.M81AltroColumn.ColumnName, false)
-                Me(columnIndex) = pM81Altro
+                If Not Object.Equals(Me(columnIndex), pM81Altro) Then Me(columnIndex) = pM81Altro
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81AltroColumn
@@ -549,7 +549,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.M81AltroColumn
                 Dim pM81Altro As Object = Me(columnIndex)
                 M81Altro = Me.GetFieldlong(Of Object)(pM81Altro, Me.dt740_090.M81AltroColumn.ColumnName, bolNegative)
-                Me(columnIndex) = pM81Altro
+                If Not Object.Equals(Me(columnIndex), pM81Altro) Then Me(columnIndex) = pM81Altro
             End Get
         End Property
         
@@ -558,7 +558,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_NumArcColumn
                 Dim pSys_NumArc As Object = Me(columnIndex)
                 Sys_NumArc = Me.GetFieldString(Of Object)(pSys_NumArc, Me.dt740_090.Sys_NumArcColumn.ColumnName)
-                Me(columnIndex) = pSys_NumArc
+                If Not Object.Equals(Me(columnIndex), pSys_NumArc) Then Me(columnIndex) = pSys_NumArc
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_NumArcColumn
@@ -573,7 +573,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_IdentityColumn
                 Dim pSys_Identity As Object = Me(columnIndex)
                 Sys_Identity = Me.GetFieldInt(Of Object)(pSys_Identity, Me.dt740_090.Sys_IdentityColumn.ColumnName)
-                Me(columnIndex) = pSys_Identity
+                If Not Object.Equals(Me(columnIndex), pSys_Identity) Then Me(columnIndex) = pSys_Identity
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_IdentityColumn
@@ -588,7 +588,7 @@ Public Class ds740_090
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_NumDicColumn
                 Dim pSys_NumDic As Object = Me(columnIndex)
                 Sys_NumDic = Me.GetFieldInt(Of Object)(pSys_NumDic, Me.dt740_090.Sys_NumDicColumn.ColumnName)
-                Me(columnIndex) = pSys_NumDic
+                If Not Object.Equals(Me(columnIndex), pSys_NumDic) Then Me(columnIndex) = pSys_NumDic
             End Get
             Set
                 Dim columnIndex As Global.System.Data.DataColumn = Me.dt740_090.Sys_NumDicColumn

@@ -574,7 +574,7 @@ Imports System.Xml
                 ' those handlers.
                 Dim variable As Object = Me(dt740_091.FLAGColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.FLAGColumn.ColumnName)
-                Me(dt740_091.FLAGColumn) = variable
+                If Not Object.Equals(Me(dt740_091.FLAGColumn), variable) Then Me(dt740_091.FLAGColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -587,7 +587,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.DatVarColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.DatVarColumn.ColumnName)
-                Me(dt740_091.DatVarColumn) = variable
+                If Not Object.Equals(Me(dt740_091.DatVarColumn), variable) Then Me(dt740_091.DatVarColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -600,7 +600,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.OraVarColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.OraVarColumn.ColumnName)
-                Me(dt740_091.OraVarColumn) = variable
+                If Not Object.Equals(Me(dt740_091.OraVarColumn), variable) Then Me(dt740_091.OraVarColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -613,7 +613,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.FlagEditColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.FlagEditColumn.ColumnName)
-                Me(dt740_091.FlagEditColumn) = variable
+                If Not Object.Equals(Me(dt740_091.FlagEditColumn), variable) Then Me(dt740_091.FlagEditColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -626,7 +626,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ChiavePadreColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.ChiavePadreColumn.ColumnName)
-                Me(dt740_091.ChiavePadreColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ChiavePadreColumn), variable) Then Me(dt740_091.ChiavePadreColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -639,7 +639,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ChiaveCustomColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.ChiaveCustomColumn.ColumnName)
-                Me(dt740_091.ChiaveCustomColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ChiaveCustomColumn), variable) Then Me(dt740_091.ChiaveCustomColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -652,7 +652,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.Calc_LCColumn)
                 Dim result As Short = Me.GetFieldShort(variable, dt740_091.Calc_LCColumn.ColumnName)
-                Me(dt740_091.Calc_LCColumn) = variable
+                If Not Object.Equals(Me(dt740_091.Calc_LCColumn), variable) Then Me(dt740_091.Calc_LCColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Short)
@@ -675,7 +675,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ForzaQuadroColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.ForzaQuadroColumn.ColumnName)
-                Me(dt740_091.ForzaQuadroColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ForzaQuadroColumn), variable) Then Me(dt740_091.ForzaQuadroColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -688,7 +688,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TotImpCedSeccaColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TotImpCedSeccaColumn.ColumnName, False)
-                Me(dt740_091.TotImpCedSeccaColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TotImpCedSeccaColumn), variable) Then Me(dt740_091.TotImpCedSeccaColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -706,7 +706,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TotImpCedSeccaColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TotImpCedSeccaColumn.ColumnName, bolNegative)
-                Me(dt740_091.TotImpCedSeccaColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TotImpCedSeccaColumn), variable) Then Me(dt740_091.TotImpCedSeccaColumn) = variable
                 Return result
             End Get
         End Property
@@ -714,7 +714,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivColumn.ColumnName, False)
-                Me(dt740_091.ImpReddDivColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivColumn), variable) Then Me(dt740_091.ImpReddDivColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -727,7 +727,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivColumn.ColumnName, bolNegative)
-                Me(dt740_091.ImpReddDivColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivColumn), variable) Then Me(dt740_091.ImpReddDivColumn) = variable
                 Return result
             End Get
         End Property
@@ -735,7 +735,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TotImpComplColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TotImpComplColumn.ColumnName, False)
-                Me(dt740_091.TotImpComplColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TotImpComplColumn), variable) Then Me(dt740_091.TotImpComplColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -748,7 +748,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TotImpComplColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TotImpComplColumn.ColumnName, bolNegative)
-                Me(dt740_091.TotImpComplColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TotImpComplColumn), variable) Then Me(dt740_091.TotImpComplColumn) = variable
                 Return result
             End Get
         End Property
@@ -756,7 +756,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.RitenuteCUColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.RitenuteCUColumn.ColumnName, False)
-                Me(dt740_091.RitenuteCUColumn) = variable
+                If Not Object.Equals(Me(dt740_091.RitenuteCUColumn), variable) Then Me(dt740_091.RitenuteCUColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -769,7 +769,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.RitenuteCUColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.RitenuteCUColumn.ColumnName, bolNegative)
-                Me(dt740_091.RitenuteCUColumn) = variable
+                If Not Object.Equals(Me(dt740_091.RitenuteCUColumn), variable) Then Me(dt740_091.RitenuteCUColumn) = variable
                 Return result
             End Get
         End Property
@@ -777,7 +777,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.DifferenzaColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.DifferenzaColumn.ColumnName, False)
-                Me(dt740_091.DifferenzaColumn) = variable
+                If Not Object.Equals(Me(dt740_091.DifferenzaColumn), variable) Then Me(dt740_091.DifferenzaColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -790,7 +790,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.DifferenzaColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.DifferenzaColumn.ColumnName, bolNegative)
-                Me(dt740_091.DifferenzaColumn) = variable
+                If Not Object.Equals(Me(dt740_091.DifferenzaColumn), variable) Then Me(dt740_091.DifferenzaColumn) = variable
                 Return result
             End Get
         End Property
@@ -798,7 +798,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.EccDichPrecColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.EccDichPrecColumn.ColumnName, False)
-                Me(dt740_091.EccDichPrecColumn) = variable
+                If Not Object.Equals(Me(dt740_091.EccDichPrecColumn), variable) Then Me(dt740_091.EccDichPrecColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -811,7 +811,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.EccDichPrecColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.EccDichPrecColumn.ColumnName, bolNegative)
-                Me(dt740_091.EccDichPrecColumn) = variable
+                If Not Object.Equals(Me(dt740_091.EccDichPrecColumn), variable) Then Me(dt740_091.EccDichPrecColumn) = variable
                 Return result
             End Get
         End Property
@@ -819,7 +819,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.EccCompF24Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.EccCompF24Column.ColumnName, False)
-                Me(dt740_091.EccCompF24Column) = variable
+                If Not Object.Equals(Me(dt740_091.EccCompF24Column), variable) Then Me(dt740_091.EccCompF24Column) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -832,7 +832,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.EccCompF24Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.EccCompF24Column.ColumnName, bolNegative)
-                Me(dt740_091.EccCompF24Column) = variable
+                If Not Object.Equals(Me(dt740_091.EccCompF24Column), variable) Then Me(dt740_091.EccCompF24Column) = variable
                 Return result
             End Get
         End Property
@@ -840,7 +840,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccVerColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccVerColumn.ColumnName, False)
-                Me(dt740_091.AccVerColumn) = variable
+                If Not Object.Equals(Me(dt740_091.AccVerColumn), variable) Then Me(dt740_091.AccVerColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -853,7 +853,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccVerColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccVerColumn.ColumnName, bolNegative)
-                Me(dt740_091.AccVerColumn) = variable
+                If Not Object.Equals(Me(dt740_091.AccVerColumn), variable) Then Me(dt740_091.AccVerColumn) = variable
                 Return result
             End Get
         End Property
@@ -861,7 +861,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccSospColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccSospColumn.ColumnName, False)
-                Me(dt740_091.AccSospColumn) = variable
+                If Not Object.Equals(Me(dt740_091.AccSospColumn), variable) Then Me(dt740_091.AccSospColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -874,7 +874,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccSospColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccSospColumn.ColumnName, bolNegative)
-                Me(dt740_091.AccSospColumn) = variable
+                If Not Object.Equals(Me(dt740_091.AccSospColumn), variable) Then Me(dt740_091.AccSospColumn) = variable
                 Return result
             End Get
         End Property
@@ -882,7 +882,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TrattSostColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TrattSostColumn.ColumnName, False)
-                Me(dt740_091.TrattSostColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TrattSostColumn), variable) Then Me(dt740_091.TrattSostColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -895,7 +895,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.TrattSostColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.TrattSostColumn.ColumnName, bolNegative)
-                Me(dt740_091.TrattSostColumn) = variable
+                If Not Object.Equals(Me(dt740_091.TrattSostColumn), variable) Then Me(dt740_091.TrattSostColumn) = variable
                 Return result
             End Get
         End Property
@@ -903,7 +903,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.RimborsataColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.RimborsataColumn.ColumnName, False)
-                Me(dt740_091.RimborsataColumn) = variable
+                If Not Object.Equals(Me(dt740_091.RimborsataColumn), variable) Then Me(dt740_091.RimborsataColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -916,7 +916,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.RimborsataColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.RimborsataColumn.ColumnName, bolNegative)
-                Me(dt740_091.RimborsataColumn) = variable
+                If Not Object.Equals(Me(dt740_091.RimborsataColumn), variable) Then Me(dt740_091.RimborsataColumn) = variable
                 Return result
             End Get
         End Property
@@ -924,7 +924,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpDebColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpDebColumn.ColumnName, False)
-                Me(dt740_091.ImpDebColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpDebColumn), variable) Then Me(dt740_091.ImpDebColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -937,7 +937,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpDebColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpDebColumn.ColumnName, bolNegative)
-                Me(dt740_091.ImpDebColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpDebColumn), variable) Then Me(dt740_091.ImpDebColumn) = variable
                 Return result
             End Get
         End Property
@@ -945,7 +945,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpCreColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpCreColumn.ColumnName, False)
-                Me(dt740_091.ImpCreColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpCreColumn), variable) Then Me(dt740_091.ImpCreColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -958,7 +958,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpCreColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpCreColumn.ColumnName, bolNegative)
-                Me(dt740_091.ImpCreColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpCreColumn), variable) Then Me(dt740_091.ImpCreColumn) = variable
                 Return result
             End Get
         End Property
@@ -966,7 +966,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccVerF24Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccVerF24Column.ColumnName, False)
-                Me(dt740_091.AccVerF24Column) = variable
+                If Not Object.Equals(Me(dt740_091.AccVerF24Column), variable) Then Me(dt740_091.AccVerF24Column) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -979,7 +979,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.AccVerF24Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.AccVerF24Column.ColumnName, bolNegative)
-                Me(dt740_091.AccVerF24Column) = variable
+                If Not Object.Equals(Me(dt740_091.AccVerF24Column), variable) Then Me(dt740_091.AccVerF24Column) = variable
                 Return result
             End Get
         End Property
@@ -987,7 +987,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivDaRLColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivDaRLColumn.ColumnName, False)
-                Me(dt740_091.ImpReddDivDaRLColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivDaRLColumn), variable) Then Me(dt740_091.ImpReddDivDaRLColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -1000,7 +1000,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivDaRLColumn)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivDaRLColumn.ColumnName, bolNegative)
-                Me(dt740_091.ImpReddDivDaRLColumn) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivDaRLColumn), variable) Then Me(dt740_091.ImpReddDivDaRLColumn) = variable
                 Return result
             End Get
         End Property
@@ -1008,7 +1008,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivDaRLc7Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivDaRLc7Column.ColumnName, False)
-                Me(dt740_091.ImpReddDivDaRLc7Column) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivDaRLc7Column), variable) Then Me(dt740_091.ImpReddDivDaRLc7Column) = variable
                 Return result
             End Get
             Set(ByVal value As Long)
@@ -1021,7 +1021,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.ImpReddDivDaRLc7Column)
                 Dim result As Long = Me.GetFieldlong(variable, dt740_091.ImpReddDivDaRLc7Column.ColumnName, bolNegative)
-                Me(dt740_091.ImpReddDivDaRLc7Column) = variable
+                If Not Object.Equals(Me(dt740_091.ImpReddDivDaRLc7Column), variable) Then Me(dt740_091.ImpReddDivDaRLc7Column) = variable
                 Return result
             End Get
         End Property
@@ -1029,7 +1029,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.Sys_NumArcColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.Sys_NumArcColumn.ColumnName)
-                Me(dt740_091.Sys_NumArcColumn) = variable
+                If Not Object.Equals(Me(dt740_091.Sys_NumArcColumn), variable) Then Me(dt740_091.Sys_NumArcColumn) = variable
                 Return result
             End Get
             Set(ByVal value As String)
@@ -1042,7 +1042,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.Sys_IdentityColumn)
                 Dim result As Integer = Me.GetFieldInt(variable, dt740_091.Sys_IdentityColumn.ColumnName)
-                Me(dt740_091.Sys_IdentityColumn) = variable
+                If Not Object.Equals(Me(dt740_091.Sys_IdentityColumn), variable) Then Me(dt740_091.Sys_IdentityColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Integer)
@@ -1055,7 +1055,7 @@ Imports System.Xml
             Get
                 Dim variable As Object = Me(dt740_091.Sys_NumDicColumn)
                 Dim result As Integer = Me.GetFieldInt(variable, dt740_091.Sys_NumDicColumn.ColumnName)
-                Me(dt740_091.Sys_NumDicColumn) = variable
+                If Not Object.Equals(Me(dt740_091.Sys_NumDicColumn), variable) Then Me(dt740_091.Sys_NumDicColumn) = variable
                 Return result
             End Get
             Set(ByVal value As Integer)

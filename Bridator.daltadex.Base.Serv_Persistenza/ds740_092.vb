@@ -741,7 +741,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 ' ColumnChanging and ColumnChanged fire even on a plain read. Reading Me(col)
                 ' fails on a row in Deleted state, so none of these getters work on deleted rows.
                 ' Every accessor below follows the same read, convert and write-back steps.
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -759,7 +759,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DatVarColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.DatVarColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -775,7 +775,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.OraVarColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.OraVarColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -791,7 +791,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.FlagEditColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.FlagEditColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -807,7 +807,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ChiavePadreDicColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiavePadreDicColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -823,7 +823,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ChiavePadreCustomColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiavePadreCustomColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -839,7 +839,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ChiaveCustomColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.ChiaveCustomColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -859,7 +859,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.CalcoloColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.CalcoloColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -887,7 +887,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.CodZFUColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.CodZFUColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -903,7 +903,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.PerImpColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.PerImpColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -919,7 +919,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DipColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.DipColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -935,7 +935,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFUColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFUColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -955,7 +955,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFUColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFUColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -966,7 +966,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_RGColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RGColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -982,7 +982,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_RGColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RGColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -993,7 +993,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_RFColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RFColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1009,7 +1009,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_RFColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_RFColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1020,7 +1020,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.LimMaxAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.LimMaxAgevColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1036,7 +1036,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.LimMaxAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.LimMaxAgevColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1047,7 +1047,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.PercAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercAgevColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Decimal)
@@ -1063,7 +1063,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.PercAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercAgevColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1074,7 +1074,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruitoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruitoColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1090,7 +1090,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruitoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruitoColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1101,7 +1101,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RHColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1117,7 +1117,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RHColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1127,7 +1127,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RHProfColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHProfColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1143,7 +1143,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RHProfColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RHProfColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1154,7 +1154,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RGColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RGColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1170,7 +1170,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RGColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RGColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1181,7 +1181,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RFColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RFColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1197,7 +1197,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_RFColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_RFColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1208,7 +1208,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1224,7 +1224,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmAgevColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1235,7 +1235,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmUtAccColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmUtAccColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1251,7 +1251,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmUtAccColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmUtAccColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1262,7 +1262,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DifferenzaColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DifferenzaColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1278,7 +1278,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DifferenzaColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DifferenzaColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1289,7 +1289,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.FlagReddFruitoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.FlagReddFruitoColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -1305,7 +1305,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ProvenienzaColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.ProvenienzaColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -1329,7 +1329,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.CodFisColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.CodFisColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -1345,7 +1345,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.PercImprColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercImprColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Decimal)
@@ -1361,7 +1361,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.PercImprColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Decimal = GetFieldDec(currObj, dt740_092.PercImprColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1372,7 +1372,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddEseImprColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddEseImprColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1388,7 +1388,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddEseImprColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddEseImprColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1399,7 +1399,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_REColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_REColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1415,7 +1415,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddZFU_REColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddZFU_REColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1426,7 +1426,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_REColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_REColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1442,7 +1442,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ReddFruito_REColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.ReddFruito_REColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1453,7 +1453,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.CalcEccSaldoF24Column
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.CalcEccSaldoF24Column.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -1469,7 +1469,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.EccSaldoF24Column
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccSaldoF24Column.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1485,7 +1485,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.EccSaldoF24Column
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccSaldoF24Column.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1496,7 +1496,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmAgevolazioneColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevolazioneColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1512,7 +1512,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.AmmAgevolazioneColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.AmmAgevolazioneColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1523,7 +1523,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.EccVersSaldoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccVersSaldoColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1539,7 +1539,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.EccVersSaldoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.EccVersSaldoColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1550,7 +1550,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DiffSeguitoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffSeguitoColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1566,7 +1566,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DiffSeguitoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffSeguitoColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1577,7 +1577,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DiffDaVersareColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffDaVersareColumn.ColumnName, False)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int64)
@@ -1593,7 +1593,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.DiffDaVersareColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int64 = GetFieldlong(currObj, dt740_092.DiffDaVersareColumn.ColumnName, bolNegative)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
         End Property
@@ -1604,7 +1604,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.ProStatoColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int16 = GetFieldShort(currObj, dt740_092.ProStatoColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int16)
@@ -1620,7 +1620,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.Sys_NumArcColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.Sys_NumArcColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As String)
@@ -1640,7 +1640,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.Sys_IdentityColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int32 = GetFieldInt(currObj, dt740_092.Sys_IdentityColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int32)
@@ -1656,7 +1656,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.Sys_NumDicColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As Int32 = GetFieldInt(currObj, dt740_092.Sys_NumDicColumn.ColumnName)
-                Me(col) = currObj
+                If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)
             End Get
             Set(ByVal value As Int32)

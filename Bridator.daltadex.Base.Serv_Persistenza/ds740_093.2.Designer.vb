@@ -493,7 +493,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.FLAGColumn
                 Dim obj As Object = Me.Item(c)
                 FLAG = GetFieldString(obj, dt740_093.FLAGColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.FLAGColumn
@@ -508,7 +508,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.DatVarColumn
                 Dim obj As Object = Me.Item(c)
                 DatVar = GetFieldString(obj, dt740_093.DatVarColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.DatVarColumn
@@ -523,7 +523,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.OraVarColumn
                 Dim obj As Object = Me.Item(c)
                 OraVar = GetFieldString(obj, dt740_093.OraVarColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.OraVarColumn
@@ -538,7 +538,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.FlagEditColumn
                 Dim obj As Object = Me.Item(c)
                 FlagEdit = GetFieldString(obj, dt740_093.FlagEditColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.FlagEditColumn
@@ -553,7 +553,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ChiavePadreColumn
                 Dim obj As Object = Me.Item(c)
                 ChiavePadre = GetFieldString(obj, dt740_093.ChiavePadreColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ChiavePadreColumn
@@ -568,7 +568,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ChiaveCustomColumn
                 Dim obj As Object = Me.Item(c)
                 ChiaveCustom = GetFieldString(obj, dt740_093.ChiaveCustomColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ChiaveCustomColumn
@@ -583,7 +583,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ProvenienzaColumn
                 Dim obj As Object = Me.Item(c)
                 Provenienza = GetFieldShort(obj, dt740_093.ProvenienzaColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ProvenienzaColumn
@@ -598,7 +598,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ForzaQuadroColumn
                 Dim obj As Object = Me.Item(c)
                 ForzaQuadro = GetFieldString(obj, dt740_093.ForzaQuadroColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.ForzaQuadroColumn
@@ -613,7 +613,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.Calc_UColumn
                 Dim obj As Object = Me.Item(c)
                 Calc_U = GetFieldShort(obj, dt740_093.Calc_UColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 if  "0|1".Contains(Value.tostring()) = false  Then
@@ -632,7 +632,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.UtiCredResColumn
                 Dim obj As Object = Me.Item(c)
                 UtiCredRes = GetFieldShort(obj, dt740_093.UtiCredResColumn.ColumnName)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 if  "0|1|2|3".Contains(Value.tostring()) = false  Then
@@ -651,7 +651,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreResSezIColumn
                 Dim obj As Object = Me.Item(c)
                 CreResSezI = GetFieldlong(obj, dt740_093.CreResSezIColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreResSezIColumn
@@ -666,7 +666,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreResSezIColumn
                 Dim obj As Object = Me.Item(c)
                 CreResSezI = GetFieldlong(obj, dt740_093.CreResSezIColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -675,7 +675,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreRicSezIColumn
                 Dim obj As Object = Me.Item(c)
                 CreRicSezI = GetFieldlong(obj, dt740_093.CreRicSezIColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreRicSezIColumn
@@ -690,7 +690,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreRicSezIColumn
                 Dim obj As Object = Me.Item(c)
                 CreRicSezI = GetFieldlong(obj, dt740_093.CreRicSezIColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -699,7 +699,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreSpettPerColumn
                 Dim obj As Object = Me.Item(c)
                 CreSpettPer = GetFieldlong(obj, dt740_093.CreSpettPerColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreSpettPerColumn
@@ -714,7 +714,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.CreSpettPerColumn
                 Dim obj As Object = Me.Item(c)
                 CreSpettPer = GetFieldlong(obj, dt740_093.CreSpettPerColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -723,7 +723,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitenColumn
                 Dim obj As Object = Me.Item(c)
                 Riten = GetFieldlong(obj, dt740_093.RitenColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitenColumn
@@ -738,7 +738,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitenColumn
                 Dim obj As Object = Me.Item(c)
                 Riten = GetFieldlong(obj, dt740_093.RitenColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -747,7 +747,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitIVAColumn
                 Dim obj As Object = Me.Item(c)
                 RitIVA = GetFieldlong(obj, dt740_093.RitIVAColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitIVAColumn
@@ -762,7 +762,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.RitIVAColumn
                 Dim obj As Object = Me.Item(c)
                 RitIVA = GetFieldlong(obj, dt740_093.RitIVAColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -771,7 +771,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IVASaldoColumn
                 Dim obj As Object = Me.Item(c)
                 IVASaldo = GetFieldlong(obj, dt740_093.IVASaldoColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IVASaldoColumn
@@ -786,7 +786,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IVASaldoColumn
                 Dim obj As Object = Me.Item(c)
                 IVASaldo = GetFieldlong(obj, dt740_093.IVASaldoColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -795,7 +795,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAcconti17Column
                 Dim obj As Object = Me.Item(c)
                 IRESAcconti17 = GetFieldlong(obj, dt740_093.IRESAcconti17Column.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAcconti17Column
@@ -810,7 +810,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAcconti17Column
                 Dim obj As Object = Me.Item(c)
                 IRESAcconti17 = GetFieldlong(obj, dt740_093.IRESAcconti17Column.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -819,7 +819,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAccontiColumn
                 Dim obj As Object = Me.Item(c)
                 IRESAcconti = GetFieldlong(obj, dt740_093.IRESAccontiColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAccontiColumn
@@ -834,7 +834,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESAccontiColumn
                 Dim obj As Object = Me.Item(c)
                 IRESAcconti = GetFieldlong(obj, dt740_093.IRESAccontiColumn.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -843,7 +843,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESSaldo17Column
                 Dim obj As Object = Me.Item(c)
                 IRESSaldo17 = GetFieldlong(obj, dt740_093.IRESSaldo17Column.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESSaldo17Column
@@ -858,7 +858,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESSaldo17Column
                 Dim obj As Object = Me.Item(c)
                 IRESSaldo17 = GetFieldlong(obj, dt740_093.IRESSaldo17Column.ColumnName, bolNegative)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
         End Property
         
@@ -867,7 +867,7 @@ Partial Public Class ds740_093
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESSaldoColumn
                 Dim obj As Object = Me.Item(c)
                 IRESSaldo = GetFieldlong(obj, dt740_093.IRESSaldoColumn.ColumnName, False)
-                Me.Item(c) = obj
+                If Not Object.Equals(Me.Item(c), obj) Then Me.Item(c) = obj
             End Get
             Set
                 Dim c as Global.System.Data.DataColumn = Me.dt740_093.IRESSaldoColumn

@@ -426,7 +426,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.FLAGColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.FLAGColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -442,7 +442,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.DatVarColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.DatVarColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -458,7 +458,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.OraVarColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.OraVarColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -474,7 +474,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.FlagEditColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.FlagEditColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -490,7 +490,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ChiavePadreDicColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.ChiavePadreDicColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -506,7 +506,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ChiavePadreCustomColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.ChiavePadreCustomColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -522,7 +522,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ChiaveCustomColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.ChiaveCustomColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -538,7 +538,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ChiaveMovColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.ChiaveMovColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -554,7 +554,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.CalcoloColumn
                 Dim o As Object = Me(col)
                 Dim valore As Short = MyBase.GetFieldShort(o,dt740_096.CalcoloColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -570,7 +570,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.CodCredColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.CodCredColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -586,7 +586,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.NaturaCessioneColumn
                 Dim o As Object = Me(col)
                 Dim valore As Short = MyBase.GetFieldShort(o,dt740_096.NaturaCessioneColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -606,7 +606,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.AnnoRifColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.AnnoRifColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -622,7 +622,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.CodFisColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.CodFisColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -638,7 +638,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ImpRicevColumn
                 Dim o As Object = Me(col)
                 Dim valore As Long = MyBase.GetFieldlong(o,dt740_096.ImpRicevColumn.ColumnName,false)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -654,7 +654,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ImpRicevColumn
                 Dim o As Object = Me(col)
                 Dim valore As Long = MyBase.GetFieldlong(o,dt740_096.ImpRicevColumn.ColumnName,bolNegative)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
         End Property
@@ -664,7 +664,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ProvenienzaColumn
                 Dim o As Object = Me(col)
                 Dim valore As Short = MyBase.GetFieldShort(o,dt740_096.ProvenienzaColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -684,7 +684,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.ProStatoColumn
                 Dim o As Object = Me(col)
                 Dim valore As Short = MyBase.GetFieldShort(o,dt740_096.ProStatoColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -700,7 +700,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.Sys_NumArcColumn
                 Dim o As Object = Me(col)
                 Dim valore As String = MyBase.GetFieldString(o,dt740_096.Sys_NumArcColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -716,7 +716,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.Sys_IdentityColumn
                 Dim o As Object = Me(col)
                 Dim valore As Integer = MyBase.GetFieldInt(o,dt740_096.Sys_IdentityColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set
@@ -732,7 +732,7 @@ Public Class ds740_096
                 Dim col As Global.System.Data.DataColumn = dt740_096.Sys_NumDicColumn
                 Dim o As Object = Me(col)
                 Dim valore As Integer = MyBase.GetFieldInt(o,dt740_096.Sys_NumDicColumn.ColumnName)
-                Me(col) = o
+                If Not Object.Equals(Me(col), o) Then Me(col) = o
                 Return valore
             End Get
             Set

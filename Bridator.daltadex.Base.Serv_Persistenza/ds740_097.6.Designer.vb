@@ -11,7 +11,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA9IIIColumn)
                 CreA9III = Me.GetFieldDec(r, Me.dt740_097.CreA9IIIColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.CreA9IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA9IIIColumn), r) Then Me.Item(Me.dt740_097.CreA9IIIColumn) = r
             End Get
             Set(ByVal value As Decimal)
                 Dim r As Object = Me.Item(Me.dt740_097.CreA9IIIColumn)
@@ -24,7 +24,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA9IIIColumn)
                 CreA9III = Me.GetFieldDec(r, Me.dt740_097.CreA9IIIColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.CreA9IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA9IIIColumn), r) Then Me.Item(Me.dt740_097.CreA9IIIColumn) = r
             End Get
         End Property
         
@@ -32,7 +32,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IColumn)
                 CreA3I = Me.GetFieldDec(r, Me.dt740_097.CreA3IColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.CreA3IColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IColumn), r) Then Me.Item(Me.dt740_097.CreA3IColumn) = r
             End Get
             Set(ByVal value As Decimal)
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IColumn)
@@ -45,7 +45,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IColumn)
                 CreA3I = Me.GetFieldDec(r, Me.dt740_097.CreA3IColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.CreA3IColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IColumn), r) Then Me.Item(Me.dt740_097.CreA3IColumn) = r
             End Get
         End Property
         
@@ -53,7 +53,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIColumn)
                 CreA3II = Me.GetFieldDec(r, Me.dt740_097.CreA3IIColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.CreA3IIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IIColumn), r) Then Me.Item(Me.dt740_097.CreA3IIColumn) = r
             End Get
             Set(ByVal value As Decimal)
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIColumn)
@@ -66,7 +66,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIColumn)
                 CreA3II = Me.GetFieldDec(r, Me.dt740_097.CreA3IIColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.CreA3IIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IIColumn), r) Then Me.Item(Me.dt740_097.CreA3IIColumn) = r
             End Get
         End Property
         
@@ -74,7 +74,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIIColumn)
                 CreA3III = Me.GetFieldDec(r, Me.dt740_097.CreA3IIIColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.CreA3IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IIIColumn), r) Then Me.Item(Me.dt740_097.CreA3IIIColumn) = r
             End Get
             Set(ByVal value As Decimal)
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIIColumn)
@@ -87,7 +87,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CreA3IIIColumn)
                 CreA3III = Me.GetFieldDec(r, Me.dt740_097.CreA3IIIColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.CreA3IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CreA3IIIColumn), r) Then Me.Item(Me.dt740_097.CreA3IIIColumn) = r
             End Get
         End Property
         
@@ -95,7 +95,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoPersAltQuaColumn)
                 AnnoPersAltQua = Me.GetFieldString(r, Me.dt740_097.AnnoPersAltQuaColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoPersAltQuaColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoPersAltQuaColumn), r) Then Me.Item(Me.dt740_097.AnnoPersAltQuaColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoPersAltQuaColumn)
@@ -108,7 +108,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSosCosColumn)
                 AnnoSosCos = Me.GetFieldString(r, Me.dt740_097.AnnoSosCosColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoSosCosColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoSosCosColumn), r) Then Me.Item(Me.dt740_097.AnnoSosCosColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSosCosColumn)
@@ -121,7 +121,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_4Column)
                 TrasfF24_4 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_4Column.ColumnName, False)
-                Me.Item(Me.dt740_097.TrasfF24_4Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_4Column), r) Then Me.Item(Me.dt740_097.TrasfF24_4Column) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_4Column)
@@ -134,7 +134,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_4Column)
                 TrasfF24_4 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_4Column.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TrasfF24_4Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_4Column), r) Then Me.Item(Me.dt740_097.TrasfF24_4Column) = r
             End Get
         End Property
         
@@ -142,7 +142,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoPresIstColumn)
                 AnnoPresIst = Me.GetFieldString(r, Me.dt740_097.AnnoPresIstColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoPresIstColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoPresIstColumn), r) Then Me.Item(Me.dt740_097.AnnoPresIstColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoPresIstColumn)
@@ -155,7 +155,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoInvColumn)
                 AnnoInv = Me.GetFieldString(r, Me.dt740_097.AnnoInvColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoInvColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoInvColumn), r) Then Me.Item(Me.dt740_097.AnnoInvColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoInvColumn)
@@ -168,7 +168,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IColumn)
                 CalCreA9I = Me.GetFieldShort(r, Me.dt740_097.CalCreA9IColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA9IColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA9IColumn), r) Then Me.Item(Me.dt740_097.CalCreA9IColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IColumn)
@@ -181,7 +181,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IIColumn)
                 CalCreA9II = Me.GetFieldShort(r, Me.dt740_097.CalCreA9IIColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA9IIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA9IIColumn), r) Then Me.Item(Me.dt740_097.CalCreA9IIColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IIColumn)
@@ -194,7 +194,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IIIColumn)
                 CalCreA9III = Me.GetFieldShort(r, Me.dt740_097.CalCreA9IIIColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA9IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA9IIIColumn), r) Then Me.Item(Me.dt740_097.CalCreA9IIIColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA9IIIColumn)
@@ -207,7 +207,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IColumn)
                 CalCreA3I = Me.GetFieldShort(r, Me.dt740_097.CalCreA3IColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA3IColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA3IColumn), r) Then Me.Item(Me.dt740_097.CalCreA3IColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IColumn)
@@ -220,7 +220,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IIColumn)
                 CalCreA3II = Me.GetFieldShort(r, Me.dt740_097.CalCreA3IIColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA3IIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA3IIColumn), r) Then Me.Item(Me.dt740_097.CalCreA3IIColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IIColumn)
@@ -233,7 +233,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IIIColumn)
                 CalCreA3III = Me.GetFieldShort(r, Me.dt740_097.CalCreA3IIIColumn.ColumnName)
-                Me.Item(Me.dt740_097.CalCreA3IIIColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.CalCreA3IIIColumn), r) Then Me.Item(Me.dt740_097.CalCreA3IIIColumn) = r
             End Get
             Set(ByVal value As Short)
                 Dim r As Object = Me.Item(Me.dt740_097.CalCreA3IIIColumn)
@@ -246,7 +246,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCompC2Column)
                 AnnoCompC2 = Me.GetFieldString(r, Me.dt740_097.AnnoCompC2Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoCompC2Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoCompC2Column), r) Then Me.Item(Me.dt740_097.AnnoCompC2Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCompC2Column)
@@ -259,7 +259,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TotCreCorrA3Column)
                 TotCreCorrA3 = Me.GetFieldlong(r, Me.dt740_097.TotCreCorrA3Column.ColumnName, False)
-                Me.Item(Me.dt740_097.TotCreCorrA3Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TotCreCorrA3Column), r) Then Me.Item(Me.dt740_097.TotCreCorrA3Column) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TotCreCorrA3Column)
@@ -272,7 +272,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TotCreCorrA3Column)
                 TotCreCorrA3 = Me.GetFieldlong(r, Me.dt740_097.TotCreCorrA3Column.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TotCreCorrA3Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TotCreCorrA3Column), r) Then Me.Item(Me.dt740_097.TotCreCorrA3Column) = r
             End Get
         End Property
         
@@ -280,7 +280,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TotCrePrecColumn)
                 TotCrePrec = Me.GetFieldlong(r, Me.dt740_097.TotCrePrecColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.TotCrePrecColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TotCrePrecColumn), r) Then Me.Item(Me.dt740_097.TotCrePrecColumn) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TotCrePrecColumn)
@@ -293,7 +293,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TotCrePrecColumn)
                 TotCrePrec = Me.GetFieldlong(r, Me.dt740_097.TotCrePrecColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TotCrePrecColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TotCrePrecColumn), r) Then Me.Item(Me.dt740_097.TotCrePrecColumn) = r
             End Get
         End Property
         
@@ -301,7 +301,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_5Column)
                 TrasfF24_5 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_5Column.ColumnName, False)
-                Me.Item(Me.dt740_097.TrasfF24_5Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_5Column), r) Then Me.Item(Me.dt740_097.TrasfF24_5Column) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_5Column)
@@ -314,7 +314,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_5Column)
                 TrasfF24_5 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_5Column.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TrasfF24_5Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_5Column), r) Then Me.Item(Me.dt740_097.TrasfF24_5Column) = r
             End Get
         End Property
         
@@ -322,7 +322,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCColumn)
                 AnnoC = Me.GetFieldString(r, Me.dt740_097.AnnoCColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoCColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoCColumn), r) Then Me.Item(Me.dt740_097.AnnoCColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCColumn)
@@ -335,7 +335,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_6Column)
                 TrasfF24_6 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_6Column.ColumnName, False)
-                Me.Item(Me.dt740_097.TrasfF24_6Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_6Column), r) Then Me.Item(Me.dt740_097.TrasfF24_6Column) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_6Column)
@@ -348,7 +348,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_6Column)
                 TrasfF24_6 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_6Column.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TrasfF24_6Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_6Column), r) Then Me.Item(Me.dt740_097.TrasfF24_6Column) = r
             End Get
         End Property
         
@@ -356,7 +356,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.D150EuroColumn)
                 D150Euro = Me.GetFieldlong(r, Me.dt740_097.D150EuroColumn.ColumnName, False)
-                Me.Item(Me.dt740_097.D150EuroColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.D150EuroColumn), r) Then Me.Item(Me.dt740_097.D150EuroColumn) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.D150EuroColumn)
@@ -369,7 +369,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.D150EuroColumn)
                 D150Euro = Me.GetFieldlong(r, Me.dt740_097.D150EuroColumn.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.D150EuroColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.D150EuroColumn), r) Then Me.Item(Me.dt740_097.D150EuroColumn) = r
             End Get
         End Property
         
@@ -377,7 +377,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCosD1Column)
                 AnnoCosD1 = Me.GetFieldString(r, Me.dt740_097.AnnoCosD1Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoCosD1Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoCosD1Column), r) Then Me.Item(Me.dt740_097.AnnoCosD1Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoCosD1Column)
@@ -390,7 +390,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSpeC8Column)
                 AnnoSpeC8 = Me.GetFieldString(r, Me.dt740_097.AnnoSpeC8Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoSpeC8Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoSpeC8Column), r) Then Me.Item(Me.dt740_097.AnnoSpeC8Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSpeC8Column)
@@ -403,7 +403,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSosSpeColumn)
                 AnnoSosSpe = Me.GetFieldString(r, Me.dt740_097.AnnoSosSpeColumn.ColumnName)
-                Me.Item(Me.dt740_097.AnnoSosSpeColumn) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoSosSpeColumn), r) Then Me.Item(Me.dt740_097.AnnoSosSpeColumn) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoSosSpeColumn)
@@ -416,7 +416,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_7Column)
                 TrasfF24_7 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_7Column.ColumnName, False)
-                Me.Item(Me.dt740_097.TrasfF24_7Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_7Column), r) Then Me.Item(Me.dt740_097.TrasfF24_7Column) = r
             End Get
             Set(ByVal value As Long)
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_7Column)
@@ -429,7 +429,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.TrasfF24_7Column)
                 TrasfF24_7 = Me.GetFieldlong(r, Me.dt740_097.TrasfF24_7Column.ColumnName, bolNegative)
-                Me.Item(Me.dt740_097.TrasfF24_7Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.TrasfF24_7Column), r) Then Me.Item(Me.dt740_097.TrasfF24_7Column) = r
             End Get
         End Property
         
@@ -437,7 +437,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoInv62Column)
                 AnnoInv62 = Me.GetFieldString(r, Me.dt740_097.AnnoInv62Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoInv62Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoInv62Column), r) Then Me.Item(Me.dt740_097.AnnoInv62Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoInv62Column)
@@ -450,7 +450,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoRicCreImpE9Column)
                 AnnoRicCreImpE9 = Me.GetFieldString(r, Me.dt740_097.AnnoRicCreImpE9Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoRicCreImpE9Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoRicCreImpE9Column), r) Then Me.Item(Me.dt740_097.AnnoRicCreImpE9Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoRicCreImpE9Column)
@@ -463,7 +463,7 @@ Partial Public Class ds740_097
             Get
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoRifCreD8Column)
                 AnnoRifCreD8 = Me.GetFieldString(r, Me.dt740_097.AnnoRifCreD8Column.ColumnName)
-                Me.Item(Me.dt740_097.AnnoRifCreD8Column) = r
+                If Not Object.Equals(Me.Item(Me.dt740_097.AnnoRifCreD8Column), r) Then Me.Item(Me.dt740_097.AnnoRifCreD8Column) = r
             End Get
             Set(ByVal value As String)
                 Dim r As Object = Me.Item(Me.dt740_097.AnnoRifCreD8Column)

@@ -325,7 +325,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.FLAGColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.FLAGColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -341,7 +341,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.DatVarColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.DatVarColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -357,7 +357,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.OraVarColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.OraVarColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -373,7 +373,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.FlagEditColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.FlagEditColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -389,7 +389,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ChiavePadreDicColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.ChiavePadreDicColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -405,7 +405,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ChiavePadreCustomColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.ChiavePadreCustomColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -421,7 +421,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ChiaveCustomColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.ChiaveCustomColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -437,7 +437,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.CalcoloColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int16 = Me.GetFieldShort(value, dt740_102.CalcoloColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal Value As System.Int16)
@@ -457,7 +457,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.NRataColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int16 = Me.GetFieldShort(value, dt740_102.NRataColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal Value As System.Int16)
@@ -477,7 +477,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ImportoColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int64 = Me.GetFieldlong(value, dt740_102.ImportoColumn.ColumnName, False)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.Int64)
@@ -493,7 +493,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ImportoColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int64 = Me.GetFieldlong(value, dt740_102.ImportoColumn.ColumnName, bolNegative)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
     End Property
@@ -503,7 +503,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ImpRataColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int64 = Me.GetFieldlong(value, dt740_102.ImpRataColumn.ColumnName, False)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.Int64)
@@ -519,7 +519,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.ImpRataColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int64 = Me.GetFieldlong(value, dt740_102.ImpRataColumn.ColumnName, bolNegative)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
     End Property
@@ -529,7 +529,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.Sys_NumArcColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.String = Me.GetFieldString(value, dt740_102.Sys_NumArcColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.String)
@@ -545,7 +545,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.Sys_IdentityColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int32 = Me.GetFieldInt(value, dt740_102.Sys_IdentityColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.Int32)
@@ -561,7 +561,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As DataColumn = dt740_102.Sys_NumDicColumn
         Dim value As Object = Me.Item(dc)
         Dim retValue As System.Int32 = Me.GetFieldInt(value, dt740_102.Sys_NumDicColumn.ColumnName)
-        Me.Item(dc) = value
+        If Not Object.Equals(Me.Item(dc), value) Then Me.Item(dc) = value
         Return retValue
       End Get
       Set(ByVal value As System.Int32)

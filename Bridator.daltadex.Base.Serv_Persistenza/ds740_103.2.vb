@@ -24,7 +24,7 @@ Partial Public Class ds740_103
                 ' ColumnChanged events and is rejected like any other write on a read-only column.
                 ' Keep this line after the helper call: storing before it would drop any change
                 ' the helper made to obj.
-                Me.Item(dt740_103.FC5Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC5Column), obj) Then Me.Item(dt740_103.FC5Column) = obj
             End Get
         End Property
 
@@ -39,7 +39,7 @@ Partial Public Class ds740_103
                 ' If this default ever changes, keep the two forms in step, because callers may
                 ' use either one interchangeably.
                 FC6Diversi = GetFieldlong(obj, dt740_103.FC6DiversiColumn.ColumnName, False)
-                Me.Item(dt740_103.FC6DiversiColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6DiversiColumn), obj) Then Me.Item(dt740_103.FC6DiversiColumn) = obj
             End Get
             Set(Value As Long)
                 ' The setter also starts from the current cell value. SetField receives the old
@@ -62,7 +62,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC6DiversiColumn)
                 FC6Diversi = GetFieldlong(obj, dt740_103.FC6DiversiColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC6DiversiColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6DiversiColumn), obj) Then Me.Item(dt740_103.FC6DiversiColumn) = obj
             End Get
         End Property
 
@@ -74,7 +74,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC6c1Column)
                 FC6c1 = GetFieldlong(obj, dt740_103.FC6c1Column.ColumnName, False)
-                Me.Item(dt740_103.FC6c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6c1Column), obj) Then Me.Item(dt740_103.FC6c1Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC6c1Column)
@@ -87,7 +87,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC6c1Column)
                 FC6c1 = GetFieldlong(obj, dt740_103.FC6c1Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC6c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6c1Column), obj) Then Me.Item(dt740_103.FC6c1Column) = obj
             End Get
         End Property
 
@@ -95,7 +95,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC6c2Column)
                 FC6c2 = GetFieldlong(obj, dt740_103.FC6c2Column.ColumnName, False)
-                Me.Item(dt740_103.FC6c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6c2Column), obj) Then Me.Item(dt740_103.FC6c2Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC6c2Column)
@@ -108,7 +108,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC6c2Column)
                 FC6c2 = GetFieldlong(obj, dt740_103.FC6c2Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC6c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC6c2Column), obj) Then Me.Item(dt740_103.FC6c2Column) = obj
             End Get
         End Property
 
@@ -116,7 +116,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC7Column)
                 FC7 = GetFieldlong(obj, dt740_103.FC7Column.ColumnName, False)
-                Me.Item(dt740_103.FC7Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC7Column), obj) Then Me.Item(dt740_103.FC7Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC7Column)
@@ -129,7 +129,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC7Column)
                 FC7 = GetFieldlong(obj, dt740_103.FC7Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC7Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC7Column), obj) Then Me.Item(dt740_103.FC7Column) = obj
             End Get
         End Property
 
@@ -137,7 +137,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC8Column)
                 FC8 = GetFieldlong(obj, dt740_103.FC8Column.ColumnName, False)
-                Me.Item(dt740_103.FC8Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC8Column), obj) Then Me.Item(dt740_103.FC8Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC8Column)
@@ -150,7 +150,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC8Column)
                 FC8 = GetFieldlong(obj, dt740_103.FC8Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC8Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC8Column), obj) Then Me.Item(dt740_103.FC8Column) = obj
             End Get
         End Property
 
@@ -158,7 +158,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC9Column)
                 FC9 = GetFieldlong(obj, dt740_103.FC9Column.ColumnName, False)
-                Me.Item(dt740_103.FC9Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC9Column), obj) Then Me.Item(dt740_103.FC9Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC9Column)
@@ -171,7 +171,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC9Column)
                 FC9 = GetFieldlong(obj, dt740_103.FC9Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC9Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC9Column), obj) Then Me.Item(dt740_103.FC9Column) = obj
             End Get
         End Property
 
@@ -184,7 +184,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC10NegColumn)
                 FC10Neg = GetFieldlong(obj, dt740_103.FC10NegColumn.ColumnName, False)
-                Me.Item(dt740_103.FC10NegColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC10NegColumn), obj) Then Me.Item(dt740_103.FC10NegColumn) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC10NegColumn)
@@ -201,7 +201,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC10NegColumn)
                 FC10Neg = GetFieldlong(obj, dt740_103.FC10NegColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC10NegColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC10NegColumn), obj) Then Me.Item(dt740_103.FC10NegColumn) = obj
             End Get
         End Property
 
@@ -213,7 +213,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC10Column)
                 FC10 = GetFieldlong(obj, dt740_103.FC10Column.ColumnName, False)
-                Me.Item(dt740_103.FC10Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC10Column), obj) Then Me.Item(dt740_103.FC10Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC10Column)
@@ -226,7 +226,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC10Column)
                 FC10 = GetFieldlong(obj, dt740_103.FC10Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC10Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC10Column), obj) Then Me.Item(dt740_103.FC10Column) = obj
             End Get
         End Property
 
@@ -234,7 +234,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC11Column)
                 FC11 = GetFieldlong(obj, dt740_103.FC11Column.ColumnName, False)
-                Me.Item(dt740_103.FC11Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC11Column), obj) Then Me.Item(dt740_103.FC11Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC11Column)
@@ -247,7 +247,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC11Column)
                 FC11 = GetFieldlong(obj, dt740_103.FC11Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC11Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC11Column), obj) Then Me.Item(dt740_103.FC11Column) = obj
             End Get
         End Property
 
@@ -260,7 +260,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12AltriAmmColumn)
                 FC12AltriAmm = GetFieldlong(obj, dt740_103.FC12AltriAmmColumn.ColumnName, False)
-                Me.Item(dt740_103.FC12AltriAmmColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12AltriAmmColumn), obj) Then Me.Item(dt740_103.FC12AltriAmmColumn) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC12AltriAmmColumn)
@@ -273,7 +273,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12AltriAmmColumn)
                 FC12AltriAmm = GetFieldlong(obj, dt740_103.FC12AltriAmmColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC12AltriAmmColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12AltriAmmColumn), obj) Then Me.Item(dt740_103.FC12AltriAmmColumn) = obj
             End Get
         End Property
 
@@ -281,7 +281,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c1Column)
                 FC12c1 = GetFieldlong(obj, dt740_103.FC12c1Column.ColumnName, False)
-                Me.Item(dt740_103.FC12c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c1Column), obj) Then Me.Item(dt740_103.FC12c1Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC12c1Column)
@@ -294,7 +294,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c1Column)
                 FC12c1 = GetFieldlong(obj, dt740_103.FC12c1Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC12c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c1Column), obj) Then Me.Item(dt740_103.FC12c1Column) = obj
             End Get
         End Property
 
@@ -302,7 +302,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c2Column)
                 FC12c2 = GetFieldlong(obj, dt740_103.FC12c2Column.ColumnName, False)
-                Me.Item(dt740_103.FC12c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c2Column), obj) Then Me.Item(dt740_103.FC12c2Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC12c2Column)
@@ -315,7 +315,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c2Column)
                 FC12c2 = GetFieldlong(obj, dt740_103.FC12c2Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC12c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c2Column), obj) Then Me.Item(dt740_103.FC12c2Column) = obj
             End Get
         End Property
 
@@ -323,7 +323,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c3Column)
                 FC12c3 = GetFieldlong(obj, dt740_103.FC12c3Column.ColumnName, False)
-                Me.Item(dt740_103.FC12c3Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c3Column), obj) Then Me.Item(dt740_103.FC12c3Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC12c3Column)
@@ -336,7 +336,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC12c3Column)
                 FC12c3 = GetFieldlong(obj, dt740_103.FC12c3Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC12c3Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC12c3Column), obj) Then Me.Item(dt740_103.FC12c3Column) = obj
             End Get
         End Property
 
@@ -344,7 +344,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC13Column)
                 FC13 = GetFieldlong(obj, dt740_103.FC13Column.ColumnName, False)
-                Me.Item(dt740_103.FC13Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC13Column), obj) Then Me.Item(dt740_103.FC13Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC13Column)
@@ -357,7 +357,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC13Column)
                 FC13 = GetFieldlong(obj, dt740_103.FC13Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC13Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC13Column), obj) Then Me.Item(dt740_103.FC13Column) = obj
             End Get
         End Property
 
@@ -369,7 +369,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14AltreSvaColumn)
                 FC14AltreSva = GetFieldlong(obj, dt740_103.FC14AltreSvaColumn.ColumnName, False)
-                Me.Item(dt740_103.FC14AltreSvaColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14AltreSvaColumn), obj) Then Me.Item(dt740_103.FC14AltreSvaColumn) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC14AltreSvaColumn)
@@ -382,7 +382,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14AltreSvaColumn)
                 FC14AltreSva = GetFieldlong(obj, dt740_103.FC14AltreSvaColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC14AltreSvaColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14AltreSvaColumn), obj) Then Me.Item(dt740_103.FC14AltreSvaColumn) = obj
             End Get
         End Property
 
@@ -390,7 +390,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Art105Column)
                 FC14Art105 = GetFieldlong(obj, dt740_103.FC14Art105Column.ColumnName, False)
-                Me.Item(dt740_103.FC14Art105Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Art105Column), obj) Then Me.Item(dt740_103.FC14Art105Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC14Art105Column)
@@ -403,7 +403,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Art105Column)
                 FC14Art105 = GetFieldlong(obj, dt740_103.FC14Art105Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC14Art105Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Art105Column), obj) Then Me.Item(dt740_103.FC14Art105Column) = obj
             End Get
         End Property
 
@@ -411,7 +411,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Art106Column)
                 FC14Art106 = GetFieldlong(obj, dt740_103.FC14Art106Column.ColumnName, False)
-                Me.Item(dt740_103.FC14Art106Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Art106Column), obj) Then Me.Item(dt740_103.FC14Art106Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC14Art106Column)
@@ -424,7 +424,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Art106Column)
                 FC14Art106 = GetFieldlong(obj, dt740_103.FC14Art106Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC14Art106Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Art106Column), obj) Then Me.Item(dt740_103.FC14Art106Column) = obj
             End Get
         End Property
 
@@ -432,7 +432,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Column)
                 FC14 = GetFieldlong(obj, dt740_103.FC14Column.ColumnName, False)
-                Me.Item(dt740_103.FC14Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Column), obj) Then Me.Item(dt740_103.FC14Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC14Column)
@@ -445,7 +445,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC14Column)
                 FC14 = GetFieldlong(obj, dt740_103.FC14Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC14Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC14Column), obj) Then Me.Item(dt740_103.FC14Column) = obj
             End Get
         End Property
 
@@ -457,7 +457,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC15DiCuiColumn)
                 FC15DiCui = GetFieldlong(obj, dt740_103.FC15DiCuiColumn.ColumnName, False)
-                Me.Item(dt740_103.FC15DiCuiColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC15DiCuiColumn), obj) Then Me.Item(dt740_103.FC15DiCuiColumn) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC15DiCuiColumn)
@@ -470,7 +470,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC15DiCuiColumn)
                 FC15DiCui = GetFieldlong(obj, dt740_103.FC15DiCuiColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC15DiCuiColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC15DiCuiColumn), obj) Then Me.Item(dt740_103.FC15DiCuiColumn) = obj
             End Get
         End Property
 
@@ -478,7 +478,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC15Column)
                 FC15 = GetFieldlong(obj, dt740_103.FC15Column.ColumnName, False)
-                Me.Item(dt740_103.FC15Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC15Column), obj) Then Me.Item(dt740_103.FC15Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC15Column)
@@ -491,7 +491,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC15Column)
                 FC15 = GetFieldlong(obj, dt740_103.FC15Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC15Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC15Column), obj) Then Me.Item(dt740_103.FC15Column) = obj
             End Get
         End Property
 
@@ -503,7 +503,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16AltreSpColumn)
                 FC16AltreSp = GetFieldlong(obj, dt740_103.FC16AltreSpColumn.ColumnName, False)
-                Me.Item(dt740_103.FC16AltreSpColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16AltreSpColumn), obj) Then Me.Item(dt740_103.FC16AltreSpColumn) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC16AltreSpColumn)
@@ -516,7 +516,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16AltreSpColumn)
                 FC16AltreSp = GetFieldlong(obj, dt740_103.FC16AltreSpColumn.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC16AltreSpColumn) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16AltreSpColumn), obj) Then Me.Item(dt740_103.FC16AltreSpColumn) = obj
             End Get
         End Property
 
@@ -524,7 +524,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16c1Column)
                 FC16c1 = GetFieldlong(obj, dt740_103.FC16c1Column.ColumnName, False)
-                Me.Item(dt740_103.FC16c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16c1Column), obj) Then Me.Item(dt740_103.FC16c1Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC16c1Column)
@@ -537,7 +537,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16c1Column)
                 FC16c1 = GetFieldlong(obj, dt740_103.FC16c1Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC16c1Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16c1Column), obj) Then Me.Item(dt740_103.FC16c1Column) = obj
             End Get
         End Property
 
@@ -545,7 +545,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16c2Column)
                 FC16c2 = GetFieldlong(obj, dt740_103.FC16c2Column.ColumnName, False)
-                Me.Item(dt740_103.FC16c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16c2Column), obj) Then Me.Item(dt740_103.FC16c2Column) = obj
             End Get
             Set(Value As Long)
                 Dim obj As Object = Me.Item(dt740_103.FC16c2Column)
@@ -562,7 +562,7 @@ Partial Public Class ds740_103
             Get
                 Dim obj As Object = Me.Item(dt740_103.FC16c2Column)
                 FC16c2 = GetFieldlong(obj, dt740_103.FC16c2Column.ColumnName, bolNegative)
-                Me.Item(dt740_103.FC16c2Column) = obj
+                If Not Object.Equals(Me.Item(dt740_103.FC16c2Column), obj) Then Me.Item(dt740_103.FC16c2Column) = obj
             End Get
         End Property
 

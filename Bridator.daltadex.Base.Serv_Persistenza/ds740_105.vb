@@ -426,7 +426,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.FLAGColumn
                 Dim v As Object = (Me(dt740_105.FLAGColumn))
                 FLAG = MyBase.GetFieldString(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_105.FLAGColumn
@@ -441,7 +441,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.ChiavePadreColumn
                 Dim v As Object = (Me(dt740_105.ChiavePadreColumn))
                 ChiavePadre = MyBase.GetFieldString(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_105.ChiavePadreColumn
@@ -456,7 +456,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.ChiaveCustomColumn
                 Dim v As Object = (Me(dt740_105.ChiaveCustomColumn))
                 ChiaveCustom = MyBase.GetFieldString(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_105.ChiaveCustomColumn
@@ -471,7 +471,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.ChiaveMovColumn
                 Dim v As Object = (Me(dt740_105.ChiaveMovColumn))
                 ChiaveMov = MyBase.GetFieldString(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_105.ChiaveMovColumn
@@ -486,7 +486,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12AnnoColumn
                 Dim v As Object = (Me(dt740_105.CR12AnnoColumn))
                 CR12Anno = MyBase.GetFieldString(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As String)
                 Dim col As DataColumn = dt740_105.CR12AnnoColumn
@@ -501,7 +501,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12ReintColumn
                 Dim v As Object = (Me(dt740_105.CR12ReintColumn))
                 CR12Reint = MyBase.GetFieldShort(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As Int16)
                 Dim col As DataColumn = dt740_105.CR12ReintColumn
@@ -530,7 +530,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12SommaColumn
                 Dim v As Object = (Me(dt740_105.CR12SommaColumn))
                 CR12Somma = MyBase.GetFieldLong(v, col.ColumnName, bolNegative)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
         End Property
 
@@ -551,7 +551,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12ResPrecColumn
                 Dim v As Object = (Me(dt740_105.CR12ResPrecColumn))
                 CR12ResPrec = MyBase.GetFieldLong(v, col.ColumnName, bolNegative)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
         End Property
 
@@ -572,7 +572,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12CreditoColumn
                 Dim v As Object = (Me(dt740_105.CR12CreditoColumn))
                 CR12Credito = MyBase.GetFieldLong(v, col.ColumnName, bolNegative)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
         End Property
 
@@ -593,7 +593,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.CR12DiCuiF24Column
                 Dim v As Object = (Me(dt740_105.CR12DiCuiF24Column))
                 CR12DiCuiF24 = MyBase.GetFieldLong(v, col.ColumnName, bolNegative)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
         End Property
 
@@ -602,7 +602,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.Sys_IdentityColumn
                 Dim v As Object = (Me(dt740_105.Sys_IdentityColumn))
                 Sys_Identity = MyBase.GetFieldInt(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As Int32)
                 Dim col As DataColumn = dt740_105.Sys_IdentityColumn
@@ -617,7 +617,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.Sys_ProcessIdColumn
                 Dim v As Object = (Me(dt740_105.Sys_ProcessIdColumn))
                 Sys_ProcessId = MyBase.GetFieldInt(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As Int32)
                 Dim col As DataColumn = dt740_105.Sys_ProcessIdColumn
@@ -632,7 +632,7 @@ Public Class ds740_105
                 Dim col As DataColumn = dt740_105.Sys_UserNumberColumn
                 Dim v As Object = (Me(dt740_105.Sys_UserNumberColumn))
                 Sys_UserNumber = MyBase.GetFieldInt(v, col.ColumnName)
-                Me(col) = v
+                If Not Object.Equals(Me(col), v) Then Me(col) = v
             End Get
             Set(ByVal Value As Int32)
                 Dim col As DataColumn = dt740_105.Sys_UserNumberColumn

@@ -1252,7 +1252,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.FLAGColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 FLAG = Me.GetFieldString(tmpObject, dt740_110.FLAGColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.FLAGColumn
@@ -1268,7 +1268,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.DatVarColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 DatVar = Me.GetFieldString(tmpObject, dt740_110.DatVarColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.DatVarColumn
@@ -1284,7 +1284,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.OraVarColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 OraVar = Me.GetFieldString(tmpObject, dt740_110.OraVarColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.OraVarColumn
@@ -1300,7 +1300,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.FlagEditColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 FlagEdit = Me.GetFieldString(tmpObject, dt740_110.FlagEditColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.FlagEditColumn
@@ -1316,7 +1316,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.ChiavePadreColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 ChiavePadre = Me.GetFieldString(tmpObject, dt740_110.ChiavePadreColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.ChiavePadreColumn
@@ -1332,7 +1332,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.ChiaveCustomColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 ChiaveCustom = Me.GetFieldString(tmpObject, dt740_110.ChiaveCustomColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.ChiaveCustomColumn
@@ -1348,7 +1348,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.ForzaColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 Forza = Me.GetFieldString(tmpObject, dt740_110.ForzaColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.ForzaColumn
@@ -1364,7 +1364,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.Calc_DColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 Calc_D = Me.GetFieldShort(tmpObject, dt740_110.Calc_DColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As Short)
                 If "0|1".Contains(Value.ToString()) = False Then
@@ -1384,7 +1384,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.NumModColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 NumMod = Me.GetFieldShort(tmpObject, dt740_110.NumModColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As Short)
                 Dim tmpCol As DataColumn = dt740_110.NumModColumn
@@ -1400,7 +1400,7 @@ Partial Public Class ds740_110
                 Dim tmpCol As DataColumn = dt740_110.BarFamColumn
                 Dim tmpObject As Object = Me(tmpCol)
                 BarFam = Me.GetFieldString(tmpObject, dt740_110.BarFamColumn.ColumnName)
-                Me(tmpCol) = tmpObject
+                If Not Object.Equals(Me(tmpCol), tmpObject) Then Me(tmpCol) = tmpObject
             End Get
             Set(ByVal Value As String)
                 Dim tmpCol As DataColumn = dt740_110.BarFamColumn

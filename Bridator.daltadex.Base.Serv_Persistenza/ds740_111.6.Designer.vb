@@ -11,7 +11,7 @@ Partial Public Class ds740_111
             Get
                 Dim dummy As Object = Me(Me.dt740_111.N6_RecAgeZESColumn)
                 Dim result As Long = MyBase.GetFieldlong(dummy, Me.dt740_111.N6_RecAgeZESColumn.ColumnName, False)
-                Me(Me.dt740_111.N6_RecAgeZESColumn) = dummy
+                If Not Object.Equals(Me(Me.dt740_111.N6_RecAgeZESColumn), dummy) Then Me(Me.dt740_111.N6_RecAgeZESColumn) = dummy
                 Return result
             End Get
             
@@ -26,7 +26,7 @@ Partial Public Class ds740_111
             Get
                 Dim dummy As Object = Me(Me.dt740_111.N6_RecAgeZESColumn)
                 Dim result As Long = MyBase.GetFieldlong(dummy, Me.dt740_111.N6_RecAgeZESColumn.ColumnName, bolNegative)
-                Me(Me.dt740_111.N6_RecAgeZESColumn) = dummy
+                If Not Object.Equals(Me(Me.dt740_111.N6_RecAgeZESColumn), dummy) Then Me(Me.dt740_111.N6_RecAgeZESColumn) = dummy
                 Return result
             End Get
         End Property
@@ -35,7 +35,7 @@ Partial Public Class ds740_111
             Get
                 Dim dummy As Object = Me(Me.dt740_111.Sys_NumArcColumn)
                 Dim result As String = MyBase.GetFieldString(dummy, Me.dt740_111.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_111.Sys_NumArcColumn) = dummy
+                If Not Object.Equals(Me(Me.dt740_111.Sys_NumArcColumn), dummy) Then Me(Me.dt740_111.Sys_NumArcColumn) = dummy
                 Return result
             End Get
             
@@ -50,7 +50,7 @@ Partial Public Class ds740_111
             Get
                 Dim dummy As Object = Me(Me.dt740_111.Sys_IdentityColumn)
                 Dim result As Integer = MyBase.GetFieldInt(dummy, Me.dt740_111.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_111.Sys_IdentityColumn) = dummy
+                If Not Object.Equals(Me(Me.dt740_111.Sys_IdentityColumn), dummy) Then Me(Me.dt740_111.Sys_IdentityColumn) = dummy
                 Return result
             End Get
             
@@ -65,7 +65,7 @@ Partial Public Class ds740_111
             Get
                 Dim dummy As Object = Me(Me.dt740_111.Sys_NumDicColumn)
                 Dim result As Integer = MyBase.GetFieldInt(dummy, Me.dt740_111.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_111.Sys_NumDicColumn) = dummy
+                If Not Object.Equals(Me(Me.dt740_111.Sys_NumDicColumn), dummy) Then Me(Me.dt740_111.Sys_NumDicColumn) = dummy
                 Return result
             End Get
             

@@ -535,7 +535,7 @@ Public Class ds740_115
         ' also assigns it. This raises the column change events and can move an Unchanged row to
         ' Modified. The same pattern repeats in every getter below.
         Dim res As String = MyBase.GetFieldString(val, dt740_115.FLAGColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -554,7 +554,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.DatVarColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.DatVarColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -571,7 +571,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.OraVarColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.OraVarColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -588,7 +588,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.FlagEditColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.FlagEditColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -605,7 +605,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.ChiavePadreColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.ChiavePadreColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -622,7 +622,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.ChiaveCustomColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.ChiaveCustomColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -639,7 +639,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.ChiaveMovColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.ChiaveMovColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -659,7 +659,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.NumOrdineColumn          
         Dim val As Object = Me(col)
         Dim res As Int16 = MyBase.GetFieldShort(val, dt740_115.NumOrdineColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -676,7 +676,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.ModNumeroColumn          
         Dim val As Object = Me(col)
         Dim res As Int16 = MyBase.GetFieldShort(val, dt740_115.ModNumeroColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -693,7 +693,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.DataEstrColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.DataEstrColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -710,7 +710,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.SerieColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.SerieColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -727,7 +727,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.NumEstrColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.NumEstrColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -744,7 +744,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.SottNumColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.SottNumColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -761,7 +761,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.CodComUffRegColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.CodComUffRegColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -778,7 +778,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.CodIdContrColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.CodIdContrColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -795,7 +795,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.Barr30GGColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.Barr30GGColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -812,7 +812,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.AnnoPresEstrColumn          
         Dim val As Object = Me(col)
         Dim res As String = MyBase.GetFieldString(val, dt740_115.AnnoPresEstrColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -829,7 +829,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.Sys_IdentityColumn          
         Dim val As Object = Me(col)
         Dim res As Int32 = MyBase.GetFieldInt(val, dt740_115.Sys_IdentityColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -847,7 +847,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.Sys_ProcessIdColumn          
         Dim val As Object = Me(col)
         Dim res As Int32 = MyBase.GetFieldInt(val, dt740_115.Sys_ProcessIdColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 
@@ -864,7 +864,7 @@ Public Class ds740_115
         Dim col As DataColumn = dt740_115.Sys_UserNumberColumn          
         Dim val As Object = Me(col)
         Dim res As Int32 = MyBase.GetFieldInt(val, dt740_115.Sys_UserNumberColumn.ColumnName)
-        Me(col) = val        
+        If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res
       End Get
 

@@ -9,7 +9,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContIncrColumn)
                 S553ContIncr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553ContIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContIncrColumn), oReturn) Then Me(dt740_119.S553ContIncrColumn) = oReturn
             End Get
         End Property
         
@@ -18,7 +18,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContDecrColumn)
                 S553ContDecr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553ContDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContDecrColumn), oReturn) Then Me(dt740_119.S553ContDecrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553ContDecrColumn), value, dt740_119.S553ContDecrColumn.ColumnName)
@@ -30,7 +30,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContDecrColumn)
                 S553ContDecr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553ContDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContDecrColumn), oReturn) Then Me(dt740_119.S553ContDecrColumn) = oReturn
             End Get
         End Property
         
@@ -39,7 +39,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContValFinColumn)
                 S553ContValFin = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553ContValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContValFinColumn), oReturn) Then Me(dt740_119.S553ContValFinColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553ContValFinColumn), value, dt740_119.S553ContValFinColumn.ColumnName)
@@ -51,7 +51,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContValFinColumn)
                 S553ContValFin = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553ContValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContValFinColumn), oReturn) Then Me(dt740_119.S553ContValFinColumn) = oReturn
             End Get
         End Property
         
@@ -60,7 +60,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContValRealizzoColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContValRealizzoColumn)
                 S553ContValRealizzo = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553ContValRealizzoColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContValRealizzoColumn), oReturn) Then Me(dt740_119.S553ContValRealizzoColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553ContValRealizzoColumn), value, dt740_119.S553ContValRealizzoColumn.ColumnName)
@@ -72,7 +72,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553ContValRealizzoColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553ContValRealizzoColumn)
                 S553ContValRealizzo = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553ContValRealizzoColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553ContValRealizzoColumn), oReturn) Then Me(dt740_119.S553ContValRealizzoColumn) = oReturn
             End Get
         End Property
         
@@ -81,7 +81,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscValIniColumn)
                 S553FiscValIni = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553FiscValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscValIniColumn), oReturn) Then Me(dt740_119.S553FiscValIniColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553FiscValIniColumn), value, dt740_119.S553FiscValIniColumn.ColumnName)
@@ -93,7 +93,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscValIniColumn)
                 S553FiscValIni = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553FiscValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscValIniColumn), oReturn) Then Me(dt740_119.S553FiscValIniColumn) = oReturn
             End Get
         End Property
         
@@ -102,7 +102,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscIncrColumn)
                 S553FiscIncr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553FiscIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscIncrColumn), oReturn) Then Me(dt740_119.S553FiscIncrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553FiscIncrColumn), value, dt740_119.S553FiscIncrColumn.ColumnName)
@@ -114,7 +114,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscIncrColumn)
                 S553FiscIncr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553FiscIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscIncrColumn), oReturn) Then Me(dt740_119.S553FiscIncrColumn) = oReturn
             End Get
         End Property
         
@@ -123,7 +123,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscDecrColumn)
                 S553FiscDecr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553FiscDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscDecrColumn), oReturn) Then Me(dt740_119.S553FiscDecrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553FiscDecrColumn), value, dt740_119.S553FiscDecrColumn.ColumnName)
@@ -135,7 +135,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscDecrColumn)
                 S553FiscDecr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553FiscDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscDecrColumn), oReturn) Then Me(dt740_119.S553FiscDecrColumn) = oReturn
             End Get
         End Property
         
@@ -144,7 +144,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscValFinColumn)
                 S553FiscValFin = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S553FiscValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscValFinColumn), oReturn) Then Me(dt740_119.S553FiscValFinColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S553FiscValFinColumn), value, dt740_119.S553FiscValFinColumn.ColumnName)
@@ -156,7 +156,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S553FiscValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S553FiscValFinColumn)
                 S553FiscValFin = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S553FiscValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S553FiscValFinColumn), oReturn) Then Me(dt740_119.S553FiscValFinColumn) = oReturn
             End Get
         End Property
         
@@ -165,7 +165,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554TipoBeniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554TipoBeniColumn)
                 S554TipoBeni = GetFieldString(oReturn, columnName)
-                Me(dt740_119.S554TipoBeniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554TipoBeniColumn), oReturn) Then Me(dt740_119.S554TipoBeniColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of String)(Me(dt740_119.S554TipoBeniColumn), value, dt740_119.S554TipoBeniColumn.ColumnName)
@@ -177,7 +177,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554CausaColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554CausaColumn)
                 S554Causa = GetFieldString(oReturn, columnName)
-                Me(dt740_119.S554CausaColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554CausaColumn), oReturn) Then Me(dt740_119.S554CausaColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of String)(Me(dt740_119.S554CausaColumn), value, dt740_119.S554CausaColumn.ColumnName)
@@ -189,7 +189,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ValPrecColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ValPrecColumn)
                 S554ValPrec = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ValPrecColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ValPrecColumn), oReturn) Then Me(dt740_119.S554ValPrecColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ValPrecColumn), value, dt740_119.S554ValPrecColumn.ColumnName)
@@ -201,7 +201,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ValPrecColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ValPrecColumn)
                 S554ValPrec = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ValPrecColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ValPrecColumn), oReturn) Then Me(dt740_119.S554ValPrecColumn) = oReturn
             End Get
         End Property
         
@@ -210,7 +210,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValIniColumn)
                 S554ContValIni = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ContValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValIniColumn), oReturn) Then Me(dt740_119.S554ContValIniColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ContValIniColumn), value, dt740_119.S554ContValIniColumn.ColumnName)
@@ -222,7 +222,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValIniColumn)
                 S554ContValIni = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ContValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValIniColumn), oReturn) Then Me(dt740_119.S554ContValIniColumn) = oReturn
             End Get
         End Property
         
@@ -231,7 +231,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContIncrColumn)
                 S554ContIncr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ContIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContIncrColumn), oReturn) Then Me(dt740_119.S554ContIncrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ContIncrColumn), value, dt740_119.S554ContIncrColumn.ColumnName)
@@ -243,7 +243,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContIncrColumn)
                 S554ContIncr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ContIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContIncrColumn), oReturn) Then Me(dt740_119.S554ContIncrColumn) = oReturn
             End Get
         End Property
         
@@ -252,7 +252,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContDecrColumn)
                 S554ContDecr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ContDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContDecrColumn), oReturn) Then Me(dt740_119.S554ContDecrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ContDecrColumn), value, dt740_119.S554ContDecrColumn.ColumnName)
@@ -264,7 +264,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContDecrColumn)
                 S554ContDecr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ContDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContDecrColumn), oReturn) Then Me(dt740_119.S554ContDecrColumn) = oReturn
             End Get
         End Property
         
@@ -273,7 +273,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValFinColumn)
                 S554ContValFin = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ContValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValFinColumn), oReturn) Then Me(dt740_119.S554ContValFinColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ContValFinColumn), value, dt740_119.S554ContValFinColumn.ColumnName)
@@ -285,7 +285,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValFinColumn)
                 S554ContValFin = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ContValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValFinColumn), oReturn) Then Me(dt740_119.S554ContValFinColumn) = oReturn
             End Get
         End Property
         
@@ -294,7 +294,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValRealizzoColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValRealizzoColumn)
                 S554ContValRealizzo = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554ContValRealizzoColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValRealizzoColumn), oReturn) Then Me(dt740_119.S554ContValRealizzoColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554ContValRealizzoColumn), value, dt740_119.S554ContValRealizzoColumn.ColumnName)
@@ -306,7 +306,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554ContValRealizzoColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554ContValRealizzoColumn)
                 S554ContValRealizzo = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554ContValRealizzoColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554ContValRealizzoColumn), oReturn) Then Me(dt740_119.S554ContValRealizzoColumn) = oReturn
             End Get
         End Property
         
@@ -315,7 +315,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscValIniColumn)
                 S554FiscValIni = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554FiscValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscValIniColumn), oReturn) Then Me(dt740_119.S554FiscValIniColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554FiscValIniColumn), value, dt740_119.S554FiscValIniColumn.ColumnName)
@@ -327,7 +327,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscValIniColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscValIniColumn)
                 S554FiscValIni = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554FiscValIniColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscValIniColumn), oReturn) Then Me(dt740_119.S554FiscValIniColumn) = oReturn
             End Get
         End Property
         
@@ -336,7 +336,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscIncrColumn)
                 S554FiscIncr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554FiscIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscIncrColumn), oReturn) Then Me(dt740_119.S554FiscIncrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554FiscIncrColumn), value, dt740_119.S554FiscIncrColumn.ColumnName)
@@ -348,7 +348,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscIncrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscIncrColumn)
                 S554FiscIncr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554FiscIncrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscIncrColumn), oReturn) Then Me(dt740_119.S554FiscIncrColumn) = oReturn
             End Get
         End Property
         
@@ -357,7 +357,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscDecrColumn)
                 S554FiscDecr = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554FiscDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscDecrColumn), oReturn) Then Me(dt740_119.S554FiscDecrColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554FiscDecrColumn), value, dt740_119.S554FiscDecrColumn.ColumnName)
@@ -369,7 +369,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscDecrColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscDecrColumn)
                 S554FiscDecr = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554FiscDecrColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscDecrColumn), oReturn) Then Me(dt740_119.S554FiscDecrColumn) = oReturn
             End Get
         End Property
         
@@ -378,7 +378,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscValFinColumn)
                 S554FiscValFin = GetFieldlong(oReturn, columnName, False)
-                Me(dt740_119.S554FiscValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscValFinColumn), oReturn) Then Me(dt740_119.S554FiscValFinColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Long)(Me(dt740_119.S554FiscValFinColumn), value, dt740_119.S554FiscValFinColumn.ColumnName)
@@ -390,7 +390,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.S554FiscValFinColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.S554FiscValFinColumn)
                 S554FiscValFin = GetFieldlong(oReturn, columnName, bolNegative)
-                Me(dt740_119.S554FiscValFinColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.S554FiscValFinColumn), oReturn) Then Me(dt740_119.S554FiscValFinColumn) = oReturn
             End Get
         End Property
         
@@ -399,7 +399,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.Sys_IdentityColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.Sys_IdentityColumn)
                 Sys_Identity = GetFieldInt(oReturn, columnName)
-                Me(dt740_119.Sys_IdentityColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.Sys_IdentityColumn), oReturn) Then Me(dt740_119.Sys_IdentityColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Integer)(Me(dt740_119.Sys_IdentityColumn), value, dt740_119.Sys_IdentityColumn.ColumnName)
@@ -411,7 +411,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.Sys_ProcessIdColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.Sys_ProcessIdColumn)
                 Sys_ProcessId = GetFieldInt(oReturn, columnName)
-                Me(dt740_119.Sys_ProcessIdColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.Sys_ProcessIdColumn), oReturn) Then Me(dt740_119.Sys_ProcessIdColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Integer)(Me(dt740_119.Sys_ProcessIdColumn), value, dt740_119.Sys_ProcessIdColumn.ColumnName)
@@ -423,7 +423,7 @@ Partial Public Class ds740_119
                 Dim columnName As String = dt740_119.Sys_UserNumberColumn.ColumnName
                 Dim oReturn As Object = Me(dt740_119.Sys_UserNumberColumn)
                 Sys_UserNumber = GetFieldInt(oReturn, columnName)
-                Me(dt740_119.Sys_UserNumberColumn) = oReturn
+                If Not Object.Equals(Me(dt740_119.Sys_UserNumberColumn), oReturn) Then Me(dt740_119.Sys_UserNumberColumn) = oReturn
             End Get
             Set
                 Me.SetField(Of Integer)(Me(dt740_119.Sys_UserNumberColumn), value, dt740_119.Sys_UserNumberColumn.ColumnName)

@@ -433,7 +433,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.FLAGColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.FLAGColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -449,7 +449,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.ChiavePadreColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.ChiavePadreColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -465,7 +465,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.ChiaveCustomColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.ChiaveCustomColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -481,7 +481,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.ChiaveMovColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.ChiaveMovColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -497,7 +497,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.ParentColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.ParentColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -513,7 +513,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.CognomeColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.CognomeColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -529,7 +529,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.NomeColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.NomeColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -545,7 +545,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.DetrazDColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Decimal = MyBase.GetFieldDec(objVal, dt740_143.DetrazDColumn.ColumnName, False)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Decimal)
@@ -560,7 +560,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.DetrazDColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Decimal = MyBase.GetFieldDec(objVal, dt740_143.DetrazDColumn.ColumnName, bolNegative)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
         End Property
@@ -570,7 +570,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.FlagDetrColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.FlagDetrColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -586,7 +586,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.DetrazCColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Decimal = MyBase.GetFieldDec(objVal, dt740_143.DetrazCColumn.ColumnName, False)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Decimal)
@@ -601,7 +601,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.DetrazCColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Decimal = MyBase.GetFieldDec(objVal, dt740_143.DetrazCColumn.ColumnName, bolNegative)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
         End Property
@@ -611,7 +611,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.DatNasColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.DatNasColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -627,7 +627,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.NumMesManColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int16 = MyBase.GetFieldShort(objVal, dt740_143.NumMesManColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int16)
@@ -643,7 +643,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.NumMesColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int16 = MyBase.GetFieldShort(objVal, dt740_143.NumMesColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int16)
@@ -659,7 +659,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.CodFisColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.CodFisColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -675,7 +675,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.CodComColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.CodComColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -691,7 +691,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.SessoColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.SessoColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -707,7 +707,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.AffidamentoColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.AffidamentoColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -723,7 +723,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.AffidoPreColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As String = MyBase.GetFieldString(objVal, dt740_143.AffidoPreColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As String)
@@ -739,7 +739,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.NumMesManMarMaxColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int16 = MyBase.GetFieldShort(objVal, dt740_143.NumMesManMarMaxColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int16)
@@ -755,7 +755,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.NumMesMarMaxColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int16 = MyBase.GetFieldShort(objVal, dt740_143.NumMesMarMaxColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int16)
@@ -771,7 +771,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.Sys_IdentityColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int32 = MyBase.GetFieldInt(objVal, dt740_143.Sys_IdentityColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int32)
@@ -787,7 +787,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.Sys_ProcessIdColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int32 = MyBase.GetFieldInt(objVal, dt740_143.Sys_ProcessIdColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int32)
@@ -803,7 +803,7 @@ Inherits DataSetBase
                 Dim col As DataColumn = dt740_143.Sys_UserNumberColumn
                 Dim objVal As Object = (Me(col))
                 Dim value As Int32 = MyBase.GetFieldInt(objVal, dt740_143.Sys_UserNumberColumn.ColumnName)
-                Me(col) = objVal
+                If Not Object.Equals(Me(col), objVal) Then Me(col) = objVal
                 Return value
             End Get
             Set(ByVal Value As Int32)

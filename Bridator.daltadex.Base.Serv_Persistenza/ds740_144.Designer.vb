@@ -405,7 +405,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.FLAGColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.FLAGColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -421,7 +421,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.DatVarColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.DatVarColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -437,7 +437,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.OraVarColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.OraVarColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -453,7 +453,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.FlagEditColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.FlagEditColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -469,7 +469,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.ChiavePadreDicColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.ChiavePadreDicColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -485,7 +485,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.ChiavePadreCustomColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.ChiavePadreCustomColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -501,7 +501,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.ChiaveCustomColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.ChiaveCustomColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -517,7 +517,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.Calc_MColumn
                 Dim obj As Object = Me(c)
                 Dim ris As Short = MyBase.GetFieldShort(obj, Me.dt740_144.Calc_MColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -537,7 +537,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c1Column
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.M31c1Column.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -557,7 +557,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c2Column
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.M31c2Column.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -573,7 +573,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c3Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c3Column.ColumnName, false)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -589,7 +589,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c3Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c3Column.ColumnName, bolNegative)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
         End Property
@@ -599,7 +599,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c4Column
                 Dim obj As Object = Me(c)
                 Dim ris As Decimal = MyBase.GetFieldDec(obj, Me.dt740_144.M31c4Column.ColumnName, false)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -615,7 +615,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c4Column
                 Dim obj As Object = Me(c)
                 Dim ris As Decimal = MyBase.GetFieldDec(obj, Me.dt740_144.M31c4Column.ColumnName, bolNegative)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
         End Property
@@ -625,7 +625,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c5Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c5Column.ColumnName, false)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -641,7 +641,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c5Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c5Column.ColumnName, bolNegative)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
         End Property
@@ -651,7 +651,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c6Column
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.M31c6Column.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -667,7 +667,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c7Column
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.M31c7Column.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -683,7 +683,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c8Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c8Column.ColumnName, false)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -699,7 +699,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.M31c8Column
                 Dim obj As Object = Me(c)
                 Dim ris As Long = MyBase.GetFieldlong(obj, Me.dt740_144.M31c8Column.ColumnName, bolNegative)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
         End Property
@@ -709,7 +709,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.Sys_NumArcColumn
                 Dim obj As Object = Me(c)
                 Dim ris As String = MyBase.GetFieldString(obj, Me.dt740_144.Sys_NumArcColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -725,7 +725,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.Sys_IdentityColumn
                 Dim obj As Object = Me(c)
                 Dim ris As Integer = MyBase.GetFieldInt(obj, Me.dt740_144.Sys_IdentityColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set
@@ -741,7 +741,7 @@ Public Class ds740_144
                 Dim c As System.Data.DataColumn = Me.dt740_144.Sys_NumDicColumn
                 Dim obj As Object = Me(c)
                 Dim ris As Integer = MyBase.GetFieldInt(obj, Me.dt740_144.Sys_NumDicColumn.ColumnName)
-                Me(c) = obj
+                If Not Object.Equals(Me(c), obj) Then Me(c) = obj
                 Return ris
             End Get
             Set

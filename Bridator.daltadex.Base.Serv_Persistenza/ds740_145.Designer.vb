@@ -470,7 +470,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.FLAGColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.FLAGColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -486,7 +486,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.DatVarColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.DatVarColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -502,7 +502,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.OraVarColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.OraVarColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -518,7 +518,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.FlagEditColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.FlagEditColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -534,7 +534,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ChiavePadreDicColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiavePadreDicColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -550,7 +550,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ChiavePadreCustomColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiavePadreCustomColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -566,7 +566,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ChiaveCustomColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.ChiaveCustomColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -582,7 +582,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ValoreColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ValoreColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -598,7 +598,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ValoreColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ValoreColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -608,7 +608,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -624,7 +624,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -634,7 +634,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaVersColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaVersColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -650,7 +650,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaVersColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaVersColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -660,7 +660,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaDaVersColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaDaVersColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -676,7 +676,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.ImpostaDaVersColumn
         Dim objValue As Object = Me(col)
         Dim f As Long = Me.GetFieldlong(objValue, dt740_145.ImpostaDaVersColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -686,7 +686,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RateColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.RateColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -702,7 +702,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.VersamentoColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.VersamentoColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -718,7 +718,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.Calc_TColumn
         Dim objValue As Object = Me(col)
         Dim f As Short = Me.GetFieldShort(objValue, dt740_145.Calc_TColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -738,7 +738,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.VersRataIColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.VersRataIColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -754,7 +754,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -770,7 +770,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -780,7 +780,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -796,7 +796,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -806,7 +806,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIntColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIntColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -822,7 +822,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIntColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIntColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -832,7 +832,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIITotColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIITotColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -848,7 +848,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIITotColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIITotColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -858,7 +858,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -874,7 +874,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -884,7 +884,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIIntColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIIntColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -900,7 +900,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIIIntColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIIIntColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -910,7 +910,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIITotColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIITotColumn.ColumnName, False)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -926,7 +926,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.RataIIITotColumn
         Dim objValue As Object = Me(col)
         Dim f As Decimal = Me.GetFieldDec(objValue, dt740_145.RataIIITotColumn.ColumnName, bolNegative)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
     End Property
@@ -936,7 +936,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.Sys_NumArcColumn
         Dim objValue As Object = Me(col)
         Dim f As String = Me.GetFieldString(objValue, dt740_145.Sys_NumArcColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -952,7 +952,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.Sys_IdentityColumn
         Dim objValue As Object = Me(col)
         Dim f As Integer = Me.GetFieldInt(objValue, dt740_145.Sys_IdentityColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set
@@ -968,7 +968,7 @@ Public Class ds740_145
         Dim col As DataColumn = dt740_145.Sys_NumDicColumn
         Dim objValue As Object = Me(col)
         Dim f As Integer = Me.GetFieldInt(objValue, dt740_145.Sys_NumDicColumn.ColumnName)
-        Me(col) = objValue
+        If Not Object.Equals(Me(col), objValue) Then Me(col) = objValue
         Return f
       End Get
       Set

@@ -26,7 +26,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Calc_08Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.I_Calc_08Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -49,7 +49,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Calc_09Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.I_Calc_09Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -72,7 +72,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Calc_10Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.I_Calc_10Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -95,7 +95,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Calc_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.I_Calc_11Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -117,7 +117,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_07Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_07Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -132,7 +132,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_07Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_07Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -143,7 +143,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_08Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_08Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -158,7 +158,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_08Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_08Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -170,7 +170,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_09Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_09Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -185,7 +185,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_09Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_09Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -197,7 +197,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_10Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_10Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -212,7 +212,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_10Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_10Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -224,7 +224,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_11Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -239,7 +239,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Imp_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Imp_11Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -251,7 +251,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_11Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -266,7 +266,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_11Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -278,7 +278,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_12Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -293,7 +293,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_12Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -305,7 +305,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_13Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_13Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -320,7 +320,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_13Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_13Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -332,7 +332,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_14Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_14Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -347,7 +347,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_14Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_14Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -359,7 +359,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_15Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_15Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -374,7 +374,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_Plus_15Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_Plus_15Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -386,7 +386,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.Calc_I_07Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.Calc_I_07Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -409,7 +409,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_07_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_07_11Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -424,7 +424,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_07_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_07_11Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -436,7 +436,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.Calc_I_08Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.Calc_I_08Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -459,7 +459,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_08_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_08_11Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -474,7 +474,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_08_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_08_11Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -486,7 +486,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_08_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_08_12Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -501,7 +501,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_08_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_08_12Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -513,7 +513,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.Calc_I_09Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dt740_154.Calc_I_09Column.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Short)
@@ -536,7 +536,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_11Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -551,7 +551,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_11Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_11Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -563,7 +563,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_12Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -578,7 +578,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_12Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_12Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property
@@ -590,7 +590,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_13Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_13Column.ColumnName, False)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
             Set(ByVal value As Decimal)
@@ -605,7 +605,7 @@ Partial Public Class ds740_154
                 Dim col As System.Data.DataColumn = Me.dt740_154.I_09_13Column
                 Dim obj As Object = Me.Item(col)
                 Dim ret As Decimal = Me.GetFieldDec(obj, Me.dt740_154.I_09_13Column.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ret
             End Get
         End Property

@@ -23,7 +23,7 @@ Partial Public Class ds740_154
                 ' so the write-back below still runs before the value is returned.
                 A_Calc_10 = GetFieldShort(item, Me.dt740_154.A_Calc_10Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' This is a substring search, and the text of a Short never contains "|", so only
@@ -57,7 +57,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Calc_11 = GetFieldShort(item, Me.dt740_154.A_Calc_11Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' Only 0 to 4 match. Negatives and numbers of two or more digits are refused with
@@ -85,7 +85,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Imp_07 = GetFieldDec(item, Me.dt740_154.A_Imp_07Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Imp_07Column
@@ -106,7 +106,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Imp_07Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -121,7 +121,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Imp_08 = GetFieldDec(item, Me.dt740_154.A_Imp_08Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Imp_08Column
@@ -141,7 +141,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Imp_08Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -156,7 +156,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Imp_09 = GetFieldDec(item, Me.dt740_154.A_Imp_09Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Imp_09Column
@@ -176,7 +176,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Imp_09Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -191,7 +191,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Imp_10 = GetFieldDec(item, Me.dt740_154.A_Imp_10Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Imp_10Column
@@ -211,7 +211,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Imp_10Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -226,7 +226,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Imp_11 = GetFieldDec(item, Me.dt740_154.A_Imp_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Imp_11Column
@@ -246,7 +246,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Imp_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -261,7 +261,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Plus_11 = GetFieldDec(item, Me.dt740_154.A_Plus_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Plus_11Column
@@ -281,7 +281,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Plus_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -296,7 +296,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Plus_12 = GetFieldDec(item, Me.dt740_154.A_Plus_12Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Plus_12Column
@@ -313,7 +313,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Plus_12Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -328,7 +328,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Plus_13 = GetFieldDec(item, Me.dt740_154.A_Plus_13Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Plus_13Column
@@ -345,7 +345,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Plus_13Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -360,7 +360,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Plus_14 = GetFieldDec(item, Me.dt740_154.A_Plus_14Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Plus_14Column
@@ -377,7 +377,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Plus_14Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -392,7 +392,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_Plus_15 = GetFieldDec(item, Me.dt740_154.A_Plus_15Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_Plus_15Column
@@ -409,7 +409,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_Plus_15Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -424,7 +424,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Calc_A_07 = GetFieldShort(item, Me.dt740_154.Calc_A_07Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' "0|1" admits only the digits 0 and 1. For example, 2 gives "2", which is not
@@ -451,7 +451,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_07_11 = GetFieldDec(item, Me.dt740_154.A_07_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_07_11Column
@@ -471,7 +471,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_07_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -485,7 +485,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Calc_A_08 = GetFieldShort(item, Me.dt740_154.Calc_A_08Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' Any value other than 0 or 1 is refused before the row is touched, and no
@@ -512,7 +512,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_08_11 = GetFieldDec(item, Me.dt740_154.A_08_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_08_11Column
@@ -529,7 +529,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_08_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -544,7 +544,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_08_12 = GetFieldDec(item, Me.dt740_154.A_08_12Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_08_12Column
@@ -561,7 +561,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_08_12Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -575,7 +575,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Calc_A_09 = GetFieldShort(item, Me.dt740_154.Calc_A_09Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' Any value other than 0 or 1 is refused before the row is touched, and no
@@ -602,7 +602,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_09_11 = GetFieldDec(item, Me.dt740_154.A_09_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_09_11Column
@@ -619,7 +619,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_09_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -634,7 +634,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_09_12 = GetFieldDec(item, Me.dt740_154.A_09_12Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_09_12Column
@@ -651,7 +651,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_09_12Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -666,7 +666,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_09_13 = GetFieldDec(item, Me.dt740_154.A_09_13Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_09_13Column
@@ -683,7 +683,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_09_13Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property
@@ -697,7 +697,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Calc_A_10 = GetFieldShort(item, Me.dt740_154.Calc_A_10Column.ColumnName)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Short)
                 ' Any value other than 0 or 1 is refused before the row is touched, and no
@@ -724,7 +724,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 A_10_11 = GetFieldDec(item, Me.dt740_154.A_10_11Column.ColumnName, False)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
             End Get
             Set(value As Decimal)
                 Dim f = Me.dt740_154.A_10_11Column
@@ -744,7 +744,7 @@ Partial Public Class ds740_154
                 Dim item = Me(f)
                 Dim s = GetFieldDec(item, Me.dt740_154.A_10_11Column.ColumnName, bolNegative)
 
-                Me(f) = item
+                If Not Object.Equals(Me(f), item) Then Me(f) = item
                 Return s
             End Get
         End Property

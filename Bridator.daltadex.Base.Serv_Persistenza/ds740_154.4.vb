@@ -24,7 +24,7 @@ Partial Public Class ds740_154
         ' table's ColumnChanging and ColumnChanged events and passes the same checks as any
         ' assignment to Item. Removing this line would drop whatever GetFieldDec leaves in obj.
         ' Every getter below repeats this step.
-        Me.Item(dt740_154.C_Cos11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos11_10Column), obj) Then Me.Item(dt740_154.C_Cos11_10Column) = obj
         Return Value
       End Get
     End Property
@@ -37,7 +37,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe11_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe11_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe11_10Column), obj) Then Me.Item(dt740_154.C_Spe11_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -61,7 +61,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe11_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe11_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe11_10Column), obj) Then Me.Item(dt740_154.C_Spe11_10Column) = obj
         Return Value
       End Get
     End Property
@@ -77,7 +77,7 @@ Partial Public Class ds740_154
         ' False here keeps the plain getter equal to C_Ded11_10(False). Changing it would make the
         ' two forms of the same column disagree.
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded11_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded11_10Column), obj) Then Me.Item(dt740_154.C_Ded11_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -91,7 +91,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded11_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded11_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Ded11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded11_10Column), obj) Then Me.Item(dt740_154.C_Ded11_10Column) = obj
         Return Value
       End Get
     End Property
@@ -100,7 +100,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res11_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res11_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Res11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res11_10Column), obj) Then Me.Item(dt740_154.C_Res11_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -114,7 +114,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res11_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res11_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Res11_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res11_10Column), obj) Then Me.Item(dt740_154.C_Res11_10Column) = obj
         Return Value
       End Get
     End Property
@@ -128,7 +128,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos15_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Cos15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos15_10Column), obj) Then Me.Item(dt740_154.C_Cos15_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -142,7 +142,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos15_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Cos15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos15_10Column), obj) Then Me.Item(dt740_154.C_Cos15_10Column) = obj
         Return Value
       End Get
     End Property
@@ -151,7 +151,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe15_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe15_10Column), obj) Then Me.Item(dt740_154.C_Spe15_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -165,7 +165,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe15_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe15_10Column), obj) Then Me.Item(dt740_154.C_Spe15_10Column) = obj
         Return Value
       End Get
     End Property
@@ -174,7 +174,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded15_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded15_10Column), obj) Then Me.Item(dt740_154.C_Ded15_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -188,7 +188,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded15_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Ded15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded15_10Column), obj) Then Me.Item(dt740_154.C_Ded15_10Column) = obj
         Return Value
       End Get
     End Property
@@ -197,7 +197,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res15_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Res15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res15_10Column), obj) Then Me.Item(dt740_154.C_Res15_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -211,7 +211,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res15_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res15_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Res15_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res15_10Column), obj) Then Me.Item(dt740_154.C_Res15_10Column) = obj
         Return Value
       End Get
     End Property
@@ -220,7 +220,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos25_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Cos25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos25_10Column), obj) Then Me.Item(dt740_154.C_Cos25_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -234,7 +234,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos25_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Cos25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos25_10Column), obj) Then Me.Item(dt740_154.C_Cos25_10Column) = obj
         Return Value
       End Get
     End Property
@@ -243,7 +243,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe25_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe25_10Column), obj) Then Me.Item(dt740_154.C_Spe25_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -257,7 +257,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe25_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe25_10Column), obj) Then Me.Item(dt740_154.C_Spe25_10Column) = obj
         Return Value
       End Get
     End Property
@@ -266,7 +266,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded25_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded25_10Column), obj) Then Me.Item(dt740_154.C_Ded25_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -280,7 +280,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded25_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Ded25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded25_10Column), obj) Then Me.Item(dt740_154.C_Ded25_10Column) = obj
         Return Value
       End Get
     End Property
@@ -289,7 +289,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res25_10Column.ColumnName, False)
-        Me.Item(dt740_154.C_Res25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res25_10Column), obj) Then Me.Item(dt740_154.C_Res25_10Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -303,7 +303,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res25_10Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res25_10Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Res25_10Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res25_10Column), obj) Then Me.Item(dt740_154.C_Res25_10Column) = obj
         Return Value
       End Get
     End Property
@@ -312,7 +312,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos5_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Cos5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos5_11Column), obj) Then Me.Item(dt740_154.C_Cos5_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -326,7 +326,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos5_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Cos5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos5_11Column), obj) Then Me.Item(dt740_154.C_Cos5_11Column) = obj
         Return Value
       End Get
     End Property
@@ -335,7 +335,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe5_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe5_11Column), obj) Then Me.Item(dt740_154.C_Spe5_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -349,7 +349,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe5_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe5_11Column), obj) Then Me.Item(dt740_154.C_Spe5_11Column) = obj
         Return Value
       End Get
     End Property
@@ -358,7 +358,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded5_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded5_11Column), obj) Then Me.Item(dt740_154.C_Ded5_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -372,7 +372,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded5_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Ded5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded5_11Column), obj) Then Me.Item(dt740_154.C_Ded5_11Column) = obj
         Return Value
       End Get
     End Property
@@ -381,7 +381,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res5_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Res5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res5_11Column), obj) Then Me.Item(dt740_154.C_Res5_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -395,7 +395,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res5_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res5_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Res5_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res5_11Column), obj) Then Me.Item(dt740_154.C_Res5_11Column) = obj
         Return Value
       End Get
     End Property
@@ -404,7 +404,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos11_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Cos11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos11_11Column), obj) Then Me.Item(dt740_154.C_Cos11_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -418,7 +418,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos11_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Cos11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos11_11Column), obj) Then Me.Item(dt740_154.C_Cos11_11Column) = obj
         Return Value
       End Get
     End Property
@@ -427,7 +427,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe11_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe11_11Column), obj) Then Me.Item(dt740_154.C_Spe11_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -441,7 +441,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe11_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe11_11Column), obj) Then Me.Item(dt740_154.C_Spe11_11Column) = obj
         Return Value
       End Get
     End Property
@@ -450,7 +450,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded11_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded11_11Column), obj) Then Me.Item(dt740_154.C_Ded11_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -464,7 +464,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Ded11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded11_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Ded11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded11_11Column), obj) Then Me.Item(dt740_154.C_Ded11_11Column) = obj
         Return Value
       End Get
     End Property
@@ -473,7 +473,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res11_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Res11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res11_11Column), obj) Then Me.Item(dt740_154.C_Res11_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -487,7 +487,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Res11_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Res11_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Res11_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Res11_11Column), obj) Then Me.Item(dt740_154.C_Res11_11Column) = obj
         Return Value
       End Get
     End Property
@@ -496,7 +496,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos15_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos15_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Cos15_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos15_11Column), obj) Then Me.Item(dt740_154.C_Cos15_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -510,7 +510,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Cos15_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos15_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Cos15_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Cos15_11Column), obj) Then Me.Item(dt740_154.C_Cos15_11Column) = obj
         Return Value
       End Get
     End Property
@@ -519,7 +519,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe15_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe15_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Spe15_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe15_11Column), obj) Then Me.Item(dt740_154.C_Spe15_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)
@@ -533,7 +533,7 @@ Partial Public Class ds740_154
       Get
         Dim obj = Me.Item(dt740_154.C_Spe15_11Column)
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Spe15_11Column.ColumnName, bolNegative)
-        Me.Item(dt740_154.C_Spe15_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Spe15_11Column), obj) Then Me.Item(dt740_154.C_Spe15_11Column) = obj
         Return Value
       End Get
     End Property
@@ -548,7 +548,7 @@ Partial Public Class ds740_154
         ' The column name passed here must belong to the same column as the Item index on the line
         ' above, as in every accessor.
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Ded15_11Column.ColumnName, False)
-        Me.Item(dt740_154.C_Ded15_11Column) = obj
+        If Not Object.Equals(Me.Item(dt740_154.C_Ded15_11Column), obj) Then Me.Item(dt740_154.C_Ded15_11Column) = obj
         Return Value
       End Get
       Set(value As Decimal)

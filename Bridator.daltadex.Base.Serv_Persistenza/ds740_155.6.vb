@@ -22,7 +22,7 @@ Partial Public Class ds740_155
                 ' Every getter in this class assigns the cell back to the row after reading it. A
                 ' read therefore goes through the DataRow indexer setter and raises the table's
                 ' ColumnChanging and ColumnChanged events just as an assignment would.
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -45,7 +45,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_11Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_11Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -58,7 +58,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_12Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_12Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -76,7 +76,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_12Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_12Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -89,7 +89,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_13Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_13Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -104,7 +104,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_13Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_13Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -117,7 +117,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_14Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_14Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -132,7 +132,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_14Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_14Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -145,7 +145,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_15Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_15Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -160,7 +160,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_11_15Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_15Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -174,7 +174,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_11Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_11Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -192,7 +192,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_11Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_11Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -205,7 +205,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_12Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_12Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -220,7 +220,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_12Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_12Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -233,7 +233,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_13Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_13Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -248,7 +248,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_13Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_13Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -261,7 +261,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_14Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_14Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -276,7 +276,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_14Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_14Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -289,7 +289,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_15Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_15Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -304,7 +304,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Tot_15Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_Tot_15Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -318,7 +318,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Annota1Column
                 Dim objValue As Object = Me(strColName)
                 Dim strValue As String = GetFieldString(objValue, dt740_155.B_Annota1Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return strValue
             End Get
             Set(ByVal value As String)
@@ -338,7 +338,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.B_Annota2Column
                 Dim objValue As Object = Me(strColName)
                 Dim strValue As String = GetFieldString(objValue, dt740_155.B_Annota2Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return strValue
             End Get
             Set(ByVal value As String)
@@ -358,7 +358,7 @@ Partial Public Class ds740_155
                 ' The getter applies no 0/1 check of its own. A value that reached the cell by
                 ' another path is returned as GetFieldShort yields it.
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.Calc_CColumn.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -391,7 +391,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_06Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -409,7 +409,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_06Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -427,7 +427,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_07Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_07Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -445,7 +445,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_07Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_07Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -463,7 +463,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_08Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_08Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -481,7 +481,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_08Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_08Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -499,7 +499,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_09Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_09Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -517,7 +517,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_09Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_09Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -535,7 +535,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_10Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_10Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -553,7 +553,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_10Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_10Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -571,7 +571,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGPeriodo_11Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGPeriodo_11Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -589,7 +589,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_GGAnnoSol_11Column
                 Dim objValue As Object = Me(strColName)
                 Dim shtValue As Short = GetFieldShort(objValue, dt740_155.C_GGAnnoSol_11Column.ColumnName)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return shtValue
             End Get
             Set(ByVal value As Short)
@@ -608,7 +608,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_Cos5_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.C_Cos5_06Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -626,7 +626,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_Cos5_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.C_Cos5_06Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -638,7 +638,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_Spe5_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.C_Spe5_06Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)
@@ -656,7 +656,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_Spe5_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.C_Spe5_06Column.ColumnName, bolNegative)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
         End Property
@@ -669,7 +669,7 @@ Partial Public Class ds740_155
                 Dim strColName As DataColumn = dt740_155.C_Ded5_06Column
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.C_Ded5_06Column.ColumnName, False)
-                Me(strColName) = objValue
+                If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get
             Set(ByVal value As Decimal)

@@ -1190,7 +1190,7 @@ Public Class ds740_156
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.FLAGColumn.ColumnName)
                 ' Write-back of Tmp_Ris after the helper. Whatever Tmp_Ris holds at this point
                 ' becomes the cell's value and passes the column's MaxLength check.
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1222,7 +1222,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.DatVarColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.DatVarColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1246,7 +1246,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.OraVarColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.OraVarColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1270,7 +1270,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.FlagEditColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.FlagEditColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1296,7 +1296,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.ChiavePadreDicColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.ChiavePadreDicColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1321,7 +1321,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.ChiavePadreCustomColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1345,7 +1345,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.ChiaveCustomColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.ChiaveCustomColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1371,7 +1371,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota1Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota1Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1392,7 +1392,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota2Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota2Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1413,7 +1413,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota3Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota3Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1434,7 +1434,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota4Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota4Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1455,7 +1455,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota5Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota5Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1476,7 +1476,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota6Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota6Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1497,7 +1497,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota7Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota7Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1518,7 +1518,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota8Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota8Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1539,7 +1539,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota9Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota9Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1560,7 +1560,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota10Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota10Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1581,7 +1581,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota11Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota11Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1602,7 +1602,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota12Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota12Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1623,7 +1623,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota13Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota13Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1644,7 +1644,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota14Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota14Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1665,7 +1665,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota15Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota15Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1686,7 +1686,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota16Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota16Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1707,7 +1707,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota17Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota17Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1728,7 +1728,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota18Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota18Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1749,7 +1749,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota19Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota19Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1770,7 +1770,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota20Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota20Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1791,7 +1791,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota21Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota21Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1812,7 +1812,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota22Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota22Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1833,7 +1833,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota23Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota23Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1854,7 +1854,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota24Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota24Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1875,7 +1875,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota25Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota25Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1896,7 +1896,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota26Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota26Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1917,7 +1917,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota27Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota27Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1938,7 +1938,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota28Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota28Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1959,7 +1959,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota29Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota29Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -1980,7 +1980,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota30Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota30Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2001,7 +2001,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota31Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota31Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2022,7 +2022,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota32Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota32Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2043,7 +2043,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota33Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota33Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2064,7 +2064,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota34Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota34Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2085,7 +2085,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota35Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota35Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2106,7 +2106,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota36Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota36Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2127,7 +2127,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota37Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota37Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2148,7 +2148,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota38Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota38Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2169,7 +2169,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota39Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota39Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2190,7 +2190,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota40Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota40Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2211,7 +2211,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota41Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota41Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2232,7 +2232,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota42Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota42Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2253,7 +2253,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota43Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota43Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2274,7 +2274,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota44Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota44Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2295,7 +2295,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota45Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota45Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2316,7 +2316,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota46Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota46Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2337,7 +2337,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota47Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota47Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2358,7 +2358,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota48Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota48Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2379,7 +2379,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota49Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota49Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2400,7 +2400,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota50Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota50Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2421,7 +2421,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota51Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota51Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2442,7 +2442,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota52Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota52Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2463,7 +2463,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota53Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota53Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2484,7 +2484,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota54Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota54Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2505,7 +2505,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota55Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota55Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2526,7 +2526,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota56Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota56Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2547,7 +2547,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota57Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota57Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2568,7 +2568,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota58Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota58Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2589,7 +2589,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota59Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota59Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2614,7 +2614,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Annota60Column
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Annota60Column.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2639,7 +2639,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Sys_NumArcColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.Sys_NumArcColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
             Set(ByVal Value As String)
@@ -2667,7 +2667,7 @@ Public Class ds740_156
                 ' Integer counterpart of GetFieldString. The column forbids DBNull, so a row
                 ' already in the table always has a value here.
                 Tmp_int = MyBase.GetFieldInt(Of Object)(Tmp_Ris, dt740_156.Sys_IdentityColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_int
             End Get
             Set(ByVal Value As Integer)
@@ -2694,7 +2694,7 @@ Public Class ds740_156
                 Tmp_dc = dt740_156.Sys_NumDicColumn
                 Tmp_Ris = Me.Item(Tmp_dc)
                 Tmp_int = MyBase.GetFieldInt(Of Object)(Tmp_Ris, dt740_156.Sys_NumDicColumn.ColumnName)
-                Me.Item(Tmp_dc) = Tmp_Ris
+                If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_int
             End Get
             Set(ByVal Value As Integer)

@@ -1069,7 +1069,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.FLAGColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.FLAGColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1083,7 +1083,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.DatVarColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.DatVarColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1097,7 +1097,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.OraVarColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.OraVarColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1111,7 +1111,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.FlagEditColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.FlagEditColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1125,7 +1125,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreDicColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.ChiavePadreDicColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1139,7 +1139,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.ChiavePadreCustomColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1153,7 +1153,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ChiaveCustomColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.ChiaveCustomColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1167,7 +1167,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.CessazioneCPBColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.CessazioneCPBColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1185,7 +1185,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.DecadenzaCPBColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.DecadenzaCPBColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1203,7 +1203,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM21c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1217,7 +1217,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c2Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM21c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1231,7 +1231,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c3Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM21c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1245,7 +1245,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM21c4Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM21c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1259,7 +1259,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM22c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1273,7 +1273,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1287,7 +1287,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM22c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1296,7 +1296,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1310,7 +1310,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1319,7 +1319,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1333,7 +1333,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1342,7 +1342,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1356,7 +1356,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM22c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1365,7 +1365,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1383,7 +1383,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1401,7 +1401,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM23c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1415,7 +1415,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1429,7 +1429,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM23c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1438,7 +1438,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1452,7 +1452,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1461,7 +1461,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1475,7 +1475,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1484,7 +1484,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1498,7 +1498,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM23c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1507,7 +1507,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1525,7 +1525,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1543,7 +1543,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM24c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1557,7 +1557,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1571,7 +1571,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM24c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1580,7 +1580,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1594,7 +1594,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1603,7 +1603,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1617,7 +1617,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1626,7 +1626,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1640,7 +1640,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM24c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1649,7 +1649,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1667,7 +1667,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1685,7 +1685,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM25c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1699,7 +1699,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1713,7 +1713,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM25c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1722,7 +1722,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1736,7 +1736,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1745,7 +1745,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1759,7 +1759,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1768,7 +1768,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1782,7 +1782,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM25c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1791,7 +1791,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1809,7 +1809,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1827,7 +1827,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM26c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1841,7 +1841,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1855,7 +1855,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM26c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1864,7 +1864,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1878,7 +1878,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1887,7 +1887,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1901,7 +1901,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1910,7 +1910,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -1924,7 +1924,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM26c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -1933,7 +1933,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1951,7 +1951,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -1969,7 +1969,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.LM27c1Column.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -1983,7 +1983,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1997,7 +1997,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName))
                 Dim retVal As System.Decimal = GetFieldDec(currentValue, Me.dt740_160.LM27c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2006,7 +2006,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2020,7 +2020,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2029,7 +2029,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2043,7 +2043,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2052,7 +2052,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2066,7 +2066,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM27c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2075,7 +2075,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27LavAutImpColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27LavAutImpColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2093,7 +2093,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CasiColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27CasiColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2111,7 +2111,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2125,7 +2125,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c1Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2134,7 +2134,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2148,7 +2148,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2157,7 +2157,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2171,7 +2171,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM34c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM34c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2180,7 +2180,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2194,7 +2194,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c1Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2203,7 +2203,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2217,7 +2217,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2226,7 +2226,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2240,7 +2240,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM36Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM36Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2249,7 +2249,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2263,7 +2263,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c1Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2272,7 +2272,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2286,7 +2286,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c2Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c2Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2295,7 +2295,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2309,7 +2309,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c3Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c3Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2318,7 +2318,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2332,7 +2332,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c4Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c4Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2341,7 +2341,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2355,7 +2355,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM37c5Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c5Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2364,7 +2364,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2378,7 +2378,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM38Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM38Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2387,7 +2387,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2401,7 +2401,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39c1Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM39c1Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2410,7 +2410,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2424,7 +2424,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM39Column.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM39Column.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2433,7 +2433,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Impresa_IIColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.Impresa_IIColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -2447,7 +2447,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Autonomo_IIColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.Autonomo_IIColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -2461,7 +2461,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.ImpFamBar_IIColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.ImpFamBar_IIColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -2475,7 +2475,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM22CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM22CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2493,7 +2493,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM23CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM23CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2511,7 +2511,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM24CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM24CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2529,7 +2529,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM25CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM25CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2547,7 +2547,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM26CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM26CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2565,7 +2565,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM27CategColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM27CategColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2583,7 +2583,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2597,7 +2597,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_AltContrColumn.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35_AltContrColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2606,7 +2606,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35_CalcContrIVSColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2620,7 +2620,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, False)
-                Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int64)
@@ -2634,7 +2634,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName))
                 Dim retVal As System.Int64 = GetFieldlong(currentValue, Me.dt740_160.LM35_ContrIVSColumn.ColumnName, bolNegative)
-                Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM35_ContrIVSColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
         End Property
@@ -2643,7 +2643,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c3FlagColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c3FlagColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2657,7 +2657,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName))
                 Dim retVal As System.Int16 = GetFieldShort(currentValue, Me.dt740_160.LM37c4FlagColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.LM37c4FlagColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int16)
@@ -2671,7 +2671,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName))
                 Dim retVal As System.String = GetFieldString(currentValue, Me.dt740_160.Sys_NumArcColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.Sys_NumArcColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.String)
@@ -2685,7 +2685,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName))
                 Dim retVal As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_IdentityColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.Sys_IdentityColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int32)
@@ -2699,7 +2699,7 @@ Public Class ds740_160
             Get
                 Dim currentValue As Object = Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName))
                 Dim retVal As System.Int32 = GetFieldInt(currentValue, Me.dt740_160.Sys_NumDicColumn.ColumnName)
-                Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName)) = currentValue
+                If Not Object.Equals(Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName)), currentValue) Then Me(Me.Table.Columns(Me.dt740_160.Sys_NumDicColumn.ColumnName)) = currentValue
                 Return retVal
             End Get
             Set(ByVal Value As System.Int32)

@@ -486,7 +486,7 @@ Public Class ds740_164
                 dColumn = dt740_164.FLAGColumn
                 dValue = MyBase.Item(dColumn)
                 FLAG = Me.GetFieldString(Of Object)(dValue, dt740_164.FLAGColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -507,7 +507,7 @@ Public Class ds740_164
                 dColumn = dt740_164.DatVarColumn
                 dValue = MyBase.Item(dColumn)
                 DatVar = Me.GetFieldString(Of Object)(dValue, dt740_164.DatVarColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -528,7 +528,7 @@ Public Class ds740_164
                 dColumn = dt740_164.OraVarColumn
                 dValue = MyBase.Item(dColumn)
                 OraVar = Me.GetFieldString(Of Object)(dValue, dt740_164.OraVarColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -549,7 +549,7 @@ Public Class ds740_164
                 dColumn = dt740_164.FlagEditColumn
                 dValue = MyBase.Item(dColumn)
                 FlagEdit = Me.GetFieldString(Of Object)(dValue, dt740_164.FlagEditColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -570,7 +570,7 @@ Public Class ds740_164
                 dColumn = dt740_164.CodiceColumn
                 dValue = MyBase.Item(dColumn)
                 Codice = Me.GetFieldString(Of Object)(dValue, dt740_164.CodiceColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -591,7 +591,7 @@ Public Class ds740_164
                 dColumn = dt740_164.NomeColumn
                 dValue = MyBase.Item(dColumn)
                 Nome = Me.GetFieldString(Of Object)(dValue, dt740_164.NomeColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -612,7 +612,7 @@ Public Class ds740_164
                 dColumn = dt740_164.KeyCodFisColumn
                 dValue = MyBase.Item(dColumn)
                 KeyCodFis = Me.GetFieldString(Of Object)(dValue, dt740_164.KeyCodFisColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -633,7 +633,7 @@ Public Class ds740_164
                 dColumn = dt740_164.TipoDichColumn
                 dValue = MyBase.Item(dColumn)
                 TipoDich = Me.GetFieldShort(Of Object)(dValue, dt740_164.TipoDichColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As Short)
@@ -662,7 +662,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaAColumn
                 dValue = MyBase.Item(dColumn)
                 QuaA = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaAColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -683,7 +683,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaBColumn
                 dValue = MyBase.Item(dColumn)
                 QuaB = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaBColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -704,7 +704,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaCColumn
                 dValue = MyBase.Item(dColumn)
                 QuaC = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaCColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -725,7 +725,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaEColumn
                 dValue = MyBase.Item(dColumn)
                 QuaE = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaEColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -746,7 +746,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaFColumn
                 dValue = MyBase.Item(dColumn)
                 QuaF = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaFColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -767,7 +767,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaGColumn
                 dValue = MyBase.Item(dColumn)
                 QuaG = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaGColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -788,7 +788,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaHColumn
                 dValue = MyBase.Item(dColumn)
                 QuaH = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaHColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -809,7 +809,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaLColumn
                 dValue = MyBase.Item(dColumn)
                 QuaL = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaLColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -830,7 +830,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaNColumn
                 dValue = MyBase.Item(dColumn)
                 QuaN = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaNColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -851,7 +851,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaPColumn
                 dValue = MyBase.Item(dColumn)
                 QuaP = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaPColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -872,7 +872,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaRColumn
                 dValue = MyBase.Item(dColumn)
                 QuaR = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaRColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -893,7 +893,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaLMColumn
                 dValue = MyBase.Item(dColumn)
                 QuaLM = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaLMColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -914,7 +914,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaLCColumn
                 dValue = MyBase.Item(dColumn)
                 QuaLC = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaLCColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -935,7 +935,7 @@ Public Class ds740_164
                 dColumn = dt740_164.QuaNRColumn
                 dValue = MyBase.Item(dColumn)
                 QuaNR = Me.GetFieldString(Of Object)(dValue, dt740_164.QuaNRColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -956,7 +956,7 @@ Public Class ds740_164
                 dColumn = dt740_164.PiuAnniColumn
                 dValue = MyBase.Item(dColumn)
                 PiuAnni = Me.GetFieldString(Of Object)(dValue, dt740_164.PiuAnniColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -977,7 +977,7 @@ Public Class ds740_164
                 dColumn = dt740_164.DataAcqColumn
                 dValue = MyBase.Item(dColumn)
                 DataAcq = Me.GetFieldString(Of Object)(dValue, dt740_164.DataAcqColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -998,7 +998,7 @@ Public Class ds740_164
                 dColumn = dt740_164.DelegaColumn
                 dValue = MyBase.Item(dColumn)
                 Delega = Me.GetFieldString(Of Object)(dValue, dt740_164.DelegaColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -1019,7 +1019,7 @@ Public Class ds740_164
                 dColumn = dt740_164.DIColumn
                 dValue = MyBase.Item(dColumn)
                 DI = Me.GetFieldString(Of Object)(dValue, dt740_164.DIColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -1040,7 +1040,7 @@ Public Class ds740_164
                 dColumn = dt740_164.AnnoColumn
                 dValue = MyBase.Item(dColumn)
                 Anno = Me.GetFieldString(Of Object)(dValue, dt740_164.AnnoColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -1061,7 +1061,7 @@ Public Class ds740_164
                 dColumn = dt740_164.Sys_NumArcColumn
                 dValue = MyBase.Item(dColumn)
                 Sys_NumArc = Me.GetFieldString(Of Object)(dValue, dt740_164.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As String)
@@ -1082,7 +1082,7 @@ Public Class ds740_164
                 dColumn = dt740_164.Sys_IdentityColumn
                 dValue = MyBase.Item(dColumn)
                 Sys_Identity = Me.GetFieldInt(Of Object)(dValue, dt740_164.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(dColumn) = dValue
+                If Not Object.Equals(MyBase.Item(dColumn), dValue) Then MyBase.Item(dColumn) = dValue
                 dValue = Nothing
             End Get
             Set(ByVal Value As Integer)

@@ -317,7 +317,7 @@ Public Class ds740_184
             Dim result As String = GetFieldString(objval, dt740_184.FLAGColumn.ColumnName)
             ' Whatever objval holds after the call is written back into the column, even on a
             ' read.
-            Me(dt740_184.FLAGColumn) = objval
+            If Not Object.Equals(Me(dt740_184.FLAGColumn), objval) Then Me(dt740_184.FLAGColumn) = objval
             Return result
         End Get
         Set(ByVal value As String)
@@ -330,7 +330,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.ChiavePadreColumn)
             Dim result As String = GetFieldString(objval, dt740_184.ChiavePadreColumn.ColumnName)
-            Me(dt740_184.ChiavePadreColumn) = objval
+            If Not Object.Equals(Me(dt740_184.ChiavePadreColumn), objval) Then Me(dt740_184.ChiavePadreColumn) = objval
             Return result
         End Get
         Set(ByVal value As String)
@@ -343,7 +343,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.ChiaveCustomColumn)
             Dim result As String = GetFieldString(objval, dt740_184.ChiaveCustomColumn.ColumnName)
-            Me(dt740_184.ChiaveCustomColumn) = objval
+            If Not Object.Equals(Me(dt740_184.ChiaveCustomColumn), objval) Then Me(dt740_184.ChiaveCustomColumn) = objval
             Return result
         End Get
         Set(ByVal value As String)
@@ -356,7 +356,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.ChiaveMovColumn)
             Dim result As String = GetFieldString(objval, dt740_184.ChiaveMovColumn.ColumnName)
-            Me(dt740_184.ChiaveMovColumn) = objval
+            If Not Object.Equals(Me(dt740_184.ChiaveMovColumn), objval) Then Me(dt740_184.ChiaveMovColumn) = objval
             Return result
         End Get
         Set(ByVal value As String)
@@ -369,7 +369,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.P32DatStipSonColumn)
             Dim result As String = GetFieldString(objval, dt740_184.P32DatStipSonColumn.ColumnName)
-            Me(dt740_184.P32DatStipSonColumn) = objval
+            If Not Object.Equals(Me(dt740_184.P32DatStipSonColumn), objval) Then Me(dt740_184.P32DatStipSonColumn) = objval
             Return result
         End Get
         Set(ByVal value As String)
@@ -382,7 +382,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.P32SpesaSonColumn)
             Dim result As Long = GetFieldlong(objval, dt740_184.P32SpesaSonColumn.ColumnName)
-            Me(dt740_184.P32SpesaSonColumn) = objval
+            If Not Object.Equals(Me(dt740_184.P32SpesaSonColumn), objval) Then Me(dt740_184.P32SpesaSonColumn) = objval
             Return result
         End Get
         Set(ByVal value As Long)
@@ -396,7 +396,7 @@ Public Class ds740_184
                 Dim objval As Object = Me(dt740_184.P32SpesaSonColumn)
                 ' bolNegative is passed on to GetFieldlong unchanged.
                 Dim result As Long = GetFieldlong(objval, dt740_184.P32SpesaSonColumn.ColumnName, bolNegative)
-                Me(dt740_184.P32SpesaSonColumn) = objval
+                If Not Object.Equals(Me(dt740_184.P32SpesaSonColumn), objval) Then Me(dt740_184.P32SpesaSonColumn) = objval
                 Return result
             End Get
         End Property
@@ -404,7 +404,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.P32IntSonColumn)
             Dim result As Long = GetFieldlong(objval, dt740_184.P32IntSonColumn.ColumnName)
-            Me(dt740_184.P32IntSonColumn) = objval
+            If Not Object.Equals(Me(dt740_184.P32IntSonColumn), objval) Then Me(dt740_184.P32IntSonColumn) = objval
             Return result
         End Get
         Set(ByVal value As Long)
@@ -417,7 +417,7 @@ Public Class ds740_184
             Get
                 Dim objval As Object = Me(dt740_184.P32IntSonColumn)
                 Dim result As Long = GetFieldlong(objval, dt740_184.P32IntSonColumn.ColumnName, bolNegative)
-                Me(dt740_184.P32IntSonColumn) = objval
+                If Not Object.Equals(Me(dt740_184.P32IntSonColumn), objval) Then Me(dt740_184.P32IntSonColumn) = objval
                 Return result
             End Get
         End Property
@@ -425,7 +425,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.P32TotColumn)
             Dim result As Long = GetFieldlong(objval, dt740_184.P32TotColumn.ColumnName)
-            Me(dt740_184.P32TotColumn) = objval
+            If Not Object.Equals(Me(dt740_184.P32TotColumn), objval) Then Me(dt740_184.P32TotColumn) = objval
             Return result
         End Get
         Set(ByVal value As Long)
@@ -438,7 +438,7 @@ Public Class ds740_184
             Get
                 Dim objval As Object = Me(dt740_184.P32TotColumn)
                 Dim result As Long = GetFieldlong(objval, dt740_184.P32TotColumn.ColumnName, bolNegative)
-                Me(dt740_184.P32TotColumn) = objval
+                If Not Object.Equals(Me(dt740_184.P32TotColumn), objval) Then Me(dt740_184.P32TotColumn) = objval
                 Return result
             End Get
         End Property
@@ -446,7 +446,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.Sys_IdentityColumn)
             Dim result As Integer = GetFieldInt(objval, dt740_184.Sys_IdentityColumn.ColumnName)
-            Me(dt740_184.Sys_IdentityColumn) = objval
+            If Not Object.Equals(Me(dt740_184.Sys_IdentityColumn), objval) Then Me(dt740_184.Sys_IdentityColumn) = objval
             Return result
         End Get
         Set(ByVal value As Integer)
@@ -459,7 +459,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.Sys_ProcessIdColumn)
             Dim result As Integer = GetFieldInt(objval, dt740_184.Sys_ProcessIdColumn.ColumnName)
-            Me(dt740_184.Sys_ProcessIdColumn) = objval
+            If Not Object.Equals(Me(dt740_184.Sys_ProcessIdColumn), objval) Then Me(dt740_184.Sys_ProcessIdColumn) = objval
             Return result
         End Get
         Set(ByVal value As Integer)
@@ -472,7 +472,7 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.Sys_UserNumberColumn)
             Dim result As Integer = GetFieldInt(objval, dt740_184.Sys_UserNumberColumn.ColumnName)
-            Me(dt740_184.Sys_UserNumberColumn) = objval
+            If Not Object.Equals(Me(dt740_184.Sys_UserNumberColumn), objval) Then Me(dt740_184.Sys_UserNumberColumn) = objval
             Return result
         End Get
         Set(ByVal value As Integer)

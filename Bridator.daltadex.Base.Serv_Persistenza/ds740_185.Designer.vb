@@ -330,7 +330,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.FLAGColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As String = Me.GetFieldString(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -346,7 +346,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.ChiavePadreColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As String = Me.GetFieldString(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -362,7 +362,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.ChiaveCustomColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As String = Me.GetFieldString(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -378,7 +378,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.ChiaveMovColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As String = Me.GetFieldString(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -394,7 +394,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_NRataColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Short = Me.GetFieldShort(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -410,7 +410,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImportoC2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, false)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -426,7 +426,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImportoC2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, bolNegative)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
         End Property
@@ -436,7 +436,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImpoRataColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, false)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -452,7 +452,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImpoRataColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, bolNegative)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
         End Property
@@ -462,7 +462,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_NRata_2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Short = Me.GetFieldShort(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -478,7 +478,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImportoC2_2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, false)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -494,7 +494,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImportoC2_2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, bolNegative)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
         End Property
@@ -504,7 +504,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImpoRata_2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, false)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -520,7 +520,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.P57_ImpoRata_2Column
                 Dim o As Object = Me.Item(dc)
                 Dim s As Long = Me.GetFieldlong(o, dc.ColumnName, bolNegative)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
         End Property
@@ -530,7 +530,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.Sys_IdentityColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Integer = Me.GetFieldInt(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -546,7 +546,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.Sys_ProcessIdColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Integer = Me.GetFieldInt(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set
@@ -562,7 +562,7 @@ Public Class ds740_185
                 Dim dc As Global.System.Data.DataColumn = Me.dt740_185.Sys_UserNumberColumn
                 Dim o As Object = Me.Item(dc)
                 Dim s As Integer = Me.GetFieldInt(o, dc.ColumnName)
-                Me.Item(dc) = o
+                If Not Object.Equals(Me.Item(dc), o) Then Me.Item(dc) = o
                 Return s
             End Get
             Set

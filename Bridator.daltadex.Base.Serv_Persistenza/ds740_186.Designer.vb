@@ -407,7 +407,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.FLAGColumn)
                 FLAG = MyBase.GetFieldString(tmp,Me.dt740_186.FLAGColumn.ColumnName)
-                Me(Me.dt740_186.FLAGColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.FLAGColumn), tmp) Then Me(Me.dt740_186.FLAGColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.FLAGColumn)
@@ -420,7 +420,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.DatVarColumn)
                 DatVar = MyBase.GetFieldString(tmp,Me.dt740_186.DatVarColumn.ColumnName)
-                Me(Me.dt740_186.DatVarColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.DatVarColumn), tmp) Then Me(Me.dt740_186.DatVarColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.DatVarColumn)
@@ -433,7 +433,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.OraVarColumn)
                 OraVar = MyBase.GetFieldString(tmp,Me.dt740_186.OraVarColumn.ColumnName)
-                Me(Me.dt740_186.OraVarColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.OraVarColumn), tmp) Then Me(Me.dt740_186.OraVarColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.OraVarColumn)
@@ -446,7 +446,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.FlagEditColumn)
                 FlagEdit = MyBase.GetFieldString(tmp,Me.dt740_186.FlagEditColumn.ColumnName)
-                Me(Me.dt740_186.FlagEditColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.FlagEditColumn), tmp) Then Me(Me.dt740_186.FlagEditColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.FlagEditColumn)
@@ -459,7 +459,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ChiavePadreDicColumn)
                 ChiavePadreDic = MyBase.GetFieldString(tmp,Me.dt740_186.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_186.ChiavePadreDicColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ChiavePadreDicColumn), tmp) Then Me(Me.dt740_186.ChiavePadreDicColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.ChiavePadreDicColumn)
@@ -472,7 +472,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ChiavePadreCustomColumn)
                 ChiavePadreCustom = MyBase.GetFieldString(tmp,Me.dt740_186.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_186.ChiavePadreCustomColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ChiavePadreCustomColumn), tmp) Then Me(Me.dt740_186.ChiavePadreCustomColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.ChiavePadreCustomColumn)
@@ -485,7 +485,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ChiaveCustomColumn)
                 ChiaveCustom = MyBase.GetFieldString(tmp,Me.dt740_186.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_186.ChiaveCustomColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ChiaveCustomColumn), tmp) Then Me(Me.dt740_186.ChiaveCustomColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.ChiaveCustomColumn)
@@ -498,7 +498,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ChiaveMovColumn)
                 ChiaveMov = MyBase.GetFieldString(tmp,Me.dt740_186.ChiaveMovColumn.ColumnName)
-                Me(Me.dt740_186.ChiaveMovColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ChiaveMovColumn), tmp) Then Me(Me.dt740_186.ChiaveMovColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.ChiaveMovColumn)
@@ -511,7 +511,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.CalcoloColumn)
                 Calcolo = MyBase.GetFieldShort(tmp,Me.dt740_186.CalcoloColumn.ColumnName)
-                Me(Me.dt740_186.CalcoloColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.CalcoloColumn), tmp) Then Me(Me.dt740_186.CalcoloColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.CalcoloColumn)
@@ -524,7 +524,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.AnnoFormColumn)
                 AnnoForm = MyBase.GetFieldString(tmp,Me.dt740_186.AnnoFormColumn.ColumnName)
-                Me(Me.dt740_186.AnnoFormColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.AnnoFormColumn), tmp) Then Me(Me.dt740_186.AnnoFormColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.AnnoFormColumn)
@@ -537,7 +537,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.CodCredColumn)
                 CodCred = MyBase.GetFieldString(tmp,Me.dt740_186.CodCredColumn.ColumnName)
-                Me(Me.dt740_186.CodCredColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.CodCredColumn), tmp) Then Me(Me.dt740_186.CodCredColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.CodCredColumn)
@@ -550,7 +550,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.AnnoRifColumn)
                 AnnoRif = MyBase.GetFieldString(tmp,Me.dt740_186.AnnoRifColumn.ColumnName)
-                Me(Me.dt740_186.AnnoRifColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.AnnoRifColumn), tmp) Then Me(Me.dt740_186.AnnoRifColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.AnnoRifColumn)
@@ -563,7 +563,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ResiduoColumn)
                 Residuo = MyBase.GetFieldlong(tmp,Me.dt740_186.ResiduoColumn.ColumnName,False)
-                Me(Me.dt740_186.ResiduoColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ResiduoColumn), tmp) Then Me(Me.dt740_186.ResiduoColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.ResiduoColumn)
@@ -577,7 +577,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.ResiduoColumn)
                 Residuo = MyBase.GetFieldlong(tmp,Me.dt740_186.ResiduoColumn.ColumnName,bolNegative)
-                Me(Me.dt740_186.ResiduoColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.ResiduoColumn), tmp) Then Me(Me.dt740_186.ResiduoColumn) = tmp
             End Get
         End Property
         
@@ -585,7 +585,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.CreUtilColumn)
                 CreUtil = MyBase.GetFieldlong(tmp,Me.dt740_186.CreUtilColumn.ColumnName,False)
-                Me(Me.dt740_186.CreUtilColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.CreUtilColumn), tmp) Then Me(Me.dt740_186.CreUtilColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.CreUtilColumn)
@@ -598,7 +598,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.CreUtilColumn)
                 CreUtil = MyBase.GetFieldlong(tmp,Me.dt740_186.CreUtilColumn.ColumnName,bolNegative)
-                Me(Me.dt740_186.CreUtilColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.CreUtilColumn), tmp) Then Me(Me.dt740_186.CreUtilColumn) = tmp
             End Get
         End Property
         
@@ -606,7 +606,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.Residuo3112Column)
                 Residuo3112 = MyBase.GetFieldlong(tmp,Me.dt740_186.Residuo3112Column.ColumnName,False)
-                Me(Me.dt740_186.Residuo3112Column) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.Residuo3112Column), tmp) Then Me(Me.dt740_186.Residuo3112Column) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.Residuo3112Column)
@@ -619,7 +619,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.Residuo3112Column)
                 Residuo3112 = MyBase.GetFieldlong(tmp,Me.dt740_186.Residuo3112Column.ColumnName,bolNegative)
-                Me(Me.dt740_186.Residuo3112Column) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.Residuo3112Column), tmp) Then Me(Me.dt740_186.Residuo3112Column) = tmp
             End Get
         End Property
         
@@ -627,7 +627,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.CalResiduo3112Column)
                 CalResiduo3112 = MyBase.GetFieldShort(tmp,Me.dt740_186.CalResiduo3112Column.ColumnName)
-                Me(Me.dt740_186.CalResiduo3112Column) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.CalResiduo3112Column), tmp) Then Me(Me.dt740_186.CalResiduo3112Column) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.CalResiduo3112Column)
@@ -640,7 +640,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.Sys_NumArcColumn)
                 Sys_NumArc = MyBase.GetFieldString(tmp,Me.dt740_186.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_186.Sys_NumArcColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.Sys_NumArcColumn), tmp) Then Me(Me.dt740_186.Sys_NumArcColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.Sys_NumArcColumn)
@@ -653,7 +653,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.Sys_IdentityColumn)
                 Sys_Identity = MyBase.GetFieldInt(tmp,Me.dt740_186.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_186.Sys_IdentityColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.Sys_IdentityColumn), tmp) Then Me(Me.dt740_186.Sys_IdentityColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.Sys_IdentityColumn)
@@ -666,7 +666,7 @@ Public Class ds740_186
             Get
                 Dim tmp As Object = Me(Me.dt740_186.Sys_NumDicColumn)
                 Sys_NumDic = MyBase.GetFieldInt(tmp,Me.dt740_186.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_186.Sys_NumDicColumn) = tmp
+                If Not Object.Equals(Me(Me.dt740_186.Sys_NumDicColumn), tmp) Then Me(Me.dt740_186.Sys_NumDicColumn) = tmp
             End Get
             Set
                 Dim tmp As Object = Me(Me.dt740_186.Sys_NumDicColumn)

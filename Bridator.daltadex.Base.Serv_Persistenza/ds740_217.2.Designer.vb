@@ -11,7 +11,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_MaxErogLibColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_MaxErogLibColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_MaxErogLibColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_MaxErogLibColumn), objWrk) Then Me(Me.dt740_217.E_MaxErogLibColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -20,7 +20,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_SpeAsiliNidoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_SpeAsiliNidoColumn.ColumnName, False)
-                Me(Me.dt740_217.E_SpeAsiliNidoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_SpeAsiliNidoColumn), objWrk) Then Me(Me.dt740_217.E_SpeAsiliNidoColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -34,7 +34,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_SpeAsiliNidoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_SpeAsiliNidoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_SpeAsiliNidoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_SpeAsiliNidoColumn), objWrk) Then Me(Me.dt740_217.E_SpeAsiliNidoColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -43,7 +43,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_EroLibReligioColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_EroLibReligioColumn.ColumnName, False)
-                Me(Me.dt740_217.E_EroLibReligioColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_EroLibReligioColumn), objWrk) Then Me(Me.dt740_217.E_EroLibReligioColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -57,7 +57,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_EroLibReligioColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_EroLibReligioColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_EroLibReligioColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_EroLibReligioColumn), objWrk) Then Me(Me.dt740_217.E_EroLibReligioColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -66,7 +66,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_LimAssPersColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_LimAssPersColumn.ColumnName, False)
-                Me(Me.dt740_217.E_LimAssPersColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_LimAssPersColumn), objWrk) Then Me(Me.dt740_217.E_LimAssPersColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -80,7 +80,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_LimAssPersColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_LimAssPersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_LimAssPersColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_LimAssPersColumn), objWrk) Then Me(Me.dt740_217.E_LimAssPersColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -89,7 +89,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxAssPersColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxAssPersColumn.ColumnName, False)
-                Me(Me.dt740_217.E_ImpMaxAssPersColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxAssPersColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxAssPersColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -103,7 +103,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxAssPersColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxAssPersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_ImpMaxAssPersColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxAssPersColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxAssPersColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -112,7 +112,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxAttiSpoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxAttiSpoColumn.ColumnName, False)
-                Me(Me.dt740_217.E_ImpMaxAttiSpoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxAttiSpoColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxAttiSpoColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -126,7 +126,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxAttiSpoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxAttiSpoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_ImpMaxAttiSpoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxAttiSpoColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxAttiSpoColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -135,7 +135,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxIntImmoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxIntImmoColumn.ColumnName, False)
-                Me(Me.dt740_217.E_ImpMaxIntImmoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxIntImmoColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxIntImmoColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -149,7 +149,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxIntImmoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxIntImmoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_ImpMaxIntImmoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxIntImmoColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxIntImmoColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -158,7 +158,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxStuUniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxStuUniColumn.ColumnName, False)
-                Me(Me.dt740_217.E_ImpMaxStuUniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxStuUniColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxStuUniColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -172,7 +172,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.E_ImpMaxStuUniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.E_ImpMaxStuUniColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.E_ImpMaxStuUniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.E_ImpMaxStuUniColumn), objWrk) Then Me(Me.dt740_217.E_ImpMaxStuUniColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -181,7 +181,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55DetraColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55DetraColumn.ColumnName, False)
-                Me(Me.dt740_217.One55DetraColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55DetraColumn), objWrk) Then Me(Me.dt740_217.One55DetraColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -195,7 +195,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55DetraColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55DetraColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55DetraColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55DetraColumn), objWrk) Then Me(Me.dt740_217.One55DetraColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -204,7 +204,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55RiquaColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55RiquaColumn.ColumnName, False)
-                Me(Me.dt740_217.One55RiquaColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55RiquaColumn), objWrk) Then Me(Me.dt740_217.One55RiquaColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -218,7 +218,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55RiquaColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55RiquaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55RiquaColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55RiquaColumn), objWrk) Then Me(Me.dt740_217.One55RiquaColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -227,7 +227,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55InvoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55InvoColumn.ColumnName, False)
-                Me(Me.dt740_217.One55InvoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55InvoColumn), objWrk) Then Me(Me.dt740_217.One55InvoColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -241,7 +241,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55InvoColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55InvoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55InvoColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55InvoColumn), objWrk) Then Me(Me.dt740_217.One55InvoColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -250,7 +250,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55SolariColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55SolariColumn.ColumnName, False)
-                Me(Me.dt740_217.One55SolariColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55SolariColumn), objWrk) Then Me(Me.dt740_217.One55SolariColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -264,7 +264,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55SolariColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55SolariColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55SolariColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55SolariColumn), objWrk) Then Me(Me.dt740_217.One55SolariColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -273,7 +273,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55ClimaColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55ClimaColumn.ColumnName, False)
-                Me(Me.dt740_217.One55ClimaColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55ClimaColumn), objWrk) Then Me(Me.dt740_217.One55ClimaColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -287,7 +287,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55ClimaColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55ClimaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55ClimaColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55ClimaColumn), objWrk) Then Me(Me.dt740_217.One55ClimaColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -296,7 +296,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55DetracNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55DetracNewColumn.ColumnName, False)
-                Me(Me.dt740_217.One55DetracNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55DetracNewColumn), objWrk) Then Me(Me.dt740_217.One55DetracNewColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -310,7 +310,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55DetracNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55DetracNewColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55DetracNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55DetracNewColumn), objWrk) Then Me(Me.dt740_217.One55DetracNewColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -319,7 +319,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55RiquacNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55RiquacNewColumn.ColumnName, False)
-                Me(Me.dt740_217.One55RiquacNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55RiquacNewColumn), objWrk) Then Me(Me.dt740_217.One55RiquacNewColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -333,7 +333,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55RiquacNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55RiquacNewColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55RiquacNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55RiquacNewColumn), objWrk) Then Me(Me.dt740_217.One55RiquacNewColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -342,7 +342,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55InvocNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55InvocNewColumn.ColumnName, False)
-                Me(Me.dt740_217.One55InvocNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55InvocNewColumn), objWrk) Then Me(Me.dt740_217.One55InvocNewColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -356,7 +356,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55InvocNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55InvocNewColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55InvocNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55InvocNewColumn), objWrk) Then Me(Me.dt740_217.One55InvocNewColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -365,7 +365,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55SolaricNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55SolaricNewColumn.ColumnName, False)
-                Me(Me.dt740_217.One55SolaricNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55SolaricNewColumn), objWrk) Then Me(Me.dt740_217.One55SolaricNewColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -379,7 +379,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55SolaricNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55SolaricNewColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55SolaricNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55SolaricNewColumn), objWrk) Then Me(Me.dt740_217.One55SolaricNewColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -388,7 +388,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55ClimacNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55ClimacNewColumn.ColumnName, False)
-                Me(Me.dt740_217.One55ClimacNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55ClimacNewColumn), objWrk) Then Me(Me.dt740_217.One55ClimacNewColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -402,7 +402,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.One55ClimacNewColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.One55ClimacNewColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.One55ClimacNewColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.One55ClimacNewColumn), objWrk) Then Me(Me.dt740_217.One55ClimacNewColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -411,7 +411,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_ImpoIniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_ImpoIniColumn.ColumnName, False)
-                Me(Me.dt740_217.Inqui1_E_ImpoIniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_ImpoIniColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_ImpoIniColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -425,7 +425,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_ImpoIniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_ImpoIniColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.Inqui1_E_ImpoIniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_ImpoIniColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_ImpoIniColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -434,7 +434,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_ImpoFinColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_ImpoFinColumn.ColumnName, False)
-                Me(Me.dt740_217.Inqui1_E_ImpoFinColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_ImpoFinColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_ImpoFinColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -448,7 +448,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_ImpoFinColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_ImpoFinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.Inqui1_E_ImpoFinColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_ImpoFinColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_ImpoFinColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -457,7 +457,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_DetrazColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_DetrazColumn.ColumnName, False)
-                Me(Me.dt740_217.Inqui1_E_DetrazColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_DetrazColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_DetrazColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -471,7 +471,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui1_E_DetrazColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui1_E_DetrazColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.Inqui1_E_DetrazColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui1_E_DetrazColumn), objWrk) Then Me(Me.dt740_217.Inqui1_E_DetrazColumn) = objWrk
                 Return valRetCast
             End Get
         End Property
@@ -480,7 +480,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui2_E_ImpoIniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui2_E_ImpoIniColumn.ColumnName, False)
-                Me(Me.dt740_217.Inqui2_E_ImpoIniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui2_E_ImpoIniColumn), objWrk) Then Me(Me.dt740_217.Inqui2_E_ImpoIniColumn) = objWrk
                 Return valRetCast
             End Get
             Set(ByVal value As Decimal)
@@ -494,7 +494,7 @@ Partial Public Class ds740_217
             Get
                 Dim objWrk As Object = Me(Me.dt740_217.Inqui2_E_ImpoIniColumn)
                 Dim valRetCast = MyBase.GetFieldDec(objWrk, Me.dt740_217.Inqui2_E_ImpoIniColumn.ColumnName, bolNegative)
-                Me(Me.dt740_217.Inqui2_E_ImpoIniColumn) = objWrk
+                If Not Object.Equals(Me(Me.dt740_217.Inqui2_E_ImpoIniColumn), objWrk) Then Me(Me.dt740_217.Inqui2_E_ImpoIniColumn) = objWrk
                 Return valRetCast
             End Get
         End Property

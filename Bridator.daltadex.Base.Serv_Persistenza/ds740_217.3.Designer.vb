@@ -9,7 +9,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -25,7 +25,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_ImpoFinColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_ImpoFinColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -35,7 +35,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -51,7 +51,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Inqui2_E_DetrazColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Inqui2_E_DetrazColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -61,7 +61,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler01Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -77,7 +77,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler01Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler01Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -87,7 +87,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler02Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -103,7 +103,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler02Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler02Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -113,7 +113,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler03Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -129,7 +129,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Filler03Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Filler03Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -139,7 +139,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_LimSanPrecColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -155,7 +155,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_LimSanPrecColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_LimSanPrecColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -165,7 +165,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxEroReligioColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -181,7 +181,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxEroReligioColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxEroReligioColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -191,7 +191,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImtPassImmColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -207,7 +207,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImtPassImmColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImtPassImmColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -217,7 +217,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliRegVin_2Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -233,7 +233,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliRegVin_2Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliRegVin_2Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -243,7 +243,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -259,7 +259,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxVinc_2Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxVinc_2Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -269,7 +269,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -285,7 +285,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxLavPrimaOcc_1Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxLavPrimaOcc_1Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -295,7 +295,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -311,7 +311,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMaxCalPubblColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMaxCalPubblColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -321,7 +321,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Ali6162Column.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -337,7 +337,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.Ali6162Column
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.Ali6162Column.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -347,7 +347,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliqSismaColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -363,7 +363,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliqSismaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliqSismaColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -373,7 +373,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpSismaColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -389,7 +389,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpSismaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpSismaColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -399,7 +399,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpStartupInnColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -415,7 +415,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpStartupInnColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpStartupInnColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -425,7 +425,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMantCaniColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -441,7 +441,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpMantCaniColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpMantCaniColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -451,7 +451,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_DonaOspeColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -467,7 +467,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_DonaOspeColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_DonaOspeColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -477,7 +477,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssVitaColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -493,7 +493,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssVitaColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssVitaColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -503,7 +503,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssRischioColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -519,7 +519,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.E_ImpAssRischioColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_ImpAssRischioColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -529,7 +529,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliFondoPenColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set
@@ -545,7 +545,7 @@ Partial Public Class ds740_217
             Dim strColName As System.Data.DataColumn = Me.dt740_217.AliFondoPenColumn
             Dim col_val As Object = Me(strColName)
             Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.AliFondoPenColumn.ColumnName, bolNegative)
-            Me(strColName) = col_val
+            If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
             Return decVal
             End Get
         End Property
@@ -555,7 +555,7 @@ Partial Public Class ds740_217
                 Dim strColName As System.Data.DataColumn = Me.dt740_217.E_MaxFondoPenColumn
                 Dim col_val As Object = Me(strColName)
                 Dim decVal As Decimal = MyBase.GetFieldDec(col_val, Me.dt740_217.E_MaxFondoPenColumn.ColumnName, False)
-                Me(strColName) = col_val
+                If Not Object.Equals(Me(strColName), col_val) Then Me(strColName) = col_val
                 Return decVal
             End Get
             Set

@@ -738,7 +738,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.FLAGColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As String = MyBase.GetFieldString(objFld, dt740_218.FLAGColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -761,7 +761,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DatVarColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As String = MyBase.GetFieldString(objFld, dt740_218.DatVarColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -780,7 +780,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.OraVarColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As String = MyBase.GetFieldString(objFld, dt740_218.OraVarColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -799,7 +799,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.FlagEditColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As String = MyBase.GetFieldString(objFld, dt740_218.FlagEditColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -820,7 +820,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.ChiavePadreColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As String = MyBase.GetFieldString(objFld, dt740_218.ChiavePadreColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -840,7 +840,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -860,7 +860,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -870,7 +870,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -886,7 +886,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -896,7 +896,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConDetrColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -912,7 +912,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N1_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N1_E_ConDetrColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -922,7 +922,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -938,7 +938,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -948,7 +948,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -964,7 +964,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -974,7 +974,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConDetrColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -990,7 +990,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N2_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N2_E_ConDetrColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1000,7 +1000,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1016,7 +1016,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1026,7 +1026,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1042,7 +1042,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1052,7 +1052,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConDetrColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1068,7 +1068,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N3_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N3_E_ConDetrColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1078,7 +1078,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1094,7 +1094,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1104,7 +1104,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1120,7 +1120,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1130,7 +1130,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConDetrColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1146,7 +1146,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.N4_E_ConDetrColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.N4_E_ConDetrColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1156,7 +1156,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DetrArt12Column
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DetrArt12Column.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1172,7 +1172,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DetrArt12Column
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DetrArt12Column.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1182,7 +1182,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1198,7 +1198,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1208,7 +1208,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1224,7 +1224,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1234,7 +1234,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1250,7 +1250,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R1_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R1_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1260,7 +1260,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1276,7 +1276,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1286,7 +1286,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1302,7 +1302,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1312,7 +1312,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1328,7 +1328,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R2_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R2_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1338,7 +1338,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1354,7 +1354,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1364,7 +1364,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1380,7 +1380,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1390,7 +1390,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1406,7 +1406,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R3_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R3_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1416,7 +1416,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1432,7 +1432,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1442,7 +1442,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1458,7 +1458,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1468,7 +1468,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1484,7 +1484,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R4_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R4_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1494,7 +1494,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1510,7 +1510,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraIniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1520,7 +1520,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1536,7 +1536,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraFinColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1546,7 +1546,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1562,7 +1562,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.R5_AumConDetraColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.R5_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1572,7 +1572,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DetraAltriFamCarColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DetraAltriFamCarColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1588,7 +1588,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DetraAltriFamCarColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DetraAltriFamCarColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1598,7 +1598,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DedFigli21AnniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DedFigli21AnniColumn.ColumnName, False)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1614,7 +1614,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.DedFigli21AnniColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Decimal = MyBase.GetFieldDec(objFld, dt740_218.DedFigli21AnniColumn.ColumnName, bolNegative)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
         End Property
@@ -1629,7 +1629,7 @@ Public Class ds740_218
                 Dim objColonna As DataColumn = dt740_218.Sys_IdentityColumn
                 Dim objFld As Object = MyBase.Item(objColonna)
                 Dim ret As Integer = MyBase.GetFieldInt(objFld, dt740_218.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(objColonna) = objFld
+                If Not Object.Equals(MyBase.Item(objColonna), objFld) Then MyBase.Item(objColonna) = objFld
                 Return ret
             End Get
             Set(ByVal Value As Integer)

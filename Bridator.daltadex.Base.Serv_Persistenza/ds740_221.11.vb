@@ -27,7 +27,7 @@ Partial Public Class ds740_221
                 ' Even a read assigns the cell back. Reading a property therefore raises the
                 ' table's ColumnChanging and ColumnChanged events just as a write does. Whatever
                 ' value holds after GetFieldString is what stays stored.
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -48,7 +48,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.LD642_VedIstruzColumn
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.LD642_VedIstruzColumn.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -64,7 +64,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.LD643_CompNoCarFeCColumn
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.LD643_CompNoCarFeCColumn.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -84,7 +84,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CalcFamColumn
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_CalcFamColumn.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -100,7 +100,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CodFisCColumn
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_CodFisCColumn.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -116,7 +116,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMesCColumn
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMesCColumn.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -136,7 +136,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_Parent1Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_Parent1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -165,7 +165,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CodFis1Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_CodFis1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -181,7 +181,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMes1Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMes1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -201,7 +201,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc1Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc1Column.ColumnName, false)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
             Set
@@ -224,7 +224,7 @@ Partial Public Class ds740_221
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc1Column.ColumnName, bolNegative)
                 ' This overload also writes the cell back, so it raises the same column events as
                 ' the plain getter.
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
         End Property
@@ -234,7 +234,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_FlagDetr1Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_FlagDetr1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -250,7 +250,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_AffidaCalc1Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_AffidaCalc1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -266,7 +266,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMesMarMax1Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMesMarMax1Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -285,7 +285,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_Parent2Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_Parent2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -310,7 +310,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CodFis2Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_CodFis2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -326,7 +326,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMes2Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMes2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -346,7 +346,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc2Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc2Column.ColumnName, false)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
             Set
@@ -366,7 +366,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc2Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc2Column.ColumnName, bolNegative)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
         End Property
@@ -376,7 +376,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_FlagDetr2Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_FlagDetr2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -392,7 +392,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_AffidaCalc2Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_AffidaCalc2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -408,7 +408,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMesMarMax2Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMesMarMax2Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -428,7 +428,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_Parent3Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_Parent3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -451,7 +451,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CodFis3Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_CodFis3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -467,7 +467,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMes3Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMes3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -487,7 +487,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc3Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc3Column.ColumnName, false)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
             Set
@@ -507,7 +507,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc3Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc3Column.ColumnName, bolNegative)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
         End Property
@@ -517,7 +517,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_FlagDetr3Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_FlagDetr3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -533,7 +533,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_AffidaCalc3Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_AffidaCalc3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -549,7 +549,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMesMarMax3Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMesMarMax3Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -569,7 +569,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_Parent4Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_Parent4Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -592,7 +592,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_CodFis4Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_CodFis4Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set
@@ -608,7 +608,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_NumMes4Column
                 Dim value As Object = Me(oCol)
                 Dim intVal As Short = MyBase.GetFieldShort(value, dt740_221.F_NumMes4Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return intVal
             End Get
             Set
@@ -628,7 +628,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc4Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc4Column.ColumnName, false)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
             Set
@@ -648,7 +648,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc4Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc4Column.ColumnName, bolNegative)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
         End Property
@@ -658,7 +658,7 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_FlagDetr4Column
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.F_FlagDetr4Column.ColumnName)
-                Me(oCol) = value
+                If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
             Set

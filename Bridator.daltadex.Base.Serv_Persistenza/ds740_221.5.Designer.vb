@@ -18,7 +18,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CULavDipPrgFornColumn)
                 CULavDipPrgForn = Me.GetFieldString(currentvalue, dt740_221.CULavDipPrgFornColumn.ColumnName)
-                Me(Me.dt740_221.CULavDipPrgFornColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CULavDipPrgFornColumn), currentvalue) Then Me(Me.dt740_221.CULavDipPrgFornColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CULavDipPrgFornColumn)
@@ -31,7 +31,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CULavAutPrgFornColumn)
                 CULavAutPrgForn = Me.GetFieldString(currentvalue, dt740_221.CULavAutPrgFornColumn.ColumnName)
-                Me(Me.dt740_221.CULavAutPrgFornColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CULavAutPrgFornColumn), currentvalue) Then Me(Me.dt740_221.CULavAutPrgFornColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CULavAutPrgFornColumn)
@@ -44,7 +44,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.KeyCodCausPagColumn)
                 KeyCodCausPag = Me.GetFieldString(currentvalue, dt740_221.KeyCodCausPagColumn.ColumnName)
-                Me(Me.dt740_221.KeyCodCausPagColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.KeyCodCausPagColumn), currentvalue) Then Me(Me.dt740_221.KeyCodCausPagColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.KeyCodCausPagColumn)
@@ -57,7 +57,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodAnaColumn)
                 CodAna = Me.GetFieldString(currentvalue, dt740_221.CodAnaColumn.ColumnName)
-                Me(Me.dt740_221.CodAnaColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodAnaColumn), currentvalue) Then Me(Me.dt740_221.CodAnaColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodAnaColumn)
@@ -70,7 +70,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.TipoCertColumn)
                 TipoCert = Me.GetFieldShort(currentvalue, dt740_221.TipoCertColumn.ColumnName)
-                Me(Me.dt740_221.TipoCertColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.TipoCertColumn), currentvalue) Then Me(Me.dt740_221.TipoCertColumn) = currentvalue
             End Get
             Set(ByVal value As Short)
                 If Not ("0|1".Contains(value.ToString)) Then
@@ -87,7 +87,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CalcoloColumn)
                 Calcolo = Me.GetFieldShort(currentvalue, dt740_221.CalcoloColumn.ColumnName)
-                Me(Me.dt740_221.CalcoloColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CalcoloColumn), currentvalue) Then Me(Me.dt740_221.CalcoloColumn) = currentvalue
             End Get
             Set(ByVal value As Short)
                 Dim currentvalue As Object = Me(Me.dt740_221.CalcoloColumn)
@@ -100,7 +100,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ProvenienzaColumn)
                 Provenienza = Me.GetFieldShort(currentvalue, dt740_221.ProvenienzaColumn.ColumnName)
-                Me(Me.dt740_221.ProvenienzaColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ProvenienzaColumn), currentvalue) Then Me(Me.dt740_221.ProvenienzaColumn) = currentvalue
             End Get
             Set(ByVal value As Short)
                 Dim currentvalue As Object = Me(Me.dt740_221.ProvenienzaColumn)
@@ -113,7 +113,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.AggImpTelemColumn)
                 AggImpTelem = Me.GetFieldString(currentvalue, dt740_221.AggImpTelemColumn.ColumnName)
-                Me(Me.dt740_221.AggImpTelemColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.AggImpTelemColumn), currentvalue) Then Me(Me.dt740_221.AggImpTelemColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.AggImpTelemColumn)
@@ -126,7 +126,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodSedeColumn)
                 CodSede = Me.GetFieldString(currentvalue, dt740_221.CodSedeColumn.ColumnName)
-                Me(Me.dt740_221.CodSedeColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodSedeColumn), currentvalue) Then Me(Me.dt740_221.CodSedeColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodSedeColumn)
@@ -139,7 +139,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisColumn)
                 CodFis = Me.GetFieldString(currentvalue, dt740_221.CodFisColumn.ColumnName)
-                Me(Me.dt740_221.CodFisColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodFisColumn), currentvalue) Then Me(Me.dt740_221.CodFisColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisColumn)
@@ -152,7 +152,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CognomeColumn)
                 Cognome = Me.GetFieldString(currentvalue, dt740_221.CognomeColumn.ColumnName)
-                Me(Me.dt740_221.CognomeColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CognomeColumn), currentvalue) Then Me(Me.dt740_221.CognomeColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CognomeColumn)
@@ -165,7 +165,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.NomeColumn)
                 Nome = Me.GetFieldString(currentvalue, dt740_221.NomeColumn.ColumnName)
-                Me(Me.dt740_221.NomeColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.NomeColumn), currentvalue) Then Me(Me.dt740_221.NomeColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.NomeColumn)
@@ -178,7 +178,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.SessoColumn)
                 Sesso = Me.GetFieldString(currentvalue, dt740_221.SessoColumn.ColumnName)
-                Me(Me.dt740_221.SessoColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.SessoColumn), currentvalue) Then Me(Me.dt740_221.SessoColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.SessoColumn)
@@ -191,7 +191,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.DatNasColumn)
                 DatNas = Me.GetFieldString(currentvalue, dt740_221.DatNasColumn.ColumnName)
-                Me(Me.dt740_221.DatNasColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.DatNasColumn), currentvalue) Then Me(Me.dt740_221.DatNasColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.DatNasColumn)
@@ -204,7 +204,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComNasColumn)
                 CodComNas = Me.GetFieldString(currentvalue, dt740_221.CodComNasColumn.ColumnName)
-                Me(Me.dt740_221.CodComNasColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComNasColumn), currentvalue) Then Me(Me.dt740_221.CodComNasColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComNasColumn)
@@ -217,7 +217,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ComNasColumn)
                 ComNas = Me.GetFieldString(currentvalue, dt740_221.ComNasColumn.ColumnName)
-                Me(Me.dt740_221.ComNasColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ComNasColumn), currentvalue) Then Me(Me.dt740_221.ComNasColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ComNasColumn)
@@ -230,7 +230,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ProNasColumn)
                 ProNas = Me.GetFieldString(currentvalue, dt740_221.ProNasColumn.ColumnName)
-                Me(Me.dt740_221.ProNasColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ProNasColumn), currentvalue) Then Me(Me.dt740_221.ProNasColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ProNasColumn)
@@ -243,7 +243,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CategPartColumn)
                 CategPart = Me.GetFieldString(currentvalue, dt740_221.CategPartColumn.ColumnName)
-                Me(Me.dt740_221.CategPartColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CategPartColumn), currentvalue) Then Me(Me.dt740_221.CategPartColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CategPartColumn)
@@ -256,7 +256,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.EvEccColumn)
                 EvEcc = Me.GetFieldShort(currentvalue, dt740_221.EvEccColumn.ColumnName)
-                Me(Me.dt740_221.EvEccColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.EvEccColumn), currentvalue) Then Me(Me.dt740_221.EvEccColumn) = currentvalue
             End Get
             Set(ByVal value As Short)
                 If Not ("|0|1|99|".Contains("|" & value.ToString & "|")) Then
@@ -273,7 +273,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CasiEsclPreCompColumn)
                 CasiEsclPreComp = Me.GetFieldString(currentvalue, dt740_221.CasiEsclPreCompColumn.ColumnName)
-                Me(Me.dt740_221.CasiEsclPreCompColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CasiEsclPreCompColumn), currentvalue) Then Me(Me.dt740_221.CasiEsclPreCompColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CasiEsclPreCompColumn)
@@ -286,7 +286,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodEstColumn)
                 CodEst = Me.GetFieldString(currentvalue, dt740_221.CodEstColumn.ColumnName)
-                Me(Me.dt740_221.CodEstColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodEstColumn), currentvalue) Then Me(Me.dt740_221.CodEstColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodEstColumn)
@@ -299,7 +299,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisSostSubColumn)
                 CodFisSostSub = Me.GetFieldString(currentvalue, dt740_221.CodFisSostSubColumn.ColumnName)
-                Me(Me.dt740_221.CodFisSostSubColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodFisSostSubColumn), currentvalue) Then Me(Me.dt740_221.CodFisSostSubColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisSostSubColumn)
@@ -312,7 +312,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComResColumn)
                 CodComRes = Me.GetFieldString(currentvalue, dt740_221.CodComResColumn.ColumnName)
-                Me(Me.dt740_221.CodComResColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComResColumn), currentvalue) Then Me(Me.dt740_221.CodComResColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComResColumn)
@@ -325,7 +325,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ComResColumn)
                 ComRes = Me.GetFieldString(currentvalue, dt740_221.ComResColumn.ColumnName)
-                Me(Me.dt740_221.ComResColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ComResColumn), currentvalue) Then Me(Me.dt740_221.ComResColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ComResColumn)
@@ -338,7 +338,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ProResColumn)
                 ProRes = Me.GetFieldString(currentvalue, dt740_221.ProResColumn.ColumnName)
-                Me(Me.dt740_221.ProResColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ProResColumn), currentvalue) Then Me(Me.dt740_221.ProResColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ProResColumn)
@@ -351,7 +351,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.IndResColumn)
                 IndRes = Me.GetFieldString(currentvalue, dt740_221.IndResColumn.ColumnName)
-                Me(Me.dt740_221.IndResColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.IndResColumn), currentvalue) Then Me(Me.dt740_221.IndResColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.IndResColumn)
@@ -364,7 +364,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CapResColumn)
                 CapRes = Me.GetFieldString(currentvalue, dt740_221.CapResColumn.ColumnName)
-                Me(Me.dt740_221.CapResColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CapResColumn), currentvalue) Then Me(Me.dt740_221.CapResColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CapResColumn)
@@ -377,7 +377,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFisPrecColumn)
                 CodComFisPrec = Me.GetFieldString(currentvalue, dt740_221.CodComFisPrecColumn.ColumnName)
-                Me(Me.dt740_221.CodComFisPrecColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComFisPrecColumn), currentvalue) Then Me(Me.dt740_221.CodComFisPrecColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFisPrecColumn)
@@ -390,7 +390,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ComFisPrecColumn)
                 ComFisPrec = Me.GetFieldString(currentvalue, dt740_221.ComFisPrecColumn.ColumnName)
-                Me(Me.dt740_221.ComFisPrecColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ComFisPrecColumn), currentvalue) Then Me(Me.dt740_221.ComFisPrecColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ComFisPrecColumn)
@@ -403,7 +403,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ProFisPrecColumn)
                 ProFisPrec = Me.GetFieldString(currentvalue, dt740_221.ProFisPrecColumn.ColumnName)
-                Me(Me.dt740_221.ProFisPrecColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ProFisPrecColumn), currentvalue) Then Me(Me.dt740_221.ProFisPrecColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ProFisPrecColumn)
@@ -416,7 +416,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFusionePrecColumn)
                 CodComFusionePrec = Me.GetFieldString(currentvalue, dt740_221.CodComFusionePrecColumn.ColumnName)
-                Me(Me.dt740_221.CodComFusionePrecColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComFusionePrecColumn), currentvalue) Then Me(Me.dt740_221.CodComFusionePrecColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFusionePrecColumn)
@@ -429,7 +429,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFisCorrColumn)
                 CodComFisCorr = Me.GetFieldString(currentvalue, dt740_221.CodComFisCorrColumn.ColumnName)
-                Me(Me.dt740_221.CodComFisCorrColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComFisCorrColumn), currentvalue) Then Me(Me.dt740_221.CodComFisCorrColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFisCorrColumn)
@@ -442,7 +442,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ComFisCorrColumn)
                 ComFisCorr = Me.GetFieldString(currentvalue, dt740_221.ComFisCorrColumn.ColumnName)
-                Me(Me.dt740_221.ComFisCorrColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ComFisCorrColumn), currentvalue) Then Me(Me.dt740_221.ComFisCorrColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ComFisCorrColumn)
@@ -455,7 +455,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.ProFisCorrColumn)
                 ProFisCorr = Me.GetFieldString(currentvalue, dt740_221.ProFisCorrColumn.ColumnName)
-                Me(Me.dt740_221.ProFisCorrColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.ProFisCorrColumn), currentvalue) Then Me(Me.dt740_221.ProFisCorrColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.ProFisCorrColumn)
@@ -468,7 +468,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFusioneCorrColumn)
                 CodComFusioneCorr = Me.GetFieldString(currentvalue, dt740_221.CodComFusioneCorrColumn.ColumnName)
-                Me(Me.dt740_221.CodComFusioneCorrColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodComFusioneCorrColumn), currentvalue) Then Me(Me.dt740_221.CodComFusioneCorrColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodComFusioneCorrColumn)
@@ -481,7 +481,7 @@ Partial Public Class ds740_221
             Get
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisRColumn)
                 CodFisR = Me.GetFieldString(currentvalue, dt740_221.CodFisRColumn.ColumnName)
-                Me(Me.dt740_221.CodFisRColumn) = currentvalue
+                If Not Object.Equals(Me(Me.dt740_221.CodFisRColumn), currentvalue) Then Me(Me.dt740_221.CodFisRColumn) = currentvalue
             End Get
             Set(ByVal value As String)
                 Dim currentvalue As Object = Me(Me.dt740_221.CodFisRColumn)

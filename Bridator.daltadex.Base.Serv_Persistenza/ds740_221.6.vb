@@ -25,7 +25,7 @@ Partial Public Class ds740_221
                 ' goes through the DataRow indexer, ColumnChanging and ColumnChanged fire on a
                 ' plain read. Keep this line after the call; moving it earlier would store objTemp
                 ' as it was before the call.
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 ' The setter mirrors the getter: it loads the current cell value first, then
@@ -53,7 +53,7 @@ Partial Public Class ds740_221
                 ' False here is the only difference from the parameterized read. Changing it would
                 ' alter every caller of the plain property.
                 LD131_AccSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD131_AccSospColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD131_AccSospColumn
@@ -75,7 +75,7 @@ Partial Public Class ds740_221
                 LD131_AccSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD131_AccSospColumn.ColumnName, bolNegative)
                 ' Like the plain getter, this read-only overload writes objTemp back into the row,
                 ' so a read through it also raises column change events.
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -87,7 +87,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD132_AccAddComSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD132_AccAddComSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD132_AccAddComSospColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD132_AccAddComSospColumn
@@ -102,7 +102,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD132_AccAddComSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD132_AccAddComSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD132_AccAddComSospColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -115,7 +115,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD133_AccCedSecSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD133_AccCedSecSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD133_AccCedSecSospColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD133_AccCedSecSospColumn
@@ -130,7 +130,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD133_AccCedSecSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD133_AccCedSecSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD133_AccCedSecSospColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -143,7 +143,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD141_ImpErarioColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD141_ImpErario = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD141_ImpErarioColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD141_ImpErarioColumn
@@ -158,7 +158,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD141_ImpErarioColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD141_ImpErario = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD141_ImpErarioColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -170,7 +170,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD142_ImpRegioneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD142_ImpRegione = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD142_ImpRegioneColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD142_ImpRegioneColumn
@@ -185,7 +185,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD142_ImpRegioneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD142_ImpRegione = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD142_ImpRegioneColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -197,7 +197,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD143_ImpComuneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD143_ImpComune = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD143_ImpComuneColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD143_ImpComuneColumn
@@ -212,7 +212,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD143_ImpComuneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD143_ImpComune = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD143_ImpComuneColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -225,7 +225,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD151_ImpErarioColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD151_ImpErario = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD151_ImpErarioColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD151_ImpErarioColumn
@@ -240,7 +240,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD151_ImpErarioColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD151_ImpErario = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD151_ImpErarioColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -252,7 +252,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD152_ImpRegioneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD152_ImpRegione = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD152_ImpRegioneColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD152_ImpRegioneColumn
@@ -267,7 +267,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD152_ImpRegioneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD152_ImpRegione = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD152_ImpRegioneColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -279,7 +279,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD153_ImpComuneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD153_ImpComune = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD153_ImpComuneColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD153_ImpComuneColumn
@@ -294,7 +294,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD153_ImpComuneColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD153_ImpComune = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD153_ImpComuneColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -307,7 +307,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD161_AssSaldoIrpefColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD161_AssSaldoIrpef = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD161_AssSaldoIrpefColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD161_AssSaldoIrpefColumn
@@ -322,7 +322,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD161_AssSaldoIrpefColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD161_AssSaldoIrpef = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD161_AssSaldoIrpefColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -331,7 +331,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD162_AssAddRegColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD162_AssAddReg = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD162_AssAddRegColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD162_AssAddRegColumn
@@ -346,7 +346,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD162_AssAddRegColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD162_AssAddReg = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD162_AssAddRegColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -355,7 +355,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD163_AssSalAddComColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD163_AssSalAddCom = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD163_AssSalAddComColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD163_AssSalAddComColumn
@@ -370,7 +370,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD163_AssSalAddComColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD163_AssSalAddCom = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD163_AssSalAddComColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -379,7 +379,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD164_AssAccTassSepColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD164_AssAccTassSep = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD164_AssAccTassSepColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD164_AssAccTassSepColumn
@@ -394,7 +394,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD164_AssAccTassSepColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD164_AssAccTassSep = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD164_AssAccTassSepColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -406,7 +406,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD165_ImpSostColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD165_ImpSost = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD165_ImpSostColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD165_ImpSostColumn
@@ -421,7 +421,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD165_ImpSostColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD165_ImpSost = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD165_ImpSostColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -433,7 +433,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD166_CedSeccaLocColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD166_CedSeccaLoc = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD166_CedSeccaLocColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD166_CedSeccaLocColumn
@@ -448,7 +448,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD166_CedSeccaLocColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD166_CedSeccaLoc = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD166_CedSeccaLocColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -460,7 +460,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD261_ImpTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD261_ImpTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD261_ImpTrattColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD261_ImpTrattColumn
@@ -475,7 +475,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD261_ImpTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD261_ImpTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD261_ImpTrattColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -487,7 +487,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD262_ImpRimbColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD262_ImpRimb = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD262_ImpRimbColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD262_ImpRimbColumn
@@ -502,7 +502,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD262_ImpRimbColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD262_ImpRimb = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD262_ImpRimbColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -514,7 +514,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD263_ImpNoTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD263_ImpNoTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD263_ImpNoTrattColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD263_ImpNoTrattColumn
@@ -529,7 +529,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD263_ImpNoTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD263_ImpNoTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD263_ImpNoTrattColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -541,7 +541,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD264_ImpNoRimbColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD264_ImpNoRimb = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD264_ImpNoRimbColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD264_ImpNoRimbColumn
@@ -556,7 +556,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD264_ImpNoRimbColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD264_ImpNoRimb = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD264_ImpNoRimbColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -568,7 +568,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD271_ImpTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD271_ImpTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD271_ImpTrattColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD271_ImpTrattColumn
@@ -583,7 +583,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD271_ImpTrattColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD271_ImpTratt = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD271_ImpTrattColumn.ColumnName, bolNegative)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
         
@@ -596,7 +596,7 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD272_ImpRimbColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD272_ImpRimb = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD272_ImpRimbColumn.ColumnName, False)
-                Me(colLookup) = objTemp
+                If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD272_ImpRimbColumn

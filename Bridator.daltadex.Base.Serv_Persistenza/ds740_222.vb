@@ -1257,7 +1257,7 @@ Public Class ds740_222
                 ' Every getter writes obj back into the column after reading it, so a read is also
                 ' a column write. It raises the table's column-changing and column-changed events.
                 ' The value stored is obj as it stands after GetFieldString returns.
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1276,7 +1276,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.DatVarColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As String = GetFieldString(obj, dt740_222.DatVarColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1292,7 +1292,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.OraVarColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As String = GetFieldString(obj, dt740_222.OraVarColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1308,7 +1308,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.FlagEditColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As String = GetFieldString(obj, dt740_222.FlagEditColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1324,7 +1324,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.ChiavePadreColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As String = GetFieldString(obj, dt740_222.ChiavePadreColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1342,7 +1342,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_VarColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_VarColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1361,7 +1361,7 @@ Public Class ds740_222
                 ' bolNegative flag passed to GetFieldDec. The plain property always passes False.
                 ' The read-only overloads of every other decimal column follow this same pattern.
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_VarColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1371,7 +1371,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Ali1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1387,7 +1387,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Ali1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1397,7 +1397,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Coa1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1413,7 +1413,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Coa1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1423,7 +1423,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Ali2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1439,7 +1439,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Ali2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1449,7 +1449,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Coa2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1465,7 +1465,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_C_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_C_Coa2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1475,7 +1475,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Ini1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1491,7 +1491,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Ini1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1501,7 +1501,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Fin1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1517,7 +1517,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Fin1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1527,7 +1527,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Ini2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1543,7 +1543,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Ini2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1553,7 +1553,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Fin2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1569,7 +1569,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_Fin2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1579,7 +1579,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_FinNColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_FinNColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1595,7 +1595,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_FinNColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_FinNColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1605,7 +1605,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_VarColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_VarColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1621,7 +1621,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_VarColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_VarColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1631,7 +1631,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Ali1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1647,7 +1647,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Ali1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1657,7 +1657,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Coa1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1673,7 +1673,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Coa1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1683,7 +1683,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Ali2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1699,7 +1699,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Ali2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1709,7 +1709,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Coa2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1725,7 +1725,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NPrec_A_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NPrec_A_Coa2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1735,7 +1735,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Ini1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1751,7 +1751,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Ini1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1761,7 +1761,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Fin1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1777,7 +1777,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Fin1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1787,7 +1787,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Ini2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1803,7 +1803,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Ini2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1813,7 +1813,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Fin2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1829,7 +1829,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_Fin2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1839,7 +1839,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_TitColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1855,7 +1855,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_TitColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1865,7 +1865,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_ColColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1881,7 +1881,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_C_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_C_ColColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1891,7 +1891,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_TitColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1907,7 +1907,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_TitColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1917,7 +1917,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_ColColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1933,7 +1933,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_A_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_A_ColColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1943,7 +1943,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_ConMenColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_ConMenColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1959,7 +1959,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NPrec_ConMenColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NPrec_ConMenColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1969,7 +1969,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Ali1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -1985,7 +1985,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Ali1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -1995,7 +1995,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Coa1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2011,7 +2011,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Coa1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2021,7 +2021,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Ini1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2037,7 +2037,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Ini1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2047,7 +2047,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Fin1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2063,7 +2063,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Fin1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2073,7 +2073,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Ali2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2089,7 +2089,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Ali2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2099,7 +2099,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Coa2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2115,7 +2115,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_C_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_C_Coa2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2125,7 +2125,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Ini2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2141,7 +2141,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Ini2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2151,7 +2151,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Fin2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2167,7 +2167,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_Fin2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2177,7 +2177,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_FinNColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_FinNColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2193,7 +2193,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_FinNColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_FinNColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2203,7 +2203,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Ali1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2219,7 +2219,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Ali1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2229,7 +2229,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Coa1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2245,7 +2245,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Coa1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Coa1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2255,7 +2255,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Ini1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2271,7 +2271,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Ini1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Ini1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2281,7 +2281,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Fin1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2297,7 +2297,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Fin1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Fin1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2307,7 +2307,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Ali2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2323,7 +2323,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Ali2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2333,7 +2333,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Coa2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2349,7 +2349,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.NCorr_A_Coa2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.NCorr_A_Coa2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2359,7 +2359,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Ini2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2375,7 +2375,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Ini2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Ini2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2385,7 +2385,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Fin2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2401,7 +2401,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_Fin2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_Fin2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2411,7 +2411,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_TitColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2427,7 +2427,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_TitColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2437,7 +2437,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_ColColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2453,7 +2453,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_C_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_C_ColColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2463,7 +2463,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_TitColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2479,7 +2479,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_TitColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_TitColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2489,7 +2489,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_ColColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2505,7 +2505,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_NCorr_A_ColColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_NCorr_A_ColColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2517,7 +2517,7 @@ Public Class ds740_222
                 ' Reads the value through GetFieldShort without checking it. Values stored by
                 ' other routes can be outside 0 and 1.
                 Dim ris As System.Int16 = GetFieldShort(obj, dt740_222.CalAcIIColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Int16)
@@ -2545,7 +2545,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_TrattPensColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_TrattPensColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2561,7 +2561,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_TrattPensColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_TrattPensColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2571,7 +2571,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali1Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2587,7 +2587,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali1Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali1Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2597,7 +2597,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2613,7 +2613,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2623,7 +2623,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_1AccColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_1AccColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2639,7 +2639,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_1AccColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_1AccColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2649,7 +2649,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_2AccColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_2AccColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2665,7 +2665,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_2AccColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_2AccColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2675,7 +2675,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_MaxContrColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_MaxContrColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2691,7 +2691,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_MaxContrColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_MaxContrColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2701,7 +2701,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_MaxContCorrColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_MaxContCorrColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2717,7 +2717,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_MaxContCorrColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_MaxContCorrColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2727,7 +2727,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_AmmLocColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_AmmLocColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2743,7 +2743,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_P_AmmLocColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_P_AmmLocColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2753,7 +2753,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali2NoIscColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali2NoIscColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2769,7 +2769,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_Redd_Ali2NoIscColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_Redd_Ali2NoIscColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2779,7 +2779,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_ContrMatColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_ContrMatColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2795,7 +2795,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.E_ContrMatColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.E_ContrMatColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2805,7 +2805,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler01Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler01Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2821,7 +2821,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler01Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler01Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2831,7 +2831,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler02Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler02Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2847,7 +2847,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler02Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler02Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2857,7 +2857,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler03Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler03Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2873,7 +2873,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler03Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler03Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2883,7 +2883,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler04Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler04Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2899,7 +2899,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler04Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler04Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2909,7 +2909,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler05Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler05Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2925,7 +2925,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler05Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler05Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2935,7 +2935,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler06Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler06Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2951,7 +2951,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler06Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler06Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2961,7 +2961,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler07Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler07Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -2977,7 +2977,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler07Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler07Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -2987,7 +2987,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler08Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler08Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3003,7 +3003,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler08Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler08Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3013,7 +3013,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler09Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler09Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3029,7 +3029,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler09Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler09Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3039,7 +3039,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler10Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler10Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3055,7 +3055,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler10Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler10Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3065,7 +3065,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler11Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler11Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3081,7 +3081,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler11Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler11Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3091,7 +3091,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler12Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler12Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3107,7 +3107,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler12Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler12Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3117,7 +3117,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler13Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler13Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3133,7 +3133,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler13Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler13Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3143,7 +3143,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler14Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler14Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3159,7 +3159,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler14Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler14Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3169,7 +3169,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler15Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler15Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3185,7 +3185,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler15Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler15Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3195,7 +3195,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler16Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler16Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3211,7 +3211,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler16Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler16Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3221,7 +3221,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler17Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler17Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3237,7 +3237,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler17Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler17Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3247,7 +3247,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler18Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler18Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3263,7 +3263,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler18Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler18Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3273,7 +3273,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_TrattPens2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_TrattPens2Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3289,7 +3289,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_TrattPens2Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_TrattPens2Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3299,7 +3299,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler19Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler19Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3315,7 +3315,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler19Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler19Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3325,7 +3325,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.FillerColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.FillerColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3341,7 +3341,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.FillerColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.FillerColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3351,7 +3351,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler21Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler21Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3367,7 +3367,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler21Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler21Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3377,7 +3377,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler22Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler22Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3393,7 +3393,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler22Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler22Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3403,7 +3403,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler23Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler23Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3419,7 +3419,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler23Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler23Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3429,7 +3429,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler24Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler24Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3445,7 +3445,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler24Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler24Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3455,7 +3455,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler25Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler25Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3471,7 +3471,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler25Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler25Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3481,7 +3481,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler26Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler26Column.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3497,7 +3497,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Filler26Column
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.Filler26Column.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3507,7 +3507,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_MagistratiOldColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_MagistratiOldColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3523,7 +3523,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_MagistratiOldColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_MagistratiOldColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3533,7 +3533,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_MagistratiNewColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_MagistratiNewColumn.ColumnName, False)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Decimal)
@@ -3549,7 +3549,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.P_MagistratiNewColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Decimal = GetFieldDec(obj, dt740_222.P_MagistratiNewColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
         End Property
@@ -3559,7 +3559,7 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.Sys_IdentityColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As System.Int32 = GetFieldInt(obj, dt740_222.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(dc) = obj
+                If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris
             End Get
             Set(ByVal Value As System.Int32)

@@ -662,7 +662,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.FLAGColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As String = GetFieldString(val, dt740_229.FLAGColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -680,7 +680,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.DatVarColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As String = GetFieldString(val, dt740_229.DatVarColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -696,7 +696,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.OraVarColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As String = GetFieldString(val, dt740_229.OraVarColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -712,7 +712,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.FlagEditColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As String = GetFieldString(val, dt740_229.FlagEditColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -728,7 +728,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.ChiavePadreColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As String = GetFieldString(val, dt740_229.ChiavePadreColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -750,7 +750,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.DedFigli3AnniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.DedFigli3AnniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -770,7 +770,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.DedFigli3AnniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.DedFigli3AnniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -780,7 +780,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.DetraAltriFamCarColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.DetraAltriFamCarColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -796,7 +796,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.DetraAltriFamCarColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.DetraAltriFamCarColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -806,7 +806,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -822,7 +822,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -832,7 +832,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -848,7 +848,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -858,7 +858,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -874,7 +874,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -884,7 +884,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -900,7 +900,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -910,7 +910,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -926,7 +926,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -936,7 +936,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -952,7 +952,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_ConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -962,7 +962,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -978,7 +978,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -988,7 +988,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1004,7 +1004,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1014,7 +1014,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1030,7 +1030,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_ConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_ConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1040,7 +1040,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraLimColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraLimColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1056,7 +1056,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_ConDetraLimColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_ConDetraLimColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1066,7 +1066,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1082,7 +1082,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1092,7 +1092,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1108,7 +1108,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1118,7 +1118,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1134,7 +1134,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R1_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R1_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1144,7 +1144,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1160,7 +1160,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1170,7 +1170,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1186,7 +1186,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1196,7 +1196,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1212,7 +1212,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R2_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R2_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1222,7 +1222,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1238,7 +1238,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1248,7 +1248,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1264,7 +1264,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1274,7 +1274,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1290,7 +1290,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R3_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R3_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1300,7 +1300,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1316,7 +1316,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1326,7 +1326,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1342,7 +1342,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1352,7 +1352,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1368,7 +1368,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R4_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R4_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1378,7 +1378,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraIniColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1394,7 +1394,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraIniColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraIniColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1404,7 +1404,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraFinColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1420,7 +1420,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraFinColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraFinColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1430,7 +1430,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraColumn.ColumnName, False)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -1446,7 +1446,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.R5_AumConDetraColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Decimal = GetFieldDec(val, dt740_229.R5_AumConDetraColumn.ColumnName, bolNegative)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
         End Property
@@ -1460,7 +1460,7 @@ Public Class ds740_229
                 Dim dc As System.Data.DataColumn = dt740_229.Sys_IdentityColumn
                 Dim val As Object = MyBase.Item(dc)
                 Dim ret As Integer = GetFieldInt(val, dt740_229.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(dc) = val
+                If Not Object.Equals(MyBase.Item(dc), val) Then MyBase.Item(dc) = val
                 Return ret
             End Get
             Set(ByVal value As Integer)

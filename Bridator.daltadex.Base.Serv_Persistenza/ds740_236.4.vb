@@ -25,7 +25,7 @@ Partial Public Class ds740_236
                 ' events. It is also subject to the same ReadOnly and constraint checks as any
                 ' write. This line is what stores any change the helper makes to the passed
                 ' object.
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -46,7 +46,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_AltriDatiColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -66,7 +66,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_SpeseManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -86,7 +86,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_SpeseManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -100,7 +100,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_SpeManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -115,7 +115,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_SpeManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -129,7 +129,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_QuoReMagQuoCanColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -145,7 +145,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_OpzCedoSeccaColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -165,7 +165,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_CanoneStabColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -180,7 +180,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N2_CanoneStabColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -190,7 +190,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_FabbPrecColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -210,7 +210,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RendCatColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -225,7 +225,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RendCatColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -235,7 +235,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RendRivColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -250,7 +250,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RendRivColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -260,7 +260,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_UtilizzoColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -276,7 +276,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_GiorniColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -292,7 +292,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_QuotaPosColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -307,7 +307,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_QuotaPosColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -317,7 +317,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CalcRidColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -333,7 +333,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CanoneColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -348,7 +348,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CanoneColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -358,7 +358,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RedEffColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -373,7 +373,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_RedEffColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -383,7 +383,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CasiParColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -399,7 +399,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CedoSeccaColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -415,7 +415,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_EseImuColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -431,7 +431,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_AltriDatiColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Short)
@@ -451,7 +451,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_SpeseManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -466,7 +466,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_SpeseManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -476,7 +476,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_SpeManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)
@@ -491,7 +491,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_SpeManColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -501,7 +501,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_QuoReMagQuoCanColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -517,7 +517,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_OpzCedoSeccaColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -533,7 +533,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CanoneStabColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -548,7 +548,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N3_CanoneStabColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -562,7 +562,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N4_FabbPrecColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As String = Me.GetFieldString(plngObjValue, pcol.ColumnName)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As String)
@@ -578,7 +578,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N4_RendCatColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Decimal)
@@ -593,7 +593,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N4_RendCatColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Decimal = Me.GetFieldDec(plngObjValue, pcol.ColumnName, bolNegative)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
         End Property
@@ -603,7 +603,7 @@ Partial Public Class ds740_236
                 Dim pcol As DataColumn = dt740_236.N4_RendRivColumn
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Long = Me.GetFieldlong(plngObjValue, pcol.ColumnName, False)
-                Me.Item(pcol) = plngObjValue
+                If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet
             End Get
             Set(ByVal Value As Long)

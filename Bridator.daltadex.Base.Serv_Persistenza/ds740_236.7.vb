@@ -22,7 +22,7 @@ Partial Public Class _740_236Row
                 ' assigns the same object back through the row indexer, just as a set would. All
                 ' getters here do this, so a change to the write-back should be made in every
                 ' getter alike, or reads will affect the row unevenly.
-                Me(dt740_236.N3_No30GGColumn) = value
+                If Not Object.Equals(Me(dt740_236.N3_No30GGColumn), value) Then Me(dt740_236.N3_No30GGColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -45,7 +45,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N3_AnnoPresEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N3_AnnoPresEstrColumn.ColumnName)
-                Me(dt740_236.N3_AnnoPresEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N3_AnnoPresEstrColumn), value) Then Me(dt740_236.N3_AnnoPresEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -64,7 +64,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_RigoColumn)
                 Dim result As Short = MyBase.GetFieldShort(value, dt740_236.N4_RigoColumn.ColumnName)
-                Me(dt740_236.N4_RigoColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_RigoColumn), value) Then Me(dt740_236.N4_RigoColumn) = value
                 Return result
             End Get
             Set(ByVal value As Short)
@@ -82,7 +82,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_DataEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_DataEstrColumn.ColumnName)
-                Me(dt740_236.N4_DataEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_DataEstrColumn), value) Then Me(dt740_236.N4_DataEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -96,7 +96,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_SerieColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_SerieColumn.ColumnName)
-                Me(dt740_236.N4_SerieColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_SerieColumn), value) Then Me(dt740_236.N4_SerieColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -114,7 +114,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_NumEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_NumEstrColumn.ColumnName)
-                Me(dt740_236.N4_NumEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_NumEstrColumn), value) Then Me(dt740_236.N4_NumEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -132,7 +132,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_SottNumColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_SottNumColumn.ColumnName)
-                Me(dt740_236.N4_SottNumColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_SottNumColumn), value) Then Me(dt740_236.N4_SottNumColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -150,7 +150,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_CodComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_CodComUffRegColumn.ColumnName)
-                Me(dt740_236.N4_CodComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_CodComUffRegColumn), value) Then Me(dt740_236.N4_CodComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -167,7 +167,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_SubCodColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_SubCodColumn.ColumnName)
-                Me(dt740_236.N4_SubCodColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_SubCodColumn), value) Then Me(dt740_236.N4_SubCodColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -185,7 +185,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_ComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_ComUffRegColumn.ColumnName)
-                Me(dt740_236.N4_ComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_ComUffRegColumn), value) Then Me(dt740_236.N4_ComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -203,7 +203,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_CodIdContrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_CodIdContrColumn.ColumnName)
-                Me(dt740_236.N4_CodIdContrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_CodIdContrColumn), value) Then Me(dt740_236.N4_CodIdContrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -217,7 +217,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_No30GGColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_No30GGColumn.ColumnName)
-                Me(dt740_236.N4_No30GGColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_No30GGColumn), value) Then Me(dt740_236.N4_No30GGColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -231,7 +231,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N4_AnnoPresEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N4_AnnoPresEstrColumn.ColumnName)
-                Me(dt740_236.N4_AnnoPresEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N4_AnnoPresEstrColumn), value) Then Me(dt740_236.N4_AnnoPresEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -251,7 +251,7 @@ Partial Public Class _740_236Row
                 Dim value As Object = Me(dt740_236.N5_RigoColumn)
                 ' Same Short conversion as N4_Rigo, with the same -32768 to 32767 range.
                 Dim result As Short = MyBase.GetFieldShort(value, dt740_236.N5_RigoColumn.ColumnName)
-                Me(dt740_236.N5_RigoColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_RigoColumn), value) Then Me(dt740_236.N5_RigoColumn) = value
                 Return result
             End Get
             Set(ByVal value As Short)
@@ -265,7 +265,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_DataEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_DataEstrColumn.ColumnName)
-                Me(dt740_236.N5_DataEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_DataEstrColumn), value) Then Me(dt740_236.N5_DataEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -279,7 +279,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_SerieColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_SerieColumn.ColumnName)
-                Me(dt740_236.N5_SerieColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_SerieColumn), value) Then Me(dt740_236.N5_SerieColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -293,7 +293,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_NumEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_NumEstrColumn.ColumnName)
-                Me(dt740_236.N5_NumEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_NumEstrColumn), value) Then Me(dt740_236.N5_NumEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -307,7 +307,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_SottNumColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_SottNumColumn.ColumnName)
-                Me(dt740_236.N5_SottNumColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_SottNumColumn), value) Then Me(dt740_236.N5_SottNumColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -321,7 +321,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_CodComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_CodComUffRegColumn.ColumnName)
-                Me(dt740_236.N5_CodComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_CodComUffRegColumn), value) Then Me(dt740_236.N5_CodComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -335,7 +335,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_SubCodColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_SubCodColumn.ColumnName)
-                Me(dt740_236.N5_SubCodColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_SubCodColumn), value) Then Me(dt740_236.N5_SubCodColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -349,7 +349,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_ComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_ComUffRegColumn.ColumnName)
-                Me(dt740_236.N5_ComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_ComUffRegColumn), value) Then Me(dt740_236.N5_ComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -363,7 +363,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_CodIdContrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_CodIdContrColumn.ColumnName)
-                Me(dt740_236.N5_CodIdContrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_CodIdContrColumn), value) Then Me(dt740_236.N5_CodIdContrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -377,7 +377,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_No30GGColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_No30GGColumn.ColumnName)
-                Me(dt740_236.N5_No30GGColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_No30GGColumn), value) Then Me(dt740_236.N5_No30GGColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -391,7 +391,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N5_AnnoPresEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N5_AnnoPresEstrColumn.ColumnName)
-                Me(dt740_236.N5_AnnoPresEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N5_AnnoPresEstrColumn), value) Then Me(dt740_236.N5_AnnoPresEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -410,7 +410,7 @@ Partial Public Class _740_236Row
                 Dim value As Object = Me(dt740_236.N6_RigoColumn)
                 ' Same Short conversion and range as the other Rigo properties.
                 Dim result As Short = MyBase.GetFieldShort(value, dt740_236.N6_RigoColumn.ColumnName)
-                Me(dt740_236.N6_RigoColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_RigoColumn), value) Then Me(dt740_236.N6_RigoColumn) = value
                 Return result
             End Get
             Set(ByVal value As Short)
@@ -424,7 +424,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_DataEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_DataEstrColumn.ColumnName)
-                Me(dt740_236.N6_DataEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_DataEstrColumn), value) Then Me(dt740_236.N6_DataEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -438,7 +438,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_SerieColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_SerieColumn.ColumnName)
-                Me(dt740_236.N6_SerieColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_SerieColumn), value) Then Me(dt740_236.N6_SerieColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -452,7 +452,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_NumEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_NumEstrColumn.ColumnName)
-                Me(dt740_236.N6_NumEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_NumEstrColumn), value) Then Me(dt740_236.N6_NumEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -466,7 +466,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_SottNumColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_SottNumColumn.ColumnName)
-                Me(dt740_236.N6_SottNumColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_SottNumColumn), value) Then Me(dt740_236.N6_SottNumColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -480,7 +480,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_CodComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_CodComUffRegColumn.ColumnName)
-                Me(dt740_236.N6_CodComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_CodComUffRegColumn), value) Then Me(dt740_236.N6_CodComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -494,7 +494,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_SubCodColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_SubCodColumn.ColumnName)
-                Me(dt740_236.N6_SubCodColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_SubCodColumn), value) Then Me(dt740_236.N6_SubCodColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -508,7 +508,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_ComUffRegColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_ComUffRegColumn.ColumnName)
-                Me(dt740_236.N6_ComUffRegColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_ComUffRegColumn), value) Then Me(dt740_236.N6_ComUffRegColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -522,7 +522,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_CodIdContrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_CodIdContrColumn.ColumnName)
-                Me(dt740_236.N6_CodIdContrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_CodIdContrColumn), value) Then Me(dt740_236.N6_CodIdContrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -536,7 +536,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_No30GGColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_No30GGColumn.ColumnName)
-                Me(dt740_236.N6_No30GGColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_No30GGColumn), value) Then Me(dt740_236.N6_No30GGColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -550,7 +550,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N6_AnnoPresEstrColumn)
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N6_AnnoPresEstrColumn.ColumnName)
-                Me(dt740_236.N6_AnnoPresEstrColumn) = value
+                If Not Object.Equals(Me(dt740_236.N6_AnnoPresEstrColumn), value) Then Me(dt740_236.N6_AnnoPresEstrColumn) = value
                 Return result
             End Get
             Set(ByVal value As String)
@@ -568,7 +568,7 @@ Partial Public Class _740_236Row
             Get
                 Dim value As Object = Me(dt740_236.N7_RigoColumn)
                 Dim result As Short = MyBase.GetFieldShort(value, dt740_236.N7_RigoColumn.ColumnName)
-                Me(dt740_236.N7_RigoColumn) = value
+                If Not Object.Equals(Me(dt740_236.N7_RigoColumn), value) Then Me(dt740_236.N7_RigoColumn) = value
                 Return result
             End Get
             Set(ByVal value As Short)

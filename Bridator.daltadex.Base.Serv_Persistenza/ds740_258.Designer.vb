@@ -358,7 +358,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.FLAGColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.FLAGColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -374,7 +374,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.DatVarColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.DatVarColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -390,7 +390,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.OraVarColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.OraVarColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -406,7 +406,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.FlagEditColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.FlagEditColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -422,7 +422,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.ChiavePadreDicColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.ChiavePadreDicColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -438,7 +438,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.ChiavePadreCustomColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.ChiavePadreCustomColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -454,7 +454,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.ChiaveCustomColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.ChiaveCustomColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -470,7 +470,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.ChiaveMovColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.ChiaveMovColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -486,7 +486,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.S_CodFisColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.S_CodFisColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -502,7 +502,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.S_CodColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As Short = MyBase.GetFieldShort(objReturn,Me.dt740_258.S_CodColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -523,7 +523,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.S_DataColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.S_DataColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -539,7 +539,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.S_ImpColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As Long = MyBase.GetFieldlong(objReturn,Me.dt740_258.S_ImpColumn.ColumnName,False)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -555,7 +555,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.S_ImpColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As Long = MyBase.GetFieldlong(objReturn,Me.dt740_258.S_ImpColumn.ColumnName,bolNegative)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
         End Property
@@ -565,7 +565,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.Sys_NumArcColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As String = MyBase.GetFieldString(objReturn,Me.dt740_258.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -581,7 +581,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.Sys_IdentityColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As Integer = MyBase.GetFieldInt(objReturn,Me.dt740_258.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set
@@ -597,7 +597,7 @@ Public Class ds740_258
                 Dim strCol As Data.DataColumn = Me.dt740_258.Sys_NumDicColumn
                 Dim objReturn As Object = MyBase.Item(strCol)
                 Dim strReturn As Integer = MyBase.GetFieldInt(objReturn,Me.dt740_258.Sys_NumDicColumn.ColumnName)
-                MyBase.Item(strCol) = objReturn
+                If Not Object.Equals(MyBase.Item(strCol), objReturn) Then MyBase.Item(strCol) = objReturn
                 Return strReturn
             End Get
             Set

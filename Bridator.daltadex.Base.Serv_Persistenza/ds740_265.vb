@@ -452,7 +452,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.FLAGColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.FLAGColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -468,7 +468,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.DatVarColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.DatVarColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -484,7 +484,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.OraVarColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.OraVarColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -500,7 +500,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.FlagEditColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.FlagEditColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -516,7 +516,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.ChiavePadreDicColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.ChiavePadreDicColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -532,7 +532,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.ChiavePadreCustomColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.ChiavePadreCustomColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -548,7 +548,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.ChiavePadreMovColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.ChiavePadreMovColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -564,7 +564,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.ChiaveCustomColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.ChiaveCustomColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -580,7 +580,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.ChiaveMovColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.ChiaveMovColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -596,7 +596,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.LD462_CodiceColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Int16 = Me.GetFieldShort(obj,dt740_265.LD462_CodiceColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -622,7 +622,7 @@ Public Class ds740_265
                 ' The plain property always passes False to GetFieldDec. The overload below
                 ' forwards the caller's bolNegative instead.
                 dim objVal As Decimal = Me.GetFieldDec(obj,dt740_265.LD463_AmmontareColumn.ColumnName,false)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -642,7 +642,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.LD463_AmmontareColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Decimal = Me.GetFieldDec(obj,dt740_265.LD463_AmmontareColumn.ColumnName,bolNegative)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
         End Property
@@ -652,7 +652,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.LD464_CodiceColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Int16 = Me.GetFieldShort(obj,dt740_265.LD464_CodiceColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -670,7 +670,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.LD465_AmmontareColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Decimal = Me.GetFieldDec(obj,dt740_265.LD465_AmmontareColumn.ColumnName,false)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -690,7 +690,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.LD465_AmmontareColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Decimal = Me.GetFieldDec(obj,dt740_265.LD465_AmmontareColumn.ColumnName,bolNegative)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
         End Property
@@ -700,7 +700,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.Sys_NumArcColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.Sys_NumArcColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -716,7 +716,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.Sys_IdentityColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Int32 = Me.GetFieldInt(obj,dt740_265.Sys_IdentityColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set
@@ -733,7 +733,7 @@ Public Class ds740_265
                 Dim objfld As DataColumn = Me.dt740_265.Sys_NumDicColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As Int32 = Me.GetFieldInt(obj,dt740_265.Sys_NumDicColumn.ColumnName)
-                Me(objfld) = obj
+                If Not Object.Equals(Me(objfld), obj) Then Me(objfld) = obj
                 Return objVal
             End Get
             Set

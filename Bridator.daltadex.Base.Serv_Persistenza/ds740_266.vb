@@ -701,7 +701,7 @@ Public Class ds740_266
         ' of this class follows the same pattern.
         Dim obj As Object = Me(dt740_266.FLAGColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.FLAGColumn.ColumnName)
-        Me(dt740_266.FLAGColumn) = obj
+        If Not Object.Equals(Me(dt740_266.FLAGColumn), obj) Then Me(dt740_266.FLAGColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -718,7 +718,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.DatVarColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.DatVarColumn.ColumnName)
-        Me(dt740_266.DatVarColumn) = obj
+        If Not Object.Equals(Me(dt740_266.DatVarColumn), obj) Then Me(dt740_266.DatVarColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -732,7 +732,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.OraVarColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.OraVarColumn.ColumnName)
-        Me(dt740_266.OraVarColumn) = obj
+        If Not Object.Equals(Me(dt740_266.OraVarColumn), obj) Then Me(dt740_266.OraVarColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -746,7 +746,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.FlagEditColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.FlagEditColumn.ColumnName)
-        Me(dt740_266.FlagEditColumn) = obj
+        If Not Object.Equals(Me(dt740_266.FlagEditColumn), obj) Then Me(dt740_266.FlagEditColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -760,7 +760,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiavePadreDicColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiavePadreDicColumn.ColumnName)
-        Me(dt740_266.ChiavePadreDicColumn) = obj
+        If Not Object.Equals(Me(dt740_266.ChiavePadreDicColumn), obj) Then Me(dt740_266.ChiavePadreDicColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -774,7 +774,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiavePadreCustomColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiavePadreCustomColumn.ColumnName)
-        Me(dt740_266.ChiavePadreCustomColumn) = obj
+        If Not Object.Equals(Me(dt740_266.ChiavePadreCustomColumn), obj) Then Me(dt740_266.ChiavePadreCustomColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -788,7 +788,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiavePadreMovColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiavePadreMovColumn.ColumnName)
-        Me(dt740_266.ChiavePadreMovColumn) = obj
+        If Not Object.Equals(Me(dt740_266.ChiavePadreMovColumn), obj) Then Me(dt740_266.ChiavePadreMovColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -802,7 +802,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiaveCustomColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiaveCustomColumn.ColumnName)
-        Me(dt740_266.ChiaveCustomColumn) = obj
+        If Not Object.Equals(Me(dt740_266.ChiaveCustomColumn), obj) Then Me(dt740_266.ChiaveCustomColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -816,7 +816,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiaveMovColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiaveMovColumn.ColumnName)
-        Me(dt740_266.ChiaveMovColumn) = obj
+        If Not Object.Equals(Me(dt740_266.ChiaveMovColumn), obj) Then Me(dt740_266.ChiaveMovColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -830,7 +830,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.CodAnnotaColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.CodAnnotaColumn.ColumnName)
-        Me(dt740_266.CodAnnotaColumn) = obj
+        If Not Object.Equals(Me(dt740_266.CodAnnotaColumn), obj) Then Me(dt740_266.CodAnnotaColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -844,7 +844,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota1Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota1Column.ColumnName)
-        Me(dt740_266.Annota1Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota1Column), obj) Then Me(dt740_266.Annota1Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -858,7 +858,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota2Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota2Column.ColumnName)
-        Me(dt740_266.Annota2Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota2Column), obj) Then Me(dt740_266.Annota2Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -872,7 +872,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota3Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota3Column.ColumnName)
-        Me(dt740_266.Annota3Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota3Column), obj) Then Me(dt740_266.Annota3Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -886,7 +886,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota4Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota4Column.ColumnName)
-        Me(dt740_266.Annota4Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota4Column), obj) Then Me(dt740_266.Annota4Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -900,7 +900,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota5Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota5Column.ColumnName)
-        Me(dt740_266.Annota5Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota5Column), obj) Then Me(dt740_266.Annota5Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -914,7 +914,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota6Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota6Column.ColumnName)
-        Me(dt740_266.Annota6Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota6Column), obj) Then Me(dt740_266.Annota6Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -928,7 +928,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota7Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota7Column.ColumnName)
-        Me(dt740_266.Annota7Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota7Column), obj) Then Me(dt740_266.Annota7Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -942,7 +942,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota8Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota8Column.ColumnName)
-        Me(dt740_266.Annota8Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota8Column), obj) Then Me(dt740_266.Annota8Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -956,7 +956,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota9Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota9Column.ColumnName)
-        Me(dt740_266.Annota9Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota9Column), obj) Then Me(dt740_266.Annota9Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -970,7 +970,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota10Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota10Column.ColumnName)
-        Me(dt740_266.Annota10Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota10Column), obj) Then Me(dt740_266.Annota10Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -984,7 +984,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota11Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota11Column.ColumnName)
-        Me(dt740_266.Annota11Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota11Column), obj) Then Me(dt740_266.Annota11Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -998,7 +998,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota12Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota12Column.ColumnName)
-        Me(dt740_266.Annota12Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota12Column), obj) Then Me(dt740_266.Annota12Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1012,7 +1012,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota13Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota13Column.ColumnName)
-        Me(dt740_266.Annota13Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota13Column), obj) Then Me(dt740_266.Annota13Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1026,7 +1026,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota14Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota14Column.ColumnName)
-        Me(dt740_266.Annota14Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota14Column), obj) Then Me(dt740_266.Annota14Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1040,7 +1040,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota15Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota15Column.ColumnName)
-        Me(dt740_266.Annota15Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota15Column), obj) Then Me(dt740_266.Annota15Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1054,7 +1054,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota16Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota16Column.ColumnName)
-        Me(dt740_266.Annota16Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota16Column), obj) Then Me(dt740_266.Annota16Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1068,7 +1068,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota17Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota17Column.ColumnName)
-        Me(dt740_266.Annota17Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota17Column), obj) Then Me(dt740_266.Annota17Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1082,7 +1082,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota18Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota18Column.ColumnName)
-        Me(dt740_266.Annota18Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota18Column), obj) Then Me(dt740_266.Annota18Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1096,7 +1096,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota19Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota19Column.ColumnName)
-        Me(dt740_266.Annota19Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota19Column), obj) Then Me(dt740_266.Annota19Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1110,7 +1110,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Annota20Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Annota20Column.ColumnName)
-        Me(dt740_266.Annota20Column) = obj
+        If Not Object.Equals(Me(dt740_266.Annota20Column), obj) Then Me(dt740_266.Annota20Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1124,7 +1124,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.ChiaveMov060Column)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.ChiaveMov060Column.ColumnName)
-        Me(dt740_266.ChiaveMov060Column) = obj
+        If Not Object.Equals(Me(dt740_266.ChiaveMov060Column), obj) Then Me(dt740_266.ChiaveMov060Column) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1138,7 +1138,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Sys_NumArcColumn)
         Dim ris As String = Me.GetFieldString(obj, dt740_266.Sys_NumArcColumn.ColumnName)
-        Me(dt740_266.Sys_NumArcColumn) = obj
+        If Not Object.Equals(Me(dt740_266.Sys_NumArcColumn), obj) Then Me(dt740_266.Sys_NumArcColumn) = obj
         Return ris
       End Get
       Set(ByVal value As String)
@@ -1152,7 +1152,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Sys_IdentityColumn)
         Dim ris As Int32 = Me.GetFieldInt(obj, dt740_266.Sys_IdentityColumn.ColumnName)
-        Me(dt740_266.Sys_IdentityColumn) = obj
+        If Not Object.Equals(Me(dt740_266.Sys_IdentityColumn), obj) Then Me(dt740_266.Sys_IdentityColumn) = obj
         Return ris
       End Get
       Set(ByVal value As Integer)
@@ -1168,7 +1168,7 @@ Public Class ds740_266
       Get
         Dim obj As Object = Me(dt740_266.Sys_NumDicColumn)
         Dim ris As Int32 = Me.GetFieldInt(obj, dt740_266.Sys_NumDicColumn.ColumnName)
-        Me(dt740_266.Sys_NumDicColumn) = obj
+        If Not Object.Equals(Me(dt740_266.Sys_NumDicColumn), obj) Then Me(dt740_266.Sys_NumDicColumn) = obj
         Return ris
       End Get
       Set(ByVal value As Integer)

@@ -551,7 +551,7 @@ Public Class ds740_269
                 ' if the pattern changes.
                 Dim objLocal As Object = Me(dt740_269.FLAGColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.FLAGColumn.ColumnName)
-                Me(dt740_269.FLAGColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FLAGColumn), objLocal) Then Me(dt740_269.FLAGColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -566,7 +566,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.DatVarColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.DatVarColumn.ColumnName)
-                Me(dt740_269.DatVarColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.DatVarColumn), objLocal) Then Me(dt740_269.DatVarColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -581,7 +581,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.OraVarColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.OraVarColumn.ColumnName)
-                Me(dt740_269.OraVarColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.OraVarColumn), objLocal) Then Me(dt740_269.OraVarColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -596,7 +596,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FlagEditColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.FlagEditColumn.ColumnName)
-                Me(dt740_269.FlagEditColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FlagEditColumn), objLocal) Then Me(dt740_269.FlagEditColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -611,7 +611,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ChiavePadreDicColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.ChiavePadreDicColumn.ColumnName)
-                Me(dt740_269.ChiavePadreDicColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ChiavePadreDicColumn), objLocal) Then Me(dt740_269.ChiavePadreDicColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -626,7 +626,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ChiavePadreCustomColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.ChiavePadreCustomColumn.ColumnName)
-                Me(dt740_269.ChiavePadreCustomColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ChiavePadreCustomColumn), objLocal) Then Me(dt740_269.ChiavePadreCustomColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -641,7 +641,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ChiaveCustomColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.ChiaveCustomColumn.ColumnName)
-                Me(dt740_269.ChiaveCustomColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ChiaveCustomColumn), objLocal) Then Me(dt740_269.ChiaveCustomColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -656,7 +656,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.TipoBeniColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.TipoBeniColumn.ColumnName)
-                Me(dt740_269.TipoBeniColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.TipoBeniColumn), objLocal) Then Me(dt740_269.TipoBeniColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -671,7 +671,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.CausaColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.CausaColumn.ColumnName)
-                Me(dt740_269.CausaColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.CausaColumn), objLocal) Then Me(dt740_269.CausaColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -696,7 +696,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ValPrecColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ValPrecColumn.ColumnName)
-                Me(dt740_269.ValPrecColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ValPrecColumn), objLocal) Then Me(dt740_269.ValPrecColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -710,7 +710,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ValPrecColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ValPrecColumn.ColumnName, bolNegative)
-                Me(dt740_269.ValPrecColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ValPrecColumn), objLocal) Then Me(dt740_269.ValPrecColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -720,7 +720,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValIniColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ContValIniColumn.ColumnName)
-                Me(dt740_269.ContValIniColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValIniColumn), objLocal) Then Me(dt740_269.ContValIniColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -734,7 +734,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValIniColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ContValIniColumn.ColumnName, bolNegative)
-                Me(dt740_269.ContValIniColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValIniColumn), objLocal) Then Me(dt740_269.ContValIniColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -744,7 +744,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContIncrColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ContIncrColumn.ColumnName)
-                Me(dt740_269.ContIncrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContIncrColumn), objLocal) Then Me(dt740_269.ContIncrColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -758,7 +758,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContIncrColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ContIncrColumn.ColumnName, bolNegative)
-                Me(dt740_269.ContIncrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContIncrColumn), objLocal) Then Me(dt740_269.ContIncrColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -768,7 +768,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContDecrColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ContDecrColumn.ColumnName)
-                Me(dt740_269.ContDecrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContDecrColumn), objLocal) Then Me(dt740_269.ContDecrColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -782,7 +782,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContDecrColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ContDecrColumn.ColumnName, bolNegative)
-                Me(dt740_269.ContDecrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContDecrColumn), objLocal) Then Me(dt740_269.ContDecrColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -792,7 +792,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValFinColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ContValFinColumn.ColumnName)
-                Me(dt740_269.ContValFinColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValFinColumn), objLocal) Then Me(dt740_269.ContValFinColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -806,7 +806,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValFinColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ContValFinColumn.ColumnName, bolNegative)
-                Me(dt740_269.ContValFinColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValFinColumn), objLocal) Then Me(dt740_269.ContValFinColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -816,7 +816,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValRealizzoColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.ContValRealizzoColumn.ColumnName)
-                Me(dt740_269.ContValRealizzoColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValRealizzoColumn), objLocal) Then Me(dt740_269.ContValRealizzoColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -830,7 +830,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.ContValRealizzoColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.ContValRealizzoColumn.ColumnName, bolNegative)
-                Me(dt740_269.ContValRealizzoColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.ContValRealizzoColumn), objLocal) Then Me(dt740_269.ContValRealizzoColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -840,7 +840,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscValIniColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.FiscValIniColumn.ColumnName)
-                Me(dt740_269.FiscValIniColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscValIniColumn), objLocal) Then Me(dt740_269.FiscValIniColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -854,7 +854,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscValIniColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.FiscValIniColumn.ColumnName, bolNegative)
-                Me(dt740_269.FiscValIniColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscValIniColumn), objLocal) Then Me(dt740_269.FiscValIniColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -864,7 +864,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscIncrColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.FiscIncrColumn.ColumnName)
-                Me(dt740_269.FiscIncrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscIncrColumn), objLocal) Then Me(dt740_269.FiscIncrColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -878,7 +878,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscIncrColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.FiscIncrColumn.ColumnName, bolNegative)
-                Me(dt740_269.FiscIncrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscIncrColumn), objLocal) Then Me(dt740_269.FiscIncrColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -888,7 +888,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscDecrColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.FiscDecrColumn.ColumnName)
-                Me(dt740_269.FiscDecrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscDecrColumn), objLocal) Then Me(dt740_269.FiscDecrColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -902,7 +902,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscDecrColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.FiscDecrColumn.ColumnName, bolNegative)
-                Me(dt740_269.FiscDecrColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscDecrColumn), objLocal) Then Me(dt740_269.FiscDecrColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -912,7 +912,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscValFinColumn)
                 Dim outval As Long = MyBase.GetFieldlong(Of Object)(objLocal, dt740_269.FiscValFinColumn.ColumnName)
-                Me(dt740_269.FiscValFinColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscValFinColumn), objLocal) Then Me(dt740_269.FiscValFinColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Long)
@@ -926,7 +926,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.FiscValFinColumn)
                 Dim outval As Long = MyBase.GetFieldLong(Of Object)(objLocal, dt740_269.FiscValFinColumn.ColumnName, bolNegative)
-                Me(dt740_269.FiscValFinColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.FiscValFinColumn), objLocal) Then Me(dt740_269.FiscValFinColumn) = objLocal
                 Return outval
             End Get
         End Property
@@ -936,7 +936,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.Sys_NumArcColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.Sys_NumArcColumn.ColumnName)
-                Me(dt740_269.Sys_NumArcColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.Sys_NumArcColumn), objLocal) Then Me(dt740_269.Sys_NumArcColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As String)
@@ -951,7 +951,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.Sys_IdentityColumn)
                 Dim outval As Integer = MyBase.GetFieldInt(Of Object)(objLocal, dt740_269.Sys_IdentityColumn.ColumnName)
-                Me(dt740_269.Sys_IdentityColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.Sys_IdentityColumn), objLocal) Then Me(dt740_269.Sys_IdentityColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Integer)
@@ -966,7 +966,7 @@ Public Class ds740_269
             Get
                 Dim objLocal As Object = Me(dt740_269.Sys_NumDicColumn)
                 Dim outval As Integer = MyBase.GetFieldInt(Of Object)(objLocal, dt740_269.Sys_NumDicColumn.ColumnName)
-                Me(dt740_269.Sys_NumDicColumn) = objLocal
+                If Not Object.Equals(Me(dt740_269.Sys_NumDicColumn), objLocal) Then Me(dt740_269.Sys_NumDicColumn) = objLocal
                 Return outval
             End Get
             Set(ByVal value As Integer)

@@ -473,7 +473,7 @@ Public Class ds740_349
                 ' Every getter in this class writes the cell back after reading it. Reading a
                 ' property is therefore an assignment that raises column-change events.
                 FLAG = GetFieldString(objVal, dt740_349.FLAGColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As String)
                 Dim objVal As Object
@@ -492,7 +492,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.SimulazioneColumn
                 objVal = Me(colValue)
                 Simulazione = GetFieldString(objVal, dt740_349.SimulazioneColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As String)
                 Dim objVal As Object
@@ -509,7 +509,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.KeyDicColumn
                 objVal = Me(colValue)
                 KeyDic = GetFieldString(objVal, dt740_349.KeyDicColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.String)
                 Dim objVal As Object
@@ -528,7 +528,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.KeyRagSocColumn
                 objVal = Me(colValue)
                 KeyRagSoc = GetFieldString(objVal, dt740_349.KeyRagSocColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.String)
                 Dim objVal As Object
@@ -545,7 +545,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.KeyCodFisColumn
                 objVal = Me(colValue)
                 KeyCodFis = GetFieldString(objVal, dt740_349.KeyCodFisColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.String)
                 Dim objVal As Object
@@ -562,7 +562,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.CodAnagColumn
                 objVal = Me(colValue)
                 CodAnag = GetFieldString(objVal, dt740_349.CodAnagColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.String)
                 Dim objVal As Object
@@ -579,7 +579,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.PronStaColumn
                 objVal = Me(colValue)
                 PronSta = GetFieldString(objVal, dt740_349.PronStaColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As String)
                 Dim objVal As Object
@@ -596,7 +596,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.TipoDichColumn
                 objVal = Me(colValue)
                 TipoDich = GetFieldShort(objVal, dt740_349.TipoDichColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.Int16)
                 Dim objVal As Object
@@ -613,7 +613,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.PrgTipoDichRedColumn
                 objVal = Me(colValue)
                 PrgTipoDichRed = GetFieldShort(objVal, dt740_349.PrgTipoDichRedColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.Int16)
                 Dim objVal As Object
@@ -630,7 +630,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.CompRedditiColumn
                 objVal = Me(colValue)
                 CompRedditi = GetFieldString(objVal, dt740_349.CompRedditiColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As String)
                 Dim objVal As Object
@@ -647,7 +647,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.NoPresDichColumn
                 objVal = Me(colValue)
                 NoPresDich = GetFieldString(objVal, dt740_349.NoPresDichColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As String)
                 Dim objVal As Object
@@ -664,7 +664,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.Sys_IdentityColumn
                 objVal = Me(colValue)
                 Sys_Identity = GetFieldInt(objVal, dt740_349.Sys_IdentityColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.Int32)
                 Dim objVal As Object
@@ -683,7 +683,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.Sys_ProcessIdColumn
                 objVal = Me(colValue)
                 Sys_ProcessId = GetFieldInt(objVal, dt740_349.Sys_ProcessIdColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.Int32)
                 Dim objVal As Object
@@ -701,7 +701,7 @@ Public Class ds740_349
                 Dim colValue As DataColumn = dt740_349.Sys_UserNumberColumn
                 objVal = Me(colValue)
                 Sys_UserNumber = GetFieldInt(objVal, dt740_349.Sys_UserNumberColumn.ColumnName)
-                Me(colValue) = objVal
+                If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get
             Set(ByVal Value As System.Int32)
                 Dim objVal As Object

@@ -410,7 +410,7 @@
           ' The getter assigns the value back into the row, so even a read goes through the row's
           ' assignment path and raises ColumnChanging and ColumnChanged. Every getter below does
           ' the same.
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -429,7 +429,7 @@
           Dim column As DataColumn = Me.dt740_361.DatVarColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.DatVarColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -444,7 +444,7 @@
           Dim column As DataColumn = Me.dt740_361.OraVarColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.OraVarColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -459,7 +459,7 @@
           Dim column As DataColumn = Me.dt740_361.FlagEditColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.FlagEditColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -475,7 +475,7 @@
           Dim column As DataColumn = Me.dt740_361.ChiavePadreDicColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiavePadreDicColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -491,7 +491,7 @@
           Dim column As DataColumn = Me.dt740_361.ChiavePadreCustomColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiavePadreCustomColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -507,7 +507,7 @@
           Dim column As DataColumn = Me.dt740_361.ChiaveCustomColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.ChiaveCustomColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -522,7 +522,7 @@
           Dim column As DataColumn = Me.dt740_361.Calc_TColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As Int16 = GetFieldShort(objCampo, Me.dt740_361.Calc_TColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Int16)
@@ -541,7 +541,7 @@
           Dim column As DataColumn = Me.dt740_361.T12CostoAffColumn
           Dim objCampo As Object = MyBase.Item(column)
           Dim retVal As Int16 = GetFieldShort(objCampo, Me.dt740_361.T12CostoAffColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Int16)
@@ -565,7 +565,7 @@
           Dim column As DataColumn = Me.dt740_361.T12BarColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.T12BarColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -580,7 +580,7 @@
           Dim column As DataColumn = Me.dt740_361.T12c3Column, _
            objCampo As Object = MyBase.Item(column), _
            retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c3Column.ColumnName, False)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Int64)
@@ -600,7 +600,7 @@
           Dim column As DataColumn = Me.dt740_361.T12c3Column, _
            objCampo As Object = MyBase.Item(column), _
            retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c3Column.ColumnName, bolNegative)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
       End Property
@@ -614,7 +614,7 @@
           Dim column As DataColumn = Me.dt740_361.T12c4Column, _
            objCampo As Object = MyBase.Item(column), _
            retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c4Column.ColumnName, bolNegative)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
       End Property
@@ -625,7 +625,7 @@
           Dim column As DataColumn = Me.dt740_361.T12c4Column, _
           objCampo As Object = MyBase.Item(column), _
           retVal As Int64 = GetFieldlong(objCampo, Me.dt740_361.T12c4Column.ColumnName, False)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Int64)
@@ -640,7 +640,7 @@
           Dim column As DataColumn = Me.dt740_361.Sys_NumArcColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.Sys_NumArcColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As String)
@@ -656,7 +656,7 @@
           Dim column As DataColumn = Me.dt740_361.Sys_IdentityColumn, _
            objCampo As Object = MyBase.Item(column), _
            retVal As Integer = GetFieldint(objCampo, Me.dt740_361.Sys_IdentityColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Integer)
@@ -671,7 +671,7 @@
           Dim column As DataColumn = Me.dt740_361.Sys_NumDicColumn, _
            objCampo As Object = MyBase.Item(column), _
            retVal As Integer = GetFieldint(objCampo, Me.dt740_361.Sys_NumDicColumn.ColumnName)
-          MyBase.Item(column) = objCampo
+          If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get
         Set(ByVal Value As Integer)

@@ -747,7 +747,7 @@ Public Class ds740_368
                 ' throws DeletedRowInaccessibleException.
                 Dim obj As Object = Me(Me.dt740_368.FLAGColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.FLAGColumn.ColumnName)
-                Me(Me.dt740_368.FLAGColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.FLAGColumn), obj) Then Me(Me.dt740_368.FLAGColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -764,7 +764,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.DatVarColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.DatVarColumn.ColumnName)
-                Me(Me.dt740_368.DatVarColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.DatVarColumn), obj) Then Me(Me.dt740_368.DatVarColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -779,7 +779,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.OraVarColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.OraVarColumn.ColumnName)
-                Me(Me.dt740_368.OraVarColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.OraVarColumn), obj) Then Me(Me.dt740_368.OraVarColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -794,7 +794,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.FlagEditColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.FlagEditColumn.ColumnName)
-                Me(Me.dt740_368.FlagEditColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.FlagEditColumn), obj) Then Me(Me.dt740_368.FlagEditColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -812,7 +812,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.ChiavePadreDicColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_368.ChiavePadreDicColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.ChiavePadreDicColumn), obj) Then Me(Me.dt740_368.ChiavePadreDicColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -830,7 +830,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.ChiavePadreCustomColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_368.ChiavePadreCustomColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.ChiavePadreCustomColumn), obj) Then Me(Me.dt740_368.ChiavePadreCustomColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -848,7 +848,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.ChiaveCustomColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_368.ChiaveCustomColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.ChiaveCustomColumn), obj) Then Me(Me.dt740_368.ChiaveCustomColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -866,7 +866,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_ValBeniStruColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_ValBeniStruColumn.ColumnName, False)
-                Me(Me.dt740_368.H_ValBeniStruColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_ValBeniStruColumn), obj) Then Me(Me.dt740_368.H_ValBeniStruColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -880,7 +880,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_ValBeniStruColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_ValBeniStruColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_ValBeniStruColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_ValBeniStruColumn), obj) Then Me(Me.dt740_368.H_ValBeniStruColumn) = obj
                 Return lng
             End Get
         End Property
@@ -889,7 +889,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CompAttProfColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CompAttProfColumn.ColumnName, False)
-                Me(Me.dt740_368.H_CompAttProfColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CompAttProfColumn), obj) Then Me(Me.dt740_368.H_CompAttProfColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -903,7 +903,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CompAttProfColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CompAttProfColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_CompAttProfColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CompAttProfColumn), obj) Then Me(Me.dt740_368.H_CompAttProfColumn) = obj
                 Return lng
             End Get
         End Property
@@ -913,7 +913,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltriProvColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltriProvColumn.ColumnName, False)
-                Me(Me.dt740_368.H_AltriProvColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltriProvColumn), obj) Then Me(Me.dt740_368.H_AltriProvColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -927,7 +927,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltriProvColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltriProvColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_AltriProvColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltriProvColumn), obj) Then Me(Me.dt740_368.H_AltriProvColumn) = obj
                 Return lng
             End Get
         End Property
@@ -936,7 +936,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_PlusvPatrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_PlusvPatrColumn.ColumnName, False)
-                Me(Me.dt740_368.H_PlusvPatrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_PlusvPatrColumn), obj) Then Me(Me.dt740_368.H_PlusvPatrColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -950,7 +950,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_PlusvPatrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_PlusvPatrColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_PlusvPatrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_PlusvPatrColumn), obj) Then Me(Me.dt740_368.H_PlusvPatrColumn) = obj
                 Return lng
             End Get
         End Property
@@ -959,7 +959,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_TotCompColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_TotCompColumn.ColumnName, False)
-                Me(Me.dt740_368.H_TotCompColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_TotCompColumn), obj) Then Me(Me.dt740_368.H_TotCompColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -973,7 +973,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_TotCompColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_TotCompColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_TotCompColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_TotCompColumn), obj) Then Me(Me.dt740_368.H_TotCompColumn) = obj
                 Return lng
             End Get
         End Property
@@ -982,7 +982,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_QuoAmmBeniCostoColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_QuoAmmBeniCostoColumn.ColumnName, False)
-                Me(Me.dt740_368.H_QuoAmmBeniCostoColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_QuoAmmBeniCostoColumn), obj) Then Me(Me.dt740_368.H_QuoAmmBeniCostoColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -996,7 +996,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_QuoAmmBeniCostoColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_QuoAmmBeniCostoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_QuoAmmBeniCostoColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_QuoAmmBeniCostoColumn), obj) Then Me(Me.dt740_368.H_QuoAmmBeniCostoColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1005,7 +1005,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_QuoAmmBeniCostoC2Column.ColumnName, False)
-                Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column), obj) Then Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1019,7 +1019,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_QuoAmmBeniCostoC2Column.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column), obj) Then Me(Me.dt740_368.H_QuoAmmBeniCostoC2Column) = obj
                 Return lng
             End Get
         End Property
@@ -1028,7 +1028,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocFinColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocFinColumn.ColumnName, False)
-                Me(Me.dt740_368.H_CanoniLocFinColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocFinColumn), obj) Then Me(Me.dt740_368.H_CanoniLocFinColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1042,7 +1042,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocFinColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocFinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_CanoniLocFinColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocFinColumn), obj) Then Me(Me.dt740_368.H_CanoniLocFinColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1051,7 +1051,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocFinC2Column)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocFinC2Column.ColumnName, False)
-                Me(Me.dt740_368.H_CanoniLocFinC2Column) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocFinC2Column), obj) Then Me(Me.dt740_368.H_CanoniLocFinC2Column) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1065,7 +1065,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocFinC2Column)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocFinC2Column.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_CanoniLocFinC2Column) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocFinC2Column), obj) Then Me(Me.dt740_368.H_CanoniLocFinC2Column) = obj
                 Return lng
             End Get
         End Property
@@ -1074,7 +1074,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocNoFinColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocNoFinColumn.ColumnName, False)
-                Me(Me.dt740_368.H_CanoniLocNoFinColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocNoFinColumn), obj) Then Me(Me.dt740_368.H_CanoniLocNoFinColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1088,7 +1088,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CanoniLocNoFinColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CanoniLocNoFinColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_CanoniLocNoFinColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CanoniLocNoFinColumn), obj) Then Me(Me.dt740_368.H_CanoniLocNoFinColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1097,7 +1097,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeseImmobColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeseImmobColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeseImmobColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeseImmobColumn), obj) Then Me(Me.dt740_368.H_SpeseImmobColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1111,7 +1111,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeseImmobColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeseImmobColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeseImmobColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeseImmobColumn), obj) Then Me(Me.dt740_368.H_SpeseImmobColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1120,7 +1120,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeseLavDipColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeseLavDipColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeseLavDipColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeseLavDipColumn), obj) Then Me(Me.dt740_368.H_SpeseLavDipColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1134,7 +1134,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeseLavDipColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeseLavDipColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeseLavDipColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeseLavDipColumn), obj) Then Me(Me.dt740_368.H_SpeseLavDipColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1143,7 +1143,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CompCorrTerziColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CompCorrTerziColumn.ColumnName, False)
-                Me(Me.dt740_368.H_CompCorrTerziColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CompCorrTerziColumn), obj) Then Me(Me.dt740_368.H_CompCorrTerziColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1157,7 +1157,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_CompCorrTerziColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_CompCorrTerziColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_CompCorrTerziColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_CompCorrTerziColumn), obj) Then Me(Me.dt740_368.H_CompCorrTerziColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1166,7 +1166,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_IntPasColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_IntPasColumn.ColumnName, False)
-                Me(Me.dt740_368.H_IntPasColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_IntPasColumn), obj) Then Me(Me.dt740_368.H_IntPasColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1180,7 +1180,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_IntPasColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_IntPasColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_IntPasColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_IntPasColumn), obj) Then Me(Me.dt740_368.H_IntPasColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1189,7 +1189,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_ConsumiColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_ConsumiColumn.ColumnName, False)
-                Me(Me.dt740_368.H_ConsumiColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_ConsumiColumn), obj) Then Me(Me.dt740_368.H_ConsumiColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1203,7 +1203,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_ConsumiColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_ConsumiColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_ConsumiColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_ConsumiColumn), obj) Then Me(Me.dt740_368.H_ConsumiColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1212,7 +1212,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeAlbColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeAlbColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeAlbColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeAlbColumn), obj) Then Me(Me.dt740_368.H_SpeAlbColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1226,7 +1226,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeAlbColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeAlbColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeAlbColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeAlbColumn), obj) Then Me(Me.dt740_368.H_SpeAlbColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1235,7 +1235,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeRappColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeRappColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeRappColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeRappColumn), obj) Then Me(Me.dt740_368.H_SpeRappColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1249,7 +1249,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeRappColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeRappColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeRappColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeRappColumn), obj) Then Me(Me.dt740_368.H_SpeRappColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1258,7 +1258,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeMasterColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeMasterColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeMasterColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeMasterColumn), obj) Then Me(Me.dt740_368.H_SpeMasterColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1272,7 +1272,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeMasterColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeMasterColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeMasterColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeMasterColumn), obj) Then Me(Me.dt740_368.H_SpeMasterColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1281,7 +1281,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_MinPatrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_MinPatrColumn.ColumnName, False)
-                Me(Me.dt740_368.H_MinPatrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_MinPatrColumn), obj) Then Me(Me.dt740_368.H_MinPatrColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1295,7 +1295,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_MinPatrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_MinPatrColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_MinPatrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_MinPatrColumn), obj) Then Me(Me.dt740_368.H_MinPatrColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1304,7 +1304,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeColumn.ColumnName, False)
-                Me(Me.dt740_368.H_AltreSpeColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeColumn), obj) Then Me(Me.dt740_368.H_AltreSpeColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1318,7 +1318,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_AltreSpeColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeColumn), obj) Then Me(Me.dt740_368.H_AltreSpeColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1327,7 +1327,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIrapColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIrapColumn.ColumnName, False)
-                Me(Me.dt740_368.H_AltreSpeIrapColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIrapColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIrapColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1341,7 +1341,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIrapColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIrapColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_AltreSpeIrapColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIrapColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIrapColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1350,7 +1350,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIarpPersColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIarpPersColumn.ColumnName, False)
-                Me(Me.dt740_368.H_AltreSpeIarpPersColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIarpPersColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIarpPersColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1364,7 +1364,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIarpPersColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIarpPersColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_AltreSpeIarpPersColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIarpPersColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIarpPersColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1373,7 +1373,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIMUColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIMUColumn.ColumnName, False)
-                Me(Me.dt740_368.H_AltreSpeIMUColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIMUColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIMUColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1387,7 +1387,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_AltreSpeIMUColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_AltreSpeIMUColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_AltreSpeIMUColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_AltreSpeIMUColumn), obj) Then Me(Me.dt740_368.H_AltreSpeIMUColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1396,7 +1396,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_TotSpeseColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_TotSpeseColumn.ColumnName, False)
-                Me(Me.dt740_368.H_TotSpeseColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_TotSpeseColumn), obj) Then Me(Me.dt740_368.H_TotSpeseColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1410,7 +1410,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_TotSpeseColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_TotSpeseColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_TotSpeseColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_TotSpeseColumn), obj) Then Me(Me.dt740_368.H_TotSpeseColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1419,7 +1419,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeLavContColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeLavContColumn.ColumnName, False)
-                Me(Me.dt740_368.H_SpeLavContColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeLavContColumn), obj) Then Me(Me.dt740_368.H_SpeLavContColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1433,7 +1433,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.H_SpeLavContColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.H_SpeLavContColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.H_SpeLavContColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.H_SpeLavContColumn), obj) Then Me(Me.dt740_368.H_SpeLavContColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1445,7 +1445,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.EsenteIvaColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.EsenteIvaColumn.ColumnName)
-                Me(Me.dt740_368.EsenteIvaColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.EsenteIvaColumn), obj) Then Me(Me.dt740_368.EsenteIvaColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -1459,7 +1459,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.VolAffColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.VolAffColumn.ColumnName, False)
-                Me(Me.dt740_368.VolAffColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.VolAffColumn), obj) Then Me(Me.dt740_368.VolAffColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1473,7 +1473,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.VolAffColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.VolAffColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.VolAffColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.VolAffColumn), obj) Then Me(Me.dt740_368.VolAffColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1482,7 +1482,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.AltreOpColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.AltreOpColumn.ColumnName, False)
-                Me(Me.dt740_368.AltreOpColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.AltreOpColumn), obj) Then Me(Me.dt740_368.AltreOpColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1496,7 +1496,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.AltreOpColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.AltreOpColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.AltreOpColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.AltreOpColumn), obj) Then Me(Me.dt740_368.AltreOpColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1505,7 +1505,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaColumn.ColumnName, False)
-                Me(Me.dt740_368.IvaColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaColumn), obj) Then Me(Me.dt740_368.IvaColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1519,7 +1519,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.IvaColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaColumn), obj) Then Me(Me.dt740_368.IvaColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1528,7 +1528,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaDiCuiAnniPrecColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaDiCuiAnniPrecColumn.ColumnName, False)
-                Me(Me.dt740_368.IvaDiCuiAnniPrecColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaDiCuiAnniPrecColumn), obj) Then Me(Me.dt740_368.IvaDiCuiAnniPrecColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1542,7 +1542,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaDiCuiAnniPrecColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaDiCuiAnniPrecColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.IvaDiCuiAnniPrecColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaDiCuiAnniPrecColumn), obj) Then Me(Me.dt740_368.IvaDiCuiAnniPrecColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1551,7 +1551,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaDiCuiAnnoCorrColumn.ColumnName, False)
-                Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn), obj) Then Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1565,7 +1565,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.IvaDiCuiAnnoCorrColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn), obj) Then Me(Me.dt740_368.IvaDiCuiAnnoCorrColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1574,7 +1574,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.AltraIvaColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.AltraIvaColumn.ColumnName, False)
-                Me(Me.dt740_368.AltraIvaColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.AltraIvaColumn), obj) Then Me(Me.dt740_368.AltraIvaColumn) = obj
                 Return lng
             End Get
             Set(ByVal value As Long)
@@ -1588,7 +1588,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.AltraIvaColumn)
                 Dim lng As Long = Me.GetFieldlong(obj, Me.dt740_368.AltraIvaColumn.ColumnName, bolNegative)
-                Me(Me.dt740_368.AltraIvaColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.AltraIvaColumn), obj) Then Me(Me.dt740_368.AltraIvaColumn) = obj
                 Return lng
             End Get
         End Property
@@ -1601,7 +1601,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.Sys_NumArcColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_368.Sys_NumArcColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.Sys_NumArcColumn), obj) Then Me(Me.dt740_368.Sys_NumArcColumn) = obj
                 Return str
             End Get
             Set(ByVal value As String)
@@ -1619,7 +1619,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.Sys_IdentityColumn)
                 Dim i As Integer = Me.GetFieldInt(obj, Me.dt740_368.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_368.Sys_IdentityColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.Sys_IdentityColumn), obj) Then Me(Me.dt740_368.Sys_IdentityColumn) = obj
                 Return i
             End Get
             Set(ByVal value As Integer)
@@ -1636,7 +1636,7 @@ Public Class ds740_368
             Get
                 Dim obj As Object = Me(Me.dt740_368.Sys_NumDicColumn)
                 Dim i As Integer = Me.GetFieldInt(obj, Me.dt740_368.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_368.Sys_NumDicColumn) = obj
+                If Not Object.Equals(Me(Me.dt740_368.Sys_NumDicColumn), obj) Then Me(Me.dt740_368.Sys_NumDicColumn) = obj
                 Return i
             End Get
             Set(ByVal value As Integer)

@@ -386,7 +386,7 @@ Imports System.Xml
          Dim val As String = GetFieldString(objval, dt740_373.FLAGColumn.ColumnName)
          ' The getter writes objval back to the row, so reading a field also goes through the
          ' row's write path.
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -404,7 +404,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.DatVarColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.DatVarColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -422,7 +422,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.OraVarColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.OraVarColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -440,7 +440,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.KeyPrgColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.KeyPrgColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -458,7 +458,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.DescrColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.DescrColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -476,7 +476,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.DataProdColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.DataProdColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -494,7 +494,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.OrdinamColumn
          Dim objval As Object = Me.Item(col)
          Dim val As Short = GetFieldShort(objval, dt740_373.OrdinamColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As Short)
@@ -519,7 +519,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.CodProfColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.CodProfColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -537,7 +537,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.NumProtTel1Column
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.NumProtTel1Column.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -555,7 +555,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.NumProtTel2Column
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.NumProtTel2Column.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -573,7 +573,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.AccoltaColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.AccoltaColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -591,7 +591,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.Sys_NumArcColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.Sys_NumArcColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As String)
@@ -609,7 +609,7 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.Sys_IdentityColumn
          Dim objval As Object = Me.Item(col)
          Dim val As Integer = GetFieldInt(objval, dt740_373.Sys_IdentityColumn.ColumnName)
-         Me.Item(col) = objval
+         If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get
        Set(ByVal Value As Integer)

@@ -553,7 +553,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.FLAGColumn)
                 FLAG = GetFieldString(objData, dt740_394.FLAGColumn.ColumnName)
-                Me(dt740_394.FLAGColumn) = objData
+                If Not Object.Equals(Me(dt740_394.FLAGColumn), objData) Then Me(dt740_394.FLAGColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -567,7 +567,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.DatVarColumn)
                 DatVar = GetFieldString(objData, dt740_394.DatVarColumn.ColumnName)
-                Me(dt740_394.DatVarColumn) = objData
+                If Not Object.Equals(Me(dt740_394.DatVarColumn), objData) Then Me(dt740_394.DatVarColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -581,7 +581,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.OraVarColumn)
                 OraVar = GetFieldString(objData, dt740_394.OraVarColumn.ColumnName)
-                Me(dt740_394.OraVarColumn) = objData
+                If Not Object.Equals(Me(dt740_394.OraVarColumn), objData) Then Me(dt740_394.OraVarColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -595,7 +595,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.FlagEditColumn)
                 FlagEdit = GetFieldString(objData, dt740_394.FlagEditColumn.ColumnName)
-                Me(dt740_394.FlagEditColumn) = objData
+                If Not Object.Equals(Me(dt740_394.FlagEditColumn), objData) Then Me(dt740_394.FlagEditColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -609,7 +609,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ChiavePadreDicColumn)
                 ChiavePadreDic = GetFieldString(objData, dt740_394.ChiavePadreDicColumn.ColumnName)
-                Me(dt740_394.ChiavePadreDicColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ChiavePadreDicColumn), objData) Then Me(dt740_394.ChiavePadreDicColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -623,7 +623,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ChiavePadreCustomColumn)
                 ChiavePadreCustom = GetFieldString(objData, dt740_394.ChiavePadreCustomColumn.ColumnName)
-                Me(dt740_394.ChiavePadreCustomColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ChiavePadreCustomColumn), objData) Then Me(dt740_394.ChiavePadreCustomColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -637,7 +637,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ChiavePadreMovColumn)
                 ChiavePadreMov = GetFieldString(objData, dt740_394.ChiavePadreMovColumn.ColumnName)
-                Me(dt740_394.ChiavePadreMovColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ChiavePadreMovColumn), objData) Then Me(dt740_394.ChiavePadreMovColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -651,7 +651,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ChiaveCustomColumn)
                 ChiaveCustom = GetFieldString(objData, dt740_394.ChiaveCustomColumn.ColumnName)
-                Me(dt740_394.ChiaveCustomColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ChiaveCustomColumn), objData) Then Me(dt740_394.ChiaveCustomColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -665,7 +665,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ChiaveMovColumn)
                 ChiaveMov = GetFieldString(objData, dt740_394.ChiaveMovColumn.ColumnName)
-                Me(dt740_394.ChiaveMovColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ChiaveMovColumn), objData) Then Me(dt740_394.ChiaveMovColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -679,7 +679,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.CalcoloColumn)
                 Calcolo = GetFieldShort(objData, dt740_394.CalcoloColumn.ColumnName)
-                Me(dt740_394.CalcoloColumn) = objData
+                If Not Object.Equals(Me(dt740_394.CalcoloColumn), objData) Then Me(dt740_394.CalcoloColumn) = objData
             End Get
             Set(ByVal value As Int16)
                 ' The check is a substring test of the value's text against "0|1"; for an Int16
@@ -701,7 +701,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.DenomDipColumn)
                 DenomDip = GetFieldString(objData, dt740_394.DenomDipColumn.ColumnName)
-                Me(dt740_394.DenomDipColumn) = objData
+                If Not Object.Equals(Me(dt740_394.DenomDipColumn), objData) Then Me(dt740_394.DenomDipColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -715,7 +715,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.DatPartColumn)
                 DatPart = GetFieldString(objData, dt740_394.DatPartColumn.ColumnName)
-                Me(dt740_394.DatPartColumn) = objData
+                If Not Object.Equals(Me(dt740_394.DatPartColumn), objData) Then Me(dt740_394.DatPartColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -729,7 +729,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.DatArrColumn)
                 DatArr = GetFieldString(objData, dt740_394.DatArrColumn.ColumnName)
-                Me(dt740_394.DatArrColumn) = objData
+                If Not Object.Equals(Me(dt740_394.DatArrColumn), objData) Then Me(dt740_394.DatArrColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -743,7 +743,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.NumGGColumn)
                 NumGG = GetFieldShort(objData, dt740_394.NumGGColumn.ColumnName)
-                Me(dt740_394.NumGGColumn) = objData
+                If Not Object.Equals(Me(dt740_394.NumGGColumn), objData) Then Me(dt740_394.NumGGColumn) = objData
             End Get
             Set(ByVal value As Int16)
                 Dim objData As Object
@@ -757,7 +757,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.EstremiDocColumn)
                 EstremiDoc = GetFieldString(objData, dt740_394.EstremiDocColumn.ColumnName)
-                Me(dt740_394.EstremiDocColumn) = objData
+                If Not Object.Equals(Me(dt740_394.EstremiDocColumn), objData) Then Me(dt740_394.EstremiDocColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -771,7 +771,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.DenomCliColumn)
                 DenomCli = GetFieldString(objData, dt740_394.DenomCliColumn.ColumnName)
-                Me(dt740_394.DenomCliColumn) = objData
+                If Not Object.Equals(Me(dt740_394.DenomCliColumn), objData) Then Me(dt740_394.DenomCliColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -785,7 +785,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.CodComDestColumn)
                 CodComDest = GetFieldString(objData, dt740_394.CodComDestColumn.ColumnName)
-                Me(dt740_394.CodComDestColumn) = objData
+                If Not Object.Equals(Me(dt740_394.CodComDestColumn), objData) Then Me(dt740_394.CodComDestColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -799,7 +799,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ComDestColumn)
                 ComDest = GetFieldString(objData, dt740_394.ComDestColumn.ColumnName)
-                Me(dt740_394.ComDestColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ComDestColumn), objData) Then Me(dt740_394.ComDestColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -813,7 +813,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ProDestColumn)
                 ProDest = GetFieldString(objData, dt740_394.ProDestColumn.ColumnName)
-                Me(dt740_394.ProDestColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ProDestColumn), objData) Then Me(dt740_394.ProDestColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -827,7 +827,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.CapDestColumn)
                 CapDest = GetFieldString(objData, dt740_394.CapDestColumn.ColumnName)
-                Me(dt740_394.CapDestColumn) = objData
+                If Not Object.Equals(Me(dt740_394.CapDestColumn), objData) Then Me(dt740_394.CapDestColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -841,7 +841,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.IndDestColumn)
                 IndDest = GetFieldString(objData, dt740_394.IndDestColumn.ColumnName)
-                Me(dt740_394.IndDestColumn) = objData
+                If Not Object.Equals(Me(dt740_394.IndDestColumn), objData) Then Me(dt740_394.IndDestColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -855,7 +855,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.TipoColumn)
                 Tipo = GetFieldShort(objData, dt740_394.TipoColumn.ColumnName)
-                Me(dt740_394.TipoColumn) = objData
+                If Not Object.Equals(Me(dt740_394.TipoColumn), objData) Then Me(dt740_394.TipoColumn) = objData
             End Get
             Set(ByVal value As Int16)
                 ' Same substring test against "0|1|2": 0, 1 and 2 are stored, while 3 or -1 shows
@@ -878,7 +878,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.ProvenienzaColumn)
                 Provenienza = GetFieldShort(objData, dt740_394.ProvenienzaColumn.ColumnName)
-                Me(dt740_394.ProvenienzaColumn) = objData
+                If Not Object.Equals(Me(dt740_394.ProvenienzaColumn), objData) Then Me(dt740_394.ProvenienzaColumn) = objData
             End Get
             Set(ByVal value As Int16)
                 Dim objData As Object
@@ -892,7 +892,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.Sys_NumArcColumn)
                 Sys_NumArc = GetFieldString(objData, dt740_394.Sys_NumArcColumn.ColumnName)
-                Me(dt740_394.Sys_NumArcColumn) = objData
+                If Not Object.Equals(Me(dt740_394.Sys_NumArcColumn), objData) Then Me(dt740_394.Sys_NumArcColumn) = objData
             End Get
             Set(ByVal value As String)
                 Dim objData As Object
@@ -906,7 +906,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.Sys_IdentityColumn)
                 Sys_Identity = GetFieldInt(objData, dt740_394.Sys_IdentityColumn.ColumnName)
-                Me(dt740_394.Sys_IdentityColumn) = objData
+                If Not Object.Equals(Me(dt740_394.Sys_IdentityColumn), objData) Then Me(dt740_394.Sys_IdentityColumn) = objData
             End Get
             Set(ByVal value As Integer)
                 Dim objData As Object
@@ -920,7 +920,7 @@ Public Class ds740_394
                 Dim objData As Object
                 objData = Me(dt740_394.Sys_NumDicColumn)
                 Sys_NumDic = GetFieldInt(objData, dt740_394.Sys_NumDicColumn.ColumnName)
-                Me(dt740_394.Sys_NumDicColumn) = objData
+                If Not Object.Equals(Me(dt740_394.Sys_NumDicColumn), objData) Then Me(dt740_394.Sys_NumDicColumn) = objData
             End Get
             Set(ByVal value As Integer)
                 Dim objData As Object

@@ -657,7 +657,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.FLAGColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.FLAGColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -675,7 +675,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.DatVarColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.DatVarColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -693,7 +693,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.OraVarColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.OraVarColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -711,7 +711,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.FlagEditColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.FlagEditColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -729,7 +729,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiavePadreDicColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiavePadreDicColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -747,7 +747,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiavePadreCustomColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiavePadreCustomColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -765,7 +765,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiaveFiglioCustomColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiaveFiglioCustomColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -783,7 +783,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiaveFiglioMovColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiaveFiglioMovColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -801,7 +801,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiaveCustomColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiaveCustomColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -819,7 +819,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ChiaveMovColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ChiaveMovColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -837,7 +837,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.DataIniColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.DataIniColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -855,7 +855,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.DataFinColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.DataFinColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -873,7 +873,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CodRegColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.CodRegColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -891,7 +891,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ObbiettivoColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.ObbiettivoColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -913,7 +913,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.TipologiaCostiColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.TipologiaCostiColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -935,7 +935,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CostiAgevColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Long = MyBase.GetFieldlong(obj, dt740_408.CostiAgevColumn.ColumnName,false)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as long)
@@ -953,7 +953,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CostiAgevColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Long = MyBase.GetFieldlong(obj, dt740_408.CostiAgevColumn.ColumnName,bolNegative)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
       End Property
@@ -965,7 +965,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.IntAiutoColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Decimal = MyBase.GetFieldDec(obj, dt740_408.IntAiutoColumn.ColumnName,false)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as decimal)
@@ -983,7 +983,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.IntAiutoColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Decimal = MyBase.GetFieldDec(obj, dt740_408.IntAiutoColumn.ColumnName,bolNegative)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
       End Property
@@ -995,7 +995,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ImpAiutoSpetColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Long = MyBase.GetFieldlong(obj, dt740_408.ImpAiutoSpetColumn.ColumnName,false)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as long)
@@ -1013,7 +1013,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ImpAiutoSpetColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Long = MyBase.GetFieldlong(obj, dt740_408.ImpAiutoSpetColumn.ColumnName,bolNegative)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
       End Property
@@ -1025,7 +1025,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CodRegBaseColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.CodRegBaseColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1043,7 +1043,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.QuadroColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.QuadroColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1065,7 +1065,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.TipoNormaColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.TipoNormaColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1087,7 +1087,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.AnnoColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.AnnoColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1105,7 +1105,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.NumeroColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.NumeroColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1123,7 +1123,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.ArticoloColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.ArticoloColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1141,7 +1141,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.EstensioneColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.EstensioneColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1163,7 +1163,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Comma_NumColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.Comma_NumColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1181,7 +1181,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Comma_EstColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.Comma_EstColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1203,7 +1203,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Comma_LetColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.Comma_LetColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1221,7 +1221,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CodAttColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.CodAttColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1239,7 +1239,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.SettoreColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.SettoreColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1261,7 +1261,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.TipoSIEGColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Int16 = MyBase.GetFieldShort(obj, dt740_408.TipoSIEGColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Int16)
@@ -1283,7 +1283,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CodCarColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.CodCarColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1301,7 +1301,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.CodComColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.CodComColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1319,7 +1319,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Sys_NumArcColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As String = MyBase.GetFieldString(obj, dt740_408.Sys_NumArcColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set
@@ -1337,7 +1337,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Sys_IdentityColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Integer = MyBase.GetFieldInt(obj, dt740_408.Sys_IdentityColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Integer)
@@ -1355,7 +1355,7 @@ Public Class ds740_408
             Dim dcLocal As DataColumn = Me.dt740_408.Sys_NumDicColumn
             Dim obj As Object = Me(dcLocal)
             Dim f As Integer = MyBase.GetFieldInt(obj, dt740_408.Sys_NumDicColumn.ColumnName)
-            Me(dcLocal) = obj
+            If Not Object.Equals(Me(dcLocal), obj) Then Me(dcLocal) = obj
             Return f
          End Get
          Set(Value as Integer)

@@ -1187,7 +1187,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.FLAGColumn
                 Dim val As Object = Me(col)
                 FLAG = Me.GetFieldString(val, dt740_410.FLAGColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.FLAGColumn
@@ -1202,7 +1202,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.DatVarColumn
                 Dim val As Object = Me(col)
                 DatVar = Me.GetFieldString(val, dt740_410.DatVarColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.DatVarColumn
@@ -1217,7 +1217,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.OraVarColumn
                 Dim val As Object = Me(col)
                 OraVar = Me.GetFieldString(val, dt740_410.OraVarColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.OraVarColumn
@@ -1232,7 +1232,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.FlagEditColumn
                 Dim val As Object = Me(col)
                 FlagEdit = Me.GetFieldString(val, dt740_410.FlagEditColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.FlagEditColumn
@@ -1247,7 +1247,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.ChiavePadreColumn
                 Dim val As Object = Me(col)
                 ChiavePadre = Me.GetFieldString(val, dt740_410.ChiavePadreColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.ChiavePadreColumn
@@ -1262,7 +1262,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.ChiaveCustomColumn
                 Dim val As Object = Me(col)
                 ChiaveCustom = Me.GetFieldString(val, dt740_410.ChiaveCustomColumn.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.ChiaveCustomColumn
@@ -1277,7 +1277,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.O1Opz1Column
                 Dim val As Object = Me(col)
                 O1Opz1 = Me.GetFieldString(val, dt740_410.O1Opz1Column.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.O1Opz1Column
@@ -1292,7 +1292,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.O2Opz1Column
                 Dim val As Object = Me(col)
                 O2Opz1 = Me.GetFieldString(val, dt740_410.O2Opz1Column.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.O2Opz1Column
@@ -1307,7 +1307,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.O2Rev2Column
                 Dim val As Object = Me(col)
                 O2Rev2 = Me.GetFieldString(val, dt740_410.O2Rev2Column.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.O2Rev2Column
@@ -1322,7 +1322,7 @@ Partial Public Class ds740_410
                 Dim col As System.Data.DataColumn = dt740_410.O3Rin1Column
                 Dim val As Object = Me(col)
                 O3Rin1 = Me.GetFieldString(val, dt740_410.O3Rin1Column.ColumnName)
-                Me(col) = val                
+                If Not Object.Equals(Me(col), val) Then Me(col) = val
             End Get
             Set
                 Dim col As System.Data.DataColumn = dt740_410.O3Rin1Column

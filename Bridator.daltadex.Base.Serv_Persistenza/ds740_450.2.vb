@@ -1224,7 +1224,7 @@ Partial Public Class ds740_450
                 ' reading a property cannot be treated as free of side effects on the row.
                 ' Every field property below follows this same pattern of read, convert
                 ' through a base helper, then write back.
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1247,7 +1247,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.DatVarColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.DatVarColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1267,7 +1267,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.OraVarColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.OraVarColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1287,7 +1287,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.FlagEditColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.FlagEditColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1307,7 +1307,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.ChiavePadreColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.ChiavePadreColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1331,7 +1331,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.ChiaveCustomColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.ChiaveCustomColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1355,7 +1355,7 @@ Partial Public Class ds740_450
                 ' example by loading or by indexing the row directly, are not checked against
                 ' 0 or 1. Whatever is stored is returned here as read.
                 Dim nReturn As Short = GetFieldShort(tValue, dt740_450.CalcoloColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1391,7 +1391,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.SoggettoISAColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.SoggettoISAColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1410,7 +1410,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.X_HRitColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As Long = GetFieldLong(tValue, dt740_450.X_HRitColumn.ColumnName)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1433,7 +1433,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.X_HRitColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_HRitColumn.ColumnName, bolNegative)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1448,7 +1448,7 @@ Partial Public Class ds740_450
                 ' The plain getter passes False explicitly, so it returns the same value as
                 ' X_CreIRESDaRX(False).
                 Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, False)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 
@@ -1471,7 +1471,7 @@ Partial Public Class ds740_450
                 Dim colIndex As DataColumn = dt740_450.X_CreIRESDaRXColumn
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As Long = GetFieldlong(tValue, dt740_450.X_CreIRESDaRXColumn.ColumnName, bolNegative)
-                Me(colIndex) = tValue
+                If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get
 

@@ -17,7 +17,7 @@ Partial Public Class ds740_450
             Get 
                 Dim objField As Object = Me(dt740_450.M2_Calc_AccColumn)
                 Dim f As Short = GetFieldShort(objField, dt740_450.M2_Calc_AccColumn.ColumnName)
-                Me(dt740_450.M2_Calc_AccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_Calc_AccColumn), objField) Then Me(dt740_450.M2_Calc_AccColumn) = objField
                 Return f
 
             End Get
@@ -39,7 +39,7 @@ Partial Public Class ds740_450
             Get 
                 Dim objField As Object = Me(dt740_450.M2_ImpostaColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.M2_ImpostaColumn.ColumnName, False)
-                Me(dt740_450.M2_ImpostaColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_ImpostaColumn), objField) Then Me(dt740_450.M2_ImpostaColumn) = objField
                 Return f
 
             End Get
@@ -58,7 +58,7 @@ Public ReadOnly Property M2_Imposta(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.M2_ImpostaColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.M2_ImpostaColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_ImpostaColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_ImpostaColumn), objField) Then Me(dt740_450.M2_ImpostaColumn) = objField
         Return f
     End Get
 End Property
@@ -69,7 +69,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_AccTotColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_AccTotColumn.ColumnName, False)
-                Me(dt740_450.M2_AccTotColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_AccTotColumn), objField) Then Me(dt740_450.M2_AccTotColumn) = objField
                 Return f
 
             End Get
@@ -88,7 +88,7 @@ Public ReadOnly Property M2_AccTot(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_AccTotColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_AccTotColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_AccTotColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_AccTotColumn), objField) Then Me(dt740_450.M2_AccTotColumn) = objField
         Return f
     End Get
 End Property
@@ -99,7 +99,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_IAccColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IAccColumn.ColumnName, False)
-                Me(dt740_450.M2_IAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_IAccColumn), objField) Then Me(dt740_450.M2_IAccColumn) = objField
                 Return f
 
             End Get
@@ -118,7 +118,7 @@ Public ReadOnly Property M2_IAcc(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_IAccColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_IAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_IAccColumn), objField) Then Me(dt740_450.M2_IAccColumn) = objField
         Return f
     End Get
 End Property
@@ -129,7 +129,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_IAccDaVersColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IAccDaVersColumn.ColumnName, False)
-                Me(dt740_450.M2_IAccDaVersColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_IAccDaVersColumn), objField) Then Me(dt740_450.M2_IAccDaVersColumn) = objField
                 Return f
 
             End Get
@@ -148,7 +148,7 @@ Public ReadOnly Property M2_IAccDaVers(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_IAccDaVersColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IAccDaVersColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_IAccDaVersColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_IAccDaVersColumn), objField) Then Me(dt740_450.M2_IAccDaVersColumn) = objField
         Return f
     End Get
 End Property
@@ -159,7 +159,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_IIAccColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IIAccColumn.ColumnName, False)
-                Me(dt740_450.M2_IIAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_IIAccColumn), objField) Then Me(dt740_450.M2_IIAccColumn) = objField
                 Return f
 
             End Get
@@ -178,7 +178,7 @@ Public ReadOnly Property M2_IIAcc(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_IIAccColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IIAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_IIAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_IIAccColumn), objField) Then Me(dt740_450.M2_IIAccColumn) = objField
         Return f
     End Get
 End Property
@@ -189,7 +189,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_IIAccDaVersColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IIAccDaVersColumn.ColumnName, False)
-                Me(dt740_450.M2_IIAccDaVersColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_IIAccDaVersColumn), objField) Then Me(dt740_450.M2_IIAccDaVersColumn) = objField
                 Return f
 
             End Get
@@ -208,7 +208,7 @@ Public ReadOnly Property M2_IIAccDaVers(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_IIAccDaVersColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IIAccDaVersColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_IIAccDaVersColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_IIAccDaVersColumn), objField) Then Me(dt740_450.M2_IIAccDaVersColumn) = objField
         Return f
     End Get
 End Property
@@ -219,7 +219,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_IrpCreColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IrpCreColumn.ColumnName, False)
-                Me(dt740_450.M2_IrpCreColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_IrpCreColumn), objField) Then Me(dt740_450.M2_IrpCreColumn) = objField
                 Return f
 
             End Get
@@ -238,7 +238,7 @@ Public ReadOnly Property M2_IrpCre(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.M2_IrpCreColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.M2_IrpCreColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_IrpCreColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_IrpCreColumn), objField) Then Me(dt740_450.M2_IrpCreColumn) = objField
         Return f
     End Get
 End Property
@@ -249,7 +249,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_M37IAccColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.M2_M37IAccColumn.ColumnName, False)
-                Me(dt740_450.M2_M37IAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_M37IAccColumn), objField) Then Me(dt740_450.M2_M37IAccColumn) = objField
                 Return f
 
             End Get
@@ -268,7 +268,7 @@ Public ReadOnly Property M2_M37IAcc(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.M2_M37IAccColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.M2_M37IAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_M37IAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_M37IAccColumn), objField) Then Me(dt740_450.M2_M37IAccColumn) = objField
         Return f
     End Get
 End Property
@@ -279,7 +279,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.M2_M37IIAccColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.M2_M37IIAccColumn.ColumnName, False)
-                Me(dt740_450.M2_M37IIAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.M2_M37IIAccColumn), objField) Then Me(dt740_450.M2_M37IIAccColumn) = objField
                 Return f
 
             End Get
@@ -298,7 +298,7 @@ Public ReadOnly Property M2_M37IIAcc(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.M2_M37IIAccColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.M2_M37IIAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.M2_M37IIAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.M2_M37IIAccColumn), objField) Then Me(dt740_450.M2_M37IIAccColumn) = objField
         Return f
     End Get
 End Property
@@ -309,7 +309,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_CreIRESDaRXColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.W_CreIRESDaRXColumn.ColumnName, False)
-                Me(dt740_450.W_CreIRESDaRXColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_CreIRESDaRXColumn), objField) Then Me(dt740_450.W_CreIRESDaRXColumn) = objField
                 Return f
 
             End Get
@@ -328,7 +328,7 @@ Public ReadOnly Property W_CreIRESDaRX(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.W_CreIRESDaRXColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.W_CreIRESDaRXColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_CreIRESDaRXColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_CreIRESDaRXColumn), objField) Then Me(dt740_450.W_CreIRESDaRXColumn) = objField
         Return f
     End Get
 End Property
@@ -339,7 +339,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_CalcCredIRESColumn)
                 Dim f As Short = GetFieldShort(objField, dt740_450.W_CalcCredIRESColumn.ColumnName)
-                Me(dt740_450.W_CalcCredIRESColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_CalcCredIRESColumn), objField) Then Me(dt740_450.W_CalcCredIRESColumn) = objField
                 Return f
 
             End Get
@@ -361,7 +361,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_CreDimAccColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.W_CreDimAccColumn.ColumnName, False)
-                Me(dt740_450.W_CreDimAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_CreDimAccColumn), objField) Then Me(dt740_450.W_CreDimAccColumn) = objField
                 Return f
 
             End Get
@@ -380,7 +380,7 @@ Public ReadOnly Property W_CreDimAcc(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.W_CreDimAccColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.W_CreDimAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_CreDimAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_CreDimAccColumn), objField) Then Me(dt740_450.W_CreDimAccColumn) = objField
         Return f
     End Get
 End Property
@@ -391,7 +391,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_Calc_AccColumn)
                 Dim f As Short = GetFieldShort(objField, dt740_450.W_Calc_AccColumn.ColumnName)
-                Me(dt740_450.W_Calc_AccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_Calc_AccColumn), objField) Then Me(dt740_450.W_Calc_AccColumn) = objField
                 Return f
 
             End Get
@@ -413,7 +413,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_ImpostaColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.W_ImpostaColumn.ColumnName, False)
-                Me(dt740_450.W_ImpostaColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_ImpostaColumn), objField) Then Me(dt740_450.W_ImpostaColumn) = objField
                 Return f
 
             End Get
@@ -432,7 +432,7 @@ Public ReadOnly Property W_Imposta(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.W_ImpostaColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.W_ImpostaColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_ImpostaColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_ImpostaColumn), objField) Then Me(dt740_450.W_ImpostaColumn) = objField
         Return f
     End Get
 End Property
@@ -443,7 +443,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_AccTotColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_AccTotColumn.ColumnName, False)
-                Me(dt740_450.W_AccTotColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_AccTotColumn), objField) Then Me(dt740_450.W_AccTotColumn) = objField
                 Return f
 
             End Get
@@ -462,7 +462,7 @@ Public ReadOnly Property W_AccTot(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_AccTotColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_AccTotColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_AccTotColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_AccTotColumn), objField) Then Me(dt740_450.W_AccTotColumn) = objField
         Return f
     End Get
 End Property
@@ -473,7 +473,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_IAccColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IAccColumn.ColumnName, False)
-                Me(dt740_450.W_IAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_IAccColumn), objField) Then Me(dt740_450.W_IAccColumn) = objField
                 Return f
 
             End Get
@@ -492,7 +492,7 @@ Public ReadOnly Property W_IAcc(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_IAccColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_IAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_IAccColumn), objField) Then Me(dt740_450.W_IAccColumn) = objField
         Return f
     End Get
 End Property
@@ -503,7 +503,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_IAccDaVersColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IAccDaVersColumn.ColumnName, False)
-                Me(dt740_450.W_IAccDaVersColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_IAccDaVersColumn), objField) Then Me(dt740_450.W_IAccDaVersColumn) = objField
                 Return f
 
             End Get
@@ -522,7 +522,7 @@ Public ReadOnly Property W_IAccDaVers(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_IAccDaVersColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IAccDaVersColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_IAccDaVersColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_IAccDaVersColumn), objField) Then Me(dt740_450.W_IAccDaVersColumn) = objField
         Return f
     End Get
 End Property
@@ -533,7 +533,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_IIAccColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IIAccColumn.ColumnName, False)
-                Me(dt740_450.W_IIAccColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_IIAccColumn), objField) Then Me(dt740_450.W_IIAccColumn) = objField
                 Return f
 
             End Get
@@ -552,7 +552,7 @@ Public ReadOnly Property W_IIAcc(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_IIAccColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IIAccColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_IIAccColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_IIAccColumn), objField) Then Me(dt740_450.W_IIAccColumn) = objField
         Return f
     End Get
 End Property
@@ -563,7 +563,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_IIAccDaVersColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IIAccDaVersColumn.ColumnName, False)
-                Me(dt740_450.W_IIAccDaVersColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_IIAccDaVersColumn), objField) Then Me(dt740_450.W_IIAccDaVersColumn) = objField
                 Return f
 
             End Get
@@ -582,7 +582,7 @@ Public ReadOnly Property W_IIAccDaVers(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_IIAccDaVersColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IIAccDaVersColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_IIAccDaVersColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_IIAccDaVersColumn), objField) Then Me(dt740_450.W_IIAccDaVersColumn) = objField
         Return f
     End Get
 End Property
@@ -593,7 +593,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W_IrpCreColumn)
                 Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IrpCreColumn.ColumnName, False)
-                Me(dt740_450.W_IrpCreColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W_IrpCreColumn), objField) Then Me(dt740_450.W_IrpCreColumn) = objField
                 Return f
 
             End Get
@@ -612,7 +612,7 @@ Public ReadOnly Property W_IrpCre(ByVal bolNegative as Boolean) As Decimal
         
         Dim objField As Object = Me(dt740_450.W_IrpCreColumn)
         Dim f As Decimal = GetFieldDec(objField, dt740_450.W_IrpCreColumn.ColumnName,bolNegative)
-        Me(dt740_450.W_IrpCreColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W_IrpCreColumn), objField) Then Me(dt740_450.W_IrpCreColumn) = objField
         Return f
     End Get
 End Property
@@ -623,7 +623,7 @@ End Property
             Get 
                 Dim objField As Object = Me(dt740_450.W2_CreIRESDaRXColumn)
                 Dim f As Long = GetFieldlong(objField, dt740_450.W2_CreIRESDaRXColumn.ColumnName, False)
-                Me(dt740_450.W2_CreIRESDaRXColumn) = objField
+                If Not Object.Equals(Me(dt740_450.W2_CreIRESDaRXColumn), objField) Then Me(dt740_450.W2_CreIRESDaRXColumn) = objField
                 Return f
 
             End Get
@@ -642,7 +642,7 @@ Public ReadOnly Property W2_CreIRESDaRX(ByVal bolNegative as Boolean) As Long
         
         Dim objField As Object = Me(dt740_450.W2_CreIRESDaRXColumn)
         Dim f As Long = GetFieldlong(objField, dt740_450.W2_CreIRESDaRXColumn.ColumnName,bolNegative)
-        Me(dt740_450.W2_CreIRESDaRXColumn) = objField
+        If Not Object.Equals(Me(dt740_450.W2_CreIRESDaRXColumn), objField) Then Me(dt740_450.W2_CreIRESDaRXColumn) = objField
         Return f
     End Get
 End Property

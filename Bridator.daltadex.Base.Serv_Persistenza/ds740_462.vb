@@ -478,7 +478,7 @@ Public Class ds740_462
                 ' every getter below.
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.FLAGColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -496,7 +496,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.DatVarColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.DatVarColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -512,7 +512,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.OraVarColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.OraVarColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -528,7 +528,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.FlagEditColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.FlagEditColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -544,7 +544,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ChiavePadreDicColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.ChiavePadreDicColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -560,7 +560,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ChiavePadreCustomColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.ChiavePadreCustomColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -576,7 +576,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ChiaveCustomColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.ChiaveCustomColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -592,7 +592,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ChiaveMovColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.ChiaveMovColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -608,7 +608,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.RigoColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.RigoColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -624,7 +624,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ImportoF24Column
                 Dim _value As Object = Me(col)
                 Dim propval As Decimal = Me.GetFieldDec(_value, Me.dt740_462.ImportoF24Column.ColumnName, False)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -644,7 +644,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ImportoF24Column
                 Dim _value As Object = Me(col)
                 Dim propval As Decimal = Me.GetFieldDec(_value, Me.dt740_462.ImportoF24Column.ColumnName, bolNegative)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
         End Property
@@ -654,7 +654,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ImportoCassFiscColumn
                 Dim _value As Object = Me(col)
                 Dim propval As Decimal = Me.GetFieldDec(_value, Me.dt740_462.ImportoCassFiscColumn.ColumnName, False)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -674,7 +674,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ImportoCassFiscColumn
                 Dim _value As Object = Me(col)
                 Dim propval As Decimal = Me.GetFieldDec(_value, Me.dt740_462.ImportoCassFiscColumn.ColumnName, bolNegative)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
         End Property
@@ -684,7 +684,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.ILIN_DestColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.ILIN_DestColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -700,7 +700,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.IP_DestColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.IP_DestColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -716,7 +716,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.VersatoColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.VersatoColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -732,7 +732,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.Sys_NumArcColumn
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.Sys_NumArcColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -748,7 +748,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.Sys_IdentityColumn
                 Dim _value As Object = Me(col)
                 Dim propval As Integer = Me.GetFieldInt(_value, Me.dt740_462.Sys_IdentityColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set
@@ -764,7 +764,7 @@ Public Class ds740_462
                 Dim col As DataColumn = Me.dt740_462.Sys_NumDicColumn
                 Dim _value As Object = Me(col)
                 Dim propval As Integer = Me.GetFieldInt(_value, Me.dt740_462.Sys_NumDicColumn.ColumnName)
-                Me(col) = _value
+                If Not Object.Equals(Me(col), _value) Then Me(col) = _value
                 Return propval
             End Get
             Set

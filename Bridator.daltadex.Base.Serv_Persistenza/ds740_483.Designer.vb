@@ -517,7 +517,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.FLAGColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.FLAGColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -533,7 +533,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.DatVarColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.DatVarColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -549,7 +549,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.OraVarColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.OraVarColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -565,7 +565,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.FlagEditColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.FlagEditColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -581,7 +581,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ChiavePadreDicColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ChiavePadreDicColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -597,7 +597,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ChiavePadreCustomColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ChiavePadreCustomColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -613,7 +613,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ChiaveCustomColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ChiaveCustomColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -629,7 +629,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ChiaveMovColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ChiaveMovColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -645,7 +645,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.CheckRigoColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.CheckRigoColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -661,7 +661,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.RigoColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.RigoColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -677,7 +677,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoRedditiColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoRedditiColumn.ColumnName, False)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Decimal)
@@ -693,7 +693,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoRedditiColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoRedditiColumn.ColumnName, bolNegative)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
         End Property
@@ -703,7 +703,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSCreditoColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSCreditoColumn.ColumnName, False)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Decimal)
@@ -719,7 +719,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSCreditoColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSCreditoColumn.ColumnName, bolNegative)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
         End Property
@@ -729,7 +729,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ILIN_DestColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ILIN_DestColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -745,7 +745,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.IP_DestColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.IP_DestColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -761,7 +761,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSAmountColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSAmountColumn.ColumnName, False)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Decimal)
@@ -777,7 +777,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSAmountColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSAmountColumn.ColumnName, bolNegative)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
         End Property
@@ -787,7 +787,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSRecAmountColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSRecAmountColumn.ColumnName, False)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Decimal)
@@ -803,7 +803,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ImportoPDSRecAmountColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(dato, dt740_483.ImportoPDSRecAmountColumn.ColumnName, bolNegative)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
         End Property
@@ -813,7 +813,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.TipoNormaColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Short = MyBase.GetFieldShort(dato, dt740_483.TipoNormaColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Short)
@@ -829,7 +829,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.AnnoColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.AnnoColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -845,7 +845,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.NumeroColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.NumeroColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -861,7 +861,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.ArticoloColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.ArticoloColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -877,7 +877,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.EstensioneColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Short = MyBase.GetFieldShort(dato, dt740_483.EstensioneColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Short)
@@ -893,7 +893,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Comma_NumColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.Comma_NumColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -909,7 +909,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Comma_EstColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Short = MyBase.GetFieldShort(dato, dt740_483.Comma_EstColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Short)
@@ -925,7 +925,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Comma_LetColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.Comma_LetColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -941,7 +941,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.CodAttColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.CodAttColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -957,7 +957,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.SettoreColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Short = MyBase.GetFieldShort(dato, dt740_483.SettoreColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Short)
@@ -973,7 +973,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.DataIniColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.DataIniColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -989,7 +989,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.DataFinColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.DataFinColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1005,7 +1005,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.TipologiaCostiColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Short = MyBase.GetFieldShort(dato, dt740_483.TipologiaCostiColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Short)
@@ -1021,7 +1021,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Sys_NumArcColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As String = MyBase.GetFieldString(dato, dt740_483.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As String)
@@ -1037,7 +1037,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Sys_IdentityColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Integer = MyBase.GetFieldInt(dato, dt740_483.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Integer)
@@ -1053,7 +1053,7 @@ Public Class ds740_483
                 Dim col As DataColumn = dt740_483.Sys_NumDicColumn
                 Dim dato As Object = MyBase.Item(col)
                 Dim ris As Integer = MyBase.GetFieldInt(dato, dt740_483.Sys_NumDicColumn.ColumnName)
-                MyBase.Item(col) = dato
+                If Not Object.Equals(MyBase.Item(col), dato) Then MyBase.Item(col) = dato
                 Return ris
             End Get
             Set(ByVal Value As Integer)

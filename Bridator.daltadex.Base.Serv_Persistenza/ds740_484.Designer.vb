@@ -309,7 +309,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.FLAGColumn
         Dim obj As Object = Me.Item(dc)
         FLAG = MyBase.GetFieldString(Of Object)(obj, Me.dt740_484.FLAGColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As String)
         Dim dc As System.Data.DataColumn = Me.dt740_484.FLAGColumn
@@ -324,7 +324,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.DatVarColumn
         Dim obj As Object = Me.Item(dc)
         DatVar = MyBase.GetFieldString(Of Object)(obj, Me.dt740_484.DatVarColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As String)
         Dim dc As System.Data.DataColumn = Me.dt740_484.DatVarColumn
@@ -339,7 +339,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.OraVarColumn
         Dim obj As Object = Me.Item(dc)
         OraVar = MyBase.GetFieldString(Of Object)(obj, Me.dt740_484.OraVarColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As String)
         Dim dc As System.Data.DataColumn = Me.dt740_484.OraVarColumn
@@ -354,7 +354,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.FlagEditColumn
         Dim obj As Object = Me.Item(dc)
         FlagEdit = MyBase.GetFieldString(Of Object)(obj, Me.dt740_484.FlagEditColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As String)
         Dim dc As System.Data.DataColumn = Me.dt740_484.FlagEditColumn
@@ -369,7 +369,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.DichiarazioneColumn
         Dim obj As Object = Me.Item(dc)
         Dichiarazione = MyBase.GetFieldString(Of Object)(obj, Me.dt740_484.DichiarazioneColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As String)
         Dim dc As System.Data.DataColumn = Me.dt740_484.DichiarazioneColumn
@@ -388,7 +388,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.KeyAutoColumn
         Dim obj As Object = Me.Item(dc)
         KeyAuto = MyBase.GetFieldInt(Of Object)(obj, Me.dt740_484.KeyAutoColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As Integer)
         Dim dc As System.Data.DataColumn = Me.dt740_484.KeyAutoColumn
@@ -403,7 +403,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Dim dc As System.Data.DataColumn = Me.dt740_484.Sys_IdentityColumn
         Dim obj As Object = Me.Item(dc)
         Sys_Identity = MyBase.GetFieldInt(Of Object)(obj, Me.dt740_484.Sys_IdentityColumn.ColumnName)
-        Me.Item(dc) = obj
+        If Not Object.Equals(Me.Item(dc), obj) Then Me.Item(dc) = obj
       End Get
       Set(ByVal Value As Integer)
         Dim dc As System.Data.DataColumn = Me.dt740_484.Sys_IdentityColumn

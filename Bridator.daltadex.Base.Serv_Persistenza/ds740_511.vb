@@ -442,7 +442,7 @@ Public Class ds740_511
                 ' Reading writes the cell back through the row indexer, so a get raises the
                 ' table's column-change events just as a set does. The same pattern holds for
                 ' every property below.
-                Me(cm740_511FLAG) = objtmp
+                If Not Object.Equals(Me(cm740_511FLAG), objtmp) Then Me(cm740_511FLAG) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -459,7 +459,7 @@ Public Class ds740_511
                 Dim cm740_511DatVar As System.Data.DataColumn = Me.dt740_511.DatVarColumn
                 objtmp = Me(cm740_511DatVar)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.DatVarColumn.ColumnName)
-                Me(cm740_511DatVar) = objtmp
+                If Not Object.Equals(Me(cm740_511DatVar), objtmp) Then Me(cm740_511DatVar) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -476,7 +476,7 @@ Public Class ds740_511
                 Dim cm740_511OraVar As System.Data.DataColumn = Me.dt740_511.OraVarColumn
                 objtmp = Me(cm740_511OraVar)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.OraVarColumn.ColumnName)
-                Me(cm740_511OraVar) = objtmp
+                If Not Object.Equals(Me(cm740_511OraVar), objtmp) Then Me(cm740_511OraVar) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -493,7 +493,7 @@ Public Class ds740_511
                 Dim cm740_511FlagEdit As System.Data.DataColumn = Me.dt740_511.FlagEditColumn
                 objtmp = Me(cm740_511FlagEdit)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.FlagEditColumn.ColumnName)
-                Me(cm740_511FlagEdit) = objtmp
+                If Not Object.Equals(Me(cm740_511FlagEdit), objtmp) Then Me(cm740_511FlagEdit) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -510,7 +510,7 @@ Public Class ds740_511
                 Dim cm740_511ChiavePadreDic As System.Data.DataColumn = Me.dt740_511.ChiavePadreDicColumn
                 objtmp = Me(cm740_511ChiavePadreDic)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.ChiavePadreDicColumn.ColumnName)
-                Me(cm740_511ChiavePadreDic) = objtmp
+                If Not Object.Equals(Me(cm740_511ChiavePadreDic), objtmp) Then Me(cm740_511ChiavePadreDic) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -527,7 +527,7 @@ Public Class ds740_511
                 Dim cm740_511ChiavePadreCustom As System.Data.DataColumn = Me.dt740_511.ChiavePadreCustomColumn
                 objtmp = Me(cm740_511ChiavePadreCustom)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.ChiavePadreCustomColumn.ColumnName)
-                Me(cm740_511ChiavePadreCustom) = objtmp
+                If Not Object.Equals(Me(cm740_511ChiavePadreCustom), objtmp) Then Me(cm740_511ChiavePadreCustom) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -544,7 +544,7 @@ Public Class ds740_511
                 Dim cm740_511ChiaveCustom As System.Data.DataColumn = Me.dt740_511.ChiaveCustomColumn
                 objtmp = Me(cm740_511ChiaveCustom)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.ChiaveCustomColumn.ColumnName)
-                Me(cm740_511ChiaveCustom) = objtmp
+                If Not Object.Equals(Me(cm740_511ChiaveCustom), objtmp) Then Me(cm740_511ChiaveCustom) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -561,7 +561,7 @@ Public Class ds740_511
                 Dim cm740_511ChiaveMov As System.Data.DataColumn = Me.dt740_511.ChiaveMovColumn
                 objtmp = Me(cm740_511ChiaveMov)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.ChiaveMovColumn.ColumnName)
-                Me(cm740_511ChiaveMov) = objtmp
+                If Not Object.Equals(Me(cm740_511ChiaveMov), objtmp) Then Me(cm740_511ChiaveMov) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -578,7 +578,7 @@ Public Class ds740_511
                 Dim cm740_511CodFis As System.Data.DataColumn = Me.dt740_511.CodFisColumn
                 objtmp = Me(cm740_511CodFis)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.CodFisColumn.ColumnName)
-                Me(cm740_511CodFis) = objtmp
+                If Not Object.Equals(Me(cm740_511CodFis), objtmp) Then Me(cm740_511CodFis) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -595,7 +595,7 @@ Public Class ds740_511
                 Dim cm740_511Imposta As System.Data.DataColumn = Me.dt740_511.ImpostaColumn
                 objtmp = Me(cm740_511Imposta)
                 Dim retvalue As System.Int64 = MyBase.GetFieldlong(objtmp, Me.dt740_511.ImpostaColumn.ColumnName)
-                Me(cm740_511Imposta) = objtmp
+                If Not Object.Equals(Me(cm740_511Imposta), objtmp) Then Me(cm740_511Imposta) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.Int64)
@@ -612,7 +612,7 @@ Public Class ds740_511
                 Dim cm740_511Imposta As System.Data.DataColumn = Me.dt740_511.ImpostaColumn
                 objtmp = Me(cm740_511Imposta)
                 Dim retvalue As System.Int64 = MyBase.GetFieldlong(objtmp, Me.dt740_511.ImpostaColumn.ColumnName, bolNegative)
-                Me(cm740_511Imposta) = objtmp
+                If Not Object.Equals(Me(cm740_511Imposta), objtmp) Then Me(cm740_511Imposta) = objtmp
                 Return retvalue
             End Get
         End Property
@@ -623,7 +623,7 @@ Public Class ds740_511
                 Dim cm740_511Provenienza As System.Data.DataColumn = Me.dt740_511.ProvenienzaColumn
                 objtmp = Me(cm740_511Provenienza)
                 Dim retvalue As System.Int16 = MyBase.GetFieldShort(objtmp, Me.dt740_511.ProvenienzaColumn.ColumnName)
-                Me(cm740_511Provenienza) = objtmp
+                If Not Object.Equals(Me(cm740_511Provenienza), objtmp) Then Me(cm740_511Provenienza) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.Int16)
@@ -652,7 +652,7 @@ Public Class ds740_511
                 Dim cm740_511ProStato As System.Data.DataColumn = Me.dt740_511.ProStatoColumn
                 objtmp = Me(cm740_511ProStato)
                 Dim retvalue As System.Int16 = MyBase.GetFieldShort(objtmp, Me.dt740_511.ProStatoColumn.ColumnName)
-                Me(cm740_511ProStato) = objtmp
+                If Not Object.Equals(Me(cm740_511ProStato), objtmp) Then Me(cm740_511ProStato) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.Int16)
@@ -670,7 +670,7 @@ Public Class ds740_511
                 Dim cm740_511Sys_NumArc As System.Data.DataColumn = Me.dt740_511.Sys_NumArcColumn
                 objtmp = Me(cm740_511Sys_NumArc)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.Sys_NumArcColumn.ColumnName)
-                Me(cm740_511Sys_NumArc) = objtmp
+                If Not Object.Equals(Me(cm740_511Sys_NumArc), objtmp) Then Me(cm740_511Sys_NumArc) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.String)
@@ -687,7 +687,7 @@ Public Class ds740_511
                 Dim cm740_511Sys_Identity As System.Data.DataColumn = Me.dt740_511.Sys_IdentityColumn
                 objtmp = Me(cm740_511Sys_Identity)
                 Dim retvalue As System.Int32 = MyBase.GetFieldInt(objtmp, Me.dt740_511.Sys_IdentityColumn.ColumnName)
-                Me(cm740_511Sys_Identity) = objtmp
+                If Not Object.Equals(Me(cm740_511Sys_Identity), objtmp) Then Me(cm740_511Sys_Identity) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.Int32)
@@ -704,7 +704,7 @@ Public Class ds740_511
                 Dim cm740_511Sys_NumDic As System.Data.DataColumn = Me.dt740_511.Sys_NumDicColumn
                 objtmp = Me(cm740_511Sys_NumDic)
                 Dim retvalue As System.Int32 = MyBase.GetFieldInt(objtmp, Me.dt740_511.Sys_NumDicColumn.ColumnName)
-                Me(cm740_511Sys_NumDic) = objtmp
+                If Not Object.Equals(Me(cm740_511Sys_NumDic), objtmp) Then Me(cm740_511Sys_NumDic) = objtmp
                 Return retvalue
             End Get
             Set(ByVal Value As System.Int32)

@@ -22,7 +22,7 @@ Partial Public Class ds740_609
                 ' DataRow column assignment. It raises ColumnChanging and ColumnChanged like a
                 ' normal write. Handlers on those events must allow for being triggered by
                 ' property reads.
-                Me(Me.dt740_609.P7BCapRimbColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BCapRimbColumn), objVal) Then Me(Me.dt740_609.P7BCapRimbColumn) = objVal
                 Return decTemp
             End Get
             Set(ByVal value As Decimal)
@@ -43,7 +43,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BCapRimbColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BCapRimbColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BCapRimbColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BCapRimbColumn), objVal) Then Me(Me.dt740_609.P7BCapRimbColumn) = objVal
                 Return decTemp
             End Get
         End Property
@@ -51,7 +51,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BCapNewMutuoColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BCapNewMutuoColumn.ColumnName, False)
-                Me(Me.dt740_609.P7BCapNewMutuoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BCapNewMutuoColumn), objVal) Then Me(Me.dt740_609.P7BCapNewMutuoColumn) = objVal
                 Return decTemp
             End Get
             Set(ByVal value As Decimal)
@@ -64,7 +64,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BCapNewMutuoColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BCapNewMutuoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BCapNewMutuoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BCapNewMutuoColumn), objVal) Then Me(Me.dt740_609.P7BCapNewMutuoColumn) = objVal
                 Return decTemp
             End Get
         End Property
@@ -72,7 +72,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BIntColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BIntColumn.ColumnName, False)
-                Me(Me.dt740_609.P7BIntColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BIntColumn), objVal) Then Me(Me.dt740_609.P7BIntColumn) = objVal
                 Return decTemp
             End Get
             Set(ByVal value As Decimal)
@@ -85,7 +85,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BIntColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BIntColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BIntColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BIntColumn), objVal) Then Me(Me.dt740_609.P7BIntColumn) = objVal
                 Return decTemp
             End Get
         End Property
@@ -93,7 +93,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BOnAccColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BOnAccColumn.ColumnName, False)
-                Me(Me.dt740_609.P7BOnAccColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BOnAccColumn), objVal) Then Me(Me.dt740_609.P7BOnAccColumn) = objVal
                 Return decTemp
             End Get
             Set(ByVal value As Decimal)
@@ -106,7 +106,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BOnAccColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BOnAccColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BOnAccColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BOnAccColumn), objVal) Then Me(Me.dt740_609.P7BOnAccColumn) = objVal
                 Return decTemp
             End Get
         End Property
@@ -114,7 +114,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BAliColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BAliColumn.ColumnName, False)
-                Me(Me.dt740_609.P7BAliColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BAliColumn), objVal) Then Me(Me.dt740_609.P7BAliColumn) = objVal
                 Return decTemp
             End Get
             Set(ByVal value As Decimal)
@@ -127,7 +127,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BAliColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BAliColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BAliColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BAliColumn), objVal) Then Me(Me.dt740_609.P7BAliColumn) = objVal
                 Return decTemp
             End Get
         End Property
@@ -140,7 +140,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BImpCalcColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P7BImpCalcColumn.ColumnName, False)
-                Me(Me.dt740_609.P7BImpCalcColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BImpCalcColumn), objVal) Then Me(Me.dt740_609.P7BImpCalcColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -153,7 +153,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BImpCalcColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P7BImpCalcColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7BImpCalcColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BImpCalcColumn), objVal) Then Me(Me.dt740_609.P7BImpCalcColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -161,7 +161,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7Detr_r2Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P7Detr_r2Column.ColumnName, False)
-                Me(Me.dt740_609.P7Detr_r2Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7Detr_r2Column), objVal) Then Me(Me.dt740_609.P7Detr_r2Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -174,7 +174,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7Detr_r2Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P7Detr_r2Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.P7Detr_r2Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7Detr_r2Column), objVal) Then Me(Me.dt740_609.P7Detr_r2Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -186,7 +186,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P7BNoAbPrincColumn)
                 Dim strTemp = Me.GetFieldString(objVal, Me.dt740_609.P7BNoAbPrincColumn.ColumnName)
-                Me(Me.dt740_609.P7BNoAbPrincColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P7BNoAbPrincColumn), objVal) Then Me(Me.dt740_609.P7BNoAbPrincColumn) = objVal
                 Return strTemp
             End Get
             Set(ByVal value As String)
@@ -203,7 +203,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.NumIns_P7Column)
                 Dim shtTemp = Me.GetFieldShort(objVal, Me.dt740_609.NumIns_P7Column.ColumnName)
-                Me(Me.dt740_609.NumIns_P7Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.NumIns_P7Column), objVal) Then Me(Me.dt740_609.NumIns_P7Column) = objVal
                 Return shtTemp
             End Get
             Set(ByVal value As Short)
@@ -220,7 +220,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.NumIns_OneriColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.NumIns_OneriColumn.ColumnName, False)
-                Me(Me.dt740_609.NumIns_OneriColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.NumIns_OneriColumn), objVal) Then Me(Me.dt740_609.NumIns_OneriColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -233,7 +233,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.NumIns_OneriColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.NumIns_OneriColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.NumIns_OneriColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.NumIns_OneriColumn), objVal) Then Me(Me.dt740_609.NumIns_OneriColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -246,7 +246,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri19Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri19Column.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri19Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri19Column), objVal) Then Me(Me.dt740_609.TotAltriOneri19Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -259,7 +259,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri19Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri19Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri19Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri19Column), objVal) Then Me(Me.dt740_609.TotAltriOneri19Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -267,7 +267,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri19RAPColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri19RAPColumn.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri19RAPColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri19RAPColumn), objVal) Then Me(Me.dt740_609.TotAltriOneri19RAPColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -280,7 +280,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri19RAPColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri19RAPColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri19RAPColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri19RAPColumn), objVal) Then Me(Me.dt740_609.TotAltriOneri19RAPColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -288,7 +288,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri26Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri26Column.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri26Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri26Column), objVal) Then Me(Me.dt740_609.TotAltriOneri26Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -301,7 +301,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri26Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri26Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri26Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri26Column), objVal) Then Me(Me.dt740_609.TotAltriOneri26Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -309,7 +309,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri26RAPColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri26RAPColumn.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri26RAPColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri26RAPColumn), objVal) Then Me(Me.dt740_609.TotAltriOneri26RAPColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -322,7 +322,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri26RAPColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri26RAPColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri26RAPColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri26RAPColumn), objVal) Then Me(Me.dt740_609.TotAltriOneri26RAPColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -330,7 +330,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_71Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_71Column.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri30_71Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_71Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_71Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -343,7 +343,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_71Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_71Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri30_71Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_71Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_71Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -351,7 +351,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_76Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_76Column.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri30_76Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_76Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_76Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -364,7 +364,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_76Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_76Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri30_76Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_76Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_76Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -372,7 +372,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_90Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_90Column.ColumnName, False)
-                Me(Me.dt740_609.TotAltriOneri30_90Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_90Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_90Column) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -385,7 +385,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.TotAltriOneri30_90Column)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.TotAltriOneri30_90Column.ColumnName, bolNegative)
-                Me(Me.dt740_609.TotAltriOneri30_90Column) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.TotAltriOneri30_90Column), objVal) Then Me(Me.dt740_609.TotAltriOneri30_90Column) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -397,7 +397,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14DataLeasingColumn)
                 Dim strTemp = Me.GetFieldString(objVal, Me.dt740_609.P14DataLeasingColumn.ColumnName)
-                Me(Me.dt740_609.P14DataLeasingColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14DataLeasingColumn), objVal) Then Me(Me.dt740_609.P14DataLeasingColumn) = objVal
                 Return strTemp
             End Get
             Set(ByVal value As String)
@@ -413,7 +413,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14AnniColumn)
                 Dim shtTemp = Me.GetFieldShort(objVal, Me.dt740_609.P14AnniColumn.ColumnName)
-                Me(Me.dt740_609.P14AnniColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14AnniColumn), objVal) Then Me(Me.dt740_609.P14AnniColumn) = objVal
                 Return shtTemp
             End Get
             Set(ByVal value As Short)
@@ -450,7 +450,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14ImportoManColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14ImportoManColumn.ColumnName, False)
-                Me(Me.dt740_609.P14ImportoManColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14ImportoManColumn), objVal) Then Me(Me.dt740_609.P14ImportoManColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -463,7 +463,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14ImportoManColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14ImportoManColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P14ImportoManColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14ImportoManColumn), objVal) Then Me(Me.dt740_609.P14ImportoManColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -471,7 +471,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14ImportoColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14ImportoColumn.ColumnName, False)
-                Me(Me.dt740_609.P14ImportoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14ImportoColumn), objVal) Then Me(Me.dt740_609.P14ImportoColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -484,7 +484,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14ImportoColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14ImportoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P14ImportoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14ImportoColumn), objVal) Then Me(Me.dt740_609.P14ImportoColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -495,7 +495,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14PrezzoManColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14PrezzoManColumn.ColumnName, False)
-                Me(Me.dt740_609.P14PrezzoManColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14PrezzoManColumn), objVal) Then Me(Me.dt740_609.P14PrezzoManColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -508,7 +508,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14PrezzoManColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14PrezzoManColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P14PrezzoManColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14PrezzoManColumn), objVal) Then Me(Me.dt740_609.P14PrezzoManColumn) = objVal
                 Return lngTemp
             End Get
         End Property
@@ -516,7 +516,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14PrezzoColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14PrezzoColumn.ColumnName, False)
-                Me(Me.dt740_609.P14PrezzoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14PrezzoColumn), objVal) Then Me(Me.dt740_609.P14PrezzoColumn) = objVal
                 Return lngTemp
             End Get
             Set(ByVal value As Long)
@@ -529,7 +529,7 @@ Partial Public Class ds740_609
             Get
                 Dim objVal = Me(Me.dt740_609.P14PrezzoColumn)
                 Dim lngTemp = Me.GetFieldlong(objVal, Me.dt740_609.P14PrezzoColumn.ColumnName, bolNegative)
-                Me(Me.dt740_609.P14PrezzoColumn) = objVal
+                If Not Object.Equals(Me(Me.dt740_609.P14PrezzoColumn), objVal) Then Me(Me.dt740_609.P14PrezzoColumn) = objVal
                 Return lngTemp
             End Get
         End Property

@@ -447,7 +447,7 @@ Public Class _740_623Row
                ' Reading a property stores the value back into the row. That store raises the
                ' column change events and goes through column checks such as MaxLength, and
                ' whatever the helper leaves in the variable is what stays in the row.
-               Me(dcColumn) = objFLAG
+               If Not Object.Equals(Me(dcColumn), objFLAG) Then Me(dcColumn) = objFLAG
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -466,7 +466,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.DatVarColumn
                dim objDatVar as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objDatVar, Me.dt740_623.DatVarColumn.ColumnName) 
-               Me(dcColumn) = objDatVar
+               If Not Object.Equals(Me(dcColumn), objDatVar) Then Me(dcColumn) = objDatVar
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -483,7 +483,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.OraVarColumn
                dim objOraVar as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objOraVar, Me.dt740_623.OraVarColumn.ColumnName) 
-               Me(dcColumn) = objOraVar
+               If Not Object.Equals(Me(dcColumn), objOraVar) Then Me(dcColumn) = objOraVar
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -500,7 +500,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.FlagEditColumn
                dim objFlagEdit as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objFlagEdit, Me.dt740_623.FlagEditColumn.ColumnName) 
-               Me(dcColumn) = objFlagEdit
+               If Not Object.Equals(Me(dcColumn), objFlagEdit) Then Me(dcColumn) = objFlagEdit
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -517,7 +517,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.ChiavePadreDicColumn
                dim objChiavePadreDic as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objChiavePadreDic, Me.dt740_623.ChiavePadreDicColumn.ColumnName) 
-               Me(dcColumn) = objChiavePadreDic
+               If Not Object.Equals(Me(dcColumn), objChiavePadreDic) Then Me(dcColumn) = objChiavePadreDic
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -534,7 +534,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.ChiavePadreCustomColumn
                dim objChiavePadreCustom as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objChiavePadreCustom, Me.dt740_623.ChiavePadreCustomColumn.ColumnName) 
-               Me(dcColumn) = objChiavePadreCustom
+               If Not Object.Equals(Me(dcColumn), objChiavePadreCustom) Then Me(dcColumn) = objChiavePadreCustom
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -551,7 +551,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.ChiaveCustomColumn
                dim objChiaveCustom as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objChiaveCustom, Me.dt740_623.ChiaveCustomColumn.ColumnName) 
-               Me(dcColumn) = objChiaveCustom
+               If Not Object.Equals(Me(dcColumn), objChiaveCustom) Then Me(dcColumn) = objChiaveCustom
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -570,7 +570,7 @@ Public Class _740_623Row
                ' The parameterless getter is the same read as the overload below, with
                ' bolNegative passed as False.
                Dim longToReturn as long = MyBase.GetFieldlong(objC16ReddSettTur, Me.dt740_623.C16ReddSettTurColumn.ColumnName, False) 
-               Me(dcColumn) = objC16ReddSettTur
+               If Not Object.Equals(Me(dcColumn), objC16ReddSettTur) Then Me(dcColumn) = objC16ReddSettTur
 		Return longToReturn
            End Get
 		Set(ByVal Value As Int64)
@@ -587,7 +587,7 @@ Public Class _740_623Row
            dim dcColumn as DataColumn = Me.dt740_623.C16ReddSettTurColumn
            dim objC16ReddSettTur as object = Me(dcColumn) 
            Dim longToReturn as long = MyBase.GetFieldlong(objC16ReddSettTur, Me.dt740_623.C16ReddSettTurColumn.ColumnName, bolNegative) 
-           Me(dcColumn) = objC16ReddSettTur 
+           If Not Object.Equals(Me(dcColumn), objC16ReddSettTur) Then Me(dcColumn) = objC16ReddSettTur
            Return longToReturn
 		End Get
 	End Property
@@ -596,7 +596,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.C16TassOrdColumn
                dim objC16TassOrd as object = Me(dcColumn)
                Dim longToReturn as long = MyBase.GetFieldlong(objC16TassOrd, Me.dt740_623.C16TassOrdColumn.ColumnName, False) 
-               Me(dcColumn) = objC16TassOrd
+               If Not Object.Equals(Me(dcColumn), objC16TassOrd) Then Me(dcColumn) = objC16TassOrd
 		Return longToReturn
            End Get
 		Set(ByVal Value As Int64)
@@ -613,7 +613,7 @@ Public Class _740_623Row
            dim dcColumn as DataColumn = Me.dt740_623.C16TassOrdColumn
            dim objC16TassOrd as object = Me(dcColumn) 
            Dim longToReturn as long = MyBase.GetFieldlong(objC16TassOrd, Me.dt740_623.C16TassOrdColumn.ColumnName, bolNegative) 
-           Me(dcColumn) = objC16TassOrd 
+           If Not Object.Equals(Me(dcColumn), objC16TassOrd) Then Me(dcColumn) = objC16TassOrd
            Return longToReturn
 		End Get
 	End Property
@@ -622,7 +622,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.C16ImpSostColumn
                dim objC16ImpSost as object = Me(dcColumn)
                Dim longToReturn as long = MyBase.GetFieldlong(objC16ImpSost, Me.dt740_623.C16ImpSostColumn.ColumnName, False) 
-               Me(dcColumn) = objC16ImpSost
+               If Not Object.Equals(Me(dcColumn), objC16ImpSost) Then Me(dcColumn) = objC16ImpSost
 		Return longToReturn
            End Get
 		Set(ByVal Value As Int64)
@@ -639,7 +639,7 @@ Public Class _740_623Row
            dim dcColumn as DataColumn = Me.dt740_623.C16ImpSostColumn
            dim objC16ImpSost as object = Me(dcColumn) 
            Dim longToReturn as long = MyBase.GetFieldlong(objC16ImpSost, Me.dt740_623.C16ImpSostColumn.ColumnName, bolNegative) 
-           Me(dcColumn) = objC16ImpSost 
+           If Not Object.Equals(Me(dcColumn), objC16ImpSost) Then Me(dcColumn) = objC16ImpSost
            Return longToReturn
 		End Get
 	End Property
@@ -648,7 +648,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.C16RitImpSostColumn
                dim objC16RitImpSost as object = Me(dcColumn)
                Dim longToReturn as long = MyBase.GetFieldlong(objC16RitImpSost, Me.dt740_623.C16RitImpSostColumn.ColumnName, False) 
-               Me(dcColumn) = objC16RitImpSost
+               If Not Object.Equals(Me(dcColumn), objC16RitImpSost) Then Me(dcColumn) = objC16RitImpSost
 		Return longToReturn
            End Get
 		Set(ByVal Value As Int64)
@@ -665,7 +665,7 @@ Public Class _740_623Row
            dim dcColumn as DataColumn = Me.dt740_623.C16RitImpSostColumn
            dim objC16RitImpSost as object = Me(dcColumn) 
            Dim longToReturn as long = MyBase.GetFieldlong(objC16RitImpSost, Me.dt740_623.C16RitImpSostColumn.ColumnName, bolNegative) 
-           Me(dcColumn) = objC16RitImpSost 
+           If Not Object.Equals(Me(dcColumn), objC16RitImpSost) Then Me(dcColumn) = objC16RitImpSost
            Return longToReturn
 		End Get
 	End Property
@@ -674,7 +674,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.Sys_NumArcColumn
                dim objSys_NumArc as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objSys_NumArc, Me.dt740_623.Sys_NumArcColumn.ColumnName) 
-               Me(dcColumn) = objSys_NumArc
+               If Not Object.Equals(Me(dcColumn), objSys_NumArc) Then Me(dcColumn) = objSys_NumArc
 		Return stringToReturn
            End Get
 		Set(ByVal Value As String)
@@ -693,7 +693,7 @@ Public Class _740_623Row
                ' other getters.
                dim objSys_Identity as object = Me(dcColumn)
                Dim intToReturn as integer = MyBase.GetFieldInt(objSys_Identity, Me.dt740_623.Sys_IdentityColumn.ColumnName) 
-               Me(dcColumn) = objSys_Identity
+               If Not Object.Equals(Me(dcColumn), objSys_Identity) Then Me(dcColumn) = objSys_Identity
 		Return intToReturn
            End Get
 		Set(ByVal Value As Integer)
@@ -712,7 +712,7 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.Sys_NumDicColumn
                dim objSys_NumDic as object = Me(dcColumn)
                Dim intToReturn as integer = MyBase.GetFieldInt(objSys_NumDic, Me.dt740_623.Sys_NumDicColumn.ColumnName) 
-               Me(dcColumn) = objSys_NumDic
+               If Not Object.Equals(Me(dcColumn), objSys_NumDic) Then Me(dcColumn) = objSys_NumDic
 		Return intToReturn
            End Get
 		Set(ByVal Value As Integer)

@@ -446,7 +446,7 @@ Imports System.Runtime.Serialization
           ' the row.
           Dim obj As Object = Me(dt740_627.FLAGColumn)
           FLAG = GetFieldString(obj, dt740_627.FLAGColumn.ColumnName)
-          Me(dt740_627.FLAGColumn) = obj
+          If Not Object.Equals(Me(dt740_627.FLAGColumn), obj) Then Me(dt740_627.FLAGColumn) = obj
         End Get
         Set(ByVal Value As String)
           ' The current value and the new one both go to SetField, and whatever is left in obj is
@@ -461,7 +461,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.DatVarColumn)
           DatVar = GetFieldString(obj, dt740_627.DatVarColumn.ColumnName)
-          Me(dt740_627.DatVarColumn) = obj
+          If Not Object.Equals(Me(dt740_627.DatVarColumn), obj) Then Me(dt740_627.DatVarColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.DatVarColumn)
@@ -474,7 +474,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.OraVarColumn)
           OraVar = GetFieldString(obj, dt740_627.OraVarColumn.ColumnName)
-          Me(dt740_627.OraVarColumn) = obj
+          If Not Object.Equals(Me(dt740_627.OraVarColumn), obj) Then Me(dt740_627.OraVarColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.OraVarColumn)
@@ -487,7 +487,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.FlagEditColumn)
           FlagEdit = GetFieldString(obj, dt740_627.FlagEditColumn.ColumnName)
-          Me(dt740_627.FlagEditColumn) = obj
+          If Not Object.Equals(Me(dt740_627.FlagEditColumn), obj) Then Me(dt740_627.FlagEditColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.FlagEditColumn)
@@ -501,7 +501,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.ChiavePadreDicColumn)
           ChiavePadreDic = GetFieldString(obj, dt740_627.ChiavePadreDicColumn.ColumnName)
-          Me(dt740_627.ChiavePadreDicColumn) = obj
+          If Not Object.Equals(Me(dt740_627.ChiavePadreDicColumn), obj) Then Me(dt740_627.ChiavePadreDicColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.ChiavePadreDicColumn)
@@ -515,7 +515,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.ChiavePadreCustomColumn)
           ChiavePadreCustom = GetFieldString(obj, dt740_627.ChiavePadreCustomColumn.ColumnName)
-          Me(dt740_627.ChiavePadreCustomColumn) = obj
+          If Not Object.Equals(Me(dt740_627.ChiavePadreCustomColumn), obj) Then Me(dt740_627.ChiavePadreCustomColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.ChiavePadreCustomColumn)
@@ -529,7 +529,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.ChiaveCustomColumn)
           ChiaveCustom = GetFieldString(obj, dt740_627.ChiaveCustomColumn.ColumnName)
-          Me(dt740_627.ChiaveCustomColumn) = obj
+          If Not Object.Equals(Me(dt740_627.ChiaveCustomColumn), obj) Then Me(dt740_627.ChiaveCustomColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.ChiaveCustomColumn)
@@ -543,7 +543,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.CalcoloColumn)
           Calcolo = GetFieldShort(obj, dt740_627.CalcoloColumn.ColumnName)
-          Me(dt740_627.CalcoloColumn) = obj
+          If Not Object.Equals(Me(dt740_627.CalcoloColumn), obj) Then Me(dt740_627.CalcoloColumn) = obj
         End Get
         Set(ByVal Value As Short)
           Dim obj As Object = Me(dt740_627.CalcoloColumn)
@@ -556,7 +556,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32DatStipColumn)
           P32DatStip = GetFieldString(obj, dt740_627.P32DatStipColumn.ColumnName)
-          Me(dt740_627.P32DatStipColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32DatStipColumn), obj) Then Me(dt740_627.P32DatStipColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.P32DatStipColumn)
@@ -569,7 +569,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32SpesaManColumn)
           P32SpesaMan = GetFieldlong(obj, dt740_627.P32SpesaManColumn.ColumnName)
-          Me(dt740_627.P32SpesaManColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32SpesaManColumn), obj) Then Me(dt740_627.P32SpesaManColumn) = obj
         End Get
         Set(ByVal Value As Long)
           Dim obj As Object = Me(dt740_627.P32SpesaManColumn)
@@ -587,7 +587,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32SpesaManColumn)
           P32SpesaMan = GetFieldlong(obj, dt740_627.P32SpesaManColumn.ColumnName, bolNegative)
-          Me(dt740_627.P32SpesaManColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32SpesaManColumn), obj) Then Me(dt740_627.P32SpesaManColumn) = obj
         End Get
       End Property
 
@@ -595,7 +595,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32SpesaColumn)
           P32Spesa = GetFieldlong(obj, dt740_627.P32SpesaColumn.ColumnName)
-          Me(dt740_627.P32SpesaColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32SpesaColumn), obj) Then Me(dt740_627.P32SpesaColumn) = obj
         End Get
         Set(ByVal Value As Long)
           Dim obj As Object = Me(dt740_627.P32SpesaColumn)
@@ -609,7 +609,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32SpesaColumn)
           P32Spesa = GetFieldlong(obj, dt740_627.P32SpesaColumn.ColumnName, bolNegative)
-          Me(dt740_627.P32SpesaColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32SpesaColumn), obj) Then Me(dt740_627.P32SpesaColumn) = obj
         End Get
       End Property
 
@@ -617,7 +617,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32IntColumn)
           P32Int = GetFieldlong(obj, dt740_627.P32IntColumn.ColumnName)
-          Me(dt740_627.P32IntColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32IntColumn), obj) Then Me(dt740_627.P32IntColumn) = obj
         End Get
         Set(ByVal Value As Long)
           Dim obj As Object = Me(dt740_627.P32IntColumn)
@@ -631,7 +631,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.P32IntColumn)
           P32Int = GetFieldlong(obj, dt740_627.P32IntColumn.ColumnName, bolNegative)
-          Me(dt740_627.P32IntColumn) = obj
+          If Not Object.Equals(Me(dt740_627.P32IntColumn), obj) Then Me(dt740_627.P32IntColumn) = obj
         End Get
       End Property
 
@@ -639,7 +639,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.Sys_NumArcColumn)
           Sys_NumArc = GetFieldString(obj, dt740_627.Sys_NumArcColumn.ColumnName)
-          Me(dt740_627.Sys_NumArcColumn) = obj
+          If Not Object.Equals(Me(dt740_627.Sys_NumArcColumn), obj) Then Me(dt740_627.Sys_NumArcColumn) = obj
         End Get
         Set(ByVal Value As String)
           Dim obj As Object = Me(dt740_627.Sys_NumArcColumn)
@@ -654,7 +654,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.Sys_IdentityColumn)
           Sys_Identity = GetFieldInt(obj, dt740_627.Sys_IdentityColumn.ColumnName)
-          Me(dt740_627.Sys_IdentityColumn) = obj
+          If Not Object.Equals(Me(dt740_627.Sys_IdentityColumn), obj) Then Me(dt740_627.Sys_IdentityColumn) = obj
         End Get
         Set(ByVal Value As Integer)
           Dim obj As Object = Me(dt740_627.Sys_IdentityColumn)
@@ -668,7 +668,7 @@ Imports System.Runtime.Serialization
         Get
           Dim obj As Object = Me(dt740_627.Sys_NumDicColumn)
           Sys_NumDic = GetFieldInt(obj, dt740_627.Sys_NumDicColumn.ColumnName)
-          Me(dt740_627.Sys_NumDicColumn) = obj
+          If Not Object.Equals(Me(dt740_627.Sys_NumDicColumn), obj) Then Me(dt740_627.Sys_NumDicColumn) = obj
         End Get
         Set(ByVal Value As Integer)
           Dim obj As Object = Me(dt740_627.Sys_NumDicColumn)

@@ -20,7 +20,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1ERedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1ERedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -40,7 +40,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1ERedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1ERedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -52,7 +52,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1ERitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1ERitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -72,7 +72,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1ERitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1ERitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -84,7 +84,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FTipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L1FTipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -108,7 +108,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FUtiColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -128,7 +128,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FUtiColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -140,7 +140,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FRedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -160,7 +160,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FRedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -172,7 +172,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FRitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -192,7 +192,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1FRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1FRitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -204,7 +204,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GTipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L1GTipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -228,7 +228,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GUtiColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -248,7 +248,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GUtiColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -260,7 +260,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GRedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -280,7 +280,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GRedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -292,7 +292,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GRitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -312,7 +312,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1GRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1GRitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -324,7 +324,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HTipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L1HTipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -348,7 +348,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HUtiColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -368,7 +368,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HUtiColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HUtiColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -380,7 +380,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HRedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -400,7 +400,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HRedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -412,7 +412,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HRitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -432,7 +432,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L1HRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L1HRitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -444,7 +444,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2TipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L2TipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -468,7 +468,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2RedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2RedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -488,7 +488,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2RedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2RedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -500,7 +500,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2RitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2RitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -520,7 +520,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2RitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2RitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -532,7 +532,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2BTipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L2BTipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -556,7 +556,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2BRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2BRedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -576,7 +576,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2BRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2BRedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -588,7 +588,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2BRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2BRitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -608,7 +608,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2BRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2BRitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -620,7 +620,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2CTipoColumn
                     Dim val As Object = Me(c)
                     Dim res As Short = GetFieldShort(val, Me.dt740_642.L2CTipoColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -644,7 +644,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2CRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2CRedColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -664,7 +664,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2CRedColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2CRedColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -676,7 +676,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2CRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2CRitColumn.ColumnName)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get
@@ -696,7 +696,7 @@ Partial Public Class ds740_642
                     Dim c As DataColumn = Me.dt740_642.L2CRitColumn
                     Dim val As Object = Me(c)
                     Dim res As Long = GetFieldlong(val, Me.dt740_642.L2CRitColumn.ColumnName, bolNegative)
-                    Me(c) = val
+                    If Not Object.Equals(Me(c), val) Then Me(c) = val
                     Return res
                 End With
             End Get

@@ -392,7 +392,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.FLAGColumn)
                 FLAG = MyBase.GetFieldString(o, Me.dt740_687.FLAGColumn.ColumnName)
-                Me(Me.dt740_687.FLAGColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.FLAGColumn), o) Then Me(Me.dt740_687.FLAGColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.FLAGColumn)
@@ -406,7 +406,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.DatVarColumn)
                 DatVar = MyBase.GetFieldString(o, Me.dt740_687.DatVarColumn.ColumnName)
-                Me(Me.dt740_687.DatVarColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.DatVarColumn), o) Then Me(Me.dt740_687.DatVarColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.DatVarColumn)
@@ -420,7 +420,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.OraVarColumn)
                 OraVar = MyBase.GetFieldString(o, Me.dt740_687.OraVarColumn.ColumnName)
-                Me(Me.dt740_687.OraVarColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.OraVarColumn), o) Then Me(Me.dt740_687.OraVarColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.OraVarColumn)
@@ -434,7 +434,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.FlagEditColumn)
                 FlagEdit = MyBase.GetFieldString(o, Me.dt740_687.FlagEditColumn.ColumnName)
-                Me(Me.dt740_687.FlagEditColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.FlagEditColumn), o) Then Me(Me.dt740_687.FlagEditColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.FlagEditColumn)
@@ -448,7 +448,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.ChiavePadreDicColumn)
                 ChiavePadreDic = MyBase.GetFieldString(o, Me.dt740_687.ChiavePadreDicColumn.ColumnName)
-                Me(Me.dt740_687.ChiavePadreDicColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.ChiavePadreDicColumn), o) Then Me(Me.dt740_687.ChiavePadreDicColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.ChiavePadreDicColumn)
@@ -462,7 +462,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.ChiavePadreCustomColumn)
                 ChiavePadreCustom = MyBase.GetFieldString(o, Me.dt740_687.ChiavePadreCustomColumn.ColumnName)
-                Me(Me.dt740_687.ChiavePadreCustomColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.ChiavePadreCustomColumn), o) Then Me(Me.dt740_687.ChiavePadreCustomColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.ChiavePadreCustomColumn)
@@ -476,7 +476,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.ChiaveCustomColumn)
                 ChiaveCustom = MyBase.GetFieldString(o, Me.dt740_687.ChiaveCustomColumn.ColumnName)
-                Me(Me.dt740_687.ChiaveCustomColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.ChiaveCustomColumn), o) Then Me(Me.dt740_687.ChiaveCustomColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.ChiaveCustomColumn)
@@ -490,7 +490,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.CalcoloColumn)
                 Calcolo = MyBase.GetFieldShort(o, Me.dt740_687.CalcoloColumn.ColumnName)
-                Me(Me.dt740_687.CalcoloColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.CalcoloColumn), o) Then Me(Me.dt740_687.CalcoloColumn) = o
             End Get
             Set(ByVal value As Short)
                 Dim o As Object = Me(Me.dt740_687.CalcoloColumn)
@@ -504,7 +504,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.CSColumn)
                 CS = MyBase.GetFieldShort(o, Me.dt740_687.CSColumn.ColumnName)
-                Me(Me.dt740_687.CSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.CSColumn), o) Then Me(Me.dt740_687.CSColumn) = o
             End Get
             Set(ByVal value As Short)
                 If Not "0|1|2".Contains(value.ToString) Then
@@ -522,7 +522,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.RedCSColumn)
                 RedCS = MyBase.GetFieldlong(o, Me.dt740_687.RedCSColumn.ColumnName,False)
-                Me(Me.dt740_687.RedCSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.RedCSColumn), o) Then Me(Me.dt740_687.RedCSColumn) = o
             End Get
             Set(ByVal value As Long)
                 Dim o As Object = Me(Me.dt740_687.RedCSColumn)
@@ -535,7 +535,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.RedCSColumn)
                 RedCS = MyBase.GetFieldlong(o, Me.dt740_687.RedCSColumn.ColumnName, bolNegative)
-                Me(Me.dt740_687.RedCSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.RedCSColumn), o) Then Me(Me.dt740_687.RedCSColumn) = o
             End Get
         End Property
 
@@ -544,7 +544,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.SpeCSColumn)
                 SpeCS = MyBase.GetFieldlong(o, Me.dt740_687.SpeCSColumn.ColumnName,False)
-                Me(Me.dt740_687.SpeCSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.SpeCSColumn), o) Then Me(Me.dt740_687.SpeCSColumn) = o
             End Get
             Set(ByVal value As Long)
                 Dim o As Object = Me(Me.dt740_687.SpeCSColumn)
@@ -557,7 +557,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.SpeCSColumn)
                 SpeCS = MyBase.GetFieldlong(o, Me.dt740_687.SpeCSColumn.ColumnName, bolNegative)
-                Me(Me.dt740_687.SpeCSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.SpeCSColumn), o) Then Me(Me.dt740_687.SpeCSColumn) = o
             End Get
         End Property
 
@@ -565,7 +565,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.CodiceCINColumn)
                 CodiceCIN = MyBase.GetFieldString(o, Me.dt740_687.CodiceCINColumn.ColumnName)
-                Me(Me.dt740_687.CodiceCINColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.CodiceCINColumn), o) Then Me(Me.dt740_687.CodiceCINColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.CodiceCINColumn)
@@ -579,7 +579,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.Sys_NumArcColumn)
                 Sys_NumArc = MyBase.GetFieldString(o, Me.dt740_687.Sys_NumArcColumn.ColumnName)
-                Me(Me.dt740_687.Sys_NumArcColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.Sys_NumArcColumn), o) Then Me(Me.dt740_687.Sys_NumArcColumn) = o
             End Get
             Set(ByVal value As String)
                 Dim o As Object = Me(Me.dt740_687.Sys_NumArcColumn)
@@ -593,7 +593,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.Sys_IdentityColumn)
                 Sys_Identity = MyBase.GetFieldInt(o, Me.dt740_687.Sys_IdentityColumn.ColumnName)
-                Me(Me.dt740_687.Sys_IdentityColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.Sys_IdentityColumn), o) Then Me(Me.dt740_687.Sys_IdentityColumn) = o
             End Get
             Set(ByVal value As Integer)
                 Dim o As Object = Me(Me.dt740_687.Sys_IdentityColumn)
@@ -607,7 +607,7 @@ Public Class ds740_687
             Get
                 Dim o As Object = Me(Me.dt740_687.Sys_NumDicColumn)
                 Sys_NumDic = MyBase.GetFieldInt(o, Me.dt740_687.Sys_NumDicColumn.ColumnName)
-                Me(Me.dt740_687.Sys_NumDicColumn) = o
+                If Not Object.Equals(Me(Me.dt740_687.Sys_NumDicColumn), o) Then Me(Me.dt740_687.Sys_NumDicColumn) = o
             End Get
             Set(ByVal value As Integer)
                 Dim o As Object = Me(Me.dt740_687.Sys_NumDicColumn)

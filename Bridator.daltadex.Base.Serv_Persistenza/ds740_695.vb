@@ -417,7 +417,7 @@ Public Class ds740_695
         ' pattern.
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.FLAGColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -435,7 +435,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.DatVarColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.DatVarColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -451,7 +451,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.OraVarColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.OraVarColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -467,7 +467,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.FlagEditColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.FlagEditColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -483,7 +483,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.ChiavePadreDicColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.ChiavePadreDicColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -499,7 +499,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.ChiavePadreCustomColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.ChiavePadreCustomColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -515,7 +515,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.ChiaveCustomColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.ChiaveCustomColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -531,7 +531,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.M81QuadroColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.M81QuadroColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -547,7 +547,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.M81RigoColumn
         Dim val As Object = Me.Item(col)
         Dim result As Short = MyBase.GetFieldShort(Of Object)(val, Me.dt740_695.M81RigoColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Short)
@@ -563,7 +563,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.M81NumModColumn
         Dim val As Object = Me.Item(col)
         Dim result As Short = MyBase.GetFieldShort(Of Object)(val, Me.dt740_695.M81NumModColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Short)
@@ -580,7 +580,7 @@ Public Class ds740_695
         Dim val As Object = Me.Item(col)
         ' Passing False here makes this getter equal to M81RitOrd(False).
         Dim result As Long = MyBase.GetFieldlong(Of Object)(val, Me.dt740_695.M81RitOrdColumn.ColumnName, False)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Long)
@@ -600,7 +600,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.M81RitOrdColumn
         Dim val As Object = Me.Item(col)
         Dim result As Long = MyBase.GetFieldlong(Of Object)(val, Me.dt740_695.M81RitOrdColumn.ColumnName, bolNegative)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
     End Property
@@ -611,7 +611,7 @@ Public Class ds740_695
         Dim val As Object = Me.Item(col)
         ' Passing False here makes this getter equal to M81Altro(False).
         Dim result As Long = MyBase.GetFieldlong(Of Object)(val, Me.dt740_695.M81AltroColumn.ColumnName, False)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Long)
@@ -631,7 +631,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.M81AltroColumn
         Dim val As Object = Me.Item(col)
         Dim result As Long = MyBase.GetFieldlong(Of Object)(val, Me.dt740_695.M81AltroColumn.ColumnName, bolNegative)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
     End Property
@@ -641,7 +641,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.Sys_NumArcColumn
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.Sys_NumArcColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As String)
@@ -657,7 +657,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.Sys_IdentityColumn
         Dim val As Object = Me.Item(col)
         Dim result As Integer = MyBase.GetFieldInt(Of Object)(val, Me.dt740_695.Sys_IdentityColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Integer)
@@ -673,7 +673,7 @@ Public Class ds740_695
         Dim col As DataColumn = Me.dt740_695.Sys_NumDicColumn
         Dim val As Object = Me.Item(col)
         Dim result As Integer = MyBase.GetFieldInt(Of Object)(val, Me.dt740_695.Sys_NumDicColumn.ColumnName)
-        Me.Item(col) = val
+        If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val
         Return result
       End Get
       Set(ByVal Value As Integer)

@@ -375,7 +375,7 @@ Public Class ds740_753
                 col = Me.dt740_753.FLAGColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.FLAGColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -393,7 +393,7 @@ Public Class ds740_753
                 col = Me.dt740_753.DatVarColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.DatVarColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -411,7 +411,7 @@ Public Class ds740_753
                 col = Me.dt740_753.OraVarColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.OraVarColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -429,7 +429,7 @@ Public Class ds740_753
                 col = Me.dt740_753.FlagEditColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.FlagEditColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -447,7 +447,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ChiavePadreDicColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ChiavePadreDicColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -465,7 +465,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ChiavePadreCustomColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -483,7 +483,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ChiaveCustomColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ChiaveCustomColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -501,7 +501,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ChiaveMovColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ChiaveMovColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -519,7 +519,7 @@ Public Class ds740_753
                 col = Me.dt740_753.CheckRigoColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.CheckRigoColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -537,7 +537,7 @@ Public Class ds740_753
                 col = Me.dt740_753.DescrizioneColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.DescrizioneColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -555,7 +555,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ImportoColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(Of Object)(obj, Me.dt740_753.ImportoColumn.ColumnName, false)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -573,7 +573,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ImportoColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As Decimal = MyBase.GetFieldDec(Of Object)(obj, Me.dt740_753.ImportoColumn.ColumnName, bolNegative)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
         End Property
@@ -584,7 +584,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ProvenienzaColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ProvenienzaColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -602,7 +602,7 @@ Public Class ds740_753
                 col = Me.dt740_753.ContoColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.ContoColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -620,7 +620,7 @@ Public Class ds740_753
                 col = Me.dt740_753.Sys_NumArcColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As String = MyBase.GetFieldString(Of Object)(obj, Me.dt740_753.Sys_NumArcColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -638,7 +638,7 @@ Public Class ds740_753
                 col = Me.dt740_753.Sys_IdentityColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As Integer = MyBase.GetFieldInt(Of Object)(obj, Me.dt740_753.Sys_IdentityColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set
@@ -656,7 +656,7 @@ Public Class ds740_753
                 col = Me.dt740_753.Sys_NumDicColumn
                 Dim obj As Object = Me.Item(col)
                 Dim ris As Integer = MyBase.GetFieldInt(Of Object)(obj, Me.dt740_753.Sys_NumDicColumn.ColumnName)
-                Me.Item(col) = obj
+                If Not Object.Equals(Me.Item(col), obj) Then Me.Item(col) = obj
                 Return ris
             End Get
             Set

@@ -499,7 +499,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.FLAGColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.FLAGColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -515,7 +515,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.DatVarColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.DatVarColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -531,7 +531,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.OraVarColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.OraVarColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -547,7 +547,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.FlagEditColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.FlagEditColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -563,7 +563,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ChiavePadreDicColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ChiavePadreDicColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -579,7 +579,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ChiavePadreCustomColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -595,7 +595,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ChiaveCustomColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ChiaveCustomColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -611,7 +611,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ChiaveMovColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ChiaveMovColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -627,7 +627,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.CheckRigoColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.CheckRigoColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -643,7 +643,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.DescrizioneColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.DescrizioneColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -663,7 +663,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ImportoColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As Decimal = MyBase.GetFieldDec(tmp, dt740_758.ImportoColumn.ColumnName, False)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As Decimal)
@@ -683,7 +683,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ImportoColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As Decimal = MyBase.GetFieldDec(tmp, dt740_758.ImportoColumn.ColumnName, bolNegative)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
         End Property
@@ -693,7 +693,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ProvenienzaColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ProvenienzaColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -709,7 +709,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.ContoColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.ContoColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -729,7 +729,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.Sys_NumArcColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As String = MyBase.GetFieldString(tmp, dt740_758.Sys_NumArcColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As String)
@@ -749,7 +749,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.Sys_IdentityColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As Integer = MyBase.GetFieldInt(tmp, dt740_758.Sys_IdentityColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As Integer)
@@ -765,7 +765,7 @@ Public Class ds740_758
                 Dim dc As DataColumn = dt740_758.Sys_NumDicColumn
                 Dim tmp As Object = Me.Item(dc)
                 Dim ret As Integer = MyBase.GetFieldInt(tmp, dt740_758.Sys_NumDicColumn.ColumnName)
-                Me.Item(dc) = tmp
+                If Not Object.Equals(Me.Item(dc), tmp) Then Me.Item(dc) = tmp
                 Return ret
             End Get
             Set(ByVal Value As Integer)

@@ -11,7 +11,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_UtiPerPreYesColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_UtiPerPreYesColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_UtiPerPreYesColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_UtiPerPreYesColumn), o) Then Me(Me.dt740_088.ChkLst_UtiPerPreYesColumn) = o
                 Return r
             End Get
             Set
@@ -25,7 +25,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_UtiPerPreNoColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_UtiPerPreNoColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_UtiPerPreNoColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_UtiPerPreNoColumn), o) Then Me(Me.dt740_088.ChkLst_UtiPerPreNoColumn) = o
                 Return r
             End Get
             Set
@@ -39,7 +39,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_ContrPosYesColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_ContrPosYesColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_ContrPosYesColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_ContrPosYesColumn), o) Then Me(Me.dt740_088.ChkLst_ContrPosYesColumn) = o
                 Return r
             End Get
             Set
@@ -53,7 +53,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_ContrPosNoColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_ContrPosNoColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_ContrPosNoColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_ContrPosNoColumn), o) Then Me(Me.dt740_088.ChkLst_ContrPosNoColumn) = o
                 Return r
             End Get
             Set
@@ -67,7 +67,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_VistoConYesColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_VistoConYesColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_VistoConYesColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_VistoConYesColumn), o) Then Me(Me.dt740_088.ChkLst_VistoConYesColumn) = o
                 Return r
             End Get
             Set
@@ -81,7 +81,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.ChkLst_VistoConNoColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.ChkLst_VistoConNoColumn.ColumnName)
-                Me(Me.dt740_088.ChkLst_VistoConNoColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.ChkLst_VistoConNoColumn), o) Then Me(Me.dt740_088.ChkLst_VistoConNoColumn) = o
                 Return r
             End Get
             Set
@@ -95,7 +95,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.DatChkLst_ReddColumn)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.DatChkLst_ReddColumn.ColumnName)
-                Me(Me.dt740_088.DatChkLst_ReddColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.DatChkLst_ReddColumn), o) Then Me(Me.dt740_088.DatChkLst_ReddColumn) = o
                 Return r
             End Get
             Set
@@ -109,7 +109,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.FromPCH4Column)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.FromPCH4Column.ColumnName)
-                Me(Me.dt740_088.FromPCH4Column) = o
+                If Not Object.Equals(Me(Me.dt740_088.FromPCH4Column), o) Then Me(Me.dt740_088.FromPCH4Column) = o
                 Return r
             End Get
             Set
@@ -123,7 +123,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.PresTardivaColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.PresTardivaColumn.ColumnName)
-                Me(Me.dt740_088.PresTardivaColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.PresTardivaColumn), o) Then Me(Me.dt740_088.PresTardivaColumn) = o
                 Return r
             End Get
             Set
@@ -143,7 +143,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.DatVarRXdaF24Column)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.DatVarRXdaF24Column.ColumnName)
-                Me(Me.dt740_088.DatVarRXdaF24Column) = o
+                If Not Object.Equals(Me(Me.dt740_088.DatVarRXdaF24Column), o) Then Me(Me.dt740_088.DatVarRXdaF24Column) = o
                 Return r
             End Get
             Set
@@ -157,7 +157,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.OraVarRXdaF24Column)
                 Dim r As String = Me.GetFieldString(o, Me.dt740_088.OraVarRXdaF24Column.ColumnName)
-                Me(Me.dt740_088.OraVarRXdaF24Column) = o
+                If Not Object.Equals(Me(Me.dt740_088.OraVarRXdaF24Column), o) Then Me(Me.dt740_088.OraVarRXdaF24Column) = o
                 Return r
             End Get
             Set
@@ -171,7 +171,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiDIRCAMColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiDIRCAMColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiDIRCAMColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiDIRCAMColumn), o) Then Me(Me.dt740_088.StatoMessaggiDIRCAMColumn) = o
                 Return r
             End Get
             Set
@@ -185,7 +185,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiIMPColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiIMPColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiIMPColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiIMPColumn), o) Then Me(Me.dt740_088.StatoMessaggiIMPColumn) = o
                 Return r
             End Get
             Set
@@ -199,7 +199,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiANAColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiANAColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiANAColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiANAColumn), o) Then Me(Me.dt740_088.StatoMessaggiANAColumn) = o
                 Return r
             End Get
             Set
@@ -213,7 +213,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRAColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRAColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRAColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRAColumn), o) Then Me(Me.dt740_088.StatoMessaggiRAColumn) = o
                 Return r
             End Get
             Set
@@ -227,7 +227,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRBColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRBColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRBColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRBColumn), o) Then Me(Me.dt740_088.StatoMessaggiRBColumn) = o
                 Return r
             End Get
             Set
@@ -241,7 +241,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRCColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRCColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRCColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRCColumn), o) Then Me(Me.dt740_088.StatoMessaggiRCColumn) = o
                 Return r
             End Get
             Set
@@ -255,7 +255,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRDColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRDColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRDColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRDColumn), o) Then Me(Me.dt740_088.StatoMessaggiRDColumn) = o
                 Return r
             End Get
             Set
@@ -269,7 +269,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiREColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiREColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiREColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiREColumn), o) Then Me(Me.dt740_088.StatoMessaggiREColumn) = o
                 Return r
             End Get
             Set
@@ -283,7 +283,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRFColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRFColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRFColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRFColumn), o) Then Me(Me.dt740_088.StatoMessaggiRFColumn) = o
                 Return r
             End Get
             Set
@@ -297,7 +297,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRGColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRGColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRGColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRGColumn), o) Then Me(Me.dt740_088.StatoMessaggiRGColumn) = o
                 Return r
             End Get
             Set
@@ -311,7 +311,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRHColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRHColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRHColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRHColumn), o) Then Me(Me.dt740_088.StatoMessaggiRHColumn) = o
                 Return r
             End Get
             Set
@@ -325,7 +325,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRLColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRLColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRLColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRLColumn), o) Then Me(Me.dt740_088.StatoMessaggiRLColumn) = o
                 Return r
             End Get
             Set
@@ -339,7 +339,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRMColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRMColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRMColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRMColumn), o) Then Me(Me.dt740_088.StatoMessaggiRMColumn) = o
                 Return r
             End Get
             Set
@@ -353,7 +353,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRNColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRNColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRNColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRNColumn), o) Then Me(Me.dt740_088.StatoMessaggiRNColumn) = o
                 Return r
             End Get
             Set
@@ -367,7 +367,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRPColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRPColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRPColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRPColumn), o) Then Me(Me.dt740_088.StatoMessaggiRPColumn) = o
                 Return r
             End Get
             Set
@@ -381,7 +381,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRQColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRQColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRQColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRQColumn), o) Then Me(Me.dt740_088.StatoMessaggiRQColumn) = o
                 Return r
             End Get
             Set
@@ -395,7 +395,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRRColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRRColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRRColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRRColumn), o) Then Me(Me.dt740_088.StatoMessaggiRRColumn) = o
                 Return r
             End Get
             Set
@@ -409,7 +409,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRTColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRTColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRTColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRTColumn), o) Then Me(Me.dt740_088.StatoMessaggiRTColumn) = o
                 Return r
             End Get
             Set
@@ -423,7 +423,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRUColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRUColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRUColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRUColumn), o) Then Me(Me.dt740_088.StatoMessaggiRUColumn) = o
                 Return r
             End Get
             Set
@@ -437,7 +437,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRWColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRWColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRWColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRWColumn), o) Then Me(Me.dt740_088.StatoMessaggiRWColumn) = o
                 Return r
             End Get
             Set
@@ -451,7 +451,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRXColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRXColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRXColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRXColumn), o) Then Me(Me.dt740_088.StatoMessaggiRXColumn) = o
                 Return r
             End Get
             Set
@@ -465,7 +465,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiFAMColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiFAMColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiFAMColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiFAMColumn), o) Then Me(Me.dt740_088.StatoMessaggiFAMColumn) = o
                 Return r
             End Get
             Set
@@ -479,7 +479,7 @@ Partial Public Class dsAnagrafica740
             Get
                 Dim o As Object = Me(Me.dt740_088.StatoMessaggiRSColumn)
                 Dim r As Short = Me.GetFieldShort(o, Me.dt740_088.StatoMessaggiRSColumn.ColumnName)
-                Me(Me.dt740_088.StatoMessaggiRSColumn) = o
+                If Not Object.Equals(Me(Me.dt740_088.StatoMessaggiRSColumn), o) Then Me(Me.dt740_088.StatoMessaggiRSColumn) = o
                 Return r
             End Get
             Set

@@ -379,7 +379,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.FLAGColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.FLAGColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -397,7 +397,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.ChiavePadreColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.ChiavePadreColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -413,7 +413,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.CodIsaImpColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.CodIsaImpColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -429,7 +429,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.CodIsaAutColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.CodIsaAutColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -445,7 +445,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.DescrAttColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.DescrAttColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -461,7 +461,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.BarIsaImpColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.BarIsaImpColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -477,7 +477,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.BarIsaAutColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.BarIsaAutColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -493,7 +493,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.ManualeColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.ManualeColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -509,7 +509,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.DataVarColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.DataVarColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -529,7 +529,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.TipoISAColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.Int16 = MyBase.GetFieldShort(objReturnValue, dtDB_TabCodAttSoggISA.TipoISAColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As System.Int16)
@@ -545,7 +545,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.BarAttEsclColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.BarAttEsclColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As String)
@@ -564,7 +564,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.Sys_IdentityColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.Int32 = MyBase.GetFieldInt(objReturnValue, dtDB_TabCodAttSoggISA.Sys_IdentityColumn.ColumnName)
-                Me.Item(column) = objReturnValue
+                If Not Object.Equals(Me.Item(column), objReturnValue) Then Me.Item(column) = objReturnValue
                 Return returnValue
             End Get
             Set(ByVal Value As System.Int32)

@@ -708,7 +708,7 @@ Public Class dsDB_TabEsAddComIrpef
                 ' table's column change events. On a deleted row the first line already throws.
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.FLAGColumn)
                 FLAG = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.FLAGColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.FLAGColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.FLAGColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.FLAGColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -728,7 +728,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.CodCatColumn)
                 CodCat = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.CodCatColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.CodCatColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.CodCatColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.CodCatColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -742,7 +742,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.FlagLocColumn)
                 FlagLoc = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.FlagLocColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.FlagLocColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.FlagLocColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.FlagLocColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -756,7 +756,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ComuneColumn)
                 Comune = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.ComuneColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ComuneColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ComuneColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ComuneColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -770,7 +770,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ManualeColumn)
                 Manuale = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.ManualeColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ManualeColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ManualeColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ManualeColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -784,7 +784,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.DataVarColumn)
                 DataVar = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.DataVarColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.DataVarColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.DataVarColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.DataVarColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -798,7 +798,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn)
                 Esenzione = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.EsenzioneColumn.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -817,7 +817,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn)
                 Esenzione = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.EsenzioneColumn.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.EsenzioneColumn) = value
             End Get
         End Property
 
@@ -825,7 +825,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column)
                 ReddIni_1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_1Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -839,7 +839,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column)
                 ReddIni_1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_1Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_1Column) = value
             End Get
         End Property
 
@@ -847,7 +847,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column)
                 ReddFin_1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_1Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -861,7 +861,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column)
                 ReddFin_1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_1Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_1Column) = value
             End Get
         End Property
 
@@ -869,7 +869,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column)
                 Aliquota1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota1Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -883,7 +883,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column)
                 Aliquota1 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota1Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota1Column) = value
             End Get
         End Property
 
@@ -891,7 +891,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Bar_1Column)
                 Bar_1 = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.Bar_1Column.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Bar_1Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Bar_1Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Bar_1Column) = value
             End Get
 
             Set(ByVal Value As String)
@@ -905,7 +905,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column)
                 ReddIni_2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_2Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -919,7 +919,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column)
                 ReddIni_2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_2Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_2Column) = value
             End Get
         End Property
 
@@ -927,7 +927,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column)
                 ReddFin_2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_2Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -941,7 +941,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column)
                 ReddFin_2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_2Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_2Column) = value
             End Get
         End Property
 
@@ -949,7 +949,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column)
                 Aliquota2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota2Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -963,7 +963,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column)
                 Aliquota2 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota2Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota2Column) = value
             End Get
         End Property
 
@@ -971,7 +971,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Bar_2Column)
                 Bar_2 = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.Bar_2Column.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Bar_2Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Bar_2Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Bar_2Column) = value
             End Get
 
             Set(ByVal Value As String)
@@ -985,7 +985,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column)
                 ReddIni_3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_3Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -999,7 +999,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column)
                 ReddIni_3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_3Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_3Column) = value
             End Get
         End Property
 
@@ -1007,7 +1007,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column)
                 ReddFin_3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_3Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1021,7 +1021,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column)
                 ReddFin_3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_3Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_3Column) = value
             End Get
         End Property
 
@@ -1029,7 +1029,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column)
                 Aliquota3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota3Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1043,7 +1043,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column)
                 Aliquota3 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota3Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota3Column) = value
             End Get
         End Property
 
@@ -1051,7 +1051,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Bar_3Column)
                 Bar_3 = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.Bar_3Column.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Bar_3Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Bar_3Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Bar_3Column) = value
             End Get
 
             Set(ByVal Value As String)
@@ -1065,7 +1065,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column)
                 ReddIni_4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_4Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1079,7 +1079,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column)
                 ReddIni_4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_4Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_4Column) = value
             End Get
         End Property
 
@@ -1087,7 +1087,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column)
                 ReddFin_4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_4Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1101,7 +1101,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column)
                 ReddFin_4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_4Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_4Column) = value
             End Get
         End Property
 
@@ -1109,7 +1109,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column)
                 Aliquota4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota4Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1123,7 +1123,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column)
                 Aliquota4 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota4Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota4Column) = value
             End Get
         End Property
 
@@ -1131,7 +1131,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Bar_4Column)
                 Bar_4 = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.Bar_4Column.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Bar_4Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Bar_4Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Bar_4Column) = value
             End Get
 
             Set(ByVal Value As String)
@@ -1145,7 +1145,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column)
                 ReddIni_5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_5Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1159,7 +1159,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column)
                 ReddIni_5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddIni_5Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddIni_5Column) = value
             End Get
         End Property
 
@@ -1167,7 +1167,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column)
                 ReddFin_5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_5Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1181,7 +1181,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column)
                 ReddFin_5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.ReddFin_5Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.ReddFin_5Column) = value
             End Get
         End Property
 
@@ -1189,7 +1189,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column)
                 Aliquota5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota5Column.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1203,7 +1203,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column)
                 Aliquota5 = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.Aliquota5Column.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Aliquota5Column) = value
             End Get
         End Property
 
@@ -1211,7 +1211,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Bar_5Column)
                 Bar_5 = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.Bar_5Column.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Bar_5Column) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Bar_5Column), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Bar_5Column) = value
             End Get
 
             Set(ByVal Value As String)
@@ -1225,7 +1225,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.CasiPartColumn)
                 CasiPart = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.CasiPartColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.CasiPartColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.CasiPartColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.CasiPartColumn) = value
             End Get
 
             Set(ByVal Value As String)
@@ -1242,7 +1242,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.EtaColumn)
                 Eta = MyBase.GetFieldShort(value, dtDB_TabEsAddComIrpef.EtaColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.EtaColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.EtaColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.EtaColumn) = value
             End Get
 
             Set(ByVal Value As Int16)
@@ -1256,7 +1256,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn)
                 AliqAgev = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.AliqAgevColumn.ColumnName, False)
-                MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn) = value
             End Get
 
             Set(ByVal Value As Decimal)
@@ -1270,7 +1270,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn)
                 AliqAgev = MyBase.GetFieldDec(value, dtDB_TabEsAddComIrpef.AliqAgevColumn.ColumnName, bolNegative)
-                MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.AliqAgevColumn) = value
             End Get
         End Property
 
@@ -1278,7 +1278,7 @@ Public Class dsDB_TabEsAddComIrpef
             Get
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.Sys_IdentityColumn)
                 Sys_Identity = MyBase.GetFieldInt(value, dtDB_TabEsAddComIrpef.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(dtDB_TabEsAddComIrpef.Sys_IdentityColumn) = value
+                If Not Object.Equals(MyBase.Item(dtDB_TabEsAddComIrpef.Sys_IdentityColumn), value) Then MyBase.Item(dtDB_TabEsAddComIrpef.Sys_IdentityColumn) = value
             End Get
 
             Set(ByVal Value As Integer)

@@ -8,7 +8,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.Var_DataUnicoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.Var_DataUnicoColumn.ColumnName)
-                Me((Me.dtIMP_088.Var_DataUnicoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.Var_DataUnicoColumn)), ovalue) Then Me((Me.dtIMP_088.Var_DataUnicoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -23,7 +23,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.Var_OraUnicoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.Var_OraUnicoColumn.ColumnName)
-                Me((Me.dtIMP_088.Var_OraUnicoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.Var_OraUnicoColumn)), ovalue) Then Me((Me.dtIMP_088.Var_OraUnicoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -38,7 +38,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.Var_DataIrapColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.Var_DataIrapColumn.ColumnName)
-                Me((Me.dtIMP_088.Var_DataIrapColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.Var_DataIrapColumn)), ovalue) Then Me((Me.dtIMP_088.Var_DataIrapColumn)) = ovalue
                 
                 Return f
             End Get
@@ -53,7 +53,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.Var_OraIrapColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.Var_OraIrapColumn.ColumnName)
-                Me((Me.dtIMP_088.Var_OraIrapColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.Var_OraIrapColumn)), ovalue) Then Me((Me.dtIMP_088.Var_OraIrapColumn)) = ovalue
                 
                 Return f
             End Get
@@ -68,7 +68,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro01CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro01CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro01CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro01CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro01CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -83,7 +83,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro01DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro01DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro01DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro01DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro01DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -98,7 +98,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro01YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro01YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro01YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro01YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro01YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -113,7 +113,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro01NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro01NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro01NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro01NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro01NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -128,7 +128,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro02CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro02CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro02CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro02CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro02CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -143,7 +143,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro02DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro02DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro02DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro02DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro02DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -158,7 +158,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro02YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro02YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro02YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro02YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro02YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -173,7 +173,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro02NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro02NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro02NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro02NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro02NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -188,7 +188,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro03CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro03CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro03CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro03CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro03CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -203,7 +203,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro03DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro03DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro03DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro03DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro03DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -218,7 +218,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro03YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro03YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro03YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro03YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro03YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -233,7 +233,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro03NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro03NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro03NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro03NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro03NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -248,7 +248,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro04CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro04CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro04CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro04CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro04CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -263,7 +263,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro04DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro04DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro04DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro04DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro04DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -278,7 +278,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro04YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro04YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro04YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro04YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro04YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -293,7 +293,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro04NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro04NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro04NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro04NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro04NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -308,7 +308,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro05CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro05CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro05CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro05CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro05CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -323,7 +323,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro05DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro05DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro05DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro05DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro05DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -338,7 +338,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro05YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro05YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro05YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro05YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro05YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -353,7 +353,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro05NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro05NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro05NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro05NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro05NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -368,7 +368,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro06CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro06CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro06CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro06CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro06CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -383,7 +383,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro06DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro06DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro06DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro06DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro06DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -398,7 +398,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro06YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro06YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro06YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro06YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro06YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -413,7 +413,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro06NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro06NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro06NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro06NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro06NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -428,7 +428,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro07CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro07CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro07CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro07CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro07CodColumn)) = ovalue
                 
                 Return f
             End Get
@@ -443,7 +443,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro07DexColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro07DexColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro07DexColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro07DexColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro07DexColumn)) = ovalue
                 
                 Return f
             End Get
@@ -458,7 +458,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro07YesColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro07YesColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro07YesColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro07YesColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro07YesColumn)) = ovalue
                 
                 Return f
             End Get
@@ -473,7 +473,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro07NoColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro07NoColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro07NoColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro07NoColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro07NoColumn)) = ovalue
                 
                 Return f
             End Get
@@ -488,7 +488,7 @@ Partial Public Class dsTraIMP_Anagrafica
             Get
                 Dim ovalue As Object = Me((Me.dtIMP_088.ChkLst_Altro08CodColumn))
                 Dim f As String = Me.GetFieldString(ovalue, Me.dtIMP_088.ChkLst_Altro08CodColumn.ColumnName)
-                Me((Me.dtIMP_088.ChkLst_Altro08CodColumn)) = ovalue
+                If Not Object.Equals(Me((Me.dtIMP_088.ChkLst_Altro08CodColumn)), ovalue) Then Me((Me.dtIMP_088.ChkLst_Altro08CodColumn)) = ovalue
                 
                 Return f
             End Get

@@ -24,7 +24,7 @@ Partial Public Class dsTraIMP_Dichiarazione
                 ' The getter writes the cell back, so even a plain read is a column assignment.
                 ' That raises the table's ColumnChanging and ColumnChanged events. Whatever the
                 ' helper left in objVal becomes the stored value.
-                Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn), objVal) Then Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn) = objVal
             End Get
             Set
                 ' This is a substring match on the pipe-separated list. For a Short, only "0" to
@@ -50,7 +50,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP11_FinePrimoPerImpColumn)
                 CP11_FinePrimoPerImp = Me.GetFieldString(objVal, Me.dtIMP_072.CP11_FinePrimoPerImpColumn.ColumnName)
-                Me.Item(Me.dtIMP_072.CP11_FinePrimoPerImpColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP11_FinePrimoPerImpColumn), objVal) Then Me.Item(Me.dtIMP_072.CP11_FinePrimoPerImpColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP11_FinePrimoPerImpColumn)
@@ -66,7 +66,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.S100_c3Column)
                 S100_c3 = Me.GetFieldlong(objVal, Me.dtIMP_072.S100_c3Column.ColumnName, False)
-                Me.Item(Me.dtIMP_072.S100_c3Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.S100_c3Column), objVal) Then Me.Item(Me.dtIMP_072.S100_c3Column) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.S100_c3Column)
@@ -83,7 +83,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.S100_c3Column)
                 S100_c3 = Me.GetFieldlong(objVal, Me.dtIMP_072.S100_c3Column.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.S100_c3Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.S100_c3Column), objVal) Then Me.Item(Me.dtIMP_072.S100_c3Column) = objVal
             End Get
         End Property
         
@@ -94,7 +94,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn)
                 AltreSoglieCPB = Me.GetFieldlong(objVal, Me.dtIMP_072.AltreSoglieCPBColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn), objVal) Then Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn)
@@ -110,7 +110,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn)
                 AltreSoglieCPB = Me.GetFieldlong(objVal, Me.dtIMP_072.AltreSoglieCPBColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn), objVal) Then Me.Item(Me.dtIMP_072.AltreSoglieCPBColumn) = objVal
             End Get
         End Property
         
@@ -121,7 +121,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.SogliaCPBColumn)
                 SogliaCPB = Me.GetFieldlong(objVal, Me.dtIMP_072.SogliaCPBColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.SogliaCPBColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.SogliaCPBColumn), objVal) Then Me.Item(Me.dtIMP_072.SogliaCPBColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.SogliaCPBColumn)
@@ -134,7 +134,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.SogliaCPBColumn)
                 SogliaCPB = Me.GetFieldlong(objVal, Me.dtIMP_072.SogliaCPBColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.SogliaCPBColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.SogliaCPBColumn), objVal) Then Me.Item(Me.dtIMP_072.SogliaCPBColumn) = objVal
             End Get
         End Property
         
@@ -146,7 +146,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.SogliaCPBComboColumn)
                 SogliaCPBCombo = Me.GetFieldShort(objVal, Me.dtIMP_072.SogliaCPBComboColumn.ColumnName)
-                Me.Item(Me.dtIMP_072.SogliaCPBComboColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.SogliaCPBComboColumn), objVal) Then Me.Item(Me.dtIMP_072.SogliaCPBComboColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.SogliaCPBComboColumn)
@@ -163,7 +163,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn)
                 EccIndedCorrNonRip = Me.GetFieldDec(objVal, Me.dtIMP_072.EccIndedCorrNonRipColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn), objVal) Then Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn)
@@ -180,7 +180,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn)
                 EccIndedCorrNonRip = Me.GetFieldDec(objVal, Me.dtIMP_072.EccIndedCorrNonRipColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn), objVal) Then Me.Item(Me.dtIMP_072.EccIndedCorrNonRipColumn) = objVal
             End Get
         End Property
         
@@ -188,7 +188,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.F121NonRipColumn)
                 F121NonRip = Me.GetFieldDec(objVal, Me.dtIMP_072.F121NonRipColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.F121NonRipColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.F121NonRipColumn), objVal) Then Me.Item(Me.dtIMP_072.F121NonRipColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.F121NonRipColumn)
@@ -201,7 +201,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.F121NonRipColumn)
                 F121NonRip = Me.GetFieldDec(objVal, Me.dtIMP_072.F121NonRipColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.F121NonRipColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.F121NonRipColumn), objVal) Then Me.Item(Me.dtIMP_072.F121NonRipColumn) = objVal
             End Get
         End Property
         
@@ -212,7 +212,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.FlagCod98Column)
                 FlagCod98 = Me.GetFieldShort(objVal, Me.dtIMP_072.FlagCod98Column.ColumnName)
-                Me.Item(Me.dtIMP_072.FlagCod98Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.FlagCod98Column), objVal) Then Me.Item(Me.dtIMP_072.FlagCod98Column) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.FlagCod98Column)
@@ -229,7 +229,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPlusvColumn)
                 TotRettPlusv = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettPlusvColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.TotRettPlusvColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettPlusvColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettPlusvColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPlusvColumn)
@@ -245,7 +245,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPlusvColumn)
                 TotRettPlusv = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettPlusvColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.TotRettPlusvColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettPlusvColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettPlusvColumn) = objVal
             End Get
         End Property
         
@@ -253,7 +253,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn)
                 TotRettSopravvAtt = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettSopravvAttColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn)
@@ -266,7 +266,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn)
                 TotRettSopravvAtt = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettSopravvAttColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettSopravvAttColumn) = objVal
             End Get
         End Property
         
@@ -274,7 +274,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettMinusvColumn)
                 TotRettMinusv = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettMinusvColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.TotRettMinusvColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettMinusvColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettMinusvColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettMinusvColumn)
@@ -287,7 +287,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettMinusvColumn)
                 TotRettMinusv = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettMinusvColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.TotRettMinusvColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettMinusvColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettMinusvColumn) = objVal
             End Get
         End Property
         
@@ -295,7 +295,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn)
                 TotRettSopravvPass = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettSopravvPassColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn)
@@ -308,7 +308,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn)
                 TotRettSopravvPass = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettSopravvPassColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettSopravvPassColumn) = objVal
             End Get
         End Property
         
@@ -316,7 +316,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPerdCredColumn)
                 TotRettPerdCred = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettPerdCredColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.TotRettPerdCredColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettPerdCredColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettPerdCredColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPerdCredColumn)
@@ -329,7 +329,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.TotRettPerdCredColumn)
                 TotRettPerdCred = Me.GetFieldlong(objVal, Me.dtIMP_072.TotRettPerdCredColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.TotRettPerdCredColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.TotRettPerdCredColumn), objVal) Then Me.Item(Me.dtIMP_072.TotRettPerdCredColumn) = objVal
             End Get
         End Property
         
@@ -340,7 +340,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.DaRV69AColumn)
                 DaRV69A = Me.GetFieldDec(objVal, Me.dtIMP_072.DaRV69AColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.DaRV69AColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.DaRV69AColumn), objVal) Then Me.Item(Me.dtIMP_072.DaRV69AColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.DaRV69AColumn)
@@ -353,7 +353,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.DaRV69AColumn)
                 DaRV69A = Me.GetFieldDec(objVal, Me.dtIMP_072.DaRV69AColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.DaRV69AColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.DaRV69AColumn), objVal) Then Me.Item(Me.dtIMP_072.DaRV69AColumn) = objVal
             End Get
         End Property
         
@@ -361,7 +361,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Totc3Column)
                 Totc3 = Me.GetFieldDec(objVal, Me.dtIMP_072.Totc3Column.ColumnName, False)
-                Me.Item(Me.dtIMP_072.Totc3Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.Totc3Column), objVal) Then Me.Item(Me.dtIMP_072.Totc3Column) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Totc3Column)
@@ -374,7 +374,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Totc3Column)
                 Totc3 = Me.GetFieldDec(objVal, Me.dtIMP_072.Totc3Column.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.Totc3Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.Totc3Column), objVal) Then Me.Item(Me.dtIMP_072.Totc3Column) = objVal
             End Get
         End Property
         
@@ -385,7 +385,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Filler15Column)
                 Filler15 = Me.GetFieldDec(objVal, Me.dtIMP_072.Filler15Column.ColumnName, False)
-                Me.Item(Me.dtIMP_072.Filler15Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.Filler15Column), objVal) Then Me.Item(Me.dtIMP_072.Filler15Column) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Filler15Column)
@@ -398,7 +398,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.Filler15Column)
                 Filler15 = Me.GetFieldDec(objVal, Me.dtIMP_072.Filler15Column.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.Filler15Column) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.Filler15Column), objVal) Then Me.Item(Me.dtIMP_072.Filler15Column) = objVal
             End Get
         End Property
         
@@ -406,7 +406,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddConcColumn)
                 CP_ReddConc = Me.GetFieldDec(objVal, Me.dtIMP_072.CP_ReddConcColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.CP_ReddConcColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP_ReddConcColumn), objVal) Then Me.Item(Me.dtIMP_072.CP_ReddConcColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddConcColumn)
@@ -419,7 +419,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddConcColumn)
                 CP_ReddConc = Me.GetFieldDec(objVal, Me.dtIMP_072.CP_ReddConcColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.CP_ReddConcColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP_ReddConcColumn), objVal) Then Me.Item(Me.dtIMP_072.CP_ReddConcColumn) = objVal
             End Get
         End Property
         
@@ -427,7 +427,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn)
                 CP_ReddAnteRett = Me.GetFieldDec(objVal, Me.dtIMP_072.CP_ReddAnteRettColumn.ColumnName, False)
-                Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn), objVal) Then Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn) = objVal
             End Get
             Set
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn)
@@ -440,7 +440,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn)
                 CP_ReddAnteRett = Me.GetFieldDec(objVal, Me.dtIMP_072.CP_ReddAnteRettColumn.ColumnName, bolNegative)
-                Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn), objVal) Then Me.Item(Me.dtIMP_072.CP_ReddAnteRettColumn) = objVal
             End Get
         End Property
         
@@ -451,7 +451,7 @@ Partial Public Class dsTraIMP_Dichiarazione
             Get
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP_TassReddConcColumn)
                 CP_TassReddConc = Me.GetFieldShort(objVal, Me.dtIMP_072.CP_TassReddConcColumn.ColumnName)
-                Me.Item(Me.dtIMP_072.CP_TassReddConcColumn) = objVal
+                If Not Object.Equals(Me.Item(Me.dtIMP_072.CP_TassReddConcColumn), objVal) Then Me.Item(Me.dtIMP_072.CP_TassReddConcColumn) = objVal
             End Get
             Set
                 ' Same substring check as CP11_Decadenza. For a Short, only "0", "1" or "2" can

@@ -29,7 +29,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' assignment. The table's ColumnChanging and ColumnChanged events fire on every
                 ' read, and reading a deleted row's current value throws, as with any DataRow
                 ' indexer access.
-                Me(dtIVA_011.Ac3_RicaviColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_RicaviColumn), objField) Then Me(dtIVA_011.Ac3_RicaviColumn) = objField
                 ' The caller gets the helper's converted number, not the object that was just
                 ' stored in the row.
                 Return lngRet
@@ -58,7 +58,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_RicaviColumn.ColumnName, bolNegative)
                 ' Same write-back as the parameterless getter, so this read also raises the column
                 ' events.
-                Me(dtIVA_011.Ac3_RicaviColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_RicaviColumn), objField) Then Me(dtIVA_011.Ac3_RicaviColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -72,7 +72,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_IncRimColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_IncRimColumn.ColumnName, False)
-                Me(dtIVA_011.Ac3_IncRimColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_IncRimColumn), objField) Then Me(dtIVA_011.Ac3_IncRimColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -93,7 +93,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_IncRimColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_IncRimColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Ac3_IncRimColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_IncRimColumn), objField) Then Me(dtIVA_011.Ac3_IncRimColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -107,7 +107,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_ProvColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_ProvColumn.ColumnName, False)
-                Me(dtIVA_011.Ac3_ProvColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_ProvColumn), objField) Then Me(dtIVA_011.Ac3_ProvColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -128,7 +128,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_ProvColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_ProvColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Ac3_ProvColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_ProvColumn), objField) Then Me(dtIVA_011.Ac3_ProvColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -142,7 +142,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_ComuniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_ComuniColumn.ColumnName, False)
-                Me(dtIVA_011.Ac3_ComuniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_ComuniColumn), objField) Then Me(dtIVA_011.Ac3_ComuniColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -163,7 +163,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_ComuniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_ComuniColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Ac3_ComuniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Ac3_ComuniColumn), objField) Then Me(dtIVA_011.Ac3_ComuniColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -177,7 +177,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_BeniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_BeniColumn.ColumnName, False)
-                Me(dtIVA_011.Med_BeniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_BeniColumn), objField) Then Me(dtIVA_011.Med_BeniColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -198,7 +198,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_BeniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_BeniColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_BeniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_BeniColumn), objField) Then Me(dtIVA_011.Med_BeniColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -212,7 +212,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmA10Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmA10Column.ColumnName, False)
-                Me(dtIVA_011.Med_ImmA10Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmA10Column), objField) Then Me(dtIVA_011.Med_ImmA10Column) = objField
                 Return lngRet
             End Get
             Set
@@ -233,7 +233,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmA10Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmA10Column.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_ImmA10Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmA10Column), objField) Then Me(dtIVA_011.Med_ImmA10Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -247,7 +247,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmAbColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmAbColumn.ColumnName, False)
-                Me(dtIVA_011.Med_ImmAbColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmAbColumn), objField) Then Me(dtIVA_011.Med_ImmAbColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -268,7 +268,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmAbColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmAbColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_ImmAbColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmAbColumn), objField) Then Me(dtIVA_011.Med_ImmAbColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -282,7 +282,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmColumn.ColumnName, False)
-                Me(dtIVA_011.Med_ImmColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmColumn), objField) Then Me(dtIVA_011.Med_ImmColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -303,7 +303,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ImmColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ImmColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_ImmColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ImmColumn), objField) Then Me(dtIVA_011.Med_ImmColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -317,7 +317,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_AltreColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_AltreColumn.ColumnName, False)
-                Me(dtIVA_011.Med_AltreColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_AltreColumn), objField) Then Me(dtIVA_011.Med_AltreColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -338,7 +338,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_AltreColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_AltreColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_AltreColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_AltreColumn), objField) Then Me(dtIVA_011.Med_AltreColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -352,7 +352,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_RicaviColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_RicaviColumn.ColumnName, False)
-                Me(dtIVA_011.Med_RicaviColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_RicaviColumn), objField) Then Me(dtIVA_011.Med_RicaviColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -373,7 +373,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_RicaviColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_RicaviColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_RicaviColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_RicaviColumn), objField) Then Me(dtIVA_011.Med_RicaviColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -387,7 +387,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_IncRimColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_IncRimColumn.ColumnName, False)
-                Me(dtIVA_011.Med_IncRimColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_IncRimColumn), objField) Then Me(dtIVA_011.Med_IncRimColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -408,7 +408,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_IncRimColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_IncRimColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_IncRimColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_IncRimColumn), objField) Then Me(dtIVA_011.Med_IncRimColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -422,7 +422,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ProvColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ProvColumn.ColumnName, False)
-                Me(dtIVA_011.Med_ProvColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ProvColumn), objField) Then Me(dtIVA_011.Med_ProvColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -443,7 +443,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ProvColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ProvColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_ProvColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ProvColumn), objField) Then Me(dtIVA_011.Med_ProvColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -457,7 +457,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ComuniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ComuniColumn.ColumnName, False)
-                Me(dtIVA_011.Med_ComuniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ComuniColumn), objField) Then Me(dtIVA_011.Med_ComuniColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -478,7 +478,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Med_ComuniColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Med_ComuniColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.Med_ComuniColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.Med_ComuniColumn), objField) Then Me(dtIVA_011.Med_ComuniColumn) = objField
                 Return lngRet
             End Get
         End Property
@@ -492,7 +492,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S1_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S1_c1Column.ColumnName, False)
-                Me(dtIVA_011.S1_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S1_c1Column), objField) Then Me(dtIVA_011.S1_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -513,7 +513,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S1_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S1_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S1_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S1_c1Column), objField) Then Me(dtIVA_011.S1_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -527,7 +527,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S2_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S2_c1Column.ColumnName, False)
-                Me(dtIVA_011.S2_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S2_c1Column), objField) Then Me(dtIVA_011.S2_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -548,7 +548,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S2_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S2_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S2_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S2_c1Column), objField) Then Me(dtIVA_011.S2_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -562,7 +562,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S3_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S3_c1Column.ColumnName, False)
-                Me(dtIVA_011.S3_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S3_c1Column), objField) Then Me(dtIVA_011.S3_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -583,7 +583,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S3_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S3_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S3_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S3_c1Column), objField) Then Me(dtIVA_011.S3_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -597,7 +597,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S4_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S4_c1Column.ColumnName, False)
-                Me(dtIVA_011.S4_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S4_c1Column), objField) Then Me(dtIVA_011.S4_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -618,7 +618,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S4_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S4_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S4_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S4_c1Column), objField) Then Me(dtIVA_011.S4_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -632,7 +632,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S5_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S5_c1Column.ColumnName, False)
-                Me(dtIVA_011.S5_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S5_c1Column), objField) Then Me(dtIVA_011.S5_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -653,7 +653,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S5_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S5_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S5_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S5_c1Column), objField) Then Me(dtIVA_011.S5_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -667,7 +667,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S6_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S6_c1Column.ColumnName, False)
-                Me(dtIVA_011.S6_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S6_c1Column), objField) Then Me(dtIVA_011.S6_c1Column) = objField
                 Return lngRet
             End Get
             Set
@@ -688,7 +688,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S6_c1Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S6_c1Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S6_c1Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S6_c1Column), objField) Then Me(dtIVA_011.S6_c1Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -702,7 +702,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S7_c2Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S7_c2Column.ColumnName, False)
-                Me(dtIVA_011.S7_c2Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S7_c2Column), objField) Then Me(dtIVA_011.S7_c2Column) = objField
                 Return lngRet
             End Get
             Set
@@ -723,7 +723,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S7_c2Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S7_c2Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S7_c2Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S7_c2Column), objField) Then Me(dtIVA_011.S7_c2Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -737,7 +737,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S7_c3Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S7_c3Column.ColumnName, False)
-                Me(dtIVA_011.S7_c3Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S7_c3Column), objField) Then Me(dtIVA_011.S7_c3Column) = objField
                 Return lngRet
             End Get
             Set
@@ -758,7 +758,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.S7_c3Column)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.S7_c3Column.ColumnName, bolNegative)
-                Me(dtIVA_011.S7_c3Column) = objField
+                If Not Object.Equals(Me(dtIVA_011.S7_c3Column), objField) Then Me(dtIVA_011.S7_c3Column) = objField
                 Return lngRet
             End Get
         End Property
@@ -772,7 +772,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.RicPresIPerPrecColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.RicPresIPerPrecColumn.ColumnName, False)
-                Me(dtIVA_011.RicPresIPerPrecColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.RicPresIPerPrecColumn), objField) Then Me(dtIVA_011.RicPresIPerPrecColumn) = objField
                 Return lngRet
             End Get
             Set
@@ -793,7 +793,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.RicPresIPerPrecColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.RicPresIPerPrecColumn.ColumnName, bolNegative)
-                Me(dtIVA_011.RicPresIPerPrecColumn) = objField
+                If Not Object.Equals(Me(dtIVA_011.RicPresIPerPrecColumn), objField) Then Me(dtIVA_011.RicPresIPerPrecColumn) = objField
                 Return lngRet
             End Get
         End Property

@@ -8,7 +8,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.DatVarArch26PRColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.DatVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.DatVarArch26PRColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.DatVarArch26PRColumn), objValue) Then Me(Me.dtIVA_088.DatVarArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -22,7 +22,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.OraVarArch26PRColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.OraVarArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.OraVarArch26PRColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.OraVarArch26PRColumn), objValue) Then Me(Me.dtIVA_088.OraVarArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -36,7 +36,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.SiglaOpArch26PRColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.SiglaOpArch26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.SiglaOpArch26PRColumn), objValue) Then Me(Me.dtIVA_088.SiglaOpArch26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -50,7 +50,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIvaColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.PubblicaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIvaColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.PubblicaModIvaColumn), objValue) Then Me(Me.dtIVA_088.PubblicaModIvaColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -64,7 +64,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIvaColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.NotificaModIvaColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIvaColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.NotificaModIvaColumn), objValue) Then Me(Me.dtIVA_088.NotificaModIvaColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -78,7 +78,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.PubblicaModIva26PRColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.PubblicaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.PubblicaModIva26PRColumn), objValue) Then Me(Me.dtIVA_088.PubblicaModIva26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -92,7 +92,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.NotificaModIva26PRColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.NotificaModIva26PRColumn.ColumnName)
-                Me(Me.dtIVA_088.NotificaModIva26PRColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.NotificaModIva26PRColumn), objValue) Then Me(Me.dtIVA_088.NotificaModIva26PRColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -106,7 +106,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.AccettPropColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.AccettPropColumn.ColumnName)
-                Me(Me.dtIVA_088.AccettPropColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.AccettPropColumn), objValue) Then Me(Me.dtIVA_088.AccettPropColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -120,7 +120,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumArcColumn)
                 Dim result As Object = Me.GetFieldString(objValue, dtIVA_088.Sys_NumArcColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumArcColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.Sys_NumArcColumn), objValue) Then Me(Me.dtIVA_088.Sys_NumArcColumn) = objValue
                 Return CType(result,String)
             End Get
             Set
@@ -134,7 +134,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.Sys_IdentityColumn)
                 Dim result As Object = Me.GetFieldInt(objValue, dtIVA_088.Sys_IdentityColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_IdentityColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.Sys_IdentityColumn), objValue) Then Me(Me.dtIVA_088.Sys_IdentityColumn) = objValue
                 Return CType(result,Integer)
             End Get
             Set
@@ -148,7 +148,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim objValue As Object = Me(Me.dtIVA_088.Sys_NumDicColumn)
                 Dim result As Object = Me.GetFieldInt(objValue, dtIVA_088.Sys_NumDicColumn.ColumnName)
-                Me(Me.dtIVA_088.Sys_NumDicColumn) = objValue
+                If Not Object.Equals(Me(Me.dtIVA_088.Sys_NumDicColumn), objValue) Then Me(Me.dtIVA_088.Sys_NumDicColumn) = objValue
                 Return CType(result,Integer)
             End Get
             Set

@@ -21,7 +21,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' column ends up holding obj as it stands after GetFieldString. The assignment
                 ' goes through the DataRow indexer, so a plain read still raises the table's
                 ' ColumnChanging and ColumnChanged events.
-                Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn), obj) Then Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -44,7 +44,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLst_SoleFattureNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLst_SoleFattureNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLst_SoleFattureNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLst_SoleFattureNoColumn), obj) Then Me(Me.dtIVA_088.ChkLst_SoleFattureNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -62,7 +62,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_EsportYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_EsportYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_EsportYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_EsportYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_EsportYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -76,7 +76,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_EsportNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_EsportNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_EsportNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_EsportNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_EsportNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -93,7 +93,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_SocOpYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_SocOpYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_SocOpYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_SocOpYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_SocOpYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -107,7 +107,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_SocOpNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_SocOpNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_SocOpNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_SocOpNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_SocOpNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -126,7 +126,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_IvaDovColumn)
                 Dim myValue As Long = GetFieldlong(obj, Me.dtIVA_088.ChkLstB_IvaDovColumn.ColumnName, False)
-                Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_IvaDovColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As Long)
@@ -150,7 +150,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim myValue As Long = GetFieldlong(obj, Me.dtIVA_088.ChkLstB_IvaDovColumn.ColumnName, bolNegative)
                 ' This property still writes obj back to the column like the other getters, so
                 ' even a read-only access assigns to the row and raises the column-change events.
-                Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_IvaDovColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
                 Return myValue
             End Get
         End Property
@@ -162,7 +162,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ContabYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ContabYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ContabYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ContabYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ContabYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -176,7 +176,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ContabNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ContabNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ContabNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ContabNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ContabNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -193,7 +193,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_RegistriYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_RegistriYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_RegistriYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_RegistriYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_RegistriYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -207,7 +207,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_RegistriNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_RegistriNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_RegistriNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_RegistriNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_RegistriNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -224,7 +224,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_DefinitYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_DefinitYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_DefinitYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_DefinitYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_DefinitYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -238,7 +238,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_DefinitNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_DefinitNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_DefinitNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_DefinitNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_DefinitNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -255,7 +255,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_LiquidYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_LiquidYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_LiquidYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_LiquidYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_LiquidYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -269,7 +269,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_LiquidNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_LiquidNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_LiquidNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_LiquidNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_LiquidNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -286,7 +286,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_LiqDebYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_LiqDebYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_LiqDebYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_LiqDebYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_LiqDebYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -300,7 +300,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_LiqDebNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_LiqDebNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_LiqDebNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_LiqDebNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_LiqDebNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -317,7 +317,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_OrizzYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_OrizzYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_OrizzYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_OrizzYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_OrizzYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -331,7 +331,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_OrizzNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_OrizzNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_OrizzNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_OrizzNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_OrizzNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -348,7 +348,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVEYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVEYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVEYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVEYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVEYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -362,7 +362,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVENoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVENoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVENoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVENoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVENoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -380,7 +380,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImpCorrettiYColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImpCorrettiYColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImpCorrettiYColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImpCorrettiYColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImpCorrettiYColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -394,7 +394,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImpCorrettiNColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImpCorrettiNColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImpCorrettiNColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImpCorrettiNColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImpCorrettiNColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -411,7 +411,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVFYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVFYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVFYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVFYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVFYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -425,7 +425,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVFNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVFNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVFNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVFNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVFNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -444,7 +444,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_IvaCorrispYeColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_IvaCorrispYeColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_IvaCorrispYeColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_IvaCorrispYeColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_IvaCorrispYeColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -458,7 +458,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_IvaCorrispNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_IvaCorrispNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_IvaCorrispNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_IvaCorrispNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_IvaCorrispNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -475,7 +475,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_RegimiYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_RegimiYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_RegimiYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_RegimiYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_RegimiYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -489,7 +489,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_RegimiNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_RegimiNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_RegimiNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_RegimiNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_RegimiNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -506,7 +506,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVHYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVHYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVHYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVHYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVHYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -520,7 +520,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVHNoColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVHNoColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVHNoColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVHNoColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVHNoColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)
@@ -534,7 +534,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_ImponVLYesColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLstB_ImponVLYesColumn.ColumnName)
-                Me(Me.dtIVA_088.ChkLstB_ImponVLYesColumn) = obj
+                If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_ImponVLYesColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_ImponVLYesColumn) = obj
                 Return myValue
             End Get
             Set(ByVal value As String)

@@ -27,7 +27,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' through the DataRow setter and raises the table's ColumnChanging and
                 ' ColumnChanged events, as a write would. Once the row is attached, a read-only
                 ' column makes this line throw.
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.ChkLstB_ImponVLNoColumn
@@ -53,7 +53,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.ChkLstB_VistoConfYesColumn
                 Dim o As Object = Me(column)
                 ChkLstB_VistoConfYes = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.ChkLstB_VistoConfYesColumn
@@ -68,7 +68,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.ChkLstB_VistoConfNoColumn
                 Dim o As Object = Me(column)
                 ChkLstB_VistoConfNo = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.ChkLstB_VistoConfNoColumn
@@ -87,7 +87,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.DatChkListColumn
                 Dim o As Object = Me(column)
                 DatChkList = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.DatChkListColumn
@@ -102,7 +102,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.SitPartColumn
                 Dim o As Object = Me(column)
                 SitPart = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.SitPartColumn
@@ -121,7 +121,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.TrasfDaF24AvvenutoColumn
                 Dim o As Object = Me(column)
                 TrasfDaF24Avvenuto = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.TrasfDaF24AvvenutoColumn
@@ -136,7 +136,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.NoTrasfDaF24Column
                 Dim o As Object = Me(column)
                 NoTrasfDaF24 = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.NoTrasfDaF24Column
@@ -155,7 +155,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpAColumn
                 Dim o As Object = Me(column)
                 StpA = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpAColumn
@@ -170,7 +170,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpA_S3AColumn
                 Dim o As Object = Me(column)
                 StpA_S3A = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpA_S3AColumn
@@ -185,7 +185,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpCColumn
                 Dim o As Object = Me(column)
                 StpC = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpCColumn
@@ -200,7 +200,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpDColumn
                 Dim o As Object = Me(column)
                 StpD = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpDColumn
@@ -215,7 +215,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpEColumn
                 Dim o As Object = Me(column)
                 StpE = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpEColumn
@@ -230,7 +230,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpFColumn
                 Dim o As Object = Me(column)
                 StpF = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpFColumn
@@ -245,7 +245,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpF_S1Column
                 Dim o As Object = Me(column)
                 StpF_S1 = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpF_S1Column
@@ -260,7 +260,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpF_S2Column
                 Dim o As Object = Me(column)
                 StpF_S2 = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpF_S2Column
@@ -275,7 +275,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpF_S6Column
                 Dim o As Object = Me(column)
                 StpF_S6 = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpF_S6Column
@@ -290,7 +290,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpHColumn
                 Dim o As Object = Me(column)
                 StpH = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpHColumn
@@ -305,7 +305,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpJColumn
                 Dim o As Object = Me(column)
                 StpJ = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpJColumn
@@ -320,7 +320,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpKColumn
                 Dim o As Object = Me(column)
                 StpK = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpKColumn
@@ -335,7 +335,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpLColumn
                 Dim o As Object = Me(column)
                 StpL = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpLColumn
@@ -350,7 +350,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpOColumn
                 Dim o As Object = Me(column)
                 StpO = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpOColumn
@@ -365,7 +365,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpSColumn
                 Dim o As Object = Me(column)
                 StpS = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpSColumn
@@ -380,7 +380,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpVColumn
                 Dim o As Object = Me(column)
                 StpV = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpVColumn
@@ -395,7 +395,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpWColumn
                 Dim o As Object = Me(column)
                 StpW = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpWColumn
@@ -410,7 +410,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpCompColumn
                 Dim o As Object = Me(column)
                 StpComp = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpCompColumn
@@ -425,7 +425,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpTColumn
                 Dim o As Object = Me(column)
                 StpT = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpTColumn
@@ -440,7 +440,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.StpPColumn
                 Dim o As Object = Me(column)
                 StpP = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.StpPColumn
@@ -459,7 +459,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.DatVarFornColumn
                 Dim o As Object = Me(column)
                 DatVarForn = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.DatVarFornColumn
@@ -474,7 +474,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.OraVarFornColumn
                 Dim o As Object = Me(column)
                 OraVarForn = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.OraVarFornColumn
@@ -493,7 +493,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.DatCtrlColumn
                 Dim o As Object = Me(column)
                 DatCtrl = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.DatCtrlColumn
@@ -508,7 +508,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.OraCtrlColumn
                 Dim o As Object = Me(column)
                 OraCtrl = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.OraCtrlColumn
@@ -527,7 +527,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.SiglaOpCtrlColumn
                 Dim o As Object = Me(column)
                 SiglaOpCtrl = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.SiglaOpCtrlColumn
@@ -546,7 +546,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.Data_StaColumn
                 Dim o As Object = Me(column)
                 Data_Sta = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.Data_StaColumn
@@ -561,7 +561,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.Ora_StaColumn
                 Dim o As Object = Me(column)
                 Ora_Sta = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.Ora_StaColumn
@@ -576,7 +576,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.SiglaOp_StaColumn
                 Dim o As Object = Me(column)
                 SiglaOp_Sta = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.SiglaOp_StaColumn
@@ -594,7 +594,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim column As DataColumn = dtIVA_088.SiglaOp_ScaColumn
                 Dim o As Object = Me(column)
                 SiglaOp_Sca = Me.GetFieldString(o, column.ColumnName)
-                Me(column) = o
+                If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)
                 Dim column As DataColumn = dtIVA_088.SiglaOp_ScaColumn

@@ -14,7 +14,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ImmColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -29,7 +29,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ImmColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -38,7 +38,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_AltreColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -53,7 +53,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_AltreColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -62,7 +62,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_RicaviColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_RicaviColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -77,7 +77,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_RicaviColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_RicaviColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -86,7 +86,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_IncRimColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_IncRimColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -101,7 +101,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_IncRimColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_IncRimColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -110,7 +110,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ProvColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ProvColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -125,7 +125,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ProvColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ProvColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -134,7 +134,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ComuniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ComuniColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -149,7 +149,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac1_ComuniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac1_ComuniColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -158,7 +158,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_GGColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Short = GetFieldShort(value, dtIVA_011.Ac2_GGColumn.ColumnName)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -173,7 +173,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_BeniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_BeniColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -188,7 +188,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_BeniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_BeniColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -197,7 +197,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmA10Column
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmA10Column.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -212,7 +212,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmA10Column
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmA10Column.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -221,7 +221,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmAbColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmAbColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -236,7 +236,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmAbColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmAbColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -245,7 +245,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -260,7 +260,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ImmColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -269,7 +269,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_AltreColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -284,7 +284,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_AltreColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -293,7 +293,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_RicaviColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_RicaviColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -308,7 +308,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_RicaviColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_RicaviColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -317,7 +317,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_IncRimColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_IncRimColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -332,7 +332,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_IncRimColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_IncRimColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -341,7 +341,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ProvColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ProvColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -356,7 +356,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ProvColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ProvColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -365,7 +365,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ComuniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ComuniColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -380,7 +380,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac2_ComuniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac2_ComuniColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -389,7 +389,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_GGColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Short = GetFieldShort(value, dtIVA_011.Ac3_GGColumn.ColumnName)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -404,7 +404,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_BeniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_BeniColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -419,7 +419,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_BeniColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_BeniColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -428,7 +428,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmA10Column
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmA10Column.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -443,7 +443,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmA10Column
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmA10Column.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -452,7 +452,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmAbColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmAbColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -467,7 +467,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmAbColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmAbColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -476,7 +476,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -491,7 +491,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_ImmColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_ImmColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property
@@ -500,7 +500,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_AltreColumn.ColumnName, False)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 			Set
@@ -515,7 +515,7 @@ Partial Public Class dsTraIva_Dichiarazione
 				Dim currentCols As DataColumn = dtIVA_011.Ac3_AltreColumn
         		Dim value As Object = Me(currentCols)
         		Dim ret As Long = GetFieldLong(value, dtIVA_011.Ac3_AltreColumn.ColumnName, bolNegative)
-        		Me(currentCols) = value
+        		If Not Object.Equals(Me(currentCols), value) Then Me(currentCols) = value
         		Return ret
 			End Get		
 		End Property

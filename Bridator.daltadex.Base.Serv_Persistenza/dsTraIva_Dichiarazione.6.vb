@@ -26,7 +26,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' assigned back through the DataRow indexer. The table's ColumnChanging and
                 ' ColumnChanged events therefore fire on a plain read, and handlers on those
                 ' events must tolerate it.
-                Me(dtIVA_001.ComResInc3Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ComResInc3Column), var) Then Me(dtIVA_001.ComResInc3Column) = var
             End Get
             Set(ByVal Value As String)
                 ' The current content is read first so the helper receives both the existing value
@@ -45,7 +45,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.ProResInc3Column)
                 ProResInc3 = GetFieldString(var, dtIVA_001.ProResInc3Column.ColumnName)
-                Me(dtIVA_001.ProResInc3Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ProResInc3Column), var) Then Me(dtIVA_001.ProResInc3Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.ProResInc3Column)
@@ -58,7 +58,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.IndResInc3Column)
                 IndResInc3 = GetFieldString(var, dtIVA_001.IndResInc3Column.ColumnName)
-                Me(dtIVA_001.IndResInc3Column) = var
+                If Not Object.Equals(Me(dtIVA_001.IndResInc3Column), var) Then Me(dtIVA_001.IndResInc3Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.IndResInc3Column)
@@ -75,7 +75,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CapResInc3Column)
                 CapResInc3 = GetFieldString(var, dtIVA_001.CapResInc3Column.ColumnName)
-                Me(dtIVA_001.CapResInc3Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CapResInc3Column), var) Then Me(dtIVA_001.CapResInc3Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CapResInc3Column)
@@ -91,7 +91,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.TelefonoInc3Column)
                 TelefonoInc3 = GetFieldString(var, dtIVA_001.TelefonoInc3Column.ColumnName)
-                Me(dtIVA_001.TelefonoInc3Column) = var
+                If Not Object.Equals(Me(dtIVA_001.TelefonoInc3Column), var) Then Me(dtIVA_001.TelefonoInc3Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.TelefonoInc3Column)
@@ -113,7 +113,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodAnaInc4Column)
                 CodAnaInc4 = GetFieldString(var, dtIVA_001.CodAnaInc4Column.ColumnName)
-                Me(dtIVA_001.CodAnaInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodAnaInc4Column), var) Then Me(dtIVA_001.CodAnaInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodAnaInc4Column)
@@ -131,7 +131,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatVarCarInc4Column)
                 DatVarCarInc4 = GetFieldString(var, dtIVA_001.DatVarCarInc4Column.ColumnName)
-                Me(dtIVA_001.DatVarCarInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatVarCarInc4Column), var) Then Me(dtIVA_001.DatVarCarInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatVarCarInc4Column)
@@ -148,7 +148,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.OraVarCarInc4Column)
                 OraVarCarInc4 = GetFieldString(var, dtIVA_001.OraVarCarInc4Column.ColumnName)
-                Me(dtIVA_001.OraVarCarInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.OraVarCarInc4Column), var) Then Me(dtIVA_001.OraVarCarInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.OraVarCarInc4Column)
@@ -161,7 +161,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatVarAnaInc4Column)
                 DatVarAnaInc4 = GetFieldString(var, dtIVA_001.DatVarAnaInc4Column.ColumnName)
-                Me(dtIVA_001.DatVarAnaInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatVarAnaInc4Column), var) Then Me(dtIVA_001.DatVarAnaInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatVarAnaInc4Column)
@@ -174,7 +174,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.OraVarAnaInc4Column)
                 OraVarAnaInc4 = GetFieldString(var, dtIVA_001.OraVarAnaInc4Column.ColumnName)
-                Me(dtIVA_001.OraVarAnaInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.OraVarAnaInc4Column), var) Then Me(dtIVA_001.OraVarAnaInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.OraVarAnaInc4Column)
@@ -190,7 +190,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodFisInc4Column)
                 CodFisInc4 = GetFieldString(var, dtIVA_001.CodFisInc4Column.ColumnName)
-                Me(dtIVA_001.CodFisInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodFisInc4Column), var) Then Me(dtIVA_001.CodFisInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodFisInc4Column)
@@ -203,7 +203,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CognomeInc4Column)
                 CognomeInc4 = GetFieldString(var, dtIVA_001.CognomeInc4Column.ColumnName)
-                Me(dtIVA_001.CognomeInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CognomeInc4Column), var) Then Me(dtIVA_001.CognomeInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CognomeInc4Column)
@@ -216,7 +216,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.NomeInc4Column)
                 NomeInc4 = GetFieldString(var, dtIVA_001.NomeInc4Column.ColumnName)
-                Me(dtIVA_001.NomeInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.NomeInc4Column), var) Then Me(dtIVA_001.NomeInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.NomeInc4Column)
@@ -233,7 +233,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.SessoInc4Column)
                 SessoInc4 = GetFieldString(var, dtIVA_001.SessoInc4Column.ColumnName)
-                Me(dtIVA_001.SessoInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.SessoInc4Column), var) Then Me(dtIVA_001.SessoInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.SessoInc4Column)
@@ -250,7 +250,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatNasInc4Column)
                 DatNasInc4 = GetFieldString(var, dtIVA_001.DatNasInc4Column.ColumnName)
-                Me(dtIVA_001.DatNasInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatNasInc4Column), var) Then Me(dtIVA_001.DatNasInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatNasInc4Column)
@@ -267,7 +267,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodComNasInc4Column)
                 CodComNasInc4 = GetFieldString(var, dtIVA_001.CodComNasInc4Column.ColumnName)
-                Me(dtIVA_001.CodComNasInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodComNasInc4Column), var) Then Me(dtIVA_001.CodComNasInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodComNasInc4Column)
@@ -280,7 +280,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.ComNasInc4Column)
                 ComNasInc4 = GetFieldString(var, dtIVA_001.ComNasInc4Column.ColumnName)
-                Me(dtIVA_001.ComNasInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ComNasInc4Column), var) Then Me(dtIVA_001.ComNasInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.ComNasInc4Column)
@@ -293,7 +293,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.ProNasInc4Column)
                 ProNasInc4 = GetFieldString(var, dtIVA_001.ProNasInc4Column.ColumnName)
-                Me(dtIVA_001.ProNasInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ProNasInc4Column), var) Then Me(dtIVA_001.ProNasInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.ProNasInc4Column)
@@ -312,7 +312,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' The Short helper is used instead of the String one. What it returns for DBNull
                 ' is decided by the helper, not by this getter.
                 TipoSoggInc4 = GetFieldShort(var, dtIVA_001.TipoSoggInc4Column.ColumnName)
-                Me(dtIVA_001.TipoSoggInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.TipoSoggInc4Column), var) Then Me(dtIVA_001.TipoSoggInc4Column) = var
             End Get
             Set(ByVal Value As Short)
                 Dim var As Object = Me(dtIVA_001.TipoSoggInc4Column)
@@ -329,7 +329,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodComResInc4Column)
                 CodComResInc4 = GetFieldString(var, dtIVA_001.CodComResInc4Column.ColumnName)
-                Me(dtIVA_001.CodComResInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodComResInc4Column), var) Then Me(dtIVA_001.CodComResInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodComResInc4Column)
@@ -342,7 +342,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.ComResInc4Column)
                 ComResInc4 = GetFieldString(var, dtIVA_001.ComResInc4Column.ColumnName)
-                Me(dtIVA_001.ComResInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ComResInc4Column), var) Then Me(dtIVA_001.ComResInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.ComResInc4Column)
@@ -355,7 +355,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.ProResInc4Column)
                 ProResInc4 = GetFieldString(var, dtIVA_001.ProResInc4Column.ColumnName)
-                Me(dtIVA_001.ProResInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.ProResInc4Column), var) Then Me(dtIVA_001.ProResInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.ProResInc4Column)
@@ -368,7 +368,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.IndResInc4Column)
                 IndResInc4 = GetFieldString(var, dtIVA_001.IndResInc4Column.ColumnName)
-                Me(dtIVA_001.IndResInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.IndResInc4Column), var) Then Me(dtIVA_001.IndResInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.IndResInc4Column)
@@ -381,7 +381,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CapResInc4Column)
                 CapResInc4 = GetFieldString(var, dtIVA_001.CapResInc4Column.ColumnName)
-                Me(dtIVA_001.CapResInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CapResInc4Column), var) Then Me(dtIVA_001.CapResInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CapResInc4Column)
@@ -394,7 +394,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.TelefonoInc4Column)
                 TelefonoInc4 = GetFieldString(var, dtIVA_001.TelefonoInc4Column.ColumnName)
-                Me(dtIVA_001.TelefonoInc4Column) = var
+                If Not Object.Equals(Me(dtIVA_001.TelefonoInc4Column), var) Then Me(dtIVA_001.TelefonoInc4Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.TelefonoInc4Column)
@@ -411,7 +411,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodAnaInc5Column)
                 CodAnaInc5 = GetFieldString(var, dtIVA_001.CodAnaInc5Column.ColumnName)
-                Me(dtIVA_001.CodAnaInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodAnaInc5Column), var) Then Me(dtIVA_001.CodAnaInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodAnaInc5Column)
@@ -424,7 +424,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatVarCarInc5Column)
                 DatVarCarInc5 = GetFieldString(var, dtIVA_001.DatVarCarInc5Column.ColumnName)
-                Me(dtIVA_001.DatVarCarInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatVarCarInc5Column), var) Then Me(dtIVA_001.DatVarCarInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatVarCarInc5Column)
@@ -437,7 +437,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.OraVarCarInc5Column)
                 OraVarCarInc5 = GetFieldString(var, dtIVA_001.OraVarCarInc5Column.ColumnName)
-                Me(dtIVA_001.OraVarCarInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.OraVarCarInc5Column), var) Then Me(dtIVA_001.OraVarCarInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.OraVarCarInc5Column)
@@ -450,7 +450,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatVarAnaInc5Column)
                 DatVarAnaInc5 = GetFieldString(var, dtIVA_001.DatVarAnaInc5Column.ColumnName)
-                Me(dtIVA_001.DatVarAnaInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatVarAnaInc5Column), var) Then Me(dtIVA_001.DatVarAnaInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatVarAnaInc5Column)
@@ -463,7 +463,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.OraVarAnaInc5Column)
                 OraVarAnaInc5 = GetFieldString(var, dtIVA_001.OraVarAnaInc5Column.ColumnName)
-                Me(dtIVA_001.OraVarAnaInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.OraVarAnaInc5Column), var) Then Me(dtIVA_001.OraVarAnaInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.OraVarAnaInc5Column)
@@ -476,7 +476,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodFisInc5Column)
                 CodFisInc5 = GetFieldString(var, dtIVA_001.CodFisInc5Column.ColumnName)
-                Me(dtIVA_001.CodFisInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodFisInc5Column), var) Then Me(dtIVA_001.CodFisInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodFisInc5Column)
@@ -489,7 +489,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CognomeInc5Column)
                 CognomeInc5 = GetFieldString(var, dtIVA_001.CognomeInc5Column.ColumnName)
-                Me(dtIVA_001.CognomeInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CognomeInc5Column), var) Then Me(dtIVA_001.CognomeInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CognomeInc5Column)
@@ -502,7 +502,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.NomeInc5Column)
                 NomeInc5 = GetFieldString(var, dtIVA_001.NomeInc5Column.ColumnName)
-                Me(dtIVA_001.NomeInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.NomeInc5Column), var) Then Me(dtIVA_001.NomeInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.NomeInc5Column)
@@ -515,7 +515,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.SessoInc5Column)
                 SessoInc5 = GetFieldString(var, dtIVA_001.SessoInc5Column.ColumnName)
-                Me(dtIVA_001.SessoInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.SessoInc5Column), var) Then Me(dtIVA_001.SessoInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.SessoInc5Column)
@@ -528,7 +528,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.DatNasInc5Column)
                 DatNasInc5 = GetFieldString(var, dtIVA_001.DatNasInc5Column.ColumnName)
-                Me(dtIVA_001.DatNasInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.DatNasInc5Column), var) Then Me(dtIVA_001.DatNasInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.DatNasInc5Column)
@@ -541,7 +541,7 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim var As Object = Me(dtIVA_001.CodComNasInc5Column)
                 CodComNasInc5 = GetFieldString(var, dtIVA_001.CodComNasInc5Column.ColumnName)
-                Me(dtIVA_001.CodComNasInc5Column) = var
+                If Not Object.Equals(Me(dtIVA_001.CodComNasInc5Column), var) Then Me(dtIVA_001.CodComNasInc5Column) = var
             End Get
             Set(ByVal Value As String)
                 Dim var As Object = Me(dtIVA_001.CodComNasInc5Column)

@@ -34,7 +34,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.RataRelativaAColumn
                 Dim value As Object = Me(cc)
                 RataRelativaA = GetFieldShort(value, dtF24_052.RataRelativaAColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As Int16)
                 Dim cc As DataColumn = dtF24_052.RataRelativaAColumn
@@ -55,7 +55,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.VersatoColumn
                 Dim value As Object = Me(cc)
                 Versato = GetFieldString(value, dtF24_052.VersatoColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.VersatoColumn
@@ -76,7 +76,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.TipoConsZEROColumn
                 Dim value As Object = Me(cc)
                 TipoConsZERO = GetFieldShort(value, dtF24_052.TipoConsZEROColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As Int16)
                 Dim cc As DataColumn = dtF24_052.TipoConsZEROColumn
@@ -97,7 +97,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.CodiceFornitoreZEROColumn
                 Dim value As Object = Me(cc)
                 CodiceFornitoreZERO = GetFieldString(value, dtF24_052.CodiceFornitoreZEROColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.CodiceFornitoreZEROColumn
@@ -118,7 +118,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.SospesoColumn
                 Dim value As Object = Me(cc)
                 Sospeso = GetFieldString(value, dtF24_052.SospesoColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.SospesoColumn
@@ -139,7 +139,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.SospesoFinoAColumn
                 Dim value As Object = Me(cc)
                 SospesoFinoA = GetFieldString(value, dtF24_052.SospesoFinoAColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.SospesoFinoAColumn
@@ -160,7 +160,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.DataVerCovidColumn
                 Dim value As Object = Me(cc)
                 DataVerCovid = GetFieldString(value, dtF24_052.DataVerCovidColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.DataVerCovidColumn
@@ -181,7 +181,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.CodiceIBANColumn
                 Dim value As Object = Me(cc)
                 CodiceIBAN = GetFieldString(value, dtF24_052.CodiceIBANColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.CodiceIBANColumn
@@ -202,7 +202,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.Sys_NumArcColumn
                 Dim value As Object = Me(cc)
                 Sys_NumArc = GetFieldString(value, dtF24_052.Sys_NumArcColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.Sys_NumArcColumn
@@ -223,7 +223,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.Sys_StoricoColumn
                 Dim value As Object = Me(cc)
                 Sys_Storico = GetFieldString(value, dtF24_052.Sys_StoricoColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As String)
                 Dim cc As DataColumn = dtF24_052.Sys_StoricoColumn
@@ -244,7 +244,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.Sys_IdentityColumn
                 Dim value As Object = Me(cc)
                 Sys_Identity = GetFieldInt(value, dtF24_052.Sys_IdentityColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As Integer)
                 Dim cc As DataColumn = dtF24_052.Sys_IdentityColumn
@@ -265,7 +265,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim cc As DataColumn = dtF24_052.Sys_NumDicColumn
                 Dim value As Object = Me(cc)
                 Sys_NumDic = GetFieldInt(value, dtF24_052.Sys_NumDicColumn.ColumnName)
-                Me(cc) = value
+                If Not Object.Equals(Me(cc), value) Then Me(cc) = value
             End Get
             Set(ByVal Value As Integer)
                 Dim cc As DataColumn = dtF24_052.Sys_NumDicColumn

@@ -27,7 +27,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' even a read assigns the column. That assignment raises the table's column-change
                 ' events. The row must also accept writes, or the getter fails like a setter
                 ' would.
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
             Set
@@ -53,7 +53,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2019Column
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2019Column.ColumnName, bolNegative)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
         End Property
@@ -70,7 +70,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' The local is named int, but it is declared Short. Any value returned by
                 ' GetFieldShort must fit in Short.
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.GiorniDiv2019Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -90,7 +90,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.E_ImpDaVerColumn
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.E_ImpDaVerColumn.ColumnName, False)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
             Set
@@ -110,7 +110,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.E_ImpDaVerColumn
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.E_ImpDaVerColumn.ColumnName, bolNegative)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
         End Property
@@ -124,7 +124,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.NoRataProrogaColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.NoRataProrogaColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -144,7 +144,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.PrRataColumn
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.PrRataColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -160,7 +160,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.PrTotRateColumn
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.PrTotRateColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -180,7 +180,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.Filler023Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.Filler023Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -196,7 +196,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.RavvSanIntColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.RavvSanIntColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -212,7 +212,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.PerSanIntColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.PerSanIntColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -232,7 +232,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2020Column
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2020Column.ColumnName, False)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
             Set
@@ -252,7 +252,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2020Column
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2020Column.ColumnName, bolNegative)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
         End Property
@@ -266,7 +266,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.GiorniDiv2020Column
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.GiorniDiv2020Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -282,7 +282,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.DebNo770Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.DebNo770Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -298,7 +298,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.NoteColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.NoteColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -314,7 +314,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IVACovid6099Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.IVACovid6099Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -330,7 +330,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMUProrColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.TrasAccoIMUProrColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -346,7 +346,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.RateCovid2020Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.RateCovid2020Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -362,7 +362,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.CodTribPrecCOVIDColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.CodTribPrecCOVIDColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -378,7 +378,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.RegoCOVIDColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.RegoCOVIDColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -394,7 +394,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.RegoCOVIDIIAccColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.RegoCOVIDIIAccColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -410,7 +410,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.COVIDRistoriBisColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.COVIDRistoriBisColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -429,7 +429,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.Filler030Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.Filler030Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -445,7 +445,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.ConguaglioIMUColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.ConguaglioIMUColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -465,7 +465,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.Nota770COVIDColumn
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.Nota770COVIDColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -481,7 +481,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMUPror21Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.TrasAccoIMUPror21Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -497,7 +497,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.TrasAccoIMIIMIS21Column
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.TrasAccoIMIIMIS21Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -513,7 +513,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.Tras760EPDebColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.Tras760EPDebColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -529,7 +529,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.COVID1RataIVSColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.COVID1RataIVSColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -545,7 +545,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.SospCovidColumn
                 Dim obj As Object = Me(col)
                 Dim str As String = Me.GetFieldString(obj, Me.dtF24_005.SospCovidColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return str
             End Get
             Set
@@ -565,7 +565,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.ImportoSospesoColumn
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.ImportoSospesoColumn.ColumnName, False)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
             Set
@@ -585,7 +585,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.ImportoSospesoColumn
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.ImportoSospesoColumn.ColumnName, bolNegative)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
         End Property
@@ -599,7 +599,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2022Column
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2022Column.ColumnName, False)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
             Set
@@ -619,7 +619,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.IntDiv2022Column
                 Dim obj As Object = Me(col)
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2022Column.ColumnName, bolNegative)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
         End Property
@@ -629,7 +629,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.GiorniDiv2022Column
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.GiorniDiv2022Column.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set
@@ -649,7 +649,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim col As DataColumn = Me.dtF24_005.FlagVersNoReddColumn
                 Dim obj As Object = Me(col)
                 Dim int As Short = Me.GetFieldShort(obj, Me.dtF24_005.FlagVersNoReddColumn.ColumnName)
-                Me(col) = obj
+                If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return int
             End Get
             Set

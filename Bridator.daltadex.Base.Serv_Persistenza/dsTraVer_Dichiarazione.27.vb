@@ -1193,7 +1193,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.FLAGColumn.ColumnName)
                 ' This write-back runs even when the caller only reads. On a row in the Deleted
                 ' state the read above has already thrown, so nothing is written back.
-                Me(Me.dtF24_014.FLAGColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.FLAGColumn), obj) Then Me(Me.dtF24_014.FLAGColumn) = obj
                 Return ret
             End Get
             Set
@@ -1211,7 +1211,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.DatVarColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.DatVarColumn.ColumnName)
-                Me(Me.dtF24_014.DatVarColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.DatVarColumn), obj) Then Me(Me.dtF24_014.DatVarColumn) = obj
                 Return ret
             End Get
             Set
@@ -1225,7 +1225,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.OldOraVarColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.OldOraVarColumn.ColumnName)
-                Me(Me.dtF24_014.OldOraVarColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.OldOraVarColumn), obj) Then Me(Me.dtF24_014.OldOraVarColumn) = obj
                 Return ret
             End Get
             Set
@@ -1239,7 +1239,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.FlagEditColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.FlagEditColumn.ColumnName)
-                Me(Me.dtF24_014.FlagEditColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.FlagEditColumn), obj) Then Me(Me.dtF24_014.FlagEditColumn) = obj
                 Return ret
             End Get
             Set
@@ -1258,7 +1258,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.ChiavePadreColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.ChiavePadreColumn.ColumnName)
-                Me(Me.dtF24_014.ChiavePadreColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.ChiavePadreColumn), obj) Then Me(Me.dtF24_014.ChiavePadreColumn) = obj
                 Return ret
             End Get
             Set
@@ -1272,7 +1272,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.DataRifColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.DataRifColumn.ColumnName)
-                Me(Me.dtF24_014.DataRifColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.DataRifColumn), obj) Then Me(Me.dtF24_014.DataRifColumn) = obj
                 Return ret
             End Get
             Set
@@ -1286,7 +1286,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.NumVerColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.NumVerColumn.ColumnName)
-                Me(Me.dtF24_014.NumVerColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.NumVerColumn), obj) Then Me(Me.dtF24_014.NumVerColumn) = obj
                 Return ret
             End Get
             Set
@@ -1300,7 +1300,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.InsManColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.InsManColumn.ColumnName)
-                Me(Me.dtF24_014.InsManColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.InsManColumn), obj) Then Me(Me.dtF24_014.InsManColumn) = obj
                 Return ret
             End Get
             Set
@@ -1314,7 +1314,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.StampatoColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.StampatoColumn.ColumnName)
-                Me(Me.dtF24_014.StampatoColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.StampatoColumn), obj) Then Me(Me.dtF24_014.StampatoColumn) = obj
                 Return ret
             End Get
             Set
@@ -1331,7 +1331,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' instead of GetFieldString. It follows the same read, convert, write-back order
                 ' as the String fields.
                 Dim ret As Short = Me.GetFieldShort(obj, Me.dtF24_014.ModVerColumn.ColumnName)
-                Me(Me.dtF24_014.ModVerColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.ModVerColumn), obj) Then Me(Me.dtF24_014.ModVerColumn) = obj
                 Return ret
             End Get
             Set
@@ -1345,7 +1345,7 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtF24_014.CodAbiColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.CodAbiColumn.ColumnName)
-                Me(Me.dtF24_014.CodAbiColumn) = obj
+                If Not Object.Equals(Me(Me.dtF24_014.CodAbiColumn), obj) Then Me(Me.dtF24_014.CodAbiColumn) = obj
                 Return ret
             End Get
             Set

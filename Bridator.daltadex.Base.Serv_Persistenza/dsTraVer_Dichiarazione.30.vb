@@ -23,7 +23,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' DataRow indexer. The table's column-change events therefore fire on reads as
                 ' well as on writes, and a column marked ReadOnly would make even the getter
                 ' throw.
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -52,7 +52,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' With bolNegative set to False, this returns exactly what the parameterless
                 ' DebSZ4 returns.
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ4Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -66,7 +66,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ4Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ4Column.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -82,7 +82,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ4Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ4Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -96,7 +96,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TotaleEColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.TotaleEColumn.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -112,7 +112,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TotaleEColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.TotaleEColumn.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -126,7 +126,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TotaleFColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.TotaleFColumn.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -142,7 +142,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TotaleFColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.TotaleFColumn.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -156,7 +156,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.SegnoEFColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.SegnoEFColumn.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -176,7 +176,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.SaldoEFColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.SaldoEFColumn.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -196,7 +196,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.SaldoEFColumn
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.SaldoEFColumn.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -210,7 +210,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.EnteSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.EnteSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -226,7 +226,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TribSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.TribSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -246,7 +246,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.RatSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.RatSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -262,7 +262,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.PerSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.PerSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -282,7 +282,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.DebSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ5Column.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -298,7 +298,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.DebSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ5Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -308,7 +308,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ5Column.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -324,7 +324,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ5Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -338,7 +338,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.RavvSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.RavvSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -354,7 +354,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.ImmVarSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.ImmVarSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -370,7 +370,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.AccSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.AccSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -386,7 +386,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.SalSZ5Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.SalSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -407,7 +407,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' This getter uses the same fetch, convert and store-back order as the amount
                 ' getters, with GetFieldShort in place of GetFieldDec.
                 Dim shValue = GetFieldShort(rowObjVal, dtF24_014.NumImmSZ5Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return shValue
             End Get
             Set(ByVal Value As Short)
@@ -426,7 +426,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.EnteSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.EnteSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -442,7 +442,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TribSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.TribSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -458,7 +458,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.RatSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.RatSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -474,7 +474,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.PerSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.PerSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -494,7 +494,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.DebSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ6Column.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -510,7 +510,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.DebSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ6Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -520,7 +520,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ6Column.ColumnName, False)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
             Set(ByVal Value As Decimal)
@@ -536,7 +536,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.CreSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.CreSZ6Column.ColumnName, bolNegative)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get
         End Property
@@ -550,7 +550,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.RavvSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.RavvSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -566,7 +566,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.ImmVarSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.ImmVarSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -582,7 +582,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.AccSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.AccSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -598,7 +598,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.SalSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.SalSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -618,7 +618,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.NumImmSZ6Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim shValue = GetFieldShort(rowObjVal, dtF24_014.NumImmSZ6Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return shValue
             End Get
             Set(ByVal Value As Short)
@@ -637,7 +637,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.EnteSZ7Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.EnteSZ7Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -657,7 +657,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.TribSZ7Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.TribSZ7Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)
@@ -673,7 +673,7 @@ Partial Public Class dsTraVer_Dichiarazione
                 Dim coldtF24_014 = dtF24_014.RatSZ7Column
                 Dim rowObjVal = Me(coldtF24_014)
                 Dim strValue = GetFieldString(rowObjVal, dtF24_014.RatSZ7Column.ColumnName)
-                Me(coldtF24_014) = rowObjVal
+                If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return strValue
             End Get
             Set(ByVal Value As String)

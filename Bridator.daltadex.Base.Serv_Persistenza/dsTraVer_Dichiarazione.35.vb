@@ -19,7 +19,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ' argument through a ByRef parameter, that changed object is what the row keeps. The
         ' write must stay after the helper call, or the helper's result is lost. Because of this
         ' write, a getter on a column marked ReadOnly throws just as a setter would.
-        Me.Item(dtF24_014.SalSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.SalSemp09Column), objValue) Then Me.Item(dtF24_014.SalSemp09Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -41,7 +41,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumImmSemp09Column)
         Dim shtValue As Short = Me.GetFieldShort(objValue, dtF24_014.NumImmSemp09Column.ColumnName)
-        Me.Item(dtF24_014.NumImmSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumImmSemp09Column), objValue) Then Me.Item(dtF24_014.NumImmSemp09Column) = objValue
         Return (shtValue)
       End Get
       Set(ByVal Value As Short)
@@ -54,7 +54,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.RateazSemp09Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.RateazSemp09Column.ColumnName)
-        Me.Item(dtF24_014.RateazSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.RateazSemp09Column), objValue) Then Me.Item(dtF24_014.RateazSemp09Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -67,7 +67,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.AnnoRifSemp09Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.AnnoRifSemp09Column.ColumnName)
-        Me.Item(dtF24_014.AnnoRifSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.AnnoRifSemp09Column), objValue) Then Me.Item(dtF24_014.AnnoRifSemp09Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -85,7 +85,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ' Because False is fixed here, DetrazSemp09 and DetrazSemp09(False) return the same
         ' value from the same stored object.
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DetrazSemp09Column.ColumnName, False)
-        Me.Item(dtF24_014.DetrazSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DetrazSemp09Column), objValue) Then Me.Item(dtF24_014.DetrazSemp09Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -103,7 +103,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DetrazSemp09Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DetrazSemp09Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.DetrazSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DetrazSemp09Column), objValue) Then Me.Item(dtF24_014.DetrazSemp09Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -115,7 +115,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DebitoSemp09Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DebitoSemp09Column.ColumnName, False)
-        Me.Item(dtF24_014.DebitoSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DebitoSemp09Column), objValue) Then Me.Item(dtF24_014.DebitoSemp09Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -131,7 +131,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DebitoSemp09Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DebitoSemp09Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.DebitoSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DebitoSemp09Column), objValue) Then Me.Item(dtF24_014.DebitoSemp09Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -139,7 +139,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CreditoSemp09Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.CreditoSemp09Column.ColumnName, False)
-        Me.Item(dtF24_014.CreditoSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CreditoSemp09Column), objValue) Then Me.Item(dtF24_014.CreditoSemp09Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -155,7 +155,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CreditoSemp09Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.CreditoSemp09Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.CreditoSemp09Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CreditoSemp09Column), objValue) Then Me.Item(dtF24_014.CreditoSemp09Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -163,7 +163,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.SezioneSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.SezioneSemp10Column.ColumnName)
-        Me.Item(dtF24_014.SezioneSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.SezioneSemp10Column), objValue) Then Me.Item(dtF24_014.SezioneSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -176,7 +176,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.TributoSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.TributoSemp10Column.ColumnName)
-        Me.Item(dtF24_014.TributoSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.TributoSemp10Column), objValue) Then Me.Item(dtF24_014.TributoSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -189,7 +189,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.EnteSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.EnteSemp10Column.ColumnName)
-        Me.Item(dtF24_014.EnteSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.EnteSemp10Column), objValue) Then Me.Item(dtF24_014.EnteSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -202,7 +202,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.RavvSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.RavvSemp10Column.ColumnName)
-        Me.Item(dtF24_014.RavvSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.RavvSemp10Column), objValue) Then Me.Item(dtF24_014.RavvSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -215,7 +215,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.ImmVarSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.ImmVarSemp10Column.ColumnName)
-        Me.Item(dtF24_014.ImmVarSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.ImmVarSemp10Column), objValue) Then Me.Item(dtF24_014.ImmVarSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -228,7 +228,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.AccSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.AccSemp10Column.ColumnName)
-        Me.Item(dtF24_014.AccSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.AccSemp10Column), objValue) Then Me.Item(dtF24_014.AccSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -241,7 +241,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.SalSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.SalSemp10Column.ColumnName)
-        Me.Item(dtF24_014.SalSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.SalSemp10Column), objValue) Then Me.Item(dtF24_014.SalSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -257,7 +257,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumImmSemp10Column)
         Dim shtValue As Short = Me.GetFieldShort(objValue, dtF24_014.NumImmSemp10Column.ColumnName)
-        Me.Item(dtF24_014.NumImmSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumImmSemp10Column), objValue) Then Me.Item(dtF24_014.NumImmSemp10Column) = objValue
         Return (shtValue)
       End Get
       Set(ByVal Value As Short)
@@ -270,7 +270,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.RateazSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.RateazSemp10Column.ColumnName)
-        Me.Item(dtF24_014.RateazSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.RateazSemp10Column), objValue) Then Me.Item(dtF24_014.RateazSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -283,7 +283,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.AnnoRifSemp10Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.AnnoRifSemp10Column.ColumnName)
-        Me.Item(dtF24_014.AnnoRifSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.AnnoRifSemp10Column), objValue) Then Me.Item(dtF24_014.AnnoRifSemp10Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -299,7 +299,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DetrazSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DetrazSemp10Column.ColumnName, False)
-        Me.Item(dtF24_014.DetrazSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DetrazSemp10Column), objValue) Then Me.Item(dtF24_014.DetrazSemp10Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -316,7 +316,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DetrazSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DetrazSemp10Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.DetrazSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DetrazSemp10Column), objValue) Then Me.Item(dtF24_014.DetrazSemp10Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -328,7 +328,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DebitoSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DebitoSemp10Column.ColumnName, False)
-        Me.Item(dtF24_014.DebitoSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DebitoSemp10Column), objValue) Then Me.Item(dtF24_014.DebitoSemp10Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -344,7 +344,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.DebitoSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.DebitoSemp10Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.DebitoSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.DebitoSemp10Column), objValue) Then Me.Item(dtF24_014.DebitoSemp10Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -356,7 +356,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CreditoSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.CreditoSemp10Column.ColumnName, False)
-        Me.Item(dtF24_014.CreditoSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CreditoSemp10Column), objValue) Then Me.Item(dtF24_014.CreditoSemp10Column) = objValue
         Return (decField)
       End Get
       Set(ByVal Value As Decimal)
@@ -372,7 +372,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CreditoSemp10Column)
         Dim decField As Decimal = Me.GetFieldDec(objValue, dtF24_014.CreditoSemp10Column.ColumnName, bolNegative)
-        Me.Item(dtF24_014.CreditoSemp10Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CreditoSemp10Column), objValue) Then Me.Item(dtF24_014.CreditoSemp10Column) = objValue
         Return (decField)
       End Get
     End Property
@@ -384,7 +384,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA1Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA1Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA1Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA1Column), objValue) Then Me.Item(dtF24_014.NumCerPA1Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -397,7 +397,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA2Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA2Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA2Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA2Column), objValue) Then Me.Item(dtF24_014.NumCerPA2Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -410,7 +410,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA3Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA3Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA3Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA3Column), objValue) Then Me.Item(dtF24_014.NumCerPA3Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -423,7 +423,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA4Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA4Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA4Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA4Column), objValue) Then Me.Item(dtF24_014.NumCerPA4Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -436,7 +436,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA5Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA5Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA5Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA5Column), objValue) Then Me.Item(dtF24_014.NumCerPA5Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -449,7 +449,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.NumCerPA6Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.NumCerPA6Column.ColumnName)
-        Me.Item(dtF24_014.NumCerPA6Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.NumCerPA6Column), objValue) Then Me.Item(dtF24_014.NumCerPA6Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -466,7 +466,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.Filler20Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.Filler20Column.ColumnName)
-        Me.Item(dtF24_014.Filler20Column) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.Filler20Column), objValue) Then Me.Item(dtF24_014.Filler20Column) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -483,7 +483,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.RataGenerataColumn)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.RataGenerataColumn.ColumnName)
-        Me.Item(dtF24_014.RataGenerataColumn) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.RataGenerataColumn), objValue) Then Me.Item(dtF24_014.RataGenerataColumn) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -496,7 +496,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CodFisCoobColumn)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.CodFisCoobColumn.ColumnName)
-        Me.Item(dtF24_014.CodFisCoobColumn) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CodFisCoobColumn), objValue) Then Me.Item(dtF24_014.CodFisCoobColumn) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)
@@ -513,7 +513,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CodIdCoodColumn)
         Dim shtValue As Short = Me.GetFieldShort(objValue, dtF24_014.CodIdCoodColumn.ColumnName)
-        Me.Item(dtF24_014.CodIdCoodColumn) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CodIdCoodColumn), objValue) Then Me.Item(dtF24_014.CodIdCoodColumn) = objValue
         Return (shtValue)
       End Get
       Set(ByVal Value As Short)
@@ -530,7 +530,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.StatoTelDichColumn)
         Dim shtValue As Short = Me.GetFieldShort(objValue, dtF24_014.StatoTelDichColumn.ColumnName)
-        Me.Item(dtF24_014.StatoTelDichColumn) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.StatoTelDichColumn), objValue) Then Me.Item(dtF24_014.StatoTelDichColumn) = objValue
         Return (shtValue)
       End Get
       Set(ByVal Value As Short)
@@ -547,7 +547,7 @@ Partial Public Class dsTraVer_Dichiarazione
       Get
         Dim objValue As Object = Me.Item(dtF24_014.CodCabAddColumn)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.CodCabAddColumn.ColumnName)
-        Me.Item(dtF24_014.CodCabAddColumn) = objValue
+        If Not Object.Equals(Me.Item(dtF24_014.CodCabAddColumn), objValue) Then Me.Item(dtF24_014.CodCabAddColumn) = objValue
         Return (strField)
       End Get
       Set(ByVal Value As String)

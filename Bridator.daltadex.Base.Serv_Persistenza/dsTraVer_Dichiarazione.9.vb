@@ -673,7 +673,7 @@ Partial Public Class dsTraVer_Dichiarazione
           ' This assignment makes each read a write as well. It raises the table's
           ' ColumnChanging and ColumnChanged events, and on a row marked Deleted the read throws
           ' DeletedRowInaccessibleException.
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -695,7 +695,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.DatVarColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -715,7 +715,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.OldOraVarColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -735,7 +735,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.FlagEditColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -755,7 +755,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.ChiavePadreColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -779,7 +779,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.KeyAutoColumn
           data = Me(.ColumnName)
           result = GetFieldInt(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -799,7 +799,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.DataRifColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -819,7 +819,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.NumVerColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -839,7 +839,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CodTribColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -859,7 +859,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.NumOrdineColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -879,7 +879,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CodRegColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -899,7 +899,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CodInpsColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -919,7 +919,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CodSedeColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -939,7 +939,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CreCompUtiColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -959,7 +959,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.CodPrgColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -979,7 +979,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.PerInsColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -999,7 +999,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.PerScaColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1019,7 +1019,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.IniPerColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1039,7 +1039,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.FinPerColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1063,7 +1063,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.Filler001Column
           data = Me(.ColumnName)
           result = GetFieldlong(data, .ColumnName, False)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1087,7 +1087,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.Filler001Column
           Dim data As Object = Me(.ColumnName)
           result = GetFieldlong(data, .ColumnName, bolNegative)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1104,7 +1104,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.Filler002Column
           data = Me(.ColumnName)
           result = GetFieldlong(data, .ColumnName, False)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1123,7 +1123,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.Filler002Column
           Dim data As Object = Me(.ColumnName)
           result = GetFieldlong(data, .ColumnName, bolNegative)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
@@ -1140,7 +1140,7 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.Filler003Column
           data = Me(.ColumnName)
           result = GetFieldlong(data, .ColumnName, False)
-          Me(.ColumnName) = data
+          If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
       End Get
