@@ -19,18 +19,18 @@ Partial Public Class ds740_236
             'N7_DataEstr == Data Estrazione 
             Get
                 ' Getter pattern, repeated for every column. It reads the raw cell, lets the base
-                ' helper turn it into the property type, then assigns the cell back from tmpObj.
+                ' helper turn it into the property type, then writes tmpObj back only if it changed.
                 Dim colTemp As DataColumn = dt740_236.N7_DataEstrColumn
                 ' For an empty cell the DataRow indexer yields DBNull.Value, not Nothing, and the
                 ' helper receives that object unchanged.
                 Dim tmpObj As Object = Me(colTemp)
                 Dim rvalTemp As String = Me.GetFieldString(tmpObj, dt740_236.N7_DataEstrColumn.ColumnName)
-                ' This write-back goes through the DataRow indexer setter, so even a plain read
-                ' raises the table's ColumnChanging and ColumnChanged events for this column. Keep
+                ' This write-back runs only when tmpObj no longer matches the cell, so a plain read
+                ' leaves the row state alone and raises no ColumnChanging or ColumnChanged. Keep
                 ' it after the helper call, since the stored value is whatever tmpObj holds at
                 ' this point.
                 If Not Object.Equals(Me(colTemp), tmpObj) Then Me(colTemp) = tmpObj
-                ' The value returned is the helper's result, taken before the write-back, not a
+                ' The value returned is the helper's result, taken before any write-back, not a
                 ' fresh read of the cell.
                 Return rvalTemp
             End Get

@@ -16,8 +16,8 @@ Partial Public Class ds740_004
         Public Overloads ReadOnly Property ReddEstero_Ires(bolNegative As Boolean) As Long
             Get
                 ' Each getter follows the same three steps: copy the cell into obj, convert it,
-                ' then assign obj back to the column. Reading a property therefore also writes the
-                ' row, so a getter is not free of side effects.
+                ' then assign obj back to the column only if it no longer matches the cell. A plain
+                ' read therefore leaves the row unchanged and raises no column-change events.
                 Dim obj As Object = Me(Me.dt740_004.ReddEstero_IresColumn)
                 Dim ret As Long=Me.GetFieldlong(obj, Me.dt740_004.ReddEstero_IresColumn.ColumnName, bolNegative)
                 If Not Object.Equals(Me(Me.dt740_004.ReddEstero_IresColumn), obj) Then Me(Me.dt740_004.ReddEstero_IresColumn) = obj

@@ -796,9 +796,10 @@ Partial Public Class ds740_004
         Public Property FLAG() As String
             Get
                 ' The getters read the raw field, pass it to GetFieldString and then write the
-                ' same variable back into the row. Reading a property is therefore also a column
-                ' assignment, and it raises the row's column change events. Whatever value ob
-                ' holds after the helper call is what the row holds afterwards.
+                ' same variable back into the row only when it no longer matches the cell. A
+                ' plain read is therefore no column assignment and raises no column change
+                ' events. Whatever value ob holds after the helper call is what the row holds
+                ' afterwards.
                 Dim ob As Object = Me(dt740_004.FLAGColumn)
                 Dim ret As String = GetFieldString(ob, dt740_004.FLAGColumn.ColumnName)
                 ' Writing back here keeps the row and the returned text based on the same object.

@@ -17,10 +17,10 @@ Partial Public Class ds740_011
                 ' by name. The name comes from the table, not from a literal, so renaming the
                 ' column needs no change here.
                 Dim RetVal As String = Me.GetFieldString(objValue, Me.dt740_011.PIII_FoglioColumn.ColumnName)
-                ' The getter writes objValue back after the helper has read it, so each read is also an
-                ' assignment to the row. Whatever objValue holds after the helper call is what gets
-                ' stored. Every getter in this class follows the same order: read, helper,
-                ' write-back.
+                ' The getter writes objValue back after the helper has read it, but only when it no
+                ' longer matches the cell, so a plain read leaves the row alone. Whatever objValue
+                ' holds after the helper call is what gets stored. Every getter in this class follows
+                ' the same order: read, helper, write-back.
                 If Not Object.Equals(Me.Item(col), objValue) Then Me.Item(col) = objValue
                 Return RetVal
             End Get

@@ -22,10 +22,10 @@ Partial Public Class ds740_015
                 ' Assigning to the property name inside Get sets the return value. It does not
                 ' call the setter and does not recurse.
                 E11MaggPers = Me.GetFieldLong(myValue, Me.dt740_015.E11MaggPersColumn.ColumnName, False)
-                ' The object is written back after GetFieldLong, so whatever is left in myValue
-                ' becomes the stored value. A read is therefore also an assignment to the row.
-                ' Anything that rejects or reacts to a write on this column applies to every read
-                ' as well.
+                ' The object is written back after GetFieldLong only if it no longer matches the
+                ' cell, so whatever is left in myValue then becomes the stored value. A plain read
+                ' leaves the row state alone, and nothing that rejects or reacts to a write on
+                ' this column runs for it.
                 If Not Object.Equals(Me(Me.dt740_015.E11MaggPersColumn), myValue) Then Me(Me.dt740_015.E11MaggPersColumn) = myValue
             End Get
             Set(ByVal Value As Long)
@@ -82,8 +82,8 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' This follows the same pattern for the E11 column. The getter also writes the value back,
-        ''' so reading E11 assigns to the row.
+        ''' This follows the same pattern for the E11 column. The getter writes the value back only
+        ''' when it changed, so a plain read of E11 does not assign to the row.
         ''' </summary>
         Public Property E11() As Long
             Get
@@ -107,8 +107,8 @@ Partial Public Class ds740_015
         End Property
 
         ''' <summary>
-        ''' This follows the same pattern for the E12 column. Reads and writes both end with an
-        ''' assignment to the row.
+        ''' This follows the same pattern for the E12 column. Writes end with an assignment to the
+        ''' row. Reads assign only when the helper changed the value.
         ''' </summary>
         Public Property E12() As Long
             Get

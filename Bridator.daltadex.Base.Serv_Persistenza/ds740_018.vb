@@ -641,8 +641,8 @@ Public Class ds740_018
 
         ''' <summary>
         ''' Getter pattern used by every property: the cell is read, passed to the base helper, and
-        ''' whatever objResult then holds is written back to the cell. Every read therefore also
-        ''' writes the row, and a row in Deleted state throws on first access.
+        ''' objResult is written back to the cell only if it no longer matches it. A plain read
+        ''' therefore leaves the row alone, and a row in Deleted state throws on first access.
         ''' </summary>
         Public Property FLAG() As String
             Get

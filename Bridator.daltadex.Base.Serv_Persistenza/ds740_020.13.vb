@@ -15,10 +15,10 @@ Partial Public Class ds740_020
                 ' as is. The Int16 returned for an empty cell is decided there, not here.
                 Dim objField As Object = Me(dt740_020.DatiModCU_IIColumn)
                 Dim shtValue As Int16 = Me.GetFieldShort(objField, Me.dt740_020.DatiModCU_IIColumn.ColumnName)
-                ' Writing the cell back turns every read into a write. The DataTable raises
-                ' ColumnChanging and ColumnChanged for this column even when a caller only reads
-                ' the property. Whatever objField holds after GetFieldShort is what ends up
-                ' stored.
+                ' The cell is written back only when objField no longer matches it, so a plain
+                ' read of the property leaves the row alone and raises no ColumnChanging or
+                ' ColumnChanged for this column. Whatever objField holds after GetFieldShort is
+                ' what ends up stored.
                 If Not Object.Equals(Me(dt740_020.DatiModCU_IIColumn), objField) Then Me(dt740_020.DatiModCU_IIColumn) = objField
                 Return shtValue
             End Get
@@ -51,8 +51,8 @@ Partial Public Class ds740_020
                 ' The raw cell, possibly DBNull, goes to GetFieldString as an Object, so the text
                 ' returned for an empty cell is decided by that helper.
                 Dim strValue As String = Me.GetFieldString(objField, Me.dt740_020.C7_AssConColumn.ColumnName)
-                ' This write-back raises the column-change events on a plain read, as in the other
-                ' getters.
+                ' This write-back runs only when objField differs from the cell, so a plain read
+                ' raises no column-change events, as in the other getters.
                 If Not Object.Equals(Me(dt740_020.C7_AssConColumn), objField) Then Me(dt740_020.C7_AssConColumn) = objField
                 Return strValue
             End Get
@@ -107,7 +107,7 @@ Partial Public Class ds740_020
         ''' </summary>
         Public Property C7_AltriDati() As Int16
             Get
-                ' Same read and write-back pattern as DatiModCU_II: a read also raises the
+                ' Same read and write-back pattern as DatiModCU_II: a plain read raises no
                 ' column-change events for this column.
                 Dim objField As Object = Me(dt740_020.C7_AltriDatiColumn)
                 Dim shtValue As Int16 = Me.GetFieldShort(objField, Me.dt740_020.C7_AltriDatiColumn.ColumnName)

@@ -16,9 +16,9 @@ Partial Public Class ds740_020
             Get
                 ' Every getter in this class has this shape. It reads the raw Object, lets the
                 ' helper convert it under the column name, then assigns the Object back to the
-                ' row. Because of that assignment, a read is also a column write. It raises
-                ' ColumnChanging and ColumnChanged and can fail wherever a write would, such
-                ' as on a read-only column.
+                ' row only if it no longer matches the cell. A plain read is therefore not a
+                ' column write: it raises no ColumnChanging or ColumnChanged events and does
+                ' not fail where only a write would, such as on a read-only column.
                 Dim column As DataColumn = dt740_020.C3_ReddColumn
                 Dim value As Object = Me(column)
                 Dim retVal As Int64 = Me.GetFieldlong(value, dt740_020.C3_ReddColumn.ColumnName, False)
@@ -150,8 +150,8 @@ Partial Public Class ds740_020
         End Property
 
         ''' <summary>
-        ''' Same pattern as C3_Redd, so the write-back in the getter also raises the column
-        ''' events on every read.
+        ''' Same pattern as C3_Redd, so the getter writes back and raises the column events
+        ''' only when the value no longer matches the cell, not on every read.
         ''' </summary>
         Public Property C3_AddReg() As Int64
             Get

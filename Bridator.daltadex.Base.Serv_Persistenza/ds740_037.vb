@@ -395,8 +395,8 @@ End Function
 	Public Property FLAG() As String
 		Get
           ' Every property follows the same pattern: read the raw value, convert it through the
-          ' base helper, then assign the value back to the column. A read therefore goes through
-          ' the same column-change path as a write.
+          ' base helper, then assign the value back only if it differs from the column. A plain
+          ' read therefore leaves the row alone and raises no column-change events.
           Dim fieldIndex As DataColumn = Me.dt740_037.FLAGColumn
           Dim objValue as Object = MyBase.Item(fieldIndex)
           Dim result as String =  MyBase.GetFieldString(objValue, Me.dt740_037.FLAGColumn.ColumnName)

@@ -409,9 +409,9 @@ Public Class ds740_039
 #Region " Proprieta' della riga con colonna corrispondente "
         Public Property FLAG() As System.String
             Get
-                ' After reading, obj is assigned back to the column, so every getter here is also
-                ' a column assignment, with its events and constraints. The setters follow the
-                ' same read, change, write-back sequence.
+                ' After reading, obj is assigned back to the column only if it no longer matches
+                ' the cell, so a plain read is not a column assignment and raises no events. The
+                ' setters follow the same read, change, write-back sequence, but always write.
                 Dim obj As Object = Me.Item(dt740_039.FLAGColumn)
                 Dim result As System.String = MyBase.GetFieldString(obj, dt740_039.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me.Item(dt740_039.FLAGColumn), obj) Then Me.Item(dt740_039.FLAGColumn) = obj

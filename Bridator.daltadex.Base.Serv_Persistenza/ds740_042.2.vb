@@ -2186,11 +2186,11 @@ Partial Public Class ds740_042
                 ' it, is what the next line stores in the cell. Any handling of DBNull or Nothing
                 ' comes from the base helper; this property adds none.
                 Dim sValue As String = MyBase.GetFieldString(otemp, Me.dt740_042.FLAGColumn.ColumnName)
-                ' The cell is assigned back after every read, through the row's indexer setter
-                ' like any edit. That raises the table's ColumnChanging and ColumnChanged events
-                ' on each read of FLAG, so a ColumnChanged handler that reads FLAG re-enters
-                ' itself on every read. On a row that belongs to a table, the assignment also
-                ' fails if FLAG's column is ReadOnly.
+                ' The cell is assigned back only when otemp no longer matches it. A plain read of
+                ' FLAG therefore skips the row's indexer setter and raises no ColumnChanging or
+                ' ColumnChanged events, so a ColumnChanged handler that reads FLAG does not
+                ' re-enter itself. When the assignment does run on a row that belongs to a table,
+                ' it fails if FLAG's column is ReadOnly.
                 If Not Object.Equals(Me(Col), otemp) Then Me(Col) = otemp
                 Return sValue
             End Get

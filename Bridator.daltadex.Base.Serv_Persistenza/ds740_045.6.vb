@@ -20,11 +20,11 @@ Partial Public Class ds740_045
             Get
                 Dim objField As Object = Me(Me.dt740_045.N2_UtiCreLimColumn)
                 Dim lngValue As Long = Me.GetFieldlong(objField, Me.dt740_045.N2_UtiCreLimColumn.ColumnName, bolNegative)
-                ' Even a getter assigns the cell again. Assigning a DataRow cell raises the
-                ' table's ColumnChanging and ColumnChanged events, so every read of any property
-                ' here fires those events too. A handler on those events that reads a property of
-                ' this row would start another assignment and so another event, calling itself
-                ' without end.
+                ' A getter assigns the cell again only when the value no longer matches it.
+                ' Assigning a DataRow cell raises the table's ColumnChanging and ColumnChanged
+                ' events, but a plain read leaves the cell alone and fires none of them, so a
+                ' handler on those events that reads a property of this row starts no further
+                ' assignment unless the helper changes the value.
                 If Not Object.Equals(Me(Me.dt740_045.N2_UtiCreLimColumn), objField) Then Me(Me.dt740_045.N2_UtiCreLimColumn) = objField
                 Return lngValue
             End Get
@@ -48,8 +48,8 @@ Partial Public Class ds740_045
                 ' assignment on the next line is the step in this accessor that stores objField in
                 ' the row. The setter does no range or sign check of its own.
                 Me.SetField(objField, Value, Me.dt740_045.N2_EccImpColumn.ColumnName)
-                ' The setter also ends by assigning the cell, so the same column events fire on
-                ' writes as on reads.
+                ' The setter always ends by assigning the cell, so the column events fire on every
+                ' write, unlike a plain read.
                 Me(Me.dt740_045.N2_EccImpColumn) = objField
 			End Set 
 		End Property

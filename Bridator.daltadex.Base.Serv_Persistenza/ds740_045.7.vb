@@ -20,10 +20,10 @@ Partial Public Class ds740_045
                 Dim ColVal As Object = Me(Me.dt740_045.N3_DatNasColumn)
                 Dim fieldVal As String = Me.GetFieldString(ColVal, Me.dt740_045.N3_DatNasColumn.ColumnName)
                 ' The getter writes ColVal back into the column after GetFieldString has seen it,
-                ' so every read is also an assignment through the DataRow indexer. That assignment
-                ' raises ColumnChanging and ColumnChanged, so handlers of those events see reads
-                ' as well as writes. A handler that reads one of these properties re-enters
-                ' itself. Every getter below follows the same read, convert, write-back order.
+                ' but only when ColVal no longer matches the cell. A plain read therefore leaves
+                ' the row state alone and raises no ColumnChanging or ColumnChanged, so handlers
+                ' of those events see writes, not reads. Every getter below follows the same
+                ' read, convert, conditional write-back order.
                 If Not Object.Equals(Me(Me.dt740_045.N3_DatNasColumn), ColVal) Then Me(Me.dt740_045.N3_DatNasColumn) = ColVal
                 Return fieldVal
             End Get
@@ -240,8 +240,8 @@ Partial Public Class ds740_045
         End Property
         ''' <summary>
         ''' Same read as the parameterless N3_Quota, but the caller chooses the flag that the plain
-        ''' getter fixes at False. It still writes ColVal back, so it is not a side-effect-free read
-        ''' either. It has no setter; assignments go through the parameterless property.
+        ''' getter fixes at False. It writes ColVal back only when it differs from the cell, as the
+        ''' plain getter does. It has no setter; assignments go through the parameterless property.
         ''' </summary>
         Public ReadOnly Property N3_Quota(ByVal bolNegative As Boolean) As Decimal
             Get

@@ -21,11 +21,11 @@ Partial Public Class ds740_072
                 ' return the same number for the same cell.
                 Dim lng As Long = MyBase.GetFieldlong(objV, Me.dt740_072.VarAumVal41Column.ColumnName, False)
 
-                ' The getter writes objV back into the cell, so every read is also a write
-                ' through the DataRow indexer. ColumnChanging and ColumnChanged fire on each
-                ' get, and if the column is read-only this getter throws. The cell keeps
-                ' whatever objV holds after the helper call. Every getter and setter below
-                ' ends with the same write-back, so these rules apply to all of them.
+                ' The getter writes objV back into the cell only when it no longer matches the
+                ' cell, so a plain read is not a write: no ColumnChanging or ColumnChanged event
+                ' fires, and a read-only column does not make the get throw. If the helper did
+                ' change objV, the cell takes the new value. Every getter below ends with the
+                ' same conditional write-back, so these rules apply to all of them.
                 If Not Object.Equals(Me(Me.dt740_072.VarAumVal41Column), objV) Then Me(Me.dt740_072.VarAumVal41Column) = objV
                 Return lng
             End Get
@@ -74,8 +74,8 @@ Partial Public Class ds740_072
 
                 Dim _string As String = MyBase.GetFieldString(objV, Me.dt740_072.VarAumCod43Column.ColumnName)
 
-                ' Reading a code also writes it back, so the event and read-only rules of the
-                ' value getters apply to code columns as well.
+                ' Reading a code writes it back only when it changed, so the event and
+                ' read-only rules of the value getters apply to code columns as well.
                 If Not Object.Equals(Me(Me.dt740_072.VarAumCod43Column), objV) Then Me(Me.dt740_072.VarAumCod43Column) = objV
                 Return _string
             End Get

@@ -21,9 +21,9 @@ Partial Public Class ds740_072
                 ' RejectChanges.
                 Dim val As Object = Me(col)
                 Dim ret As Long = GetFieldlong(val, dt740_072.ConiugalePFIresColumn.ColumnName, False)
-                ' A getter also writes to the row. Assigning through the DataRow indexer raises
-                ' the ColumnChanging and ColumnChanged events and throws on a read-only column, so
-                ' even a plain read behaves like an assignment. The cell receives val as it stands
+                ' A getter writes to the row only when val no longer matches the cell, so a plain
+                ' read raises no ColumnChanging or ColumnChanged events and cannot throw on a
+                ' read-only column. When it writes, the cell receives val as it stands
                 ' after GetFieldlong returns, not ret, so the stored object and the returned
                 ' number are kept separately.
                 If Not Object.Equals(Me(col), val) Then Me(col) = val
@@ -52,9 +52,9 @@ Partial Public Class ds740_072
             Get
                 Dim col As DataColumn = dt740_072.ConiugalePFIresColumn
                 Dim val As Object = Me(col)
-                ' Only the flag differs from the plain getter. The same write-back follows, so
-                ' this read-only overload still assigns to the row and raises the column-change
-                ' events.
+                ' Only the flag differs from the plain getter. The same conditional write-back
+                ' follows, so a plain read through this overload leaves the row alone and raises
+                ' no column-change events.
                 Dim ret As Long = GetFieldlong(val, dt740_072.ConiugalePFIresColumn.ColumnName, bolNegative)
                 If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
@@ -531,8 +531,8 @@ Partial Public Class ds740_072
             Get
                 Dim col As DataColumn = dt740_072.NumModUtiliEstColumn
                 Dim val As Object = Me(col)
-                ' As with the Long getters, the cell is rewritten with val after the read, not
-                ' with ret.
+                ' As with the Long getters, the cell is rewritten with val, not with ret, and
+                ' only when val differs from it.
                 Dim ret As Short = GetFieldShort(val, dt740_072.NumModUtiliEstColumn.ColumnName)
                 If Not Object.Equals(Me(col), val) Then Me(col) = val
                 Return ret
@@ -630,7 +630,7 @@ Partial Public Class ds740_072
 
         ''' <summary>
         ''' Same shape as NumModUtiliEst: Short storage, no signed read form, and the getter writes
-        ''' the cell back.
+        ''' the cell back only when the value changed.
         ''' </summary>
         Public Property NumModAccCeduto() As Short
             Get

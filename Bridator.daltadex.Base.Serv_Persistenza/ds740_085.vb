@@ -550,10 +550,10 @@ Public Class ds740_085
 
         Public Property FLAG() As String
             Get
-                ' The getter is not a pure read. It assigns the cell back after GetFieldString, so
-                ' every read raises the table's ColumnChanging and ColumnChanged events and passes
-                ' through the same column checks as a write. Every property in this row class has
-                ' the same read-then-write shape.
+                ' The getter assigns the cell back after GetFieldString only when the value no longer
+                ' matches it, so a plain read raises no ColumnChanging or ColumnChanged events and
+                ' leaves the row state alone. Every property in this row class has the same
+                ' read-then-write-if-changed shape.
                 Dim objValue As Object = Me(dt740_085.FLAGColumn)
                 FLAG = MyBase.GetFieldString(objValue, dt740_085.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me(dt740_085.FLAGColumn), objValue) Then Me(dt740_085.FLAGColumn) = objValue

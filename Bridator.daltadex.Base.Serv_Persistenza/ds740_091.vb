@@ -568,10 +568,10 @@ Imports System.Xml
 
         Public Property FLAG() As String
             Get
-                ' Each getter writes the value back into the column after the helper runs, so
-                ' a read is also an assignment. It raises ColumnChanging and ColumnChanged
-                ' like any write, which matters for code that reads these properties inside
-                ' those handlers.
+                ' Each getter writes the value back into the column after the helper runs, but
+                ' only when it differs from the cell. A plain read raises no ColumnChanging or
+                ' ColumnChanged, so code that reads these properties inside those handlers
+                ' does not trigger them again.
                 Dim variable As Object = Me(dt740_091.FLAGColumn)
                 Dim result As String = Me.GetFieldString(variable, dt740_091.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me(dt740_091.FLAGColumn), variable) Then Me(dt740_091.FLAGColumn) = variable

@@ -736,10 +736,11 @@ Imports Bridator.Framework.Base.Serv_DefBase
                 Dim col As DataColumn = dt740_092.FLAGColumn
                 Dim currObj As Object = Me(col)
                 Dim retVar As String = GetFieldString(currObj, dt740_092.FLAGColumn.ColumnName)
-                ' The value is written back to the column after GetFieldString, so any change the
-                ' helper makes to currObj ends up in the row. Because this is an indexer write,
-                ' ColumnChanging and ColumnChanged fire even on a plain read. Reading Me(col)
-                ' fails on a row in Deleted state, so none of these getters work on deleted rows.
+                ' The value is written back to the column after GetFieldString only if it no
+                ' longer matches the cell, so any change the helper makes to currObj ends up in
+                ' the row, while a plain read writes nothing and raises no ColumnChanging or
+                ' ColumnChanged. Reading Me(col) fails on a row in Deleted state, so none of these
+                ' getters work on deleted rows.
                 ' Every accessor below follows the same read, convert and write-back steps.
                 If Not Object.Equals(Me(col), currObj) Then Me(col) = currObj
                 Return (retVar)

@@ -18,10 +18,10 @@ Partial Public Class ds740_103
                 ' helper unchanged, and turning it into a Long is left to GetFieldlong.
                 Dim obj As Object = Me.Item(dt740_103.FC5Column)
                 FC5 = GetFieldlong(obj, dt740_103.FC5Column.ColumnName, bolNegative)
-                ' Every getter ends by storing obj back into the same column, and whatever the
-                ' helper left in obj is what the row keeps. A read is therefore also a write
-                ' through the DataRow indexer. It raises the table's ColumnChanging and
-                ' ColumnChanged events and is rejected like any other write on a read-only column.
+                ' Every getter ends by storing obj back into the same column when it no longer
+                ' matches the cell, and whatever the helper left in obj is what the row keeps. A
+                ' plain read is therefore no write through the DataRow indexer: it raises no
+                ' ColumnChanging or ColumnChanged events and is not rejected on a read-only column.
                 ' Keep this line after the helper call: storing before it would drop any change
                 ' the helper made to obj.
                 If Not Object.Equals(Me.Item(dt740_103.FC5Column), obj) Then Me.Item(dt740_103.FC5Column) = obj
@@ -555,8 +555,8 @@ Partial Public Class ds740_103
         End Property
 
         ''' <summary>
-        ''' Like every signed overload, this reads the cell and then stores obj back. Calling it has
-        ''' the same event and read-only side effects as the plain getter.
+        ''' Like every signed overload, this reads the cell and stores obj back only if it changed.
+        ''' As with the plain getter, a plain read raises no events and has no read-only failure.
         ''' </summary>
         Public ReadOnly Property FC16c2(ByVal bolNegative As Boolean) As Long
             Get

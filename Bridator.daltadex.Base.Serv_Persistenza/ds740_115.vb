@@ -531,9 +531,9 @@ Public Class ds740_115
       Get
         Dim col As DataColumn = dt740_115.FLAGColumn          
         Dim val As Object = Me(col)
-        ' After GetFieldString the value is written back to the column, so reading any property
-        ' also assigns it. This raises the column change events and can move an Unchanged row to
-        ' Modified. The same pattern repeats in every getter below.
+        ' After GetFieldString the value is written back to the column only if it no longer
+        ' matches the cell. A plain read therefore raises no column change events and leaves an
+        ' Unchanged row Unchanged. The same pattern repeats in every getter below.
         Dim res As String = MyBase.GetFieldString(val, dt740_115.FLAGColumn.ColumnName)
         If Not Object.Equals(Me(col), val) Then Me(col) = val
         Return res

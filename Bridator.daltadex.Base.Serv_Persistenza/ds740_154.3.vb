@@ -20,7 +20,7 @@ Partial Public Class ds740_154
                 Dim f = Me.dt740_154.A_Calc_10Column
                 Dim item = Me(f)
                 ' Assigning to the property name sets the return value without leaving the getter,
-                ' so the write-back below still runs before the value is returned.
+                ' so the conditional write-back below still runs before the value is returned.
                 A_Calc_10 = GetFieldShort(item, Me.dt740_154.A_Calc_10Column.ColumnName)
 
                 If Not Object.Equals(Me(f), item) Then Me(f) = item

@@ -20,9 +20,9 @@ Partial Public Class ds740_154
         ' bolNegative goes straight to GetFieldDec. The column name goes with it, so that method
         ' knows which field it is handling.
         Dim Value = MyBase.GetFieldDec(obj, dt740_154.C_Cos11_10Column.ColumnName, bolNegative)
-        ' Reading also writes. obj goes back into the row after GetFieldDec, so a get raises the
-        ' table's ColumnChanging and ColumnChanged events and passes the same checks as any
-        ' assignment to Item. Removing this line would drop whatever GetFieldDec leaves in obj.
+        ' Reading writes only on a change. obj goes back into the row after GetFieldDec only if it
+        ' no longer matches the cell, so a plain get raises no ColumnChanging or ColumnChanged
+        ' events. Removing this line would drop whatever change GetFieldDec leaves in obj.
         ' Every getter below repeats this step.
         If Not Object.Equals(Me.Item(dt740_154.C_Cos11_10Column), obj) Then Me.Item(dt740_154.C_Cos11_10Column) = obj
         Return Value

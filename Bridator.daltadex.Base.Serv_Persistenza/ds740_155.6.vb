@@ -19,9 +19,9 @@ Partial Public Class ds740_155
                 ' getter and setter here, since each one reads the cell first.
                 Dim objValue As Object = Me(strColName)
                 Dim dblValue As Decimal = GetFieldDec(objValue, dt740_155.B_11_11Column.ColumnName, False)
-                ' Every getter in this class assigns the cell back to the row after reading it. A
-                ' read therefore goes through the DataRow indexer setter and raises the table's
-                ' ColumnChanging and ColumnChanged events just as an assignment would.
+                ' Every getter in this class assigns the cell back only when objValue no longer
+                ' matches it. A plain read therefore skips the DataRow indexer setter and raises
+                ' none of the table's ColumnChanging and ColumnChanged events.
                 If Not Object.Equals(Me(strColName), objValue) Then Me(strColName) = objValue
                 Return dblValue
             End Get

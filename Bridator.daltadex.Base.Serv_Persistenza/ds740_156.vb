@@ -1172,10 +1172,10 @@ Public Class ds740_156
 
         ''' <summary>
         ''' All text properties follow this pattern. The getter reads the cell, passes it to
-        ''' GetFieldString, writes Tmp_Ris back to the cell and returns the helper's string. The
-        ''' setter reads the cell, lets SetField work on it with the new value and writes the result
-        ''' back. Since even the getter ends with an assignment, a read is not side-effect free, and
-        ''' it fails on a Deleted row or when the cached column is Nothing.
+        ''' GetFieldString, writes Tmp_Ris back only if it no longer matches the cell and returns the
+        ''' helper's string. The setter reads the cell, lets SetField work on it with the new value
+        ''' and writes the result back. A plain read therefore leaves the row unchanged, but it still
+        ''' fails on a Deleted row or when the cached column is Nothing.
         ''' </summary>
         Public Property FLAG() As String
             Get
@@ -1188,8 +1188,8 @@ Public Class ds740_156
                 Tmp_Ris = Me.Item(Tmp_dc)
                 ' The column name is passed along so the helper can refer to the field by name.
                 Tmp_str = MyBase.GetFieldString(Of Object)(Tmp_Ris, dt740_156.FLAGColumn.ColumnName)
-                ' Write-back of Tmp_Ris after the helper. Whatever Tmp_Ris holds at this point
-                ' becomes the cell's value and passes the column's MaxLength check.
+                ' Write-back of Tmp_Ris after the helper, only when it differs from the cell. A
+                ' changed Tmp_Ris becomes the cell's value and passes the column's MaxLength check.
                 If Not Object.Equals(Me.Item(Tmp_dc), Tmp_Ris) Then Me.Item(Tmp_dc) = Tmp_Ris
                 Return Tmp_str
             End Get
@@ -2603,8 +2603,8 @@ Public Class ds740_156
         End Property
 
         ''' <summary>
-        ''' Last annotation property. It has the same 60-character limit and the same write-back on
-        ''' read as Annota1.
+        ''' Last annotation property. It has the same 60-character limit and the same conditional
+        ''' write-back on read as Annota1.
         ''' </summary>
         Public Property Annota60() As String
             Get

@@ -315,8 +315,8 @@ Public Class ds740_184
         Get
             Dim objval As Object = Me(dt740_184.FLAGColumn)
             Dim result As String = GetFieldString(objval, dt740_184.FLAGColumn.ColumnName)
-            ' Whatever objval holds after the call is written back into the column, even on a
-            ' read.
+            ' Whatever objval holds after the call is written back into the column, but only
+            ' when it differs from the cell, so a plain read leaves the row alone.
             If Not Object.Equals(Me(dt740_184.FLAGColumn), objval) Then Me(dt740_184.FLAGColumn) = objval
             Return result
         End Get

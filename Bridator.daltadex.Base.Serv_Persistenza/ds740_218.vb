@@ -729,9 +729,9 @@ Public Class ds740_218
 
         ''' <summary>
         ''' Getter pattern shared by every property: read the raw column value, let GetFieldString
-        ''' derive the return value from it, then store objFld back into the column. The write-back
-        ''' runs on every read, so each read is also a column assignment that raises the row's
-        ''' column change events.
+        ''' derive the return value from it, then store objFld back into the column only if it no
+        ''' longer matches the cell. A plain read is therefore not a column assignment and raises
+        ''' none of the row's column change events.
         ''' </summary>
         Public Property FLAG() As String
             Get

@@ -15,7 +15,7 @@ Partial Public Class ds740_221
         ''' <summary>
         ''' All plain accessors in this row have the same shape. The getter hands the raw cell to a
         ''' base-class converter, and the setter hands the raw cell and the new value to SetField.
-        ''' In both cases the cell is assigned afterwards.
+        ''' The setter then always assigns the cell; the getter does so only if the value changed.
         ''' </summary>
         Public Property LD641_CodFis() As String
             Get
@@ -24,9 +24,9 @@ Partial Public Class ds740_221
                 ' GetFieldString as it is. How DBNull becomes a string is left to the base class.
                 Dim value As Object = Me(oCol)
                 Dim str As String = MyBase.GetFieldString(value, dt740_221.LD641_CodFisColumn.ColumnName)
-                ' Even a read assigns the cell back. Reading a property therefore raises the
-                ' table's ColumnChanging and ColumnChanged events just as a write does. Whatever
-                ' value holds after GetFieldString is what stays stored.
+                ' A read assigns the cell back only when value no longer matches it. A plain read
+                ' therefore raises none of the table's ColumnChanging and ColumnChanged events.
+                ' Whatever value holds after GetFieldString is what stays stored.
                 If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return str
             End Get
@@ -222,8 +222,8 @@ Partial Public Class ds740_221
                 Dim oCol as DataColumn = dt740_221.F_DetrazCalc1Column
                 Dim value As Object = Me(oCol)
                 Dim decVal As Decimal = MyBase.GetFieldDec(value, dt740_221.F_DetrazCalc1Column.ColumnName, bolNegative)
-                ' This overload also writes the cell back, so it raises the same column events as
-                ' the plain getter.
+                ' This overload also writes the cell back only when it changed, so like the plain
+                ' getter it raises no column events on a plain read.
                 If Not Object.Equals(Me(oCol), value) Then Me(oCol) = value
                 Return decVal
             End Get
@@ -359,7 +359,7 @@ Partial Public Class ds740_221
         
         ''' <summary>
         ''' Read-only overload that forwards bolNegative to GetFieldDec. It writes the cell back
-        ''' like every other getter.
+        ''' only when the value changed, like every other getter.
         ''' </summary>
         Public ReadOnly Property F_DetrazCalc2(bolNegative as Boolean) As Decimal
             Get
@@ -500,7 +500,7 @@ Partial Public Class ds740_221
         
         ''' <summary>
         ''' Read-only overload forwarding bolNegative to GetFieldDec. Like the plain getter, it also
-        ''' assigns the cell back.
+        ''' assigns the cell back only when the value changed.
         ''' </summary>
         Public ReadOnly Property F_DetrazCalc3(bolNegative as Boolean) As Decimal
             Get
@@ -641,7 +641,7 @@ Partial Public Class ds740_221
         
         ''' <summary>
         ''' Read-only overload forwarding bolNegative to GetFieldDec. Like the plain getter, it also
-        ''' assigns the cell back.
+        ''' assigns the cell back only when the value changed.
         ''' </summary>
         Public ReadOnly Property F_DetrazCalc4(bolNegative as Boolean) As Decimal
             Get

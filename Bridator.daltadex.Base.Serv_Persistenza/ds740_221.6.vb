@@ -20,11 +20,11 @@ Partial Public Class ds740_221
                 ' even this getter fails after Delete.
                 Dim objTemp As Object = Me(colLookup)
                 LD128_RichMinAcc = Me.GetFieldString(objTemp, Me.dt740_221.LD128_RichMinAccColumn.ColumnName)
-                ' The getter writes the value back into the row after reading it. The column ends
-                ' up holding whatever objTemp holds once GetFieldString returns. Because the write
-                ' goes through the DataRow indexer, ColumnChanging and ColumnChanged fire on a
-                ' plain read. Keep this line after the call; moving it earlier would store objTemp
-                ' as it was before the call.
+                ' The getter writes the value back into the row only when objTemp no longer matches
+                ' the cell. The column ends up holding whatever objTemp holds once GetFieldString
+                ' returns, and a plain read raises no ColumnChanging or ColumnChanged events. Keep
+                ' this line after the call; moving it earlier would store objTemp as it was before
+                ' the call.
                 If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
             Set
@@ -73,8 +73,8 @@ Partial Public Class ds740_221
                 Dim colLookup As Global.System.Data.DataColumn : colLookup = Me.dt740_221.LD131_AccSospColumn
                 Dim objTemp As Object = Me(colLookup)
                 LD131_AccSosp = MyBase.GetFieldDec(objTemp, Me.dt740_221.LD131_AccSospColumn.ColumnName, bolNegative)
-                ' Like the plain getter, this read-only overload writes objTemp back into the row,
-                ' so a read through it also raises column change events.
+                ' Like the plain getter, this read-only overload writes objTemp back into the row
+                ' only when it changed, so a plain read through it raises no column change events.
                 If Not Object.Equals(Me(colLookup), objTemp) Then Me(colLookup) = objTemp
             End Get
         End Property
@@ -300,7 +300,7 @@ Partial Public Class ds740_221
         
         ''' <summary>
         ''' This follows the same pattern as the other amount fields. Reads fire column change
-        ''' events through the write-back.
+        ''' events only when the write-back actually changes the cell.
         ''' </summary>
         Public Property LD161_AssSaldoIrpef() As Decimal
             Get

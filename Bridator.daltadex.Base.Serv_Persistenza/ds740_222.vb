@@ -1254,8 +1254,8 @@ Public Class ds740_222
                 Dim dc As System.Data.DataColumn = dt740_222.FLAGColumn
                 Dim obj As Object = MyBase.Item(dc)
                 Dim ris As String = GetFieldString(obj, dt740_222.FLAGColumn.ColumnName)
-                ' Every getter writes obj back into the column after reading it, so a read is also
-                ' a column write. It raises the table's column-changing and column-changed events.
+                ' Every getter writes obj back into the column only when it differs from the cell,
+                ' so a plain read is not a column write and raises no column-change events.
                 ' The value stored is obj as it stands after GetFieldString returns.
                 If Not Object.Equals(MyBase.Item(dc), obj) Then MyBase.Item(dc) = obj
                 Return ris

@@ -652,10 +652,10 @@ Public Class ds740_229
 
         ''' <summary>
         ''' Every typed getter below follows this pattern. It reads the raw cell into val, passes
-        ''' val to the framework helper, and then assigns val back to the cell. Whatever val holds
-        ''' after the helper call is what gets stored. The write-back is an ordinary DataRow
-        ''' assignment, so a read raises ColumnChanging and ColumnChanged, can mark an unchanged row
-        ''' as modified, and is subject to the same MaxLength checks as a set.
+        ''' val to the framework helper, and then assigns val back to the cell only if it no longer
+        ''' matches the cell. A plain read therefore writes nothing: it raises no ColumnChanging or
+        ''' ColumnChanged and leaves the row state alone. When the helper did change val, the
+        ''' write-back is an ordinary DataRow assignment, subject to the same checks as a set.
         ''' </summary>
         Public Property FLAG() As String
             Get

@@ -9,8 +9,9 @@ Partial Public Class ds740_236
 
         ''' <summary>
         ''' Every property follows one pattern: get the column from the table, read the cell, pass
-        ''' the stored object through a typed helper, then store the object back. Short fields like
-        ''' this one go through GetFieldShort, which takes no bolNegative flag.
+        ''' the stored object through a typed helper, then store the object back (a getter only when
+        ''' it changed). Short fields like this one go through GetFieldShort, which takes no
+        ''' bolNegative flag.
         ''' </summary>
         Public Property N2_EseImu() As Short
             Get
@@ -20,10 +21,10 @@ Partial Public Class ds740_236
                 ' into.
                 Dim plngObjValue As Object = Me.Item(pcol)
                 Dim plngRet As Short = Me.GetFieldShort(plngObjValue, pcol.ColumnName)
-                ' Even the getter assigns to the row. The assignment goes through the DataRow
-                ' indexer, so every read raises the table's ColumnChanging and ColumnChanged
-                ' events. It is also subject to the same ReadOnly and constraint checks as any
-                ' write. This line is what stores any change the helper makes to the passed
+                ' The getter assigns to the row only when the object no longer matches the cell.
+                ' A plain read therefore skips the DataRow indexer, raises none of the table's
+                ' ColumnChanging and ColumnChanged events and meets no ReadOnly or constraint
+                ' check. This line is what stores any change the helper makes to the passed
                 ' object.
                 If Not Object.Equals(Me.Item(pcol), plngObjValue) Then Me.Item(pcol) = plngObjValue
                 Return plngRet

@@ -18,10 +18,10 @@ Partial Public Class _740_236Row
                 ' for an unset column. What a caller gets back for an empty cell is decided by
                 ' that helper, not by this property.
                 Dim result As String = MyBase.GetFieldString(value, dt740_236.N3_No30GGColumn.ColumnName)
-                ' Reading changes the row: once GetFieldString has seen the cell, the getter
-                ' assigns the same object back through the row indexer, just as a set would. All
-                ' getters here do this, so a change to the write-back should be made in every
-                ' getter alike, or reads will affect the row unevenly.
+                ' Once GetFieldString has seen the cell, the getter assigns the object back
+                ' through the row indexer, just as a set would, but only if it no longer matches
+                ' the cell. All getters here do this, so a change to the write-back should be made
+                ' in every getter alike, or reads will affect the row unevenly.
                 If Not Object.Equals(Me(dt740_236.N3_No30GGColumn), value) Then Me(dt740_236.N3_No30GGColumn) = value
                 Return result
             End Get

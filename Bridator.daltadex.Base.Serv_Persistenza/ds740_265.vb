@@ -447,8 +447,8 @@ Public Class ds740_265
 
         Public Property FLAG() As String
             Get
-                ' Every getter writes obj back to the column after the conversion call, so a read
-                ' is also an assignment to the row.
+                ' Every getter writes obj back to the column after the conversion call only when
+                ' it differs from the cell, so a plain read is not an assignment to the row.
                 Dim objfld As DataColumn = Me.dt740_265.FLAGColumn
                 Dim obj as object = Me(objfld)
                 dim objVal As String = Me.GetFieldString(obj,dt740_265.FLAGColumn.ColumnName)

@@ -695,8 +695,8 @@ Public Class ds740_266
 
     Public Property FLAG() As String
       Get
-        ' Reading a property also writes obj back to the column after GetFieldString. A plain get
-        ' therefore raises the row's ColumnChanging and ColumnChanged events like any assignment.
+        ' Reading a property writes obj back to the column after GetFieldString only if it no
+        ' longer matches the cell. A plain get therefore raises no ColumnChanging or ColumnChanged.
         ' On a deleted row the first read throws DeletedRowInaccessibleException. Every property
         ' of this class follows the same pattern.
         Dim obj As Object = Me(dt740_266.FLAGColumn)

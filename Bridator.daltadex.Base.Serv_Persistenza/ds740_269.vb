@@ -546,9 +546,9 @@ Public Class ds740_269
             Get
                 ' Every accessor in this row class follows the same steps. It reads the cell into
                 ' objLocal, lets the base helper work on it, then assigns objLocal back to the
-                ' cell. A getter therefore also writes the row, and ColumnChanging and
-                ' ColumnChanged fire on every read, so keep the write-back in step with the read
-                ' if the pattern changes.
+                ' cell. A getter does so only when objLocal no longer matches the cell, so a plain
+                ' read leaves the row alone and raises no ColumnChanging or ColumnChanged
+                ' events.
                 Dim objLocal As Object = Me(dt740_269.FLAGColumn)
                 Dim outval As String = MyBase.GetFieldString(Of Object)(objLocal, dt740_269.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me(dt740_269.FLAGColumn), objLocal) Then Me(dt740_269.FLAGColumn) = objLocal

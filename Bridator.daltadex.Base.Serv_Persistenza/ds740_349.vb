@@ -470,8 +470,8 @@ Public Class ds740_349
                 Dim objVal As Object
                 Dim colValue As DataColumn = dt740_349.FLAGColumn
                 objVal = Me(colValue)
-                ' Every getter in this class writes the cell back after reading it. Reading a
-                ' property is therefore an assignment that raises column-change events.
+                ' Every getter here writes the value back only when it no longer matches the cell.
+                ' A plain read is therefore not an assignment and raises no column-change events.
                 FLAG = GetFieldString(objVal, dt740_349.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me(colValue), objVal) Then Me(colValue) = objVal
             End Get

@@ -407,9 +407,9 @@
           Dim column As DataColumn = Me.dt740_361.FLAGColumn, _
           objCampo As Object = MyBase.Item(column), _
           retVal As String = GetFieldString(objCampo, Me.dt740_361.FLAGColumn.ColumnName)
-          ' The getter assigns the value back into the row, so even a read goes through the row's
-          ' assignment path and raises ColumnChanging and ColumnChanged. Every getter below does
-          ' the same.
+          ' The getter assigns the value back into the row only when it differs from the cell, so
+          ' a plain read skips the row's assignment path and raises no ColumnChanging or
+          ' ColumnChanged. Every getter below does the same.
           If Not Object.Equals(MyBase.Item(column), objCampo) Then MyBase.Item(column) = objCampo
           Return retVal
         End Get

@@ -741,10 +741,10 @@ Public Class ds740_368
 
         Public Property FLAG() As String
             Get
-                ' A read is also a write, because obj is assigned back to the column after
-                ' GetFieldString has seen it. A get therefore raises the row's column-change
-                ' events just as a set does. On a row marked Deleted, the read itself already
-                ' throws DeletedRowInaccessibleException.
+                ' A read writes only on a change: obj is assigned back to the column after
+                ' GetFieldString has seen it, and only if it no longer matches the cell. A plain
+                ' get therefore raises none of the row's column-change events. On a row marked
+                ' Deleted, the read itself already throws DeletedRowInaccessibleException.
                 Dim obj As Object = Me(Me.dt740_368.FLAGColumn)
                 Dim str As String = Me.GetFieldString(obj, Me.dt740_368.FLAGColumn.ColumnName)
                 If Not Object.Equals(Me(Me.dt740_368.FLAGColumn), obj) Then Me(Me.dt740_368.FLAGColumn) = obj

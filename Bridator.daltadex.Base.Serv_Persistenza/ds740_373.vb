@@ -384,8 +384,8 @@ Imports System.Xml
          Dim col As DataColumn = dt740_373.FLAGColumn
          Dim objval As Object = Me.Item(col)
          Dim val As String = GetFieldString(objval, dt740_373.FLAGColumn.ColumnName)
-         ' The getter writes objval back to the row, so reading a field also goes through the
-         ' row's write path.
+         ' The getter writes objval back to the row only when it no longer matches the cell,
+         ' so a plain read of a field does not go through the row's write path.
          If Not Object.Equals(Me.Item(col), objval) Then Me.Item(col) = objval
          Return val
        End Get

@@ -1219,11 +1219,11 @@ Partial Public Class ds740_450
                 ' produces the String returned to the caller.
                 Dim tValue As system.Object = Me(colIndex)
                 Dim nReturn As String = GetFieldString(tValue, dt740_450.FLAGColumn.ColumnName)
-                ' Writing tValue back means every read is also an assignment to the column. It
-                ' raises the same column events and goes through the same checks as a set, so
-                ' reading a property cannot be treated as free of side effects on the row.
+                ' tValue is written back only when it no longer matches the column, so a plain
+                ' read is not an assignment: it raises no column events and leaves the row as it
+                ' was. Only a value changed by the helper is stored, with the same checks as a set.
                 ' Every field property below follows this same pattern of read, convert
-                ' through a base helper, then write back.
+                ' through a base helper, then write back if changed.
                 If Not Object.Equals(Me(colIndex), tValue) Then Me(colIndex) = tValue
                 Return nReturn
             End Get

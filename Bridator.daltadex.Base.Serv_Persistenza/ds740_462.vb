@@ -472,9 +472,9 @@ Public Class ds740_462
         Public Property FLAG() As String
             Get
                 Dim col As DataColumn = Me.dt740_462.FLAGColumn
-                ' Every getter writes the cell back after reading it, so a read is also an
-                ' assignment to the row and raises ColumnChanging and ColumnChanged. Whatever
-                ' GetFieldString leaves in _value is what gets stored. The same pattern holds in
+                ' Every getter writes the cell back only when _value no longer matches it, so a
+                ' plain read leaves the row alone and raises no ColumnChanging or ColumnChanged.
+                ' When it differs, what GetFieldString left in _value is stored. The same holds in
                 ' every getter below.
                 Dim _value As Object = Me(col)
                 Dim propval As String = Me.GetFieldString(_value, Me.dt740_462.FLAGColumn.ColumnName)

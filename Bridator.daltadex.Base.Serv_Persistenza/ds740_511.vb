@@ -439,9 +439,9 @@ Public Class ds740_511
                 Dim cm740_511FLAG As System.Data.DataColumn = Me.dt740_511.FLAGColumn
                 objtmp = Me(cm740_511FLAG)
                 Dim retvalue As System.String = MyBase.GetFieldString(objtmp, Me.dt740_511.FLAGColumn.ColumnName)
-                ' Reading writes the cell back through the row indexer, so a get raises the
-                ' table's column-change events just as a set does. The same pattern holds for
-                ' every property below.
+                ' Reading writes the cell back through the row indexer only if objtmp no longer
+                ' matches it, so a plain get raises no column-change events. The same pattern
+                ' holds for every property below.
                 If Not Object.Equals(Me(cm740_511FLAG), objtmp) Then Me(cm740_511FLAG) = objtmp
                 Return retvalue
             End Get

@@ -10,7 +10,8 @@ Partial Public Class ds740_609
         ''' <summary>
         ''' Each column has the same three-step shape: fetch the raw object, pass it to a
         ''' base-class helper together with the column name, then assign the local back to the
-        ''' column. The parameterless getter always passes False as the third argument.
+        ''' column (the getter only when it changed). The parameterless getter always passes
+        ''' False as the third argument.
         ''' </summary>
         Public Property P7BCapRimb() As Decimal
             Get
@@ -18,10 +19,10 @@ Partial Public Class ds740_609
                 ' GetFieldDec, so a Decimal conversion must not be moved ahead of that call.
                 Dim objVal = Me(Me.dt740_609.P7BCapRimbColumn)
                 Dim decTemp = Me.GetFieldDec(objVal, Me.dt740_609.P7BCapRimbColumn.ColumnName, False)
-                ' The getter assigns the column after reading it, so every read is also a
-                ' DataRow column assignment. It raises ColumnChanging and ColumnChanged like a
-                ' normal write. Handlers on those events must allow for being triggered by
-                ' property reads.
+                ' The getter assigns the column only when objVal no longer matches it, so a
+                ' plain read is no DataRow column assignment and raises no ColumnChanging or
+                ' ColumnChanged. Handlers on those events run on a read only if GetFieldDec
+                ' changed objVal.
                 If Not Object.Equals(Me(Me.dt740_609.P7BCapRimbColumn), objVal) Then Me(Me.dt740_609.P7BCapRimbColumn) = objVal
                 Return decTemp
             End Get

@@ -444,9 +444,9 @@ Public Class _740_623Row
                dim dcColumn as DataColumn = Me.dt740_623.FLAGColumn
                dim objFLAG as object = Me(dcColumn)
                Dim stringToReturn as String = MyBase.GetFieldString(objFLAG, Me.dt740_623.FLAGColumn.ColumnName) 
-               ' Reading a property stores the value back into the row. That store raises the
-               ' column change events and goes through column checks such as MaxLength, and
-               ' whatever the helper leaves in the variable is what stays in the row.
+               ' Reading a property stores the value back only if it no longer matches the cell.
+               ' Only that store raises column change events and runs checks such as MaxLength,
+               ' and whatever the helper leaves in the variable is what stays in the row.
                If Not Object.Equals(Me(dcColumn), objFLAG) Then Me(dcColumn) = objFLAG
 		Return stringToReturn
            End Get

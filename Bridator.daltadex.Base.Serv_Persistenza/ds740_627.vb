@@ -441,9 +441,9 @@ Imports System.Runtime.Serialization
 #Region "Column accessor"
       Public Property FLAG() As String
         Get
-          ' After the helper call the getter writes obj back into the row. Reading a property
-          ' therefore also assigns the column, and any change the helper makes to obj is kept in
-          ' the row.
+          ' After the helper call the getter writes obj back into the row only if it differs from
+          ' the cell. A plain read therefore does not assign the column, while any change the
+          ' helper makes to obj is kept in the row.
           Dim obj As Object = Me(dt740_627.FLAGColumn)
           FLAG = GetFieldString(obj, dt740_627.FLAGColumn.ColumnName)
           If Not Object.Equals(Me(dt740_627.FLAGColumn), obj) Then Me(dt740_627.FLAGColumn) = obj

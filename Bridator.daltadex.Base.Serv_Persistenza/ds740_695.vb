@@ -412,9 +412,9 @@ Public Class ds740_695
     Public Property FLAG() As String
       Get
         Dim col As DataColumn = Me.dt740_695.FLAGColumn
-        ' The helper may change val, and val is written back to the column. Reading this
-        ' property therefore also writes the column, and all other getters follow the same
-        ' pattern.
+        ' The helper may change val, and val is written back to the column only if it no longer
+        ' matches the cell. A plain read therefore does not write the column, and all other
+        ' getters follow the same pattern.
         Dim val As Object = Me.Item(col)
         Dim result As String = MyBase.GetFieldString(Of Object)(val, Me.dt740_695.FLAGColumn.ColumnName)
         If Not Object.Equals(Me.Item(col), val) Then Me.Item(col) = val

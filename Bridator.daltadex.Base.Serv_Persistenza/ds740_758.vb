@@ -491,8 +491,8 @@ Public Class ds740_758
 
         ''' <summary>
         ''' Each accessor reads the cell into tmp and passes it to the base helper together with the
-        ''' column name. The getter then writes tmp back to the cell, so whatever the helper leaves
-        ''' in tmp becomes the stored value.
+        ''' column name. The getter then writes tmp back to the cell only if it differs, so whatever
+        ''' the helper leaves in tmp becomes the stored value.
         ''' </summary>
         Public Property FLAG() As String
             Get
@@ -676,7 +676,7 @@ Public Class ds740_758
 
         ''' <summary>
         ''' Read-only variant that passes bolNegative to GetFieldDec. It writes the cell back the
-        ''' same way the other getters do.
+        ''' same way the other getters do, only when the value changed.
         ''' </summary>
         Public ReadOnly Property Importo(ByVal bolNegative As Boolean) As Decimal
             Get

@@ -374,8 +374,8 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         Public Property FLAG() As String
             Get
-                ' Every read writes the cell back after fetching it, so a plain read also raises
-                ' the table's ColumnChanging and ColumnChanged events.
+                ' A read writes the cell back only when the value no longer matches it, so a plain
+                ' read raises no ColumnChanging or ColumnChanged events on the table.
                 Dim column As DataColumn = dtDB_TabCodAttSoggISA.FLAGColumn
                 Dim objReturnValue As Object = Me.Item(column)
                 Dim returnValue As System.String = MyBase.GetFieldString(objReturnValue, dtDB_TabCodAttSoggISA.FLAGColumn.ColumnName)

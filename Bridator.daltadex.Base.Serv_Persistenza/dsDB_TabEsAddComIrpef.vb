@@ -703,8 +703,8 @@ Public Class dsDB_TabEsAddComIrpef
         Public Property FLAG() As String
             Get
                 ' Every property below uses this pattern. The raw value is read, GetFieldString
-                ' turns it into the return value, and whatever value holds after that call is
-                ' assigned back to the column. So a read is also a write to the row and raises the
+                ' turns it into the return value, and value is assigned back to the column only if
+                ' it no longer matches the cell. So a plain read does not write the row or raise the
                 ' table's column change events. On a deleted row the first line already throws.
                 Dim value As Object = MyBase.Item(dtDB_TabEsAddComIrpef.FLAGColumn)
                 FLAG = MyBase.GetFieldString(value, dtDB_TabEsAddComIrpef.FLAGColumn.ColumnName)

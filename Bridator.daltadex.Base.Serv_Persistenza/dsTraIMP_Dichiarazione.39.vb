@@ -21,9 +21,9 @@ Partial Public Class dsTraIMP_Dichiarazione
                 ' a recursive call.
                 Dim objVal As Object = Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn)
                 CP11_Decadenza = Me.GetFieldShort(objVal, Me.dtIMP_072.CP11_DecadenzaColumn.ColumnName)
-                ' The getter writes the cell back, so even a plain read is a column assignment.
-                ' That raises the table's ColumnChanging and ColumnChanged events. Whatever the
-                ' helper left in objVal becomes the stored value.
+                ' The getter writes the cell back only if objVal no longer matches it, so a plain
+                ' read is not a column assignment and raises no ColumnChanging or ColumnChanged
+                ' events. Whatever change the helper made to objVal becomes the stored value.
                 If Not Object.Equals(Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn), objVal) Then Me.Item(Me.dtIMP_072.CP11_DecadenzaColumn) = objVal
             End Get
             Set

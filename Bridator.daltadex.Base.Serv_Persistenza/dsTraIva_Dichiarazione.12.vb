@@ -25,13 +25,13 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' If GetFieldlong throws, the next line is never reached and the row is not
                 ' written.
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_RicaviColumn.ColumnName, False)
-                ' The getter stores objField back into the row, so a read is also a column
-                ' assignment. The table's ColumnChanging and ColumnChanged events fire on every
-                ' read, and reading a deleted row's current value throws, as with any DataRow
-                ' indexer access.
+                ' The getter stores objField back into the row only when it no longer matches the
+                ' cell, so a plain read is no column assignment and raises no ColumnChanging or
+                ' ColumnChanged events. Reading a deleted row's current value still throws, as with
+                ' any DataRow indexer access.
                 If Not Object.Equals(Me(dtIVA_011.Ac3_RicaviColumn), objField) Then Me(dtIVA_011.Ac3_RicaviColumn) = objField
-                ' The caller gets the helper's converted number, not the object that was just
-                ' stored in the row.
+                ' The caller gets the helper's converted number, not the object that the row
+                ' now holds.
                 Return lngRet
             End Get
             Set
@@ -56,7 +56,7 @@ Partial Public Class dsTraIva_Dichiarazione
                 Dim lngRet As Long
                 objField = Me(dtIVA_011.Ac3_RicaviColumn)
                 lngRet = Me.GetFieldlong(Of Object)(objField, dtIVA_011.Ac3_RicaviColumn.ColumnName, bolNegative)
-                ' Same write-back as the parameterless getter, so this read also raises the column
+                ' Same write-back as the parameterless getter, so a plain read here raises no column
                 ' events.
                 If Not Object.Equals(Me(dtIVA_011.Ac3_RicaviColumn), objField) Then Me(dtIVA_011.Ac3_RicaviColumn) = objField
                 Return lngRet
@@ -85,7 +85,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Ac3_IncRimColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Ac3_IncRim(ByVal bolNegative As Boolean) As Long
             Get
@@ -120,7 +120,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Ac3_ProvColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Ac3_Prov(ByVal bolNegative As Boolean) As Long
             Get
@@ -155,7 +155,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Ac3_ComuniColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Ac3_Comuni(ByVal bolNegative As Boolean) As Long
             Get
@@ -190,7 +190,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_BeniColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Beni(ByVal bolNegative As Boolean) As Long
             Get
@@ -225,7 +225,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_ImmA10Column; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_ImmA10(ByVal bolNegative As Boolean) As Long
             Get
@@ -260,7 +260,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_ImmAbColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_ImmAb(ByVal bolNegative As Boolean) As Long
             Get
@@ -295,7 +295,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_ImmColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Imm(ByVal bolNegative As Boolean) As Long
             Get
@@ -330,7 +330,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_AltreColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Altre(ByVal bolNegative As Boolean) As Long
             Get
@@ -365,7 +365,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_RicaviColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Ricavi(ByVal bolNegative As Boolean) As Long
             Get
@@ -400,7 +400,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_IncRimColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_IncRim(ByVal bolNegative As Boolean) As Long
             Get
@@ -435,7 +435,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_ProvColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Prov(ByVal bolNegative As Boolean) As Long
             Get
@@ -470,7 +470,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for Med_ComuniColumn; the column is written back on
-        ''' read as well.
+        ''' read only when it changed.
         ''' </summary>
         Public ReadOnly Property Med_Comuni(ByVal bolNegative As Boolean) As Long
             Get
@@ -505,7 +505,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S1_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S1_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -540,7 +540,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S2_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S2_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -575,7 +575,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S3_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S3_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -610,7 +610,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S4_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S4_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -645,7 +645,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S5_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S5_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -680,7 +680,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S6_c1Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S6_c1(ByVal bolNegative As Boolean) As Long
             Get
@@ -715,7 +715,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S7_c2Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S7_c2(ByVal bolNegative As Boolean) As Long
             Get
@@ -750,7 +750,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for S7_c3Column; the column is written back on read
-        ''' as well.
+        ''' only when it changed.
         ''' </summary>
         Public ReadOnly Property S7_c3(ByVal bolNegative As Boolean) As Long
             Get
@@ -785,7 +785,7 @@ Partial Public Class dsTraIva_Dichiarazione
         
         ''' <summary>
         ''' Overload passing bolNegative through for RicPresIPerPrecColumn; the column is written
-        ''' back on read as well.
+        ''' back on read only when it changed.
         ''' </summary>
         Public ReadOnly Property RicPresIPerPrec(ByVal bolNegative As Boolean) As Long
             Get

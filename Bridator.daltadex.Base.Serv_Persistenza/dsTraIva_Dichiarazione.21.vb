@@ -17,10 +17,10 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' and every other one here can only be used on rows that are not deleted.
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn)
                 Dim myValue As String = GetFieldString(obj, Me.dtIVA_088.ChkLst_SoleFattureYeColumn.ColumnName)
-                ' The getter writes obj back to the same column after the helper call, so the
-                ' column ends up holding obj as it stands after GetFieldString. The assignment
-                ' goes through the DataRow indexer, so a plain read still raises the table's
-                ' ColumnChanging and ColumnChanged events.
+                ' The getter writes obj back to the same column after the helper call, but only
+                ' when obj no longer matches the cell, so the column ends up holding obj as it
+                ' stands after GetFieldString. A plain read assigns nothing and raises none of the
+                ' table's ColumnChanging and ColumnChanged events.
                 If Not Object.Equals(Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn), obj) Then Me(Me.dtIVA_088.ChkLst_SoleFattureYeColumn) = obj
                 Return myValue
             End Get
@@ -148,8 +148,8 @@ Partial Public Class dsTraIva_Dichiarazione
             Get
                 Dim obj As Object = Me(Me.dtIVA_088.ChkLstB_IvaDovColumn)
                 Dim myValue As Long = GetFieldlong(obj, Me.dtIVA_088.ChkLstB_IvaDovColumn.ColumnName, bolNegative)
-                ' This property still writes obj back to the column like the other getters, so
-                ' even a read-only access assigns to the row and raises the column-change events.
+                ' Like the other getters, this property writes obj back only when it changed, so
+                ' a plain read-only access assigns nothing and raises no column-change events.
                 If Not Object.Equals(Me(Me.dtIVA_088.ChkLstB_IvaDovColumn), obj) Then Me(Me.dtIVA_088.ChkLstB_IvaDovColumn) = obj
                 Return myValue
             End Get

@@ -10,8 +10,8 @@ Partial Public Class dsTraIva_Dichiarazione
 #Region " Properties "
         ''' <summary>
         ''' Every property in this region has the same shape: read the cell as Object, pass it to a
-        ''' base-class helper, then store the local variable back into the same cell. A new field
-        ''' should copy this shape and needs a matching column accessor on the table.
+        ''' base-class helper, then store the local back into the cell (getters only if it changed).
+        ''' A new field should copy this shape and needs a matching column accessor on the table.
         ''' </summary>
         Public Property ChkLstB_ImponVLNo() As String
             Get
@@ -23,10 +23,10 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' o holds the raw cell, which may be DBNull. The property returns whatever
                 ' GetFieldString makes of it.
                 ChkLstB_ImponVLNo = Me.GetFieldString(o, column.ColumnName)
-                ' Reading also ends with an assignment to the cell. Each read therefore goes
-                ' through the DataRow setter and raises the table's ColumnChanging and
-                ' ColumnChanged events, as a write would. Once the row is attached, a read-only
-                ' column makes this line throw.
+                ' Reading ends with an assignment to the cell only when o no longer matches it.
+                ' A plain read therefore skips the DataRow setter and raises no ColumnChanging or
+                ' ColumnChanged events. Only a changed value is assigned as a write would be, and
+                ' only then can a read-only column on an attached row make this line throw.
                 If Not Object.Equals(Me(column), o) Then Me(column) = o
             End Get
             Set(ByVal value As String)

@@ -8,9 +8,9 @@ Partial Public Class dsTraIva_Dichiarazione
 
 #Region "Inc3"
 
-        ''' <summary>
         ''' All properties here follow one pattern: fetch the raw column value, pass it to a base
-        ''' row helper with the column's name, then store the variable back into the same column.
+        ''' row helper with the column's name, then store the variable back into the same column
+        ''' (a getter does so only when the value no longer matches the cell).
         ''' New fields should keep this pattern so every value goes through the same helpers.
         ''' </summary>
         Public Property ComResInc3() As String
@@ -20,12 +20,11 @@ Partial Public Class dsTraIva_Dichiarazione
                 ' properties can't be used on deleted rows.
                 Dim var As Object = Me(dtIVA_001.ComResInc3Column)
                 ' Assigning to the property name sets the return value without leaving the getter,
-                ' so the write-back on the next line still runs.
+                ' so the write-back check on the next line still runs.
                 ComResInc3 = GetFieldString(var, dtIVA_001.ComResInc3Column.ColumnName)
-                ' A read also writes. Whatever the variable holds after the helper call is
-                ' assigned back through the DataRow indexer. The table's ColumnChanging and
-                ' ColumnChanged events therefore fire on a plain read, and handlers on those
-                ' events must tolerate it.
+                ' A read writes only on a change. The variable is assigned back through the
+                ' DataRow indexer only if it no longer matches the cell after the helper call, so
+                ' the table's ColumnChanging and ColumnChanged events do not fire on a plain read.
                 If Not Object.Equals(Me(dtIVA_001.ComResInc3Column), var) Then Me(dtIVA_001.ComResInc3Column) = var
             End Get
             Set(ByVal Value As String)

@@ -23,10 +23,10 @@ Partial Public Class dsTraVer_Dichiarazione
                 ' editing, keep both pointing at the same column, or the helper gets one column's
                 ' name while another column's value is read and written.
                 Dim dec As Decimal = Me.GetFieldDec(obj, Me.dtF24_005.IntDiv2019Column.ColumnName, False)
-                ' The value GetFieldDec leaves in obj is written back through the row indexer, so
-                ' even a read assigns the column. That assignment raises the table's column-change
-                ' events. The row must also accept writes, or the getter fails like a setter
-                ' would.
+                ' The value GetFieldDec leaves in obj is written back through the row indexer only
+                ' when it no longer matches the cell, so a plain read does not assign the column,
+                ' raises no column-change events and cannot fail like a setter would on a row that
+                ' does not accept writes.
                 If Not Object.Equals(Me(col), obj) Then Me(col) = obj
                 Return dec
             End Get
@@ -46,7 +46,7 @@ Partial Public Class dsTraVer_Dichiarazione
         ''' <summary>
         ''' Same column as IntDiv2019. The only difference is that the caller chooses the
         ''' bolNegative flag passed to GetFieldDec. Like the plain getter, it writes the value back
-        ''' after reading.
+        ''' after reading only when it changed.
         ''' </summary>
         Public ReadOnly Property IntDiv2019(ByVal bolNegative As Boolean) As Decimal
             Get
@@ -117,7 +117,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' String columns go through GetFieldString and SetField with a String. As with the other
-        ''' types, the getter writes obj back to the row after converting.
+        ''' types, the getter writes obj back to the row after converting, only if it changed.
         ''' </summary>
         Public Property NoRataProroga As String
             Get
@@ -578,7 +578,7 @@ Partial Public Class dsTraVer_Dichiarazione
         
         ''' <summary>
         ''' Overload of ImportoSospeso that forwards bolNegative to GetFieldDec. It writes the value
-        ''' back to the row after reading.
+        ''' back to the row after reading only when it changed.
         ''' </summary>
         Public ReadOnly Property ImportoSospeso(ByVal bolNegative As Boolean) As Decimal
             Get

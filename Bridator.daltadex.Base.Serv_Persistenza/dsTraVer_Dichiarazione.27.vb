@@ -1184,15 +1184,14 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 ' Every getter below follows the same three steps: read the cell into obj, pass
                 ' obj to GetFieldString with the column name, then assign obj back to the same
-                ' cell. The assignment goes through the DataRow indexer, so each read is also a
-                ' column write as far as the row is concerned, and ColumnChanging and
-                ' ColumnChanged handlers on the table fire on plain reads too. Keep the three
-                ' steps in this order so the cell holds obj as it stands after the conversion
-                ' call.
+                ' cell if it no longer matches. A plain read is therefore no column write as far
+                ' as the row is concerned, and ColumnChanging and ColumnChanged handlers on the
+                ' table do not fire for it. Keep the three steps in this order so the cell holds
+                ' obj as it stands after the conversion call.
                 Dim obj As Object = Me(Me.dtF24_014.FLAGColumn)
                 Dim ret As String = Me.GetFieldString(obj, Me.dtF24_014.FLAGColumn.ColumnName)
-                ' This write-back runs even when the caller only reads. On a row in the Deleted
-                ' state the read above has already thrown, so nothing is written back.
+                ' This write-back runs only when obj changed, not on every read. On a row in the
+                ' Deleted state the read above has already thrown, so nothing is written back.
                 If Not Object.Equals(Me(Me.dtF24_014.FLAGColumn), obj) Then Me(Me.dtF24_014.FLAGColumn) = obj
                 Return ret
             End Get

@@ -12,17 +12,17 @@ Partial Public Class dsTraVer_Dichiarazione
             Get
                 ' Each getter follows the same order: fetch the cell into rowObjVal, pass it with
                 ' the column's name to a GetField helper, then store rowObjVal back into the same
-                ' column. The store comes after the helper call, so the column ends up holding
-                ' whatever rowObjVal holds at that point.
+                ' column if it differs from the cell. The store comes after the helper call, so a
+                ' changed column ends up holding whatever rowObjVal holds at that point.
                 Dim coldtF24_014 = dtF24_014.DebSZ4Column
                 Dim rowObjVal = Me(coldtF24_014)
                 ' The parameterless getter always passes False as the sign flag. Callers who want
                 ' the amount returned as a negative value use the overload that takes bolNegative.
                 Dim dblValue = GetFieldDec(rowObjVal, dtF24_014.DebSZ4Column.ColumnName, False)
-                ' Because of this store, reading a property also assigns the column through the
-                ' DataRow indexer. The table's column-change events therefore fire on reads as
-                ' well as on writes, and a column marked ReadOnly would make even the getter
-                ' throw.
+                ' Because this store is skipped when nothing changed, a plain read does not assign
+                ' the column through the DataRow indexer. The table's column-change events fire
+                ' on writes, not on plain reads, and a column marked ReadOnly makes the getter
+                ' throw only when rowObjVal differs from the cell.
                 If Not Object.Equals(Me(coldtF24_014), rowObjVal) Then Me(coldtF24_014) = rowObjVal
                 Return dblValue
             End Get

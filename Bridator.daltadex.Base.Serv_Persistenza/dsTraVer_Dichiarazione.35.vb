@@ -15,10 +15,10 @@ Partial Public Class dsTraVer_Dichiarazione
         ' thing the helper gets to identify the field.
         Dim objValue As Object = Me.Item(dtF24_014.SalSemp09Column)
         Dim strField As String = Me.GetFieldString(objValue, dtF24_014.SalSemp09Column.ColumnName)
-        ' A getter writes the column as well as reading it. If GetFieldString changes its
-        ' argument through a ByRef parameter, that changed object is what the row keeps. The
-        ' write must stay after the helper call, or the helper's result is lost. Because of this
-        ' write, a getter on a column marked ReadOnly throws just as a setter would.
+        ' A getter writes the column only if the object no longer matches it. If GetFieldString
+        ' changes its argument through a ByRef parameter, that changed object is what the row
+        ' keeps. The write must stay after the helper call, or the helper's result is lost. A
+        ' plain read writes nothing, so it does not throw on a column marked ReadOnly.
         If Not Object.Equals(Me.Item(dtF24_014.SalSemp09Column), objValue) Then Me.Item(dtF24_014.SalSemp09Column) = objValue
         Return (strField)
       End Get
@@ -97,7 +97,7 @@ Partial Public Class dsTraVer_Dichiarazione
     ''' <summary>
     ''' Read-only overload that forwards bolNegative unchanged to GetFieldDec. It has no setter,
     ''' so every write to this column goes through the parameterless property. Like the plain
-    ''' getter, it still assigns objValue back to the column.
+    ''' getter, it assigns objValue back to the column only when it no longer matches the cell.
     ''' </summary>
     Public ReadOnly Property DetrazSemp09(ByVal bolNegative As Boolean) As Decimal
       Get
@@ -523,8 +523,8 @@ Partial Public Class dsTraVer_Dichiarazione
       End Set
     End Property
     ''' <summary>
-    ''' Short column. Its getter also writes the object back, so reading it goes through the same
-    ''' column assignment as setting it.
+    ''' Short column. Its getter writes the object back only if it no longer matches the cell, so
+    ''' a plain read is not a column assignment the way setting it is.
     ''' </summary>
     Public Property StatoTelDich() As Short
       Get
@@ -541,7 +541,7 @@ Partial Public Class dsTraVer_Dichiarazione
     End Property
     ''' <summary>
     ''' String column handled like the other string accessors. The getter assigns the object back
-    ''' after GetFieldString.
+    ''' after GetFieldString only when it no longer matches the cell.
     ''' </summary>
     Public Property CodCabAdd() As String
       Get

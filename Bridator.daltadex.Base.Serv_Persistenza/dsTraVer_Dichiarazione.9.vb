@@ -660,8 +660,8 @@ Partial Public Class dsTraVer_Dichiarazione
 
     ''' <summary>
     ''' Getter pattern shared by every accessor below. The raw stored value, which may be DBNull,
-    ''' is passed to GetFieldString and then stored back. Whatever the helper leaves in data
-    ''' becomes the field value.
+    ''' is passed to GetFieldString and stored back only when it changed. Whatever the helper
+    ''' leaves in data becomes the field value.
     ''' </summary>
     Public Property FLAG() As String
       Get
@@ -670,9 +670,9 @@ Partial Public Class dsTraVer_Dichiarazione
         With dtF24_003.FLAGColumn
           data = Me(.ColumnName)
           result = GetFieldString(data, .ColumnName)
-          ' This assignment makes each read a write as well. It raises the table's
-          ' ColumnChanging and ColumnChanged events, and on a row marked Deleted the read throws
-          ' DeletedRowInaccessibleException.
+          ' This assignment runs only when data no longer matches the cell, so a plain read
+          ' raises none of the table's ColumnChanging and ColumnChanged events. On a row marked
+          ' Deleted the read throws DeletedRowInaccessibleException.
           If Not Object.Equals(Me(.ColumnName), data) Then Me(.ColumnName) = data
         End With
         Return result
@@ -770,7 +770,7 @@ Partial Public Class dsTraVer_Dichiarazione
 
     ''' <summary>
     ''' The only Integer field here. It goes through GetFieldInt with the same read-and-write-back
-    ''' steps, so reading it also assigns the column.
+    ''' steps, so reading it assigns the column only when the value changed.
     ''' </summary>
     Public Property KeyAuto() As Integer
       Get
@@ -1078,8 +1078,8 @@ Partial Public Class dsTraVer_Dichiarazione
 
     ''' <summary>
     ''' Read-only overload on the same column as Filler001. The caller chooses the flag passed to
-    ''' GetFieldlong. It still stores data back after the call, so reading through it also assigns
-    ''' the column.
+    ''' GetFieldlong. It stores data back after the call only when it changed, so a plain read
+    ''' through it does not assign the column.
     ''' </summary>
     Public ReadOnly Property Filler001(ByVal bolNegative As Boolean) As Long
       Get
