@@ -43,4 +43,17 @@ Public Class RegoleRigaTest
         Assert.Equal(120S, dr059.N3_GGPer)
     End Sub
 
+    <Fact>
+    Public Sub LetturaNonModificaLaRiga()
+        Dim dt As ds740_065._740_065DataTable = New ds740_065()._740_065
+        Dim dr As ds740_065._740_065Row = dt.New_740_065Row()
+        dr.ChiavePadreDic = "0002" : dr.ChiavePadreCustom = "" : dr.ChiaveCustom = "" : dr.Sys_NumArc = "001" : dr.Sys_NumDic = 2
+        dr.M61c1 = "1"
+        dt.Add_740_065Row(dr)
+        dt.AcceptChanges()
+        Assert.Equal("1", dr.M61c1)
+        Assert.Equal(0L, dr.M61c2)
+        Assert.Equal(Data.DataRowState.Unchanged, dr.RowState)
+    End Sub
+
 End Class

@@ -13,13 +13,13 @@ namespace Tra740.Tests
         internal static readonly dsTmpTraPF Tracciati = new dsTmpTraPF();
 
         /// <summary>A 740-ANA record of the taxpayer BIANCHI LAURA (period 2024) resident at the address given.</summary>
-        internal static string Anagrafica(string strCodFis = CodFis, string strTipoDich = "1", string strDatVarRes = "01032019", string strIndRes = "VIA DELL'INDIPENDENZA 12")
+        internal static string Anagrafica(string strCodFis = CodFis, string strTipoDich = "1", string strDatVarRes = "01032019", string strIndRes = "VIA DELL'INDIPENDENZA 12", int intEveNat = 0)
         {
             return Ambiente.Record(Tracciati.X801Anagra, new
             {
                 CodFis = strCodFis, ImpDal = new DateTime(2024, 1, 1), ImpAl = new DateTime(2024, 12, 31), TipoDich = strTipoDich,
                 Cognome = "BIANCHI", Nome = "LAURA", Sesso = "F", DatNas = new DateTime(1975, 5, 12), CodCom = "A944", ComNas = "BOLOGNA", ProNas = "BO",
-                DatVarRes = strDatVarRes, CodComRes = "A944", ComRes = "BOLOGNA", ProRes = "BO", CapRes = "40126", IndRes = strIndRes
+                DatVarRes = strDatVarRes, CodComRes = "A944", ComRes = "BOLOGNA", ProRes = "BO", CapRes = "40126", IndRes = strIndRes, EveNat = intEveNat
             });
         }
 
@@ -58,6 +58,16 @@ namespace Tra740.Tests
             Assert.Equal("UGO BASSI", dr001["IndRes"]);
             Assert.Equal("7", dr001["NumCivRes"]);
             Assert.Equal(DateTime.Now.ToString("ddMMyyyy"), Ambiente.Righe("740_088", "ChiavePadre = '0002'").Rows[0]["Var_Data"]);
+        }
+
+        [Fact]
+        public void CodiceNonAmmessoNonRegistrato()
+        {
+            Ambiente a = new Ambiente();
+            a.Scrivi("740-ANA", Anagrafica(intEveNat: 9));
+            Assert.True(a.Run(Ambiente.Lancio));
+            Assert.Equal(new[] { "Il valore 9 non e' un valore ammesso nel combo associato alla colonna EveNat della tabella 740_001" }, a.Messaggi);
+            Assert.NotEqual("9", Convert.ToString(Ambiente.Righe("740_001", "KeyCodFis = '" + CodFis + " '").Rows[0]["EveNat"]));
         }
     }
 
