@@ -453,7 +453,7 @@ Public Class ds740_177
                 Return MyBase.GetFieldShort(MyBase.Item(dt740_177.CalcoloColumn), dt740_177.CalcoloColumn.ColumnName)
 			End Get
 			Set
-                If (CType("0|1", String).Contains(Value.ToString)) Then
+                If ("0|1".Contains(Value.ToString)) Then
 					MyBase.SetField(MyBase.Item(dt740_177.CalcoloColumn), Value, dt740_177.CalcoloColumn.ColumnName)
 				Else
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella 740_177", Value.ToString))
@@ -514,7 +514,7 @@ Public Class ds740_177
                 Return MyBase.GetFieldString(MyBase.Item(dt740_177.R9c7Column), dt740_177.R9c7Column.ColumnName)
 			End Get
 			Set
-                If (String.IsNullOrEmpty(Value) OrElse Array.IndexOf(CType(" |E|F", String).Split("|"c), Value) >= 0) Then
+                If (String.IsNullOrEmpty(Value) OrElse Array.IndexOf(" |E|F".Split("|"c), Value) >= 0) Then
 					MyBase.SetField(MyBase.Item(dt740_177.R9c7Column), Value, dt740_177.R9c7Column.ColumnName)
 				Else
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R9c7 della tabella 740_177", Value.ToString))
