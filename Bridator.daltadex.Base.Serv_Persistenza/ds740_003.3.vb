@@ -21,7 +21,7 @@ Partial Public Class ds740_003
                 ' two-character codes and the blank code, only the empty string passes; a fragment
                 ' such as "F" or "|" is refused. A Nothing value
                 ' throws NullReferenceException at Value.ToString before the check runs.
-                If Not (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
+                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent2 della tabella 740_003", Value.ToString))
                     ' A rejected value leaves the column unchanged and raises no exception. The
                     ' message box is the only signal, so a caller cannot tell from the setter
@@ -212,7 +212,7 @@ Partial Public Class ds740_003
             Set(ByVal Value As String)
                 ' This code list must stay identical to the one in Parent2. Otherwise the two
                 ' dependent slots would accept different values for the same kind of field.
-                If Not (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
+                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent3 della tabella 740_003", Value.ToString))
                     Exit Property
                 End If

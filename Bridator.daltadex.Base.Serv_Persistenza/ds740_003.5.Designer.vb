@@ -55,7 +55,7 @@ Partial Public Class ds740_003
                 Return val
             End Get
             Set
-                If Not (String.IsNullOrEmpty(value) OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) >= 0) Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent6 della tabella 740_003", value.ToString()))
                 Else
                     Dim outVal As Object = Me(dt740_003.Parent6Column)
@@ -301,7 +301,7 @@ Partial Public Class ds740_003
                 Return val
             End Get
             Set
-                If Not (String.IsNullOrEmpty(value) OrElse Array.IndexOf(" |M|F".Split("|"c), value) >= 0) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso6 della tabella 740_003", value.ToString()))
                 Else
                     Dim outVal As Object = Me(dt740_003.Sesso6Column)
@@ -395,7 +395,7 @@ Partial Public Class ds740_003
                 Return val
             End Get
             Set
-                If Not (String.IsNullOrEmpty(value) OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) >= 0) Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent7 della tabella 740_003", value.ToString()))
                 Else
                     Dim outVal As Object = Me(dt740_003.Parent7Column)
@@ -641,7 +641,7 @@ Partial Public Class ds740_003
                 Return val
             End Get
             Set
-                If Not (String.IsNullOrEmpty(value) OrElse Array.IndexOf(" |M|F".Split("|"c), value) >= 0) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso7 della tabella 740_003", value.ToString()))
                 Else
                     Dim outVal As Object = Me(dt740_003.Sesso7Column)

@@ -84,7 +84,7 @@ Partial Public Class ds740_003
                 ' trailing space and the blank code is two spaces. Each code is matched whole, so
                 ' "F" or "F |A" is refused, while an empty string passes and is stored exactly as
                 ' given.
-                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) = False Then
+                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent14 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent14Column), Value, Me.dt740_003.Parent14Column.ColumnName)
@@ -262,7 +262,7 @@ Partial Public Class ds740_003
             Set(ByVal Value As String)
                 ' Same list and rule as Parent14. A rejected value is reported in a
                 ' message box and not stored.
-                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) = False Then
+                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent15 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent15Column), Value, Me.dt740_003.Parent15Column.ColumnName)

@@ -149,7 +149,7 @@ Partial Public Class ds740_020
             Set(ByVal Value As Short)
                 ' The list text must match the cbo list in the Description above. A refused code
                 ' is not stored and raises no error.
-                If Not ("|" & "0|2|4|6|8|9|10|11|12|13|14|15|16|17" & "|").Contains("|" & Value.ToString & "|") Then
+                If Not "|0|2|4|6|8|9|10|11|12|13|14|15|16|17|".Contains("|" & Value.ToString & "|") Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna C_RienIT" & _
                                          " della tabella 740_020", Value.ToString))
                     Exit Property

@@ -144,7 +144,7 @@ Partial Public Class ds740_221
                 ' two-character code or an empty string passes, not a piece such as the separator.
                 ' Assigning Nothing throws NullReferenceException at ToString before the check
                 ' runs.
-                If (value.ToString = "" OrElse Array.IndexOf("  |F1|1D".Split("|"c), value.ToString) >= 0) = False Then
+                If value.ToString <> "" AndAlso Array.IndexOf("  |F1|1D".Split("|"c), value.ToString) < 0 Then
 		            ' A rejected value only raises a modal message box. No exception reaches the
 		            ' caller and the column keeps its previous content, so the assignment has no
 		            ' effect on the row.
@@ -292,7 +292,7 @@ Partial Public Class ds740_221
                 ' Single-letter codes are padded to two characters with a trailing space, matching
                 ' the blank pair at the start of the list. Because each code is matched whole, a
                 ' letter without its padding space is refused.
-                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
+                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
 		            ' As in F_Parent1, a rejected value is only reported in a message box. The
 		            ' column is left as it was and the caller gets no exception.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent2 della tabella 740_221", value.ToString))
@@ -434,7 +434,7 @@ Partial Public Class ds740_221
             Set
                 ' Nothing assigned here throws NullReferenceException at ToString. Only a full
                 ' code of the list, or an empty string, passes.
-                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
+                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent3 della tabella 740_221", value.ToString))
 		        Else
@@ -575,7 +575,7 @@ Partial Public Class ds740_221
             Set
                 ' Nothing assigned here throws NullReferenceException at ToString. Only a full
                 ' code of the list, or an empty string, passes.
-                If (value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) >= 0) = False Then
+                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent4 della tabella 740_221", value.ToString))
 		        Else

@@ -603,7 +603,7 @@ Public Class ds740_666
                 ' Only whole entries of the list pass, such as "2024" and the four spaces, and the
                 ' empty string; partial texts such as "202" are refused. A Nothing value throws NullReferenceException at
                 ' ToString before any message appears.
-                If (Not (value.ToString = "" OrElse Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value.ToString) >= 0)) Then
+                If (value.ToString <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value.ToString) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_666", value.ToString))
                 Else
                     Me.SetField(Of String)(Me.Item(Me.dt740_666.P56_AnnoColumn), value, Me.dt740_666.P56_AnnoColumn.ColumnName)
