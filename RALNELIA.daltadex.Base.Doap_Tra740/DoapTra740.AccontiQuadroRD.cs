@@ -154,6 +154,8 @@ namespace RALNELIA.daltadex.Base.Doap_Tra740
             else
                 dr152 = (ds740_152._740_152Row)drr152[0];
 
+            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr152);
+
             if (dr152.Calc_Ivs != 2)
             {
                 if (!drAcc.X813_TraCre)

@@ -1,6 +1,7 @@
 // The transfer from accounting through Run, as the start calls it, on files the tests write.
 using System;
 using System.Data;
+using System.IO;
 using System.Linq;
 using RALNELIA.daltadex.Base.Serv_PerSysTracont;
 using Xunit;
@@ -78,6 +79,7 @@ namespace Tra740.Tests
         {
             public readonly bool Esito;
             public readonly string Log;
+            public readonly string Colori;
 
             public Trasferimento()
             {
@@ -93,12 +95,13 @@ namespace Tra740.Tests
                 a.Scrivi("740-AC1", r(t.X807AC1, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, CodFisC = "91234560372", Denominazione = "CONDOMINIO", AC2_Foglio = "0123" }));
                 a.Scrivi("740-AC2", r(t.X808AC2, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, CodFisC = "91234560372", CodFisF = "RSSMRA80A01H501U", Cognome = "ROSSI", ImpAcq = 2400 }));
                 a.Scrivi("740-EC", r(t.X810EC, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, EC1_Bar = true, EC1_Dec = 1000 }));
-                a.Scrivi("740-ACC", r(t.X813Acc, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, RN_IAcc = 1200, N37 = 500 }));
+                a.Scrivi("740-ACC", r(t.X813Acc, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, RN_IAcc = 1200, N37 = 500, CredAnnoPrecF24 = 300 }));
                 a.Scrivi("740-LM", r(t.X815LM, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, LM1 = "731102", LM2 = 30000 }));
                 a.Scrivi("740-RX", r(t.X817RX, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, CompVO = "X" }));
                 a.Scrivi("740-RS", r(t.X818RS, new { k.CodFis, k.ImpDal, k.ImpAl, k.TipoDich, CodFiscale = "BNCGLI05P10A944D", Reddito = 5000 }));
                 Esito = a.Run(Ambiente.Lancio);
                 Log = a.Log();
+                Colori = File.ReadAllText(a.Locale(Ambiente.Programma + @"\ARCHIVI\001\CLR0002.XML"));
             }
         }
 
@@ -127,6 +130,12 @@ namespace Tra740.Tests
             Assert.Contains(TrasferimentoTest.Riga("0002", strQuadro), _objTrasferimento.Log);
             DataRow dr = Ambiente.Righe(strTabella, strChiave + " = '0002'").Rows.Cast<DataRow>().Single();
             Assert.Equal(strValore, Convert.ToString(dr[strColonna]));
+        }
+
+        [Fact]
+        public void AccontiColoraLaSezioneContributi()
+        {
+            Assert.Contains("<Tabella>740_152</Tabella>", _objTrasferimento.Colori);
         }
     }
 }
