@@ -1834,7 +1834,7 @@ Public Class ds740_001
       End Get
       Set(ByVal value As String)
         'Controllo dominio della colonna
-        If value IsNot Nothing AndAlso Not (" |1|2|3|4|5|6".Contains(value.ToString())) Then
+        If value <> "" AndAlso Array.IndexOf(" |1|2|3|4|5|6".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SatoLiq della tabella 740_001", value.ToString()))
           Exit Property
         End If
@@ -1900,7 +1900,7 @@ Public Class ds740_001
       End Get
       Set(ByVal value As String)
         'Controllo dominio della colonna
-        If value IsNot Nothing AndAlso Not (" |M|F".Contains(value.ToString())) Then
+        If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_001", value.ToString()))
           Exit Property
         End If
@@ -2032,7 +2032,7 @@ Public Class ds740_001
       End Get
       Set(ByVal value As String)
         'Controllo dominio della colonna
-        If value IsNot Nothing AndAlso Not (" |1|2|3|4|5|6|7|8".Contains(value.ToString())) Then
+        If value <> "" AndAlso Array.IndexOf(" |1|2|3|4|5|6|7|8".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna StaCiv della tabella 740_001", value.ToString()))
           Exit Property
         End If
@@ -2047,7 +2047,7 @@ Public Class ds740_001
       End Get
       Set(ByVal value As String)
         'Controllo dominio della colonna
-        If value IsNot Nothing AndAlso Not (" |1|2".Contains(value.ToString())) Then
+        If value <> "" AndAlso Array.IndexOf(" |1|2".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AccEred della tabella 740_001", value.ToString()))
           Exit Property
         End If
@@ -2311,7 +2311,7 @@ Public Class ds740_001
       End Get
       Set(ByVal value As String)
         'Controllo dominio della colonna
-        If value IsNot Nothing AndAlso Not (" |1|2|3".Contains(value.ToString())) Then
+        If value <> "" AndAlso Array.IndexOf(" |1|2|3".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001", value.ToString()))
           Exit Property
         End If

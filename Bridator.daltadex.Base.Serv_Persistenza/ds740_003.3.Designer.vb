@@ -164,7 +164,7 @@ Partial Public Class ds740_003
                 Return GetFieldString(Me(dt740_003.SessoCColumn), dt740_003.SessoCColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoC della tabella 740_003", Value.ToString))
                 Else
                     SetField(Me(dt740_003.SessoCColumn), Value, dt740_003.SessoCColumn.ColumnName)
@@ -186,7 +186,7 @@ Partial Public Class ds740_003
                 Return GetFieldString(Me(dt740_003.Parent1Column), dt740_003.Parent1Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Value.ToString <> "" AndAlso Array.IndexOf("  |F1|1D".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F1|1D".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent1 della tabella 740_003", Value.ToString))
                 Else
                     SetField(Me(dt740_003.Parent1Column), Value, dt740_003.Parent1Column.ColumnName)
@@ -310,7 +310,7 @@ Partial Public Class ds740_003
                 Return GetFieldString(Me(dt740_003.Sesso1Column), dt740_003.Sesso1Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso1 della tabella 740_003", Value.ToString))
                 Else
                     SetField(Me(dt740_003.Sesso1Column), Value, dt740_003.Sesso1Column.ColumnName)

@@ -18,10 +18,10 @@ Partial Public Class ds740_003
             End Get
             Set(ByVal Value As String)
                 ' The value is looked up among the separate codes of the list. Besides the five
-                ' two-character codes and the blank code, only the empty string passes; a fragment
-                ' such as "F" or "|" is refused. A Nothing value
-                ' throws NullReferenceException at Value.ToString before the check runs.
-                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
+                ' two-character codes and the blank code, only the empty string and Nothing pass; a
+                ' fragment such as "F" or "|" is refused. A Nothing value skips the check and is
+                ' stored as an empty value, which clears the column.
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent2 della tabella 740_003", Value.ToString))
                     ' A rejected value leaves the column unchanged and raises no exception. The
                     ' message box is the only signal, so a caller cannot tell from the setter
@@ -158,10 +158,10 @@ Partial Public Class ds740_003
                 Return GetFieldString(Me(dt740_003.Sesso2Column), dt740_003.Sesso2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This is the same substring test as for Parent2. " ", "M" and "F" pass, but so do
-                ' fragments such as "|" or "M|F" and the empty string. A Nothing value throws at
-                ' Value.ToString.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' This is the same whole-code match as for Parent2. " ", "M" and "F" pass, and so
+                ' does the empty string; fragments such as "|" or "M|F" are refused. A Nothing
+                ' value skips the check and is stored, which clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso2 della tabella 740_003", Value.ToString))
                     Exit Property
                 End If
@@ -212,7 +212,7 @@ Partial Public Class ds740_003
             Set(ByVal Value As String)
                 ' This code list must stay identical to the one in Parent2. Otherwise the two
                 ' dependent slots would accept different values for the same kind of field.
-                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent3 della tabella 740_003", Value.ToString))
                     Exit Property
                 End If
@@ -330,7 +330,7 @@ Partial Public Class ds740_003
             Set(ByVal Value As String)
                 ' Keep this list in step with the one in Sesso2. A rejected value leaves the
                 ' column unchanged, as in Parent2.
-                If Not " |M|F".Contains(Value.ToString) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso3 della tabella 740_003", Value.ToString))
                     Exit Property
                 End If

@@ -18,7 +18,7 @@ Partial Public Class ds740_003
             End Get
             Set
                 If ( _
-                    value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0) Then
+                    value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent4 della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me([dt740_003].Parent4Column), value, [dt740_003].Parent4Column.ColumnName)
@@ -143,7 +143,7 @@ Partial Public Class ds740_003
             End Get
             Set
                 If ( _
-                    " |M|F".Contains(value.ToString)= false) Then
+                    value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso4 della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me([dt740_003].Sesso4Column), value, [dt740_003].Sesso4Column.ColumnName)
@@ -193,7 +193,7 @@ Partial Public Class ds740_003
             End Get
             Set
                 If ( _
-                    value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0) Then
+                    value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent5 della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me([dt740_003].Parent5Column), value, [dt740_003].Parent5Column.ColumnName)
@@ -318,7 +318,7 @@ Partial Public Class ds740_003
             End Get
             Set
                 If ( _
-                    " |M|F".Contains(value.ToString)= false) Then
+                    value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso5 della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me([dt740_003].Sesso5Column), value, [dt740_003].Sesso5Column.ColumnName)

@@ -65,7 +65,7 @@ Partial Public Class ds740_003
                 ' space. A new code must follow the same two-character layout and be appended
                 ' after a pipe. Parent11 holds the identical list, so both strings have to
                 ' change together.
-                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
+                If (Value = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) >= 0) Then
                     Me.SetField(Me(dt740_003.Parent10Column), Value, dt740_003.Parent10Column.ColumnName)
                 Else
                     ' A rejected value leaves the column as it was and raises no exception.
@@ -219,10 +219,10 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(dt740_003.Sesso10Column), dt740_003.Sesso10Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Sex codes use the same pipe-separated Contains test, but with one-character
+                ' Sex codes use the same pipe-separated whole-code match, but with one-character
                 ' codes. Here the blank entry is a single space, not the two spaces used for
                 ' relationship codes.
-                If " |M|F".Contains(Value.ToString) Then
+                If Value = "" OrElse Array.IndexOf(" |M|F".Split("|"c), Value) >= 0 Then
                     Me.SetField(Me(dt740_003.Sesso10Column), Value, dt740_003.Sesso10Column.ColumnName)
                 Else
                     ' As with Parent10, a rejected value keeps the previous column value and
@@ -274,7 +274,7 @@ Partial Public Class ds740_003
             End Get
             Set(ByVal Value As String)
                 ' Same two-character list as Parent10; keep the two literals identical.
-                If (Value.ToString = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) >= 0) Then
+                If (Value = "" OrElse Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) >= 0) Then
                     Me.SetField(Me(dt740_003.Parent11Column), Value, dt740_003.Parent11Column.ColumnName)
                 Else
                     ' A rejected value keeps the previous column value; the dialog is the only

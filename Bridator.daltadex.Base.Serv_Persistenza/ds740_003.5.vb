@@ -22,11 +22,11 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me.Item(Me.dt740_003.Sesso13Column), Me.dt740_003.Sesso13Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The check is a substring search on the whole list, not a match against single
-                ' codes. An empty string is always contained, so it passes and is stored.
-                ' Fragments such as "M|F" or "|" pass too. A Nothing value fails before the check,
-                ' because calling ToString on it throws NullReferenceException.
-                If " |M|F".Contains(Value.ToString) = False Then
+                ' The check matches the value against single codes of the list, not as a substring
+                ' of the whole text. An empty string skips the check, so it passes and is stored.
+                ' Fragments such as "M|F" or "|" are refused. A Nothing value also skips the check,
+                ' so it is stored as an empty value and clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     ' A rejected value shows a modal message and leaves the column as it was. The
                     ' setter then returns normally, so the caller gets no exception and cannot
                     ' tell that the assignment was dropped.
@@ -84,7 +84,7 @@ Partial Public Class ds740_003
                 ' trailing space and the blank code is two spaces. Each code is matched whole, so
                 ' "F" or "F |A" is refused, while an empty string passes and is stored exactly as
                 ' given.
-                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent14 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent14Column), Value, Me.dt740_003.Parent14Column.ColumnName)
@@ -213,9 +213,9 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me.Item(Me.dt740_003.Sesso14Column), Me.dt740_003.Sesso14Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Same rule as Sesso13: any substring of " |M|F", including the empty string, is
+                ' Same rule as Sesso13: a whole code of " |M|F", the empty string or Nothing is
                 ' accepted. Anything else is reported and not stored.
-                If " |M|F".Contains(Value.ToString) = False Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso14 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Sesso14Column), Value, Me.dt740_003.Sesso14Column.ColumnName)
@@ -262,7 +262,7 @@ Partial Public Class ds740_003
             Set(ByVal Value As String)
                 ' Same list and rule as Parent14. A rejected value is reported in a
                 ' message box and not stored.
-                If Value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent15 della tabella 740_003", Value.ToString))
                 Else
                     Me.SetField(Me.Item(Me.dt740_003.Parent15Column), Value, Me.dt740_003.Parent15Column.ColumnName)

@@ -36,7 +36,7 @@ Partial Public Class ds740_003
                 Return MyBase.GetFieldString(MyBase.Item(Me.dt740_003.Parent8Column), Me.dt740_003.Parent8Column.ColumnName)
             End Get
             Set
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     Dim msg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent8 della tabella 740_003", value.ToString)
                     MsgBox(msg)
                 Else
@@ -161,7 +161,7 @@ Partial Public Class ds740_003
                 Return MyBase.GetFieldString(MyBase.Item(Me.dt740_003.Sesso8Column), Me.dt740_003.Sesso8Column.ColumnName)
             End Get
             Set
-                If Not (" |M|F".Contains(value.ToString)) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     Dim msg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso8 della tabella 740_003", value.ToString)
                     MsgBox(msg)
                 Else
@@ -211,7 +211,7 @@ Partial Public Class ds740_003
                 Return MyBase.GetFieldString(MyBase.Item(Me.dt740_003.Parent9Column), Me.dt740_003.Parent9Column.ColumnName)
             End Get
             Set
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     Dim msg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent9 della tabella 740_003", value.ToString)
                     MsgBox(msg)
                 Else
@@ -336,7 +336,7 @@ Partial Public Class ds740_003
                 Return MyBase.GetFieldString(MyBase.Item(Me.dt740_003.Sesso9Column), Me.dt740_003.Sesso9Column.ColumnName)
             End Get
             Set
-                If Not (" |M|F".Contains(value.ToString)) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     Dim msg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso9 della tabella 740_003", value.ToString)
                     MsgBox(msg)
                 Else

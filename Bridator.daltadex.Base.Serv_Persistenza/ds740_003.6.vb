@@ -25,11 +25,11 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(dt740_003.Sesso15Column), dt740_003.Sesso15Column.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The value is looked for as a substring of the pipe-separated list " |M|F", where
+                ' The value is matched to whole entries of the pipe-separated list " |M|F", where
                 ' a blank, M and F are the listed codes. On a mismatch the user sees a message box
                 ' and nothing is written, so the field keeps its previous value. The setter still
                 ' returns normally, so a caller cannot tell that the assignment was dropped.
-                If Not " |M|F".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso15 della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me(dt740_003.Sesso15Column), value, dt740_003.Sesso15Column.ColumnName)
@@ -80,7 +80,7 @@ Partial Public Class ds740_003
                 ' This uses the same rule as Sesso15, with the list " |I|P" (blank, I, P). A
                 ' rejected value only produces the message box and leaves the stored value
                 ' unchanged.
-                If Not " |I|P".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |I|P".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TempoNoConiu della tabella 740_003", value.ToString))
                 Else
                     Me.SetField(Me(dt740_003.TempoNoConiuColumn), value, dt740_003.TempoNoConiuColumn.ColumnName)

@@ -17,7 +17,7 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(Me.dt740_003.Sesso11Column), Me.dt740_003.Sesso11Column.ColumnName)
             End Get
 			Set
-                If Not (" |M|F".Contains(value.ToString())) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso11 della tabella 740_003", value.ToString()))
                 Else
                     Me.SetField(Me(Me.dt740_003.Sesso11Column), value, Me.dt740_003.Sesso11Column.ColumnName)
@@ -90,7 +90,7 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(Me.dt740_003.Parent12Column), Me.dt740_003.Parent12Column.ColumnName)
             End Get
 			Set
-                If value.ToString() <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString()) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent12 della tabella 740_003", value.ToString()))
                 Else
                     Me.SetField(Me(Me.dt740_003.Parent12Column), value, Me.dt740_003.Parent12Column.ColumnName)
@@ -273,7 +273,7 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(Me.dt740_003.Sesso12Column), Me.dt740_003.Sesso12Column.ColumnName)
             End Get
 			Set
-                If Not (" |M|F".Contains(value.ToString())) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso12 della tabella 740_003", value.ToString()))
                 Else
                     Me.SetField(Me(Me.dt740_003.Sesso12Column), value, Me.dt740_003.Sesso12Column.ColumnName)
@@ -348,7 +348,7 @@ Partial Public Class ds740_003
                 Return Me.GetFieldString(Me(Me.dt740_003.Parent13Column), Me.dt740_003.Parent13Column.ColumnName)
             End Get
 			Set
-                If value.ToString() <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString()) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Parent13 della tabella 740_003", value.ToString()))
                 Else
                     Me.SetField(Me(Me.dt740_003.Parent13Column), value, Me.dt740_003.Parent13Column.ColumnName)

@@ -877,8 +877,8 @@ Public Class ds740_018
             End Get
             Set(Value As String)
                 ' The first entry is four spaces, which fits MaxLength 4 for a blank year. A
-                ' Nothing value throws NullReferenceException at ToString before the check runs.
-                If Value.ToString() <> "" AndAlso Array.IndexOf("    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Split("|"c), Value.ToString()) < 0 Then
+                ' Nothing value skips the check and is stored, which clears the column.
+                If Value <> "" AndAlso Array.IndexOf("    |2008|2015|2016|2017|2018|2019|2020|2021|2022|2023|2024".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella 740_018", Value.ToString()))
                     Return
                 End If

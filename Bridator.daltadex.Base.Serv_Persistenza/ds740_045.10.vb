@@ -23,10 +23,10 @@ Partial Public Class ds740_045
             Return GetFieldString(Me(dt740_045.N6_SessoColumn), dt740_045.N6_SessoColumn.ColumnName)
          End Get
          Set(ByVal value As String)
-            ' Contains is a substring test on " |M|F", so an empty string, a single space, "M" and
-            ' "F" all pass and are stored. A Nothing value throws on ToString before the check
-            ' runs.
-            If Not " |M|F".Contains(value.ToString) Then
+            ' The value is matched whole against the entries of " |M|F", so a single space, "M" and
+            ' "F" pass and are stored, as does an empty string, which skips the check. A Nothing
+            ' value skips it too and clears the column.
+            If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                ' A rejected value opens a modal message box and the setter returns without
                ' writing. The column keeps its previous value, and the caller gets no exception or
                ' return flag to detect the rejection. This also ties the setter to an interactive

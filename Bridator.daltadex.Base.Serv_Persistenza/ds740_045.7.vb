@@ -52,8 +52,8 @@ Partial Public Class ds740_045
             Set(ByVal Value As String)
                 ' The allowed entries are a single space (blank), M and F, separated by '|'. The
                 ' test matches Value against each entry of that list as a whole string.
-                ' Value is read before the test, so passing Nothing throws here.
-                If Value.ToString <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value.ToString) < 0 Then
+                ' Nothing and "" skip the test and are stored, so Nothing clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     ' A refused value only shows a modal message box and leaves the column as it
                     ' was. No exception is thrown, so a caller can only detect the refusal by
                     ' reading the property again. The box also blocks the calling thread until it

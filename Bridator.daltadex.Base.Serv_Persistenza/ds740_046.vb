@@ -1834,11 +1834,11 @@ Public Class ds740_046
                 Return MyBase.GetFieldString(Me.Item(dt740_046.SessoColumn), dt740_046.SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' This is the same check as Calc_AZ, on the list " |M|F". A blank, "M" or "F"
-                ' passes. "X" is not found, so the message is shown and Sesso keeps its old value.
-                ' Contains is case-sensitive, so "m" and "f" are refused too.
+                ' Unlike Calc_AZ, Value is matched whole against the entries of " |M|F". A blank,
+                ' "M" or "F" passes. "X" is not found, so the message is shown and Sesso keeps
+                ' its old value. The match is case-sensitive, so "m" and "f" are refused too.
                 Dim _strAmmessi As String = " |M|F"
-                If Not _strAmmessi.Contains(Value.ToString) Then
+                If Value <> "" AndAlso Array.IndexOf(_strAmmessi.Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_046", Value.ToString))
                     Exit Property
                 End If

@@ -732,10 +732,10 @@ Public Class ds740_049 : Inherits DataSetBase
                 Return GetFieldString(Me(dt740_049.SessoColumn), dt740_049.SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The value passes when it occurs anywhere inside " |M|F", so a blank, "M", "F"
-                ' and an empty string are stored. A Nothing value throws on ToString before the
-                ' check runs.
-                If Not (" |M|F".Contains(Value.ToString)) Then
+                ' The value passes when it equals a whole entry of " |M|F" or is empty, so a blank,
+                ' "M", "F" and an empty string are stored. A Nothing value also skips the check and
+                ' clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     ' A rejected value only shows a message box. The field keeps its previous
                     ' content and the caller gets no exception, so the caller cannot tell that the
                     ' assignment was dropped.

@@ -847,12 +847,12 @@ Public Class ds740_052
             End Get
 
             Set(ByVal Value As String)
-                ' The check is a substring test on " |A|B|C|D|E", so a single space and A to E
-                ' pass, and so does any other piece of that text, such as "|" or "A|B". A value
+                ' The check matches whole entries of " |A|B|C|D|E", so a single space and A to E
+                ' pass; other pieces of that text, such as "|" or "A|B", are refused. A value
                 ' that is not found shows a message box and returns with the field unchanged, so
-                ' the caller gets no exception and no return flag. A Nothing value throws
-                ' NullReferenceException on ToString before any message is shown.
-                If (Not " |A|B|C|D|E".Contains(Value.ToString)) Then
+                ' the caller gets no exception and no return flag. An empty string or Nothing skips
+                ' the check and is stored; Nothing clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |A|B|C|D|E".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Categ della tabella 740_052", Value.ToString))
                     Return
                 End If

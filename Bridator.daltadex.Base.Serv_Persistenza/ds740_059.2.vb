@@ -326,9 +326,9 @@ Partial Public Class ds740_059
             End Get
             Set(ByVal value As String)
                 ' The check accepts an empty string and the exact codes " ", "M" and "F" of
-                ' " |M|F". value.ToString runs before the check, so
-                ' assigning Nothing throws NullReferenceException and nothing is written.
-                If value.ToString = "" OrElse Array.IndexOf(" |M|F".Split("|"c), value.ToString) >= 0 Then
+                ' " |M|F". Nothing counts as an empty string here, so
+                ' assigning Nothing is stored as an empty value and clears the column.
+                If value = "" OrElse Array.IndexOf(" |M|F".Split("|"c), value) >= 0 Then
                     Me.SetField(Me(Me.dt740_059.N1_SessoColumn), value, Me.dt740_059.N1_SessoColumn.ColumnName)
                 Else
                     ' A rejected value is never written. The column keeps its previous content

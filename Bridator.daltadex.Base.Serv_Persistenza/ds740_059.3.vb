@@ -104,9 +104,10 @@ Partial Public Class ds740_059
             End Get
             Set(ByVal value As String)
 
-                ' Contains does a substring test, so any piece of " |M|F" passes, including "", "
-                ' ", "M" and "F". Nothing throws at value.ToString() before the test is reached.
-                If Not " |M|F".Contains(value.ToString()) Then
+                ' The value must equal a whole entry of " |M|F", so " ", "M" and "F" pass and a
+                ' fragment such as "|" is refused. "" and Nothing skip the test and are stored,
+                ' so Nothing clears the column.
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' A rejected value only raises a modal message box. The setter returns
                     ' normally, the column keeps its old value, and the caller gets no error to
                     ' check.

@@ -19,9 +19,9 @@ Partial Public Class ds740_059
 				' Only this setter validates its input. A rejected value shows a modal message box
 				' and returns without writing, so the column keeps its previous content and the
 				' caller gets no exception. Callers that need to detect the rejection must read
-				' the property back. The value must not be Nothing, because ToString is called on
-				' it before the check.
-				If Not (" |M|F".Contains(value.ToString)) Then
+				' the property back. A Nothing value skips the check and is stored, which clears
+				' the column.
+				If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
 					' The message names the column and table so the user can tell which combo is
 					' involved. Keep it in step with the list tested above if that list changes.
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N4_Sesso della tabella 740_059", value.ToString))

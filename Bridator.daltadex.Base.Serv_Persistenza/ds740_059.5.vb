@@ -298,9 +298,8 @@ Partial Public Class ds740_059
             Set(ByVal value As String)
                 ' The test compares value against each entry of the literal " |M|F" split on the
                 ' separator, and an empty string also passes and is written. When value is Nothing,
-                ' value.ToString() throws
-                ' NullReferenceException before any check is made.
-                If value.ToString() <> "" AndAlso Array.IndexOf((" |M|F").Split("|"c), value.ToString()) < 0 Then
+                ' the test is skipped as well and the column is cleared.
+                If value <> "" AndAlso Array.IndexOf((" |M|F").Split("|"c), value) < 0 Then
                     ' MsgBox blocks the calling thread until the user closes it, so this setter
                     ' needs an interactive session. The message names the column and table so the
                     ' user can find the field in the form.

@@ -1432,10 +1432,10 @@ Public Class ds740_060
         Return MyBase.GetFieldString(MyBase.Item(Me.dt740_060.SessoColumn), Me.dt740_060.SessoColumn.ColumnName)
       End Get
       Set(ByVal Value As System.String)
-        ' The test is a case-sensitive substring search in " |M|F". A blank, "M" and "F" pass,
-        ' while "m" or "f" are rejected. Value must not be Nothing, because Value.ToString runs
-        ' before the test.
-        If Not " |M|F".Contains(Value.ToString) Then
+        ' The test is a case-sensitive match of the whole value against the entries of " |M|F".
+        ' A blank, "M" and "F" pass, while "m", "f" or "M|F" are rejected. "" and Nothing skip
+        ' the test and are stored, so Nothing clears the column.
+        If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
           ' A rejected value only raises a message box. The stored value stays as it was and the
           ' setter returns normally, so the caller gets no exception to react to.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_060", Value.ToString))

@@ -537,9 +537,9 @@ Public Class ds740_063
                 Return GetFieldString(Me.Item(dt740_063.M1c1Column), dt740_063.M1c1Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The value's text is searched for as a substring of the list. On rejection
-                ' the field keeps its old value and only a message box appears.
-                If Not " |A|B|C".Contains(Value.ToString) Then
+                ' The value must match one whole entry of the list, or be "" or Nothing. On
+                ' rejection the field keeps its old value and only a message box appears.
+                If Value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M1c1 della tabella 740_063", Value.ToString))
                 Else
                     SetField(Of String)(Me.Item(dt740_063.M1c1Column), Value, dt740_063.M1c1Column.ColumnName)

@@ -134,14 +134,14 @@ Partial Public Class ds740_073
             End Get
             Set(value As String)
                 ' The allowed codes are the pieces between the bars: a blank, M and F. A new code
-                ' must be added here with its own separator, because the check below searches this
-                ' whole string.
+                ' must be added here with its own separator, because the check below splits this
+                ' string on the bars.
                 Dim StrCheck As String = " |" + "M" + "|" + "F"
-                ' The test is a substring search on " |M|F", not a match against a list. A single
-                ' blank, M or F passes, and so does any other piece of that string, such as the
-                ' empty string, "|" or "M|F". A Nothing value fails at value.ToString with a
-                ' NullReferenceException before any message is shown.
-                If Not StrCheck.Contains(value.ToString) Then
+                ' The test matches the value against the separate entries of " |M|F". A single
+                ' blank, M or F passes, while a fragment of that string, such as "|" or "M|F", is
+                ' refused. The empty string and Nothing skip the test and are stored, so Nothing
+                ' clears the column without any message.
+                If value <> "" AndAlso Array.IndexOf(StrCheck.Split("|"c), value) < 0 Then
                     ' A rejected value raises no exception to the caller. The user sees a modal
                     ' message box, and the property returns with the column still holding its
                     ' previous value. Code that sets this property in a loop or batch will stop at

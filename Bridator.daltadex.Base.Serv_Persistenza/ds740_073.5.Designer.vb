@@ -390,7 +390,7 @@ Partial Public Class ds740_073
                 End With
             End Get
             Set
-                If  not " |M|F".Contains(value.ToString()) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox (String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N1_Sesso della tabella 740_073", value.ToString()),MsgBoxStyle.OkOnly,Nothing) 
                     Return 
                 End If 

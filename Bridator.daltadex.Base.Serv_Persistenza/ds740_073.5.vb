@@ -29,10 +29,10 @@ Partial Public Class ds740_073
                 Return GetFieldString(Me(dt740_073.N6_SessoColumn), dt740_073.N6_SessoColumn.ColumnName)
             End Get
             Set
-                ' The check is a substring test against the whole list text, not a match on
-                ' one item, so any value that appears inside that text passes, which covers a
-                ' blank, M and F.
-                If value IsNot Nothing AndAlso Not (" |M|F".Contains(value.ToString())) Then
+                ' The check matches the value against each whole item of the list, so only a
+                ' blank, M or F passes and a fragment such as "|" or "M|F" is refused; "" and
+                ' Nothing skip the check and are stored.
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' A rejected value is reported only through a modal message box, which
                     ' holds the calling thread until it is closed; no exception reaches the
                     ' caller.

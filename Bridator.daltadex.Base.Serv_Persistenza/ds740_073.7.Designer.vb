@@ -26,7 +26,7 @@ Partial Public Class ds740_073
                 Return GetFieldString(me(dt740_073.N3_SessoColumn), dt740_073.N3_SessoColumn.columnName)
             End Get
             Set(ByVal Value As String)
-                If Not " |M|F".Contains(Value.ToString) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N3_Sesso della tabella 740_073", Value.ToString()))
                     Exit Property
                 End If

@@ -231,7 +231,7 @@ Partial Public Class ds740_073
                 Return Me.GetFieldString(Me(Me.dt740_073.N4_SessoColumn), Me.dt740_073.N4_SessoColumn.ColumnName)
             End Get
             Set
-                If value IsNot Nothing AndAlso Not (" |M|F".Contains(value.ToString)) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N4_Sesso della tabella 740_073", value.ToString))
                 Else
                     Me.SetField(Of String)(Me(Me.dt740_073.N4_SessoColumn), value, Me.dt740_073.N4_SessoColumn.ColumnName)

@@ -1885,10 +1885,10 @@ Public Class ds740_074
                 Return GetFieldString(Me(col), dt740_074.SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Sesso is checked as text by substring against " |M|F", so a blank, M or F are
-                ' accepted. As with Calc_AZ, a refused value only shows a message box, and the
-                ' stored value stays as it was.
-                If Not " |M|F".Contains(Value.ToString) Then
+                ' Sesso must equal a whole entry of " |M|F", so a blank, M or F are accepted,
+                ' and "" or Nothing are stored as empty. As with Calc_AZ, a refused value only
+                ' shows a message box, and the stored value stays as it was.
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_074", Value.ToString))
                     ' Exiting here skips SetField, so the row is not modified and stays unchanged,
                     ' with no pending edit for this column.

@@ -303,7 +303,7 @@ Partial Public Class ds740_111
                 Return CType(Me.GetFieldString(Me(dt740_111.N1_SessoColumn), dt740_111.N1_SessoColumn.ColumnName),String)
             End Get
             Set
-                If ( Not (" |M|F".Contains(value.ToString()))) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N1_Sesso della tabella 740_111", value.ToString))
                     Return
                 End If

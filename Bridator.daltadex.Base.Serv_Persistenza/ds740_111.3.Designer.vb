@@ -114,7 +114,7 @@ Partial Public Class ds740_111
                 Return Me.GetFieldString(Me(Me.dt740_111.N2_SessoColumn), Me.dt740_111.N2_SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                If (Not (" |M|F".Contains(value.ToString))) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N2_Sesso della tabella 740_111", value.ToString))
                 Else
                     Me.SetField(Me(Me.dt740_111.N2_SessoColumn), value, Me.dt740_111.N2_SessoColumn.ColumnName)

@@ -25,9 +25,9 @@ Partial Public Class ds740_111
                 Return (GetFieldString(Me(Me.dt740_111.N4_SessoColumn), Me.dt740_111.N4_SessoColumn.ColumnName))
             End Get
             Set
-                ' This is a substring test against " |M|F", not a comparison with a list of
-                ' values, so the empty string also passes and is stored.
-                If " |M|F".Contains(value.ToString) = False Then
+                ' The value must match a whole entry of " |M|F", not just a piece of it; the
+                ' empty string and Nothing skip the check and are stored.
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' A rejected value raises no exception. The user sees a modal message and the
                     ' column keeps its previous content, so the caller cannot tell from the
                     ' assignment that nothing was written.

@@ -1442,7 +1442,7 @@ Public Class ds740_112
                 Return Me.GetFieldString(Me.dt740_112.SessoColumn.ColumnName)
             End Get
             Set (ByVal Value As String)
-                If Not " |M|F".Contains(Value.ToString) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox( _
                         String.Format("Il valore {0} non è un valore ammesso nel combo associato alla colonna Sesso della tabella 740_112",Value.ToString), _
                         MsgBoxStyle.OkOnly)

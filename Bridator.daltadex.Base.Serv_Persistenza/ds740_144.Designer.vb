@@ -541,7 +541,7 @@ Public Class ds740_144
                 Return ris
             End Get
             Set
-                If ((" |A|B|C|D|E|F|G|H|I|J").Contains(value.ToString) = false) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C|D|E|F|G|H|I|J".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M31c1 della tabella 740_144",value.ToString))
                 Else
                     Dim c As System.Data.DataColumn = Me.dt740_144.M31c1Column

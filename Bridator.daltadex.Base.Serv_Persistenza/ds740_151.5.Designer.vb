@@ -263,7 +263,7 @@ Partial Public Class ds740_151
                 Return MyBase.GetFieldString(Me(Me.dt740_151.R9c7Column),Me.dt740_151.R9c7Column.ColumnName)
             End Get
             Set
-                If (" |E|F".Contains(value.ToString) = false) Then
+                If value <> "" AndAlso Array.IndexOf(" |E|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R9c7 della tabella 740_151",value.ToString))
                 Else
                     MyBase.SetField(Me(Me.dt740_151.R9c7Column),value,Me.dt740_151.R9c7Column.ColumnName)

@@ -355,9 +355,9 @@ Partial Public Class ds740_151
             End Get
             Set
                 ' This list holds letters and a single space, and the single space is itself one
-                ' of the allowed codes. A value of Nothing raises an exception at value.ToString()
-                ' instead of showing the message.
-                If (value.ToString() = "" OrElse Array.IndexOf(" |A|B|C".Split("|"c), value.ToString()) >= 0) Then
+                ' of the allowed codes. A value of Nothing passes like "" and is stored, clearing
+                ' the column instead of showing the message.
+                If (value = "" OrElse Array.IndexOf(" |A|B|C".Split("|"c), value) >= 0) Then
                     Me.SetField(Me(Me.dt740_151.R5CodiceColumn), value, Me.dt740_151.R5CodiceColumn.ColumnName)
                 Else
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5Codice della tabella 740_151", value.ToString()))

@@ -248,9 +248,9 @@ Partial Public Class ds740_151
                 Return Me.GetFieldString(Me.Item(Me.dt740_151.R5CCodiceColumn), Me.dt740_151.R5CCodiceColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' This is a substring test on the text. A blank, A, B or C is stored, while D is
-                ' rejected and the field keeps its old value.
-                If Not " |A|B|C".Contains(value.ToString) Then
+                ' The value must equal one whole entry. A blank, A, B, C, "" or Nothing is stored,
+                ' while D or "A|B" is rejected and the field keeps its old value.
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R5CCodice della tabella 740_151", value.ToString))
                     Exit Property
                 End If

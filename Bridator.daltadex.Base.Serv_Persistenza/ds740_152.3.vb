@@ -72,11 +72,11 @@ Partial Public Class ds740_152
                 Return GetFieldString(Me(dt740_152.Old_TipoRidColumn), dt740_152.Old_TipoRidColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The allowed codes are a space, A and B, matched as a substring of the list.
+                ' The allowed codes are a space, A and B, each matched as a whole list entry.
                 ' New_TipoRid checks against the same list, so the two must be changed together. A
-                ' Nothing value fails at value.ToString before the check, so neither field can be
-                ' set to Nothing through its property.
-                If Not " |A|B".Contains(value.ToString) Then
+                ' Nothing value skips the check and is stored, so either field can be cleared by
+                ' setting it to Nothing through its property.
+                If value <> "" AndAlso Array.IndexOf(" |A|B".Split("|"c), value) < 0 Then
                     ' On rejection the stored value is left untouched and nothing is thrown, as
                     ' with Affitta.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Old_TipoRid della tabella 740_152", value.ToString))
@@ -93,7 +93,7 @@ Partial Public Class ds740_152
             Set(ByVal value As String)
                 ' This list has to stay identical to the one in Old_TipoRid so that old and new
                 ' reduction types accept the same codes.
-                If Not " |A|B".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna New_TipoRid della tabella 740_152", value.ToString))
                 Else
                     SetField(Me(dt740_152.New_TipoRidColumn), value, dt740_152.New_TipoRidColumn.ColumnName)

@@ -96,11 +96,10 @@ Partial Public Class ds740_153
                 End With
             End Get
             Set(ByVal Value As String)
-                ' Contains checks for a substring of the whole list text, not for one of the
-                ' separated codes. A value passes whenever it appears anywhere in " |A|B|C": "A"
-                ' and " " pass, "D" does not. Value must not be Nothing, because ToString is
-                ' called on it before the check.
-                If " |A|B|C".Contains(Value.ToString) = False Then
+                ' The value must equal one of the separated codes, not just appear somewhere in
+                ' the list text " |A|B|C": "A" and " " pass, "D" and "A|B" do not. An empty or
+                ' Nothing value skips the check and is stored, so Nothing clears the column.
+                If Value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna R1B_Codice della tabella 740_153", Value.ToString))
                     ' A rejected value leaves the column as it was. The caller gets no exception
                     ' or return flag, only the modal message box, and the setter does not return

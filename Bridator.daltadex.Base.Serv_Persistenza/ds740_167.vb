@@ -626,10 +626,10 @@ Public Class ds740_167
                 Return GetFieldString(Of Object)(MyBase.Item(dt740_167.P56_Anno2Column), dt740_167.P56_Anno2Column.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Same substring test on strings. The four-space entry, matching MaxLength 4,
-                ' lets a blank year through. A rejected value is reported by message box and
-                ' the field keeps its old value.
-                If "    |2019|2020|2021|2022|2023|2024".Contains(Value.ToString) = False Then
+                ' Here the value must equal one whole entry; "" and Nothing are stored. The
+                ' four-space entry, matching MaxLength 4, lets a blank year through. A rejected
+                ' value is reported by message box and the field keeps its old value.
+                If Value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore " + _
                     "ammesso nel combo associato alla colonna P56_Anno2 " + _
                     "della tabella 740_167", Value.ToString))

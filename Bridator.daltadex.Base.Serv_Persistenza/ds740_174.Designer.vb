@@ -1111,7 +1111,7 @@ Public Class ds740_174
 				strValues = (strValues + "|B")
 				strValues = (strValues + "|C")
 				
-				If Not strValues.Contains(value.ToString) Then
+				If value <> "" AndAlso Array.IndexOf(strValues.Split("|"c), value) < 0 Then
 					Dim strMsg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c8 della tabella 740_174",value.ToString)
 					
 					MsgBox(strMsg)
@@ -1213,7 +1213,7 @@ Public Class ds740_174
 				strValues = (strValues + "|B")
 				strValues = (strValues + "|C")
 				
-				If Not strValues.Contains(value.ToString) Then
+				If value <> "" AndAlso Array.IndexOf(strValues.Split("|"c), value) < 0 Then
 					Dim strMsg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c14 della tabella 740_174",value.ToString)
 					
 					MsgBox(strMsg)
@@ -1387,7 +1387,7 @@ Public Class ds740_174
 				strValues = (strValues + "|B")
 				strValues = (strValues + "|C")
 				
-				If Not strValues.Contains(value.ToString) Then
+				If value <> "" AndAlso Array.IndexOf(strValues.Split("|"c), value) < 0 Then
 					Dim strMsg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c24 della tabella 740_174",value.ToString)
 					
 					MsgBox(strMsg)
@@ -1498,7 +1498,7 @@ Public Class ds740_174
 				strValues = (strValues + "|B")
 				strValues = (strValues + "|C")
 				
-				If Not strValues.Contains(value.ToString) Then
+				If value <> "" AndAlso Array.IndexOf(strValues.Split("|"c), value) < 0 Then
 					Dim strMsg As String = String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c31 della tabella 740_174",value.ToString)
 					
 					MsgBox(strMsg)

@@ -248,10 +248,10 @@ Partial Public Class ds740_187
                 Return Me.GetFieldString(Me.Item(Me.dt740_187.N1_SessoColumn), Me.dt740_187.N1_SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' Acceptance is a case-sensitive substring test on " |M|F". "M", "F" and a single
-                ' space pass, while "m" or "X" are rejected. A Nothing value throws
-                ' NullReferenceException at value.ToString before the test runs.
-                If " |M|F".Contains(value.ToString) = False Then
+                ' Acceptance is a case-sensitive whole-entry match on " |M|F". "M", "F" and a single
+                ' space pass, while "m", "X" or "M|F" are rejected. An empty or Nothing value skips
+                ' the test and is stored, so Nothing clears the column.
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' A rejected value only raises a modal message box. No exception is thrown and
                     ' the stored value stays unchanged, so a caller can learn of the rejection
                     ' only by reading the property back.

@@ -200,9 +200,9 @@ Partial Public Class ds740_187
                 Return GetFieldString(Me(dt740_187.N3_SessoColumn), dt740_187.N3_SessoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' Calling ToString on Nothing throws a NullReferenceException, so a null value
-                ' never reaches the check or SetField.
-                Dim tmpValue As String = Value.ToString()
+                ' tmpValue is a plain copy of Value, with no ToString call, so a null value
+                ' passes the check as empty and reaches SetField, which clears the column.
+                Dim tmpValue As String = Value
                 ' The literal " |M|F" is split on the bars, and the value must be empty or equal one
                 ' of the three single codes it lists.
                 If tmpValue <> "" AndAlso System.Array.IndexOf(" |M|F".Split("|"c), tmpValue) < 0 Then
@@ -212,7 +212,7 @@ Partial Public Class ds740_187
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N3_Sesso della tabella 740_187", tmpValue))
                 Else
                     ' The original Value is stored here, not tmpValue. For a String the two are
-                    ' equal, because ToString on a String returns the same text.
+                    ' equal, because tmpValue is a plain copy of Value.
                     SetField(Me(dt740_187.N3_SessoColumn), Value, dt740_187.N3_SessoColumn.ColumnName)
                 End If
             End Set

@@ -191,7 +191,7 @@ Partial Public Class ds740_187
                 Return Me.GetFieldString(Me(Me.dt740_187.N2_SessoColumn), Me.dt740_187.N2_SessoColumn.ColumnName)
             End Get
             Set
-                If (" |M|F".Contains(value.ToString) = false) Then
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna N2_Sesso della tabella 740_187", value.ToString))
                 Else
                     Me.SetField(Me(Me.dt740_187.N2_SessoColumn), value, Me.dt740_187.N2_SessoColumn.ColumnName)

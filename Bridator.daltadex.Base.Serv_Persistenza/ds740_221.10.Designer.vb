@@ -75,7 +75,7 @@ Partial Public Class ds740_221
         Return Me.GetFieldString(Me(dt740_221.F_Parent10Column), dt740_221.F_Parent10Column.ColumnName)
       End Get
       Set
-        If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+        If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent10 della tabella 740_221", value.ToString))
         Else
           Me.SetField(Me(dt740_221.F_Parent10Column), value, dt740_221.F_Parent10Column.ColumnName)
@@ -149,7 +149,7 @@ Partial Public Class ds740_221
         Return Me.GetFieldString(Me(dt740_221.F_Parent11Column), dt740_221.F_Parent11Column.ColumnName)
       End Get
       Set
-        If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+        If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent11 della tabella 740_221", value.ToString))
         Else
           Me.SetField(Me(dt740_221.F_Parent11Column), value, dt740_221.F_Parent11Column.ColumnName)
@@ -223,7 +223,7 @@ Partial Public Class ds740_221
         Return Me.GetFieldString(Me(dt740_221.F_Parent12Column), dt740_221.F_Parent12Column.ColumnName)
       End Get
       Set
-        If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+        If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent12 della tabella 740_221", value.ToString))
         Else
           Me.SetField(Me(dt740_221.F_Parent12Column), value, dt740_221.F_Parent12Column.ColumnName)
@@ -297,7 +297,7 @@ Partial Public Class ds740_221
         Return Me.GetFieldString(Me(dt740_221.F_Parent13Column), dt740_221.F_Parent13Column.ColumnName)
       End Get
       Set
-        If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+        If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent13 della tabella 740_221", value.ToString))
         Else
           Me.SetField(Me(dt740_221.F_Parent13Column), value, dt740_221.F_Parent13Column.ColumnName)

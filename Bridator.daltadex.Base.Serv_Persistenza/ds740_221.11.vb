@@ -142,9 +142,9 @@ Partial Public Class ds740_221
             Set
                 ' The value is matched against each code of the list, so only a complete
                 ' two-character code or an empty string passes, not a piece such as the separator.
-                ' Assigning Nothing throws NullReferenceException at ToString before the check
-                ' runs.
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F1|1D".Split("|"c), value.ToString) < 0 Then
+                ' Assigning Nothing skips the check like an empty string and is stored, which
+                ' clears the column.
+                If value <> "" AndAlso Array.IndexOf("  |F1|1D".Split("|"c), value) < 0 Then
 		            ' A rejected value only raises a modal message box. No exception reaches the
 		            ' caller and the column keeps its previous content, so the assignment has no
 		            ' effect on the row.
@@ -292,7 +292,7 @@ Partial Public Class ds740_221
                 ' Single-letter codes are padded to two characters with a trailing space, matching
                 ' the blank pair at the start of the list. Because each code is matched whole, a
                 ' letter without its padding space is refused.
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
 		            ' As in F_Parent1, a rejected value is only reported in a message box. The
 		            ' column is left as it was and the caller gets no exception.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent2 della tabella 740_221", value.ToString))
@@ -420,7 +420,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' Relationship code for the third slot. Its allowed list and substring test are the same
+        ''' Relationship code for the third slot. Its allowed list and whole-code check are the same
         ''' as in F_Parent2 and F_Parent4.
         ''' </summary>
         Public Property F_Parent3() As String
@@ -432,9 +432,9 @@ Partial Public Class ds740_221
                 Return str
             End Get
             Set
-                ' Nothing assigned here throws NullReferenceException at ToString. Only a full
+                ' Nothing assigned here skips the check and clears the column. Only a full
                 ' code of the list, or an empty string, passes.
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent3 della tabella 740_221", value.ToString))
 		        Else
@@ -561,7 +561,7 @@ Partial Public Class ds740_221
         End Property
         
         ''' <summary>
-        ''' Relationship code for the fourth slot. Its list and substring test are the same as in
+        ''' Relationship code for the fourth slot. Its list and whole-code check are the same as in
         ''' F_Parent2 and F_Parent3.
         ''' </summary>
         Public Property F_Parent4() As String
@@ -573,9 +573,9 @@ Partial Public Class ds740_221
                 Return str
             End Get
             Set
-                ' Nothing assigned here throws NullReferenceException at ToString. Only a full
+                ' Nothing assigned here skips the check and clears the column. Only a full
                 ' code of the list, or an empty string, passes.
-                If value.ToString <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value.ToString) < 0 Then
+                If value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), value) < 0 Then
 		            ' A rejected value leaves the column unchanged and only shows this message.
 		            MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent4 della tabella 740_221", value.ToString))
 		        Else

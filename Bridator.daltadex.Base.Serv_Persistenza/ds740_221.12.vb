@@ -33,9 +33,9 @@ Partial Public Class ds740_221
 				' Relationship codes are two characters wide, and single-letter codes carry a
 				' trailing space, so "F " and "FD" are distinct entries. The check compares the
 				' value with each entry of the pipe-joined list; an empty string is also accepted.
-				' value.ToString runs before the test, so assigning Nothing raises an exception
-				' instead of showing the message.
-				If value.ToString <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value.ToString) < 0 Then
+				' Nothing skips the test like an empty string and is stored, so assigning it
+				' clears the column without showing the message.
+				If value <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value) < 0 Then
 					' A refused code is reported only by this message box. No exception is thrown
 					' and the stored value stays as it was, so a caller cannot tell from the
 					' setter that the assignment was dropped. MsgBox waits for the user, so the
@@ -116,7 +116,7 @@ Partial Public Class ds740_221
             Set
 				' This uses the same code list and warning as F_Parent5. Keep every copy in step
 				' when a relationship code is added or removed.
-				If value.ToString <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value.ToString) < 0 Then
+				If value <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value) < 0 Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent6 della tabella 740_221", value.ToString))
 				Else
 					SetField(Me(dt740_221.F_Parent6Column), value, dt740_221.F_Parent6Column.ColumnName)
@@ -187,7 +187,7 @@ Partial Public Class ds740_221
             Set
 				' The code list must match the one in the other F_Parent setters, or the same code
 				' is accepted for one dependent and refused for another.
-				If value.ToString <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value.ToString) < 0 Then
+				If value <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value) < 0 Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent7 della tabella 740_221", value.ToString))
 				Else
 					SetField(Me(dt740_221.F_Parent7Column), value, dt740_221.F_Parent7Column.ColumnName)
@@ -258,7 +258,7 @@ Partial Public Class ds740_221
             Set
 				' This uses the same code list and warning as F_Parent5. A refused code leaves the
 				' stored value unchanged.
-				If value.ToString <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value.ToString) < 0 Then
+				If value <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value) < 0 Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent8 della tabella 740_221", value.ToString))
 				Else
 					SetField(Me(dt740_221.F_Parent8Column), value, dt740_221.F_Parent8Column.ColumnName)
@@ -329,7 +329,7 @@ Partial Public Class ds740_221
             Set
 				' This uses the same code list and warning as F_Parent5. A refused code leaves the
 				' stored value unchanged and raises no exception.
-				If value.ToString <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value.ToString) < 0 Then
+				If value <> "" AndAlso Array.IndexOf(("  |F |A |FD|F1|1D").Split("|"c), value) < 0 Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent9 della tabella 740_221", value.ToString))
 				Else
 					SetField(Me(dt740_221.F_Parent9Column), value, dt740_221.F_Parent9Column.ColumnName)

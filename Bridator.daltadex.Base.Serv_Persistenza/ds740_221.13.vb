@@ -52,7 +52,7 @@ Partial Public Class ds740_221
                 ' The accepted relationship codes are joined by pipes and are two characters each.
                 ' A single-letter code is padded with a trailing space, and the blank code is two
                 ' spaces.
-                If Value.ToString() <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString()) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     ' A rejected value only raises a message box. The cell keeps its previous
                     ' value and no exception reaches the caller, so code that sets this property
                     ' cannot tell from the call whether the value was stored.
@@ -129,7 +129,7 @@ Partial Public Class ds740_221
                 ' This uses the same accepted codes and the same check as F_Parent14. Keep the two
                 ' lists identical when a code is added or removed, or the same value will be
                 ' accepted for one member and refused for the other.
-                If Value.ToString() <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value.ToString()) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("  |F |A |FD|F1|1D".Split("|"c), Value) < 0 Then
                     ' As for F_Parent14, a rejected value leaves the cell unchanged and the caller
                     ' only sees the message box.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna F_Parent15 della tabella 740_221", Value.ToString()))

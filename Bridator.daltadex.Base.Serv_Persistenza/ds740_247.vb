@@ -526,9 +526,10 @@ Public Property FLAG() As String
             Return Me.GetFieldString(Me(Me.dt740_247.TipoContribColumn), Me.dt740_247.TipoContribColumn.ColumnName)
         End Get
         Set
-            ' Only the combo codes T, N and S are accepted. A rejected code shows a message box
-            ' and returns without writing, so the previous value stays in the row.
-            If Not "T|N|S".Contains(Value.ToString) Then
+            ' Only the whole combo codes T, N and S, an empty string or Nothing are accepted. A
+            ' rejected code shows a message box and returns without writing, so the previous
+            ' value stays in the row.
+            If Value <> "" AndAlso Array.IndexOf("T|N|S".Split("|"c), Value) < 0 Then
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoContrib della tabella 740_247", Value.ToString))
                 Return
             End If

@@ -754,9 +754,9 @@ Public Class ds740_261
       Set(ByVal Value As String)
         ' Accepted values come from this one pipe-separated string: the listed years and a
         ' four-space blank entry that fills the column's full width of 4. Adding a year means
-        ' extending this string. A Nothing value throws NullReferenceException on ToString before
-        ' the test runs.
-        If Value.ToString = "" OrElse Array.IndexOf("    |2023|2024|2025".Split("|"c), Value.ToString) >= 0 Then
+        ' extending this string. A Nothing value skips the test like an empty string and is
+        ' stored, which clears the column.
+        If Value = "" OrElse Array.IndexOf("    |2023|2024|2025".Split("|"c), Value) >= 0 Then
           MyBase.SetField(Me(Me.dt740_261.LB4_AnnoColumn), Value, Me.dt740_261.LB4_AnnoColumn.ColumnName)
         Else
           ' A refused value only raises a modal message box. The field keeps its previous value

@@ -539,11 +539,11 @@ end Function
 				Return MyBase.GetFieldString(Me(dt740_264.LD411_PrevComplColumn), dt740_264.LD411_PrevComplColumn.ColumnName)
 			End Get
 			Set(ByVal value As String)
-				' Contains does a substring test on the list " |1|2|3", so a blank or one of the
-				' codes 1, 2 or 3 passes. A value that fails shows a message box and leaves the
-				' field unchanged instead of throwing, so callers get no exception to catch. A
-				' Nothing value fails at ToString before any message is shown.
-				If " |1|2|3".Contains(value.ToString) = False Then
+				' The value is matched whole against the entries of " |1|2|3", so an empty value, a
+				' blank or one of the codes 1, 2 or 3 passes. A value that fails shows a message box
+				' and leaves the field unchanged instead of throwing, so callers get no exception to
+				' catch. A Nothing value skips the test and is stored, which clears the field.
+				If value <> "" AndAlso Array.IndexOf(" |1|2|3".Split("|"c), value) < 0 Then
 					MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna LD411_PrevCompl della tabella 740_264", value.ToString))
 					Exit Property
 				End If

@@ -676,12 +676,12 @@ Public Class ds740_269
             End Get
             Set(ByVal value As String)
 
-                ' The test is a substring match against the literal " |1|2", so it admits " ", "1"
-                ' and "2" but also any other piece of that literal, an empty string included. A
+                ' The test matches the value whole against the entries of " |1|2", so it admits " ",
+                ' "1", "2" and the empty string, but no other piece of that literal such as "|". A
                 ' rejected value shows a message box and leaves the stored value as it was, and no
-                ' exception reaches the caller. Passing Nothing throws on value.ToString before
-                ' the test runs.
-                If Not " |1|2".Contains(value.ToString) Then
+                ' exception reaches the caller. Passing Nothing skips the test and is stored, which
+                ' clears the column.
+                If value <> "" AndAlso Array.IndexOf(" |1|2".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Causa della tabella 740_269", value.ToString))
                     Exit Property
                 End If

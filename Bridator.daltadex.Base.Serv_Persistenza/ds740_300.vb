@@ -775,7 +775,7 @@ Public Class ds740_300
                 ' caller can only tell by reading it back. The accepted codes sit in one
                 ' pipe-separated string. The entry of four spaces stands for a blank year and fits
                 ' the column's MaxLength of 4.
-                If Value.ToString <> "" AndAlso Array.IndexOf("    |2025|2026".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("    |2025|2026".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AnnoCampRedd della tabella 740_300", Value.ToString()))
                     Return
                 End If
@@ -790,7 +790,7 @@ Public Class ds740_300
             Set(ByVal Value As String)
                 ' Same list and same behaviour as AnnoCampRedd: on rejection the old value stays
                 ' and only a message box reports it.
-                If Value.ToString <> "" AndAlso Array.IndexOf("    |2025|2026".Split("|"c), Value.ToString) < 0 Then
+                If Value <> "" AndAlso Array.IndexOf("    |2025|2026".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AnnoCampReddRif della tabella 740_300", Value.ToString()))
                     Return
                 End If

@@ -266,7 +266,7 @@ Partial Public Class ds740_609
                 Return Me.GetFieldString(Me(dt740_609.P56_AnnoColumn), dt740_609.P56_AnnoColumn.ColumnName)
             End Get
             Set
-                If (value.ToString() <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value.ToString()) < 0) Then
+                If (value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_609", value.ToString()))
                 Else
                     SetField(Me(dt740_609.P56_AnnoColumn), value, dt740_609.P56_AnnoColumn.ColumnName)

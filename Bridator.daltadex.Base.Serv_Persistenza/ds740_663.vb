@@ -596,9 +596,9 @@ Public Class ds740_663
             End Get
             Set(ByVal Value As String)
                 ' The list test compares the value with each entry of " |A|B|C", so only an empty
-                ' value, blank, A, B and C pass. A Nothing value throws here, because ToString is called on it
-                ' before the test.
-                If Value.ToString <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), Value.ToString) < 0 Then
+                ' value, blank, A, B and C pass. A Nothing value skips the test like an empty one and
+                ' is stored, which clears the field.
+                If Value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), Value) < 0 Then
                     ' A rejected value only shows a message box and leaves the field as it was. No
                     ' exception reaches the caller, so code that sets M1c1 cannot tell that the
                     ' write was dropped.

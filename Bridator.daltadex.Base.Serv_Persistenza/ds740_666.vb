@@ -601,9 +601,9 @@ Public Class ds740_666
             End Get
             Set
                 ' Only whole entries of the list pass, such as "2024" and the four spaces, and the
-                ' empty string; partial texts such as "202" are refused. A Nothing value throws NullReferenceException at
-                ' ToString before any message appears.
-                If (value.ToString <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value.ToString) < 0) Then
+                ' empty string; partial texts such as "202" are refused. A Nothing value skips the
+                ' check without any message and is stored, which clears the column.
+                If (value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022|2023|2024".Split("|"c), value) < 0) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna P56_Anno della tabella 740_666", value.ToString))
                 Else
                     Me.SetField(Of String)(Me.Item(Me.dt740_666.P56_AnnoColumn), value, Me.dt740_666.P56_AnnoColumn.ColumnName)

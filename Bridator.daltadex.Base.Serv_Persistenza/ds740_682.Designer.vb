@@ -1151,7 +1151,7 @@ Public Class ds740_682
                 Return strTemp
             End Get
             Set(value As String)
-                If value IsNot Nothing AndAlso Not " |A|B|C".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c8 della tabella 740_682",value.ToString))
                     Exit Property
                 End If
@@ -1271,7 +1271,7 @@ Public Class ds740_682
                 Return strTemp
             End Get
             Set(value As String)
-                If value IsNot Nothing AndAlso Not " |A|B|C".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c14 della tabella 740_682",value.ToString))
                     Exit Property
                 End If
@@ -1481,7 +1481,7 @@ Public Class ds740_682
                 Return strTemp
             End Get
             Set(value As String)
-                If value IsNot Nothing AndAlso Not " |A|B|C".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c24 della tabella 740_682",value.ToString))
                     Exit Property
                 End If
@@ -1614,7 +1614,7 @@ Public Class ds740_682
                 Return strTemp
             End Get
             Set(value As String)
-                If value IsNot Nothing AndAlso Not " |A|B|C".Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(" |A|B|C".Split("|"c), value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M91c31 della tabella 740_682",value.ToString))
                     Exit Property
                 End If

@@ -596,10 +596,10 @@ Public Class ds740_684
 
             End Get
             Set(ByVal Value As String)
-                ' Accepts only values found in the pipe-separated list, whose first entry is a
-                ' single space. A rejected value shows a message box and leaves the field
-                ' unchanged, so no exception reaches the caller.
-                If ((" |A|B|C|D|E|F|G|H|I|J".Contains(Value.ToString()) = False)) Then
+                ' Accepts only an empty value or a whole entry of the pipe-separated list, whose
+                ' first entry is a single space. A rejected value shows a message box and leaves
+                ' the field unchanged, so no exception reaches the caller.
+                If Value <> "" AndAlso Array.IndexOf(" |A|B|C|D|E|F|G|H|I|J".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna M31c1 della tabella 740_684", Value.ToString))
                 Else
                     MyBase.SetField(Of String)(MyBase.Item(Me.dt740_684.M31c1Column), Value, Me.dt740_684.M31c1Column.ColumnName)

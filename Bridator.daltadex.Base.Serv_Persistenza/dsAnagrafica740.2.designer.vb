@@ -122,7 +122,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldString(Me(Me.dt740_001.SatoLiqColumn), Me.dt740_001.SatoLiqColumn.ColumnName)
             End Get
             Set
-                If Not (" |1|2|3|4|5|6".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |1|2|3|4|5|6".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SatoLiq della tabella 740_001", Value.ToString))
                     Exit Property
                 End If
@@ -184,7 +184,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldString(Me(Me.dt740_001.SessoColumn), Me.dt740_001.SessoColumn.ColumnName)
             End Get
             Set
-                If Value IsNot Nothing AndAlso Not (" |M|F".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_001", Value.ToString))
                     Exit Property
                 End If
@@ -314,7 +314,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldString(Me(Me.dt740_001.StaCivColumn), Me.dt740_001.StaCivColumn.ColumnName)
             End Get
             Set
-                If Not (" |1|2|3|4|5|6|7|8".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |1|2|3|4|5|6|7|8".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna StaCiv della tabella 740_001", Value.ToString))
                     Exit Property
                 End If
@@ -327,7 +327,7 @@ Partial Public Class dsAnagrafica740
                 Return Me.GetFieldString(Me(Me.dt740_001.AccEredColumn), Me.dt740_001.AccEredColumn.ColumnName)
             End Get
             Set
-                If Not (" |1|2".Contains(Value.ToString)) Then
+                If Value <> "" AndAlso Array.IndexOf(" |1|2".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna AccEred della tabella 740_001", Value.ToString))
                     Exit Property
                 End If

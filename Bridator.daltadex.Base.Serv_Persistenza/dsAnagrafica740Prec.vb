@@ -2026,7 +2026,7 @@ Public Class dsAnagrafica740Prec
                 ' Allowed: a single space, or a digit from 1 to 6. Each is one character and fits
                 ' the column's MaxLength of 1.
                 Dim ssT As String = " |1|2|3|4|5|6"
-                If Not ssT.Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(ssT.Split("|"c), value) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna SatoLiq della tabella 740_001")
                     Exit Property
                 End If
@@ -2092,10 +2092,10 @@ Public Class dsAnagrafica740Prec
                 Return MyBase.GetFieldString(Me(Me.dt740_001.SessoColumn), Me.dt740_001.SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' Allowed: a single space, "M" or "F". String.Contains compares case-sensitively,
+                ' Allowed: a single space, "M" or "F". The entries are compared case-sensitively,
                 ' so "m" is refused.
                 Dim ssT As String = " |M|F"
-                If Not ssT.Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(ssT.Split("|"c), value) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella 740_001")
                     Exit Property
                 End If
@@ -2228,7 +2228,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, or a digit from 1 to 8.
                 Dim ssT As String = " |1|2|3|4|5|6|7|8"
-                If Not ssT.Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(ssT.Split("|"c), value) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna StaCiv della tabella 740_001")
                     Exit Property
                 End If
@@ -2244,7 +2244,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, "1" or "2".
                 Dim ssT As String = " |1|2"
-                If Not ssT.Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(ssT.Split("|"c), value) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna AccEred della tabella 740_001")
                     Exit Property
                 End If
@@ -2511,7 +2511,7 @@ Public Class dsAnagrafica740Prec
             Set(ByVal value As String)
                 ' Allowed: a single space, "1", "2" or "3".
                 Dim ssT As String = " |1|2|3"
-                If Not ssT.Contains(value.ToString) Then
+                If value <> "" AndAlso Array.IndexOf(ssT.Split("|"c), value) < 0 Then
                     MsgBox($"Il valore {value.ToString} non e' un valore ammesso nel combo associato alla colonna TipoApp della tabella 740_001")
                     Exit Property
                 End If

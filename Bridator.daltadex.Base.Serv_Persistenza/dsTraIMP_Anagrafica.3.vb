@@ -173,10 +173,10 @@ Partial Public Class dsTraIMP_Anagrafica
       Return GetFieldString(Me.Item(Me.dtIMP_001.SessoColumn), Me.dtIMP_001.SessoColumn.ColumnName)
     End Get
     Set(ByVal value As String)
-      ' The check is a substring test on " |M|F", not a match against a list. Any value that
-      ' occurs inside that text passes, and the empty string always does. A Nothing value throws
-      ' NullReferenceException at ToString before the check runs.
-      If Not " |M|F".Contains(value.ToString) Then
+      ' The check matches the value whole against the entries of " |M|F", not as a substring. A
+      ' piece of that text such as "|" or "M|F" is refused; the empty string always passes. A
+      ' Nothing value skips the check and is stored, which clears the column.
+      If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
         ' A rejected value leaves the column as it was and raises no exception. The caller is not
         ' told; the user only sees a modal message box, which needs an interactive session to be
         ' dismissed.

@@ -255,10 +255,10 @@ Partial Public Class dsTraIMP_Dichiarazione
                 Return Me.GetFieldString(Me(dtIMP_001.SessoColumn), dtIMP_001.SessoColumn.ColumnName)
             End Get
             Set(value As String)
-                ' This is the only setter in the row that checks its value. The check is a
-                ' substring search in " |M|F", so a blank " ", "M" or "F" passes and reaches
-                ' SetField.
-                If " |M|F".Contains(value.ToString) = False Then
+                ' This is the only setter in the row that checks its value. The check matches
+                ' whole entries of " |M|F", so a blank " ", "M" or "F" passes and reaches
+                ' SetField, as do an empty string and Nothing; Nothing clears the column.
+                If value <> "" AndAlso Array.IndexOf(" |M|F".Split("|"c), value) < 0 Then
                     ' On rejection the user sees a modal box and the setter returns without an
                     ' exception. The column keeps its previous value, so a caller can tell the
                     ' write was refused only by reading Sesso back.

@@ -334,10 +334,10 @@ Public Property CP1_Aliquota_Flag() As Short
 			End Get
 		Set
 '--- ATTENZIONE - Possibilità di inserire solo valori previsti dalla combo associata alla colonna portata in inpur '
-			If Not "0|1|2|3|4|5".Contains(Value.ToString)  Then
-				' The check above compares text, so the value's ToString must appear inside
-				' "0|1|2|3|4|5". For example, 3 passes, while 7 or 10 are refused, and so is
-				' 3.0D because its text is "3.0". On refusal a modal message box names the
+			If Not "0|1|2|3|4|5".Contains(Value.ToString("G29"))  Then
+				' The check above compares text: the value, written without trailing zeros, must
+				' appear inside "0|1|2|3|4|5". For example, 3 and 3.00D pass, while 7, 10 and
+				' 3.5D are refused. On refusal a modal message box names the
 				' value and no exception is raised, so the caller cannot tell the write was
 				' skipped.
 				MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CP1_Aliquota della tabella IMP_072", Value.ToString))

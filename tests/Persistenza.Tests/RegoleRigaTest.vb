@@ -56,4 +56,39 @@ Public Class RegoleRigaTest
         Assert.Equal(Data.DataRowState.Unchanged, dr.RowState)
     End Sub
 
+    <Fact>
+    Public Sub ValoriDelComboConfrontatiInteri()
+        Dim dr003 As ds740_003._740_003Row = New ds740_003()._740_003.New_740_003Row()
+        Dim dr684 As ds740_684._740_684Row = New ds740_684()._740_684.New_740_684Row()
+        Dim drIMP As dsTraIMP_Dichiarazione._IMP_072Row = New dsTraIMP_Dichiarazione()._IMP_072.New_IMP_072Row()
+        dr003.Sesso15 = "F"
+        dr684.M31c1 = "A"
+        Dim lstMessaggi As List(Of String) = Messaggi(Sub()
+                                                          dr003.Sesso15 = Nothing
+                                                          dr684.M31c1 = "|"
+                                                          drIMP.CP1_Aliquota = 3.0D
+                                                      End Sub)
+        Assert.Equal({"Il valore | non e' un valore ammesso nel combo associato alla colonna M31c1 della tabella 740_684"}, lstMessaggi)
+        Assert.Equal("", dr003.Sesso15)
+        Assert.Equal("A", dr684.M31c1)
+        Assert.Equal(3D, drIMP.CP1_Aliquota)
+    End Sub
+
+    ''' <summary>Runs a, closing every message box it shows; the texts of the boxes.</summary>
+    Private Shared Function Messaggi(ByVal a As Action) As List(Of String)
+        Dim lst As New List(Of String)
+        Using tmr As New Windows.Forms.Timer With {.Interval = 200}
+            AddHandler tmr.Tick, Sub()
+                                     For Each frm As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().ToList()
+                                         Dim fi = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                         lst.Add(If(fi Is Nothing, frm.Text, CStr(fi.GetValue(frm))))
+                                         frm.Close()
+                                     Next
+                                 End Sub
+            tmr.Start()
+            a()
+        End Using
+        Return lst
+    End Function
+
 End Class
